@@ -1,0 +1,107 @@
+Namespace Define.Objects.Auth.Parameter.TrackCounter
+
+''' <summary>
+''' トータルサイズカウンタ追跡リストクラス
+''' </summary>
+''' <remarks></remarks>
+Public Class CTotalSizeCounterList
+	''' <summary>
+	''' 配列数
+	''' </summary>
+	''' <value></value>
+	''' <returns></returns>
+    ''' <remarks></remarks>
+    Private myArraySize As Defines.Parameter.CDefineItem
+	''' <summary>
+	''' 配列数 プロパティ
+	''' </summary>
+	''' <value>設定値</value>
+	''' <returns>取得値</returns>
+    ''' <remarks></remarks>
+    Public Property ArraySize() As Defines.Parameter.CDefineItem
+		Get
+			Return myArraySize
+		End Get
+		Set(ByVal Value As Defines.Parameter.CDefineItem)
+			myArraySize = Value
+		End Set
+	End Property
+
+	''' <summary>
+	''' トータルサイズカウンタ追跡情報
+	''' </summary>
+	''' <value></value>
+	''' <returns></returns>
+    ''' <remarks></remarks>
+    Private mySizeCounter As CTotalSizeCounter
+	''' <summary>
+	''' トータルサイズカウンタ追跡情報 プロパティ
+	''' </summary>
+	''' <value>設定値</value>
+	''' <returns>取得値</returns>
+    ''' <remarks></remarks>
+    Public Property SizeCounter() As CTotalSizeCounter
+		Get
+			Return mySizeCounter
+		End Get
+		Set(ByVal Value As CTotalSizeCounter)
+			mySizeCounter = Value
+		End Set
+	End Property
+
+	''' <summary>
+	''' 初期化
+	''' </summary>
+    ''' <remarks></remarks>
+	Public Sub New()
+		' ArraySize and the single size counter start as new objects. Nothing here ties
+		' ArraySize's value to the one SizeCounter held.
+		myArraySize = New Defines.Parameter.CDefineItem()
+		mySizeCounter = New CTotalSizeCounter()
+
+	End Sub
+
+    ''' <summary>
+    ''' Equals
+    ''' </summary>
+    ''' <param name="objInfo">比較元オブジェクト</param>
+    ''' <returns>True:一致、False:不一致</returns>
+    ''' <remarks></remarks>
+    Public Function Equals(ByVal objInfo As CTotalSizeCounterList) As Boolean
+		'項目数分比較を行う
+		'配列ｎ
+		If Me.ArraySize.Equals(objInfo.ArraySize) = False Then
+			Return False
+		End If
+		'トータルサイズカウンタ追跡情報リスト
+		If Me.SizeCounter.Equals(objInfo.SizeCounter) = False Then
+			' This defers to CTotalSizeCounter.Equals, so SizeCode and Count must match as well as
+			' ArraySize. objInfo must not be Nothing.
+			Return False
+		End If
+
+
+		'全ての項目に一致したら
+		Return True
+	End Function
+
+    ''' <summary>
+    ''' コピー
+    ''' </summary>
+    ''' <returns>コピー結果</returns>
+    ''' <remarks></remarks>
+    Public Function Copy() As CTotalSizeCounterList
+        ' ArraySize is assigned directly. SizeCounter goes through its Copy, so the result holds a
+        ' new CTotalSizeCounter built from this one's items.
+        Dim objNew As New CTotalSizeCounterList()
+
+        '項目数分コピーを行う
+        '配列数
+        objNew.ArraySize = ArraySize
+        'トータルサイズカウンタ追跡情報
+        objNew.SizeCounter = SizeCounter.Copy()
+
+        Return objNew
+    End Function
+End Class
+End Namespace

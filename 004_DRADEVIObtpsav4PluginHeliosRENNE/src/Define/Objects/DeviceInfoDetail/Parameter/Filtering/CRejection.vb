@@ -1,0 +1,62 @@
+Namespace Define.Objects.DeviceInfoDetail.Parameter.Filtering
+    ''' <summary>
+    ''' Filtering rejection settings: an enable item and the address range list.
+    ''' </summary>
+    Public Class CRejection
+#Region "Member"
+        Private myEnable As New Defines.Parameter.CDefineItem
+        Private myAddressRangeList As New CAddressRangeList
+#End Region
+
+#Region "Property"
+        Public Property Enable() As Defines.Parameter.CDefineItem
+            Set(ByVal Value As Defines.Parameter.CDefineItem)
+                myEnable = Value
+            End Set
+
+            Get
+                Return myEnable
+            End Get
+        End Property
+        Public Property AddressRangeList() As CAddressRangeList
+            Set(ByVal Value As CAddressRangeList)
+                myAddressRangeList = Value
+            End Set
+
+            Get
+                Return myAddressRangeList
+            End Get
+        End Property
+#End Region
+
+#Region "Method"
+        ''' <summary>
+        ''' クラスコピー
+        ''' </summary>
+        ''' <returns>クラスコピー</returns>
+        Public Function Copy() As CRejection
+            Dim objInfo As New CRejection
+            ' Enable is shared with the source. The range list is copied, but the items inside it
+            ' stay shared.
+            objInfo.Enable = Me.Enable
+            objInfo.AddressRangeList = Me.AddressRangeList.Copy
+
+            Return objInfo
+        End Function
+
+        ''' <summary>
+        ''' クラス比較
+        ''' </summary>
+        ''' <param name="objInfo">比較対象</param>
+        ''' <returns>比較結果</returns>
+        Public Function Equals(ByVal objInfo As CRejection) As Boolean
+            ' Stops at the first difference. objInfo must not be Nothing.
+            If Enable.Equals(objInfo.Enable) = False Then Return False
+            If AddressRangeList.Equals(objInfo.AddressRangeList) = False Then Return False
+
+
+            Return True
+        End Function
+#End Region
+    End Class
+End Namespace

@@ -1,0 +1,129 @@
+Namespace GUI.MdiChild.AdminSetting
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MfpExtencionServerInfo
+    Inherits AbstractMfpView
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+
+    Friend WithEvents lstSetting As System.Windows.Forms.ListView
+    Friend WithEvents lblTitle_Acs As System.Windows.Forms.Label
+    Friend WithEvents pnlLeft As System.Windows.Forms.Panel
+    Friend WithEvents pnlRight As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents pnlMode As System.Windows.Forms.Panel
+    Friend WithEvents lblName As System.Windows.Forms.Label
+
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+                   ByVal _DeviceInfo As DataObjectV719.CDevice, _
+                   ByVal _ParameterInfo As CParameterInfo)
+
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call.
+        myInit()
+
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.lstSetting = New System.Windows.Forms.ListView()
+        Me.lblTitle_Acs = New System.Windows.Forms.Label()
+        Me.pnlLeft = New System.Windows.Forms.Panel()
+        Me.pnlRight = New System.Windows.Forms.Panel()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.pnlMode = New System.Windows.Forms.Panel()
+        Me.lblName = New System.Windows.Forms.Label()
+        Me.pnlMode.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lstSetting
+        '
+        Me.lstSetting.BackColor = System.Drawing.SystemColors.Control
+        Me.lstSetting.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lstSetting.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lstSetting.Location = New System.Drawing.Point(12, 52)
+        Me.lstSetting.Name = "lstSetting"
+        Me.lstSetting.Size = New System.Drawing.Size(776, 548)
+        Me.lstSetting.TabIndex = 19
+        '
+        'lblTitle_Acs
+        '
+        Me.lblTitle_Acs.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblTitle_Acs.Location = New System.Drawing.Point(12, 32)
+        Me.lblTitle_Acs.Name = "lblTitle_Acs"
+        Me.lblTitle_Acs.Size = New System.Drawing.Size(776, 20)
+        Me.lblTitle_Acs.TabIndex = 18
+        Me.lblTitle_Acs.Text = "設定リスト"
+        Me.lblTitle_Acs.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pnlLeft
+        '
+        Me.pnlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlLeft.Location = New System.Drawing.Point(0, 32)
+        Me.pnlLeft.Name = "pnlLeft"
+        Me.pnlLeft.Size = New System.Drawing.Size(12, 568)
+        Me.pnlLeft.TabIndex = 16
+        '
+        'pnlRight
+        '
+        Me.pnlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.pnlRight.Location = New System.Drawing.Point(788, 32)
+        Me.pnlRight.Name = "pnlRight"
+        Me.pnlRight.Size = New System.Drawing.Size(12, 568)
+        Me.pnlRight.TabIndex = 17
+        '
+        'pnlMode
+        '
+        Me.pnlMode.Controls.Add(Me.lblName)
+        Me.pnlMode.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlMode.Location = New System.Drawing.Point(0, 0)
+        Me.pnlMode.Name = "pnlMode"
+        Me.pnlMode.Size = New System.Drawing.Size(800, 32)
+        Me.pnlMode.TabIndex = 15
+        '
+        'lblName
+        '
+        Me.lblName.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.lblName.Location = New System.Drawing.Point(4, 8)
+        Me.lblName.Name = "lblName"
+        Me.lblName.Size = New System.Drawing.Size(792, 20)
+        Me.lblName.TabIndex = 0
+        Me.lblName.Text = "オンラインサポート設定"
+        Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MfpNetworkInfo
+        '
+        Me.Controls.Add(Me.lstSetting)
+        Me.Controls.Add(Me.lblTitle_Acs)
+        Me.Controls.Add(Me.pnlLeft)
+        Me.Controls.Add(Me.pnlRight)
+        Me.Controls.Add(Me.pnlMode)
+        Me.Name = "MfpNetworkInfo"
+        Me.Size = New System.Drawing.Size(800, 600)
+        Me.pnlMode.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
+End Namespace

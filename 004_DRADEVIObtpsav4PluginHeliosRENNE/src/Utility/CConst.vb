@@ -1,0 +1,21 @@
+Imports Microsoft.VisualBasic
+
+
+Namespace Utility
+    ''' <summary>
+    ''' Keep MFP_FILE_EXT in step with the *.bin pattern in MFP_FILE_FILTER.
+    ''' </summary>
+    Public Class CConst
+
+        ''' <summary>
+        ''' Import/Export時のファイル拡張子
+        ''' </summary>
+        Public Shared MFP_FILE_EXT As String = "bin"
+
+        ''' <summary>
+        ''' Import/Export時のファイルフィルタ
+        ''' </summary>
+        Public Shared MFP_FILE_FILTER As String = "MFP Backup File (*.bin)|*.bin"
+    End Class
+
+End Namespace

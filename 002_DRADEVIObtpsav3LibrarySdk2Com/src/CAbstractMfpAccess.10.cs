@@ -718,7 +718,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     
                     // Entries with an unsupported send mode are skipped. An unsupported Latin
                     // character is logged as info, and any other unsupported reason as a warning.
-                    if(sendmode != ESupportedSendMode.NORMAL)
+                    if(sendmode != ESupportedSendMode.OK)
                     {
                         //--- 警告画面の表示フラグを立てる
                         m_DispWarning = true;

@@ -36,7 +36,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.bt.psa.v3.IOLib.Common;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Resource;
 using EEditFlag = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag;
 
 

@@ -868,6 +868,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
         }
 
         /// <summary>
+        /// Major-only form: true when the OAP major version is nMajor or higher.
+        /// </summary>
+        protected bool IsOverVersionCommon(int nMajor)
+        {
+            return IsOverVersionCommon(nMajor, 0);
+        }
+
+        /// <summary>
         /// 詳細情報取得機能拡充　設定取得処理を実行
         /// </summary>
         public bool GetDeviceInfoDetail_SystemConnection()

@@ -15,7 +15,6 @@ using DRADEVIO.OpenAPISDK.BaseLayer.Privilege;
 using DRADEVIO.PluginIF.v3.Log;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.OpenAPISDK.BaseLayer.Envelope;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Log;
 using System.IO;
 using System.Windows.Forms;
 using System.Diagnostics.Eventing.Reader;

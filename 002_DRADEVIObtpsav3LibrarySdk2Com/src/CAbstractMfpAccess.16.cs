@@ -656,18 +656,5 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				return false;
 			}
 		}
-
-		/// <summary>
-		/// Replaces every occurrence of the authentication key in the text; null or empty text, or
-		/// an empty key, returns the text unchanged.
-		/// </summary>
-		private string MaskAuthKeyForLog(string xml)
-		{
-			if (string.IsNullOrEmpty(xml) || string.IsNullOrEmpty(m_AuthKey))
-			{
-				return xml;
-			}
-			return xml.Replace(m_AuthKey, "********");
-		}
 	}
 }

@@ -10,7 +10,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Data;
 using DRADEVIO.bt.psa.v3.RoutConvert;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Trace;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
     /// <summary>
@@ -140,7 +139,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                         executedCount = executedCountForCnacel;
                     }
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("TrackSetting")), "I");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting")), "I");
                 }
                 else
                 {
@@ -152,7 +151,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 statusResponse,
                                 m_MessageNamespace);
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("TrackSetting")), "E");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting")), "E");
                     if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
                     {
                         for (int index = 0; index < m_Fault.ErrorList.Count; index++)
@@ -180,7 +179,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 // Any exception, including one thrown while the fault is being parsed, resets the
                 // count to 0 regardless of partial progress.
                 executedCount = 0;
-                myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("TrackSetting")), "E");
+                myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting")), "E");
                 return false;
             }
             finally
@@ -345,7 +344,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 if (DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.IsAck(statusResponse, m_MessageNamespace))
                 {
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("AbbrSmime") + ":" + this.GetMessageResource("Delete")), "I");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("AbbrSmime") + ":" + GetMessageResource("Delete")), "I");
                 }
                 else
                 {
@@ -353,7 +352,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 statusResponse,
                                 m_MessageNamespace);
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("AbbrSmime") + ":" + this.GetMessageResource("Delete")), "E");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("AbbrSmime") + ":" + GetMessageResource("Delete")), "E");
                     // Per-item failures are only logged here. Unlike the track append, this method
                     // keeps no success count.
                     if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
@@ -373,7 +372,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             }
             catch (Exception ex)
             {
-                myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("AbbrSmime") + ":" + this.GetMessageResource("Delete")), "E");
+                myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("AbbrSmime") + ":" + GetMessageResource("Delete")), "E");
                 return false;
             }
             finally
@@ -524,7 +523,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 if (DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.IsAck(statusResponse, m_MessageNamespace))
                 {
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKeySmime") + ":" + this.GetMessageResource("Delete")), "I");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKeySmime") + ":" + GetMessageResource("Delete")), "I");
                 }
                 else
                 {
@@ -532,7 +531,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 statusResponse,
                                 m_MessageNamespace);
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKeySmime") + ":" + this.GetMessageResource("Delete")), "E");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKeySmime") + ":" + GetMessageResource("Delete")), "E");
                     if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
                     {
                         for (int index = 0; index < m_Fault.ErrorList.Count; index++)
@@ -550,7 +549,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             }
             catch (Exception ex)
             {
-                myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKeySmime") + ":" + this.GetMessageResource("Delete")), "E");
+                myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKeySmime") + ":" + GetMessageResource("Delete")), "E");
                 return false;
             }
             finally
@@ -725,7 +724,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 if (DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.IsAck(statusResponse, m_MessageNamespace))
                 {
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKey") + ":" + this.GetMessageResource("Delete")), "I");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKey") + ":" + GetMessageResource("Delete")), "I");
                 }
                 else
                 {
@@ -733,7 +732,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 statusResponse,
                                 m_MessageNamespace);
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKey") + ":" + this.GetMessageResource("Delete")), "E");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKey") + ":" + GetMessageResource("Delete")), "E");
                     if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
                     {
                         for (int index = 0; index < m_Fault.ErrorList.Count; index++)
@@ -751,7 +750,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             }
             catch (Exception ex)
             {
-                myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("ProgramKey") + ":" + this.GetMessageResource("Delete")), "E");
+                myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("ProgramKey") + ":" + GetMessageResource("Delete")), "E");
                 return false;
             }
             finally
@@ -916,7 +915,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 if (DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.IsAck(statusResponse, m_MessageNamespace))
                 {
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("GroupAbbr") + ":" + this.GetMessageResource("Delete")), "I");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("GroupAbbr") + ":" + GetMessageResource("Delete")), "I");
                 }
                 else
                 {
@@ -924,7 +923,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 statusResponse,
                                 m_MessageNamespace);
                     // Write log
-                    myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("GroupAbbr") + ":" + this.GetMessageResource("Delete")), "E");
+                    myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("GroupAbbr") + ":" + GetMessageResource("Delete")), "E");
                     if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
                     {
                         for (int index = 0; index < m_Fault.ErrorList.Count; index++)
@@ -942,7 +941,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             }
             catch (Exception ex)
             {
-                myLogger.UserLog(string.Format(this.GetMessageResource("SetPackageData"), this.GetMessageResource("GroupAbbr") + ":" + this.GetMessageResource("Delete")), "E");
+                myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("GroupAbbr") + ":" + GetMessageResource("Delete")), "E");
                 return false;
             }
             finally

@@ -11,7 +11,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using System.Windows.Forms;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CardHMAC;
 using System.Management;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Social;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.SecureInfo;

@@ -14,7 +14,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         /// This flag starts false and is static, so its value is shared by every instance of every
         /// subclass.
         /// </summary>
-        private static bool m_bIsVLANSupportByRequest = false;
+        public static bool m_bIsVLANSupportByRequest = false;
         /// <summary>
         /// Root Name for folder
         /// </summary>
@@ -942,22 +942,22 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         /// <summary>
         /// Device connected from client is VLAN device. Create from DeviceIPAddress 
         /// </summary>
-        private static bool VLANDeviceSource = false;
+        public static bool VLANDeviceSource = false;
 
         /// <summary>
         /// Device to connect is VLAN device. Create from DestIPAddress 
         /// </summary>
-        private static bool isDeviceVLANEnabled = false;
+        public static bool isDeviceVLANEnabled = false;
 
         /// <summary>
         /// Device to connect supports destination IP NW2 
         /// </summary>
-        private static bool NW2AsDestinationSupported = true;
+        public static bool NW2AsDestinationSupported = true;
 
         /// <summary>
         /// Device to connect supports that source IP and destination NW is same 
         /// </summary>
-        private static bool SameNWAsDestinationSupported = false;
+        public static bool SameNWAsDestinationSupported = false;
 
         /// <summary>
         /// List of MFP model is Venus
@@ -1132,35 +1132,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         }
 
         #region Add SysOID VLAN
-
-        /// <summary>
-        /// Add VLAN SysOID To List of MFP supporting VLAN
-        /// </summary>
-        private static void AddVLANSysOID_to_List()
-        {
-            // The order of these calls is the order of the combined list, because each call puts
-            // the existing entries first and the new table after them. IT5_42_SysOIDTable entries
-            // always come first and FalconBKSysOIDTable entries come last. Only the tables named
-            // in these twelve calls end up in VLANSupportSysOIDTable.
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, IT5_42_SysOIDTable);
-            // From here on the combined list mixes exact identifiers, such as those from
-            // IT5_42_SysOIDTable, with entries ending in "*". A lookup against
-            // VLANSupportSysOIDTable has to accept both forms.
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, EagleSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, mySysOidTblIsVenusKronos);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, DenebRENNEVOSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, SparrowSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, SparrowBKSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, MinervaWELTANEXSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, EagleBKSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, HeliosRENNEVOSysOIDTable);
-            // SparrowHSysOIDTable repeats the four "258" entries already added from
-            // SparrowSysOIDTable. The merge keeps duplicates, so those four identifiers appear
-            // twice in the combined list.
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, SparrowHSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, FalconSysOIDTable);
-            VLANSupportSysOIDTable = AddVLANSysOID_toList(VLANSupportSysOIDTable, FalconBKSysOIDTable);
-        }
 
         /// <summary>
         /// Add SysOIDList To Current To List of MFP supporting VLAN

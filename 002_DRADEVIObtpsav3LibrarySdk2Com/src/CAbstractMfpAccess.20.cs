@@ -827,16 +827,5 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			return flg;
 		}
-
-		/// <summary>
-		/// Replaces every occurrence of the authentication key in the text with a fixed mask. When
-		/// either the text or the key is null or empty, the text is returned as is.
-		/// </summary>
-		private string MaskAuthKeyForLog(string xml)
-		{
-			if (string.IsNullOrEmpty(xml) || string.IsNullOrEmpty(this.m_AuthKey))
-				return xml;
-			return xml.Replace(this.m_AuthKey, "********");
-		}
 	}
 }

@@ -81,7 +81,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         // Unsupported entries raise the warning flag and are skipped without
                         // stopping the loop. Latin-character cases are logged as information, all
                         // other unsupported cases as warnings.
-                        if (SendMode != ESupportedSendMode.SUPPORT)
+                        if (SendMode != ESupportedSendMode.OK)
                         {
                             m_DispWarning = true;
 
@@ -345,7 +345,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             myLogger.XmlLog("WriteProgramKeySmimeVLAN_Out", sResponse);
 
                             // 添付ファイルを削除する
-                            myLogger.log(attachFilePath, "WriteProgramKeySmimeVLAN_AttachmentFile");
+                            myLogger.log(attachFilePath, "WriteProgramKeySmimeVLAN_AttachmentFile", "");
                             // The temporary file is removed before the result is checked, so it
                             // goes away on both success and failure. A failed delete is ignored.
                             try

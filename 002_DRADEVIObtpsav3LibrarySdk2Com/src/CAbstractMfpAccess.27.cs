@@ -1,7 +1,6 @@
 using System;
 using System.IO;
 using System.Windows.Forms;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Collections;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;

@@ -27,7 +27,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
     /// after those, because they rely on the auth key, the message namespace and the support list
     /// stored in the fields.
     /// </summary>
-    public abstract class CAbstractMfpAccess
+    public abstract partial class CAbstractMfpAccess
     {
         #region Field
 

@@ -57,17 +57,17 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					// differently depending on the device's VLAN state.
 					if (!CMessageUtility.SetAddressConfiguration(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address, this.m_Device.IsVLANEnable))
 					{
-						this.myLogger.UserLog(this.GetMessageResource("GetProgramKeyConfiguration"), "E");
+						this.myLogger.UserLog(GetMessageResource("GetProgramKeyConfiguration"), "E");
 						return false;
 					}
-					this.myLogger.UserLog(this.GetMessageResource("GetProgramKeyConfiguration"), "I");
+					this.myLogger.UserLog(GetMessageResource("GetProgramKeyConfiguration"), "I");
 				}
 				else
 				{
 					// m_Fault is set only on a device NACK. Exceptions and parse failures leave
 					// m_Fault as it was.
 					this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-					this.myLogger.UserLog(this.GetMessageResource("GetProgramKeyConfiguration"), "E");
+					this.myLogger.UserLog(GetMessageResource("GetProgramKeyConfiguration"), "E");
 					return false;
 				}
 
@@ -75,7 +75,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
-				this.myLogger.UserLog(this.GetMessageResource("GetProgramKeyConfiguration"), "E");
+				this.myLogger.UserLog(GetMessageResource("GetProgramKeyConfiguration"), "E");
 				return false;
 			}
 		}
@@ -135,7 +135,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 					{
 						int response_size = CMessageUtility.SetAbbrList(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address.AbbrCollection);
-						this.myLogger.UserLog(this.GetMessageResource("Get_Abbr"), "I");
+						this.myLogger.UserLog(GetMessageResource("Get_Abbr"), "I");
 						// An empty page returns 0, which is below chunk_size and ends paging. A
 						// book whose size is an exact multiple of chunk_size costs one extra
 						// request that returns nothing.
@@ -153,7 +153,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					else
 					{
 						this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-						this.myLogger.UserLog(this.GetMessageResource("Get_Abbr"), "E");
+						this.myLogger.UserLog(GetMessageResource("Get_Abbr"), "E");
 						return false;
 					}
 				}
@@ -167,7 +167,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
-				this.myLogger.UserLog(this.GetMessageResource("Get_Abbr"), "E");
+				this.myLogger.UserLog(GetMessageResource("Get_Abbr"), "E");
 				return false;
 			}
 		}
@@ -245,12 +245,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 							if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 							{
-								this.myLogger.UserLog(string.Format(this.GetMessageResource("GetAbbrSmime") + "({0})", cAbbr.AbbrNo), "I");
+								this.myLogger.UserLog(string.Format(GetMessageResource("GetAbbrSmime") + "({0})", cAbbr.AbbrNo), "I");
 								CMessageUtility.SetAbbrSmime(response, this.m_MessageNamespace, fileName, cAbbr);
 							}
 							else
 							{
-								this.myLogger.UserLog(this.GetMessageResource("GetAbbrSmime"), "E");
+								this.myLogger.UserLog(GetMessageResource("GetAbbrSmime"), "E");
 								this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
 								// A device NACK stops the whole method and returns false. An
 								// exception for one entry does not: it is caught below and the
@@ -360,12 +360,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 							if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 							{
-								this.myLogger.UserLog(string.Format(this.GetMessageResource("GetProgramKeySmime") + "({0})", cPregramKey.KeyNo), "I");
+								this.myLogger.UserLog(string.Format(GetMessageResource("GetProgramKeySmime") + "({0})", cPregramKey.KeyNo), "I");
 								CMessageUtility.SetProgramKeySmime(response, this.m_MessageNamespace, fileName, cPregramKey);
 							}
 							else
 							{
-								this.myLogger.UserLog(this.GetMessageResource("GetProgramKeySmime"), "E");
+								this.myLogger.UserLog(GetMessageResource("GetProgramKeySmime"), "E");
 								this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
 								return false;
 							}
@@ -520,7 +520,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 					{
 						int response_size = CMessageUtility.SetGroupAbbrList(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address.GroupAbbrCollection);
-						this.myLogger.UserLog(this.GetMessageResource("Get_GroupAbbr"), "I");
+						this.myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "I");
 						if (response_size < chunk_size)
 						{
 							//返却の数が増える余地がないので抜ける
@@ -535,7 +535,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					else
 					{
 						this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-						this.myLogger.UserLog(this.GetMessageResource("Get_GroupAbbr"), "E");
+						this.myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "E");
 						return false;
 					}
 				}
@@ -568,7 +568,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 					{
 						int response_size = CMessageUtility.SetGroupAbbrList(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address.GroupAbbrCollection);
-						this.myLogger.UserLog(this.GetMessageResource("Get_GroupAbbr"), "I");
+						this.myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "I");
 						if (response_size < chunk_size)
 						{
 							//返却の数が増える余地がないので抜ける
@@ -582,7 +582,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					else
 					{
-						this.myLogger.UserLog(this.GetMessageResource("Get_GroupAbbr"), "E");
+						this.myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "E");
 						return false;
 					}
 				}
@@ -591,7 +591,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
-				this.myLogger.UserLog(this.GetMessageResource("Get_GroupAbbr"), "E");
+				this.myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "E");
 				return false;
 			}
 		}
@@ -707,7 +707,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 					{
 						int response_size = CMessageUtility.SetProgramKeyList(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address.ProgramKeyCollection);
-						this.myLogger.UserLog(this.GetMessageResource("Get_ProgramKey"), "I");
+						this.myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "I");
 						if (response_size < chunk_size)
 						{
 							//返却の数が増える余地がないので抜ける
@@ -722,7 +722,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					else
 					{
 						this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-						this.myLogger.UserLog(this.GetMessageResource("Get_ProgramKey"), "E");
+						this.myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "E");
 						return false;
 					}
 				}
@@ -757,7 +757,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 					{
 						int response_size = CMessageUtility.SetProgramKeyList(response, this.m_MessageNamespace, this.m_Device.DeviceDataB02.Address.ProgramKeyCollection);
-						this.myLogger.UserLog(this.GetMessageResource("Get_ProgramKey"), "I");
+						this.myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "I");
 						if (response_size < chunk_size)
 						{
 							//返却の数が増える余地がないので抜ける
@@ -771,7 +771,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					else
 					{
-						this.myLogger.UserLog(this.GetMessageResource("Get_ProgramKey"), "E");
+						this.myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "E");
 						return false;
 					}
 				}
@@ -779,7 +779,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
-				this.myLogger.UserLog(this.GetMessageResource("Get_ProgramKey"), "E");
+				this.myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "E");
 				return false;
 			}
 		}
@@ -874,7 +874,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 				if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 				{
-					this.myLogger.UserLog(this.GetMessageResource("GetAuthPermanentSetting"), "I");
+					this.myLogger.UserLog(GetMessageResource("GetAuthPermanentSetting"), "I");
 					// SetAuthentication fills AuthSetting in place through ref. A false return
 					// from it is not logged here.
 					if (!CMessageUtility.SetAuthentication(response, this.m_MessageNamespace, ref this.m_Device.DeviceDataB02.Authentication.AuthSetting))
@@ -885,7 +885,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				else
 				{
 					this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-					this.myLogger.UserLog(this.GetMessageResource("GetAuthPermanentSetting"), "E");
+					this.myLogger.UserLog(GetMessageResource("GetAuthPermanentSetting"), "E");
 					return false;
 				}
 
@@ -929,7 +929,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 				if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 				{
-					this.myLogger.UserLog(this.GetMessageResource("GetInternalWebServerPermanentSetting"), "I");
+					this.myLogger.UserLog(GetMessageResource("GetInternalWebServerPermanentSetting"), "I");
 					// The parsed web-server state feeds the IsEnable argument used later when
 					// authentication settings are written.
 					if (!CMessageUtility.SetInternalWebServer(response, this.m_MessageNamespace, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.InternalWebServer))
@@ -940,7 +940,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				else
 				{
 					this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-					this.myLogger.UserLog(this.GetMessageResource("GetInternalWebServerPermanentSetting"), "E");
+					this.myLogger.UserLog(GetMessageResource("GetInternalWebServerPermanentSetting"), "E");
 					return false;
 				}
 
@@ -1103,12 +1103,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				// DeviceData remain, whether the write succeeds or fails.
 				if (CMessageUtility.IsAck(response, this.m_MessageNamespace))
 				{
-					this.myLogger.UserLog(this.GetMessageResource("SetAuthPermanentSetting"), "I");
+					this.myLogger.UserLog(GetMessageResource("SetAuthPermanentSetting"), "I");
 				}
 				else
 				{
 					this.m_Fault = CMessageUtility.GetFault(response, this.m_MessageNamespace);
-					this.myLogger.UserLog(this.GetMessageResource("SetAuthPermanentSetting"), "E");
+					this.myLogger.UserLog(GetMessageResource("SetAuthPermanentSetting"), "E");
 					return false;
 				}
 

@@ -151,7 +151,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     if (!isSupportedLatin(oUser))
                     {
                         this.m_DispWarning = true;
-                        string warningMessage = string.Format(this.GetMessageResource("NotSupportLatinAuth"), oUser.AuthUserSetting.UserName);
+                        string warningMessage = string.Format(GetMessageResource("NotSupportLatinAuth"), oUser.AuthUserSetting.UserName);
                         this.myLogger.UserLog(warningMessage, "I");
                         continue;                  
                     }
@@ -385,7 +385,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             {
                                 // Success
                                 executed++;
-                               this.myLogger.UserLog(string.Format(this.GetMessageResource("SetUserAuthData"), oUser.AuthUserSetting.UserName), "I");
+                               this.myLogger.UserLog(string.Format(GetMessageResource("SetUserAuthData"), oUser.AuthUserSetting.UserName), "I");
                             }
                             else
                             {
@@ -405,7 +405,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 {
                                     errorString = m_Fault.detail.Result.ErrorDetails;
                                 }
-                                this.myLogger.UserLog(string.Format(this.GetMessageResource("SetUserAuthData") + "({1})", oUser.AuthUserSetting.UserName, errorString), "E");
+                                this.myLogger.UserLog(string.Format(GetMessageResource("SetUserAuthData") + "({1})", oUser.AuthUserSetting.UserName, errorString), "E");
                                 // The first rejected user stops the run. executedCount still
                                 // receives the successes counted so far through the finally block.
                                 return false;
@@ -538,7 +538,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 {
                                     // Success
                                     executed++;
-                                 this.myLogger.UserLog(string.Format(this.GetMessageResource("WriteAbbrSmime"), abbr.AbbrNo), "I");
+                                 this.myLogger.UserLog(string.Format(GetMessageResource("WriteAbbrSmime"), abbr.AbbrNo), "I");
                                 }
                                 else
                                 {
@@ -559,7 +559,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                     }
                                  // Unlike user auth data, a rejected certificate is only logged.
                                  // The loop goes on to the next entry.
-                                 this.myLogger.UserLog(string.Format(this.GetMessageResource("WriteAbbrSmime") + "({1})", abbr.AbbrNo, errorString), "E");
+                                 this.myLogger.UserLog(string.Format(GetMessageResource("WriteAbbrSmime") + "({1})", abbr.AbbrNo, errorString), "E");
                                 }
                             }
                             }
@@ -569,7 +569,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             {
                 // If the loop throws before any entry is read, abbr is still null here.
                 var errorString = ex.Message;
-                this.myLogger.UserLog(string.Format(this.GetMessageResource("WriteAbbrSmime") + "({1})", abbr.AbbrNo, errorString), "E");
+                this.myLogger.UserLog(string.Format(GetMessageResource("WriteAbbrSmime") + "({1})", abbr.AbbrNo, errorString), "E");
                                 return false;
             }
             finally
@@ -682,7 +682,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             {
                                 // Success
                                 executed++;                               
-                                this.myLogger.UserLog(string.Format(this.GetMessageResource("WriteProgramKeySmime"),programKey.KeyNo), "I");
+                                this.myLogger.UserLog(string.Format(GetMessageResource("WriteProgramKeySmime"),programKey.KeyNo), "I");
                             }
                             else
                             {
@@ -703,7 +703,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 }
                               // A rejection is logged and the loop continues, so one bad program
                               // key does not stop the rest.
-                              this.myLogger.UserLog(string.Format(this.GetMessageResource("WriteProgramKeySmime") + "({1})", programKey.KeyNo, errorString), "E");
+                              this.myLogger.UserLog(string.Format(GetMessageResource("WriteProgramKeySmime") + "({1})", programKey.KeyNo, errorString), "E");
                             }
                         }
                     }

@@ -4,14 +4,8 @@ using System.ComponentModel;
 using System.Security.Cryptography.X509Certificates;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.CheckBeforeDistribution;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Exceptions;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Helper;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.FileManager;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.SDKExceptionHandling;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Systems;
 using DRADEVIO.OpenAPISDK.BaseLayer.AppRequest;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 
@@ -65,8 +59,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         protected ExVersion m_OapVersion;
         /// <summary>メッセージの名前空間. </summary>
         protected string m_MessageNamespace;
-        /// <summary>機器のSysOID. </summary>
-        protected string m_SysOID;
 
         #endregion
 
@@ -139,131 +131,31 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         protected bool m_ResultVLAN = false;
 
         /// <summary>
-        /// Shared by every instance and thread in the process, so a value set while handling one
-        /// device is still in place for the next one unless it is reset. It starts false.
-        /// </summary>
-        public static bool m_bIsVLANSupportByRequest = false;
-        /// <summary>
         /// VLAN対象ファイル Basic Directory (Root Directory)
         /// </summary>
 
-        private static string RootName = "";
 
-        /// <summary>
-        /// VLAN対象ファイル SpecialFolder
-        /// </summary>
-        private static string SpecialFolder = "";
 
         /// <summary>
         /// Collection of NDS over TCP/IP Values.
         /// </summary>
         protected Hashtable m_EnableNdsoverTcp = null;
 
-        /// <summary>
-        /// コントロールバージョン
-        /// </summary>
-        private static string[] tblSupportedNdsoverTcpipVersion = { };
-        /// <summary>
-        /// 機種リスト
-        /// </summary> 
-        public static string[] VLANSupportSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.2", // Elsie
-                "1.3.6.1.4.1.18334.1.1.1.3", // Palma
-                "1.3.6.1.4.1.18334.1.1.1.1", // Leonio
-            };
-        /// <summary>
-        /// 機種リスト IT5_42の機種
-        /// </summary>
-        private static string[] IT5_42_SysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.25", // S-BrightLink Colt
-                "1.3.6.1.4.1.18334.1.1.1.30", // S-BrightLink Apollon
-                "1.3.6.1.4.1.18334.1.1.1.32", // S-BrightLink Athena
-                "1.3.6.1.4.1.18334.1.1.1.42", // S-BrightLink Apollon320
-                "1.3.6.1.4.1.18334.1.1.1.46", // S-BrightLink Athena320
-            };
-        /// <summary>
-        /// 機種リスト Eagle機種
-        /// </summary> 
-        private static string[] EagleSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.14", // S-BrightLink Eagle 
-                "1.3.6.1.4.1.18334.1.1.1.47", // - (R)W-Eagle
-            };
-        /// <summary>
-        /// 機種リスト Deneb機種
-        /// </summary> 
-        private static string[] DenebRENNEVOSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.156", // W-Deneb
-            };
-        /// <summary>
-        /// 機種リスト Sparrow機種
-        /// </summary> 
-        private static string[] SparrowSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.34", // S-BrightLink Sparrow
-                "1.3.6.1.4.1.18334.1.1.1.38", // W-Sparrow
-            };
-        /// <summary>
-        /// 機種リスト 黒機種
-        /// </summary>
-        private static string[] SparrowBKSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.174", // S-BrightLink Sparrow
-                "1.3.6.1.4.1.18334.1.1.1.175", // W-Sparrow
-            };
-        /// <summary>
-        /// 機種リスト Minerva黒機種
-        /// </summary>
-        private static string[] MinervaWELTANEXSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.96",  // W-Minerva
-                "1.3.6.1.4.1.18334.1.1.1.162", // S-Minerva SS-BK
-            };
-        /// <summary>
-        /// 機種リスト Eagle Black
-        /// </summary>
-        private static string[] EagleBKSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.157", // W-Eagle-BK
-            };
 
-        /// <summary>
-        /// 機種リスト RENNEVO Helios-L機種
-        /// </summary>
-        private static string[] HeliosRENNEVOSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.169", // S-Helios-L-K
-            };
 
-        /// <summary>
-        /// 機種リスト Sparrow-H機種
-        /// </summary> 
-        private static string[] SparrowHSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.39", // S-Sparrow-H
-            };
 
-        /// <summary>
-        /// 機種リスト Falcon機種
-        /// </summary>
-        private static string[] FalconSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.40", // S-Falcon
-            };
 
-        /// <summary>
-        /// 機種リスト Falcon BK機種
-        /// </summary>
-        private static string[] FalconBKSysOIDTable = {
-                "1.3.6.1.4.1.18334.1.1.1.176", // S-Falcon
-            };
 
         /// <summary>
         /// Collection of 8+ Digits check
         /// </summary>
         protected Hashtable m_EnableEightDigits = null;
 
-        /// <summary>
-        /// Supported 8+ Digits.
-        /// </summary>
-        private static string[] tblEnableEightDigits = { "v3.40", "v4.00", "v4.01" };
 
         /// <summary>
         /// １０桁機種
         /// </summary>
-        private static string[] MessageResourceTable =
+        private static string[] TenDigitSysOIDTable =
         {
             "1.3.6.1.4.1.18334.1.1.1.71", // S-Brightlink - Camellia
             "1.3.6.1.4.1.18334.1.1.1.72", // S-BrightLink Allium
@@ -327,10 +219,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             "1.3.6.1.4.1.18334.1.1.1.247",  // VB-BrightLink Pansy(V) #31
             "1.3.6.1.4.1.18334.1.1.1.246"   // VB-BrightLink Pansy(V)_Miracle #31
         };
-        /// <summary>
-        /// 10行をサポートするSysOID のリスト
-        /// </summary>
-        private static Hashtable MessageResource = new Hashtable();
         #endregion
 
         #region プロパティ
@@ -399,25 +287,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         #endregion
 
         #region VLAN変数
-        /// <summary>
-        /// Flag to check if VLAN operation is supported by the device
-        /// </summary>
-        public static bool VLANDeviceSource = true;
 
-        /// <summary>
-        /// Flag to check if VLAN is enabled in device ( VLAN設定　LAN回線のVLAN機能　ON/OFF）
-        /// </summary>
-        public static bool isDeviceVLANEnabled = false;
 
-        /// <summary>
-        /// Flag to check if NW2 will be used as destination from Device
-        /// </summary> 
-        public static bool NW2AsDestinationSupported = false;
 
-        /// <summary>
-        /// Flag to check if same NW will be used as destination from Device
-        /// </summary> 
-        public static bool SameNWAsDestinationSupported = false;
         #endregion
         #region Private変数
         /// <summary>
@@ -456,17 +328,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
         #endregion
 
         #region Super NeL
-        // Is this Solid Spider compatible with Super NeL.
-        private static string[] mySysOidTblIsVenusKronos = { };
-        /// <summary>
-        /// This table is empty, so any membership check against it can never match. No device
-        /// counts as this generic case until entries are added here.
-        /// </summary>
-        private static string[] mySysOidTblIsVenusKronosGeneric = { };
-        // Is this machine an Eagle 5th.
-        private static string[] mySysOidTblIsMnvZeus5th = { };
-        // Is this machine a Pluto-Ph1.0.
-        private static string[] mySysOidTblIsPsdnPh10 = { };
         #endregion
     }
 }

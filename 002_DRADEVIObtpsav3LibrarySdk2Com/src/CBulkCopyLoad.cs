@@ -12,7 +12,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.ResourceManager;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com

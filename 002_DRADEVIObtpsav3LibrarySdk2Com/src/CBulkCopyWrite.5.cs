@@ -851,7 +851,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         {
                             // 最後に来るレスポンスで終了判定する
                             m_ReceivedRptCallback = true;
-                            if (resRpt.ResultInfo.Result == CDevRptSetPackageDataResult.ResultKindEnum.OK)
+                            if (resRpt.ResultInfo.Result == CResultInfo.ResultEnum.Success)
                             {
                                 m_PackageWriteResult = true;
                             }
@@ -866,7 +866,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                         string logKind;
                         // エラーが起きた場合、ログは出力済みであるので、実行結果のみ画面に表示する
-                        if (resRpt.ResultInfo.Result == CDevRptSetPackageDataResult.ResultKindEnum.OK)
+                        if (resRpt.ResultInfo.Result == CResultInfo.ResultEnum.Success)
                         {
                             logKind = "I";
                         }

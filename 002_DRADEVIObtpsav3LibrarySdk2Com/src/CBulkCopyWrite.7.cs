@@ -6,8 +6,6 @@ using DRADEVIO.bt.psa.v3.DataObjectInterface ;
 using DO2 = DRADEVIO.bt.psa.v3.DataObject ;
 using DO30 = DRADEVIO.bt.psa.v3.DataObjectV30 ;
 using DO30B = DRADEVIO.bt.psa.v3.DataObjectV30B ;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Checker ;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.EncPass ;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility ;
 using DRADEVIO.bt.psa.v3.Log ;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption ;

@@ -6,7 +6,6 @@ using System.Xml.Serialization;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.XmlDataUtility;
 using DRADEVIO.OpenAPISDK.BaseLayer.DevRequest;
 using DRADEVIO.OpenAPISDK.BaseLayer.DevRequest.Status;
 using Version = DRADEVIO.OpenAPISDK.BaseLayer.DataModels.Version;

@@ -27,7 +27,6 @@ using OpenAPIAccess.BT.OapCls.BatchService;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.OpenAPISDK.BaseLayer.OapServices.BatchService;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Manager;
 
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com

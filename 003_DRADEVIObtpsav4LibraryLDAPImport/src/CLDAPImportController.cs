@@ -4,7 +4,7 @@ using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings;
 
@@ -100,10 +100,10 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                 if (myLDAPImportData.Result.Status == EStatus.OK)
                 {
                     // When the caller fixed no limit, the user chose one on the limit screen.
-                    // ImportStartRow true maps to START and false maps to END.
-                    if (myLDAPImportData.Request.ImportLimitSetting.Limit == ELimit.NONE) 
+                    // ImportStartRow true maps to START_ROW and false maps to SELECT_ROW.
+                    if (myLDAPImportData.Request.ImportLimitSetting.Limit == ELimit.LIST_SELECT) 
                     {
-                        myResult.LimitListSelect = (myLDAPImportData.SettingData.ImportStartRow) ? ELimitListSelect.START : ELimitListSelect.END;
+                        myResult.LimitListSelect = (myLDAPImportData.SettingData.ImportStartRow) ? ELimitListSelect.START_ROW : ELimitListSelect.SELECT_ROW;
                     }
                 }
                 else
@@ -279,7 +279,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                 {
                     // A preset limit skips the limit screen. The search defaults are reset first
                     // so each new search starts clean.
-                    if (this.myLDAPImportData.Request.ImportLimitSetting.Limit == ELimit.NONE)
+                    if (this.myLDAPImportData.Request.ImportLimitSetting.Limit == ELimit.LIST_SELECT)
                     {
                         this.myLDAPImportData.Forms.Add(new FImportLimitSetting(this.myLDAPImportData));
                     }

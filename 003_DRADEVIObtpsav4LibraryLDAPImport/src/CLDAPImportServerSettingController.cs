@@ -4,7 +4,7 @@ using System.Drawing;
 using DRADEVIO.bt.psa.v2.Library.LDAPSearchLib;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
 
 namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
 {

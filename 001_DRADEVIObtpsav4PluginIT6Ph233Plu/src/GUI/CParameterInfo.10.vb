@@ -2,12 +2,11 @@ Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AddressSetting
-Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.DeviceSetting
-Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AnalyzeLogSetting
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
+Imports CAuthSetting = DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting
 
 Namespace GUI
 
@@ -390,31 +389,31 @@ Partial Public Class CParameterInfo
     ''' Deleting a speed dial refreshes both the group list and the program key list.
     ''' </summary>
     Public Sub UpdateListViewByDeleteSpeedDial()
-        UpdateListViewItem(CAbstractMfpView.TreeItem_GroupSetting)
-        UpdateListViewItem(CAbstractMfpView.TreeItem_ProgramKeySetting)
+        UpdateListViewItem(CParameterInfo.TreeItem_GroupSetting)
+        UpdateListViewItem(CParameterInfo.TreeItem_ProgramKeySetting)
     End Sub
 
     ''' <summary>
     ''' Deleting a group abbreviation refreshes only the program key list.
     ''' </summary>
     Public Sub UpdateListViewByDeleteGroupAbbr()
-        UpdateListViewItem(CAbstractMfpView.TreeItem_ProgramKeySetting)
+        UpdateListViewItem(CParameterInfo.TreeItem_ProgramKeySetting)
     End Sub
 
     ''' <summary>
     ''' VLAN counterpart of UpdateListViewByDeleteSpeedDial, using the VLAN tree items.
     ''' </summary>
     Public Sub UpdateListViewByDeleteSpeedDialVLAN()
-        UpdateListViewItem(CAbstractMfpView.TreeItem_GroupSettingVLAN)
-        UpdateListViewItem(CAbstractMfpView.TreeItem_ProgramKeySettingVLAN)
+        UpdateListViewItem(CParameterInfo.TreeItem_GroupSettingVLAN)
+        UpdateListViewItem(CParameterInfo.TreeItem_ProgramKeySettingVLAN)
     End Sub
 
     Public Sub UpdateListViewByDeleteGroupAbbrVLAN()
-        UpdateListViewItem(CAbstractMfpView.TreeItem_ProgramKeySettingVLAN)
+        UpdateListViewItem(CParameterInfo.TreeItem_ProgramKeySettingVLAN)
     End Sub
 
     Public Sub UpdateListViewByDeleteTrackAuth()
-        UpdateListViewItem(CAbstractMfpView.TreeItem_UserSetting)
+        UpdateListViewItem(CParameterInfo.TreeItem_UserSetting)
     End Sub
 
 
@@ -427,7 +426,7 @@ Partial Public Class CParameterInfo
             Return
         End If
         Select Case intFunctionItem
-            Case CAbstractMfpView.TreeItem_GroupSetting
+            Case CParameterInfo.TreeItem_GroupSetting
                 ' The view stored for this tree item must be an MfpGroupSetting for this
                 ' assignment to work.
                 Dim objMfpGroupSetting As MfpGroupSetting = myAbstractMfpView(intFunctionItem)
@@ -435,13 +434,13 @@ Partial Public Class CParameterInfo
                 objMfpGroupSetting.ReDispListView()
                 ' The group list is redisplayed first and its data count is taken afterwards.
                 objMfpGroupSetting.GetDataCount()
-            Case CAbstractMfpView.TreeItem_ProgramKeySetting
+            Case CParameterInfo.TreeItem_ProgramKeySetting
                 ' The view stored for this tree item must be an MfpProgramKeySetting.
                 Dim objMfpProgramKeySetting As MfpProgramKeySetting = myAbstractMfpView(intFunctionItem)
                 'redisp
                 objMfpProgramKeySetting.ReDispListView()
                 objMfpProgramKeySetting.GetDataCount()
-            Case CAbstractMfpView.TreeItem_UserSetting
+            Case CParameterInfo.TreeItem_UserSetting
                 ' The user list is only redisplayed with DispListView. No data count is taken for
                 ' it.
                 Dim objMfpUserSetting As MfpUserSetting = myAbstractMfpView(intFunctionItem)

@@ -8,19 +8,6 @@ Namespace GUI
 
     Partial Public Class CParameterInfo
 
-#Region "<< Group Management Show NodeText Const Value >>"
-
-        ''' <summary>
-        ''' LDAP Server Setting Edit
-        ''' </summary>
-        Public Const TreeItem_AuthLdapServerSetting As Integer = &H46
-
-        ''' <summary>
-        ''' Card information Write Setting Edit
-        ''' </summary>
-        Public Const TreeItem_AuthLdapCardInformationWriteSetting As Integer = &H66
-
-#End Region
 
 #Region "Class Variables"
 

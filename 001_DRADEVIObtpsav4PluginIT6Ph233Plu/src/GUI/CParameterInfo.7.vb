@@ -17,7 +17,7 @@ Partial Public Class CParameterInfo
     ''' node's settings turns it into ENone. objDevice is used only in those comparisons and in the
     ''' fax line checks.
     ''' </summary>
-    Private Sub UpdateAdminNode(ByVal enmEditFlag() As Common.CEnumDefine.EEditFlag, ByVal objDevice As CDevice)
+    Private Sub UpdateAdminNode(ByVal enmEditFlag() As CEnumDefine.EEditFlag, ByVal objDevice As CDevice)
         Dim eFunctionTreeNodeType As CIT6Ph233PluginTypes.FunctionTreeNodeType
 
         Dim iIndex As Integer
@@ -49,7 +49,7 @@ Partial Public Class CParameterInfo
                         ' DeviceDataB02 hold.
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))      '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             ' 現時点ではなにもしない
                         End If
                     End If
@@ -68,13 +68,13 @@ Partial Public Class CParameterInfo
                         ' Equals is called on the DeviceData side, so that member must not be
                         ' Nothing. The DeviceDataB02 side is only passed as the argument. The same
                         ' holds for every comparison below.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             ''既に追加設定してある場合で、「担当部門」の値が異なる場合は、編集画面表示対象とする
                             If objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact) = False Then
                                 ' CInt and then an implicit conversion back to the enum, allowed
                                 ' by Option Strict Off. Every ENone assignment below uses this
                                 ' form.
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                         End If
@@ -95,40 +95,40 @@ Partial Public Class CParameterInfo
 
                         ' The seven comparisons below run only when the error list gave
                         ' EEditContent. Any other flag from the error list is kept as it is.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             '既に追加設定してある場合で、「スキャナスリープ時間}の値が異なる場合は、編集画面表示対象とする
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ScanFunction.RealTwainDefault.PanelLockTimeOut.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ScanFunction.RealTwainDefault.PanelLockTimeOut) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             '"2値圧縮方式"
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.CompressMono.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.CompressMono) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             '"カラー／モノクロスキャン時のJPEG圧縮"
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.CompressJpeg.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.CompressJpeg) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             'コンパクトPDFの画質
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.CompactPdfQuality.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.CompactPdfQuality) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             'リーダー用ファイル作成の圧縮方法
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.CompactPDFOperationSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.CompactPDFOperationSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             'ADF原稿読取画像の自動斜行調整
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ADFSkewSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ADFSkewSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                             'スキャンして転送をUSBメモリーに保存
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ScanToUsb.IsEnable.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ScanToUsb.IsEnable) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                         End If
@@ -147,17 +147,17 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))      '' エラーの場合は削除にする
 
                         ' Any one of the three switches differing is enough for ENone.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             '既に追加設定してある場合で、「スキャン転送先リスト表示」「印刷リスト表示」「USBメモリーからボックス機能」
                             '値が異なる場合は、編集画面表示対象とする
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.ScanToUsb.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.ScanToUsb) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbPrint.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbPrint) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbToBox.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbToBox) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -173,18 +173,18 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''既に追加設定してある場合で、「自機FAX番号」「FAX送信者識別名」「FAX送信者情報」「回線種別」の値が異なる場合は、
                             ''編集画面表示対象とする
 
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxID.ID.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxID.ID) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxSender) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Information.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.Information) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.CircuitParameter.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.CircuitParameter) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                         End If
@@ -198,7 +198,7 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Fax.MfpMultiLineSetting2).ReviewSubItem
                     Else
                         'まず表示するものとする
-                        enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                        enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                         '2回線目が無効なら以下の処理は行わない
                         If IsFax2SenderEnable(objDevice) = False Then
@@ -212,10 +212,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             'すでに追加している場合以下の項目に差分があれば編集させる
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default2.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default2) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -225,7 +225,7 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Fax.MfpMultiLineSetting3).ReviewSubItem
                     Else
                         'まず表示するものとする
-                        enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                        enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                         '3回線目が無効なら以下の処理は行わない
                         If IsFax3SenderEnable(objDevice) = False Then
@@ -234,10 +234,10 @@ Partial Public Class CParameterInfo
 
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             'すでに追加している場合以下の項目に差分があれば編集させる
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default3.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default3) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -248,7 +248,7 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Fax.MfpMultiLineSetting4).ReviewSubItem
                     Else
                         'まず表示するものとする
-                        enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                        enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                         '4回線目が無効なら以下の処理は行わない
                         If IsFax4SenderEnable(objDevice) = False Then
@@ -257,10 +257,10 @@ Partial Public Class CParameterInfo
 
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             'すでに追加している場合以下の項目に差分があれば編集させる
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default4.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default4) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -274,7 +274,7 @@ Partial Public Class CParameterInfo
                     End If
                     ' The security root is always EEditContent. The error list is never consulted
                     ' for it.
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' The power management root works like the security root: the view is asked
                 ' without using its result.
@@ -284,7 +284,7 @@ Partial Public Class CParameterInfo
                         CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.MfpPawerManageInfo).ReviewSubItem()
                     End If
                     ' The power management root always ends as EEditContent.
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' Sleep compares the whole Power block of PermanentSetting.
                 Case CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminSleepSettingType
@@ -293,10 +293,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''省エネ設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Power) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
 
                         End If
@@ -309,10 +309,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''曜日別タイマー設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.WeeklyTimer.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.WeeklyTimer) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -324,10 +324,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''学習 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.WeeklyTimer.LearningSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.WeeklyTimer.LearningSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -338,10 +338,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''運用日数設定タイマー の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.WorkingDaySetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.WorkingDaySetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -352,7 +352,7 @@ Partial Public Class CParameterInfo
                         ''(ネットワーク設定)　のサブアイテムにあたる
                         CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.MfpNetworkInfo).ReviewSubItem()
                     End If
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' DNS compares TcpipGeneral.Dns, not the rest of TcpipGeneral. IPsec below checks
                 ' a different member of it.
@@ -363,10 +363,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''DNS設定　の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Dns.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Dns) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -379,10 +379,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''RAW設定　の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.RawPort.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.RawPort) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -398,20 +398,20 @@ Partial Public Class CParameterInfo
 
                         ' The ElseIf chain stops at the first differing flag. Every branch sets
                         ' ENone, so which flag differs makes no difference to the result.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''IPv4アドレスフィルタリング制御許可設定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsIPAddressFilteringEnable.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IsIPAddressFilteringEnable) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
 
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.IsDefaultPolicyEnable.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.IsDefaultPolicyEnable) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             Else
                                 ' This sets back the value the flag already holds, so when all
                                 ' three flags match the result is EEditContent, the same as
                                 ' without this Else.
-                                enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                                enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
                             End If
                         End If
                     End If
@@ -425,10 +425,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''アドレス範囲制御リスト
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -439,7 +439,7 @@ Partial Public Class CParameterInfo
                         ''(IPフィルタリング)　のサブアイテムにあたる
                         CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Network.MfpIPFilteringInfo).ReviewSubItem()
                     End If
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' IPv4 admission compares IPFiltering.Admission.
                 Case CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
@@ -448,10 +448,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Network.IPFiltering.MfpAdmissionSetting).ReviewSubItem
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''アドミッション
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.Admission.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.Admission) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -464,10 +464,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''リジェクション
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.Rejection.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.Rejection) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -478,7 +478,7 @@ Partial Public Class CParameterInfo
                         ''(IPv6フィルタリング)　のサブアイテムにあたる
                         CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.Network.MfpIPv6FilteringInfo).ReviewSubItem()
                     End If
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' IPv6 admission compares IPFiltering.IPv6Admission, kept apart from the IPv4
                 ' Admission member.
@@ -489,10 +489,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''アドミッション
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IPv6Admission.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IPv6Admission) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -505,10 +505,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''リジェクション
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IPv6Rejection.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IPv6Rejection) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -522,10 +522,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''Print Using IPP 設定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ipp.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ipp) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -538,10 +538,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''FTP設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.FtpClient.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.FtpClient) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -554,10 +554,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''SNMP設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Snmp.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Snmp) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -570,10 +570,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''SMB 設定フラグ　の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WindowsNetwork.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WindowsNetwork) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -586,10 +586,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''Bonjour設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Bonjour.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Bonjour) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -605,13 +605,13 @@ Partial Public Class CParameterInfo
 
                         ' The first difference sets ENone and skips the IsEnable check. A
                         ' DefaultServer difference alone is enough for ENone.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''デフォルトサーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.DefaultServer.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.DefaultServer) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             ElseIf objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsEnable.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.IsEnable) = False Then
                                 '' LDAPの設定あるか" を判定
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
 
@@ -626,10 +626,10 @@ Partial Public Class CParameterInfo
 
                         ' ServerList(0) is read in both data sets, so both lists must hold that
                         ' entry.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''サーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(0).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(0)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -642,10 +642,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
                         ' Both lists must hold at least two entries here.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''サーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(1).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(1)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -658,10 +658,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
                         ' Both lists must hold at least three entries here.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''サーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(2).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(2)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -674,10 +674,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
                         ' Both lists must hold at least four entries here.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''サーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(3).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(3)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -690,10 +690,10 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))              ' エラーの場合は削除にする
 
                         ' Both lists must hold at least five entries here.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ' すでに追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ' すでに追加設定してある場合
                             ' サーバ の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(4).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(4)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
                             End If
                         End If
                     End If
@@ -706,10 +706,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''Eメール　SMTP設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailSend) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -722,10 +722,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''受信設定　メール受信時の備え付け を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.MailReceive.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailReceive) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -738,10 +738,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''TCP SOCKET設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpSocket.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpSocket) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -754,10 +754,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             '' 時刻補正情報 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Ntp.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ntp) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -771,10 +771,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))        '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             '参照グループ設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -787,10 +787,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))        '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             'S/MIME設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Smime.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Smime) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -803,7 +803,7 @@ Partial Public Class CParameterInfo
                     End If
                     ' Whatever the open view returned, this node always ends as EEditContent, and
                     ' the error list is never consulted.
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' Mail receive SMTP uses the error list only. No settings are compared, so an
                 ' EEditContent from the list is kept.
@@ -824,10 +824,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''IPsec 設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -841,10 +841,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''WebDAVサーバ設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.Http.WebDavServerSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Http.WebDavServerSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -857,10 +857,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''WebDAV設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebDav.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebDav) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -873,10 +873,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''Web Service設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.WebService.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.WebService) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -889,10 +889,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''印刷サービス設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.PrintService.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.PrintService) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -905,10 +905,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''スキャンサービス設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.ScanService.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.ScanService) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -921,10 +921,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''分散スキャン設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DistributedScanSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DistributedScanSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -937,10 +937,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''DPWS拡張設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -953,10 +953,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ' Both ProxySettingList instances must hold entry 0.
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -968,10 +968,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ' Both lists must hold at least two entries.
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(1).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(1)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -983,10 +983,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ' Both lists must hold at least three entries.
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(2).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(2)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -999,10 +999,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''シングルサインオン設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.SingleSignOnService.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.SingleSignOnService) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -1015,7 +1015,7 @@ Partial Public Class CParameterInfo
                     End If
 
                     ' The panel node ends as EEditContent whether or not a view is open.
-                    enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent
+                    enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent
 
                 ' The application key compares Panel.ApplicationKey.
                 Case CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminAppKeySettingType
@@ -1023,9 +1023,9 @@ Partial Public Class CParameterInfo
                         enmEditFlag(iIndex) = CType(myAbstractMfpView(iIndex), MdiChild.AdminSetting.MfpAppKeySetting).ReviewSubItem
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1042,7 +1042,7 @@ Partial Public Class CParameterInfo
                         ' AndAlso skips the loop when the current soft key list is empty, and the
                         ' flag then stays as the error list gave it. Only the current list's Count
                         ' is tested.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList.Count > 0 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList.Count > 0 Then
                             ' The loop always reads entries 0 to 4 of both lists. Once the current
                             ' list is non-empty, both lists must hold at least five entries.
                             For iCount As Integer = 0 To 4
@@ -1051,15 +1051,15 @@ Partial Public Class CParameterInfo
                                 ' with no early exit. One differing field on any of the five keys
                                 ' leaves ENone, and later equal fields never set it back.
                                 If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).Key.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).Key) = False Then
-                                    enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                    enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                                 End If
 
                                 If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).ApplicationId.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).ApplicationId) = False Then
-                                    enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                    enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                                 End If
 
                                 If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).Index.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(iCount).Index) = False Then
-                                    enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                    enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                                 End If
                             Next
                         End If
@@ -1073,10 +1073,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''Android Panel の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.AndroidPanel.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.AndroidPanel) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -1098,10 +1098,10 @@ Partial Public Class CParameterInfo
                     Else
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))         '' エラーの場合は削除にする
 
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then                 ''既に追加設定してある場合
                             ''機能追加設定 の設定を判定
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.GroupAffiliationAppList.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.GroupAffiliationAppList) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ''　編集OKの表示にする
                             End If
                         End If
                     End If
@@ -1117,9 +1117,9 @@ Partial Public Class CParameterInfo
                         ' Count > 0 guards only the current list, so the DeviceDataB02 list must
                         ' also hold entry 0. With an empty current list, the flag stays
                         ' EEditContent.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 0 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 0 Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(0).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(0)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1133,9 +1133,9 @@ Partial Public Class CParameterInfo
 
                         ' A current list with one group fails Count > 1, so nothing is compared
                         ' and the flag stays EEditContent.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 1 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 1 Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(1).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(1)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1149,9 +1149,9 @@ Partial Public Class CParameterInfo
 
                         ' Example: with two current groups, Count > 2 is false and Group3 keeps
                         ' EEditContent.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 2 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 2 Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(2).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(2)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1167,9 +1167,9 @@ Partial Public Class CParameterInfo
 
                         ' Needs four current groups. The DeviceDataB02 list must then hold index 3
                         ' as well.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 3 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 3 Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(3).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(3)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1183,9 +1183,9 @@ Partial Public Class CParameterInfo
 
                         ' Needs five current groups. The DeviceDataB02 list must then hold index 4
                         ' as well.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 4 Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 4 Then
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(4).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(4)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)
                             End If
                         End If
                     End If
@@ -1200,10 +1200,10 @@ Partial Public Class CParameterInfo
                         ' Unlike Group1 to Group5, the Count guard here sits inside the inner
                         ' condition. The effect is the same: with five or fewer current groups,
                         ' nothing is compared and EEditContent stays.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             ' すでに追加設定してある場合
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList.Count > 5 AndAlso objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(5).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList(5)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
                             End If
                         End If
                     End If
@@ -1218,12 +1218,12 @@ Partial Public Class CParameterInfo
                         ' Both lists must be non-empty before entry 0 is read. If either is empty,
                         ' the node keeps EEditContent. Only the first application is compared, so
                         ' a difference in entry 1 or later does not change the flag.
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             ' すでに追加設定してある場合
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList.Count > 0 AndAlso _
                             objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList.Count > 0 AndAlso _
                             objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList(0).Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList(0)) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
                             End If
                         End If
                     End If
@@ -1236,10 +1236,10 @@ Partial Public Class CParameterInfo
                     Else
                         '' エラーの場合は削除にする
                         enmEditFlag(iIndex) = myAdminErrorList.GetEditFlag(CInt(eFunctionTreeNodeType))
-                        If enmEditFlag(iIndex) = Common.CEnumDefine.EEditFlag.EEditContent Then
+                        If enmEditFlag(iIndex) = CEnumDefine.EEditFlag.EEditContent Then
                             ' すでに追加設定してある場合
                             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.CommonPaperHandling.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.CommonPaperHandling) = False Then
-                                enmEditFlag(iIndex) = CInt(Common.CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
+                                enmEditFlag(iIndex) = CInt(CEnumDefine.EEditFlag.ENone)      ' 編集OKの表示にする
                             End If
                         End If
                     End If

@@ -7,7 +7,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// V3.0B形式へのデータ変換クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// デバイスデータ変換（V61形式→V3.0B形式変換）

@@ -5,7 +5,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     ///Sdk2.0バージョンのデータからV30Bバージョンのデータに変換するクラス
     ///</summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// V61.3の形式からV30の形式へ変換処理を実施する

@@ -12,7 +12,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// DataConvertSetting用V70→V30Bへのデータ変換クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// V70のデータをV30Bのデータに変換する

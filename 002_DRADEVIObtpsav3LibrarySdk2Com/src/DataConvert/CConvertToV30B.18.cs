@@ -6,7 +6,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 	/// <summary>
 	/// V4→V3.0B変換処理クラス
 	/// </summary>
-	public class CConvertToV30B
+	public partial class CConvertToV30B
 	{
         #region V71
         /// <summary> 変換データ型</summary>

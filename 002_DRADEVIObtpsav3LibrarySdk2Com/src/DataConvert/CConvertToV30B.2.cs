@@ -13,7 +13,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// just the source items flagged Delete. Settings objects are copied or converted whole and
     /// then marked Delete.
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         //DataObjectV34
         public static DataObjectV30B.Device.CDeviceData FromV34(DataObjectV34.Device.CDeviceData source)

@@ -7,7 +7,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// 按照V30B版的设备数据规格，对设备数据进行相应转换的功能提供类
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// 按照V30B版的设备数据规格，对设备数据进行相应转换的功能提供类

@@ -23,7 +23,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert {
     ///<summary>
     ///データ変換クラス ver3.0Bへのダウングレード
     ///</summary>
-    public class CConvertToV30B {
+    public partial class CConvertToV30B {
         [CLSCompliant(false)]
         public static V30BDeviceData FromV79(V79Device source) {
             V30BDeviceData destination = new V30BDeviceData();

@@ -14,7 +14,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// Update History	: 2018/10/04<br>
     /// Update Note		: 新規<br>
     /// <br></remarks>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// V7.1.1データからV3.0Bデータへ変更分を変換する

@@ -12,7 +12,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// バージョンConvert
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         #region 機器設定情報 v716 → v30B
 

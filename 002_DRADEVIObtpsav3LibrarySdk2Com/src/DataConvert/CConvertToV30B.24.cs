@@ -1,7 +1,6 @@
 using System;
 
 using DV30B = DRADEVIO.bt.psa.v3.DataObjectV30B;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert.Common;
 
 using DRADEVIO.bt.psa.v4.DataObjectV719.Device;
 using DV719 = DRADEVIO.bt.psa.v4.DataObjectV719;
@@ -11,7 +10,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// V3.0 -> 3.0C 簡易設定ファイル変換クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         # region パブリック変換メソッド
 

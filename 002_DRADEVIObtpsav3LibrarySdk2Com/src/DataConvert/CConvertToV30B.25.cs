@@ -2,7 +2,7 @@ using System;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// Builds a new V30B device object from a V722 one and never changes the source. Only

@@ -8,7 +8,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// the newer format, plus the authentication, card reader, biometric reader and referenced
     /// licence settings.
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// Always returns a new destination object. The source is only read. Each source object on

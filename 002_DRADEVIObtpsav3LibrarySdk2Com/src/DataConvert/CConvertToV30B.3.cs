@@ -17,7 +17,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// 変換用クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
 
         #region V345VersionChange

@@ -1,14 +1,12 @@
 using System;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Log;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert.Device;
 using DataObjectV751 = DRADEVIO.bt.psa.v4.DataObjectV751;
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {
     /// <summary>
     /// V30Bデータ変換用クラスです。
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// V751からV30Bのデータに変換します。

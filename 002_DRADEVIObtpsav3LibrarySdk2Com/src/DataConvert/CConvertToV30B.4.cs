@@ -25,7 +25,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// @~english
     /// @~japanese 装置内容物をV42から現行のV3.0Bに変換を行う
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
 
         #region メソッド

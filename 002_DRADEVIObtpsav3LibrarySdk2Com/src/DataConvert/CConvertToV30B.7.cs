@@ -6,7 +6,7 @@ namespace  DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// 変換クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// V51形式のオブジェクトをV30B形式にむりやり変換します。

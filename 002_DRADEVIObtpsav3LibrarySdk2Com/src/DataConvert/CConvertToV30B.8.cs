@@ -10,7 +10,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// バージョンの変換クラス
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>
         /// バージョンV521からV30Bへの変換

@@ -4,7 +4,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert.UserAuth;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {

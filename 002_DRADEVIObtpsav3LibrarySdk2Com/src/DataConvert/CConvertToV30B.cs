@@ -11,7 +11,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
     /// <summary>
     /// Provider-Connector (V3.0) differential set.
     /// </summary>
-    public class CConvertToV30B
+    public partial class CConvertToV30B
     {
         /// <summary>Conversion routine from V20 to V30B</summary>
         /// <param name="sourceV20Device"> 変換対象のデバイスオブジェクト(V20)</param>

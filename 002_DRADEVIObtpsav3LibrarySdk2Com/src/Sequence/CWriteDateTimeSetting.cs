@@ -88,9 +88,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     bool bFlagGetData = false;
 
                     if ((CDateTimeSettingOperation.DateTimeSettingOperationEnum.SetNtp == m_Operation.Operation) ||
-                        (CDateTimeSettingOperation.DateTimeSettingOperationEnum.SetDateTimeFromPc == m_Operation.Operation))
+                        (CDateTimeSettingOperation.DateTimeSettingOperationEnum.ToPc == m_Operation.Operation))
                     {
-                        // Both SetNtp and SetDateTimeFromPc set the clock from the local time of
+                        // Both SetNtp and ToPc set the clock from the local time of
                         // this PC when the job runs, not when it was queued.
                         DateTime dt = DateTime.Now;
                         m_Device.DeviceData.DeviceAdminSetting.PermanentSetting.DateTimeSetting.Update(dt);
@@ -191,7 +191,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     }
                     else
                     {
-                        if (CDateTimeSettingOperation.DateTimeSettingOperationEnum.SetDateTimeFromPc == m_Operation.Operation)
+                        if (CDateTimeSettingOperation.DateTimeSettingOperationEnum.ToPc == m_Operation.Operation)
                         {
                             DateTime dt = DateTime.Now;
                             m_Device.DeviceData.DeviceAdminSetting.PermanentSetting.DateTimeSetting.Update(dt);
@@ -226,7 +226,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                                 return;
                             }
                         }
-                        else if ((CDateTimeSettingOperation.DateTimeSettingOperationEnum.SetDateTimeFromPc == m_Operation.Operation) ||
+                        else if ((CDateTimeSettingOperation.DateTimeSettingOperationEnum.ToPc == m_Operation.Operation) ||
                             (CDateTimeSettingOperation.DateTimeSettingOperationEnum.SetNtp == m_Operation.Operation) ||
                             (CDateTimeSettingOperation.DateTimeSettingOperationEnum.Manual == m_Operation.Operation))
                         {

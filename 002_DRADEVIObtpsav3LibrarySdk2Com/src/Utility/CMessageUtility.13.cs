@@ -2,15 +2,10 @@ using System;
 using System.IO;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.Setting;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.MngServer;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.ProductInfo;
 using System.Collections;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.ExternalServer;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.Subset.Json;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility

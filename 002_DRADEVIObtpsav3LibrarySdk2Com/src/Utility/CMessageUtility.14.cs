@@ -5,7 +5,6 @@ using System.Resources;
 using System.IO;
 using System.Management;
 
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Misc;
 
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData;
 using CCommon = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData.CCommon;

@@ -127,7 +127,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         public static bool ConvertToFunctionForV4(ref CFunctionLimit oFunctionLimit, E_FuctionUserType eType, bool IsBlackAsTrue)
         {
             bool blnTemp;
-            if (eType == E_FuctionUserType.E_None)
+            if (eType == E_FuctionUserType.E_PublicUser)
             {
             }
             else

@@ -23,7 +23,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AccessManagement.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.InstalledOption.SecurityKit;
 using DRADEVIO.bt.psa.v3.library.AspString;
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.InterfaceSwitching;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.EnhancedSecurity.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.EnhancedSecurity;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.ForwardSetting;

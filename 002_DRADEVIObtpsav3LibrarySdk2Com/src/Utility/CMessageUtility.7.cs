@@ -24,7 +24,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
     /// XML replies back into setting objects. Most methods catch every exception and report failure
     /// by returning an empty string, null or false.
     /// </summary>
-    public class CMessageUtility
+    public partial class CMessageUtility
     {
         /// <summary>
         /// Builds the summer-time message from a copy, so the nulling below never changes the

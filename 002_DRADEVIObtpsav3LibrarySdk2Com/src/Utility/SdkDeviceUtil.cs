@@ -1,4 +1,3 @@
-using DRADEVIO.bt.psa.v3.Library.Sdk2Com.InterfaceSwitching;
 using DRADEVIO.bt.psa.v3.DataObjectV30.Message;
 
 using DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common;

@@ -2,7 +2,7 @@ using System;
 using System.Text;
 using System.Text.RegularExpressions;
 using System.Windows.Forms;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
 
 namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility
 {

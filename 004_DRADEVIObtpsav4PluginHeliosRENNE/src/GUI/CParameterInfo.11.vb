@@ -14,8 +14,6 @@ Namespace GUI
 
         Public Const TreeItem_DistributedScan As Integer = 61
         Public Const TreeItem_DpwsExtension As Integer = 62
-        Public Const TreeItem_Ipv6FilterAdmission As Integer = 93
-        Public Const TreeItem_Ipv6FilterRejection As Integer = 94
 
 #End Region
 

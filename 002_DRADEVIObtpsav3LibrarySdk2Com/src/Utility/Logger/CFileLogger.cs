@@ -389,6 +389,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         }
 
 
+        public void LogMessage(string sLog)
+        {
+            UserLog(sLog, "E");
+        }
+
         public void UserLog(string sLog, String Level = "I")
         {
             //出力メッセージ

@@ -45,6 +45,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
             return;
         }
 
+        public void LogMessage(string sLog)
+        {
+            UserLog(sLog, "E");
+        }
+
         public void LogHeader(String sMessage, string a, string b)
         {
             return;

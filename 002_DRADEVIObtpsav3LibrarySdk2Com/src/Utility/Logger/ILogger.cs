@@ -14,6 +14,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         void UserLog(string sLog, string Level = "I");
         void XmlLog(string sMethodName, string sMessage);
         /// <summary>
+        /// Writes an error message to the user log.
+        /// </summary>
+        void LogMessage(string sLog);
+        /// <summary>
         /// Logs a request and its response together under one service name.
         /// </summary>
         void XmlLog(string sServiceName, string sRequest, string sResponse);

@@ -3,8 +3,8 @@ using System.Collections;
 using System.Windows.Forms;
 using System.ComponentModel;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data.Info.Parameter;
 using DRADEVIO.bt.psa.v2.Library.LDAPSearchLib;
@@ -532,7 +532,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
             break;
           case EImportItem.USER:
             this.grpUserName.Text = this.myGetResource(46);
-            if (this.myLDAPImportData.Request.ImportLimitSetting.Limit != EImportLimit.NUM)
+            if (this.myLDAPImportData.Request.ImportLimitSetting.Limit != ELimit.LIMIT_NO)
             {
               if (this.myLDAPImportData.Request.UserRequestItems.AuthTypeServer == true
                         && this.myLDAPImportData.Request.UserRequestItems.TrackOnWith == false)

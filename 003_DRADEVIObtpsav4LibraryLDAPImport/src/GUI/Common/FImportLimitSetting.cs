@@ -4,8 +4,8 @@ using System.Windows.Forms;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Base;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
 
 namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common {
     /// <summary>

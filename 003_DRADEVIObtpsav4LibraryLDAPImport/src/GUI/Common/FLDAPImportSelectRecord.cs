@@ -4,8 +4,9 @@ using System.Windows.Forms;
 using System.Collections;
 
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Base;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
+using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility;
 

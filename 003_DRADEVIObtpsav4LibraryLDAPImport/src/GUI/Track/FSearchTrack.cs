@@ -12,14 +12,14 @@ using DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Data;
 using DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Data.Info;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data.Info;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data.Info.Parameter;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Base;
 using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility;
-using DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
+using static DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.FFixed;
 #endregion
 
 namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
@@ -347,7 +347,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
 		{
 			Cursor.Current = Cursors.WaitCursor;
 			//戻れるかどうかチェック
-			if (myLDAPImportData.Request.ImportLimitSetting.Limit != EMyRegLimit.NORMAL)
+			if (myLDAPImportData.Request.ImportLimitSetting.Limit != ELimit.LIST_SELECT)
 			{
 				Text = myGetResource(2);
 				btnBack_Acs.Enabled = false;

@@ -8,12 +8,12 @@ Namespace My.Resources
     '''<summary>
     '''  ローカライズされた文字列などを検索するための、厳密に型指定されたリソース クラスです。
     '''</summary>
-    Partial Friend Class Resources
+    Partial Friend Module Resources
         
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PreSharedKey() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PreSharedKey() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PreSharedKey", resourceCulture)
             End Get
@@ -22,7 +22,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrimaryWinsServerIpAddress() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrimaryWinsServerIpAddress() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrimaryWinsServerIpAddress", resourceCulture)
             End Get
@@ -31,7 +31,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintColorJobLimit() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintColorJobLimit() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintColorJobLimit", resourceCulture)
             End Get
@@ -40,7 +40,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthEnable() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthEnable() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthEnable", resourceCulture)
             End Get
@@ -49,7 +49,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthentication_TimeOut() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthentication_TimeOut() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintEasyAuthentication" & _ 
                         "_TimeOut", resourceCulture)
@@ -59,7 +59,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintFunctionEnable() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintFunctionEnable() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintFunctionEnable", resourceCulture)
             End Get
@@ -68,7 +68,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimit() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimit() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimit", resourceCulture)
             End Get
@@ -77,7 +77,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitColor() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitColor() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitColor", resourceCulture)
             End Get
@@ -86,7 +86,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitMonochrome() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitMonochrome() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintLimitMonochrome", resourceCulture)
             End Get
@@ -95,7 +95,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintReceiversName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintReceiversName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintReceiversName", resourceCulture)
             End Get
@@ -104,7 +104,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceEnable() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceEnable() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceEnable", resourceCulture)
             End Get
@@ -113,7 +113,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServiceName", resourceCulture)
             End Get
@@ -122,7 +122,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePlaceName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePlaceName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePlaceName", resourceCulture)
             End Get
@@ -131,7 +131,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterInfo() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterInfo() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterInfo", resourceCulture)
             End Get
@@ -140,7 +140,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PrintServicePrinterName", resourceCulture)
             End Get
@@ -149,7 +149,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PriorityJobChangeLock() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PriorityJobChangeLock() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PriorityJobChangeLock", resourceCulture)
             End Get
@@ -158,7 +158,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProductURL() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProductURL() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProductURL", resourceCulture)
             End Get
@@ -167,7 +167,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProgramFunctionByUser() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProgramFunctionByUser() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ProgramFunctionByUser", resourceCulture)
             End Get
@@ -176,7 +176,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Protocol() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Protocol() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Protocol", resourceCulture)
             End Get
@@ -185,7 +185,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerFileServer() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerFileServer() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerFileServer", resourceCulture)
             End Get
@@ -194,7 +194,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerMode() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerMode() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerMode", resourceCulture)
             End Get
@@ -203,7 +203,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsContext() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsContext() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsContext", resourceCulture)
             End Get
@@ -212,7 +212,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsTree() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsTree() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerNdsTree", resourceCulture)
             End Get
@@ -221,7 +221,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerPassword() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerPassword() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerPassword", resourceCulture)
             End Get
@@ -230,7 +230,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerQueueScanRate() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerQueueScanRate() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerQueueScanRate", resourceCulture)
             End Get
@@ -239,7 +239,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerServerName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerServerName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PServerServerName", resourceCulture)
             End Get
@@ -248,7 +248,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicAccountStop() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicAccountStop() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicAccountStop", resourceCulture)
             End Get
@@ -257,7 +257,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicBoxLimit() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicBoxLimit() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicBoxLimit", resourceCulture)
             End Get
@@ -266,7 +266,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicUser() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicUser() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_PublicUser", resourceCulture)
             End Get
@@ -275,7 +275,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_QuickSend() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_QuickSend() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_QuickSend", resourceCulture)
             End Get
@@ -284,7 +284,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort1() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort1() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort1", resourceCulture)
             End Get
@@ -293,7 +293,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort2() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort2() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort2", resourceCulture)
             End Get
@@ -302,7 +302,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort3() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort3() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort3", resourceCulture)
             End Get
@@ -311,7 +311,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort4() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort4() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort4", resourceCulture)
             End Get
@@ -320,7 +320,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort5() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort5() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort5", resourceCulture)
             End Get
@@ -329,7 +329,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort6() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort6() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RawPort6", resourceCulture)
             End Get
@@ -338,7 +338,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReceivePrintPermission() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReceivePrintPermission() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReceivePrintPermission", resourceCulture)
             End Get
@@ -347,7 +347,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel01() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel01() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel01", resourceCulture)
             End Get
@@ -356,7 +356,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel02() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel02() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel02", resourceCulture)
             End Get
@@ -365,7 +365,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel03() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel03() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel03", resourceCulture)
             End Get
@@ -374,7 +374,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel04() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel04() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel04", resourceCulture)
             End Get
@@ -383,7 +383,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel05() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel05() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel05", resourceCulture)
             End Get
@@ -392,7 +392,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel06() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel06() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel06", resourceCulture)
             End Get
@@ -401,7 +401,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel07() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel07() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel07", resourceCulture)
             End Get
@@ -410,7 +410,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel08() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel08() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel08", resourceCulture)
             End Get
@@ -419,7 +419,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel09() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel09() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel09", resourceCulture)
             End Get
@@ -428,7 +428,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel10() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel10() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel10", resourceCulture)
             End Get
@@ -437,7 +437,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel11() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel11() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel11", resourceCulture)
             End Get
@@ -446,7 +446,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel12() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel12() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel12", resourceCulture)
             End Get
@@ -455,7 +455,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel13() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel13() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel13", resourceCulture)
             End Get
@@ -464,7 +464,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel14() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel14() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel14", resourceCulture)
             End Get
@@ -473,7 +473,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel15() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel15() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel15", resourceCulture)
             End Get
@@ -482,7 +482,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel16() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel16() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel16", resourceCulture)
             End Get
@@ -491,7 +491,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel17() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel17() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel17", resourceCulture)
             End Get
@@ -500,7 +500,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel18() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel18() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel18", resourceCulture)
             End Get
@@ -509,7 +509,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel19() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel19() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel19", resourceCulture)
             End Get
@@ -518,7 +518,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel20() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel20() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ReferLevel20", resourceCulture)
             End Get
@@ -527,7 +527,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListIcon() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListIcon() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListIcon", resourceCulture)
             End Get
@@ -536,7 +536,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_RegAPPListName", resourceCulture)
             End Get
@@ -545,7 +545,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Resolution() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Resolution() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Resolution", resourceCulture)
             End Get
@@ -554,7 +554,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Result() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Result() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Result", resourceCulture)
             End Get
@@ -563,7 +563,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Sa() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Sa() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Sa", resourceCulture)
             End Get
@@ -572,7 +572,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SavePowerKey() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SavePowerKey() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SavePowerKey", resourceCulture)
             End Get
@@ -581,7 +581,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanFileNameSetting() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanFileNameSetting() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanFileNameSetting", resourceCulture)
             End Get
@@ -590,7 +590,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceEnable() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceEnable() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceEnable", resourceCulture)
             End Get
@@ -599,7 +599,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServicePlaceName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServicePlaceName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServicePlaceName", resourceCulture)
             End Get
@@ -608,7 +608,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerInfo() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerInfo() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerInfo", resourceCulture)
             End Get
@@ -617,7 +617,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerName() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerName() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceScannerName", resourceCulture)
             End Get
@@ -626,7 +626,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceTimeOut() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceTimeOut() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanServiceTimeOut", resourceCulture)
             End Get
@@ -635,7 +635,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanToUSB() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanToUSB() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScanToUSB", resourceCulture)
             End Get
@@ -644,7 +644,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScrapTime() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScrapTime() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ScrapTime", resourceCulture)
             End Get
@@ -653,7 +653,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Searchablepdf() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Searchablepdf() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_Searchablepdf", resourceCulture)
             End Get
@@ -662,7 +662,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SearchablePdfFileNameCreate() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SearchablePdfFileNameCreate() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SearchablePdfFileNameCre" & _ 
                         "ate", resourceCulture)
@@ -672,7 +672,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecondaryWinsServerIpAddress() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecondaryWinsServerIpAddress() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecondaryWinsServerIpAdd" & _ 
                         "ress", resourceCulture)
@@ -682,7 +682,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityLevel() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityLevel() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityLevel", resourceCulture)
             End Get
@@ -691,7 +691,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityProtocol() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityProtocol() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SecurityProtocol", resourceCulture)
             End Get
@@ -700,7 +700,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SelectLimitFunctionLogin() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SelectLimitFunctionLogin() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SelectLimitFunctionLogin", resourceCulture)
             End Get
@@ -709,7 +709,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendAddressLimit() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendAddressLimit() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendAddressLimit", resourceCulture)
             End Get
@@ -718,7 +718,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SenderInfoApportion() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SenderInfoApportion() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SenderInfoApportion", resourceCulture)
             End Get
@@ -727,7 +727,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendOperatorLog() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendOperatorLog() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SendOperatorLog", resourceCulture)
             End Get
@@ -736,7 +736,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SerialNumber() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SerialNumber() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_SerialNumber", resourceCulture)
             End Get
@@ -745,7 +745,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerAddress() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerAddress() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerAddress", resourceCulture)
             End Get
@@ -754,7 +754,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerDownLimit() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerDownLimit() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerDownLimit", resourceCulture)
             End Get
@@ -763,7 +763,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitAddressManualInput() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitAddressManualInput() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitAddre" & _ 
                         "ssManualInput", resourceCulture)
@@ -773,7 +773,7 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitBox() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitBox() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitBox", resourceCulture)
             End Get
@@ -782,10 +782,10 @@ Namespace My.Resources
         '''<summary>
         '''  ローカライズされた文字列を検索します (型 System.String)。
         '''</summary>
-        Friend Shared ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitCopy() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitCopy() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_HeliosRENNEVOPh21MRPlugin_ColumnName_ServerFunctionLimitCopy", resourceCulture)
             End Get
         End Property
-    End Class
+    End Module
 End Namespace

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AuthSetting
 Partial Class MfpICCServerGroupInfo
-    Inherits DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AuthSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AbstractMfpView
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

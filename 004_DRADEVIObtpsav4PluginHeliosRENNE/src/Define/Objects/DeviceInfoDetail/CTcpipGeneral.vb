@@ -62,12 +62,12 @@ Namespace Define.Objects.DeviceInfoDetail
 
         'Ver.35.30 start
         ''' <summary>Ipv6Address</summary>
-        Private myIpv6Address As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CIpv6Address = New Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CIpv6Address()
-        Public Property Ipv6Address() As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CIpv6Address
+        Private myIpv6Address As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CTcpipIpv6Address = New Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CTcpipIpv6Address()
+        Public Property Ipv6Address() As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CTcpipIpv6Address
             Get
                 Return Me.myIpv6Address
             End Get
-            Set(ByVal Value As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CIpv6Address)
+            Set(ByVal Value As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CTcpipIpv6Address)
                 Me.myIpv6Address = Value
             End Set
         End Property

@@ -20,7 +20,7 @@ Namespace Define.Valid.DevicePermanentSetting
             ' The error list is shared rather than kept per call. Clearing it here drops whatever
             ' an earlier Valids call recorded, so a caller must read the errors from one call
             ' before starting the next.
-            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Clear()
+            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Clear()
 
             ' Every check below follows one pattern. chkDefineItem compares a setting with its
             ' definition entry, and a False result records that item's fixed error id through
@@ -395,7 +395,7 @@ Namespace Define.Valid.DevicePermanentSetting
             ' The list was cleared at the top, so a non-empty list here means at least one check
             ' in this call recorded an error. The entries stay in the list after return for the
             ' caller to read.
-            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Count > 0 Then
+            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Count > 0 Then
                 Return False
             End If
             Return True
@@ -408,7 +408,7 @@ Namespace Define.Valid.DevicePermanentSetting
         Public Shared Shadows Function Valids(ByVal objCheckObject As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfo, ByVal objDefObject As DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DevicePermanentSetting.Parameter.Fax.CFaxSenderInfo) As Boolean
 
 
-            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Clear()
+            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Clear()
 
             ' Index, Entry and Name all report FaxID_NameList. If all three fail, setErrorItem is
             ' called three times with the same id, and the list cannot tell the fields apart.
@@ -422,7 +422,7 @@ Namespace Define.Valid.DevicePermanentSetting
                 setErrorItem(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.FAX.FaxID_NameList)
             End If
 
-            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Count > 0 Then
+            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Count > 0 Then
                 Return False
             End If
             Return True
@@ -434,7 +434,7 @@ Namespace Define.Valid.DevicePermanentSetting
         ''' </summary>
         Public Shared Shadows Function Valids(ByVal objCheckObject As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine, ByVal objDefObject As DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DevicePermanentSetting.Parameter.Fax.CLine) As Boolean
 
-            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Clear()
+            DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Clear()
 
             ' Each of the six values has its own error id. Unlike the sender checks, a failing
             ' field can be identified from the list.
@@ -459,7 +459,7 @@ Namespace Define.Valid.DevicePermanentSetting
 
             ' This follows the same rule as the other overloads: any entry recorded during this
             ' call makes the result False.
-            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Validater.ErrorLists.Count > 0 Then
+            If DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Validater.ErrorLists.Count > 0 Then
                 Return False
             End If
             Return True

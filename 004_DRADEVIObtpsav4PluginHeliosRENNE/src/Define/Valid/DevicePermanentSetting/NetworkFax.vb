@@ -11,7 +11,7 @@ Namespace Define.Valid.DevicePermanentSetting
         ''' Compares the stored network fax settings with the template and returns True only when no
         ''' item differs.
         ''' </summary>
-        Public Overloads Shared Function Valids(ByVal objCheckObject As AdminSetting.Permanent.CNetworkFaxPermanentInf, ByVal objDefObject As CNetworkFax) As Boolean
+        Public Overloads Shared Function Valids(ByVal objCheckObject As AdminSetting.Permanent.CNetworkFaxPermanentInf, ByVal objDefObject As Objects.DevicePermanentSetting.CNetworkFax) As Boolean
             ' The shared error list is cleared first, so it holds only this check's mismatches and
             ' any earlier results are lost. Read the list before the next Valids call.
             Validater.ErrorLists.Clear()

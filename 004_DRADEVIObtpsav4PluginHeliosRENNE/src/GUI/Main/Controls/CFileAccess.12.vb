@@ -14,7 +14,6 @@ Partial Public Class CFileAccess
     ''' Inclusive upper bound for the certificate size an LDAP entry reports. A size of "8192" keeps
     ''' the certificate, but "8193" drops it.
     ''' </summary>
-    Private Const SMIME_MAX_SIZE As Double = 8192.0R
 #End Region
 
 #End Region

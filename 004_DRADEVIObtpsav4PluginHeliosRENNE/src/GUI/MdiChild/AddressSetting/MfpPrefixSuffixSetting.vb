@@ -6,7 +6,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device
 
 Namespace GUI.MdiChild.AddressSetting
 Partial Public Class MfpPrefixSuffixSetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AddressSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
 #Region " Windows フォーム デザイナで生成されたコード "
 

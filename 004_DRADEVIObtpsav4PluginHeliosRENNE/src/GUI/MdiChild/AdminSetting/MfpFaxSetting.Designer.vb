@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting
 Partial Class MfpFaxSetting
-    Inherits GUI.MdiChild.AdminSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

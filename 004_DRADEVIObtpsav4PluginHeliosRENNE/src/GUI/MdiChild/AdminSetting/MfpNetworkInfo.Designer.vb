@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting
 Partial Class MfpNetworkInfo
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'フォームが dispose をオーバーライドしてコンポーネントの一覧をクリーンアップします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

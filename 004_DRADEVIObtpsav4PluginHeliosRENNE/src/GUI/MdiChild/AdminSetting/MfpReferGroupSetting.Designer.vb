@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting
 Partial Class MfpReferGroupSetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
 #Region " Windows フォーム デザイナによって生成されたコード "
 

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting
 Partial Class MfpSoftKeySetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'コンポーネント デザイナで必要です。
     Private components As System.ComponentModel.IContainer

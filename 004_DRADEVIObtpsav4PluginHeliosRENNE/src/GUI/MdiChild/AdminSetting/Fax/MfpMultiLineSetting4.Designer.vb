@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting.Fax
 Partial Class MfpMultiLineSetting4
-    Inherits GUI.MdiChild.AdminSetting.Common.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     ''' <summary>
     ''' 使用終了時の処理。

@@ -25,7 +25,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <param name="_ParameterInfo"></param>
         ''' <remarks></remarks>
         Public Sub New(ByVal _DeviceManagementInfo As psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV719.CDevice, _
-                     ByVal _ParameterInfo As Library.CParameterInfo)
+                     ByVal _ParameterInfo As GUI.CParameterInfo)
 
             ' The base view is given the device and parameter info before InitializeComponent
             ' runs. myInit uses them right after.

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting.Network
 Partial Class MfpWebServiceSetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -29,11 +29,11 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         Private Const DEF_NUMBEROFRECIVE_3 = "3"
         Private Const DEF_NUMBEROFRECIVE_2 = "2"
 
-        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting
+        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting
             ' CType throws InvalidCastException when the control is not an MfpFaxSetting. A
             ' Nothing control comes back as Nothing and fails at the first member access in the
             ' callers.
-            Return CType(objControl, IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting)
+            Return CType(objControl, IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting)
         End Function
 
         ''' <summary>
@@ -48,7 +48,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' Unknown setting types fall through the Select and return "".
             Dim strData As String = ""
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
 
             ' Each control is read through GetValue. GetDisplayValue reads the same controls
             ' through GetText.
@@ -121,7 +121,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' Unknown setting types fall through the Select and return "".
             Dim strData As String = ""
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
 
             ' Each control is read through GetText. GetDisplayData reads the same controls through
             ' GetValue.
@@ -191,7 +191,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         ''' <remarks></remarks>
         Public Shared Function GetControl(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting) As System.Windows.Forms.Control
 
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
 
             ' Types with no control here return Nothing, so callers must check before using the
             ' result.
@@ -274,7 +274,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                     ' The name list and the VoIP setting take their original value from the
                     ' control rather than from the device record. These two cases therefore read
                     ' objControl, while the others read only the device record.
-                    Dim fax As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+                    Dim fax As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
                     strData = fax.ctlFaxIdNameList.GetOriginalValue
                 Case CConst.TypeAdminSetting.ctlFaxIdName
                     ' The sender name's original value is the sender block's DefaultVal, not an
@@ -305,7 +305,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                 Case CConst.TypeAdminSetting.ctlIntervalOfRedial
                     strData = objOriginalDeviceAdminSetting.PermanentSetting.Fax.CircuitParameter.IntervalOfReDial
                 Case CConst.TypeAdminSetting.ctlAutoCircuitChange
-                    Dim fax As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+                    Dim fax As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
                     ' Auto circuit change is one control over four device fields. The control's
                     ' CreateValueList folds the switch, the outer phone sound, the call time and
                     ' the voice check into one value.
@@ -342,7 +342,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                 Case CConst.TypeAdminSetting.ctlPausetime
                     strData = objOriginalDeviceAdminSetting.PermanentSetting.Fax.CircuitParameter.Pausetime
                 Case CConst.TypeAdminSetting.ctlVoIPSetting
-                    Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+                    Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
                     strData = objFaxSetting.ctlVoIPSetting.GetOriginalValue
             End Select
             Return strData
@@ -356,7 +356,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         ''' <remarks></remarks>
         Public Shared Sub VisibleTargetPanel(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting)
 
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
 
             ' Only the chosen control is made visible. Other controls keep their current Visible
             ' state, and an unknown type changes nothing.
@@ -426,7 +426,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' The panel copies its own edited values into objDeviceAdminSetting; this class only
             ' casts and delegates.
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
             objFaxSetting.GUIToObject(objDeviceAdminSetting)
 
         End Sub
@@ -441,7 +441,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' objDevice must not be Nothing here: it supplies several item lists and the fax
             ' market region.
-            Dim objFaxSetting As IT6Ph233Plugin.GUI.UserComponent.MfpFaxSetting = GetControlType(objControl)
+            Dim objFaxSetting As IT6Ph233Plugin.GUI.MdiChild.AdminSetting.MfpFaxSetting = GetControlType(objControl)
 
             ' Each control gets its definition item for input limits, the panel's shared ToolTip1,
             ' the parameter info for messages, and DoDispValueOnSpread.Yes.

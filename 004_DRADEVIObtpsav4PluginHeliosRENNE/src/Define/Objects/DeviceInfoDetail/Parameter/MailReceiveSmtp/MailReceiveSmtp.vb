@@ -140,6 +140,7 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
         End Function
     End Class
 
+#If False Then ' CMailReceiveSmtpDomainInfo is built once, from CMailReceiveSmtpDomainInfo.vb
     ''' <summary>
     ''' メール受信SMTPドメイン情報
     ''' </summary>
@@ -212,6 +213,7 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
             Return True
         End Function
     End Class
+#End If
 
     ''' <summary>
     ''' メール受信SMTP許可ドメイン
@@ -426,6 +428,7 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
     End Class
 
 
+#If False Then ' CSmtpAuthSetting is built once, from CSmtpAuthSetting.vb (the Index/Entry/User/Password the check reads)
     ''' <summary>
     ''' SMTP認証設定
     ''' </summary>
@@ -517,6 +520,7 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
             Return True
         End Function
     End Class
+#End If
 
     ''' <summary>
     ''' 送信元メールアドレス設定

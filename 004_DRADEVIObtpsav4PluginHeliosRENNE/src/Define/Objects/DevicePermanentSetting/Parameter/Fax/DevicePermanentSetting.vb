@@ -225,7 +225,7 @@ Namespace Define.Objects.DevicePermanentSetting.Parameter.Fax
 
 End Namespace
 
-Namespace Define.Objects.DevicePermanentSetting.Parameter.DateTime
+Namespace Define.Objects.DeviceInfoDetail.Parameter.System
 #Region "CTime"
 	''' <summary>
 	''' Holds the device date and time as separate items, plus the time zone in TimeZone2. Summer

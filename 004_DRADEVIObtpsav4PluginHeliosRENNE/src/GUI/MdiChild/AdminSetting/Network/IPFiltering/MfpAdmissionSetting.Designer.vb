@@ -1,7 +1,7 @@
 Namespace GUI.MdiChild.AdminSetting.Network.IPFiltering
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MfpAdmissionSetting
-    Inherits GUI.MdiChild.AdminSetting.Network.IPFiltering.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'UserControl はコンポーネント一覧に後処理を実行するために dispose をオーバーライドします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

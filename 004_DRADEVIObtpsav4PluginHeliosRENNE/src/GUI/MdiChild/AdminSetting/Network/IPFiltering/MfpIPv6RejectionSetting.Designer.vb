@@ -1,7 +1,7 @@
 Namespace GUI.MdiChild.AdminSetting.Network.IPFiltering
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class MfpIPv6RejectionSetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.Common.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AbstractMfpView
 
     'UserControl はコンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,0 +1,310 @@
+' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV751 (namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address):
+' plain holders of a device's values; Copy is a deep copy, Equals compares values (CDataObject).
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
+    <Serializable()> Partial Public Class CAbbr
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property AbbrNo As String = ""
+        Public Property DispAbbrNo As String = ""
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
+        Public Property Furigana As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsExist As Boolean
+        Public Property IsSendModeTypeBox As Boolean
+        Public Property Language As String = ""
+        Public Property Name As String = ""
+        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public Property SearchKey As String = ""
+        Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
+        Public Property WellUse As String = ""
+        Public Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+        Public Property WhatIsMyTargetModel As String = ""
+        Public Function Copy() As CAbbr
+            Return CType(DeepCopy(Me), CAbbr)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CAbbrCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Property IsEdited As Boolean
+        Public Property IsError As Boolean
+        Public Function Copy() As CAbbrCollection
+            Return CType(DeepCopy(Me), CAbbrCollection)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CBind
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+    End Class
+    <Serializable()> Partial Public Class CColorInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IsAutoInfo As Boolean
+        Public Property Mode As String = ""
+        Public Function Copy() As CColorInfo
+            Return CType(DeepCopy(Me), CColorInfo)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CCommLine
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property CommLine As String = ""
+        Public Property IsAutoInfo As Boolean
+    End Class
+    <Serializable()> Partial Public Class CDateStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+    End Class
+    <Serializable()> Partial Public Class CDimension
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property X As String = ""
+        Public Property Y As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFaxCommonMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
+        Public Property SetDefault As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFaxConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxCommonMode()
+        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
+        Public Property NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode()
+    End Class
+    <Serializable()> Partial Public Class CFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PhoneNumber As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFtpServerMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Address As String = ""
+        Public Property PortNo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CGroupAbbr
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property AbbrNoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList()
+        Public Property DispGroupAbbrNo As String = ""
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Property Furigana As String = ""
+        Public Property GroupAbbrNo As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsError As Boolean
+        Public Property IsExist As Boolean
+        Public Property IsWellUse As Boolean
+        Public Property Language As String = ""
+        Public Property Model As String = ""
+        Public Property Name As String = ""
+        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public Property SearchKey As String = ""
+        Public Property SendGroup As String = ""
+        Public Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
+        Public Function Copy() As CGroupAbbr
+            Return CType(DeepCopy(Me), CGroupAbbr)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CGroupAbbrCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Property IsEdited As Boolean
+        Public Property IsError As Boolean
+        Public Function Copy() As CGroupAbbrCollection
+            Return CType(DeepCopy(Me), CGroupAbbrCollection)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CHorizontal
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+    End Class
+    <Serializable()> Partial Public Class CJobCommonConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property ColorInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo()
+    End Class
+    <Serializable()> Partial Public Class CNetworkFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Model As String = ""
+    End Class
+    <Serializable()> Partial Public Class COriginalErase
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Bottom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Center As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property IsFrameErase As Boolean
+        Public Property Left As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Right As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Top As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+    End Class
+    <Serializable()> Partial Public Class COriginalImage
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property [Type] As String = ""
+    End Class
+    <Serializable()> Partial Public Class COriginalSize
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Dimension As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension()
+        Public Property SetDefaultForA4 As String = ""
+        Public Property SetDefaultForSparrow As String = ""
+    End Class
+    <Serializable()> Partial Public Class CPageStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+    End Class
+    <Serializable()> Partial Public Class CPositionAdjust
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal()
+        Public Property Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical()
+    End Class
+    <Serializable()> Partial Public Class CPrintConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property TextPrintInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo()
+    End Class
+    <Serializable()> Partial Public Class CProgramKey
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property DispKeyNo As String = ""
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Property EnableCommunicationSetting As String = ""
+        Public Property EnableScanSetting As String = ""
+        Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
+        Public Property IsEnableCommunicationSetting As String = ""
+        Public Property IsEnableScanSetting As Boolean
+        Public Property IsEntry As Boolean
+        Public Property IsError As Boolean
+        Public Property IsExist As Boolean
+        Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()
+        Public Property KeyNo As String = ""
+        Public Property Name As String = ""
+        Public Property PrintConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration()
+        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public Property ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration()
+        Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
+        Public Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
+        Public Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+        Public Property WhatIsMyTargetModel As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType
+        Public Function Copy() As CProgramKey
+            Return CType(DeepCopy(Me), CProgramKey)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CProgramKeyCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Property IsEdited As Boolean
+        Public Property IsError As Boolean
+    End Class
+    <Serializable()> Partial Public Class CResolution
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property [Type] As String = ""
+    End Class
+    <Serializable()> Partial Public Class CScanConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Bind As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind()
+        Public Property FileFormat As String = ""
+        Public Property OriginalErase As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase()
+        Public Property OriginalImage As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage()
+        Public Property OriginalSize As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize()
+        Public Property Resolution As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution()
+        Public Property Zoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom()
+        Public Function Copy() As CScanConfiguration
+            Return CType(DeepCopy(Me), CScanConfiguration)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CSendConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property AddressInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo()
+        Public Property SendGroup As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSmbMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Host As String = ""
+        Public Property Password As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+    End Class
+    <Serializable()> Partial Public Class CTextPrintInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property DateStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp()
+        Public Property PageStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp()
+        Public Property Stamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp()
+    End Class
+    <Serializable()> Partial Public Class CVertical
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+    End Class
+    <Serializable()> Partial Public Class CWebDavMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Address As String = ""
+        Public Property PortNo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CXYZoom
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property X As String = ""
+        Public Property Y As String = ""
+    End Class
+    <Serializable()> Partial Public Class CZoom
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property XYZoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom()
+    End Class
+End Namespace

@@ -1,6 +1,7 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV751: the common base of
 ' its data holders and collections. Copy is a deep copy of the whole object graph; Equals compares
-' the values of every public property (collections item by item).
+' the values of every public property (collections item by item); the edit flags below an object
+' tell whether it was changed or holds an error; ResetValues puts an entry back to its defaults.
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -20,6 +21,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
 
         Public Overrides Function GetHashCode() As Integer
             Return Me.GetType().GetHashCode()
+        End Function
+
+        ' Names of the members that number an entry: they stay when the entry is reset.
+        Private Shared ReadOnly NumberNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "ContentNo", "SubjectNo", "BoxID", "TrackID", "AuthNo"}
+
+        ''' <summary>Every value back to a new object's default, except the entry's number (and its
+        ''' edit flag when keepEditFlag).</summary>
+        Protected Sub ResetValues(ByVal keepEditFlag As Boolean)
+            Dim fresh As Object = Activator.CreateInstance(Me.GetType())
+            For Each p As PropertyInfo In Me.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+                If Array.IndexOf(NumberNames, p.Name) >= 0 Then Continue For
+                If keepEditFlag AndAlso p.Name = "EditFlag" Then Continue For
+                p.SetValue(Me, p.GetValue(fresh, Nothing), Nothing)
+            Next
+        End Sub
+
+        ''' <summary>Two entry numbers are the same when they are equal as text or as numbers.</summary>
+        Protected Shared Function SameNumber(ByVal a As String, ByVal b As String) As Boolean
+            If a Is Nothing OrElse b Is Nothing Then Return a Is b
+            Dim x, y As Long
+            If Long.TryParse(a.Trim(), x) AndAlso Long.TryParse(b.Trim(), y) Then Return x = y
+            Return String.Equals(a.Trim(), b.Trim(), StringComparison.Ordinal)
         End Function
     End Class
 
@@ -41,6 +65,51 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
 
     Public NotInheritable Class CDataObjectUtil
+        ' Edit flags that say an item was left as the device has it.
+        Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "ENTRY_EMPTY", "EMPTY", "NULL", "AT_NONE",
+            "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
+
+        Private Shared Function IsErrorFlag(ByVal name As String) As Boolean
+            Return name.Contains("ERROR") OrElse name = "INVALIDUPDATE" OrElse name = "STRINGDUPLICATION"
+        End Function
+
+        ''' <summary>The names (upper case) of the edit flags of an object and of everything below it.</summary>
+        Public Shared Function FlagsBelow(ByVal o As Object) As List(Of String)
+            Dim result As New List(Of String)
+            CollectFlags(o, result)
+            Return result
+        End Function
+
+        Private Shared Sub CollectFlags(ByVal o As Object, ByVal result As List(Of String))
+            If o Is Nothing Then Return
+            If TypeOf o Is CDataCollection Then
+                For Each x As Object In CType(o, IEnumerable)
+                    CollectFlags(x, result)
+                Next
+                Return
+            End If
+            If Not (TypeOf o Is CDataObject) Then Return
+            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+                Dim v As Object = p.GetValue(o, Nothing)
+                If v Is Nothing Then Continue For
+                If p.PropertyType.IsEnum AndAlso p.Name.EndsWith("EditFlag") Then
+                    result.Add(v.ToString().ToUpperInvariant())
+                ElseIf TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then
+                    CollectFlags(v, result)
+                End If
+            Next
+        End Sub
+
+        Public Shared Function IsEditedBelow(ByVal o As Object) As Boolean
+            Return FlagsBelow(o).Any(Function(f) Array.IndexOf(UnchangedFlags, f) < 0)
+        End Function
+
+        Public Shared Function IsErrorBelow(ByVal o As Object) As Boolean
+            Return FlagsBelow(o).Any(Function(f) IsErrorFlag(f))
+        End Function
+
         Public Shared Function DeepCopy(ByVal source As Object) As Object
             If source Is Nothing Then Return Nothing
             Using ms As New MemoryStream

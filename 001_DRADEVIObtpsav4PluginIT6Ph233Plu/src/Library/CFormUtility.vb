@@ -128,6 +128,9 @@ Public Class CFormUtility
                 Case FormSizeType.Size_480_360
                     intDefaultWidth = 480
                     intDefaultHeight = 360
+                Case FormSizeType.Size_480_400
+                    intDefaultWidth = 480
+                    intDefaultHeight = 400
                 Case FormSizeType.Size_400_240
                     intDefaultWidth = 400
                     intDefaultHeight = 240
@@ -936,6 +939,7 @@ Public Class CFormUtility
         Size_800_600
         Size_600_490
         Size_600_700
+        Size_480_400
     End Enum
 
 End Class

@@ -1996,7 +1996,7 @@ Namespace Utility
         ''' Returns a new collection of the clipboard keys whose send mode this device supports,
         ''' kept in clipboard order. Send modes not listed below are always kept.
         ''' </summary>
-        Public Shared Function GetPasteEnableData(ByVal objClipProgramKeyCollection As Device.Address.CProgramKeyCollection, ByVal objMyDeviceInfo As Device.CDevice, ByVal objParameterInfo As CParameterInfo) As Device.Address.CProgramKeyCollection
+        Public Shared Function GetPasteEnableData(ByVal objClipProgramKeyCollection As Device.Address.CProgramKeyCollection, ByVal objMyDeviceInfo As CDevice, ByVal objParameterInfo As CParameterInfo) As Device.Address.CProgramKeyCollection
 
             Dim objProgramKeyCollection As New Device.Address.CProgramKeyCollection
             Dim objPasteProgramKey As Device.Address.CProgramKey

@@ -98,7 +98,7 @@ Namespace Define
             End If
             m_MarketArea = Convert.ToString(MarketArea)
             m_Rows = Nothing
-            For Each objLoader As Action In New List(Of Action)(m_Loaders.Values)
+            For Each objLoader As Action In m_Loaders.Values.Distinct().ToList()
                 objLoader.Invoke()
             Next
         End Sub
@@ -235,9 +235,10 @@ Namespace Define
         ''' <summary>The fax rows of the device's fax market area apply as well.</summary>
         Public Shared Sub InitDevicePermanentSetting_Fax(ByVal FaxMarketArea As Object)
             Dim strVariant As String = Convert.ToString(FaxMarketArea)
+            Dim objLoader As Action = Sub() InitDevicePermanentSetting_Fax(FaxMarketArea)
             m_FaxMarketArea = strVariant
-            DefDevicePermanentSetting_Fax = loadDefine(Of Objects.DevicePermanentSetting.CFax)("DevicePermanentSetting_Fax", Sub() InitDevicePermanentSetting_Fax(FaxMarketArea), strVariant)
-            DefDevicePermanentSetting_FaxLineList = loadDefine(Of Objects.DevicePermanentSetting.Parameter.Fax.CLineList)("DevicePermanentSetting_FaxLineList", Sub() InitDevicePermanentSetting_Fax(FaxMarketArea), strVariant)
+            DefDevicePermanentSetting_Fax = loadDefine(Of Objects.DevicePermanentSetting.CFax)("DevicePermanentSetting_Fax", objLoader, strVariant)
+            DefDevicePermanentSetting_FaxLineList = loadDefine(Of Objects.DevicePermanentSetting.Parameter.Fax.CLineList)("DevicePermanentSetting_FaxLineList", objLoader, strVariant)
         End Sub
         Private Shared m_FaxMarketArea As String = Nothing
         Public Shared Sub InitDevicePermanentSetting_Filtering()

@@ -6,12 +6,103 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Function Copy() As CAddressInfo
             Return CType(DeepCopy(Me), CAddressInfo)
         End Function
+        Public Property AbbrNo As String = ""
+        Public Property BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode
+        Public Property DispAbbrNo As String = ""
+        Public Property DispGroupAbbrNo As String = ""
+        Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode
+        Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode
+        Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode
+        Public Property GroupAbbrNo As String = ""
+        Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode
+        Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38
+        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode
+        Public Property SendMode As String = ""
+        Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode
+        Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode
+        Public Property SmimeData As String = ""
+        Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting
+        Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode
+    End Class
+    <Serializable()> Partial Public Class CBoxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CBoxMode
+            Return CType(DeepCopy(Me), CBoxMode)
+        End Function
+        Public Property BoxID As String = ""
+        Public Property IsGenFormatAutoCnv As Boolean
+        Public Property IsSmbEncryption As Boolean
+        Public Property Name As String = ""
+        Public Property Password As String = ""
+    End Class
+    <Serializable()> Partial Public Class CDirectMethod
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CDirectMethod
+            Return CType(DeepCopy(Me), CDirectMethod)
+        End Function
+        Public Property IPAddressURI As String = ""
+        Public Property PortNumber As String = ""
+    End Class
+    <Serializable()> Partial Public Class CEmailMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CEmailMode
+            Return CType(DeepCopy(Me), CEmailMode)
+        End Function
+        Public Property ToInfo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CFaxMode
+            Return CType(DeepCopy(Me), CFaxMode)
+        End Function
+        Public Property PhoneNumber As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFtpServerMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CFtpServerMode
+            Return CType(DeepCopy(Me), CFtpServerMode)
+        End Function
+        Public Property Address As String = ""
+        Public Property Anonymous As String = ""
+        Public Property Folder As String = ""
+        Public Property IsAnonymous As String = ""
+        Public Property IsPassive As String = ""
+        Public Property IsProxy As String = ""
+        Public Property Passive As String = ""
+        Public Property Password As String = ""
+        Public Property PortNo As String = ""
+        Public Property Proxy As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CIPAddressFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CIPAddressFaxMode
+            Return CType(DeepCopy(Me), CIPAddressFaxMode)
+        End Function
+        Public Property Host As String = ""
+        Public Property PortNo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CIPFaxT38
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CIPFaxT38
+            Return CType(DeepCopy(Me), CIPFaxT38)
+        End Function
+        Public Property ConnectionMode As String = ""
+        Public Property DirectMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod
+        Public Property LineSetting As String = ""
+        Public Property SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod
+        Public Property TransmissionMethod As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageName
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CProgramPageName
             Return CType(DeepCopy(Me), CProgramPageName)
         End Function
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Property Index As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsExist As Boolean
+        Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageNameList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -41,5 +132,44 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Function Copy() As CProgramPageNameList
             Return CType(DeepCopy(Me), CProgramPageNameList)
         End Function
+    End Class
+    <Serializable()> Partial Public Class CSipFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSipFaxMode
+            Return CType(DeepCopy(Me), CSipFaxMode)
+        End Function
+        Public Property PhoneNumber As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSipServerMethod
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSipServerMethod
+            Return CType(DeepCopy(Me), CSipServerMethod)
+        End Function
+        Public Property SipUserName As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSmbMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSmbMode
+            Return CType(DeepCopy(Me), CSmbMode)
+        End Function
+        Public Property Folder As String = ""
+        Public Property Host As String = ""
+        Public Property Password As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CWebDavMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CWebDavMode
+            Return CType(DeepCopy(Me), CWebDavMode)
+        End Function
+        Public Property Address As String = ""
+        Public Property Folder As String = ""
+        Public Property IsProxy As String = ""
+        Public Property IsSsl As String = ""
+        Public Property Password As String = ""
+        Public Property PortNo As String = ""
+        Public Property Proxy As String = ""
+        Public Property Ssl As String = ""
+        Public Property User As String = ""
     End Class
 End Namespace

@@ -1,16 +1,100 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719 (namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo):
 ' plain holders of a device's values; Copy is a deep copy, Equals compares values (CDataObject).
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
+    <Serializable()> Partial Public Class CAppOption
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAppOption
+            Return CType(DeepCopy(Me), CAppOption)
+        End Function
+        Public Property IsFileTypeNoLicence As String = ""
+        Public Property IsSupportBizhubRA As Boolean
+        Public Property IsSupportUbiquitousClient As Boolean
+        Public Property IsUserControlCnt As Boolean
+    End Class
     <Serializable()> Partial Public Class CDeviceGeneralInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceGeneralInfo
             Return CType(DeepCopy(Me), CDeviceGeneralInfo)
         End Function
+        Public Property ExternalIfMode As String = ""
+        Public Property GeneralContact As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact
+        Public Property MarketArea As String = ""
+        Public Property SerialNumber As String = ""
+        Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime
+        Public Property UserContanct As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct
+        Public Property VersionList As String = ""
+    End Class
+    <Serializable()> Partial Public Class CGeneralContact
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CGeneralContact
+            Return CType(DeepCopy(Me), CGeneralContact)
+        End Function
+        Public Property CorpUrl As String = ""
+        Public Property EmailAddress As String = ""
+        Public Property Info As String = ""
+        Public Property OnlineHelpUrl As String = ""
+        Public Property PhoneNumber As String = ""
+        Public Property ProductHelpUrl As String = ""
+        Public Property SiteName As String = ""
+        Public Property SupplyInfo As String = ""
+        Public Property UtilityLink As String = ""
     End Class
     <Serializable()> Partial Public Class CSupportFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSupportFunction
             Return CType(DeepCopy(Me), CSupportFunction)
         End Function
+        Public Property AppOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption
+        Public Property Fax As String = ""
+        Public Property Fax2 As String = ""
+        Public Property IsAllowIPFilterSetting As Boolean
+        Public Property IsLocalInterfaceKit As Boolean
+        Public Property IsManualStapleFunction As Boolean
+        Public Property IsSlidePanel As Boolean
+        Public Property IsSupportCustomDocumentMode As String = ""
+        Public Property IsSupportDsc As Boolean
+        Public Property IsSupportDsc2 As Boolean
+        Public Property IsSupportFax As Boolean
+        Public Property IsSupportFax2nd As Boolean
+        Public Property IsSupportFax3rd As Boolean
+        Public Property IsSupportFax4th As Boolean
+        Public Property IsSupportIfax As String = ""
+        Public Property IsSupportScan As String = ""
+        Public Property IsSupportSipAdapter As String = ""
+        Public Property MfpEquipModel As String = ""
+        Public Property PanelSizeInDouble As String = ""
+        Public Property TouchPanel As String = ""
+    End Class
+    <Serializable()> Partial Public Class CTime
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTime
+            Return CType(DeepCopy(Me), CTime)
+        End Function
+        Public Property Day As String = ""
+        Public Property Hour As String = ""
+        Public Property Minute As String = ""
+        Public Property Month As String = ""
+        Public Property Second As String = ""
+        Public Property TimeZone2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2
+        Public Property Year As String = ""
+    End Class
+    <Serializable()> Partial Public Class CTimeZone2
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTimeZone2
+            Return CType(DeepCopy(Me), CTimeZone2)
+        End Function
+        Public Property GmtDirection As String = ""
+        Public Property Hour As String = ""
+        Public Property Minute As String = ""
+    End Class
+    <Serializable()> Partial Public Class CUserContanct
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CUserContanct
+            Return CType(DeepCopy(Me), CUserContanct)
+        End Function
+        Public Property Contact As String = ""
+        Public Property InternalNumber As String = ""
+        Public Property Location As String = ""
+        Public Property Name As String = ""
     End Class
 End Namespace

@@ -6,12 +6,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CApplicationKey
             Return CType(DeepCopy(Me), CApplicationKey)
         End Function
+        Public Property ApplicationId1 As String = ""
+        Public Property ApplicationId2 As String = ""
+        Public Property ApplicationId3 As String = ""
+        Public Property ApplicationId4 As String = ""
+        Public Property Key1 As String = ""
+        Public Property Key2 As String = ""
+        Public Property Key3 As String = ""
+        Public Property Key4 As String = ""
     End Class
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CContentSetting
             Return CType(DeepCopy(Me), CContentSetting)
         End Function
+        Public Property Content As String = ""
+        Public Property ContentNo As String = ""
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Property Entry As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsExist As Boolean
     End Class
     <Serializable()> Partial Public Class CContentSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -47,6 +61,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CEnableCardType
             Return CType(DeepCopy(Me), CEnableCardType)
         End Function
+        Public Property CardType As String = ""
+        Public Property EnableAndroid As Boolean
+        Public Property EnableFcfCampus As Boolean
+        Public Property EnableFcfGeneral As Boolean
+        Public Property EnableFelica As Boolean
+        Public Property EnableFelicaPrivate As Boolean
+        Public Property EnableHid As Boolean
+        Public Property EnableHidiClass As Boolean
+        Public Property EnableLegicPid As Boolean
+        Public Property EnableMifare As Boolean
+        Public Property EnableMifarePid As Boolean
+        Public Property EnableMultiple As Boolean
+        Public Property EnableSsfc As Boolean
     End Class
     <Serializable()> Partial Public Class CEnableCardTypeList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -82,12 +109,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CFaxSender
             Return CType(DeepCopy(Me), CFaxSender)
         End Function
+        Public Property Default2 As String = ""
+        Public Property Default3 As String = ""
+        Public Property Default4 As String = ""
+        Public Property DefaultVal As String = ""
+        Public Property FaxSenderInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFaxSenderInfo
             Return CType(DeepCopy(Me), CFaxSenderInfo)
         End Function
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+        Public Property IsEntry As Boolean
+        Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -123,36 +159,96 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CLine
             Return CType(DeepCopy(Me), CLine)
         End Function
+        Public Property CordingAbility As String = ""
+        Public Property ECM As String = ""
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+        Public Property IsECM As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsV8V34Protocol As String = ""
+        Public Property IsV8V34ProtocolTx As String = ""
+        Public Property V17RxMaxSpeed As String = ""
+        Public Property V17TxMaxSpeed As String = ""
+        Public Property V8V34Protocol As String = ""
+        Public Property V8V34ProtocolTx As String = ""
+    End Class
+    <Serializable()> Partial Public Class CLineList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLine) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CLineList
+            Return CType(DeepCopy(Me), CLineList)
+        End Function
     End Class
     <Serializable()> Partial Public Class CLunchTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLunchTime
             Return CType(DeepCopy(Me), CLunchTime)
         End Function
+        Public Property Enable As String = ""
+        Public Property IsEnable As String = ""
+        Public Property OffTime As String = ""
+        Public Property OnTime As String = ""
     End Class
     <Serializable()> Partial Public Class CMultiLinesLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMultiLinesLineSetting
             Return CType(DeepCopy(Me), CMultiLinesLineSetting)
         End Function
+        Public Property Line2Setting As String = ""
+        Public Property Line3Setting As String = ""
+        Public Property Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class COpenapiAppGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As COpenapiAppGroup
             Return CType(DeepCopy(Me), COpenapiAppGroup)
         End Function
+        Public Property GroupName As String = ""
+        Public Property IconData As String = ""
+        Public Property IconFormat As String = ""
+        Public Property Index As String = ""
+        Public Property IsEnable As String = ""
+        Public Property IsIconRegistration As Boolean
     End Class
     <Serializable()> Partial Public Class CPanelTopMenu
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPanelTopMenu
             Return CType(DeepCopy(Me), CPanelTopMenu)
         End Function
+        Public Property Index As String = ""
+        Public Property OpenapiAppGroupId As String = ""
+        Public Property SelectFunction As String = ""
     End Class
     <Serializable()> Partial Public Class CPrefixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPrefixSetting
             Return CType(DeepCopy(Me), CPrefixSetting)
         End Function
+        Public Property EditFlag As String = ""
+        Public Property Index As String = ""
+        Public Property Prefix As String = ""
     End Class
     <Serializable()> Partial Public Class CPrefixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -188,12 +284,57 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CSoftKeySetting
             Return CType(DeepCopy(Me), CSoftKeySetting)
         End Function
+        Public Property SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList
+    End Class
+    <Serializable()> Partial Public Class CSoftkey
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSoftkey
+            Return CType(DeepCopy(Me), CSoftkey)
+        End Function
+        Public Property ApplicationId As String = ""
+        Public Property Index As String = ""
+        Public Property Key As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSoftkeyList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CSoftkeyList
+            Return CType(DeepCopy(Me), CSoftkeyList)
+        End Function
     End Class
     <Serializable()> Partial Public Class CSubjectSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSubjectSetting
             Return CType(DeepCopy(Me), CSubjectSetting)
         End Function
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Property Entry As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsExist As Boolean
+        Public Property SubjectNo As String = ""
+        Public Property SubjectTitle As String = ""
     End Class
     <Serializable()> Partial Public Class CSubjectSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -229,6 +370,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CSuffixSetting
             Return CType(DeepCopy(Me), CSuffixSetting)
         End Function
+        Public Property EditFlag As String = ""
+        Public Property Index As String = ""
+        Public Property Suffix As String = ""
     End Class
     <Serializable()> Partial Public Class CSuffixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -264,18 +408,85 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CTsi
             Return CType(DeepCopy(Me), CTsi)
         End Function
+        Public Property AbbrNo As String = ""
+        Public Property BoxNo As String = ""
+        Public Property Destination As String = ""
+        Public Property Enable As String = ""
+        Public Property GroupAbbrNo As String = ""
+        Public Property IsDestinationAbbr As String = ""
+        Public Property IsDestinationBox As String = ""
+        Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
+        Public Property TsiInfo As String = ""
+        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+    End Class
+    <Serializable()> Partial Public Class CTsiConfiguration2
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTsiConfiguration2
+            Return CType(DeepCopy(Me), CTsiConfiguration2)
+        End Function
+        Public Property Enable As String = ""
+        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+    End Class
+    <Serializable()> Partial Public Class CTsiList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsi) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CTsiList
+            Return CType(DeepCopy(Me), CTsiList)
+        End Function
     End Class
     <Serializable()> Partial Public Class CVoIPSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CVoIPSetting
             Return CType(DeepCopy(Me), CVoIPSetting)
         End Function
+        Public Property DTS As String = ""
+        Public Property ErrorPageReDial As String = ""
+        Public Property IsDTS As String = ""
+        Public Property IsDTSFunctionAdminDips As String = ""
+        Public Property IsECMFunctionAdminDips As String = ""
+        Public Property IsLine1 As String = ""
+        Public Property IsLine2 As String = ""
+        Public Property IsLine3 As String = ""
+        Public Property IsLine4 As String = ""
+        Public Property Line1 As String = ""
+        Public Property Line2 As String = ""
+        Public Property Line3 As String = ""
+        Public Property Line4 As String = ""
+        Public Property LineList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CWeeklyTimerSetting
             Return CType(DeepCopy(Me), CWeeklyTimerSetting)
         End Function
+        Public Property Enable As String = ""
+        Public Property IsEditFlag As String = ""
+        Public Property IsEnable As String = ""
+        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Property Week As String = ""
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

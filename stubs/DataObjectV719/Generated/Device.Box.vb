@@ -6,36 +6,53 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box
         Public Function Copy() As CBoxInfo
             Return CType(DeepCopy(Me), CBoxInfo)
         End Function
+        Public Property BoxID As String = ""
+        Public Property ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf
+        Public Property CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Property IsGenFormatAutoCnv As Boolean
+        Public Property IsSmbEncryption As String = ""
+        Public Property ServerName As String = ""
+        Public Property TrackID As String = ""
     End Class
-    <Serializable()> Partial Public Class CUserBox
+    <Serializable()> Partial Public Class CComInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CUserBox
-            Return CType(DeepCopy(Me), CUserBox)
+        Public Function Copy() As CComInf
+            Return CType(DeepCopy(Me), CComInf)
         End Function
+        Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute
+        Public Property BoxName As String = ""
+    End Class
+    <Serializable()> Partial Public Class CCreateInf
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCreateInf
+            Return CType(DeepCopy(Me), CCreateInf)
+        End Function
+        Public Property UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CUserBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBox) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CUserBoxList

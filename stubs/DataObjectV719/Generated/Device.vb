@@ -1,23 +1,181 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719 (namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device):
 ' plain holders of a device's values; Copy is a deep copy, Equals compares values (CDataObject).
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
+    <Serializable()> Partial Public Class CAbbrConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAbbrConfiguration
+            Return CType(DeepCopy(Me), CAbbrConfiguration)
+        End Function
+        Public Property MaxValue As String = ""
+    End Class
     <Serializable()> Partial Public Class CAddress
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAddress
             Return CType(DeepCopy(Me), CAddress)
         End Function
         Public Property AbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Property AbbrConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration
+        Public Property AutoConfigList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection
+        Public Property Gateway As String = ""
         Public Property GroupAbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection
+        Public Property IpAddress As String = ""
+        Public Property IpDefinitionMethod As String = ""
         Public Property ProgramKeyCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection
+        Public Property ProgramKeyConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration
+        Public Property ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf
+        Public Property Subnetmask As String = ""
+    End Class
+    <Serializable()> Partial Public Class CAuthCapability
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAuthCapability
+            Return CType(DeepCopy(Me), CAuthCapability)
+        End Function
+        Public Property MaxEntry As String = ""
+    End Class
+    <Serializable()> Partial Public Class CAuthCustomPatternSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAuthCustomPatternSetting
+            Return CType(DeepCopy(Me), CAuthCustomPatternSetting)
+        End Function
+        Public Property CopyCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern
+        Public Property IsEveryUserPatternEnable As String = ""
+        Public Property ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
+    End Class
+    <Serializable()> Partial Public Class CAuthSystemSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAuthSystemSetting
+            Return CType(DeepCopy(Me), CAuthSystemSetting)
+        End Function
+        Public Property IsCram_Md5 As String = ""
+        Public Property IsDigest_Md5 As String = ""
+        Public Property IsKerberos As String = ""
+        Public Property IsLogin As String = ""
+        Public Property IsNtlm_v1 As String = ""
+        Public Property IsPlain As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthentication
             Return CType(DeepCopy(Me), CAuthentication)
         End Function
+        Public Property AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability
+        Public Property AuthCustomPatternSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting
         Public Property AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
+        Public Property GetTrackMaxEntryCount As String = ""
+        Public Property GetUserMaxEntryCount As String = ""
+        Public Property PopBeforeSmtpSetting As String = ""
+        Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting
+        Public Property TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
         Public Property TrackInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Property [Type] As String = ""
+        Public Property UserCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
         Public Property UserInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+    End Class
+    <Serializable()> Partial Public Class CAutoConfig
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAutoConfig
+            Return CType(DeepCopy(Me), CAutoConfig)
+        End Function
+        Public Property Enable As String = ""
+        Public Property Index As String = ""
+        Public Property IsEnable As String = ""
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CAutoConfigList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAutoConfigList
+            Return CType(DeepCopy(Me), CAutoConfigList)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CAutoConfigListCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CAutoConfigListCollection
+            Return CType(DeepCopy(Me), CAutoConfigListCollection)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CBulletinBoardBoxList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CBulletinBoardBoxList
+            Return CType(DeepCopy(Me), CBulletinBoardBoxList)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CCopyCustomPattern
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCopyCustomPattern
+            Return CType(DeepCopy(Me), CCopyCustomPattern)
+        End Function
+        Public Property Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
+        Public Property Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
+        Public Property Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
+        Public Property CustomPattern As String = ""
+        Public Property IsEnable As Boolean
+    End Class
+    <Serializable()> Partial Public Class CCustom1
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCustom1
+            Return CType(DeepCopy(Me), CCustom1)
+        End Function
+        Public Property IsEnable As Boolean
+    End Class
+    <Serializable()> Partial Public Class CCustom2
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCustom2
+            Return CType(DeepCopy(Me), CCustom2)
+        End Function
+        Public Property IsEnable As Boolean
+    End Class
+    <Serializable()> Partial Public Class CCustom3
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCustom3
+            Return CType(DeepCopy(Me), CCustom3)
+        End Function
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CDeviceAdminSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -25,8 +183,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CDeviceAdminSetting)
         End Function
         Public Property DeviceDetailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo
+        Public Property InterfaceSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting
         Public Property NetworkSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting
         Public Property PermanentSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting
+    End Class
+    <Serializable()> Partial Public Class CDeviceBox
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CDeviceBox
+            Return CType(DeepCopy(Me), CDeviceBox)
+        End Function
+        Public Property BulletinBoardBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList
+        Public Property RelayBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList
+        Public Property UserBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList
     End Class
     <Serializable()> Partial Public Class CDeviceData
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -36,17 +204,187 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress
         Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication
         Public Property DeviceAdminSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceAdminSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceAdminSetting
+        Public Property DeviceBox As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox
+        Public Property WhatIsMyUnitType As String = ""
     End Class
     <Serializable()> Partial Public Class CDeviceDetailInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceDetailInfo
             Return CType(DeepCopy(Me), CDeviceDetailInfo)
         End Function
+        Public Property DeviceGeneralInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo
+        Public Property ExtensionFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction
+        Public Property LoadingOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CLoadingOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CLoadingOption
+        Public Property SupportFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction
+        Public Property SystemConnection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection
+    End Class
+    <Serializable()> Partial Public Class CExtensionFunction
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CExtensionFunction
+            Return CType(DeepCopy(Me), CExtensionFunction)
+        End Function
+        Public Property IsCompactXps As String = ""
+        Public Property IsVoiceData As String = ""
+    End Class
+    <Serializable()> Partial Public Class CHdd
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CHdd
+            Return CType(DeepCopy(Me), CHdd)
+        End Function
+        Public Property Installed As String = ""
+        Public Property IsExist As Boolean
+        Public Property IsInstalled As Boolean
+    End Class
+    <Serializable()> Partial Public Class CInputUnit
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CInputUnit
+            Return CType(DeepCopy(Me), CInputUnit)
+        End Function
+        Public Property TrayList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList
+    End Class
+    <Serializable()> Partial Public Class CInterfaceSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CInterfaceSetting
+            Return CType(DeepCopy(Me), CInterfaceSetting)
+        End Function
+        Public Property Ethernet As String = ""
+    End Class
+    <Serializable()> Partial Public Class CLoadingOption
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CLoadingOption
+            Return CType(DeepCopy(Me), CLoadingOption)
+        End Function
+        Public Property BiometricAuthDeviceType As String = ""
+        Public Property BiometricAuthenticationDevice As String = ""
+        Public Property EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType
+        Public Property Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd
+        Public Property InputUnit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit
+        Public Property IsSupportHddFunction As Boolean
+    End Class
+    <Serializable()> Partial Public Class CMailFromSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CMailFromSetting
+            Return CType(DeepCopy(Me), CMailFromSetting)
+        End Function
+        Public Property FromAddressChange As String = ""
+        Public Property MailFromAddress As String = ""
+        Public Property [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class CNetworkFax
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CNetworkFax
             Return CType(DeepCopy(Me), CNetworkFax)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CProgramKeyConfiguration
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CProgramKeyConfiguration
+            Return CType(DeepCopy(Me), CProgramKeyConfiguration)
+        End Function
+        Public Property MaxValue As String = ""
+    End Class
+    <Serializable()> Partial Public Class CProgramPageNameInf
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CProgramPageNameInf
+            Return CType(DeepCopy(Me), CProgramPageNameInf)
+        End Function
+        Public Property ProgramKeyPerPage As String = ""
+        Public Property ProgramPageNameList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList
+    End Class
+    <Serializable()> Partial Public Class CRelayBoxList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CBoxInfo) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CRelayBoxList
+            Return CType(DeepCopy(Me), CRelayBoxList)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CScanCustomPattern
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CScanCustomPattern
+            Return CType(DeepCopy(Me), CScanCustomPattern)
+        End Function
+        Public Property Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
+        Public Property Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
+        Public Property Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
+        Public Property CustomPattern As String = ""
+        Public Property IsEnable As Boolean
+    End Class
+    <Serializable()> Partial Public Class CSmtpAuthSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSmtpAuthSetting
+            Return CType(DeepCopy(Me), CSmtpAuthSetting)
+        End Function
+        Public Property AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting
+        Public Property IsPasswordEnable As String = ""
+        Public Property MailFromSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting
+        Public Property Password As String = ""
+        Public Property Realm As String = ""
+        Public Property UseUserAuthentication As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSystemConnection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSystemConnection
+            Return CType(DeepCopy(Me), CSystemConnection)
+        End Function
+        Public Property IsPrefixSuffix As Boolean
+    End Class
+    <Serializable()> Partial Public Class CTray
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTray
+            Return CType(DeepCopy(Me), CTray)
+        End Function
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CTrayList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTray) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CTrayList
+            Return CType(DeepCopy(Me), CTrayList)
         End Function
     End Class
 End Namespace

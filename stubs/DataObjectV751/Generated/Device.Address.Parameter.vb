@@ -41,7 +41,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38()
         Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
         Public Property SendMode As String = ""
-        Public Property SetDefault As String = ""
         Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode()
         Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSmbMode()
         Public Property SmimeData As String = ""
@@ -140,9 +139,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Function Contains(ByVal value As Object) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
         Public Function Copy() As CProgramPageNameList
             Return CType(DeepCopy(Me), CProgramPageNameList)
         End Function
@@ -150,6 +146,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     <Serializable()> Partial Public Class CReferGroupSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsEnableReferGroup As Boolean
+        Public Property ReferGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection()
     End Class
     <Serializable()> Partial Public Class CReferLevelSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -162,7 +159,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property ReferGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting()
         Public Property ReferLevelSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting()
         Public Property ReferPossibleLevel As String = ""
-        Public Property SetDefault As String = ""
         Public Property UseReferLicence As String = ""
         Public Function Copy() As CReferLicence
             Return CType(DeepCopy(Me), CReferLicence)

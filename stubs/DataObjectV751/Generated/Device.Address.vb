@@ -48,8 +48,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
         Public Function Copy() As CAbbrCollection
             Return CType(DeepCopy(Me), CAbbrCollection)
         End Function
@@ -83,7 +81,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class CFaxCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -108,7 +105,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property Furigana As String = ""
         Public Property GroupAbbrNo As String = ""
         Public Property IsEntry As Boolean
-        Public Property IsError As Boolean
         Public Property IsExist As Boolean
         Public Property IsWellUse As Boolean
         Public Property Language As String = ""
@@ -147,8 +143,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
         Public Function Copy() As CGroupAbbrCollection
             Return CType(DeepCopy(Me), CGroupAbbrCollection)
         End Function
@@ -181,8 +175,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class COriginalSize
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Dimension As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension()
-        Public Property SetDefaultForA4 As String = ""
-        Public Property SetDefaultForSparrow As String = ""
+        Public Property SizeCode As String = ""
     End Class
     <Serializable()> Partial Public Class CPageStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -204,10 +197,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property EnableCommunicationSetting As String = ""
         Public Property EnableScanSetting As String = ""
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
-        Public Property IsEnableCommunicationSetting As String = ""
+        Public Property IsEnableCommunicationSetting As Boolean
         Public Property IsEnableScanSetting As Boolean
         Public Property IsEntry As Boolean
-        Public Property IsError As Boolean
         Public Property IsExist As Boolean
         Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()
         Public Property KeyNo As String = ""
@@ -248,8 +240,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CResolution
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

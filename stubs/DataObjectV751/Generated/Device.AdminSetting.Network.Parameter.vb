@@ -31,8 +31,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAddressRange) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CAhAuthAlgorithmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -54,6 +52,39 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
         Public Property IsLogin As Boolean
         Public Property IsNtlm_v1 As Boolean
         Public Property IsPlain As Boolean
+    End Class
+    <Serializable()> Partial Public Class CAuthenticationUser
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property DomainName As String = ""
+        Public Property IsPasswordEnable As Boolean
+        Public Property Password As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CAuthenticationUserCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUser) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CDiffieHellman2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -269,6 +300,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     <Serializable()> Partial Public Class CLdapServer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property AuthenticationMethod As String = ""
+        Public Property AuthenticationUserList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection()
+    End Class
+    <Serializable()> Partial Public Class CLdapServerCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

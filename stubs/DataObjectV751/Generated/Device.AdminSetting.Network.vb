@@ -70,8 +70,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
         Public Property Admission As String = ""
         Public Property IPv6Admission As String = ""
         Public Property IPv6Rejection As String = ""
-        Public Property IsIPAddressFilteringEnable As String = ""
-        Public Property IsPacketFilteringEnable As String = ""
+        Public Property IsIPAddressFilteringEnable As Boolean
+        Public Property IsPacketFilteringEnable As Boolean
         Public Property PacketFiltering As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering()
         Public Property Rejection As String = ""
     End Class
@@ -118,7 +118,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
     <Serializable()> Partial Public Class CLdap
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property DefaultServer As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property ServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection()
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -136,13 +137,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication()
         Public Property BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision()
-        Public Property EnableEncryption As String = ""
+        Public Property EnableEncryption As Boolean
         Public Property EncryptionSetting As String = ""
         Public Property From As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsScanSending As String = ""
-        Public Property IsStatusNotify As String = ""
-        Public Property IsTotalCounterNotify As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsScanSending As Boolean
+        Public Property IsStatusNotify As Boolean
+        Public Property IsTotalCounterNotify As Boolean
         Public Property PortNo As String = ""
         Public Property SMTPServerLoadReductionSetting As String = ""
         Public Property ServerAddress As String = ""

@@ -3,7 +3,6 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ClearData As String = ""
         Public Property Content As String = ""
         Public Property ContentNo As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
@@ -35,8 +34,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CContentSetting) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CEnableCardType
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -96,7 +93,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Property Index As String = ""
         Public Property IsEntry As Boolean
         Public Property Name As String = ""
-        Public Property SetDefault As String = ""
         Public Function Copy() As CFaxSenderInfo
             Return CType(DeepCopy(Me), CFaxSenderInfo)
         End Function
@@ -208,7 +204,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CPrefixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ClearData As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Prefix As String = ""
     End Class
@@ -237,8 +232,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CPrefixSetting) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CReferLicenceGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -277,10 +270,42 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CSoftKeySetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection()
+    End Class
+    <Serializable()> Partial Public Class CSoftkey
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property ApplicationId As String = ""
+        Public Property Index As String = ""
+        Public Property Key As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSoftkeyCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkey) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CSubjectSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ClearData As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property IsEntry As Boolean
@@ -313,12 +338,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSetting) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CSuffixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ClearData As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Suffix As String = ""
     End Class
@@ -347,8 +369,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSuffixSetting) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CTsiSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -10,6 +10,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
         Public Property IsCard As Boolean
         Public Property IsCardAuth As Boolean
         Public Property PrinterJobStoreMode As String = ""
+        Public Function Copy() As CAuthDeviceSetting
+            Return CType(DeepCopy(Me), CAuthDeviceSetting)
+        End Function
     End Class
     <Serializable()> Partial Public Class CBiometricAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -54,8 +57,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     <Serializable()> Partial Public Class COperationLevel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property FromAddressLock2 As String = ""
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CPermanentFax
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -77,6 +78,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     <Serializable()> Partial Public Class CReferLicenceSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property ReferLicenceGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
+        Public Function Copy() As CReferLicenceSetting
+            Return CType(DeepCopy(Me), CReferLicenceSetting)
+        End Function
     End Class
     <Serializable()> Partial Public Class CScan
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -107,7 +111,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     End Class
     <Serializable()> Partial Public Class CScanToUsb
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CSecurity
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -50,6 +50,5 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
     End Class
 End Namespace

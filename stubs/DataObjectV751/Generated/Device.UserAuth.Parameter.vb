@@ -24,6 +24,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property TotalCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalCounterList()
         Public Property TotalSizeCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalSizeCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalSizeCounterList()
         Public Property UserType As String = ""
+        Public Function Copy() As CAuthCounter
+            Return CType(DeepCopy(Me), CAuthCounter)
+        End Function
     End Class
     <Serializable()> Partial Public Class CAuthDataSearch
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -41,7 +44,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ExtServerAllocation As String = ""
         Public Property IdPAuthSetting As String = ""
         Public Property IsAuthTypeServer As Boolean
-        Public Property IsAuthenticationCash As String = ""
+        Public Property IsAuthenticationCash As Boolean
         Public Property IsAuthorityPermission As Boolean
         Public Property IsBluetoothLeAuthentication As Boolean
         Public Property IsEnableHomeAddress As Boolean
@@ -90,7 +93,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CNtlmInfo()
         Public Property ServerName As String = ""
         Public Property ServerType As String = ""
-        Public Property SetDefault As String = ""
         Public Property WhatIsMyServerType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType
     End Class
     <Serializable()> Partial Public Class CAuthenticationServerInfoList
@@ -118,9 +120,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CBoxNumberLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -132,19 +131,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property IsLimitOn As Boolean
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CCardInformationWriteSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CColorPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsLimitOn As Boolean
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CColorSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -220,7 +215,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
         Public Property ServerSelect2 As String = ""
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CIccServerGroupInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -247,17 +241,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CIccServerGroupServerInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property AuthenticationMethod As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
+        Public Property IsDeleted As Boolean
         Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
+        Public Property IsExist As Boolean
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser()
         Public Property ServerAddress As String = ""
         Public Property ServerKind As String = ""
@@ -290,8 +283,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupServerInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CLdapServerInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -348,28 +339,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CPrintEasyAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEdited As Boolean
         Public Property IsEnable As Boolean
-        Public Property IsError As Boolean
         Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerSetting()
-    End Class
-    <Serializable()> Partial Public Class CReferGroupEnabledCheck
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CheckState As String = ""
-    End Class
-    <Serializable()> Partial Public Class CReferLevelCombo
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CheckState As String = ""
-    End Class
-    <Serializable()> Partial Public Class CReferLevelEnabledCheck
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CheckState As String = ""
-    End Class
-    <Serializable()> Partial Public Class CReferSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ReferGroupEnabledCheck As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferGroupEnabledCheck = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferGroupEnabledCheck()
-        Public Property ReferLevelCombo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferLevelCombo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferLevelCombo()
-        Public Property ReferLevelEnabledCheck As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferLevelEnabledCheck = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CReferLevelEnabledCheck()
     End Class
     <Serializable()> Partial Public Class CScanCustomPattern
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -423,7 +394,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
         Public Property ServerSelect2 As String = ""
-        Public Property SetDefault As String = ""
         Public Function Copy() As CServerGroupInfo
             Return CType(DeepCopy(Me), CServerGroupInfo)
         End Function
@@ -453,8 +423,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CServerGroupSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -490,7 +458,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
         Public Property ServerSelect2 As String = ""
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -517,9 +484,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CSimpleServerGroupInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupServerInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -533,7 +497,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser()
         Public Property ServerAddress As String = ""
         Public Property ServerKind As String = ""
-        Public Property SetDefault As String = ""
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupServerInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -560,9 +523,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property Count As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CTotalCounterList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -630,6 +590,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property TotalSizeCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalSizeCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTotalSizeCounterList()
         Public Property TrackID As String = ""
         Public Property TrackType As String = ""
+        Public Function Copy() As CTrackCounter
+            Return CType(DeepCopy(Me), CTrackCounter)
+        End Function
     End Class
     <Serializable()> Partial Public Class CTrackSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -680,33 +643,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property IsMifarePid As Boolean
         Public Property IsMultiple As Boolean
         Public Property IsSsfc As Boolean
-    End Class
-    <Serializable()> Partial Public Class CUserReferGroup
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Function Copy() As CUserAuthData
+            Return CType(DeepCopy(Me), CUserAuthData)
+        End Function
     End Class
     <Serializable()> Partial Public Class CUserReferGroupCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroup) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferLicenceGroup) As Boolean
             Return List.Contains(value)
         End Function
     End Class
@@ -717,6 +680,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CUserReferLicenceGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IsEnable As Boolean
         Public Property ReferGroupNo As String = ""
     End Class
 End Namespace

@@ -18,18 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property BoxOperation As String = ""
         Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CCommonMode()
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
-        Public Property IsExtensionServerEdited As Boolean
-        Public Property IsExtensionServerError As Boolean
-        Public Property IsJobExecutionEdited As Boolean
-        Public Property IsJobExecutionError As Boolean
-        Public Property IsServerDetailEdited As Boolean
-        Public Property IsServerDetailError As Boolean
-        Public Property IsServerDownEdited As Boolean
-        Public Property IsServerDownError As Boolean
-        Public Property IsServerEdited As Boolean
-        Public Property IsServerError As Boolean
         Public Property IsTrackWithAuthentication As Boolean
         Public Property PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication()
         Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting()
@@ -40,65 +28,85 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting()
         Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode()
         Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack()
+        Public Function Copy() As CAuthSetting
+            Return CType(DeepCopy(Me), CAuthSetting)
+        End Function
         Public Enum EAuthMode
-            [NDS_Server] = 0
+            [DeviceAndExtSvr] = 0
+            [ExtServerAuth] = 1
+            [MiddleServerAuth] = 2
+            [NDS_Server] = 3
+            [ProgramKeySetting] = 4
+            [ServerAuth] = 5
+            [TextSetting] = 6
+            [TitleSetting] = 7
         End Enum
         Public Enum EAuthModeSimple
-            [AccessManageAdaptor] = 0
-            [AuthOff] = 1
-            [AuthTrackOnly] = 2
-            [AuthUserAndTrack] = 3
-            [AuthUserOnly] = 4
-            [Disable] = 5
-            [ExternalAuth] = 6
-            [MiddleServer] = 7
-            [None] = 8
-            [Password] = 9
-            [SECURITY_PRT] = 10
-            [SoftwareAuth] = 11
-            [TrackAccount] = 12
-            [TrackPasswordOnly] = 13
-            [UserAuth] = 14
-            [UserAuthAndTrack] = 15
-            [UserAuth_Device] = 16
+            [None] = 0
+            [AccessManageAdaptor] = 1
+            [AuthCard] = 2
+            [AuthOff] = 3
+            [AuthTrackOnly] = 4
+            [AuthUserAndTrack] = 5
+            [AuthUserOnly] = 6
+            [Disable] = 7
+            [ExternalAuth] = 8
+            [MiddleServer] = 9
+            [Password] = 10
+            [SECURITY_PRT] = 11
+            [SoftwareAuth] = 12
+            [TrackAccount] = 13
+            [TrackPasswordOnly] = 14
+            [UserAuth] = 15
+            [UserAuthAndTrack] = 16
+            [UserAuth_And_TrackPasswordOnly] = 17
+            [UserAuth_Device] = 18
         End Enum
         Public Enum EAuthModeSimple_ZusBK
-            [AMAAuth] = 0
-            [AUTO] = 1
-            [Disable] = 2
-            [ExtentionServerAllocation] = 3
-            [ExtentionServerAuthADAll] = 4
-            [ExtentionServerAuthDefault] = 5
-            [ExtentionServerAuthDefaultUSER] = 6
-            [LocalDeviceAuth_ZUS_BC] = 7
-            [LocalDeviceAuth_ZUS_BK] = 8
-            [MiddleServer] = 9
-            [NONE] = 10
-            [PUBLIC] = 11
-            [Server] = 12
-            [ServerAuth] = 13
-            [ServerAuthADAll] = 14
-            [ServerAuthADDefault] = 15
-            [ServerAuthADDefaultUSER] = 16
-            [ServerAuthADUSER] = 17
-            [TrackAccount] = 18
-            [TrackAccountUserAuth] = 19
-            [TrackAccountUserAuth_Temp] = 20
-            [TrackAndServer] = 21
-            [TrackPasswordOnly] = 22
-            [TrackPasswordUserAuth] = 23
-            [USER] = 24
-            [UserAndTrackAuth] = 25
-            [UserAndTrackAuth_Temp] = 26
-            [UserAndTrackPasswordAuth_Temp] = 27
-            [UserAuth] = 28
-            [UserAuthAndExtServer] = 29
-            [UserAuthAndServer] = 30
-            [UserAuthAndTrack] = 31
-            [UserAuthAndTrackAndExtServer] = 32
-            [UserAuthAndTrackAndServer] = 33
-            [UserAuth_Device] = 34
-            [UserAuth_Temp] = 35
+            [NONE] = 0
+            [AMAAuth] = 1
+            [AUTO] = 2
+            [AuthCard] = 3
+            [Disable] = 4
+            [ExtentionServerAllocation] = 5
+            [ExtentionServerAuthADAll] = 6
+            [ExtentionServerAuthDefault] = 7
+            [ExtentionServerAuthDefaultUSER] = 8
+            [LocalDeviceAuth_ZUS_BC] = 9
+            [LocalDeviceAuth_ZUS_BK] = 10
+            [MiddleServer] = 11
+            [PUBLIC] = 12
+            [ProgramKeySetting] = 13
+            [Server] = 14
+            [ServerAuth] = 15
+            [ServerAuthADAll] = 16
+            [ServerAuthADDefault] = 17
+            [ServerAuthADDefaultUSER] = 18
+            [ServerAuthADUSER] = 19
+            [TextSetting] = 20
+            [TitleSetting] = 21
+            [TrackAccount] = 22
+            [TrackAccountUserAuth] = 23
+            [TrackAccountUserAuth_Temp] = 24
+            [TrackAndServer] = 25
+            [TrackPasswordOnly] = 26
+            [TrackPasswordUserAuth] = 27
+            [USER] = 28
+            [UserAndTrackAuth] = 29
+            [UserAndTrackAuth_Temp] = 30
+            [UserAndTrackPasswordAuth_Temp] = 31
+            [UserAuth] = 32
+            [UserAuthAndExtServer] = 33
+            [UserAuthAndServer] = 34
+            [UserAuthAndTrack] = 35
+            [UserAuthAndTrackAndExtServer] = 36
+            [UserAuthAndTrackAndServer] = 37
+            [UserAuth_Device] = 38
+            [UserAuth_Temp] = 39
+            [UserInformationLink] = 40
+            [UserInformationLinkAndTrack] = 41
+            [UserNumberNuthenticationAndTrack] = 42
+            [UserNumberNuthenticationOnly] = 43
         End Enum
     End Class
     <Serializable()> Partial Public Class CCommonMode
@@ -120,8 +128,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
     End Class
     <Serializable()> Partial Public Class CStrengthenAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
     End Class
     <Serializable()> Partial Public Class CTrackInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -130,10 +136,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property IsDeleted As Boolean
         Public Property IsDisplayValue As Boolean
         Public Property IsEntry As Boolean
-        Public Property IsError As Boolean
         Public Property IsExecuteCounterClear As Boolean
         Public Property IsExist As Boolean
-        Public Property SetDefault As String = ""
         Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter()
         Public Property TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting()
         Public Function Copy() As CTrackInfo
@@ -165,9 +169,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property GetEntryCount As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
+        Public Function Copy() As CTrackInfoCollection
+            Return CType(DeepCopy(Me), CTrackInfoCollection)
+        End Function
     End Class
     <Serializable()> Partial Public Class CTrackMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -183,7 +187,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property ExecuteCounterClear As String = ""
         Public Property IsDeleted As Boolean
         Public Property IsEntry As Boolean
-        Public Property IsError As Boolean
         Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData()
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection
@@ -211,8 +214,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfo) As Boolean
             Return List.Contains(value)
         End Function
-        Public Property GetEntryCount As Integer
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
+        Public Function Copy() As CUserInfoCollection
+            Return CType(DeepCopy(Me), CUserInfoCollection)
+        End Function
     End Class
 End Namespace

@@ -8,6 +8,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Public Property ProgramKeyCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKeyCollection()
         Public Property ProgramKeyConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CProgramKeyConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CProgramKeyConfiguration()
         Public Property ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CProgramPageNameInf()
+        Public Function Copy() As CAddress
+            Return CType(DeepCopy(Me), CAddress)
+        End Function
     End Class
     <Serializable()> Partial Public Class CAppOptionInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -33,18 +36,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthCapability()
         Public Property AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting()
-        Public Property GetTrackMaxEntryCount As Integer
-        Public Property GetUserMaxEntryCount As Integer
         Public Property OauthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting()
         Public Property PopBeforeSmtpSetting As String = ""
         Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting()
         Public Property TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfoCollection()
         Public Property [Type] As String = ""
         Public Property UserCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfoCollection()
+        Public Function Copy() As CAuthentication
+            Return CType(DeepCopy(Me), CAuthentication)
+        End Function
     End Class
     <Serializable()> Partial Public Class CAutoPowerOff
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTime()
     End Class
     <Serializable()> Partial Public Class CBinaryDivision
@@ -57,8 +61,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CCircuitMonitorSound
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property Enable As Boolean
+        Public Property IsEnable As Boolean
         Public Property ReceiveVolume As String = ""
         Public Property SendVolume As String = ""
         Public Property Volume As String = ""
@@ -68,11 +72,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Public Property CircuitMonitorSound As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitMonitorSound = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitMonitorSound()
         Public Property DialType As String = ""
         Public Property IntervalOfReDial As String = ""
-        Public Property IsAnsweringDevice As String = ""
-        Public Property IsAutoCircuitChange As String = ""
-        Public Property IsExternalPhoneSeparation As String = ""
-        Public Property IsManualReceptionV34 As String = ""
-        Public Property IsTelFaxVoiceCheck As String = ""
+        Public Property IsAnsweringDevice As Boolean
+        Public Property IsAutoCircuitChange As Boolean
+        Public Property IsExternalPhoneSeparation As Boolean
+        Public Property IsManualReceptionV34 As Boolean
+        Public Property IsTelFaxVoiceCheck As Boolean
         Public Property NumberOfReDial As String = ""
         Public Property NumberOfReceive As String = ""
         Public Property OuterTelephone As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COuterTelephone = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COuterTelephone()
@@ -97,10 +101,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Public Property DeviceDetailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CDeviceDetailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CDeviceDetailInfo()
         Public Property NetworkSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CNetworkSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CNetworkSetting()
         Public Property PermanentSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.CDevicePermanentSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.CDevicePermanentSetting()
+        Public Function Copy() As CDeviceAdminSetting
+            Return CType(DeepCopy(Me), CDeviceAdminSetting)
+        End Function
     End Class
     <Serializable()> Partial Public Class CDeviceBox
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property UserBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList()
+        Public Function Copy() As CDeviceBox
+            Return CType(DeepCopy(Me), CDeviceBox)
+        End Function
     End Class
     <Serializable()> Partial Public Class CDeviceData
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -121,6 +131,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CDpwsExtensionSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property ProxySettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySettingCollection()
     End Class
     <Serializable()> Partial Public Class CFaxID
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -132,10 +143,39 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CFunctionInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsDisplayDestinationCheck As String = ""
+        Public Property IsDisplayDestinationCheck As Boolean
         Public Property IsInputTwiceRegistration As Boolean
-        Public Property IsInputTwiceSend As String = ""
+        Public Property IsInputTwiceSend As Boolean
         Public Property SendAuthPassword As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendAuthPassword = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendAuthPassword()
+    End Class
+    <Serializable()> Partial Public Class CGroupAffiliationApp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class CGroupAffiliationAppCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CHttp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -148,7 +188,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     <Serializable()> Partial Public Class CInformation
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property FontHeight As String = ""
-        Public Property IsPrintReceiversName As String = ""
+        Public Property IsPrintReceiversName As Boolean
         Public Property Rti As String = ""
         Public Property Tti As String = ""
     End Class
@@ -175,7 +215,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CManualStapleSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsManualStaplePriority As String = ""
+        Public Property IsManualStaplePriority As Boolean
         Public Property StapleStartTime As String = ""
     End Class
     <Serializable()> Partial Public Class CNetworkFaxPermanentInf
@@ -217,17 +257,78 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Public Property EnableTokenAutoDelete As String = ""
         Public Property OauthProviderType As String = ""
     End Class
+    <Serializable()> Partial Public Class COpenapiApp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class COpenapiAppCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiApp) As Boolean
+            Return List.Contains(value)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class COpenapiAppGroup
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class COpenapiAppGroupCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Boolean
+            Return List.Contains(value)
+        End Function
+    End Class
     <Serializable()> Partial Public Class COpenapiAppSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property OpenapiAppGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroupCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroupCollection()
+        Public Property OpenapiAppList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppCollection()
     End Class
     <Serializable()> Partial Public Class CPacketFiltering
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property AddressRangeList As String = ""
-        Public Property IsDefaultPolicyEnable As String = ""
+        Public Property IsDefaultPolicyEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CPanel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property ApplicationKey As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CApplicationKey = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CApplicationKey()
+        Public Property GroupAffiliationAppList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationAppCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationAppCollection()
         Public Property OpenapiAppSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppSetting()
         Public Property SoftKeySetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftKeySetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftKeySetting()
     End Class
@@ -235,31 +336,60 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property AutoPowerOff As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAutoPowerOff = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAutoPowerOff()
         Public Property DeepSleep As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CDeepSleep = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CDeepSleep()
-        Public Property IsElectrostaticSensor As String = ""
-        Public Property IsFaxPowerSave As String = ""
-        Public Property IsFaxScanPowerSave As String = ""
+        Public Property IsElectrostaticSensor As Boolean
+        Public Property IsFaxPowerSave As Boolean
+        Public Property IsFaxScanPowerSave As Boolean
         Public Property LowPower As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CLowPower = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CLowPower()
         Public Property ManualStapleSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CManualStapleSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CManualStapleSetting()
         Public Property SavePowerKey As String = ""
         Public Property SleepMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSleepMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSleepMode()
     End Class
+    <Serializable()> Partial Public Class CProxySetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class CProxySettingCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CProxySetting) As Boolean
+            Return List.Contains(value)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CSendAuthPassword
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Password As String = ""
     End Class
     <Serializable()> Partial Public Class CSendReceiveMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsReceivePrintPermissionAll As String = ""
+        Public Property IsReceivePrintPermissionAll As Boolean
     End Class
     <Serializable()> Partial Public Class CServerLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property LimitSize As String = ""
     End Class
     <Serializable()> Partial Public Class CSleepMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CSmbServerSetting

@@ -39,10 +39,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         Public Property IsOthersMarketArea2 As Boolean
         Public Property IsSparrowBKDevice As Boolean
         Public Property IsSparrowBK_MFP_0_1 As Boolean
-        Public Property IsSparrowBK_SFP_0 As Boolean
         Public Property IsSparrowDevice As Boolean
         Public Property IsSparrowHDevice As Boolean
-        Public Property IsSparrow_1_2_SFP_Device As Boolean
         Public Property IsSparrow_2_AIO_Device As Boolean
         Public Property IsSparrow_MFP_Device As Boolean
         Public Property IsVLANEnable As Boolean

@@ -10,7 +10,7 @@ Namespace Define.Utilitys
         Private Shared ReadOnly DEFINE_FOLDER As String = IO.Path.Combine("Define", "HeliosRENNEVOPh21MRPlugin")
         Private Const WSDL_FOLDER As String = "WSDL"
 
-        Private Shared m_DefineFolderPath As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(DefineFileController).Assembly.Location), DEFINE_FOLDER)
+        Private Shared m_DefineFolderPath As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(DefineFileController).Assembly.CodeBase).LocalPath), DEFINE_FOLDER)
         Private Shared m_HostAddress As String = ""
 
         ''' <summary>定義ファイルフォルダ</summary>

@@ -436,8 +436,6 @@ Namespace GUI.Main
         RaiseEvent OnExit(Me, access_e)
     End Sub
 
-    <CLSCompliant(False)> _
-    Public Event OnDeviceInfoChanged As System.EventHandler(Of pluginEvent.DeviceInfoChangedEventArgs) Implements pluginInterface.IAction.OnDeviceInfoChanged
 
 #End Region
 

@@ -23,12 +23,6 @@ Namespace GUI.Main
 
 #Region "Plugin interface"
 
-        <System.CLSCompliant(False)> _
-        Public Event OnAccess As EventHandler(Of bt.psda.Core.PluginAppInterface.pluginEvent.DeviceAccessEventArgs) Implements bt.psda.pluginAction.PluginImpl.pluginAction.OnAccess
-        <System.CLSCompliant(False)> _
-        Public Event OnDeviceInfoEditLock As EventHandler(Of bt.psda.Core.PluginAppInterface.pluginEvent.EditLockEventArgs) Implements bt.psda.pluginAction.PluginImpl.pluginAction.OnDeviceInfoEditLock
-        <System.CLSCompliant(False)> _
-        Public Event OnExit As EventHandler(Of bt.psda.Core.PluginAppInterface.pluginEvent.DeviceAccessEventArgs) Implements bt.psda.pluginAction.PluginImpl.pluginAction.OnExit
 
 #End Region
 

@@ -36,7 +36,7 @@ Namespace GUI.Main
         ''' Reports the write state of the simple server group server info list. Both flags start
         ''' False. An error returns at once, so blnError = True always leaves blnEdited False.
         ''' </summary>
-        Private Sub CheckAuthSimpleServerGroupServerInfoWriteSetting(ByVal objAuthSetting As CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
+        Private Sub CheckAuthSimpleServerGroupServerInfoWriteSetting(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
             blnEdited = False
             blnError = False
             If objAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.IsError = True Then
@@ -55,7 +55,7 @@ Namespace GUI.Main
         ''' Same pattern for the server group info list: errors take priority, and edited is only
         ''' reported when there is no error.
         ''' </summary>
-        Private Sub CheckAuthServerGroupInfoWriteSetting(ByVal objAuthSetting As CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
+        Private Sub CheckAuthServerGroupInfoWriteSetting(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
             blnEdited = False
             blnError = False
             If objAuthSetting.ServerGroupSetting.ServerGroupInfoList.IsError = True Then
@@ -159,7 +159,7 @@ Namespace GUI.Main
 
 #Region "関数名：CheckServerDetailSettingUpdate"
         ''' <summary>機能名:詳細設定の設定状態を確認する</summary>
-        Private Sub CheckServerDetailSettingUpdate(ByVal objAuthSetting As CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
+        Private Sub CheckServerDetailSettingUpdate(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
             ' Server detail setting check on the whole auth setting. An error skips the edited
             ' test.
             blnEdited = False

@@ -141,9 +141,9 @@ Namespace GUI.Main
         ''' RaiseEvent calls the host's handlers synchronously on whichever thread raises the event,
         ''' so an event raised from a worker or timer thread runs its handlers off the UI thread.
         ''' </summary>
-        Public Event OnDeviceInfoEditLock As EventHandler(Of EditLockEventArgs) Implements IAction.OnDeviceInfoEditLock
-        Public Event OnAccess As EventHandler(Of DeviceAccessEventArgs) Implements IAction.OnAccess
-        Public Event OnExit As EventHandler(Of DeviceAccessEventArgs) Implements IAction.OnExit
+        Public Event OnDeviceInfoEditLock As EventHandler(Of EditLockEventArgs) Implements IAction.OnDeviceInfoEditLock, bt.psda.pluginAction.PluginImpl.pluginAction.OnDeviceInfoEditLock
+        Public Event OnAccess As EventHandler(Of DeviceAccessEventArgs) Implements IAction.OnAccess, bt.psda.pluginAction.PluginImpl.pluginAction.OnAccess
+        Public Event OnExit As EventHandler(Of DeviceAccessEventArgs) Implements IAction.OnExit, bt.psda.pluginAction.PluginImpl.pluginAction.OnExit
         Public Event OnDeviceInfoChanged As EventHandler(Of DeviceInfoChangedEventArgs) Implements IAction.OnDeviceInfoChanged
 
         Private m_HeliosRENNEVOPh21MRPlugin As CHeliosRENNEVOPh21MRPlugin

@@ -35,9 +35,9 @@ Public Class AuthRestoreConfirmPanel
 
 #Region "IWizardPanel プロパティ"
 
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
 
-    Private Event OnButtonEnableChanged As OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
+    Private Event OnButtonEnableChanged As IWizardPanel.OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
 
 
     ''' <summary>認証復元情報</summary>

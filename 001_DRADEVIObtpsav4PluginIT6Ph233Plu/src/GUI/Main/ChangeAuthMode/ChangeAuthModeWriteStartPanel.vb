@@ -75,8 +75,8 @@ Public Class ChangeAuthModeWriteStartPanel
     ''' These events satisfy IWizardPanel. This class never raises them, so the button states stay
     ''' as the Enable properties below report them.
     ''' </summary>
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
-    Public Event OnButtonEnableChanged As OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
+    Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnButtonEnableChanged As IWizardPanel.OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
 
 
 #Region "IWizardPanel 実装"

@@ -27,7 +27,7 @@ Public Class ChangeCounterAreaCompletePanel
 
 #Region "IWizardPanel Implements"
 #Region "Public Event"
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
 #End Region
 
 #Region "Initialize"
@@ -150,7 +150,7 @@ Public Class ChangeCounterAreaCompletePanel
 #End Region
 
 #Region "Implements Event OnButtonEnableChanged"
-    Public Event OnButtonEnableChanged As OnButtonEnableChangedEventHandler _
+    Public Event OnButtonEnableChanged As IWizardPanel.OnButtonEnableChangedEventHandler _
               Implements IWizardPanel.OnButtonEnableChanged
 
 #End Region

@@ -15,7 +15,7 @@ Namespace GUI.Main.ChangeCounterArea
         ''' </summary>
         ''' <remarks></remarks>
         '''******************************************************************************
-        Property WizardSetting As CWizardSetting
+        Property WizardSetting As ChangeAuthMode.CWizardSetting
 
         '''******************************************************************************
         ''' <summary>

@@ -29,7 +29,7 @@ Public Class SuperRestoreStartPanel
 #Region " IWizardPanel members "
 
 
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
 
 
 #Region " IWizardPanel プロパティ "

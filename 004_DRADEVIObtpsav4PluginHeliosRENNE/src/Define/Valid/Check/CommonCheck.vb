@@ -197,6 +197,8 @@ Namespace Define.Valid.Check
         Public Class CommonStringLiteral
             Public Const SPACE As String = " "
             Public Const LOWBAR As String = "_"
+            Public Const CARET As String = "^"
+            Public Const DOLLAR As String = "$"
         End Class
 
         ''' <summary>What checkHostName accepts besides a host name or IP address.</summary>

@@ -25,50 +25,50 @@ Public Class SMime
         If chkDefineItem(objCheckObject.Condition, objDefObject.Condition) = False Then
             ' Each field is checked on its own with no early return, so every mismatch is added
             ' and one call can report several items.
-            setErrorItem(SMIME.Condition)
+            setErrorItem(Constant.Fixed.SMIME.Condition)
         End If
         'Enable
         If chkDefineItem(objCheckObject.Enable, objDefObject.Enable) = False Then
-            setErrorItem(SMIME.Enable)
+            setErrorItem(Constant.Fixed.SMIME.Enable)
         End If
         'Signature
         If chkDefineItem(objCheckObject.Signature, objDefObject.Signature) = False Then
-            setErrorItem(SMIME.Signature)
+            setErrorItem(Constant.Fixed.SMIME.Signature)
         End If
         'Encryption
         If chkDefineItem(objCheckObject.Encryption, objDefObject.Encryption) = False Then
-            setErrorItem(SMIME.Encryption)
+            setErrorItem(Constant.Fixed.SMIME.Encryption)
         End If
         'UntrustedMail
         If chkDefineItem(objCheckObject.UntrustedMail, objDefObject.UntrustedMail) = False Then
-            setErrorItem(SMIME.UntrustedMail)
+            setErrorItem(Constant.Fixed.SMIME.UntrustedMail)
         End If
         'AutomaticObtain
         If chkDefineItem(objCheckObject.AutomaticObtain, objDefObject.AutomaticObtain) = False Then
-            setErrorItem(SMIME.AutomaticObtain)
+            setErrorItem(Constant.Fixed.SMIME.AutomaticObtain)
         End If
         'PrintInfomation
         If chkDefineItem(objCheckObject.PrintInfomation, objDefObject.PrintInfomation) = False Then
-            setErrorItem(SMIME.PrintInfomation)
+            setErrorItem(Constant.Fixed.SMIME.PrintInfomation)
         End If
         'VerificationStrength
         'ExpirationDate
         If chkDefineItem(objCheckObject.VerificationStrength.ExpirationDate, objDefObject.VerificationStrength.ExpirationDate) = False Then
             ' The last four checks use fields under VerificationStrength on both the device and
             ' the definition objects.
-            setErrorItem(SMIME.ExpirationDate)
+            setErrorItem(Constant.Fixed.SMIME.ExpirationDate)
         End If
         'KeyDirections
         If chkDefineItem(objCheckObject.VerificationStrength.KeyDirections, objDefObject.VerificationStrength.KeyDirections) = False Then
-            setErrorItem(SMIME.KeyDirections)
+            setErrorItem(Constant.Fixed.SMIME.KeyDirections)
         End If
         'Chain
         If chkDefineItem(objCheckObject.VerificationStrength.Chain, objDefObject.VerificationStrength.Chain) = False Then
-            setErrorItem(SMIME.Chain)
+            setErrorItem(Constant.Fixed.SMIME.Chain)
         End If
         'LapseConfirmation
         If chkDefineItem(objCheckObject.VerificationStrength.LapseConfirmation, objDefObject.VerificationStrength.LapseConfirmation) = False Then
-            setErrorItem(SMIME.LapseConfirmation)
+            setErrorItem(Constant.Fixed.SMIME.LapseConfirmation)
         End If
 
         ' ErrorLists is shared and was cleared at the start of this call. The result depends only

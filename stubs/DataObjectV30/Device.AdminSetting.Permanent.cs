@@ -1,0 +1,219 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30 data objects: namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent
+{
+    [global::System.Serializable]
+    public partial class CAuthDeviceSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting CardAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting();
+        public string DeviceAuthMethod { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting BiometricAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CIccAuthenticatonSetting IccAuthenticatonSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CIccAuthenticatonSetting();
+        public bool IsMifare() { throw new global::System.NotImplementedException(); }  // TODO
+        public bool IsMifare2() { throw new global::System.NotImplementedException(); }  // TODO
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CAuthDeviceSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CAuthDeviceSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType { get; set; }
+        public static char GetPackageHeader() { throw new global::System.NotImplementedException(); }  // TODO
+        public object GetPackageDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
+        public bool IsBiometric() { throw new global::System.NotImplementedException(); }  // TODO
+        public bool IsSsfc() { throw new global::System.NotImplementedException(); }  // TODO
+        public bool IsCard() { throw new global::System.NotImplementedException(); }  // TODO
+        public bool IsPrinterJobStoreMode { get; set; }
+        public object PrinterJobStoreMode { get; set; }
+        public string LoadAuthDeviceName { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType2 { get; set; }
+        public bool IsFeliCaTypeCard() { throw new global::System.NotImplementedException(); }  // TODO
+        public enum AuthDataTypeEnum
+        {
+            None,
+            ExtraCardType_spn,
+            Invalid,
+            BioAuth,
+            Felica,
+            Mifare,
+            Hid,
+            Ssfc,
+            FcfCampus,
+            FcfGeneral,
+            HidIClass,
+            Multiple,
+            MifarePid,
+            LegicPid,
+            FelicaPrivate,
+            Android,
+            Other,
+            Mixing,
+            FeliCaPrivate,
+            FeliCaGeneral,
+            MifareFeliCaInteroperability,
+            Biometric,
+            HID,
+            Legic,
+            HFIDiClassSE0s,
+            JpaflexId,
+            PredefineClass,
+            Ams,
+            CardInfomationWorkflow,
+            SIT,
+            CasperId,
+            LoadAuthDevice,
+            PhysicalArea1,
+            PhysicalArea2,
+            EM,
+            HIDiCLASS,
+            HIDProx,
+            HIDFormatAutoDetect,
+            HIDEngine,
+            HIDSEOS,
+            HIDMobile,
+            MifarePrimaryBlock,
+            PhysicalArea3,
+            ExtraCardType117,
+            Bio,
+            MifarePID,
+            LegicPID,
+            FelicaLiteS,
+            FelicaAes,
+            FelicaAesCampus,
+            Hitag,
+            Int,
+            ICCard,
+            ExIDm,
+            Number,
+            NumberDash,
+            DPred,
+            KocData,
+            NFC,
+            SecureData,
+            Snc,
+            MyKonicaData,
+            Splendid_Place,
+            Wizpin_Secure,
+            SecureSD3,
+            External,
+            NotUse,
+            ExtraCardType,
+            NoSupport,
+            Card,
+            TypeA,
+            TypeA_Reserve1,
+            TypeB,
+            TypeB_Reserve1,
+            TypeC,
+            TypeC_Reserve1,
+            TypeD,
+            TypeE,
+            TypeF,
+            TypeG,
+            none,
+            none_reserve1,
+            FelicaCardUID,
+            MifareCardUID,
+            HitachiHidCardUID,
+            FcfGeneralPurposeCardUID,
+            FcfCampusCardUID,
+            SsfcCardUID,
+            MifareCsidStationNo,
+            LegicPidStationNo,
+            HidIClassCardUIDLowerBit16,
+            FelicaPlain16ByteCardID,
+            MultipleCard,
+            Custom,
+            CARD,
+            Edy,
+            SCF,
+            FELICA,
+            JIS_X_6319_4,
+            ISO_14443_TYPE_B,
+            ISO_15693,
+            ISO_14443_TYPE_A,
+            SUICA,
+            BIOMETRIC,
+            OMRON,
+            ORIGINWATER_DEC,
+        }
+    }
+    [global::System.Serializable]
+    public partial class CEnableCardTypeListCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CEnableCardType this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CEnableCardType)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter.CEnableCardType value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CIccAuthenticatonSetting
+    {
+        public object NfcAuthInfo { get; set; }
+        public object MifarePidAuthInfo { get; set; }
+        public object MifareUidAuthInfo { get; set; }
+        public object FelicaPrivateAuthInfo { get; set; }
+        public object FcfCampusAuthInfo { get; set; }
+        public object FcfAuthInfo { get; set; }
+        public object SsfcAuthInfo { get; set; }
+        public object FelicaIdmAuthInfo { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CInspectLog
+    {
+        public string Enable { get; set; } = "";
+        public string OverWrite { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CLineSetting
+    {
+        public string Line2Setting { get; set; } = "";
+        public string Line3Setting { get; set; } = "";
+        public string Line4Setting { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CMultiLinesSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CLineSetting LineSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CLineSetting();
+    }
+    [global::System.Serializable]
+    public partial class CNetworkFaxPermanentInf
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CNetworkFaxSetting NetworkFaxSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CNetworkFaxSetting();
+    }
+    [global::System.Serializable]
+    public partial class CNetworkFaxSetting
+    {
+        public string TypeInfo { get; set; } = "";
+        public bool IsFaxTypeIPAddressFax { get; set; }
+        public bool IsFaxTypeSipFax { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CPermanentFax
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CMultiLinesSetting MultiLinesSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CMultiLinesSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common.CForwarding Forwarding { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common.CForwarding();
+    }
+    [global::System.Serializable]
+    public partial class CPermanentIfax
+    {
+        public object MaxResolutionSetting { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CReferLicenceSetting
+    {
+        public global::System.Collections.ArrayList ReferLicenceGroupList { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSecurity
+    {
+        public string SecurityLevel { get; set; } = "";
+        public string HddOverwriteErase { get; set; } = "";
+        public string AdminSettingLevel { get; set; } = "";
+        public string PasswordAgreement { get; set; } = "";
+        public string HddEncipher { get; set; } = "";
+        public string MinPasswordLength { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CInspectLog InspectLog { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CInspectLog();
+        public string PkiMode { get; set; } = "";
+        public bool IsPkiMode { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSystemPermanentSetting
+    {
+        public string KeyMode { get; set; } = "";
+    }
+}

@@ -1,0 +1,27 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30B data objects (device data model, V30B): namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter
+{
+    [global::System.Serializable]
+    public partial class CAbbrNoList : global::System.Collections.CollectionBase
+    {
+        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public void Add(string p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public bool Contains(string p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+    }
+    [global::System.Serializable]
+    public partial class CTimeAccessValue
+    {
+        public string Hour { get; set; } = "";
+        public string Minute { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CTimer
+    {
+        public string Enable { get; set; } = "";
+        public bool IsEnable { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue TimeAccessValue { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue();
+    }
+}

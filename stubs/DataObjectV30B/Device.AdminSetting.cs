@@ -1,0 +1,31 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30B data objects (device data model, V30B): namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting
+{
+    [global::System.Serializable]
+    public partial class CDeviceDetailInfo
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor Sensor { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption LoadingOption { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo DeviceGeneralInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction SupportFunction { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSystemConnection SystemConnection;
+    }
+    [global::System.Serializable]
+    public partial class CDeviceNetworkSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav WebDav { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav();
+    }
+    [global::System.Serializable]
+    public partial class CSensor
+    {
+        public string ColorSpace { get; set; } = "";
+        public bool IsColor { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CWebDav
+    {
+        public string Enable { get; set; } = "";
+    }
+}

@@ -1,0 +1,27 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30B data objects (device data model, V30B): namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box
+{
+    [global::System.Serializable]
+    public partial class CBoxAttribute
+    {
+        public string Attribute { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CBoxInfo
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute BoxAttribute { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute();
+        public string TrackID { get; set; } = "";
+        public object Name { get; set; }
+        public object BoxID { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+    }
+    [global::System.Serializable]
+    public partial class CUserBoxList : global::System.Collections.CollectionBase
+    {
+        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public int Count { get; set; }
+        public void Add(object p0) { throw new global::System.NotImplementedException(); }  // TODO
+    }
+}

@@ -1,0 +1,17 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV32 data objects: namespace DRADEVIO.bt.psa.v3.DataObjectV32.Device.Common.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV32.Device.Common
+{
+    [global::System.Serializable]
+    public partial class CEnumDefine
+    {
+        public enum EEditFlag
+        {
+            AddAuthenticationServer,
+            Delete,
+            Del,
+            NoUpdate,
+        }
+    }
+}

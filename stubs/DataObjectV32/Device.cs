@@ -1,0 +1,59 @@
+// Stand-in for DRADEVIO.bt.psa.v3.DataObjectV32 data objects: namespace DRADEVIO.bt.psa.v3.DataObjectV32.Device.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV32.Device
+{
+    [global::System.Serializable]
+    public partial class CAddress
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CAbbrCollection AbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CAbbrCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CGroupAbbrCollection GroupAbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CGroupAbbrCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CProgramKeyCollection ProgramKeyCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CProgramKeyCollection();
+    }
+    [global::System.Serializable]
+    public partial class CAuthDeviceSetting
+    {
+        public string DeviceAuthMethod { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CCardAuthSetting CardAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CCardAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CBiometricAuthSetting BiometricAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CBiometricAuthSetting();
+        public bool IsPrinterJobStoreMode { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CAuthentication
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CTrackInfoCollection();
+    }
+    [global::System.Serializable]
+    public partial class CBiometricAuthSetting
+    {
+        public object SecurityLevel { get; set; }
+        public object IsAlarmSound { get; set; }
+        public object BioActionSetting { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CCardAuthSetting
+    {
+        public string CardType { get; set; } = "";
+        public string CardActionSetting { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CDeviceAdminSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CPermanentSetting PermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CPermanentSetting();
+    }
+    [global::System.Serializable]
+    public partial class CDeviceData
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAddress Address { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAddress();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAuthentication();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CDeviceAdminSetting();
+    }
+    [global::System.Serializable]
+    public partial class CPermanentSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.CAuthDeviceSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV32.Device.AdminSetting.Permanent.CReferLicenceSetting();
+    }
+}

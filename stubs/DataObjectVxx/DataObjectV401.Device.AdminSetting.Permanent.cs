@@ -1,0 +1,11 @@
+// Stand-in for the versioned DRADEVIO.bt.psa.v4.DataObjectVxx data objects: namespace DRADEVIO.bt.psa.v4.DataObjectV401.Device.AdminSetting.Permanent.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v4.DataObjectV401.Device.AdminSetting.Permanent
+{
+    [global::System.Serializable]
+    public partial class CReferLicenceSetting
+    {
+        public global::System.Collections.ArrayList ReferLicenceGroupList { get; set; }
+    }
+}

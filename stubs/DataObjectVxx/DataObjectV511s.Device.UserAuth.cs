@@ -1,0 +1,50 @@
+// Stand-in for the versioned DRADEVIO.bt.psa.v4.DataObjectVxx data objects: namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
+{
+    [global::System.Serializable]
+    public partial class CAuthMode
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CServerSetting();
+    }
+    [global::System.Serializable]
+    public partial class CAuthSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthMode AuthMode { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthMode();
+    }
+    [global::System.Serializable]
+    public partial class CAuthUserSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CReferLicence();
+    }
+    [global::System.Serializable]
+    public partial class CServerSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoCollection ActiveDirectoryDomainInfoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoCollection();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfoCollection AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfoCollection();
+    }
+    [global::System.Serializable]
+    public partial class CTrackInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CUserInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthUserSetting AuthUserSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthUserSetting();
+    }
+    [global::System.Serializable]
+    public partial class CUserInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo value) { return List.Add(value); }
+    }
+}

@@ -1,0 +1,82 @@
+// Stand-in for the versioned DRADEVIO.bt.psa.v4.DataObjectVxx data objects: namespace DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address
+{
+    [global::System.Serializable]
+    public partial class CAbbr
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration();
+    }
+    [global::System.Serializable]
+    public partial class CAbbrCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAbbr this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAbbr)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAbbr value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CAddressInfo
+    {
+        public string SmimeData { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSmimeSetting SmimeSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSmimeSetting();
+    }
+    [global::System.Serializable]
+    public partial class CGroupAbbr
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public string GroupAbbrNo { get; set; } = "";
+        public string Name { get; set; } = "";
+        public string SendGroup { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.stringCollection AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.stringCollection();
+        public string Model { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CReferLicence();
+    }
+    [global::System.Serializable]
+    public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CGroupAbbr this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CGroupAbbr)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CGroupAbbr value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CProgramKey
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration();
+    }
+    [global::System.Serializable]
+    public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CProgramKey this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CProgramKey)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CProgramKey value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CReferGroupSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.UserAuth.Parameter.CUserReferLicenceGroupCollection ReferGroupList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.UserAuth.Parameter.CUserReferLicenceGroupCollection();
+    }
+    [global::System.Serializable]
+    public partial class CReferLicence
+    {
+        public object UseReferLicence { get; set; }
+        public string ReferPossibleLevel { get; set; } = "";
+        public object ReferGroupNo { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CReferGroupSetting ReferGroupSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CReferGroupSetting();
+    }
+    [global::System.Serializable]
+    public partial class CSendConfiguration
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAddressInfo();
+    }
+    [global::System.Serializable]
+    public partial class CSmimeSetting
+    {
+        public object CertData { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class stringCollection : global::System.Collections.CollectionBase
+    {
+        public string this[int index] { get { return (string)List[index]; } set { List[index] = value; } }
+        public int Add(string value) { return List.Add(value); }
+    }
+}

@@ -1,0 +1,97 @@
+// Stand-in for the versioned DRADEVIO.bt.psa.v4.DataObjectVxx data objects: namespace DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.
+// Plain data holders: the values the callers read and write; Copy() is a deep copy.
+
+namespace DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter
+{
+    [global::System.Serializable]
+    public partial class CActiveDirectoryDomainInfo
+    {
+        public object Index { get; set; }
+        public object Entry { get; set; }
+        public object ActiveDirectoryDomain { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CActiveDirectoryDomainInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CAuthenticationServerInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CAuthenticationServerInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CAuthenticationServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CAuthenticationServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CAuthenticationServerInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupServerInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupServerInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CIccServerGroupServerInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CServerGroupInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CServerGroupInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupServerInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupServerInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CUserReferLicenceGroup
+    {
+        public object ReferGroupNo { get; set; }
+        public object Enable { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CUserReferLicenceGroupCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CUserReferLicenceGroup this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CUserReferLicenceGroup)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.Parameter.CUserReferLicenceGroup value) { return List.Add(value); }
+    }
+}

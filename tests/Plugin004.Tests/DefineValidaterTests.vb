@@ -1,0 +1,203 @@
+Imports Xunit
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant
+
+' The validator keeps its definitions and its last result in shared state, which the screens'
+' tests use as well, so the tests of this assembly do not run side by side.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The rules the screens' checks rest on, through Validater as the screens call it: the
+''' definitions loaded by the Init* methods from the shipped definition file, then
+''' Validater.chkDefineItem on a value typed into a screen.
+''' </summary>
+Public Class DefineValidaterTests
+
+    <Fact>
+    Public Sub PortNumberMustBeANumberInItsRange()
+        Validater.InitDevicePermanentSetting_Ntp()
+        Dim objPortNo = Validater.DefDeviceInfoDetail_Ntp.PortNo
+
+        Assert.True(Validater.chkDefineItem("123", objPortNo))
+        Assert.True(Validater.chkDefineItem("65535", objPortNo))
+        Assert.False(Validater.chkDefineItem("0", objPortNo))
+        Assert.Equal(Fixed.ERR_STATUS.MinValue, Validater.ErrorStatus)
+        Assert.False(Validater.chkDefineItem("65536", objPortNo))
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, Validater.ErrorStatus)
+        Assert.False(Validater.chkDefineItem("12a", objPortNo))
+        Assert.Equal(Fixed.ERR_STATUS.Numeric, Validater.ErrorStatus)
+        ' Not required: an empty port passes.
+        Assert.True(Validater.chkDefineItem("", objPortNo))
+    End Sub
+
+    <Fact>
+    Public Sub RequiredNameMustBeGivenAndFitItsWidth()
+        Validater.InitAddress_Abbr(False)
+        Dim objName = Validater.DefAddress_Abbr.Name
+
+        Assert.False(Validater.chkDefineItem("", objName))
+        Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+        Assert.True(Validater.chkDefineItem(New String("a"c, 32), objName))
+        Assert.False(Validater.chkDefineItem(New String("a"c, 33), objName))
+        Assert.Equal(Fixed.ERR_STATUS.MaxLength, Validater.ErrorStatus)
+        ' A full-width character counts two: 16 fit in 32, 17 do not.
+        Assert.True(Validater.chkDefineItem(New String(ChrW(&H3042), 16), objName))
+        Assert.False(Validater.chkDefineItem(New String(ChrW(&H3042), 17), objName))
+    End Sub
+
+    <Fact>
+    Public Sub AddressesMustMatchTheirFormat()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objIpAddress = Validater.DefDeviceInfoDetail_TcpipGeneral.Address.IpAddress
+
+        Assert.True(Validater.chkDefineItem("192.168.1.10", objIpAddress))
+        Assert.False(Validater.chkDefineItem("192.168.1.300", objIpAddress))
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, Validater.ErrorStatus)
+        Assert.False(Validater.chkDefineItem("192.168.1", objIpAddress))
+
+        ' A telephone number is judged as a whole: no characters are named.
+        Validater.InitDevicePermanentSetting_Admin()
+        Assert.True(Validater.chkDefineItem("03-1234*5#", Validater.DefDevicePermanentSetting_Admin.InternalTelephone))
+        Assert.False(Validater.chkDefineItem("03-12AB", Validater.DefDevicePermanentSetting_Admin.InternalTelephone))
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, Validater.ErrorStatus)
+        Assert.Equal("", Validater.ErrorFormatPatternValue)
+
+        ' A PIN of digits names each character it does not allow, once, and a space as <SPC>.
+        Validater.InitAuth_AuthUserSetting()
+        Assert.False(Validater.chkDefineItem("12a4 5a", Validater.DefAuth_AuthUserSetting.PINCode))
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, Validater.ErrorStatus)
+        Assert.Equal("a <SPC>", Validater.ErrorFormatPatternValue)
+        Assert.True(Validater.chkDefineItem("1245", Validater.DefAuth_AuthUserSetting.PINCode))
+        Assert.Equal("", Validater.ErrorFormatPatternValue)
+    End Sub
+
+    <Fact>
+    Public Sub InitTakesTheDefinitionsOfTheDataFolderAndItsVariants()
+        Dim strDataFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "DefineTest" & Guid.NewGuid().ToString("N"))
+        Dim strWsdl As String = IO.Path.Combine(strDataFolder, "Define", "HeliosRENNEVOPh21MRPlugin", "WSDL")
+        IO.Directory.CreateDirectory(strWsdl)
+        Try
+            IO.File.WriteAllLines(IO.Path.Combine(strWsdl, Schema.Constant.Parameter.SDKWSDLFileName.DefineItems), New String() {
+                "# test definitions",
+                "DeviceInfoDetail_Ntp.PortNo" & vbTab & "int" & vbTab & vbTab & vbTab & vbTab & vbTab & "1" & vbTab & "1024" & vbTab & vbTab,
+                "DeviceInfoDetail_Ntp[Europe].PortNo" & vbTab & vbTab & vbTab & "1" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab,
+                "DeviceInfoDetail_Ntp.AutoTimeSetting" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "On,Off"})
+            Validater.InitDevicePermanentSetting_Ntp()
+            Assert.True(Validater.chkDefineItem("8080", Validater.DefDeviceInfoDetail_Ntp.PortNo))
+
+            ' Init names the data folder and loads the areas loaded so far again.
+            Validater.Init(strDataFolder, "Japan", True, "127.0.0.1")
+            Assert.False(Validater.chkDefineItem("8080", Validater.DefDeviceInfoDetail_Ntp.PortNo))
+            Assert.Equal(Fixed.ERR_STATUS.MaxValue, Validater.ErrorStatus)
+            Assert.True(Validater.chkDefineItem("", Validater.DefDeviceInfoDetail_Ntp.PortNo))
+            Assert.True(Validater.chkDefineItem("off", Validater.DefDeviceInfoDetail_Ntp.AutoTimeSetting))
+            Assert.False(Validater.chkDefineItem("Auto", Validater.DefDeviceInfoDetail_Ntp.AutoTimeSetting))
+            Assert.Equal(Fixed.ERR_STATUS.EnumValue, Validater.ErrorStatus)
+
+            ' The market area's rows apply after the plain ones: in Europe the port is required.
+            Validater.Init(strDataFolder, "Europe", True, "127.0.0.1")
+            Assert.False(Validater.chkDefineItem("", Validater.DefDeviceInfoDetail_Ntp.PortNo))
+            Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+        Finally
+            ' Back to the definitions shipped beside the plugin.
+            Validater.Init(IO.Path.GetDirectoryName(New Uri(GetType(Validater).Assembly.CodeBase).LocalPath), "", True, "")
+            IO.Directory.Delete(strDataFolder, True)
+        End Try
+        Assert.True(Validater.chkDefineItem("8080", Validater.DefDeviceInfoDetail_Ntp.PortNo))
+    End Sub
+
+End Class
+
+''' <summary>
+''' The area checks as the screens run them (Validater.Execute/Executes on the device object):
+''' which entries reach the error list, with which area, item and reason.
+''' </summary>
+Public Class DefineExecuteTests
+
+    <Fact>
+    Public Sub NtpCheckListsEveryFailingItemOfItsArea()
+        Validater.InitDevicePermanentSetting_Ntp()
+        Dim objNtp As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CNtp
+        objNtp.ServerAddress = "ntp.example.com"
+        objNtp.PortNo = "123"
+        Assert.True(Validater.Executes(objNtp))
+        Assert.Equal(0, Validater.ErrorLists.Count)
+
+        ' A host name may not end with "-"; the port is out of range: two entries.
+        objNtp.ServerAddress = "ntp-"
+        objNtp.PortNo = "70000"
+        Assert.False(Validater.Executes(objNtp))
+        Assert.Equal(2, Validater.ErrorLists.Count)
+        Dim objAddress = DirectCast(Validater.ErrorLists(0), ErrorListItem)
+        Assert.Equal(Fixed.CATEGORY.NTP, objAddress.ErrorCatecory)
+        Assert.Equal(Fixed.NTP.ServerAddress, objAddress.ErrorItem_NTP)
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, objAddress.ErrorStatus)
+        Dim objPort = DirectCast(Validater.ErrorLists(1), ErrorListItem)
+        Assert.Equal(Fixed.NTP.PortNo, objPort.ErrorItem_NTP)
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, objPort.ErrorStatus)
+    End Sub
+
+    <Fact>
+    Public Sub ProxyHostNameIsCheckedForItsForm()
+        Validater.InitDevicePermanentSetting_WebDav()
+        Dim objWebDav As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWebDavSetting
+        objWebDav.Proxy.ServerAddress = "proxy_1.example.com"
+        Assert.True(Validater.Executes(objWebDav))
+
+        For Each strAddress As String In New String() {"_proxy", "proxy..example", "pro xy"}
+            objWebDav.Proxy.ServerAddress = strAddress
+            Assert.False(Validater.Executes(objWebDav))
+            Dim objItem = DirectCast(Validater.ErrorLists(Validater.ErrorLists.Count - 1), ErrorListItem)
+            Assert.Equal(Fixed.WEBDAV.Proxy_ServerAddress, objItem.ErrorItem_WEBDAV)
+            Assert.Equal(Fixed.ERR_STATUS.FormatPattern, objItem.ErrorStatus)
+        Next
+        objWebDav.Proxy.ServerAddress = "fe80::1"
+        Assert.True(Validater.Executes(objWebDav))
+    End Sub
+
+    <Fact>
+    Public Sub FilterRangeStopsAtTheFirstBadAddress()
+        Validater.InitDevicePermanentSetting_Filtering()
+        Dim objRange As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange
+        objRange.Index = "1"
+        objRange.AddressType = "IPv4"
+        objRange.IPv4Address.StartAddress = "10.0.0.1"
+        objRange.IPv4Address.EndAddress = "10.0.0.20"
+        Assert.True(Validater.Execute(objRange))
+
+        objRange.IPv4Address.StartAddress = "10.0.0.256"
+        objRange.IPv4Address.EndAddress = "10.0.0"
+        Assert.False(Validater.Execute(objRange))
+        Assert.Equal(Fixed.ADDRESSRANGE.AddressIpv4Start, Validater.ErrorItem_ADMIN_NETWORK_IPFILTERING_ADDRESSRANGE_SETTING)
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, Validater.ErrorStatus)
+
+        ' An address type the check does not know is refused as a whole.
+        objRange.AddressType = "Fqdn"
+        Assert.False(Validater.Execute(objRange))
+        Assert.Equal(Fixed.ADDRESSRANGE.Address, Validater.ErrorItem_ADMIN_NETWORK_IPFILTERING_ADDRESSRANGE_SETTING)
+
+        objRange.AddressType = "IPv4"
+        objRange.IPv4Address.StartAddress = "10.0.0.1"
+        objRange.Index = "0"
+        Assert.False(Validater.Execute(objRange))
+        Assert.Equal(Fixed.ADDRESSRANGE.Index, Validater.ErrorItem_ADMIN_NETWORK_IPFILTERING_ADDRESSRANGE_SETTING)
+        Assert.Equal(Fixed.ERR_STATUS.MinValue, Validater.ErrorStatus)
+    End Sub
+
+    <Fact>
+    Public Sub AbbreviatedDialNeedsAName()
+        Validater.InitAddress_Abbr(False)
+        Dim objAbbr As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbr
+        objAbbr.AbbrNo = "1"
+        objAbbr.Name = ""
+        Assert.False(Validater.Execute(objAbbr, False))
+        Assert.Equal(Fixed.ABBR.Name, Validater.ErrorItem_ABBR)
+        Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+
+        objAbbr.AbbrNo = "x"
+        Assert.False(Validater.Execute(objAbbr, False))
+        Assert.Equal(Fixed.ABBR.AbbrNo, Validater.ErrorItem_ABBR)
+        Assert.Equal(Fixed.ERR_STATUS.Numeric, Validater.ErrorStatus)
+    End Sub
+
+End Class

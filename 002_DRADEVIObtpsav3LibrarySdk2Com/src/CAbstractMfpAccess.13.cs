@@ -1,24 +1,18 @@
 using System;
 using System.Text.RegularExpressions;
 
-using DRADEVIO.OpenAPISDK.MessageLayer.AppConstraints;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 using DRADEVIO.OpenAPISDK.BaseLayer.AppRequest;
 
 using Version = DRADEVIO.OpenAPISDK.BaseLayer.DataModels.Version;
-using AuthType = DRADEVIO.bt.psa.v3.DataObjectV2.Device.AdminSetting.PermanentSetting.ICSetting.FunctionSpecification.AuthType;
 
-using DRADEVIO.bt.psa.v3.DataObjectV40.DataObjectAddOn;
-using CmnStatCheckRet = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Common.StatCheckRet;
 using SecureConn = DRADEVIO.bt.psa.v3.Library.HttpConnect.HttpSecuredConnection;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Job;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo;
-using DRADEVIO.bt.psa.v3.DataObjectV2.Device.AdminSetting.PermanentSetting.ICSetting.FunctionSpecification;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo;
 

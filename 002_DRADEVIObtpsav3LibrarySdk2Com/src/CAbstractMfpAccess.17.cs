@@ -8,8 +8,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Data;
-using DRADEVIO.bt.psa.v3.RoutConvert;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
     /// <summary>

@@ -8,8 +8,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Authentication;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.FST;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 using DRADEVIO.OpenAPISDK.BaseLayer;

@@ -12,8 +12,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using System.Windows.Forms;
 using System.Management;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Social;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.SecureInfo;
 
 
 

@@ -108,7 +108,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     result = this.isSupportedSendMode(abbr);
 
                     //委託元のプロファイル設定値に対応出来ている場合(アドレス帳書き込みにて対応できている場合)
-                    if (result == ESupportedSendMode.SUPPORT)
+                    if (result == ESupportedSendMode.OK)
                     {
                         executedCnt++;
                         // A 700 ms pause after every 20th request sent, e.g. after the 20th and

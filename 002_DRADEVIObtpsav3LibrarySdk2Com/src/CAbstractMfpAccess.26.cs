@@ -13,7 +13,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using System.IO;
 using Microsoft.Win32;
-using CardPluginLibrary;
 using System.Windows.Forms;
 using DataModelsVersion = DRADEVIO.OpenAPISDK.BaseLayer.DataModels.Version;
 

@@ -6,11 +6,8 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.DeviceBox;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UseAbility;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Authentication;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 

@@ -6,7 +6,6 @@ using DRADEVIO.OpenAPISDK.BaseLayer.AppRequest;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
-using DRADEVIO.bt.psa.v3.Library.CommonLib;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;

@@ -6,13 +6,10 @@ using DRADEVIO.OpenAPISDK.BaseLayer.AppRequest;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Setting.Authentication;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Setting.Authentication.Authentication;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
-using DRADEVIO.bt.psa.v3.DataConvertV30.UI.Authentication.AuthMode.FileServer;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 {

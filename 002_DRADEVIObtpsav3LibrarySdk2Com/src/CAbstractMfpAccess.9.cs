@@ -13,7 +13,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message;
-using DRADEVIO.bt.psa.v3.Plugin;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 {

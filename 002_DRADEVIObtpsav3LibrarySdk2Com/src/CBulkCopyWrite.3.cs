@@ -2,7 +2,6 @@ using System;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using System.IO;
 
-using DRADEVIO.bt.psa.v3.DataObjectV30;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;

@@ -1,22 +1,13 @@
 using System ;
 
-using DRADEVIO.bt.psa.v3.DataConvert ;
-using DRADEVIO.bt.psa.v3.DataObject ;
-using DRADEVIO.bt.psa.v3.DataObjectInterface ;
-using DO2 = DRADEVIO.bt.psa.v3.DataObject ;
 using DO30 = DRADEVIO.bt.psa.v3.DataObjectV30 ;
 using DO30B = DRADEVIO.bt.psa.v3.DataObjectV30B ;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility ;
-using DRADEVIO.bt.psa.v3.Log ;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption ;
-using DRADEVIO.bt.psa.v2.Plugin.Utility ;
 using DRADEVIO.OpenAPISDK ;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels ;
-using DRADEVIO.OpenAPISDK.BaseLayer.OapExp ;
 
-using AbbrTargetDevices = DRADEVIO.bt.psa.v3.Library.Sdk2Com.CBulkCopyChecker.AbbrTargetDevices ;
 using Address = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address ;
-using ProgramKeyTargetDevices = DRADEVIO.bt.psa.v3.Library.Sdk2Com.CBulkCopyChecker.ProgramKeyTargetDevices ;
 using UserAuth = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth ;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com

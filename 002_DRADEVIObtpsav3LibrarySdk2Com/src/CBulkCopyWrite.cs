@@ -7,7 +7,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger;
 using DRADEVIO.OpenAPISDK.BaseLayer.DevRequest;
-using DRADEVIO.OpenAPISDK.BaseLayer.DevRequest.Status;
 using Version = DRADEVIO.OpenAPISDK.BaseLayer.DataModels.Version;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com

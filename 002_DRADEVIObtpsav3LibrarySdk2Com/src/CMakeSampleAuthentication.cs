@@ -1,15 +1,9 @@
 using System;
 using System.Resources;
 
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Pdl;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Accounting;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.DeviceRemoteCtl;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.WebAccess;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Basic;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Fax;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 {

@@ -5,26 +5,17 @@ using System.Threading;
 using System.Net;
 
 
-using DRADEVIO.OpenAPI;
 using DRADEVIO.OpenAPISDK.BaseLayer;
-using DRADEVIO.OpenAPISDK.ApplicationLayer;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 using DRADEVIO.OpenAPISDK.BaseLayer.DevRequest;
 
-using DRADEVIO.bt.cs.v3.VerifyMatchingInterface;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.OptionApp;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.System;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Ewb;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Addr;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box;
 using DataObjectConstGlossary = DRADEVIO.bt.psa.v2.DataObject.CConstGlossary;
-using PkiLibraryConstGlossary = DRADEVIO.bt.psa.v2.Plugin.PkiLibrary.CConstGlossary;
 using CAppOption = DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption;
 using System.Net.Sockets;
 
-using DRADEVIO.bt.psa.v2.DataObject.Device.OptionApp;
 
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com

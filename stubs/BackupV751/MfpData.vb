@@ -5,9 +5,35 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV751
 
 Namespace DRADEVIO.bt.psa.v4.BackupV751.MfpData
 
+    ''' <summary>The saved device; in the file its values are kept by member name
+    ''' (CDataObjectUtil.ToValues), so a backup stays readable when the data objects change.</summary>
     <Serializable()>
     Public Class CIntegratedMfpData
+        Implements Runtime.Serialization.ISerializable
+
         Public Property Device As CDevice
+
+        Public Sub New()
+        End Sub
+
+        Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+            Dim bytes As Byte() = CType(info.GetValue("Device", GetType(Byte())), Byte())
+            If bytes Is Nothing Then Return
+            Using ms As New IO.MemoryStream(bytes)
+                Device = CType(CDataObjectUtil.FromValues(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(ms), GetType(CDevice)), CDevice)
+            End Using
+        End Sub
+
+        Public Sub GetObjectData(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext) Implements Runtime.Serialization.ISerializable.GetObjectData
+            Dim bytes As Byte() = Nothing
+            If Device IsNot Nothing Then
+                Using ms As New IO.MemoryStream
+                    Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(ms, CDataObjectUtil.ToValues(Device))
+                    bytes = ms.ToArray()
+                End Using
+            End If
+            info.AddValue("Device", bytes, GetType(Byte()))
+        End Sub
     End Class
 
     <Serializable()>

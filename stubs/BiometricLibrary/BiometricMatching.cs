@@ -16,9 +16,16 @@ namespace DRADEVIO.bt.Library.UserAuth.BiometricLibrary
     {
         private readonly List<string> myStored = new List<string>();
 
+        /// <summary>Keeps the template when it is well-formed hex text; false otherwise.</summary>
         public bool AddStoredTemplate(string storedTemplate)
         {
             if (string.IsNullOrEmpty(storedTemplate)) return false;
+            string t = storedTemplate.Trim();
+            if (t.Length == 0 || t.Length % 2 != 0) return false;
+            foreach (char c in t)
+            {
+                if (!System.Uri.IsHexDigit(c)) return false;
+            }
             myStored.Add(storedTemplate.Trim().ToUpperInvariant());
             return true;
         }

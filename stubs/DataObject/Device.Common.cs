@@ -8,9 +8,9 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.Common
     {
         public enum EEditFlag
         {
-            Update,
-            Delete,
             Deleted,
+            Delete,
+            Update,
         }
     }
 }

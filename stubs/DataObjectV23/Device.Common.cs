@@ -8,9 +8,9 @@ namespace DRADEVIO.bt.psa.v2.DataObjectV23.Device.Common
     {
         public enum EEditFlag
         {
-            Update,
-            Delete,
             Deleted,
+            Delete,
+            Update,
         }
     }
 }

@@ -13,14 +13,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Define
     public partial class CTsiSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object BoxNo { get; set; }
-        public object GroupAbbrNo { get; set; }
-        public object AbbrNo { get; set; }
-        public bool IsDestinationAbbr() { throw new global::System.NotImplementedException(); }  // TODO
-        public object TsiInfo { get; set; }
-        public bool IsDestinationGroupAbbr() { throw new global::System.NotImplementedException(); }  // TODO
-        public object Destination { get; set; }
-        public bool IsDestinationBox() { throw new global::System.NotImplementedException(); }  // TODO
+        public string BoxNo { get; set; } = "";
+        public string GroupAbbrNo { get; set; } = "";
+        public string AbbrNo { get; set; } = "";
+        public string TsiInfo { get; set; } = "";
+        public string Destination { get; set; } = "";
         public object Index { get; set; }
     }
 }

@@ -7,8 +7,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter
     public partial class CAbbrNoList : global::System.Collections.CollectionBase
     {
         public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public void Add(string p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public bool Contains(string p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public int Add(object value) { return List.Add(value); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]

@@ -6,40 +6,31 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAbbr
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public string AbbrNo { get; set; } = "";
         public string Name { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
         public string SearchKey { get; set; } = "";
         public string WellUse { get; set; } = "";
-        public object EnableCommunicationSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
         public object Language { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
         public object Furigana { get; set; }
+        public object EnableCommunicationSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public string WhatIsMySendMode() { throw new global::System.NotImplementedException(); }  // TODO
         public bool IsWriteFailDuringJobExecution { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public string AddressKind { get; set; } = "";
-        public bool IsSendModeTypeBox() { throw new global::System.NotImplementedException(); }  // TODO
         public bool IsLinkedToTsi { get; set; }
         public bool IsLinkedToForward { get; set; }
-        public static char GetPackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader_Citrin() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_Citrin() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetSmimePackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetSmimePackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         [global::System.Serializable]
         public partial class CIPFaxT38
         {
             public string LineSetting { get; set; } = "";
             public string TransmissionMethod { get; set; } = "";
             public string ConnectionMode { get; set; } = "";
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod DirectMethod { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod();
-            public string SipServerMethod { get; set; } = "";
             public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod SipServerMethod { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod DirectMethod { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod();
         }
         [global::System.Serializable]
         public partial class CFaxConfiguration
@@ -47,6 +38,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
             [global::System.Serializable]
             public partial class CNetworkFaxMode
             {
+                public string Model { get; set; } = "";
+                public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
             }
         }
         [global::System.Serializable]
@@ -67,16 +60,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr value) { return List.Add(value); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr ItemByAbbrNo(string p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public int GetSmimeDataCount() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CAbbrCollectionVLAN
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
         public bool IsWriteFailDuringJobExecution { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWhatIsMySendMode WhatIsMySendMode() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public bool IsLinkedToTsi { get; set; }
@@ -87,7 +77,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN value) { return List.Add(value); }
-        public int GetSmimeDataCount() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CAbbrConfiguration
@@ -101,7 +90,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
-        public bool Contains(string p0) { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrNoListCollection Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrNoListCollection)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -122,18 +110,17 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public string SendMode { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 IPFaxT38 { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38();
+        public string CertificationData { get; set; } = "";
         public string ImageType { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode SmbMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode();
-        public bool IsSmimeExist() { throw new global::System.NotImplementedException(); }  // TODO
-        public string CertificationData { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode IPAddressFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode();
         public string AbbrNo { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode BoxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode();
-        public string FaxMode { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode FaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode FtpServerMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode();
         public string GroupAbbrNo { get; set; } = "";
-        public string IfaxMode { get; set; } = "";
-        public string SipFaxMode { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode IPAddressFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode SipFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode();
         public string SmimeData { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode WebDavMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode();
         public string IconID { get; set; } = "";
@@ -205,9 +192,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CDateStamp
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
         public string CharacterSize { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public object Enable { get; set; }
         public bool IsEnable { get; set; }
     }
@@ -233,13 +220,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class CFaxCommonMode
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine CommLine { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine();
-        public bool IsOverseas { get; set; }
-        public bool IsEcmOFF { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide InOutSide { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide();
         public string NumberOfOriginal { get; set; } = "";
         public bool IsV34ModemOFF { get; set; }
+        public bool IsEcmOFF { get; set; }
         public string FaxCapability { get; set; } = "";
+        public bool IsOverseas { get; set; }
         public bool IsFaxCapability { get; set; }
         public string Overseas { get; set; } = "";
         public string Ecm { get; set; } = "";
@@ -252,7 +239,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode FaxCommonMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode NetworkFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode NetworkFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode FaxSendMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode();
     }
     [global::System.Serializable]
@@ -289,15 +276,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public string Anonymous { get; set; } = "";
         public bool IsPassive { get; set; }
         public string Passive { get; set; } = "";
+        public bool IsChangePassFlg { get; set; }
         public bool IsLatinFolderPath { get; set; }
         public bool IsLatinUserId { get; set; }
         public bool IsLatinPass { get; set; }
-        public bool IsChangePassFlg { get; set; }
     }
     [global::System.Serializable]
     public partial class CGroupAbbr
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public string GroupAbbrNo { get; set; } = "";
         public string SendGroup { get; set; } = "";
         public string Name { get; set; } = "";
@@ -309,11 +295,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public object SearchKey { get; set; }
         public object WellUse { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public static char GetPackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader_Citirn() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_VenusKronus() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_Citirn() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -321,7 +302,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr value) { return List.Add(value); }
-        public bool ContainsKey(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CGroupAbbrConfiguration
@@ -409,8 +389,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CNetworkFaxMode
     {
-        public string Model { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public string Model { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CNotificationMode
@@ -452,17 +432,17 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class COriginalSize
     {
+        public string SizeCode { get; set; } = "";
+        public string FeedDirection { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public string AutoInfo { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension Dimension { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension();
-        public string SizeCode { get; set; } = "";
-        public string FeedDirection { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CPageStamp
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public object Enable { get; set; }
     }
     [global::System.Serializable]
@@ -490,53 +470,76 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
         public string KeyNo { get; set; } = "";
         public string Name { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration PrintConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration PrintConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string EnableScanSetting { get; set; } = "";
-        public bool IsEnableCommunicationSetting { get; set; }
-        public string EnableCommunicationSetting { get; set; } = "";
-        public bool IsEnableScanSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CScanConfiguration ScanConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CScanConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobCommonConfiguration JobCommonConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobCommonConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWhatIsMySendMode WhatIsMySendMode() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetSmimePackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetSmimePackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader_Citrin() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_Citrin() { throw new global::System.NotImplementedException(); }  // TODO
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration ScanConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration();
+        public bool IsEnableCommunicationSetting { get; set; }
+        public string EnableScanSetting { get; set; } = "";
+        public bool IsEnableScanSetting { get; set; }
+        public string EnableCommunicationSetting { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration JobCommonConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         [global::System.Serializable]
         public partial class CAddressInfo
         {
             [global::System.Serializable]
-            public partial class CIPFaxT38
+            public partial class CIPFaxT38 : global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38
             {
-                public string LineSetting { get; set; } = "";
-                public string TransmissionMethod { get; set; } = "";
-                public string ConnectionMode { get; set; } = "";
-                public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CAddressInfo.CIPFaxT38 Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CAddressInfo.CIPFaxT38)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-                public string SipServerMethod { get; set; } = "";
-                public string DirectMethod { get; set; } = "";
             }
         }
         [global::System.Serializable]
         public partial class CFaxConfiguration
         {
             [global::System.Serializable]
-            public partial class CNetworkFaxMode
+            public partial class CNetworkFaxMode : global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode
             {
             }
         }
         [global::System.Serializable]
         public partial class CScanConfiguration
         {
+            public string Thick { get; set; } = "";
+            public string NoImageAreaErase { get; set; } = "";
+            public string FullRangeImage { get; set; } = "";
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize OriginalSize { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom Zoom { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+            public object NegPosReverse { get; set; }
+            public object Mirror { get; set; }
+            public object DuplexMode { get; set; }
+            public object CoverAndDuplex { get; set; }
+            public object DividedReading { get; set; }
+            public object DoneStamp { get; set; }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
+            public object SpecialOriginModeType { get; set; }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Resolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution FaxResolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution();
+            public object FileFormat { get; set; }
+            public object PdfMergeType { get; set; }
+            public object OutputPageMode { get; set; }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase OriginalErase { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Bind { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy BookCopy { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy();
+            public object PageUnit { get; set; }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf SearchablePdf { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf();
+            public object OutlinePdf { get; set; }
+            public object Pdf_A { get; set; }
+            public object LinearizedPdf { get; set; }
+            public object WhitePaperRemoval { get; set; }
+            public string ThinPaperOriginMode { get; set; } = "";
+            public string DespeckleOriginMode { get; set; } = "";
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml OfficeOpenXml { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml();
+            public bool IsDuplexMode { get; set; }
+            public bool IsCoverAndDuplex { get; set; }
+            public bool IsThick { get; set; }
+            public bool IsNoImageAreaErase { get; set; }
+            public bool IsDoneStamp { get; set; }
             [global::System.Serializable]
             public partial class COriginalSize
             {
@@ -551,10 +554,16 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         [global::System.Serializable]
         public partial class CJobCommonConfiguration
         {
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo JobInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo ColorInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust ImageAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust();
         }
         [global::System.Serializable]
         public partial class CPrintConfiguration
         {
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         }
     }
     [global::System.Serializable]
@@ -562,9 +571,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey value) { return List.Add(value); }
-        public bool ContainsKey(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey ItemByKeyNo(string p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public int GetSmimeDataCount() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CProgramKeyConfiguration
@@ -576,6 +582,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CReferGroup
     {
+        public bool IsEnable { get; set; }
+        public string ReferGroupNo { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CReferGroupListCollection : global::System.Collections.CollectionBase
@@ -586,25 +594,25 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CReferGroupSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection ReferGroupList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection();
         public object EnableReferGroup { get; set; }
         public bool IsEnableReferGroup { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection ReferGroupList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection();
     }
     [global::System.Serializable]
     public partial class CReferLevelSetting
     {
-        public object EnableReferLevel { get; set; }
-        public string ReferLevel { get; set; } = "";
         public bool IsEnableReferLevel { get; set; }
+        public string ReferLevel { get; set; } = "";
+        public object EnableReferLevel { get; set; }
     }
     [global::System.Serializable]
     public partial class CReferLicence
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting ReferLevelSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting ReferGroupSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting ReferLevelSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting();
+        public object UseReferLicence { get; set; }
         public object ReferPossibleLevel { get; set; }
         public object ReferGroupNo { get; set; }
-        public object UseReferLicence { get; set; }
     }
     [global::System.Serializable]
     public partial class CResolution
@@ -652,16 +660,16 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
         public object DoneStamp { get; set; }
-        public object DividedReading { get; set; }
-        public object CoverAndDuplex { get; set; }
-        public object DuplexMode { get; set; }
         public string FullRangeImage { get; set; } = "";
+        public string NoImageAreaErase { get; set; } = "";
+        public string Thick { get; set; } = "";
+        public object DividedReading { get; set; }
         public string ThinPaperOriginMode { get; set; } = "";
         public string DespeckleOriginMode { get; set; } = "";
-        public string NoImageAreaErase { get; set; } = "";
+        public object CoverAndDuplex { get; set; }
         public bool IsDuplexMode { get; set; }
         public bool IsCoverAndDuplex { get; set; }
-        public string Thick { get; set; } = "";
+        public object DuplexMode { get; set; }
         public bool IsThick { get; set; }
         public bool IsNoImageAreaErase { get; set; }
         public bool IsDoneStamp { get; set; }
@@ -676,7 +684,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo();
         public string SendGroup { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNotificationMode NotificationMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNotificationMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode NotificationMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo EmailInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo();
         public string TargetAddressType { get; set; } = "";
     }
@@ -703,19 +711,19 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CStamp
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
         public string CharacterSize { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public object Enable { get; set; }
         public bool IsEnable { get; set; }
     }
     [global::System.Serializable]
     public partial class CTextPrintInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp HeaderFooterStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp PageStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp DateStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Stamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp();
         public string Numbering { get; set; } = "";
     }

@@ -4,6 +4,12 @@
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
 {
     [global::System.Serializable]
+    public partial class CAdf
+    {
+        public string Installed { get; set; } = "";
+        public string Type { get; set; } = "";
+    }
+    [global::System.Serializable]
     public partial class CDeviceGeneralInfo
     {
         public string MarketArea { get; set; } = "";
@@ -12,6 +18,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
         public string ExternalIfMode { get; set; } = "";
         public string ProductID { get; set; } = "";
         public string Company { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CDuplex
+    {
+        public string Installed { get; set; } = "";
+        public string Type { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CHdd
@@ -28,8 +40,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
         public string BiometricAuthenticationDevice { get; set; } = "";
         public string CardAuthenticationDevice { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType EnableCardType { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType();
-        public string Duplex { get; set; } = "";
-        public string Adf { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex Duplex { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf Adf { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf();
     }
     [global::System.Serializable]
     public partial class CSupportFunction
@@ -46,14 +58,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
         public string Fax3 { get; set; } = "";
         public bool IsSupportFax4th { get; set; }
         public string Fax4 { get; set; } = "";
-        public bool IsSupportIfax { get; set; }
+        public bool IsAllowIPFilterSetting { get; set; }
         public string AllowIPFilterSetting { get; set; } = "";
         public bool IsMultiLanSupport { get; set; }
         public string MultiLanSupport { get; set; } = "";
         public bool IsSupportFax2nd { get; set; }
         public bool IsSupportIpAddressFax { get; set; }
         public bool IsSupportSipAdapter { get; set; }
-        public bool IsAllowIPFilterSetting { get; set; }
+        public bool IsSupportIfax { get; set; }
         public bool IsSupportFax { get; set; }
         public string UsbHostBoard { get; set; } = "";
     }

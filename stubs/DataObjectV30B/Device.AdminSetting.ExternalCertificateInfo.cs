@@ -6,7 +6,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertific
     [global::System.Serializable]
     public partial class CExternalCertificateInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public object ExternalCertificateDetails { get; set; }
         public byte[] CertRawData { get; set; }
         public string CertType { get; set; } = "";
         public string CertId { get; set; } = "";
@@ -14,13 +14,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertific
         public string Subject { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidStart;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidEnd;
-        public object ExternalCertificateDetails { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
-    public partial class CExternalCertificateInfoList
+    public partial class CExternalCertificateInfoList : global::System.Collections.CollectionBase
     {
-        public void Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public long Count { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CValidEnd

@@ -6,10 +6,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network
     [global::System.Serializable]
     public partial class CNtp
     {
-        public string ServerAddress { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public object PollingTime { get; set; }
         public string PortNo { get; set; } = "";
         public bool IsAutoTimeSetting { get; set; }
-        public object PollingTime { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public string ServerAddress { get; set; } = "";
     }
 }

@@ -17,13 +17,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parame
     public partial class CCardAuthSetting
     {
         public bool IsMultiCardTypeSelectEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CEnableCardTypeListCollection EnableCardTypeList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CEnableCardTypeListCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeListCollection EnableCardTypeList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeListCollection();
         public string CardType { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCardAuthAttributeSetting CardAuthAttributeSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCardAuthAttributeSetting();
-        public string CardType2 { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsExtraCardType() { throw new global::System.NotImplementedException(); }  // TODO
         public object MultiCardTypeSelectEnable { get; set; }
+        public string CardType2 { get; set; } = "";
         public string CardActionSetting { get; set; } = "";
     }
     [global::System.Serializable]
@@ -33,20 +32,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parame
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCompanyCodeinf Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCompanyCodeinf)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
-    public partial class CDiscriminationCode
-    {
-        public string DiscriminationCode { get; set; } = "";
-    }
-    [global::System.Serializable]
     public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCode this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCode)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCode value) { return List.Add(value); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCodeinf this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCodeinf)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCodeinf value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CDiscriminationCodeinf
     {
-        public object DiscriminationCode { get; set; }
+        public string DiscriminationCode { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCodeinf Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CDiscriminationCodeinf)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -76,6 +70,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parame
         public string FelicaPrivate { get; set; } = "";
         public string Multiple { get; set; } = "";
         public string Android { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CEnableCardTypeListCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CEndTime
@@ -147,9 +147,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parame
     public partial class CReferLicenceGroupList : global::System.Collections.CollectionBase
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupListItem this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupListItem)List[index]; } set { List[index] = value; } }
-        public int Count { get; set; }
-        public void Add(object p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public void Clear() { throw new global::System.NotImplementedException(); }  // TODO
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupListItem value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CReferLicenceGroupListItem
@@ -185,13 +183,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parame
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEndTime EndTime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEndTime();
     }
     [global::System.Serializable]
-    public partial class CompanyCode
-    {
-    }
-    [global::System.Serializable]
     public partial class CompanyCodeListCollection : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CompanyCode this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CompanyCode)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CompanyCode value) { return List.Add(value); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCompanyCodeinf this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCompanyCodeinf)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCompanyCodeinf value) { return List.Add(value); }
     }
 }

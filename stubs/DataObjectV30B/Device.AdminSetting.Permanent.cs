@@ -4,26 +4,22 @@
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
 {
     [global::System.Serializable]
+    public partial class CAuthDataType
+    {
+    }
+    [global::System.Serializable]
     public partial class CAuthDeviceSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting CardAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting();
         public string DeviceAuthMethod { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting BiometricAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting IccAuthenticatonSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting();
-        public bool IsMifare() { throw new global::System.NotImplementedException(); }  // TODO
-        public bool IsMifare2() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType { get; set; }
-        public static char GetPackageHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
-        public bool IsBiometric() { throw new global::System.NotImplementedException(); }  // TODO
-        public bool IsSsfc() { throw new global::System.NotImplementedException(); }  // TODO
-        public bool IsCard() { throw new global::System.NotImplementedException(); }  // TODO
         public bool IsPrinterJobStoreMode { get; set; }
         public object PrinterJobStoreMode { get; set; }
         public string LoadAuthDeviceName { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType2 { get; set; }
-        public bool IsFeliCaTypeCard() { throw new global::System.NotImplementedException(); }  // TODO
         public enum AuthDataTypeEnum
         {
             None,
@@ -43,10 +39,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
             FelicaPrivate,
             Android,
             Other,
-            Mixing,
-            FeliCaPrivate,
-            FeliCaGeneral,
-            MifareFeliCaInteroperability,
             Biometric,
             HID,
             Legic,
@@ -58,6 +50,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
             SIT,
             CasperId,
             LoadAuthDevice,
+            Mixing,
+            FeliCaPrivate,
+            FeliCaGeneral,
+            MifareFeliCaInteroperability,
             PhysicalArea1,
             PhysicalArea2,
             EM,
@@ -94,6 +90,18 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
             External,
             NotUse,
             ExtraCardType,
+            CARD,
+            Edy,
+            SCF,
+            FELICA,
+            JIS_X_6319_4,
+            ISO_14443_TYPE_B,
+            ISO_15693,
+            ISO_14443_TYPE_A,
+            SUICA,
+            BIOMETRIC,
+            OMRON,
+            ORIGINWATER_DEC,
             NoSupport,
             Card,
             TypeA,
@@ -120,29 +128,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
             FelicaPlain16ByteCardID,
             MultipleCard,
             Custom,
-            CARD,
-            Edy,
-            SCF,
-            FELICA,
-            JIS_X_6319_4,
-            ISO_14443_TYPE_B,
-            ISO_15693,
-            ISO_14443_TYPE_A,
-            SUICA,
-            BIOMETRIC,
-            OMRON,
-            ORIGINWATER_DEC,
         }
     }
     [global::System.Serializable]
     public partial class CDeviceAuthMethod
     {
-    }
-    [global::System.Serializable]
-    public partial class CEnableCardTypeListCollection : global::System.Collections.CollectionBase
-    {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CIccAuthenticatonSetting

@@ -16,6 +16,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting
     public partial class CDeviceNetworkSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav WebDav { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Ntp;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
     public partial class CSensor

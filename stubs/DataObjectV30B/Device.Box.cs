@@ -20,8 +20,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box
     [global::System.Serializable]
     public partial class CUserBoxList : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Count { get; set; }
-        public void Add(object p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo value) { return List.Add(value); }
     }
 }

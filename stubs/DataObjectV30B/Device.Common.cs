@@ -10,26 +10,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     [global::System.Serializable]
     public partial class CActiveDirectoryTicket
     {
-        public string ReusableTimeV2 { get; set; } = "";
         public string ReusableTime { get; set; } = "";
+        public string ReusableTimeV2 { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CAlternativeServerSetting
     {
         public bool IsEnable { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail Detail { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail();
-    }
-    [global::System.Serializable]
-    public partial class CAuthServerType
-    {
-        public object E_Type_SecureWSD { get; set; }
-        public object E_Type_NDS_over_TCP { get; set; }
-        public object NdsOverTcp { get; set; }
-        public object SPNEGO { get; set; }
-        public object Ntlm { get; set; }
-        public object Nds { get; set; }
-        public object Ldap { get; set; }
-        public object ActiveDirectory { get; set; }
     }
     [global::System.Serializable]
     public partial class CDetail
@@ -40,93 +28,107 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     [global::System.Serializable]
     public partial class CEnumDefine
     {
-        public static global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSendModeType SendModeType { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSendModeType();
-        public static global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAuthServerType AuthServerType { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAuthServerType();
         public enum EEditFlag
         {
             New,
             ADD_OR_EDIT,
+            Append,
             Delete,
+            Update,
             AddAuthenticationServer,
             DELETE,
             Set,
-            Append,
-            Update,
-            NoChange,
-            Sending,
+            EditData,
             Edit,
-            Del,
+            Sending,
             Add,
             Changed,
-            change,
-            EditData,
-            ADD,
-            Change,
-            NoUpdate,
-            kNew,
-            kKeepOrNone,
-            Noouch,
-            Edited,
             NEW,
+            NoChange,
             none,
             add,
-            Nochange,
-            NONE,
-            Modify,
-            Modified,
-            IsNotEdit,
-            e_Set,
-            Overwrite,
-            Flash_Change,
-            UpdateDelete,
-            FlagOn,
-            Eddit,
-            UPDATE,
-            INSERT,
-            Mod,
-            Remake,
-            update,
-            Registered,
-            Unknown,
-            NO_CHANGE,
-            ADDITION,
-            OVERWRITING,
+            change,
+            ADD,
+            Change,
+            Noouch,
+            Del,
+            NoUpdate,
             Insert,
             InputUpdate,
             NON,
+            Modified,
+            IsNotEdit,
+            e_Set,
             NewAdd,
             CHANGE,
+            kNew,
+            kKeepOrNone,
+            NONE,
             AddUpdate,
+            UPDATE,
+            INSERT,
+            Edited,
+            Registered,
             PATCH_ADD,
+            Nochange,
+            Modify,
             NEW_IF_NOT_EXIST,
             NOCHANGE,
             EDIT,
+            Unknown,
             BlobEdited_AttributeEdited,
+            Overwrite,
+            NO_CHANGE,
+            Flash_Change,
+            UpdateDelete,
+            ADDITION,
             Entry,
+            OVERWRITING,
+            FlagOn,
+            Eddit,
+            Mod,
+            Remake,
+            update,
         }
-        [global::System.Serializable]
-        public partial class MarketAreaType
+        public enum MarketAreaType
         {
-            public static object JAPAN { get; set; }
-            public static global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.MarketAreaType JPN { get; set; }
+            JPN,
+            JAPAN,
+            OTHER,
+        }
+        public static class SendModeType
+        {
+            public const string S_MIME = "S_MIME";
+            public const string Internet_fax = "Internet_fax";
+            public const string Lan_fax = "Lan_fax";
+            public const string FTP = "FTP";
+            public const string SMB = "SMB";
+            public const string E_MAIL = "E_MAIL";
+            public const string IFAX = "IFAX";
+            public const string PS = "PS";
+            public const string STORE_PATH = "STORE_PATH";
+            public const string WEBDAV = "WEBDAV";
+            public const string FAX = "FAX";
+            public const string IPFax = "IPFax";
+            public const string IPFAX_T38 = "IPFAX_T38";
+            public const string SMime = "SMime";
+            public const string IPFaxT38 = "IPFaxT38";
+        }
+        public static class AuthServerType
+        {
+            public const string E_Type_SecureWSD = "E_Type_SecureWSD";
+            public const string E_Type_NDS_over_TCP = "E_Type_NDS_over_TCP";
+            public const string NdsOverTcp = "NdsOverTcp";
+            public const string SPNEGO = "SPNEGO";
+            public const string Ntlm = "Ntlm";
+            public const string Nds = "Nds";
+            public const string Ldap = "Ldap";
+            public const string ActiveDirectory = "ActiveDirectory";
         }
     }
     [global::System.Serializable]
     public partial class CForwarding
     {
-        public bool IsLinkedToAbbr(object p0) { throw new global::System.NotImplementedException(); }  // TODO
-    }
-    [global::System.Serializable]
-    public partial class CIccServerGroupInfoListCollection : global::System.Collections.CollectionBase
-    {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Add(object value) { return List.Add(value); }
-    }
-    [global::System.Serializable]
-    public partial class CIccServerGroupServerInfoListCollection : global::System.Collections.CollectionBase
-    {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CLdapUser
@@ -135,54 +137,21 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
         public string DomainName { get; set; } = "";
     }
     [global::System.Serializable]
-    public partial class CMarketAreaType
-    {
-    }
-    [global::System.Serializable]
-    public partial class CSendModeType
-    {
-        public string S_MIME { get; set; } = "";
-        public object IPFax { get; set; }
-        public string IPFAX_T38 { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWhatIsMySendMode SMime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWhatIsMySendMode();
-        public string Internet_fax { get; set; } = "";
-        public string Lan_fax { get; set; } = "";
-        public string FTP { get; set; } = "";
-        public string SMB { get; set; } = "";
-        public string E_MAIL { get; set; } = "";
-        public string IFAX { get; set; } = "";
-        public string PS { get; set; } = "";
-        public string STORE_PATH { get; set; } = "";
-        public string WEBDAV { get; set; } = "";
-        public string FAX { get; set; } = "";
-    }
-    [global::System.Serializable]
-    public partial class CServerGroupInfoListCollection : global::System.Collections.CollectionBase
-    {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Add(object value) { return List.Add(value); }
-    }
-    [global::System.Serializable]
     public partial class CServerSetting
     {
-        public string DefaultServer { get; set; } = "";
         public object ServerReconnectSetting { get; set; }
+        public string DefaultServer { get; set; } = "";
+        public object SearchAttributeAuthPermission { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit;
-        public object SearchAttributeAuthPermission { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser LdapUser { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();
         public object DefaultActiveDirectoryDomain { get; set; }
         public object AuthenticationWithPassword { get; set; }
         public object NdsContext { get; set; }
+        public object NdsTree { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList ActiveDirectoryDomainInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket ActiveDirectoryTicket { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket();
-        public object NdsTree { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerGroupInfoListCollection ServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerGroupInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupServerInfoListCollection IccServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupServerInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupInfoListCollection IccServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupServerInfoListCollection SimpleServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupServerInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupInfoListCollection SimpleServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupInfoListCollection();
         public bool DefaultServerModifyFlag { get; set; }
         public object NtlmDomain { get; set; }
         public object ActiveDirectoryDomain { get; set; }
@@ -194,24 +163,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
         public object ServerType { get; set; }
     }
     [global::System.Serializable]
-    public partial class CSimpleServerGroupInfoListCollection : global::System.Collections.CollectionBase
-    {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Add(object value) { return List.Add(value); }
-    }
-    [global::System.Serializable]
-    public partial class CSimpleServerGroupServerInfoListCollection : global::System.Collections.CollectionBase
-    {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public int Add(object value) { return List.Add(value); }
-    }
-    [global::System.Serializable]
     public partial class CTsi
     {
         public string Enable { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2 TsiConfiguration2 { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
-        public bool IsLinkedToAbbr(object p0) { throw new global::System.NotImplementedException(); }  // TODO
         public string AbbrNo { get; set; } = "";
         public string Destination { get; set; } = "";
         public string BoxNo { get; set; } = "";
@@ -224,12 +180,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     {
         public string Enable { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
-        public bool IsLinkedToAbbr(string p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CTsiListCollection : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi value) { return List.Add(value); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting value) { return List.Add(value); }
     }
 }

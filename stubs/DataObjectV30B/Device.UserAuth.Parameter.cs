@@ -14,7 +14,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     public partial class CActiveDirectoryDomainInfoList : global::System.Collections.CollectionBase
     {
         public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public void Add(object p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CActiveDirectoryInfo
@@ -27,7 +27,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     [global::System.Serializable]
     public partial class CAddressRange
     {
-        public void ClearRange() { throw new global::System.NotImplementedException(); }  // TODO
         public string Index { get; set; } = "";
         public object EndAddress { get; set; }
         public object StartAddress { get; set; }
@@ -46,25 +45,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public string AuthAndPrintAction { get; set; } = "";
         public bool IsAuthAndPrintEnable { get; set; }
         public bool IsAuthActionForceToBasicDisplay { get; set; }
+        public object PublicUserJob { get; set; }
+        public object AuthDefaultAction { get; set; }
         public object AuthAndPrintEnable { get; set; }
-        public string PublicUserJob { get; set; } = "";
-        public string AuthDefaultAction { get; set; } = "";
-    }
-    [global::System.Serializable]
-    public partial class CAuthData
-    {
-        public int Length { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthData PadRight(int p0, char p1) { throw new global::System.NotImplementedException(); }  // TODO
-    }
-    [global::System.Serializable]
-    public partial class CAuthDataBio
-    {
-        public int Length { get; set; }
-    }
-    [global::System.Serializable]
-    public partial class CAuthDataBio2
-    {
-        public int Length { get; set; }
     }
     [global::System.Serializable]
     public partial class CAuthMode
@@ -82,30 +65,29 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public bool IsCashExpirationDateSetting { get; set; }
         public object AuthCardIDAddition { get; set; }
         public string IdPAuthSetting { get; set; } = "";
-        public string AuthorityPermission { get; set; } = "";
-        public string NoBalanceJobExecution { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter BillingCounter { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter();
         public object IdPAuthPrioritySetting { get; set; }
         public object IdPCacheUserSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter BillingCounter { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter();
         public object CashExpirationDate { get; set; }
         public object SendAddressLimit { get; set; }
         public object EnableHomeAddress { get; set; }
         public object DefaultAuthType { get; set; }
+        public string AuthorityPermission { get; set; } = "";
+        public string NoBalanceJobExecution { get; set; } = "";
         public string EnableURLDestination { get; set; } = "";
         public object BoxAdmin { get; set; }
         public object PublicUser { get; set; }
-        public object ListOn { get; set; }
         public string AssignedAuthUser { get; set; } = "";
+        public object ListOn { get; set; }
         public string AuthType { get; set; } = "";
         public bool IsSendAddressLimit { get; set; }
         public bool IsMiddleServerUse { get; set; }
-        public bool IsPublicUser { get; set; }
-        public bool IsPublicUserDefaultLogin { get; set; }
-        public bool IsListOn { get; set; }
         public bool IsIdPAuthSetting { get; set; }
+        public bool IsPublicUser { get; set; }
+        public bool IsListOn { get; set; }
+        public bool IsPublicUserDefaultLogin { get; set; }
         public bool IsNfcAuthentication { get; set; }
         public bool IsBluetoothLeAuthentication { get; set; }
-        public bool IsAuthTypeServer() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CAuthUserSetting
@@ -115,10 +97,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public string UserType { get; set; } = "";
         public string OverWritePassword { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public object CardAuthData { get; set; }
+        public object BiometricAuthData2 { get; set; }
+        public object BiometricAuthData { get; set; }
         public string ServerName { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTrackName TrackName { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTrackName();
-        public object TrackID { get; set; }
-        public object TargetTrackType { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit BoxNumberLimit { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint BwPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint ColorPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint();
@@ -126,12 +108,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend ColorSend { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend();
         public string IconID { get; set; } = "";
+        public string TrackName { get; set; } = "";
+        public object TrackID { get; set; }
+        public object TargetTrackType { get; set; }
         public object Password { get; set; }
-        public object CardAuthData { get; set; }
-        public object BiometricAuthData2 { get; set; }
-        public object BiometricAuthData { get; set; }
-        public string Address { get; set; } = "";
         public string UserName { get; set; } = "";
+        public object Address { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CEmpowermentAuthority EmpowermentAuthority { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CEmpowermentAuthority();
         public bool IsSynchronizedTrack { get; set; }
         public string AuthNo { get; set; } = "";
@@ -140,33 +122,23 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     public partial class CAuthenticationServerInfo
     {
         public object ServerName { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CLdapServerInfo LdapServerInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CLdapServerInfo();
+        public string ServerType { get; set; } = "";
         public bool IsEntryInfo { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CNtlmInfo NtlmInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CNtlmInfo();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CNdsInfo NdsInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CNdsInfo();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryInfo ActiveDirectoryInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryInfo();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CLdapServerInfo LdapServerInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CLdapServerInfo();
-        public object WhatIsMyServerType() { throw new global::System.NotImplementedException(); }  // TODO
-        public string ServerType { get; set; } = "";
         public string Entry { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public string Index { get; set; } = "";
-        public void SetDefault() { throw new global::System.NotImplementedException(); }  // TODO
-        public bool IsEntry() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CAuthenticationServerInfoList : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoListItem this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoListItem)List[index]; } set { List[index] = value; } }
-        public void Add(object p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public void Clear() { throw new global::System.NotImplementedException(); }  // TODO
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo value) { return List.Add(value); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public int Count { get; set; }
-    }
-    [global::System.Serializable]
-    public partial class CAuthenticationServerInfoListItem
-    {
-        public bool IsEntry() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CBoxNumberLimit
@@ -179,18 +151,31 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     public partial class CBwPrint
     {
         public bool IsPrint { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CPrint Print { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CPrint();
+        public object Limit { get; set; }
+        public string Print { get; set; } = "";
         public object LimitOn { get; set; }
-        public string Limit { get; set; } = "";
         public bool IsLimitOn { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CCardInformationWriteSetting
+    {
+        public bool IsEnable { get; set; }
+        public object Server2UserName { get; set; }
+        public object Server1UserName { get; set; }
+        public string AlternateUserName { get; set; } = "";
+        public string PriorityUserName { get; set; } = "";
+        public string UserName { get; set; } = "";
+        public object RegistIccInfoServer { get; set; }
+        public object UserNameSelect { get; set; }
+        public string Enable { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CColorPrint
     {
         public bool IsPrint { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CPrint Print { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CPrint();
+        public object Limit { get; set; }
+        public string Print { get; set; } = "";
         public object LimitOn { get; set; }
-        public string Limit { get; set; } = "";
         public bool IsLimitOn { get; set; }
     }
     [global::System.Serializable]
@@ -219,7 +204,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public object IsLogoutDisplaySetting { get; set; }
         public object LogOutSetting { get; set; }
         public object NoAuthPullScanOn { get; set; }
-        public string LimitAction { get; set; } = "";
+        public object LimitAction { get; set; }
         public string SelectLimitFunctionLogin { get; set; } = "";
     }
     [global::System.Serializable]
@@ -228,8 +213,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CComDateTime ComDateTime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CComDateTime();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSummerTime SummerTime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSummerTime();
-        public void Update(global::System.DateTime p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public void UpdateGmtDirection(string p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CDetailMode
@@ -247,22 +230,27 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public string Admin { get; set; } = "";
         public string BoxAdmin { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAdminEx AdminEx { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAdminEx();
-        public bool IsEditAdminType { get; set; }
         public bool IsAdmin { get; set; }
+        public bool IsEditAdminType { get; set; }
     }
     [global::System.Serializable]
     public partial class CFunctionLimit
     {
-        public string EnableCopy2 { get; set; } = "";
-        public string EnablePrint2 { get; set; } = "";
-        public string EnablePrintSend2 { get; set; } = "";
         public string EnableScan2 { get; set; } = "";
-        public string EnableFaxSend { get; set; } = "";
         public bool IsEnableCopy { get; set; }
-        public bool IsEnableFaxSend { get; set; }
-        public bool IsEnablePrint { get; set; }
-        public bool IsEnablePrintSend { get; set; }
+        public string EnablePrintSend2 { get; set; } = "";
         public bool IsEnableScan { get; set; }
+        public string EnablePrint2 { get; set; } = "";
+        public bool IsEnableFaxSend { get; set; }
+        public string EnableFaxSend2 { get; set; } = "";
+        public bool IsEnablePrint { get; set; }
+        public string EnableCopy2 { get; set; } = "";
+        public bool IsEnablePrintSend { get; set; }
+        public string EnablePrintSend { get; set; } = "";
+        public string EnableCopy { get; set; } = "";
+        public string EnableFaxSend { get; set; } = "";
+        public string EnableScan { get; set; } = "";
+        public string EnablePrint { get; set; } = "";
         public bool IsEnableBox { get; set; }
         public bool IsEnableScanToUsb { get; set; }
         public bool IsEnableAddressManualInput { get; set; }
@@ -275,30 +263,40 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public bool IsEnableFileDownload { get; set; }
         public string EnableAddressManualInput { get; set; } = "";
         public string EnableBox { get; set; } = "";
-        public string EnableCopy { get; set; } = "";
-        public string EnablePrint { get; set; } = "";
-        public string EnablePrintSend { get; set; } = "";
-        public string EnableScan { get; set; } = "";
         public string EnableScanToUsb { get; set; } = "";
         public string EnableWebBrowser { get; set; } = "";
         public string EnableMobilePrint { get; set; } = "";
         public string EnableUsbRead { get; set; } = "";
         public string EnableFileUpload { get; set; } = "";
         public string EnableFileDownload { get; set; } = "";
-        public object EnableFaxSend2 { get; set; }
-        public string EnableAuthDevice { get; set; } = "";
         public string EnablePrintColorJobLimit { get; set; } = "";
-        public void SetDefault() { throw new global::System.NotImplementedException(); }  // TODO
+        public string EnableAuthDevice { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CIccServerGroupInfo
     {
+        public bool IsEntryInfo { get; set; }
+        public object ServerSelect1 { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting CardInformationWriteSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting();
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CIccServerGroupServerInfo
     {
+        public bool IsEntryInfo { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CIccServerGroupServerInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CLdapServerInfo
@@ -329,35 +327,53 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public string NtlmDomain { get; set; } = "";
     }
     [global::System.Serializable]
-    public partial class CPrint
-    {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CToUpper ToUpper() { throw new global::System.NotImplementedException(); }  // TODO
-    }
-    [global::System.Serializable]
     public partial class CServerGroupInfo
     {
+        public bool IsEntryInfo { get; set; }
+        public object ServerSelect1 { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CServerGroupSetting
     {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfoCollection ServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfoCollection IccServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfoCollection IccServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfoCollection SimpleServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfoCollection SimpleServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfoCollection();
         public string DefaultServerGroup { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.CAuthenticationServerInfoListCollection AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.CAuthenticationServerInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerGroupInfoListCollection ServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerGroupInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupServerInfoListCollection IccServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupServerInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupInfoListCollection IccServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CIccServerGroupInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupServerInfoListCollection SimpleServerGroupServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupServerInfoListCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupInfoListCollection SimpleServerGroupInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CSimpleServerGroupInfoListCollection();
     }
     [global::System.Serializable]
     public partial class CSimpleServerGroupInfo
     {
+        public bool IsEntryInfo { get; set; }
+        public object ServerSelect1 { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CSimpleServerGroupServerInfo
     {
+        public bool IsEntryInfo { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSimpleServerGroupServerInfoCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CTimeZone2
@@ -367,10 +383,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public string Hour { get; set; } = "";
     }
     [global::System.Serializable]
-    public partial class CToUpper
-    {
-    }
-    [global::System.Serializable]
     public partial class CTotalPrint
     {
         public bool IsLimitOn { get; set; }
@@ -378,19 +390,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public object LimitOn { get; set; }
     }
     [global::System.Serializable]
-    public partial class CTrackName
-    {
-        public int Length { get; set; }
-    }
-    [global::System.Serializable]
     public partial class CUserAuthData
     {
-        public string CardType { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public string AuthDataSize { get; set; } = "";
-        public string AuthNo { get; set; } = "";
+        public string AuthDataBio2 { get; set; } = "";
+        public string AuthDataBio { get; set; } = "";
         public object AuthDataOther { get; set; }
         public object AuthDataAndroid { get; set; }
+        public string CardType { get; set; } = "";
         public object AuthDataFelicaPrivate { get; set; }
         public object AuthDataLegicPid { get; set; }
         public object AuthDataMifarePid { get; set; }
@@ -400,8 +407,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public object AuthDataFcfCam { get; set; }
         public object AuthDataSsfc { get; set; }
         public object AuthDataHid { get; set; }
-        public string BiometricAuthDeviceType { get; set; } = "";
         public object AuthDataMifare { get; set; }
+        public object AuthDataFelica { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData.AuthDataTypeEnum AuthDataType { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag ExtraCardEditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag AndroidEditFlag { get; set; }
@@ -416,14 +423,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag HidEditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag MifareEditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag FelicaEditFlag { get; set; }
-        public string DeviceAuthMethod { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag BioEditFlag2 { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag BioEditFlag { get; set; }
-        public object AuthDataFelica { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthData AuthData { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthData();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthDataBio AuthDataBio2 { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthDataBio();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthDataBio2 AuthDataBio { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthDataBio2();
-        public bool IsAu102() { throw new global::System.NotImplementedException(); }  // TODO
+        public string AuthData { get; set; } = "";
+        public string AuthDataSize { get; set; } = "";
+        public object AuthNo { get; set; }
+        public string DeviceAuthMethod { get; set; } = "";
+        public string BiometricAuthDeviceType { get; set; } = "";
         public enum AuthDataTypeEnum
         {
             BioAuth,
@@ -443,8 +449,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
             Invalid,
             Password2Line,
             Card2Line,
-            Biometric,
-            ExtraCardType,
             BioAuthData,
             FelicaCardAuthData,
             MifareCardAuthData,
@@ -456,6 +460,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
             AndroidCardAuthData,
             PassmirrorServerData,
             FelicaCardAuthDataDirectClient,
+            Biometric,
+            ExtraCardType,
         }
     }
     [global::System.Serializable]

@@ -12,6 +12,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     {
         public bool IsAuthAndPrintEnable { get; set; }
         public bool IsAuthActionForceToBasicDisplay { get; set; }
+        public string AuthDefaultAction { get; set; } = "";
+        public string AuthAndPrintAction { get; set; } = "";
+        public string PublicUserJob { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CAuthCapability
@@ -33,18 +36,17 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
         public bool IsEnable { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.CCardInformationWriteSetting CardInformationWriteSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.CCardInformationWriteSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting CardInformationWriteSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting();
     }
     [global::System.Serializable]
     public partial class CAuthMode
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
         public bool IsMiddleServerUse { get; set; }
-        public bool IsPublicUser { get; set; }
         public bool IsIdPAuthSetting { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter BillingCounter { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter();
+        public bool IsPublicUser { get; set; }
         public bool IsPublicUserDefaultLogin { get; set; }
-        public bool IsAuthTypeServer() { throw new global::System.NotImplementedException(); }  // TODO
         public bool IsCashExpirationDateSetting { get; set; }
         public string IdPAuthSetting { get; set; } = "";
         public object BoxAdmin { get; set; }
@@ -58,6 +60,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public bool IsListOn { get; set; }
         public bool IsNfcAuthentication { get; set; }
         public bool IsBluetoothLeAuthentication { get; set; }
+        public string EnableURLDestination { get; set; } = "";
+        public object DefaultAuthType { get; set; }
+        public string NoBalanceJobExecution { get; set; } = "";
+        public string AuthorityPermission { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CAuthServerReconnectSetting
@@ -73,51 +79,47 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting PublicUserSetting;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack UserAndTrack { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack();
-        public object BoxOperation { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting AuthAndPrintSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication PrintEasyAuthentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch AuthDataSearch { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
+        public object BoxOperation { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting ServerGroupSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch AuthDataSearch { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication PrintEasyAuthentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public static char GetPackageHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageExServerHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataExServerRecord(bool p0, bool p1) { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting TempSaveAuthDataSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting AuthServerReconnectSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting();
         public bool IsTrackWithAuthentication { get; set; }
         public enum EAuthModeSimple
         {
-            SettingUpWebBrowser,
-            SupplyingApplication,
-            InternetFax,
             Oficio,
             NetWare,
             Unix,
             Csv,
             Ldap,
+            SettingUpWebBrowser,
+            SupplyingApplication,
+            InternetFax,
+            UserBox,
+            ExBox,
             Unauthorized,
             Unknown,
             Undefined,
             Track,
             Local,
-            None,
-            UserBox,
-            ExBox,
             AccountLogin,
+            None,
             Disabled,
             SimpleAuth,
             SimpleAuthExternal,
+            MFD_ID_AND_PASSWORD_SIMPLEAUTH,
+            MFD_ID_AND_PASSWORD_SERVERAUTH,
+            SERVER_ID_AND_PASSWORD,
             CARD,
             NONE,
             DEVICE,
             EXT_SERVER,
-            MFD_ID_AND_PASSWORD_SIMPLEAUTH,
-            MFD_ID_AND_PASSWORD_SERVERAUTH,
-            SERVER_ID_AND_PASSWORD,
         }
     }
     [global::System.Serializable]
@@ -125,11 +127,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode AuthMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
-    }
-    [global::System.Serializable]
-    public partial class CAuthType
-    {
-        public string ToUpper() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CAuthentication
@@ -167,8 +164,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public object NoAuthPullScanOn { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
         public bool IsNoAuthPrintOn { get; set; }
-        public string LimitAction { get; set; } = "";
+        public object LimitAction { get; set; }
         public string SelectLimitFunctionLogin { get; set; } = "";
+        public string LogoutDisplaySetting { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CCopyCustomPattern
@@ -237,32 +235,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
     }
     [global::System.Serializable]
-    public partial class CPublicUserSetting
-    {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTrackName TrackName { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTrackName();
-        public object TrackID { get; set; }
-        public object TargetTrackType { get; set; }
-        public object Password { get; set; }
-        public string OverWritePassword { get; set; } = "";
-        public string UserName { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint TotalPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint BwPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint ColorPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend ColorSend { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPublicUserSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPublicUserSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string ServerName { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CEmpowermentAuthority EmpowermentAuthority { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CEmpowermentAuthority();
-        public string Address { get; set; } = "";
-        public string UserType { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit BoxNumberLimit { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit();
-        public string AuthNo { get; set; } = "";
-        public bool IsSynchronizedTrack { get; set; }
-        public string IconID { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-    }
-    [global::System.Serializable]
     public partial class CScanCustomPattern
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom1;
@@ -300,37 +272,26 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrack this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrack)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrack value) { return List.Add(value); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo ItemByTrackName(object p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CTrackInfo
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting TrackSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting();
-        public void SetDefault() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public bool ThreeWayFunctionSetting { get; set; }
-        public static char GetPackageHeader_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsExist() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo value) { return List.Add(value); }
-        public void SetFunctionlimitType(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo ItemByTrackID(int p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo ItemByTrackName(object p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CTrackMode
     {
         public string TrackType { get; set; } = "";
         public bool IsWithUserAuthentication { get; set; }
-        public bool IsUserSelect() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CUser
@@ -339,7 +300,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserAndTrack
     {
-        public string ColorManage { get; set; } = "";
+        public object ColorManage { get; set; }
     }
     [global::System.Serializable]
     public partial class CUserCollection : global::System.Collections.CollectionBase
@@ -350,34 +311,18 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting AuthUserSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
-        public void SetDefault() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting AuthUserSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
         public bool ThreeWayFunctionSetting { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData UserAuthData { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData();
-        public bool IsExist() { throw new global::System.NotImplementedException(); }  // TODO
         public bool IsLatinPass { get; set; }
-        public bool HasAuthData(object p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public bool HasAuthData(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum p0, string p1) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageHeader_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_VenusKronus() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetAuthCardDataPackageHeader_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetAuthCardDataPackageDataRecord_Citrine() { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public static char GetPackageHeader(bool p0, bool p1, bool p2) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord(bool p0, bool p1, bool p2) { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetAuthDataPackageHeader(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetAuthDataPackageDataRecord(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetAuthDataPackageDataRecordWithAuthData2(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo value) { return List.Add(value); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo ItemByAuthNo(int p0) { throw new global::System.NotImplementedException(); }  // TODO
-        public void SetFunctionlimitType(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CUserReferGroup
@@ -394,7 +339,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserReferLicenceGroup
     {
-        public object ReferGroupNo { get; set; }
+        public string ReferGroupNo { get; set; } = "";
         public object Enable { get; set; }
         public bool IsEnable { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferLicenceGroup Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferLicenceGroup)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }

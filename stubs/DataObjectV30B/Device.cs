@@ -4,19 +4,8 @@
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
 {
     [global::System.Serializable]
-    public partial class CAuthDeviceController
-    {
-        public static global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CAuthDevicePlugin GetAuthDevicePlugin(bool p0, byte[] p1) { throw new global::System.NotImplementedException(); }  // TODO
-    }
-    [global::System.Serializable]
-    public partial class CAuthDevicePlugin
-    {
-        public global::System.Collections.Generic.Dictionary<string, string> AnalyzeConfigData(byte[] p0) { throw new global::System.NotImplementedException(); }  // TODO
-    }
-    [global::System.Serializable]
     public partial class CContentSetting
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public string ContentNo { get; set; } = "";
         public string Content { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CContentSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CContentSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
@@ -50,7 +39,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     public partial class CDeviceAdminSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPermanentSetting PermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPermanentSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CNetworkSetting NetworkSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting NetworkSetting;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceDetailInfo DeviceDetailInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceDetailInfo();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfoList ExternalCertificateInfoList;
     }
@@ -62,11 +51,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting();
         public bool SourceDeviceIsMonochrome { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDeviceBox DeviceBox { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDeviceBox();
-    }
-    [global::System.Serializable]
-    public partial class CDeviceNetworkSetting
-    {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Ntp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp();
     }
     [global::System.Serializable]
     public partial class CDevicePartStatus
@@ -137,16 +121,16 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     public partial class CPermanentSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting AuthDeviceSetting;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi Tsi;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting DateTimeSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi Tsi;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting SystemPermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity Security { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPanel Panel { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPanel();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_SummerTime DateTimeSetting_SummerTime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_SummerTime();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDateTimeSetting_Time DateTimeSetting_Time { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDateTimeSetting_Time();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_NotGmt DateTimeSetting_NotGmt { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_NotGmt();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CScan Scan;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting SystemPermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity Security { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPanel Panel { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPanel();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentIfax Ifax;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentFax Fax;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CInternalWebServer InternalWebServer;
@@ -185,12 +169,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
         public string CompressJpeg { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSubjectSettingListCollection SubjectSettingList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSubjectSettingListCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.ContentSettingListCollection ContentSettingList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.ContentSettingListCollection();
-        public static char GetPackageHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageSubjectHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageSubjectDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
-        public static char GetPackageContentHeader() { throw new global::System.NotImplementedException(); }  // TODO
-        public object GetPackageContentDataRecord() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class CScanDefault
@@ -233,7 +211,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     [global::System.Serializable]
     public partial class CSubjectSetting
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public string SubjectNo { get; set; } = "";
         public string SubjectTitle { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSubjectSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSubjectSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }

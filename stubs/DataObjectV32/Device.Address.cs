@@ -71,7 +71,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address
     [global::System.Serializable]
     public partial class CSmimeSetting
     {
-        public object CertData { get; set; }
+        public byte[] CertData { get; set; }
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

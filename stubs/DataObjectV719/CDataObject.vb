@@ -1,6 +1,7 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719: the common base of
 ' its data holders and collections. Copy is a deep copy of the whole object graph; Equals compares
-' the values of every public property (collections item by item).
+' the values of every public property (collections item by item); the edit and error questions
+' the screens ask of an item or a list are answered from the items' EditFlags.
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -21,6 +22,39 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Overrides Function GetHashCode() As Integer
             Return Me.GetType().GetHashCode()
         End Function
+
+        ''' <summary>True when this item or anything under it carries an EditFlag of an edit.</summary>
+        Public Overridable Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnyFlag(Me, CDataObjectUtil.EditedFlags)
+        End Function
+
+        ''' <summary>True when this item or anything under it carries an EditFlag of an error.</summary>
+        Public Overridable Function IsError() As Boolean
+            Return CDataObjectUtil.AnyFlag(Me, CDataObjectUtil.ErrorFlags)
+        End Function
+
+        Public Overridable Function IsModified() As Boolean
+            Return IsEdited()
+        End Function
+
+        ''' <summary>True when this item's own EditFlag marks it deleted.</summary>
+        Public Overridable Function IsDeleted() As Boolean
+            Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.DeletedFlags)
+        End Function
+
+        ''' <summary>Puts every value back to a new item's value; the item's number (Index, No ...) stays.</summary>
+        Public Overridable Sub SetDefault()
+            CDataObjectUtil.ResetToDefault(Me)
+        End Sub
+
+        Public Overridable Sub ClearData()
+            CDataObjectUtil.ResetToDefault(Me)
+        End Sub
+
+        ''' <summary>True when every value equals a new item's value (number and EditFlag aside).</summary>
+        Public Overridable Function IsDefault() As Boolean
+            Return CDataObjectUtil.IsDefaultValue(Me)
+        End Function
     End Class
 
     <Serializable()>
@@ -38,9 +72,70 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Overrides Function GetHashCode() As Integer
             Return Me.GetType().GetHashCode()
         End Function
+
+        Public Overridable Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnyFlag(Me, CDataObjectUtil.EditedFlags)
+        End Function
+
+        Public Overridable Function IsError() As Boolean
+            Return CDataObjectUtil.AnyFlag(Me, CDataObjectUtil.ErrorFlags)
+        End Function
+
+        ''' <summary>Key under which this kind of list is handed between plugins (clipboard).</summary>
+        Public ReadOnly Property VersionKey As String
+            Get
+                Return Me.GetType().FullName
+            End Get
+        End Property
+
+        ''' <summary>Number of registered entries (IsEntry, or not deleted when the item has no IsEntry).</summary>
+        Public Function GetEntryCount() As Integer
+            Dim n As Integer = 0
+            For Each x As Object In List
+                If CDataObjectUtil.IsEntryItem(x) Then n += 1
+            Next
+            Return n
+        End Function
+
+        ''' <summary>Number of entries whose EditFlag marks an error.</summary>
+        Public ReadOnly Property ItemFailedCount As Integer
+            Get
+                Dim n As Integer = 0
+                For Each x As Object In List
+                    If CDataObjectUtil.HasFlag(x, CDataObjectUtil.ErrorFlags) Then n += 1
+                Next
+                Return n
+            End Get
+        End Property
+
+        ''' <summary>The first entry whose property of that name has that value (compared as text), or Nothing.</summary>
+        Protected Function FindBy(ByVal propertyName As String, ByVal value As Object) As Object
+            For Each x As Object In List
+                If CDataObjectUtil.TextOf(x, propertyName).Equals(Convert.ToString(value), StringComparison.OrdinalIgnoreCase) Then Return x
+            Next
+            Return Nothing
+        End Function
+
+        ''' <summary>Like FindBy, but a new entry with that value is added when there is none.</summary>
+        Protected Function FindOrAdd(ByVal itemType As Type, ByVal propertyName As String, ByVal value As Object) As Object
+            Dim x As Object = FindBy(propertyName, value)
+            If x Is Nothing Then
+                x = Activator.CreateInstance(itemType)
+                Dim p As PropertyInfo = itemType.GetProperty(propertyName)
+                If p IsNot Nothing Then p.SetValue(x, Convert.ChangeType(value, p.PropertyType), Nothing)
+                List.Add(x)
+            End If
+            Return x
+        End Function
     End Class
 
     Public NotInheritable Class CDataObjectUtil
+        Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY"}
+        Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED"}
+        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "MISMATCHING"}
+        Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
+        Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
+
         Public Shared Function DeepCopy(ByVal source As Object) As Object
             If source Is Nothing Then Return Nothing
             Using ms As New MemoryStream
@@ -49,6 +144,132 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                 ms.Position = 0
                 Return bf.Deserialize(ms)
             End Using
+        End Function
+
+        Public Shared Function TextOf(ByVal item As Object, ByVal propertyName As String) As String
+            If item Is Nothing Then Return ""
+            Dim p As PropertyInfo = item.GetType().GetProperty(propertyName)
+            If p Is Nothing OrElse p.GetIndexParameters().Length > 0 Then Return ""
+            Return Convert.ToString(p.GetValue(item, Nothing))
+        End Function
+
+        Public Shared Function FlagOf(ByVal item As Object) As String
+            If item Is Nothing Then Return Nothing
+            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
+            If p Is Nothing Then Return Nothing
+            Return Convert.ToString(p.GetValue(item, Nothing)).ToUpperInvariant()
+        End Function
+
+        Public Shared Function HasFlag(ByVal item As Object, ByVal flags As String()) As Boolean
+            Dim f As String = FlagOf(item)
+            Return f IsNot Nothing AndAlso Array.IndexOf(flags, f) >= 0
+        End Function
+
+        ''' <summary>True when the item or any data object or list under it has one of the flags.</summary>
+        Public Shared Function AnyFlag(ByVal item As Object, ByVal flags As String()) As Boolean
+            If item Is Nothing Then Return False
+            If HasFlag(item, flags) Then Return True
+            If TypeOf item Is CDataCollection Then
+                For Each x As Object In CType(item, IList)
+                    If AnyFlag(x, flags) Then Return True
+                Next
+            ElseIf TypeOf item Is CDataObject Then
+                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
+                    Dim v As Object = p.GetValue(item, Nothing)
+                    If (TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection) AndAlso AnyFlag(v, flags) Then Return True
+                Next
+            End If
+            Return False
+        End Function
+
+        Public Shared Function IsEntryItem(ByVal item As Object) As Boolean
+            If item Is Nothing Then Return False
+            Dim p As PropertyInfo = item.GetType().GetProperty("IsEntry")
+            If p IsNot Nothing AndAlso p.PropertyType Is GetType(Boolean) Then Return CBool(p.GetValue(item, Nothing))
+            Return Not HasFlag(item, DeletedFlags)
+        End Function
+
+        Private Shared Function IsKey(ByVal p As PropertyInfo) As Boolean
+            Return Array.IndexOf(KeyNames, p.Name) >= 0 OrElse p.Name = "EditFlag"
+        End Function
+
+        Public Shared Sub ResetToDefault(ByVal item As Object)
+            Dim fresh As Object = Activator.CreateInstance(item.GetType())
+            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse IsKey(p) Then Continue For
+                p.SetValue(item, p.GetValue(fresh, Nothing), Nothing)
+            Next
+        End Sub
+
+        Public Shared Function IsDefaultValue(ByVal item As Object) As Boolean
+            Dim fresh As Object = Activator.CreateInstance(item.GetType())
+            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse IsKey(p) Then Continue For
+                If Not ValueEquals(p.GetValue(item, Nothing), p.GetValue(fresh, Nothing)) Then Return False
+            Next
+            Return True
+        End Function
+
+        ''' <summary>
+        ''' The values of a data object as a tree of framework types only (Hashtable of member name
+        ''' to value, ArrayList for a collection, enum values by name), so that data kept in a file
+        ''' reads back into these classes even after members were added or retyped.
+        ''' </summary>
+        Public Shared Function ToValues(ByVal o As Object) As Object
+            If o Is Nothing Then Return Nothing
+            If o.GetType().IsEnum Then Return o.ToString()
+            If TypeOf o Is CDataCollection Then
+                Dim list As New ArrayList
+                For Each x As Object In CType(o, IEnumerable)
+                    list.Add(ToValues(x))
+                Next
+                Return list
+            End If
+            If Not (TypeOf o Is CDataObject) Then Return o
+            Dim h As New Hashtable
+            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+                h(p.Name) = ToValues(p.GetValue(o, Nothing))
+            Next
+            Return h
+        End Function
+
+        ''' <summary>A data object of type t made from a tree written by ToValues; members the tree
+        ''' lacks keep their defaults, values that no longer fit are left at the default.</summary>
+        Public Shared Function FromValues(ByVal v As Object, ByVal t As Type) As Object
+            If v Is Nothing Then Return Nothing
+            If GetType(CDataCollection).IsAssignableFrom(t) Then
+                Dim c As IList = CType(Activator.CreateInstance(t), IList)
+                Dim itemType As Type = t.GetProperty("Item", New Type() {GetType(Integer)}).PropertyType
+                If TypeOf v Is ArrayList Then
+                    For Each x As Object In CType(v, ArrayList)
+                        c.Add(FromValues(x, itemType))
+                    Next
+                End If
+                Return c
+            End If
+            If GetType(CDataObject).IsAssignableFrom(t) Then
+                Dim o As Object = Activator.CreateInstance(t)
+                Dim h As Hashtable = TryCast(v, Hashtable)
+                If h Is Nothing Then Return o
+                For Each p As PropertyInfo In t.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 OrElse Not h.ContainsKey(p.Name) Then Continue For
+                    p.SetValue(o, FromValues(h(p.Name), p.PropertyType), Nothing)
+                Next
+                Return o
+            End If
+            Try
+                If t.IsEnum Then Return [Enum].Parse(t, v.ToString(), True)
+                If t.IsInstanceOfType(v) Then Return v
+                Return Convert.ChangeType(v, t, Globalization.CultureInfo.InvariantCulture)
+            Catch ex As ArgumentException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            Catch ex As FormatException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            Catch ex As InvalidCastException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            End Try
         End Function
 
         Public Shared Function ValueEquals(ByVal a As Object, ByVal b As Object) As Boolean
@@ -72,8 +293,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             End If
             If Not (TypeOf a Is CDataObject OrElse TypeOf a Is CDataCollection) Then Return a.Equals(b)
             For Each p As PropertyInfo In a.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead Then Continue For
-                If p.DeclaringType Is GetType(CollectionBase) Then Continue For
+                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
                 If Not ValueEquals(p.GetValue(a, Nothing), p.GetValue(b, Nothing)) Then Return False
             Next
             Return True

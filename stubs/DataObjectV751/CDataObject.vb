@@ -65,6 +65,67 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
 
     Public NotInheritable Class CDataObjectUtil
+        ''' <summary>
+        ''' The values of a data object as a tree of framework types only (Hashtable of member name
+        ''' to value, ArrayList for a collection, enum values by name), so that data kept in a file
+        ''' reads back into these classes even after members were added or retyped.
+        ''' </summary>
+        Public Shared Function ToValues(ByVal o As Object) As Object
+            If o Is Nothing Then Return Nothing
+            If o.GetType().IsEnum Then Return o.ToString()
+            If TypeOf o Is CDataCollection Then
+                Dim list As New ArrayList
+                For Each x As Object In CType(o, IEnumerable)
+                    list.Add(ToValues(x))
+                Next
+                Return list
+            End If
+            If Not (TypeOf o Is CDataObject) Then Return o
+            Dim h As New Hashtable
+            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+                h(p.Name) = ToValues(p.GetValue(o, Nothing))
+            Next
+            Return h
+        End Function
+
+        ''' <summary>A data object of type t made from a tree written by ToValues; members the tree
+        ''' lacks keep their defaults, values that no longer fit are left at the default.</summary>
+        Public Shared Function FromValues(ByVal v As Object, ByVal t As Type) As Object
+            If v Is Nothing Then Return Nothing
+            If GetType(CDataCollection).IsAssignableFrom(t) Then
+                Dim c As IList = CType(Activator.CreateInstance(t), IList)
+                Dim itemType As Type = t.GetProperty("Item", New Type() {GetType(Integer)}).PropertyType
+                If TypeOf v Is ArrayList Then
+                    For Each x As Object In CType(v, ArrayList)
+                        c.Add(FromValues(x, itemType))
+                    Next
+                End If
+                Return c
+            End If
+            If GetType(CDataObject).IsAssignableFrom(t) Then
+                Dim o As Object = Activator.CreateInstance(t)
+                Dim h As Hashtable = TryCast(v, Hashtable)
+                If h Is Nothing Then Return o
+                For Each p As PropertyInfo In t.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 OrElse Not h.ContainsKey(p.Name) Then Continue For
+                    p.SetValue(o, FromValues(h(p.Name), p.PropertyType), Nothing)
+                Next
+                Return o
+            End If
+            Try
+                If t.IsEnum Then Return [Enum].Parse(t, v.ToString(), True)
+                If t.IsInstanceOfType(v) Then Return v
+                Return Convert.ChangeType(v, t, Globalization.CultureInfo.InvariantCulture)
+            Catch ex As ArgumentException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            Catch ex As FormatException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            Catch ex As InvalidCastException
+                Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
+            End Try
+        End Function
+
         ' Edit flags that say an item was left as the device has it.
         Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
             "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "ENTRY_EMPTY", "EMPTY", "NULL", "AT_NONE",

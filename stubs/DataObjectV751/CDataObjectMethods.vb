@@ -9,6 +9,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
             ResetValues(isKeepEditFlag)
         End Sub
     End Class
+    Partial Public Class CAbbr
+        ''' <summary>True when an edit flag here or below marks an error.</summary>
+        Public ReadOnly Property IsError() As Boolean
+            Get
+                Return CDataObjectUtil.IsErrorBelow(Me)
+            End Get
+        End Property
+    End Class
     Partial Public Class CAbbrCollection
         ''' <summary>True when an edit flag here or below says the data was changed.</summary>
         Public ReadOnly Property IsEdited() As Boolean
@@ -739,6 +747,106 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         End Function
         Public Function GetTrackMaxEntryCount() As Integer
             Return TrackMaxEntryCount
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751
+    ' A V751 device is one of the formats the host converts between (v2.DataObject.IDevice),
+    ' known by its version name.
+    Partial Public Class CDevice
+        Implements DRADEVIO.bt.psa.v2.DataObject.IDevice
+
+        Public Function Key() As Object Implements DRADEVIO.bt.psa.v2.DataObject.IDevice.Key
+            Return "DataObjectV751"
+        End Function
+    End Class
+End Namespace
+
+' Lists of fixed size on the device: a new device has all their slots, empty.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
+    Partial Public Class CLdap
+        ''' <summary>The five LDAP servers.</summary>
+        Public Sub New()
+            For i As Integer = 1 To 5
+                ServerList.Add(New Parameter.CLdapServer)
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter
+    Partial Public Class CLdapServer
+        ''' <summary>The user the server is searched with.</summary>
+        Public Sub New()
+            AuthenticationUserList.Add(New CAuthenticationUser)
+        End Sub
+    End Class
+
+    Partial Public Class CDiffieHellman2
+        ''' <summary>The four Diffie-Hellman group choices of an IPsec rule.</summary>
+        Public Sub New()
+            For i As Integer = 1 To 4
+                DiffieHellmanList.Add(New Network.CDiffieHellman)
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
+    Partial Public Class CDpwsExtensionSetting
+        ''' <summary>The three proxies.</summary>
+        Public Sub New()
+            For i As Integer = 1 To 3
+                ProxySettingList.Add(New CProxySetting)
+            Next
+        End Sub
+    End Class
+
+    Partial Public Class COpenapiAppSetting
+        ''' <summary>The six application groups.</summary>
+        Public Sub New()
+            For i As Integer = 1 To 6
+                OpenapiAppGroupList.Add(New COpenapiAppGroup)
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
+    Partial Public Class CInputUnit
+        ''' <summary>The device's twenty paper trays.</summary>
+        Public Sub New()
+            For i As Integer = 1 To 20
+                TrayList.Add(New CTray)
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box
+    Partial Public Class CUserBoxList
+        ''' <summary>The boxes of one department; Nothing when it has none.</summary>
+        Public Function ItemByTrackID(ByVal trackId As String) As CUserBoxList
+            Dim ret As New CUserBoxList
+            For Each b As CBoxInfo In List
+                If b IsNot Nothing AndAlso b.TrackID = trackId Then ret.Add(b)
+            Next
+            If ret.Count = 0 Then Return Nothing
+            Return ret
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
+    Partial Public Class CUserInfoCollection
+        ''' <summary>The user with this authentication number; Nothing when there is none.</summary>
+        Public Function ItemByAuthNo(ByVal authNo As Integer) As CUserInfo
+            For Each u As CUserInfo In List
+                Dim n As Integer
+                If u IsNot Nothing AndAlso Integer.TryParse(u.AuthUserSetting.AuthNo, n) AndAlso n = authNo Then Return u
+            Next
+            Return Nothing
         End Function
     End Class
 End Namespace

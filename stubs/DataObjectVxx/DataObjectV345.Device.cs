@@ -21,7 +21,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV345.Device
     [global::System.Serializable]
     public partial class CAuthentication
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CAuthSetting();
         public global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CUserInfoCollection();
         public global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CTrackInfoCollection();
     }
@@ -61,7 +61,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV345.Device
     [global::System.Serializable]
     public partial class CDiscriminationCode
     {
-        public object DiscriminationCode { get; set; }
+        public string DiscriminationCode { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase
@@ -87,7 +87,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV345.Device
     public partial class CPermanentSetting
     {
         public global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.CAuthDeviceSetting();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV34.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV34.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV345.Device.AdminSetting.Permanent.CReferLicenceSetting();
     }
     [global::System.Serializable]
     public partial class CSsfc

@@ -45,7 +45,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV41.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserAndTrack
     {
-        public string ColorManage { get; set; } = "";
+        public object ColorManage { get; set; }
     }
     [global::System.Serializable]
     public partial class CUserInfo

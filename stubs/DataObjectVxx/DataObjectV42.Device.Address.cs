@@ -7,7 +7,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address
     public partial class CAbbr
     {
         public global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address.CSendConfiguration();
     }
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
@@ -35,7 +35,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address.CSendConfiguration();
         public global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
@@ -43,6 +43,11 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address
     {
         public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CSendConfiguration
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CAddressInfo();
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
+            Delete,
             New,
             Del,
         }

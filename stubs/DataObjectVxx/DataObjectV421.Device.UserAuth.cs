@@ -7,8 +7,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV421.Device.UserAuth
     public partial class CAuthAndPrintSetting
     {
         public string AuthAndPrintAction { get; set; } = "";
-        public string PublicUserJob { get; set; } = "";
-        public string AuthDefaultAction { get; set; } = "";
+        public object PublicUserJob { get; set; }
+        public object AuthDefaultAction { get; set; }
         public object AuthAndPrintEnable { get; set; }
     }
     [global::System.Serializable]
@@ -54,7 +54,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV421.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserAndTrack
     {
-        public string ColorManage { get; set; } = "";
+        public object ColorManage { get; set; }
     }
     [global::System.Serializable]
     public partial class CUserInfo

@@ -18,19 +18,25 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address
         public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CAbbr value) { return List.Add(value); }
     }
     [global::System.Serializable]
+    public partial class CAddressInfo
+    {
+        public string SmimeData { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CSmimeSetting SmimeSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CSmimeSetting();
+    }
+    [global::System.Serializable]
     public partial class CGroupAbbr
     {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public object Language { get; set; }
         public object Furigana { get; set; }
-        public object SearchKey { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.stringCollection AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.stringCollection();
-        public object WellUse { get; set; }
+        public object SearchKey { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CReferLicence();
+        public object WellUse { get; set; }
         public string Model { get; set; } = "";
         public string SendGroup { get; set; } = "";
         public string Name { get; set; } = "";
         public string GroupAbbrNo { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
@@ -66,7 +72,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address
     [global::System.Serializable]
     public partial class CSendConfiguration
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAddressInfo();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CAddressInfo();
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -41,8 +41,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
@@ -71,7 +71,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address
     [global::System.Serializable]
     public partial class CSmimeSetting
     {
-        public object CertData { get; set; }
+        public byte[] CertData { get; set; }
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
+            Delete,
             Sending,
             Del,
         }

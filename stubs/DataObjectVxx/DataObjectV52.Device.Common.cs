@@ -8,10 +8,10 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV52.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
-            Del,
+            Delete,
             ADD,
+            Del,
         }
     }
 }

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV521.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
+            Delete,
             Del,
         }
     }

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV53.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
+            Delete,
             Del,
             Modify,
         }

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV60.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             AddAuthenticationServer,
+            Delete,
             Del,
             FlagOn,
         }

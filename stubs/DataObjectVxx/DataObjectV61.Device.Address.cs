@@ -13,25 +13,9 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address
         public global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
-    public partial class CAddressInfo
-    {
-        public string SmimeData { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CSmimeSetting SmimeSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CSmimeSetting();
-    }
-    [global::System.Serializable]
-    public partial class CCommLine
-    {
-        public string CommLine { get; set; } = "";
-    }
-    [global::System.Serializable]
-    public partial class CFaxCommonMode
-    {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CCommLine CommLine { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CCommLine();
-    }
-    [global::System.Serializable]
     public partial class CFaxConfiguration
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CFaxCommonMode FaxCommonMode { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CFaxCommonMode();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV611.Device.Address.CFaxCommonMode FaxCommonMode { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV611.Device.Address.CFaxCommonMode();
     }
     [global::System.Serializable]
     public partial class CGroupAbbr
@@ -58,12 +42,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address
     [global::System.Serializable]
     public partial class CSendConfiguration
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CAddressInfo();
-    }
-    [global::System.Serializable]
-    public partial class CSmimeSetting
-    {
-        public object CertData { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV611.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV611.Device.Address.CAddressInfo();
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -72,7 +72,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV611.Device
     [global::System.Serializable]
     public partial class CDiscriminationCode
     {
-        public object DiscriminationCode { get; set; }
+        public string DiscriminationCode { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase

@@ -9,8 +9,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV613.Device.Common
         public enum EEditFlag
         {
             Delete,
-            Del,
             AddAuthenticationServer,
+            Del,
             Edit,
         }
     }

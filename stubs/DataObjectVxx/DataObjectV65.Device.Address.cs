@@ -94,7 +94,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV65.Device.Address
     [global::System.Serializable]
     public partial class CSmimeSetting
     {
-        public object CertData { get; set; }
+        public byte[] CertData { get; set; }
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -9,8 +9,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV66.Device.Common
         public enum EEditFlag
         {
             Delete,
-            Del,
             AddAuthenticationServer,
+            Del,
             Edited,
         }
     }

@@ -22,7 +22,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV66s.Device
     [global::System.Serializable]
     public partial class CAuthentication
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CAuthSetting();
         public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CUserInfoCollection();
         public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CTrackInfoCollection();
     }
@@ -72,7 +72,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV66s.Device
     [global::System.Serializable]
     public partial class CDiscriminationCode
     {
-        public object DiscriminationCode { get; set; }
+        public string DiscriminationCode { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase
@@ -105,7 +105,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV66s.Device
     public partial class CPermanentSetting
     {
         public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAuthDeviceSetting();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.AdminSetting.Permanent.CReferLicenceSetting();
     }
     [global::System.Serializable]
     public partial class CSsfc

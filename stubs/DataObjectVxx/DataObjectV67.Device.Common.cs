@@ -9,8 +9,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV67.Device.Common
         public enum EEditFlag
         {
             Delete,
-            Del,
             AddAuthenticationServer,
+            Del,
         }
     }
 }

@@ -30,7 +30,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV67.Device.UserAuth.Parameter
     [global::System.Serializable]
     public partial class CUserReferLicenceGroup
     {
-        public object ReferGroupNo { get; set; }
+        public string ReferGroupNo { get; set; } = "";
         public object Enable { get; set; }
     }
     [global::System.Serializable]

@@ -10,8 +10,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV70.Device.Common
         {
             Delete,
             Update,
-            Del,
             AddAuthenticationServer,
+            Del,
         }
     }
 }

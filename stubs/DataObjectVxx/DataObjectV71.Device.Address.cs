@@ -7,36 +7,31 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address
     public partial class CAbbr
     {
         public object Language { get; set; }
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CFaxConfiguration();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CSendConfiguration();
         public object Furigana { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-    }
-    [global::System.Serializable]
-    public partial class CFaxConfiguration
-    {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxCommonMode FaxCommonMode { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxCommonMode();
     }
     [global::System.Serializable]
     public partial class CGroupAbbr
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public object Language { get; set; }
         public object Furigana { get; set; }
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.stringCollection AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.stringCollection();
         public object SearchKey { get; set; }
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CReferLicence();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.stringCollection AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.stringCollection();
         public object WellUse { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CReferLicence();
         public string Model { get; set; } = "";
         public string SendGroup { get; set; } = "";
         public string Name { get; set; } = "";
         public string GroupAbbrNo { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CFaxConfiguration();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CFaxConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CSendConfiguration();
         public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
@@ -45,11 +40,6 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address
         public object UseReferLicence { get; set; }
         public string ReferPossibleLevel { get; set; } = "";
         public object ReferGroupNo { get; set; }
-    }
-    [global::System.Serializable]
-    public partial class CSendConfiguration
-    {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CAddressInfo();
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -9,8 +9,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV716.Device.Common
         public enum EEditFlag
         {
             Delete,
-            Del,
             change,
+            Del,
         }
     }
 }

@@ -75,7 +75,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV716.Device
     [global::System.Serializable]
     public partial class CDiscriminationCode
     {
-        public object DiscriminationCode { get; set; }
+        public string DiscriminationCode { get; set; } = "";
     }
     [global::System.Serializable]
     public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase
@@ -138,7 +138,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV716.Device
     public partial class CPermanentSetting
     {
         public global::DRADEVIO.bt.psa.v4.DataObjectV716.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV716.Device.CAuthDeviceSetting();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV716.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV716.Device.AdminSetting.Permanent.CReferLicenceSetting();
     }
     [global::System.Serializable]
     public partial class CSsfc

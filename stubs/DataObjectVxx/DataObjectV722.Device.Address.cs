@@ -63,9 +63,9 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address.CFaxConfiguration();
         public global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV722.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
@@ -94,7 +94,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV722.Device.Address
     [global::System.Serializable]
     public partial class CSmimeSetting
     {
-        public object CertData { get; set; }
+        public byte[] CertData { get; set; }
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -8,8 +8,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV722.Device.Common
     {
         public enum EEditFlag
         {
-            Delete,
             Set,
+            Delete,
             Del,
         }
     }

@@ -10,8 +10,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV74.Device.Common
         {
             Delete,
             Changed,
-            Del,
             AddAuthenticationServer,
+            Del,
         }
     }
 }

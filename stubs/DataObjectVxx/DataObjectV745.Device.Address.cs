@@ -48,11 +48,11 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address
         public global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address.stringCollection AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address.stringCollection();
         public string Model { get; set; } = "";
         public global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address.CReferLicence();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public object Language { get; set; }
         public object Furigana { get; set; }
         public object SearchKey { get; set; }
         public object WellUse { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV745.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
@@ -94,7 +94,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV745.Device.Address
     [global::System.Serializable]
     public partial class CSmimeSetting
     {
-        public object CertData { get; set; }
+        public byte[] CertData { get; set; }
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

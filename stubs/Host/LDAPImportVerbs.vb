@@ -70,7 +70,7 @@ Namespace Host
             Console.WriteLine("LimitListSelect: " & result.LimitListSelect.ToString())
             If result.ServerAddress <> "" Then Console.WriteLine("ServerAddress: " & result.ServerAddress)
             For Each entries In {result.DeviceData.AbbrCollection, result.DeviceData.UserCollection, result.DeviceData.TrackCollection}
-                For Each entry As Hashtable In entries
+                For Each entry As System.Collections.Hashtable In entries
                     Console.WriteLine(String.Join("  ", entry.Keys.Cast(Of Object)().OrderBy(Function(k) CInt(k)).
                         Select(Function(k) k.ToString() & "=" & If(TypeOf entry(k) Is Byte(), CType(entry(k), Byte()).Length & " bytes", Convert.ToString(entry(k))))))
                 Next

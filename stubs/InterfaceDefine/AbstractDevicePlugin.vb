@@ -64,6 +64,9 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
         Public MustOverride Function GetConfirmAdminWithoutGuiTask() As IExecutableTask
         Public MustOverride Function GetBulkCopySourceDeviceLoadTask(ByVal LogFileName As String) As IExecutableTask
         Public MustOverride Function GetBulkCopyDestinationConfirm(ByVal LogFileName As String) As IExecutableTask
+        Public MustOverride Function GetBulkCopyWriteTask(ByVal _device As DRADEVIO.bt.psa.v2.DataObject.CDevice, ByVal LogFileName As String) As IExecutableTask
+        Public MustOverride Function ConvertToV2DataFormat(ByVal fileName As String, ByVal cryptoKey As String) As DRADEVIO.bt.psa.v2.DataObject.CDevice
+        Public MustOverride Function ConvertToAllDataFormat(ByVal fileName As String, ByVal cryptoKey As String) As DRADEVIO.bt.psa.v2.DataObject.IDevice()
 
         ''' <summary>Which host functions the plugin offers; none unless the plugin says so.</summary>
         Public Overridable Function CanOperateFunctionEx(ByVal _func As CEnumDefine.EFunction, ByVal sysOid As String) As Boolean

@@ -64,6 +64,9 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
     Public Interface IExecutableTask
         Event NextProgress(ByVal percent As Double)
         Property DeviceManagementInfo As DeviceManagement.CDeviceManagementInfo
+        ''' <summary>The loaded device in the v2 format, and the same device in every format the plugin knows.</summary>
+        ReadOnly Property Device As DRADEVIO.bt.psa.v2.DataObject.CDevice
+        ReadOnly Property DeviceDataList As DRADEVIO.bt.psa.v2.DataObject.IDevice()
         Sub Execute()
     End Interface
 End Namespace

@@ -10,6 +10,8 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
         Public Property DoLoad As Boolean = True
         Public Property LoadOption As ELoadOption = ELoadOption.FunctionOnly
         Public Property LastAccessDate As DateTime = DateTime.MinValue
+        Public Property CanOperate As Boolean = True
+        Public Property DoWrite As Boolean = True
 
         Public Sub New()
         End Sub
@@ -100,8 +102,8 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 
     <Serializable()>
     Public Class CAccessPermission
-        Public Property UserName As String = ""
-        Public Property Permission As Boolean = True
+        Public Property FunctionKind As EFunction
+        Public Property HavePermission As Boolean = True
         Public Function Copy() As CAccessPermission
             Return CType(MemberwiseClone(), CAccessPermission)
         End Function
@@ -148,7 +150,8 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
         Public Property IsLocalFileManagement As Boolean
         Public Property LocalFileName As String = ""
         Public Property KeyIndex As Integer
-        Public Property IsSelected As Boolean
+        Public Property IsSelected1 As Boolean
+        Public Property IsSelected2 As Boolean
         Public Property ShowOnList As Boolean = True
         Public Property Status As Integer
         Public Property AccessLimitOn As Boolean

@@ -1,7 +1,8 @@
 ' Stand-in for the device behind the maker's SDK DRADEVIO.bt.psa.v4.SdkLibV719: each device's V719
 ' data is kept per address in files under one folder (environment variable DRADEVIO_DEVICE_FOLDER,
 ' default a folder "devices" beside the running program), so that what one run writes a later run
-' reads. A device never written starts from the data objects' defaults.
+' reads. A device never written starts from the data objects' defaults. Values are kept by member
+' name (CDataObjectUtil.ToValues), so a device file stays readable when the data objects grow.
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -48,7 +49,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Dim f As String = DataFile(hostAddress)
             If Not File.Exists(f) Then Return New CDevice
             Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
-                Return CType(New BinaryFormatter().Deserialize(fs), CDevice)
+                Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
             End Using
         End Function
 
@@ -56,7 +57,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
-                Call New BinaryFormatter().Serialize(fs, device)
+                Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(device))
             End Using
             If File.Exists(f) Then File.Delete(f)
             File.Move(f & ".tmp", f)

@@ -1,7 +1,8 @@
 ' Stand-in for the device behind the maker's SDK DRADEVIO.bt.psa.v4.SdkLibV751: each device's V751
 ' data is kept per address in files under one folder (environment variable DRADEVIO_DEVICE_FOLDER,
 ' default a folder "devices" beside the running program), so that what one run writes a later run
-' reads. A device never written starts from the data objects' defaults.
+' reads. A device never written starts from the data objects' defaults. The file holds the data's
+' values by member name (CDataObjectUtil.ToValues), so it stays readable when the data objects change.
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -48,7 +49,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Dim f As String = DataFile(hostAddress)
             If Not File.Exists(f) Then Return New CDevice
             Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
-                Return CType(New BinaryFormatter().Deserialize(fs), CDevice)
+                Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
             End Using
         End Function
 
@@ -56,7 +57,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
-                Call New BinaryFormatter().Serialize(fs, device)
+                Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(device))
             End Using
             If File.Exists(f) Then File.Delete(f)
             File.Move(f & ".tmp", f)
@@ -160,7 +161,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Return stored
         End Function
 
-        Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "Number", "ID", "Id", "BoxID", "UserName", "Name"}
+        Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "ContentNo", "SubjectNo", "Number", "ID", "Id", "BoxID", "UserName", "Name"}
 
         Private Shared Function KeyOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing

@@ -12,7 +12,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
     ''' <summary>
     ''' Loads the source device of a bulk copy (login with the management info's admin password,
     ''' then a read) and keeps what it read as the bulk-copy source under the data folder
-    ''' (BulkCopySource\&lt;address&gt;.dat), where the copy to the other devices takes it from.
+    ''' (BulkCopySource\&lt;address&gt;.dat, its values by member name), where the copy to the other devices takes it from.
     ''' </summary>
     Public Class CBulkCopySourceDeviceLoadTask
         Implements IExecutableTask
@@ -43,9 +43,21 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
             End Get
         End Property
 
-        Public ReadOnly Property Device As CDevice
+        ''' <summary>The loaded device in the v2 format (its data converted by same-named members).</summary>
+        Public ReadOnly Property Device As DRADEVIO.bt.psa.v2.DataObject.CDevice Implements IExecutableTask.Device
             Get
-                Return m_Sequence.Device
+                If m_Sequence.Device Is Nothing Then Return Nothing
+                Dim v20 As DRADEVIO.bt.psa.v2.DataObject.CDevice = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DeviceToV20(m_Sequence.Device)
+                v20.DeviceDataB02 = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DataDataToV20(m_Sequence.Device.DeviceDataB02, Nothing)
+                Return v20
+            End Get
+        End Property
+
+        ''' <summary>The loaded device in the formats a copy takes it from: the V751 device itself.</summary>
+        Public ReadOnly Property DeviceDataList As DRADEVIO.bt.psa.v2.DataObject.IDevice() Implements IExecutableTask.DeviceDataList
+            Get
+                If m_Sequence.Device Is Nothing Then Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {}
+                Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {m_Sequence.Device}
             End Get
         End Property
 
@@ -68,7 +80,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
             If m_Sequence.ExecuteResult Then
                 Directory.CreateDirectory(Path.GetDirectoryName(SourceFileName))
                 Using fs As New FileStream(SourceFileName, FileMode.Create, FileAccess.Write)
-                    Call New BinaryFormatter().Serialize(fs, m_Sequence.Device)
+                    Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(m_Sequence.Device))
                 End Using
             End If
         End Sub

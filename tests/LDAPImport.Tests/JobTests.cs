@@ -77,6 +77,7 @@ namespace LDAPImport.Tests
             finally
             {
                 Registry.CurrentUser.DeleteSubKeyTree(path, false);
+                Slapd.DeleteIfEmpty(@"SOFTWARE\DRADEVIO.Tests");
             }
         }
 

@@ -35,14 +35,14 @@ namespace LDAPImport.Tests
                 "objectclass ( 1.3.6.1.4.1.99999.2.1 NAME 'departmentHolder' AUXILIARY MAY department )\n");
             File.WriteAllText(Path.Combine(myDir, "slapd.conf"), string.Join("\n",
                 "include /etc/ldap/schema/core.schema", "include /etc/ldap/schema/cosine.schema", "include /etc/ldap/schema/inetorgperson.schema",
-                "include " + Path.Combine(myDir, "ext.schema"), "modulepath /usr/lib/ldap", "moduleload back_mdb",
+                "include " + Path.Combine(myDir, "ext.schema"), "moduleload back_mdb",
                 "database mdb", "suffix \"" + Base + "\"", "rootdn \"cn=admin," + Base + "\"", "rootpw secret",
                 "directory " + Path.Combine(myDir, "db"), "maxsize 10485760", ""));
             TcpListener probe = new TcpListener(IPAddress.Loopback, 0);
             probe.Start();
             Port = ((IPEndPoint)probe.LocalEndpoint).Port;
             probe.Stop();
-            mySlapd = Process.Start(new ProcessStartInfo("/usr/sbin/slapd", "-f " + Path.Combine(myDir, "slapd.conf") + " -h ldap://127.0.0.1:" + Port + "/ -d 0")
+            mySlapd = Process.Start(new ProcessStartInfo(File.Exists("/usr/sbin/slapd") ? "/usr/sbin/slapd" : "slapd", "-f " + Path.Combine(myDir, "slapd.conf") + " -h ldap://127.0.0.1:" + Port + "/ -d 0")
             { UseShellExecute = false, RedirectStandardError = true, RedirectStandardOutput = true });
             for (int i = 0; ; i++)
             {
@@ -72,10 +72,21 @@ namespace LDAPImport.Tests
                 .ProviderInfoAdd(new CProviderDataInfo { DirName = "Example", ServerAddress = "127.0.0.1", PortNumber = Port.ToString(), SerchRoot = Base });
         }
 
+        /// <summary>Removes the tests' registry key once no test path is left under it.</summary>
+        internal static void DeleteIfEmpty(string path)
+        {
+            using (RegistryKey key = Registry.CurrentUser.OpenSubKey(path))
+            {
+                if (key == null || key.SubKeyCount > 0 || key.ValueCount > 0) return;
+            }
+            Registry.CurrentUser.DeleteSubKey(path, false);
+        }
+
         public void Dispose()
         {
             try { mySlapd.Kill(); mySlapd.WaitForExit(5000); } catch (InvalidOperationException) { }
             Registry.CurrentUser.DeleteSubKeyTree(RegistryPath, false);
+            DeleteIfEmpty(@"SOFTWARE\DRADEVIO.Tests");
             Directory.Delete(myDir, true);
         }
     }

@@ -201,3 +201,30 @@ Public Class DefineExecuteTests
     End Sub
 
 End Class
+
+''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>
+Public Class DefineIpv6Tests
+
+    <Fact>
+    Public Sub Ipv6AddressesAndPrefixAreChecked()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objIpv6 As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpv6Address
+        objIpv6.GlobalAddress = "2001:db8::1"
+        objIpv6.PrefixLength = "64"
+        objIpv6.GatewayAddress = "fe80::1"
+        Assert.True(Validater.Executes(objIpv6))
+
+        objIpv6.GlobalAddress = "2001:db8::g1"
+        objIpv6.PrefixLength = "129"
+        Assert.False(Validater.Executes(objIpv6))
+        Assert.Equal(2, Validater.ErrorLists.Count)
+        Dim objAddress = DirectCast(Validater.ErrorLists(0), ErrorListItem)
+        Assert.Equal(Fixed.TCPIP_GENERAL_IPV6.TcpipIpv6Address_GlobalAddress, objAddress.ErrorItem_TCPIP_GENERAL_IPV6)
+        Assert.Equal(Fixed.ERR_STATUS.FormatPattern, objAddress.ErrorStatus)
+        Dim objPrefix = DirectCast(Validater.ErrorLists(1), ErrorListItem)
+        Assert.Equal(Fixed.TCPIP_GENERAL_IPV6.TcpipIpv6Address_PrefixLength, objPrefix.ErrorItem_TCPIP_GENERAL_IPV6)
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, objPrefix.ErrorStatus)
+        Assert.Equal(Fixed.CATEGORY.TCPIP_GENERAL_IPV6, objPrefix.ErrorCatecory)
+    End Sub
+
+End Class

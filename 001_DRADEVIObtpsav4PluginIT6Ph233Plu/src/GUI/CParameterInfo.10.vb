@@ -456,7 +456,7 @@ Partial Public Class CParameterInfo
         myTrackListColumn = CTrack.CreateListColumns(IsTrackTypePassword(objDeviceInfo), blnIsMonoMachine)
         ' myServerGroupInfoColumn and myServerGroupInfoListColumn (set further down) come from the
         ' same builder.
-        myServerGroupInfoColumn = CServerGroupInfo.CreateListColumns()
+        myServerGroupInfoColumn = Utility.CServerGroupInfo.CreateListColumns()
         myUserListColumn = CUser.CreateListColumns(blnIsMonoMachine, objDeviceInfo.IsSparrow_1_2_SFP_Device, objDeviceInfo.IsSparrowBK_SFP_0)
         myAbbrListColumn = CAbbr.CreateListColumns()
         myGroupAbbrListColumn = CGroupAbbr.CreateListColumns()
@@ -483,7 +483,7 @@ Partial Public Class CParameterInfo
         myICCServerGroupServerInfoListColumn = CAuthICCServerGroupServerInfo.CreateListColumns
         mySimpleServerGroupInfoListColumn = CAuthSimpleServerGroupInfo.CreateListColumns
         mySimpleServerGroupServerInfoListColumn = CAuthSimpleServerGroupServerInfo.CreateListColumns
-        myServerGroupInfoListColumn = CServerGroupInfo.CreateListColumns
+        myServerGroupInfoListColumn = Utility.CServerGroupInfo.CreateListColumns
         myPageNameListColumn = CSubjectContent.CreateListPageNameColumns()
         myAddressRangeListColumn = CAddressRange.CreateListColumns()
 

@@ -63,11 +63,11 @@ Public Class CFormUtility
                                     ByVal objFormSizeType As FormSizeType, _
                                     ByVal objAcceptButton As Button, _
                                     ByVal objCancelButton As Button, _
-                                    ByVal objWizardBackButton As Button, _
-                                    ByVal objToolTip As ToolTip, _
-                                    ByVal objHelpProvider As HelpProvider, _
-                                    ByVal strHelpFolderPath As String, _
-                                    ByVal bCloseButtonEnabled As Boolean, _
+                                    Optional ByVal objWizardBackButton As Button = Nothing, _
+                                    Optional ByVal objToolTip As ToolTip = Nothing, _
+                                    Optional ByVal objHelpProvider As HelpProvider = Nothing, _
+                                    Optional ByVal strHelpFolderPath As String = "", _
+                                    Optional ByVal bCloseButtonEnabled As Boolean = True, _
                                     Optional ByVal bShowInTaskBar As Boolean = False, _
                                     Optional ByVal bSetMinimumSize As Boolean = True)
 

@@ -28,7 +28,7 @@ Namespace Library
         ''' <summary>
         ''' エラー表示(詳細後置): the detail (e.g. the validator's format pattern) follows the text.
         ''' </summary>
-        Public Function ShowErrorMsgBackDetail(ByVal strKey As String, ByVal strDetail As String) As DialogResult
+        Public Function ShowErrorMsgBackDetail(ByVal strKey As String, Optional ByVal strDetail As String = "") As DialogResult
             Dim strText As String = CResource.GetResource(strKey, "", strKey)
             If strDetail <> "" Then
                 strText &= " " & strDetail
@@ -39,7 +39,7 @@ Namespace Library
         ''' <summary>
         ''' エラー表示(文言指定): the message is already composed by the caller.
         ''' </summary>
-        Public Function ShowErrorMsgJapanese(ByVal strMessage As String, ByVal strDetail As String) As DialogResult
+        Public Function ShowErrorMsgJapanese(ByVal strMessage As String, Optional ByVal strDetail As String = "") As DialogResult
             Return Show(Nothing, JoinDetail(strMessage, strDetail), MessageBoxButtons.OK, MessageBoxIcon.Error, True)
         End Function
 

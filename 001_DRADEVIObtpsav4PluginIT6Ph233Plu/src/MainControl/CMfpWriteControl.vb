@@ -169,7 +169,7 @@ Namespace MainControl
             ' Authentication settings are converted only when they were not edited.
             Select Case target.DeviceData.Authentication.AuthSetting.EditFlag
                 Case CEnumDefine.EEditFlag.No_Edit
-                    Call CAuthSetting.UpdateSmbData(target.DeviceData.Authentication.AuthSetting)
+                    Call Utility.CAuthSetting.UpdateSmbData(target.DeviceData.Authentication.AuthSetting)
             End Select
 
             ' Windows network settings are converted only when that function was loaded, and only
@@ -193,7 +193,7 @@ Namespace MainControl
             Next
             Select Case target.DeviceDataVLAN.Authentication.AuthSetting.EditFlag
                 Case CEnumDefine.EEditFlag.No_Edit
-                    Call CAuthSetting.UpdateSmbData(target.DeviceDataVLAN.Authentication.AuthSetting)
+                    Call Utility.CAuthSetting.UpdateSmbData(target.DeviceDataVLAN.Authentication.AuthSetting)
             End Select
         End Sub
 

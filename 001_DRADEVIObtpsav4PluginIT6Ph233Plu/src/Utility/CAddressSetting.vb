@@ -28,7 +28,7 @@ Public Class CAddressSetting
     ''' <param name="objAbbrCollection">[in,out] ƒAƒuƒŠƒXƒgîñƒRƒŒƒNƒVƒ‡ƒ“</param>
     Private Overloads Shared Sub AllClearAbbr(ByVal objAbbrCollection As CAbbrCollection, ByVal objAbbrOriginalCollection As CAbbrCollection)
         Dim i As Integer = 0
-        For Each objAbbr As CAbbr In objAbbrCollection
+        For Each objAbbr As DataObjectV751.Device.Address.CAbbr In objAbbrCollection
             ' Items that are neither in error nor registered are left unchanged.
             If objAbbr.IsError Then
                 objAbbr.SetDefault(False)
@@ -63,7 +63,7 @@ Public Class CAddressSetting
     Private Overloads Shared Sub AllClearGroupAbbr(ByVal objGroupAbbrCollection As CGroupAbbrCollection, ByVal objGroupAbbrOriginalCollection As CGroupAbbrCollection)
         ' Same rules as AllClearAbbr, with entries paired by position.
         Dim i As Integer = 0
-        For Each objGroupAbbr As CGroupAbbr In objGroupAbbrCollection
+        For Each objGroupAbbr As DataObjectV751.Device.Address.CGroupAbbr In objGroupAbbrCollection
             If objGroupAbbr.IsError Then
                 objGroupAbbr.SetDefault(False)
                 If objGroupAbbrOriginalCollection(i).IsEntry Then
@@ -90,7 +90,7 @@ Public Class CAddressSetting
     Private Overloads Shared Sub AllClearProgramKey(ByVal objProgramKeyCollection As CProgramKeyCollection, ByVal objProgramKeyOriginalCollection As CProgramKeyCollection)
         ' Same rules as AllClearAbbr, with entries paired by position.
         Dim i As Integer = 0
-        For Each objProgramKey As CProgramKey In objProgramKeyCollection
+        For Each objProgramKey As DataObjectV751.Device.Address.CProgramKey In objProgramKeyCollection
             If objProgramKey.IsError Then
                 objProgramKey.SetDefault(False)
                 If objProgramKeyOriginalCollection(i).IsEntry Then

@@ -18,11 +18,11 @@ Namespace Utility
 		Public Const SUBITEM_NAME As Integer = 2 '名称
 		Public Const SUBITEM_SERVER_TYPE As Integer = 3 'サーバー種別
 
-		Public Shared Function IsEdited(ByVal objServerSetting As CAuthSetting) As Boolean
+		Public Shared Function IsEdited(ByVal objServerSetting As DataObjectV751.Device.UserAuth.CAuthSetting) As Boolean
 			Return objServerSetting.IsServerEdited()
 		End Function
 
-		Public Shared Function IsError(ByVal objServerSetting As CAuthSetting) As Boolean
+		Public Shared Function IsError(ByVal objServerSetting As DataObjectV751.Device.UserAuth.CAuthSetting) As Boolean
 			Return objServerSetting.IsServerError()
 		End Function
 

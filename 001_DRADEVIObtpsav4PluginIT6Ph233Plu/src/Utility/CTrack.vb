@@ -19,7 +19,7 @@ Public Class CTrack
     ''' strErrorResource is "" on success. Only a duplicate sets ModifyAndError, so the caller can
     ''' tell that case from the other failures.
     ''' </summary>
-    Public Shared Function Validator(ByVal objAuthSetting As CAuthSetting, _
+    Public Shared Function Validator(ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                     ByVal objSecurity As CSecurity, _
                                     ByRef objTrackInfo As CTrackInfo, _
                                     ByVal intListIndex As Integer, _
@@ -71,7 +71,7 @@ Public Class CTrack
     ''' Only tracks flagged Add are normalised and validated. The error resource is discarded, so
     ''' the outcome is recorded only in each track's EditFlag.
     ''' </summary>
-    Public Shared Sub ImportDataValidator(ByVal objAuthSetting As CAuthSetting, _
+    Public Shared Sub ImportDataValidator(ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                           ByVal objSecurity As CSecurity, _
                             ByVal objTrackCollection As CTrackInfoCollection, _
                             ByVal IsMonochrome As Boolean)
@@ -93,7 +93,7 @@ Public Class CTrack
     ''' Normalises every track's limits, then revalidates each track that is not deleted and sets
     ''' its EditFlag against the original collection.
     ''' </summary>
-    Public Shared Sub AllValidator(ByVal objAuthSetting As CAuthSetting, _
+    Public Shared Sub AllValidator(ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                    ByVal objSecurity As CSecurity, _
                                    ByVal objTrackCollection As CTrackInfoCollection, _
                                    ByVal objOriginalTrackCollection As CTrackInfoCollection, _

@@ -59,7 +59,7 @@ Namespace Utility
         ''' <remarks></remarks>
         Public Shared Function Validator(ByRef objUserInfo As DataObjectV751.Device.UserAuth.CUserInfo, _
                                         ByVal objSecurity As CSecurity, _
-                                        ByVal objAuthSetting As CAuthSetting, _
+                                        ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                         ByVal intListIndex As Integer, _
                                         ByVal objUserCollection As CUserInfoCollection, _
                                         ByVal objTrackCollection As CTrackInfoCollection, _
@@ -400,7 +400,7 @@ Namespace Utility
         ''' </summary>
         Public Shared Sub ImportDataValidator(ByVal objUserCollection As CUserInfoCollection, _
                                                ByVal objSecurity As CSecurity, _
-                                               ByVal objAuthSetting As CAuthSetting, _
+                                               ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                                ByVal objTrackCollection As CTrackInfoCollection, _
                                                ByVal blnDoTrackSetting As Boolean, _
                                                ByVal objDeviceInfo As CAuthDeviceSetting, _
@@ -434,7 +434,7 @@ Namespace Utility
         ''' <remarks></remarks>
         Public Shared Sub AllValidator(ByVal objUserCollection As CUserInfoCollection, _
                                         ByVal objSecurity As CSecurity, _
-                                        ByVal objAuthSetting As CAuthSetting, _
+                                        ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, _
                                         ByVal objTrackCollection As CTrackInfoCollection, _
                                         ByVal blnDoTrackSetting As Boolean, _
                                         ByVal objDeviceInfo As CAuthDeviceSetting, _
@@ -459,7 +459,7 @@ Namespace Utility
         ''' Deleted rows are skipped. Rows that pass get a flag derived by comparison with
         ''' objOriginalUserCollection.
         ''' </summary>
-        Public Shared Sub AllValidator(ByVal objAuthSetting As CAuthSetting, ByVal objSecurity As CSecurity, ByVal objTrackCollection As CTrackInfoCollection, ByVal blnDoTrackSetting As Boolean, _
+        Public Shared Sub AllValidator(ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting, ByVal objSecurity As CSecurity, ByVal objTrackCollection As CTrackInfoCollection, ByVal blnDoTrackSetting As Boolean, _
                                        ByVal objUserCollection As CUserInfoCollection, ByVal objOriginalUserCollection As CUserInfoCollection, ByVal objDeviceInfo As CAuthDeviceSetting, ByVal IsMonochrome As Boolean)
             Dim strError As String = ""
             Dim objUserInfo As CUserInfo
@@ -504,7 +504,7 @@ Namespace Utility
         Public Shared Function IsDuplicate(ByVal objUserInfo As CUserInfo, _
                                            ByVal intListIndex As Integer, _
                                            ByVal objUserDataCollection As CUserInfoCollection, _
-                                           ByVal objAuthSetting As CAuthSetting) As Boolean
+                                           ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting) As Boolean
             ' Under the "Server" auth type user names are never treated as duplicates. Otherwise
             ' the names must match exactly, and deleted rows and rows with blank names are
             ' ignored. Pass -1 to compare against all rows.
@@ -1454,7 +1454,7 @@ Namespace Utility
         '2019.04.11 Add Start ID modification for ITB-129,130
 
         Public Shared Function IsDuplicate_IcCard(ByVal objUserInfo As CUserInfo, ByVal intListIndex As Integer, ByVal objUserDataCollection As CUserInfoCollection, _
-                                                  ByVal objAuthSetting As CAuthSetting) As Boolean
+                                                  ByVal objAuthSetting As DataObjectV751.Device.UserAuth.CAuthSetting) As Boolean
             Dim IsUserDuplicate As Boolean = False
             For intLoopIndex As Integer = 0 To objUserDataCollection.Count - 1
                 If Not (intLoopIndex = intListIndex) Then

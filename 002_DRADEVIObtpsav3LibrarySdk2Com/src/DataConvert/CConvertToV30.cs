@@ -5,7 +5,6 @@ using System.Xml.Serialization;
 using DRADEVIO.bt.psa.v3.DataObjectV30;
 using DRADEVIO.bt.psa.v2.DataObjectV23;
 
-using ModelType = DRADEVIO.bt.psa.v3.DataObjectV30.Device.EnumTypeDefine.ModelTypeDefine;
 
 using CListBuddyConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Device.CListBuddyCollection;
 using CAbbrBuddyConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Device.CAbbrBuddyCollection;
@@ -22,10 +21,7 @@ using CProgramKeyDataConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Device.CProgramK
 using CConfigConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Device.CConfigCollection;
 using CConfigDataConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Device.CConfigData;
 
-using CCounterConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Counter.CPageCounterCollection;
-using CCounterDataConvert = DRADEVIO.bt.psa.v3.DataObjectV30.Counter.CPageCounterData;
 
-using DRADEVIO.bt.psa.v3.DataObjectInterface;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {

@@ -2,8 +2,6 @@ using System;
 using c = DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert;
 
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Authentication;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Authentication.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;

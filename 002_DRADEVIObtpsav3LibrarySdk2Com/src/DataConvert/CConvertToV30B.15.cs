@@ -3,11 +3,7 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.User;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Device;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Job;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Log;
 
 
 

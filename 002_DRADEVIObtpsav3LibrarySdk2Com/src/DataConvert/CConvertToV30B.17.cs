@@ -1,9 +1,4 @@
 using System;
-using DRADEVIO.bt.psa.v3.Library.Misc;
-using DRADEVIO.bt.psa.v3.Library.Log;
-using DRADEVIO.bt.psa.v3.DataConvert.DataConvert;
-using DRADEVIO.bt.psa.v3.DataConvert.DataConvert.Common;
-using DRADEVIO.bt.psa.v3.DataConvert.DataConvert.Device;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert;
 using DataObjectV70 = DRADEVIO.bt.psa.v4.DataObjectV70;
 

@@ -1,5 +1,4 @@
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.AuthDevice;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;

@@ -1,21 +1,18 @@
 using v42Device = DRADEVIO.bt.psa.v4.DataObjectV42.Device;
 using v42Address = DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address;
 using v42AdminSetteng = DRADEVIO.bt.psa.v4.DataObjectV42.Device.AdminSetting;
-using v42Authentication = DRADEVIO.bt.psa.v4.DataObjectV42.Device.Authentication;
 using v42Common = DRADEVIO.bt.psa.v4.DataObjectV42.Device.Common;
 using v42UserAuth = DRADEVIO.bt.psa.v4.DataObjectV42.Device.UserAuth;
 
 using v421Device = DRADEVIO.bt.psa.v4.DataObjectV421.Device;
 using v421Address = DRADEVIO.bt.psa.v4.DataObjectV421.Device.Address;
 using v421AdminSetteng = DRADEVIO.bt.psa.v4.DataObjectV421.Device.AdminSetting;
-using v421Authentication = DRADEVIO.bt.psa.v4.DataObjectV421.Device.Authentication;
 using v421Common = DRADEVIO.bt.psa.v4.DataObjectV421.Device.Common;
 using v421UserAuth = DRADEVIO.bt.psa.v4.DataObjectV421.Device.UserAuth;
 
 using v30BDevice = DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using v30BAddress = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using v30BAdminSetteng = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting;
-using v30BAuth = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Authentication;
 using v30BCommon = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using v30BUserAuth = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 

@@ -8,7 +8,6 @@ using v3Device = DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using v3Address = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using v3Auth = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using v3Common = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-using v3DeviceControl = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.DeviceControl;
 
 using V511sDevice = DRADEVIO.bt.psa.v4.DataObjectV511s.Device;
 using V511sAddress = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address;

@@ -2,9 +2,6 @@ using System;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Configuration;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Network;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Job;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {

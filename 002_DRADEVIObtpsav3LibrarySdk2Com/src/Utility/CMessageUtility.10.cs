@@ -6,8 +6,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
     using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData;
     using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
     using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-    using DRADEVIO.bt.psa.v3.SDKBaseLibrary;
-    using DRADEVIO.bt.psa.v3.SDKBaseLibrary.Enums;
 
     //***************************************************************/
     /**  CMessageUtilityクラス

@@ -5,7 +5,6 @@ using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.PackageData;
 using System.Collections;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.ExternalServer;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility

@@ -8,25 +8,8 @@ using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Scan.Parameter;
 using System.Xml.Serialization;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.InstalledOption;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.EmailSetting;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.ScanSetting;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AccessManagement.Parameter;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CopySetting;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.FaxSetting;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.NotificationSetting;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.PowerSaveSetting;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.UserBox;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AccessManagement.Permanent;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.InstalledOption.SecurityKit;
-using DRADEVIO.bt.psa.v3.library.AspString;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.EnhancedSecurity.Parameter;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.EnhancedSecurity;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.ForwardSetting;
-using DRADEVIO.bt.psa.v3.library.CrypTo;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 {

@@ -1,7 +1,6 @@
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
-using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
@@ -48,25 +47,25 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         // The snapshot is taken before every mode-specific field is cleared, and the switch then
         // restores only the fields for the current send mode.
         CAbbr cabbr = target.Copy();
-        target.SendConfiguration.AddressInfo.AbbrNo = (string) null;
-        target.SendConfiguration.AddressInfo.BoxMode = (string) null;
-        target.SendConfiguration.AddressInfo.EmailMode = (string) null;
-        target.SendConfiguration.AddressInfo.FaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.FtpServerMode = (string) null;
-        target.SendConfiguration.AddressInfo.GroupAbbrNo = (string) null;
-        target.SendConfiguration.AddressInfo.IfaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.IPAddressFaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.SipFaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.SmbMode = (string) null;
+        target.SendConfiguration.AddressInfo.AbbrNo = null;
+        target.SendConfiguration.AddressInfo.BoxMode = null;
+        target.SendConfiguration.AddressInfo.EmailMode = null;
+        target.SendConfiguration.AddressInfo.FaxMode = null;
+        target.SendConfiguration.AddressInfo.FtpServerMode = null;
+        target.SendConfiguration.AddressInfo.GroupAbbrNo = null;
+        target.SendConfiguration.AddressInfo.IfaxMode = null;
+        target.SendConfiguration.AddressInfo.IPAddressFaxMode = null;
+        target.SendConfiguration.AddressInfo.SipFaxMode = null;
+        target.SendConfiguration.AddressInfo.SmbMode = null;
         target.SendConfiguration.AddressInfo.IPFaxT38 = (CAbbr.CIPFaxT38) null;
         // This restore is overwritten with null after the switch.
         target.EnableCommunicationSetting = cabbr.EnableCommunicationSetting;
-        target.FaxConfiguration.FaxCommonMode = (string) null;
-        target.FaxConfiguration.FaxSendMode = (string) null;
-        target.FaxConfiguration.IfaxMode = (string) null;
+        target.FaxConfiguration.FaxCommonMode = null;
+        target.FaxConfiguration.FaxSendMode = null;
+        target.FaxConfiguration.IfaxMode = null;
         target.FaxConfiguration.NetworkFaxMode = (CAbbr.CFaxConfiguration.CNetworkFaxMode) null;
         target.SendConfiguration.NotificationMode = (CAbbr.CSendConfiguration.CNotificationMode) null;
-        target.SendConfiguration.EmailInfo = (string) null;
+        target.SendConfiguration.EmailInfo = null;
         switch (target.SendConfiguration.AddressInfo.SendMode)
         {
           case "Email":
@@ -113,19 +112,19 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             // SIP server method. A null TransmissionMethod throws, and the exception is swallowed.
             if (target.SendConfiguration.AddressInfo.IPFaxT38.TransmissionMethod.Equals("DirectMethod"))
             {
-              target.SendConfiguration.AddressInfo.IPFaxT38.SipServerMethod = (string) null;
+              target.SendConfiguration.AddressInfo.IPFaxT38.SipServerMethod = null;
               break;
             }
-            target.SendConfiguration.AddressInfo.IPFaxT38.DirectMethod = (string) null;
+            target.SendConfiguration.AddressInfo.IPFaxT38.DirectMethod = null;
             break;
         }
-        target.EnableCommunicationSetting = (string) null;
-        target.SendConfiguration.TargetAddressType = (string) null;
-        target.SendConfiguration.SendGroup = (string) null;
+        target.EnableCommunicationSetting = null;
+        target.SendConfiguration.TargetAddressType = null;
+        target.SendConfiguration.SendGroup = null;
         if (target.FaxConfiguration != null && target.FaxConfiguration.FaxCommonMode != null)
         {
-          target.FaxConfiguration.FaxCommonMode.InOutSide = (string) null;
-          target.FaxConfiguration.FaxCommonMode.NumberOfOriginal = (string) null;
+          target.FaxConfiguration.FaxCommonMode.InOutSide = null;
+          target.FaxConfiguration.FaxCommonMode.NumberOfOriginal = null;
           // On API 51, ECM off is allowed only together with V.34 off. On other versions, both
           // flags set forces V.34 back on, so the two are never off together.
           if (((Version) oapVersion).Major == 51)
@@ -196,27 +195,27 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
       {
         CVersionConvertUtility.updateBooleanData((object) target);
         CProgramKey cprogramKey = target.Copy();
-        target.SendConfiguration.AddressInfo.AbbrNo = (string) null;
-        target.SendConfiguration.AddressInfo.BoxMode = (string) null;
-        target.SendConfiguration.AddressInfo.EmailMode = (string) null;
-        target.SendConfiguration.AddressInfo.FaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.FtpServerMode = (string) null;
-        target.SendConfiguration.AddressInfo.GroupAbbrNo = (string) null;
-        target.SendConfiguration.AddressInfo.IfaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.IPAddressFaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.SipFaxMode = (string) null;
-        target.SendConfiguration.AddressInfo.SmbMode = (string) null;
+        target.SendConfiguration.AddressInfo.AbbrNo = null;
+        target.SendConfiguration.AddressInfo.BoxMode = null;
+        target.SendConfiguration.AddressInfo.EmailMode = null;
+        target.SendConfiguration.AddressInfo.FaxMode = null;
+        target.SendConfiguration.AddressInfo.FtpServerMode = null;
+        target.SendConfiguration.AddressInfo.GroupAbbrNo = null;
+        target.SendConfiguration.AddressInfo.IfaxMode = null;
+        target.SendConfiguration.AddressInfo.IPAddressFaxMode = null;
+        target.SendConfiguration.AddressInfo.SipFaxMode = null;
+        target.SendConfiguration.AddressInfo.SmbMode = null;
         target.SendConfiguration.AddressInfo.IPFaxT38 = (CProgramKey.CAddressInfo.CIPFaxT38) null;
         // The flags are written back as lower-case strings from their boolean accessors, so later
         // string tests see "true" or "false".
         target.EnableCommunicationSetting = cprogramKey.IsEnableCommunicationSetting.ToString().ToLower();
         target.EnableScanSetting = cprogramKey.IsEnableScanSetting.ToString().ToLower();
-        target.FaxConfiguration.FaxCommonMode = (string) null;
-        target.FaxConfiguration.FaxSendMode = (string) null;
-        target.FaxConfiguration.IfaxMode = (string) null;
+        target.FaxConfiguration.FaxCommonMode = null;
+        target.FaxConfiguration.FaxSendMode = null;
+        target.FaxConfiguration.IfaxMode = null;
         target.FaxConfiguration.NetworkFaxMode = (CProgramKey.CFaxConfiguration.CNetworkFaxMode) null;
-        target.SendConfiguration.NotificationMode = (string) null;
-        target.SendConfiguration.EmailInfo = (string) null;
+        target.SendConfiguration.NotificationMode = null;
+        target.SendConfiguration.EmailInfo = null;
         // API 51 always carries the communication settings.
         if (((Version) oapVersion).Major == 51)
           target.IsEnableCommunicationSetting = true;
@@ -295,8 +294,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         }
         if (target.FaxConfiguration != null && target.FaxConfiguration.FaxCommonMode != null)
         {
-          target.FaxConfiguration.FaxCommonMode.InOutSide = (string) null;
-          target.FaxConfiguration.FaxCommonMode.NumberOfOriginal = (string) null;
+          target.FaxConfiguration.FaxCommonMode.InOutSide = null;
+          target.FaxConfiguration.FaxCommonMode.NumberOfOriginal = null;
           if (((Version) oapVersion).Major == 51)
           {
             if (!target.FaxConfiguration.FaxCommonMode.IsV34ModemOFF && target.FaxConfiguration.FaxCommonMode.IsEcmOFF)
@@ -325,10 +324,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
           // clearSubObject nulls every public field. Only the fields assigned afterwards survive,
           // so a field added to the data object must also be copied here or it will be dropped.
           CVersionConvertUtility.clearSubObject((object) target.JobCommonConfiguration.JobInfo);
-          target.JobCommonConfiguration.JobInfo.ProofPrint = (string) null;
+          target.JobCommonConfiguration.JobInfo.ProofPrint = null;
           target.JobCommonConfiguration.JobInfo.JobName = cprogramKey.JobCommonConfiguration.JobInfo.JobName;
           CVersionConvertUtility.clearSubObject((object) target.JobCommonConfiguration.ColorInfo);
-          target.JobCommonConfiguration.ColorInfo.GlossMode = (string) null;
+          target.JobCommonConfiguration.ColorInfo.GlossMode = null;
           target.JobCommonConfiguration.ColorInfo.AutoInfo = cprogramKey.JobCommonConfiguration.ColorInfo.AutoInfo;
           target.JobCommonConfiguration.ColorInfo.Mode = cprogramKey.JobCommonConfiguration.ColorInfo.Mode;
           // API 51 does not keep full colour, so it is downgraded to grayscale.
@@ -348,8 +347,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
           if (CVersionConvertUtility.IsFaxAddress(target, faxAbbrList, faxGroupList))
           {
             CVersionConvertUtility.clearSubObject((object) target.ScanConfiguration);
-            target.ScanConfiguration.NegPosReverse = (string) null;
-            target.ScanConfiguration.Mirror = (string) null;
+            target.ScanConfiguration.NegPosReverse = null;
+            target.ScanConfiguration.Mirror = null;
             target.ScanConfiguration.DuplexMode = cprogramKey.ScanConfiguration.DuplexMode;
             target.ScanConfiguration.CoverAndDuplex = cprogramKey.ScanConfiguration.CoverAndDuplex;
             target.ScanConfiguration.DividedReading = cprogramKey.ScanConfiguration.DividedReading;
@@ -370,12 +369,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             if (target.ScanConfiguration.OriginalSize.AutoInfo.Equals("true"))
             {
               target.ScanConfiguration.OriginalSize.Dimension = (CProgramKey.CScanConfiguration.COriginalSize.CDimension) null;
-              target.ScanConfiguration.OriginalSize.SizeCode = (string) null;
-              target.ScanConfiguration.OriginalSize.FeedDirection = (string) null;
+              target.ScanConfiguration.OriginalSize.SizeCode = null;
+              target.ScanConfiguration.OriginalSize.FeedDirection = null;
             }
             target.ScanConfiguration.SpecialOriginModeType = cprogramKey.ScanConfiguration.SpecialOriginModeType;
             target.ScanConfiguration.Resolution = cprogramKey.ScanConfiguration.Resolution.Copy();
-            target.ScanConfiguration.Resolution.Dpi = (string) null;
+            target.ScanConfiguration.Resolution.Dpi = null;
             target.ScanConfiguration.FaxResolution = cprogramKey.ScanConfiguration.FaxResolution.Copy();
             target.ScanConfiguration.FileFormat = cprogramKey.ScanConfiguration.FileFormat;
             target.ScanConfiguration.PdfMergeType = cprogramKey.ScanConfiguration.PdfMergeType;
@@ -384,9 +383,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             target.ScanConfiguration.Bind = cprogramKey.ScanConfiguration.Bind.Copy();
             if (target.ScanConfiguration.Bind.AutoInfo.Equals("true"))
             {
-              target.ScanConfiguration.Bind.Direction = (string) null;
-              target.ScanConfiguration.Bind.Enable = (string) null;
-              target.ScanConfiguration.Bind.Value = (string) null;
+              target.ScanConfiguration.Bind.Direction = null;
+              target.ScanConfiguration.Bind.Enable = null;
+              target.ScanConfiguration.Bind.Value = null;
             }
             target.ScanConfiguration.BookCopy = cprogramKey.ScanConfiguration.BookCopy.Copy();
             target.ScanConfiguration.PageUnit = cprogramKey.ScanConfiguration.PageUnit;
@@ -445,7 +444,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             CVersionConvertUtility.clearSubObject((object) target.PrintConfiguration.TextPrintInfo.HeaderFooterStamp);
             target.PrintConfiguration.TextPrintInfo.HeaderFooterStamp.Enable = "Off";
           }
-          target.PrintConfiguration.TextPrintInfo.Numbering = (string) null;
+          target.PrintConfiguration.TextPrintInfo.Numbering = null;
         }
         else if (((Version) oapVersion).Major == 51)
         {
@@ -535,7 +534,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
       FieldInfo[] fields = type.GetFields();
       if (type.BaseType.Name.Equals("CollectionBase"))
         return;
-      string lower = (string) null;
+      string lower = null;
       object o = (object) null;
       try
       {

@@ -1,4 +1,3 @@
-using DRADEVIO.bt.psa.v3.DataObjectV30.Message;
 
 using DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common;
 using DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting;
@@ -8,10 +7,6 @@ using DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.Parameter;
 
 using DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30;
-using DRADEVIO.bt.psa.v3.DataObjectV30.Event;
-using DRADEVIO.bt.psa.v3.DataObjectV30.Device.Scan.Parameter;
-using DRADEVIO.bt.psa.v3.DataObjectV30.Device.InstallOption;
-using DRADEVIO.bt.psa.v3.DataObjectV30.Device.ShowMonitor;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 {

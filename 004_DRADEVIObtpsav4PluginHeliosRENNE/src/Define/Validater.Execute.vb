@@ -41,6 +41,12 @@ Namespace Define
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CAuthMode) As Boolean
             Return Valid.DevicePermanentSetting.AuthCashExpirationDateSetting.Valids(objCheckObject, DefAuth_CashExpirationDate)
         End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CAuthenticationServerInfo) As Boolean
+            Return Valid.UserAuth.AuthenticationServerInfo.Valid(objCheckObject, DefAuth_AuthSettingServerInfo)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CServerSetting, ByVal IsCheckServerReconnect As Boolean) As Boolean
+            Return Valid.UserAuth.AuthenticationServerInfo.Valid(objCheckObject, DefAuth_ServerSetting, IsCheckServerReconnect)
+        End Function
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CServerDownLimitSettingInfo, ByVal IsCheckServerDownLimitSettingInfo As Boolean) As Boolean
             Return Valid.UserAuth.ServerDownLimitSettingInfo.Valid(objCheckObject, IsCheckServerDownLimitSettingInfo)
         End Function
@@ -102,6 +108,24 @@ Namespace Define
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CTcpSocket, ByVal objDevice As V719.CDevice) As Boolean
             Return Valid.DeviceInfoDetail.TcpSocket.Valids(objCheckObject, DefDeviceInfoDetail_TcpSocket, objDevice)
         End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CTcpipGeneral) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.Valids(objCheckObject, DefDeviceInfoDetail_TcpipGeneral)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CIpv6Address) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.Valids(objCheckObject, DefDeviceInfoDetail_TcpipGeneral)
+        End Function
+        Public Shared Function ExecutesIpSecEnable(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CIpsec) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.IPSeceEnableValids(objCheckObject)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CIkeInfo) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.Valid(objCheckObject, DefDeviceInfoDetail_TcpipGeneral)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CIpsecSaInfo) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.Valids(objCheckObject, DefDeviceInfoDetail_TcpipGeneral)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CPfsInfo) As Boolean
+            Return Valid.DeviceInfoDetail.TcpipGeneral.Valid(objCheckObject, DefDeviceInfoDetail_TcpipGeneral)
+        End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CWindowsNetwork) As Boolean
             Return Valid.DeviceInfoDetail.WindowsNetwork.Valids(objCheckObject, DefDeviceInfoDetail_WindowsNetwork)
         End Function
@@ -126,6 +150,10 @@ Namespace Define
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting) As Boolean
             Return Valid.DeviceInfoDetail.DpwsExtensionSetting.Valids(objCheckObject, DefDeviceInfoDetail_WebService)
         End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CAndroidPanel) As Boolean
+            Return Valid.DevicePermanentSetting.AndroidPanel.Valids(objCheckObject, DefDevicePermanentSetting_AndroidPanel)
+        End Function
+
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CScan) As Boolean
             Return Valid.DevicePermanentSetting.Scan.Valid(objCheckObject, DefDevicePermanentSetting_Scan)
         End Function
@@ -139,6 +167,18 @@ Namespace Define
             Return Valid.DevicePermanentSetting.DateTime.Valids(objCheckObject, DefDevicePermanentSetting_DateTime)
         End Function
         ''' <summary>Fax: the definitions of the given fax market area are loaded first when they differ.</summary>
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CPermanentFax, ByVal FaxMarketArea As Object) As Boolean
+            If m_FaxMarketArea Is Nothing OrElse m_FaxMarketArea <> Convert.ToString(FaxMarketArea) Then
+                InitDevicePermanentSetting_Fax(FaxMarketArea)
+            End If
+            Return Valid.DevicePermanentSetting.Fax.Valids(objCheckObject, DefDevicePermanentSetting_Fax)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfo) As Boolean
+            Return Valid.DevicePermanentSetting.Fax.Valids(objCheckObject, DefDevicePermanentSetting_Fax.FaxSender.FaxSenderInfoList.FaxSenderInfo)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.Parameter.CLine) As Boolean
+            Return Valid.DevicePermanentSetting.Fax.Valids(objCheckObject, DefDevicePermanentSetting_FaxLineList.Line)
+        End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CWorkingDaySetting) As Boolean
             Return Valid.DevicePermanentSetting.WorkingDayInf.Valids(objCheckObject, DefDevicePermanentSetting_WorkingDayInf)
         End Function

@@ -21,7 +21,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode
         Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode
         Public Property SmimeData As String = ""
-        Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting
+        Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting
         Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode
     End Class
     <Serializable()> Partial Public Class CBoxMode
@@ -34,6 +34,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property IsSmbEncryption As Boolean
         Public Property Name As String = ""
         Public Property Password As String = ""
+    End Class
+    <Serializable()> Partial Public Class CDeviceAdmin
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CDeviceAdmin
+            Return CType(DeepCopy(Me), CDeviceAdmin)
+        End Function
     End Class
     <Serializable()> Partial Public Class CDirectMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -65,9 +71,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property Address As String = ""
         Public Property Anonymous As String = ""
         Public Property Folder As String = ""
-        Public Property IsAnonymous As String = ""
-        Public Property IsPassive As String = ""
-        Public Property IsProxy As String = ""
+        Public Property IsAnonymous As Boolean
+        Public Property IsPassive As Boolean
+        Public Property IsProxy As Boolean
         Public Property Passive As String = ""
         Public Property Password As String = ""
         Public Property PortNo As String = ""
@@ -133,6 +139,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
             Return CType(DeepCopy(Me), CProgramPageNameList)
         End Function
     End Class
+    <Serializable()> Partial Public Class CSMimeSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSMimeSetting
+            Return CType(DeepCopy(Me), CSMimeSetting)
+        End Function
+        Public Property AddressNo As String = ""
+        Public Property AddressType As String = ""
+        Public Property CertData As String = ""
+        Public Property CertSize As String = ""
+    End Class
     <Serializable()> Partial Public Class CSipFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSipFaxMode
@@ -164,8 +180,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         End Function
         Public Property Address As String = ""
         Public Property Folder As String = ""
-        Public Property IsProxy As String = ""
-        Public Property IsSsl As String = ""
+        Public Property IsProxy As Boolean
+        Public Property IsSsl As Boolean
         Public Property Password As String = ""
         Public Property PortNo As String = ""
         Public Property Proxy As String = ""

@@ -11,6 +11,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property Furigana As String = ""
+        Public Property IsEntry As Boolean
         Public Property IsExist As Boolean
         Public Property IsSendModeTypeBox As String = ""
         Public Property Name As String = ""
@@ -49,35 +50,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
             Return CType(DeepCopy(Me), CAbbrCollection)
         End Function
     End Class
-    <Serializable()> Partial Public Class CAbbrNo
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CAbbrNo
-            Return CType(DeepCopy(Me), CAbbrNo)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CAbbrNoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo
+        Default Public Property Item(ByVal index As Integer) As String
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo)
+                Return CType(List(index), String)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo)
+            Set(ByVal value As String)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo) As Integer
+        Public Function Add(ByVal value As String) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo)
+        Public Sub Insert(ByVal index As Integer, ByVal value As String)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo)
+        Public Sub Remove(ByVal value As String)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo) As Integer
+        Public Function IndexOf(ByVal value As String) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrNo) As Boolean
+        Public Function Contains(ByVal value As String) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CAbbrNoList
@@ -120,8 +115,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property AutoInfo As String = ""
         Public Property Direction As String = ""
-        Public Property IsAutoInfo As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsAutoInfo As Boolean
+        Public Property IsEnable As Boolean
         Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CBookCopy
@@ -132,7 +127,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Bind As String = ""
         Public Property BookCopyType As String = ""
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CBoxJobID
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -188,7 +183,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property BaseColor As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBaseColor = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBaseColor
         Public Property BiColor As String = ""
         Public Property GlossMode As String = ""
-        Public Property IsAutoInfo As String = ""
+        Public Property IsAutoInfo As Boolean
         Public Property Mode As String = ""
         Public Property MonoColor As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CMonoColor = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CMonoColor
         Public Property TextLevel As String = ""
@@ -200,6 +195,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property AutoInfo As String = ""
         Public Property CommLine As String = ""
+        Public Property IsAutoInfo As Boolean
     End Class
     <Serializable()> Partial Public Class CCompression
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -223,7 +219,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property DateType As String = ""
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
-        Public Property IsEnableOnly1stPage As String = ""
+        Public Property IsEnableOnly1stPage As Boolean
         Public Property Only1stPage As String = ""
         Public Property Position As String = ""
         Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPositionAdjust
@@ -301,7 +297,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property FCode As String = ""
         Public Property IsFCode As Boolean
-        Public Property IsIdSend As String = ""
+        Public Property IsIdSend As Boolean
         Public Property IsPasswordSend As Boolean
         Public Property IsPollingSend As Boolean
         Public Property IsQuickSend As Boolean
@@ -322,8 +318,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property GroupAbbrNo As String = ""
         Public Property IsEntry As Boolean
-        Public Property IsError As String = ""
-        Public Property IsWellUse As String = ""
+        Public Property IsExist As Boolean
+        Public Property IsWellUse As Boolean
         Public Property Model As String = ""
         Public Property Name As String = ""
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence
@@ -374,7 +370,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property Direction As String = ""
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CIfaxMode
@@ -401,7 +397,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Green As String = ""
         Public Property GroundAdjustmentMode As String = ""
         Public Property Hue As String = ""
-        Public Property IsAutoExpo As String = ""
+        Public Property IsAutoExpo As Boolean
         Public Property MonochromeDensity As String = ""
         Public Property Red As String = ""
         Public Property Saturation As String = ""
@@ -476,8 +472,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Function Copy() As COfficeOpenXml
             Return CType(DeepCopy(Me), COfficeOpenXml)
         End Function
-        Public Property IsDirectionCorrectionSetting As String = ""
-        Public Property IsOcrEnable As String = ""
+        Public Property IsDirectionCorrectionSetting As Boolean
+        Public Property IsOcrEnable As Boolean
         Public Property OutputType As String = ""
         Public Property SelectLanguage As String = ""
     End Class
@@ -489,7 +485,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Bottom As String = ""
         Public Property Center As String = ""
         Public Property FrameErase As String = ""
-        Public Property IsFrameErase As String = ""
+        Public Property IsFrameErase As Boolean
         Public Property Left As String = ""
         Public Property Right As String = ""
         Public Property Top As String = ""
@@ -516,7 +512,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property AutoInfo As String = ""
         Public Property Dimension As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CDimension = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CDimension
         Public Property FeedDirection As String = ""
-        Public Property IsAutoInfo As String = ""
+        Public Property IsAutoInfo As Boolean
         Public Property SizeCode As String = ""
     End Class
     <Serializable()> Partial Public Class CPageStamp
@@ -572,6 +568,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property IsEnableCommunicationSetting As Boolean
         Public Property IsEnableScanSetting As Boolean
+        Public Property IsEntry As Boolean
         Public Property IsExist As Boolean
         Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CJobCommonConfiguration
         Public Property KeyNo As String = ""
@@ -580,6 +577,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence
         Public Property ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CScanConfiguration
         Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration
+        Public Property TargetModel As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramKeyCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -655,7 +653,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property EnableReferGroup As String = ""
         Public Property IsEnableReferGroup As Boolean
-        Public Property ReferGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferGroupList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferGroupList
+        Public Property ReferGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroupCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroupCollection
     End Class
     <Serializable()> Partial Public Class CReferLevelSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -711,18 +709,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property EncipherPdfSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CEncipherPdfSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CEncipherPdfSetting
         Public Property FaxResolution As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxResolution = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxResolution
         Public Property FileFormat As String = ""
-        Public Property IsCoverAndDuplex As String = ""
-        Public Property IsDespeckleOriginMode As String = ""
-        Public Property IsDividedReading As String = ""
-        Public Property IsDoneStamp As String = ""
-        Public Property IsDuplexMode As String = ""
-        Public Property IsLinearizedPdf As String = ""
-        Public Property IsNegPosReverse As String = ""
-        Public Property IsNoImageAreaErase As String = ""
-        Public Property IsOutlinePdf As String = ""
-        Public Property IsThick As String = ""
-        Public Property IsThinPaperOriginMode As String = ""
-        Public Property IsWhitePaperRemoval As String = ""
+        Public Property IsCoverAndDuplex As Boolean
+        Public Property IsDespeckleOriginMode As Boolean
+        Public Property IsDividedReading As Boolean
+        Public Property IsDoneStamp As Boolean
+        Public Property IsDuplexMode As Boolean
+        Public Property IsLinearizedPdf As Boolean
+        Public Property IsNegPosReverse As Boolean
+        Public Property IsNoImageAreaErase As Boolean
+        Public Property IsOutlinePdf As Boolean
+        Public Property IsThick As Boolean
+        Public Property IsThinPaperOriginMode As Boolean
+        Public Property IsWhitePaperRemoval As Boolean
         Public Property Mirror As String = ""
         Public Property NegPosReverse As String = ""
         Public Property NoImageAreaErase As String = ""
@@ -748,9 +746,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Function Copy() As CSearchablePdf
             Return CType(DeepCopy(Me), CSearchablePdf)
         End Function
-        Public Property IsDirectionCorrectionSetting As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsSearchablePdfAutoFileName As String = ""
+        Public Property IsDirectionCorrectionSetting As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsSearchablePdfAutoFileName As Boolean
         Public Property SelectLanguage As String = ""
     End Class
     <Serializable()> Partial Public Class CSendConfiguration
@@ -780,7 +778,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property DownloadFileID As String = ""
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
-        Public Property IsOnly1stPage As String = ""
+        Public Property IsOnly1stPage As Boolean
         Public Property Only1stPage As String = ""
         Public Property Position As String = ""
         Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPositionAdjust
@@ -821,7 +819,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
         Public Property Direction As String = ""
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CXYZoom
@@ -838,7 +836,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
             Return CType(DeepCopy(Me), CZoom)
         End Function
         Public Property AutoInfo As String = ""
-        Public Property IsAutoInfo As String = ""
+        Public Property IsAutoInfo As Boolean
         Public Property XYZoom As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CXYZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CXYZoom
     End Class
 End Namespace

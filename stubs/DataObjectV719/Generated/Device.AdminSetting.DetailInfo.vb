@@ -6,7 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Function Copy() As CAppOption
             Return CType(DeepCopy(Me), CAppOption)
         End Function
-        Public Property IsFileTypeNoLicence As String = ""
+        Public Property IsFileTypeNoLicence As Boolean
         Public Property IsSupportBizhubRA As Boolean
         Public Property IsSupportUbiquitousClient As Boolean
         Public Property IsUserControlCnt As Boolean
@@ -22,7 +22,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Property SerialNumber As String = ""
         Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime
         Public Property UserContanct As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct
-        Public Property VersionList As String = ""
+        Public Property VersionList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection
     End Class
     <Serializable()> Partial Public Class CGeneralContact
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -51,16 +51,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Property IsLocalInterfaceKit As Boolean
         Public Property IsManualStapleFunction As Boolean
         Public Property IsSlidePanel As Boolean
-        Public Property IsSupportCustomDocumentMode As String = ""
+        Public Property IsSupportCustomDocumentMode As Boolean
         Public Property IsSupportDsc As Boolean
         Public Property IsSupportDsc2 As Boolean
         Public Property IsSupportFax As Boolean
         Public Property IsSupportFax2nd As Boolean
         Public Property IsSupportFax3rd As Boolean
         Public Property IsSupportFax4th As Boolean
-        Public Property IsSupportIfax As String = ""
-        Public Property IsSupportScan As String = ""
-        Public Property IsSupportSipAdapter As String = ""
+        Public Property IsSupportIfax As Boolean
+        Public Property IsSupportScan As Boolean
+        Public Property IsSupportSipAdapter As Boolean
         Public Property MfpEquipModel As String = ""
         Public Property PanelSizeInDouble As String = ""
         Public Property TouchPanel As String = ""
@@ -96,5 +96,42 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Property InternalNumber As String = ""
         Public Property Location As String = ""
         Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CVersion
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CVersion
+            Return CType(DeepCopy(Me), CVersion)
+        End Function
+        Public Property Code As String = ""
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CVersionCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersion) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CVersionCollection
+            Return CType(DeepCopy(Me), CVersionCollection)
+        End Function
     End Class
 End Namespace

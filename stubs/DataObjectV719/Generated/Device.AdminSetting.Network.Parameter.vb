@@ -30,7 +30,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property IPv4Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address
         Public Property IPv6Address As String = ""
         Public Property Index As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsEntry As Boolean
         Public Property MacAddress As String = ""
         Public Property StartAddress As String = ""
     End Class
@@ -158,14 +159,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
             Return CType(DeepCopy(Me), CDistributedScanSetting)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CDpwsExtensionSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDpwsExtensionSetting
             Return CType(DeepCopy(Me), CDpwsExtensionSetting)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property ProxySettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProxySettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProxySettingList
     End Class
     <Serializable()> Partial Public Class CEspAuthAlgorithmInfo
@@ -176,7 +177,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property EspAuthAlgorithmXcbc As String = ""
         Public Property IsAesXcbc As Boolean
         Public Property IsMd5 As Boolean
-        Public Property IsSha1 As String = ""
+        Public Property IsSha1 As Boolean
         Public Property IsSha2 As Boolean
         Public Property Md5 As String = ""
         Public Property Sha1 As String = ""
@@ -320,8 +321,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property Sha2ManualKey As String = ""
     End Class
     <Serializable()> Partial Public Class CIpsecManualEncryptionAlgorithmInfo
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CIpsecManualEncryptionAlgorithmInfo
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CEncryptionAlgorithmInfo
+        Public Shadows Function Copy() As CIpsecManualEncryptionAlgorithmInfo
             Return CType(DeepCopy(Me), CIpsecManualEncryptionAlgorithmInfo)
         End Function
         Public Property AesCbc As String = ""
@@ -403,7 +404,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
             Return CType(DeepCopy(Me), CIpsecSaInfo)
         End Function
         Public Property AhAuthAlgorithm As String = ""
-        Public Property AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecManualAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecManualAhAuthAlgorithmInfo
+        Public Property AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAhAuthAlgorithmInfo
         Public Property AhAuthenticationAlg As String = ""
         Public Property CapsuleMode As String = ""
         Public Property DiffieHellman1 As String = ""
@@ -466,8 +467,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property AutoInfo As String = ""
         Public Property GatewayAddress As String = ""
         Public Property GlobalAddress As String = ""
-        Public Property IsAuto As String = ""
-        Public Property IsDhcp As String = ""
+        Public Property IsAuto As Boolean
+        Public Property IsDhcp As Boolean
         Public Property LinkLocalAddress As String = ""
         Public Property PrefixLength As String = ""
     End Class
@@ -479,6 +480,54 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property IsBluetoothLe As Boolean
         Public Property IsConnectionlimit As Boolean
         Public Property IsNfc As Boolean
+    End Class
+    <Serializable()> Partial Public Class CLdapServer
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CLdapServer
+            Return CType(DeepCopy(Me), CLdapServer)
+        End Function
+        Public Property AuthenticationMethod As String = ""
+        Public Property AuthenticationUserList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAuthenticationUserList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAuthenticationUserList
+        Public Property AutoLdapSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoLdapSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoLdapSearch
+        Public Property DefaultSearchCondition As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDefaultSearchCondition = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDefaultSearchCondition
+        Public Property Index As String = ""
+        Public Property IsReferral As Boolean
+        Public Property IsSslOn As Boolean
+        Public Property LdapSearch As String = ""
+        Public Property MaxResult As String = ""
+        Public Property PortNo As String = ""
+        Public Property Referral As String = ""
+        Public Property SearchAttributeAuth As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSearchAttributeAuth = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSearchAttributeAuth
+        Public Property SearchBase As String = ""
+        Public Property ServerAddress As String = ""
+        Public Property ServerAuthenticationMethod As String = ""
+        Public Property ServerName As String = ""
+        Public Property SslOn As String = ""
+        Public Property SslPortNo As String = ""
+        Public Property TimeOut As String = ""
+        Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
+    End Class
+    <Serializable()> Partial Public Class CMailSendAuthentication
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CMailSendAuthentication
+            Return CType(DeepCopy(Me), CMailSendAuthentication)
+        End Function
+        Public Property OauthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.COauthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.COauthSetting
+        Public Property PopBeforeSmtpSetting As String = ""
+        Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting
+        Public Property [Type] As String = ""
+    End Class
+    <Serializable()> Partial Public Class COauthSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COauthSetting
+            Return CType(DeepCopy(Me), COauthSetting)
+        End Function
+        Public Property AccessScope As String = ""
+        Public Property AccessTokenAcquisitionURL As String = ""
+        Public Property AuthorizationURLBase As String = ""
+        Public Property ClientID As String = ""
+        Public Property EnableTokenAutoDelete As String = ""
+        Public Property OauthProviderType As String = ""
     End Class
     <Serializable()> Partial Public Class CPfsInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -493,7 +542,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property IpAddressRange As String = ""
         Public Property IpsecAddrType As String = ""
         Public Property IsEntry As Boolean
-        Public Property IsPerfectForwardSecrecy As String = ""
+        Public Property IsPerfectForwardSecrecy As Boolean
         Public Property IsPreSharedKeyEnable As Boolean
         Public Property KeyId As String = ""
         Public Property Name As String = ""
@@ -539,14 +588,43 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property Address As String = ""
         Public Property Index As String = ""
     End Class
+    <Serializable()> Partial Public Class CPrintLimitList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CPrintLimitList
+            Return CType(DeepCopy(Me), CPrintLimitList)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CPrintService
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPrintService
             Return CType(DeepCopy(Me), CPrintService)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsWsdPrint As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsWsdPrint As Boolean
         Public Property PlaceName As String = ""
         Public Property PrinterInfo As String = ""
         Public Property PrinterName As String = ""
@@ -607,7 +685,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property Address As String = ""
         Public Property Directory As String = ""
         Public Property Index As String = ""
-        Public Property IsSsl As String = ""
+        Public Property IsSsl As Boolean
         Public Property PortNo As String = ""
         Public Property Ssl As String = ""
     End Class
@@ -646,11 +724,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
             Return CType(DeepCopy(Me), CScanService)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property PlaceName As String = ""
         Public Property ScannerInfo As String = ""
         Public Property ScannerName As String = ""
         Public Property TimeOut As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSnmpUser
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSnmpUser
+            Return CType(DeepCopy(Me), CSnmpUser)
+        End Function
+        Public Property AccessType As String = ""
+        Public Property AuthPassword As String = ""
+        Public Property AuthPasswordRe As String = ""
+        Public Property CurrentAuthPassword As String = ""
+        Public Property CurrentPrivacyPassword As String = ""
+        Public Property IsEnableAuthPassword As Boolean
+        Public Property IsEnablePrivacyPassword As Boolean
+        Public Property PrivacyPassword As String = ""
+        Public Property PrivacyPasswordRe As String = ""
+        Public Property UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CTcpipAddress
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -686,8 +780,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property DpwsExtensionSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting
         Public Property EnableSsl As String = ""
         Public Property FriendlyName As String = ""
-        Public Property IsEnableSsl As String = ""
-        Public Property IsPublicationService As String = ""
+        Public Property IsEnableSsl As Boolean
+        Public Property IsPublicationService As Boolean
         Public Property PrintService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService
         Public Property PublicationService As String = ""
         Public Property ScanService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService

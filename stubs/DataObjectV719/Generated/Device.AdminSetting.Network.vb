@@ -6,9 +6,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CAdmission
             Return CType(DeepCopy(Me), CAdmission)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
+    End Class
+    <Serializable()> Partial Public Class CAhAuthAlgorithmInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAhAuthAlgorithmInfo
+            Return CType(DeepCopy(Me), CAhAuthAlgorithmInfo)
+        End Function
+        Public Property AesGmac As String = ""
+        Public Property AesGmacKey As String = ""
+        Public Property AesXcbc As String = ""
+        Public Property Md5 As String = ""
+        Public Property Sha1 As String = ""
+        Public Property Sha2 As String = ""
+        Public Property Sha2Key As String = ""
     End Class
     <Serializable()> Partial Public Class CAndroidPanel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -34,10 +47,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property CramMd5Use As String = ""
         Public Property DigestMd5Use As String = ""
-        Public Property IsCramMd5Use As String = ""
-        Public Property IsDigestMd5Use As String = ""
-        Public Property IsLoginUse As String = ""
-        Public Property IsPlainUse As String = ""
+        Public Property IsCramMd5Use As Boolean
+        Public Property IsDigestMd5Use As Boolean
+        Public Property IsLoginUse As Boolean
+        Public Property IsPlainUse As Boolean
         Public Property LoginUse As String = ""
         Public Property PlainUse As String = ""
     End Class
@@ -48,7 +61,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property DomainName As String = ""
         Public Property Index As String = ""
-        Public Property IsPasswordEnable As String = ""
+        Public Property IsPasswordEnable As Boolean
         Public Property Password As String = ""
         Public Property User As String = ""
     End Class
@@ -86,7 +99,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CAutoLdapSearch
             Return CType(DeepCopy(Me), CAutoLdapSearch)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CAutoReceiveCheck
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -94,7 +107,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CAutoReceiveCheck)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property PollingInterval As String = ""
     End Class
     <Serializable()> Partial Public Class CBinaryDivision
@@ -104,7 +117,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property DispDivisionSize As String = ""
         Public Property DivisionSize As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CCompulsionBox
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -113,9 +126,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property BoxDesignationName As String = ""
         Public Property BoxDesignationNumber As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsGenFormatAutoCnv As String = ""
-        Public Property IsSmbEncryption As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsGenFormatAutoCnv As Boolean
+        Public Property IsSmbEncryption As Boolean
         Public Property Password As String = ""
     End Class
     <Serializable()> Partial Public Class CDNSServer
@@ -182,12 +195,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property DomainName As String = ""
         Public Property DynamicDnsSetting As String = ""
         Public Property HostName As String = ""
-        Public Property IsDnsDomainAutoObtain As String = ""
-        Public Property IsDnsSearchDomainAutoObtain As String = ""
-        Public Property IsDnsServerAutoObtain As String = ""
-        Public Property IsDynamicDnsSetting As String = ""
-        Public Property IsIpv6DnsServerAutoObtain As String = ""
-        Public Property IsLlmnr As String = ""
+        Public Property IsDnsDomainAutoObtain As Boolean
+        Public Property IsDnsSearchDomainAutoObtain As Boolean
+        Public Property IsDnsServerAutoObtain As Boolean
+        Public Property IsDynamicDnsSetting As Boolean
+        Public Property IsIpv6DnsServerAutoObtain As Boolean
+        Public Property IsLlmnr As Boolean
     End Class
     <Serializable()> Partial Public Class CDnsSearchDomain
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -230,8 +243,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CDomainFilter
             Return CType(DeepCopy(Me), CDomainFilter)
         End Function
-        Public Property AdmissionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRejectionDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRejectionDomain
-        Public Property RejectionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRejectionDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRejectionDomain
+        Public Property AdmissionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomain
+        Public Property RejectionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomain
     End Class
     <Serializable()> Partial Public Class CDomainInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -262,6 +275,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CDomainInfoList)
         End Function
     End Class
+    <Serializable()> Partial Public Class CEncryptionAlgorithmInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CEncryptionAlgorithmInfo
+            Return CType(DeepCopy(Me), CEncryptionAlgorithmInfo)
+        End Function
+        Public Property IsAesCbc As Boolean
+        Public Property IsDes3Cbc As Boolean
+        Public Property IsDesCbc As Boolean
+    End Class
     <Serializable()> Partial Public Class CFileSharingSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFileSharingSetting
@@ -275,7 +297,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CFtpClient)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property PortNo As String = ""
         Public Property Proxy As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy
         Public Property TimeOut As String = ""
@@ -298,7 +320,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CIPv6Admission
             Return CType(DeepCopy(Me), CIPv6Admission)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -307,7 +329,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CIPv6Rejection
             Return CType(DeepCopy(Me), CIPv6Rejection)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -322,8 +344,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Info As String = ""
         Public Property IppAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CIppAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CIppAuthentication
         Public Property IppSslSetting As String = ""
-        Public Property IsAcceptingJob As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsAcceptingJob As Boolean
+        Public Property IsEnable As Boolean
         Public Property Location As String = ""
         Public Property OperationList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.COperationList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.COperationList
         Public Property PrinterName As String = ""
@@ -352,10 +374,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property DefaultServer As String = ""
         Public Property Enable As String = ""
-        Public Property IsDefaultDispEmail As String = ""
-        Public Property IsDefaultDispFax As String = ""
-        Public Property IsDefaultDispIfax As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsDefaultDispEmail As Boolean
+        Public Property IsDefaultDispFax As Boolean
+        Public Property IsDefaultDispIfax As Boolean
+        Public Property IsEnable As Boolean
         Public Property ServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServerList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServerList
     End Class
     <Serializable()> Partial Public Class CMailReceive
@@ -366,11 +388,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Apop As String = ""
         Public Property AutoReceiveCheck As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoReceiveCheck = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoReceiveCheck
         Public Property Enable As String = ""
-        Public Property IsApop As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsMdnResult As String = ""
-        Public Property IsPasswordEnable As String = ""
-        Public Property IsUserSslTsl As String = ""
+        Public Property IsApop As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsMdnResult As Boolean
+        Public Property IsPasswordEnable As Boolean
+        Public Property IsUserSslTsl As Boolean
         Public Property MailReceivePrint As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceivePrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceivePrint
         Public Property MdnResult As String = ""
         Public Property Password As String = ""
@@ -388,7 +410,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CMailReceivePrint)
         End Function
         Public Property CompulsionBox As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CCompulsionBox = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CCompulsionBox
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property MailReceivePrintLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceivePrintLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceivePrintLimit
     End Class
     <Serializable()> Partial Public Class CMailReceivePrintLimit
@@ -396,8 +418,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CMailReceivePrintLimit
             Return CType(DeepCopy(Me), CMailReceivePrintLimit)
         End Function
-        Public Property IsEnable As String = ""
-        Public Property PermissionAddressList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPermissionAddressList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPermissionAddressList
+        Public Property IsEnable As Boolean
+        Public Property PermissionAddressList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimitList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimitList
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -407,8 +429,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property DomainFilter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainFilter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainFilter
         Public Property DsnResult As String = ""
         Public Property Enable As String = ""
-        Public Property IsDsnResult As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsDsnResult As Boolean
+        Public Property IsEnable As Boolean
         Public Property MailReceiveSmtpAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication
         Public Property MaxConnectCount As String = ""
         Public Property PortNo As String = ""
@@ -423,7 +445,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As String = ""
+        Public Property IsEntry As Boolean
         Public Property IsPasswordEnable As Boolean
         Public Property Password As String = ""
         Public Property User As String = ""
@@ -443,7 +465,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CMailReceiveSmtpDomain)
         End Function
         Public Property DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList
-        Public Property IsEnable As String = ""
+        Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpDomainInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -453,23 +476,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Domain As String = ""
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As String = ""
+        Public Property IsEntry As Boolean
     End Class
     <Serializable()> Partial Public Class CMailSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMailSend
             Return CType(DeepCopy(Me), CMailSend)
         End Function
-        Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication
+        Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailSendAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailSendAuthentication
         Public Property BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CBinaryDivision
         Public Property Enable As String = ""
         Public Property EnableEncryption As String = ""
         Public Property EncryptionSetting As String = ""
         Public Property From As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsScanSending As String = ""
-        Public Property IsStatusNotify As String = ""
-        Public Property IsTotalCounterNotify As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsScanSending As Boolean
+        Public Property IsStatusNotify As Boolean
+        Public Property IsTotalCounterNotify As Boolean
         Public Property PortNo As String = ""
         Public Property ReplyTo As String = ""
         Public Property SMTPServerLoadReductionSetting As String = ""
@@ -489,9 +512,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property AutoTimeSetting As String = ""
         Public Property Enable As String = ""
-        Public Property IsAutoTimeSetting As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsIpv6ServerAddressAutoObtain As String = ""
+        Public Property IsAutoTimeSetting As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsIpv6ServerAddressAutoObtain As Boolean
         Public Property PollingTime As String = ""
         Public Property PortNo As String = ""
         Public Property ServerAddress As String = ""
@@ -503,6 +526,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property Enable As String = ""
         Public Property Index As String = ""
+        Public Property IsEnable As String = ""
         Public Property [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class COperationList
@@ -539,8 +563,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CPacketFiltering
             Return CType(DeepCopy(Me), CPacketFiltering)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
-        Public Property IsDefaultPolicyEnable As String = ""
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property IsDefaultPolicyEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CPermissionAddress
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -585,6 +609,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property Enable As String = ""
         Public Property Index As String = ""
+        Public Property IsEnable As Boolean
         Public Property PortNo As String = ""
         Public Property PrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrintSetting
     End Class
@@ -623,7 +648,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CPrintFunction)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property SmbPrinterList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmbPrinterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmbPrinterList
     End Class
     <Serializable()> Partial Public Class CPrintSetting
@@ -638,8 +663,39 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Punch As String = ""
         Public Property Staple As String = ""
     End Class
-    <Serializable()> Partial Public Class CPrinterUriList
+    <Serializable()> Partial Public Class CPrinterUri
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CPrinterUri
+            Return CType(DeepCopy(Me), CPrinterUri)
+        End Function
+        Public Property Index As String = ""
+        Public Property Uri As String = ""
+    End Class
+    <Serializable()> Partial Public Class CPrinterUriList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUri) As Boolean
+            Return List.Contains(value)
+        End Function
         Public Function Copy() As CPrinterUriList
             Return CType(DeepCopy(Me), CPrinterUriList)
         End Function
@@ -649,7 +705,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CProxy
             Return CType(DeepCopy(Me), CProxy)
         End Function
-        Public Property IsPasswordEnable As String = ""
+        Public Property IsPasswordEnable As Boolean
         Public Property Password As String = ""
         Public Property PortNo As String = ""
         Public Property ServerAddress As String = ""
@@ -674,18 +730,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CRejection
             Return CType(DeepCopy(Me), CRejection)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
-    End Class
-    <Serializable()> Partial Public Class CRejectionDomain
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CRejectionDomain
-            Return CType(DeepCopy(Me), CRejectionDomain)
-        End Function
-        Public Property DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList
-        Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
     End Class
     <Serializable()> Partial Public Class CScanFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -697,11 +744,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property DefaultDomainName As String = ""
         Public Property DfsSetting As String = ""
         Public Property Enable As String = ""
-        Public Property IsAuthInfoQuotation As String = ""
-        Public Property IsAuthInfoRegister As String = ""
-        Public Property IsDfsSetting As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsNtlmUserAuthentication As String = ""
+        Public Property IsAuthInfoQuotation As Boolean
+        Public Property IsAuthInfoRegister As Boolean
+        Public Property IsDfsSetting As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsNtlmUserAuthentication As Boolean
         Public Property NtlmSetting As String = ""
         Public Property RealTwainDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRealTwainDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRealTwainDefault
         Public Property SmbMsgSigningSetting As String = ""
@@ -712,7 +759,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CSearchAttributeAuth)
         End Function
         Public Property IsEnable As Boolean
-        Public Property IsPermission As String = ""
+        Public Property IsPermission As Boolean
         Public Property Password As String = ""
         Public Property SearchAttribute As String = ""
         Public Property User As String = ""
@@ -727,8 +774,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property AutoLdapSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoLdapSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAutoLdapSearch
         Public Property DefaultSearchCondition As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDefaultSearchCondition = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDefaultSearchCondition
         Public Property Index As String = ""
-        Public Property IsReferral As String = ""
-        Public Property IsSslOn As String = ""
+        Public Property IsReferral As Boolean
+        Public Property IsSslOn As Boolean
         Public Property LdapSearch As String = ""
         Public Property MaxResult As String = ""
         Public Property PortNo As String = ""
@@ -748,7 +795,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CServerCommon
             Return CType(DeepCopy(Me), CServerCommon)
         End Function
-        Public Property IsSmbServer As String = ""
+        Public Property IsSmbServer As Boolean
         Public Property SmbMsgSigningSetting As String = ""
         Public Property SmbProtocol As String = ""
     End Class
@@ -763,27 +810,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CServerList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CServer) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CServerList
@@ -893,11 +940,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property EnableDiscoveryUser As String = ""
         Public Property EnableSnmpV1V2 As String = ""
         Public Property EnableSnmpV3 As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsEnableDiscoveryUser As String = ""
-        Public Property IsEnableSnmpV1V2 As String = ""
-        Public Property IsEnableSnmpV3 As String = ""
-        Public Property IsWriteCommunityPermission As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsEnableDiscoveryUser As Boolean
+        Public Property IsEnableSnmpV1V2 As Boolean
+        Public Property IsEnableSnmpV3 As Boolean
+        Public Property IsWriteCommunityPermission As Boolean
         Public Property ReadUserSecurityLevel As String = ""
         Public Property Snmpv3AuthType As String = ""
         Public Property Snmpv3Encryption As String = ""
@@ -932,7 +979,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Ipsec As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsec = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsec
         Public Property Ipv6Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpv6Address = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpv6Address
         Public Property Ipv6Enable As String = ""
-        Public Property IsIpv6Enable As String = ""
+        Public Property IsIpv6Enable As Boolean
     End Class
     <Serializable()> Partial Public Class CUser
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -944,35 +991,35 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property AuthPasswordRe As String = ""
         Public Property CurrentAuthPassword As String = ""
         Public Property CurrentPrivacyPassword As String = ""
-        Public Property IsEnableAuthPassword As String = ""
-        Public Property IsEnablePrivacyPassword As String = ""
+        Public Property IsEnableAuthPassword As Boolean
+        Public Property IsEnablePrivacyPassword As Boolean
         Public Property PrivacyPassword As String = ""
         Public Property PrivacyPasswordRe As String = ""
         Public Property UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CUserList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CUser) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSnmpUser) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CUserList
@@ -987,7 +1034,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property CN As String = ""
         Public Property Chain As String = ""
         Public Property ExpirationDate As String = ""
-        Public Property IsCN As String = ""
+        Public Property IsCN As Boolean
         Public Property IsChain As Boolean
         Public Property IsExpirationDate As Boolean
         Public Property IsKeyDirections As Boolean
@@ -1015,8 +1062,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Comment As String = ""
         Public Property DirectHosting As String = ""
         Public Property Host As String = ""
-        Public Property IsEnableDirectHosting As String = ""
-        Public Property IsEnableSmbBrowsing As String = ""
+        Public Property IsEnableDirectHosting As Boolean
+        Public Property IsEnableSmbBrowsing As Boolean
         Public Property PrintFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrintFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrintFunction
         Public Property ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CScanFunction
         Public Property SmbServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmbServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmbServerSetting
@@ -1030,8 +1077,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property AutoObtainSetting As String = ""
         Public Property Enable As String = ""
-        Public Property IsAutoObtainSetting As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsAutoObtainSetting As Boolean
+        Public Property IsEnable As Boolean
         Public Property NodeType As String = ""
         Public Property WinsServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWinsServerList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWinsServerList
     End Class

@@ -163,10 +163,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property ECM As String = ""
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsECM As String = ""
+        Public Property IsECM As Boolean
         Public Property IsEntry As Boolean
-        Public Property IsV8V34Protocol As String = ""
-        Public Property IsV8V34ProtocolTx As String = ""
+        Public Property IsV8V34Protocol As Boolean
+        Public Property IsV8V34ProtocolTx As Boolean
         Public Property V17RxMaxSpeed As String = ""
         Public Property V17TxMaxSpeed As String = ""
         Public Property V8V34Protocol As String = ""
@@ -207,7 +207,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CLunchTime)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property OffTime As String = ""
         Public Property OnTime As String = ""
     End Class
@@ -229,8 +229,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property IconData As String = ""
         Public Property IconFormat As String = ""
         Public Property Index As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property IsIconRegistration As Boolean
+    End Class
+    <Serializable()> Partial Public Class COverTime
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COverTime
+            Return CType(DeepCopy(Me), COverTime)
+        End Function
+        Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsPasswordEnable As Boolean
+        Public Property Password As String = ""
     End Class
     <Serializable()> Partial Public Class CPanelTopMenu
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -413,8 +423,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property Destination As String = ""
         Public Property Enable As String = ""
         Public Property GroupAbbrNo As String = ""
-        Public Property IsDestinationAbbr As String = ""
-        Public Property IsDestinationBox As String = ""
+        Public Property IsDestinationAbbr As Boolean
+        Public Property IsDestinationBox As Boolean
         Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
         Public Property TsiInfo As String = ""
         Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
@@ -463,13 +473,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         End Function
         Public Property DTS As String = ""
         Public Property ErrorPageReDial As String = ""
-        Public Property IsDTS As String = ""
-        Public Property IsDTSFunctionAdminDips As String = ""
-        Public Property IsECMFunctionAdminDips As String = ""
-        Public Property IsLine1 As String = ""
-        Public Property IsLine2 As String = ""
-        Public Property IsLine3 As String = ""
-        Public Property IsLine4 As String = ""
+        Public Property IsDTS As Boolean
+        Public Property IsDTSFunctionAdminDips As Boolean
+        Public Property IsECMFunctionAdminDips As Boolean
+        Public Property IsLine1 As Boolean
+        Public Property IsLine2 As Boolean
+        Public Property IsLine3 As Boolean
+        Public Property IsLine4 As Boolean
         Public Property Line1 As String = ""
         Public Property Line2 As String = ""
         Public Property Line3 As String = ""
@@ -482,8 +492,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CWeeklyTimerSetting)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEditFlag As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEditFlag As Boolean
+        Public Property IsEnable As Boolean
         Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
         Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
         Public Property Week As String = ""

@@ -26,15 +26,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property BiometricAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting
         Public Property CardAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting
         Public Property DeviceAuthMethod As String = ""
-        Public Property IsBiometric As String = ""
+        Public Property IsBiometric As Boolean
+        Public Property IsCard As Boolean
         Public Property IsCardAuth As Boolean
         Public Property IsFcfCampus As Boolean
         Public Property IsFcfGeneral As Boolean
         Public Property IsFelica As Boolean
+        Public Property IsHid As Boolean
         Public Property IsHidIClass As Boolean
         Public Property IsLegicPid As Boolean
         Public Property IsMifare As Boolean
         Public Property IsMifarePid As Boolean
+        Public Property IsSsfc As Boolean
         Public Property PrinterJobStoreMode As String = ""
     End Class
     <Serializable()> Partial Public Class CBiometricAuthSetting
@@ -86,7 +89,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property CardType2 As String = ""
         Public Property EnableCardTypeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList
         Public Property IsAndroid As Boolean
-        Public Property IsFelica2 As String = ""
+        Public Property IsExtraCardType As Boolean
+        Public Property IsFelica2 As Boolean
         Public Property IsFelicaPrivate As Boolean
         Public Property IsMifare2 As Boolean
         Public Property IsMifarePid As Boolean
@@ -100,9 +104,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Copy() As CCircuitMonitorSound
             Return CType(DeepCopy(Me), CCircuitMonitorSound)
         End Function
-        Public Property IsEnable_OnOff As String = ""
+        Public Property Enable As String = ""
+        Public Property IsEnable_OnOff As Boolean
         Public Property ReceiveVolume As String = ""
         Public Property SendVolume As String = ""
+        Public Property Volume As String = ""
     End Class
     <Serializable()> Partial Public Class CCircuitParameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -115,10 +121,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property DialType As String = ""
         Public Property ExternalPhoneSeparation As String = ""
         Public Property IntervalOfReDial As String = ""
+        Public Property IsAnsweringDevice As Boolean
         Public Property IsAutoCircuitChange As Boolean
+        Public Property IsExternalPhoneSeparation As Boolean
         Public Property IsManualReceptionV34 As Boolean
         Public Property IsTelFaxVoiceCheck As Boolean
-        Public Property IsVoIPSettingEnable As String = ""
+        Public Property IsVoIPSettingEnable As Boolean
         Public Property ManualReceptionV34 As String = ""
         Public Property NumberOfReDial As String = ""
         Public Property NumberOfReceive As String = ""
@@ -274,9 +282,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
         Public Property Bind As String = ""
         Public Property FCode As String = ""
-        Public Property IsDisplayDestinationCheck As String = ""
-        Public Property IsInputTwiceRegistration As String = ""
-        Public Property IsInputTwiceSend As String = ""
+        Public Property IsDisplayDestinationCheck As Boolean
+        Public Property IsInputTwiceRegistration As Boolean
+        Public Property IsInputTwiceSend As Boolean
         Public Property NameDisplay As String = ""
         Public Property NumberDisplay As String = ""
         Public Property SendAuthPassword As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSendAuthPassword = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSendAuthPassword
@@ -365,12 +373,35 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
             Return CType(DeepCopy(Me), CLearningSetting)
         End Function
         Public Property AutoAdjustmentLevel As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsUsageDataClear As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsUsageDataClear As Boolean
         Public Property LearningTimerList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningTimerList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningTimerList
     End Class
     <Serializable()> Partial Public Class CLearningTimerList
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CLearningTimer) As Boolean
+            Return List.Contains(value)
+        End Function
         Public Function Copy() As CLearningTimerList
             Return CType(DeepCopy(Me), CLearningTimerList)
         End Function
@@ -382,14 +413,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
         Public Property IdStamp As String = ""
         Public Property PidLength As String = ""
-    End Class
-    <Serializable()> Partial Public Class CLineSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CLineSetting
-            Return CType(DeepCopy(Me), CLineSetting)
-        End Function
-        Public Property Line3Setting As String = ""
-        Public Property Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class CMemoryReceive
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -438,7 +461,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter
         Public Property CircuitParameter3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter3
         Public Property CircuitParameter4 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter4 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCircuitParameter4
-        Public Property LineSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLineSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLineSetting
+        Public Property LineSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CMultiLinesLineSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CMultiLinesLineSetting
         Public Property MultiLinesFaxID As String = ""
         Public Property MultiLinesFaxID3 As String = ""
         Public Property MultiLinesFaxID4 As String = ""
@@ -458,7 +481,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
             Return CType(DeepCopy(Me), CNetworkFaxSetting)
         End Function
         Public Property CompressMono As String = ""
-        Public Property IsFaxTypeSipFax As String = ""
+        Public Property IsFaxTypeSipFax As Boolean
         Public Property SipFax As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax
         Public Property TypeInfo As String = ""
     End Class
@@ -580,15 +603,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property FromAddressLock2 As String = ""
-        Public Property IsAddressLock As String = ""
-        Public Property IsAuthDataRegisterLock As String = ""
-        Public Property IsDeleteJobLock As String = ""
-        Public Property IsEdited As String = ""
-        Public Property IsError As String = ""
-        Public Property IsMagnificationLock As String = ""
-        Public Property IsOverlayLock As String = ""
-        Public Property IsPriorityJobChangeLock As String = ""
-        Public Property IsProgramFunctionByUser As String = ""
+        Public Property IsAddressLock As Boolean
+        Public Property IsAuthDataRegisterLock As Boolean
+        Public Property IsDeleteJobLock As Boolean
+        Public Property IsMagnificationLock As Boolean
+        Public Property IsOverlayLock As Boolean
+        Public Property IsPriorityJobChangeLock As Boolean
+        Public Property IsProgramFunctionByUser As Boolean
     End Class
     <Serializable()> Partial Public Class COuterTelephone
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -596,18 +617,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
             Return CType(DeepCopy(Me), COuterTelephone)
         End Function
         Public Property CallTime As String = ""
-        Public Property IsSound As String = ""
+        Public Property IsSound As Boolean
         Public Property Sound As String = ""
-    End Class
-    <Serializable()> Partial Public Class COverTime
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As COverTime
-            Return CType(DeepCopy(Me), COverTime)
-        End Function
-        Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsPasswordEnable As String = ""
-        Public Property Password As String = ""
     End Class
     <Serializable()> Partial Public Class CPanel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -694,24 +705,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Copy() As CPower
             Return CType(DeepCopy(Me), CPower)
         End Function
-        Public Property AutoPowerOff As String = ""
+        Public Property AutoPowerOff As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoPowerOff = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoPowerOff
         Public Property DeepSleep As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CDeepSleep = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CDeepSleep
         Public Property ElectrostaticSensor As String = ""
         Public Property FaxPowerSave As String = ""
         Public Property FaxScanPowerSave As String = ""
-        Public Property IsElectrostaticSensor As String = ""
-        Public Property IsFaxPowerSave As String = ""
-        Public Property IsFaxScanPowerSave As String = ""
+        Public Property IsElectrostaticSensor As Boolean
+        Public Property IsFaxPowerSave As Boolean
+        Public Property IsFaxScanPowerSave As Boolean
         Public Property LowPower As String = ""
         Public Property ManualStapleSetting As String = ""
         Public Property SavePowerKey As String = ""
-        Public Property SleepMode As String = ""
+        Public Property SleepMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode
     End Class
     <Serializable()> Partial Public Class CReferLicenceGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CReferLicenceGroup
             Return CType(DeepCopy(Me), CReferLicenceGroup)
         End Function
+        Public Property Index As String = ""
         Public Property ReferGroupName As String = ""
         Public Property ReferGroupNo As String = ""
         Public Property ReferPossibleLevel As String = ""
@@ -769,7 +781,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property Broadcast As String = ""
         Public Property CommunicationList As String = ""
         Public Property Confidential As String = ""
-        Public Property IsNetworkFaxError As String = ""
+        Public Property IsNetworkFaxError As Boolean
         Public Property NetworkFaxError As String = ""
         Public Property PcFaxError As String = ""
         Public Property RelayAccept As String = ""
@@ -799,7 +811,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property CompressMono As String = ""
         Public Property ContentSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection
         Public Property GraphicOutline As String = ""
-        Public Property IsLinearizedPdf As String = ""
+        Public Property IsLinearizedPdf As Boolean
         Public Property OcrSetting As String = ""
         Public Property Pdf_A As String = ""
         Public Property PrefixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection
@@ -828,7 +840,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property AddString As String = ""
         Public Property AnyString As String = ""
         Public Property FunctionInitial As String = ""
-        Public Property IsFunctionInitial As String = ""
+        Public Property IsFunctionInitial As Boolean
     End Class
     <Serializable()> Partial Public Class CScanToUsb
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -836,15 +848,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
             Return CType(DeepCopy(Me), CScanToUsb)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CSearchablePdfFileNameCreate
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSearchablePdfFileNameCreate
             Return CType(DeepCopy(Me), CSearchablePdfFileNameCreate)
         End Function
-        Public Property IsEnable As String = ""
-        Public Property IsFileNameConfirm As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsFileNameConfirm As Boolean
         Public Property MaxLength As String = ""
     End Class
     <Serializable()> Partial Public Class CSearchablePdfLanguage
@@ -891,9 +903,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property FipsModeEnable As String = ""
         Public Property IsFipsModeEnable As Boolean
         Public Property IsImageLogSendModeType2 As Boolean
-        Public Property IsPasswordAgreement As String = ""
+        Public Property IsPasswordAgreement As Boolean
         Public Property IsPkiMode As Boolean
-        Public Property IsSimpleSecurityEnable As String = ""
+        Public Property IsSerurityLevelHigh As Boolean
+        Public Property IsSimpleSecurityEnable As Boolean
         Public Property IsSslCertificate As Boolean
         Public Property MinPasswordLength As String = ""
         Public Property PasswordAgreement As String = ""
@@ -904,7 +917,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Copy() As CSendAuthPassword
             Return CType(DeepCopy(Me), CSendAuthPassword)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Password As String = ""
     End Class
     <Serializable()> Partial Public Class CSendDetailMode
@@ -926,6 +939,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property DuplexPrint As String = ""
         Public Property FeedTray As String = ""
         Public Property InchPaper As String = ""
+        Public Property IsReceivePrintPermissionAll As Boolean
         Public Property MinimumMagnification As String = ""
         Public Property OutputTray As String = ""
         Public Property PageSplit As String = ""
@@ -979,9 +993,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Copy() As CUsbList
             Return CType(DeepCopy(Me), CUsbList)
         End Function
-        Public Property IsScanToUsb As String = ""
-        Public Property IsUsbPrint As String = ""
-        Public Property IsUsbToBox As String = ""
+        Public Property IsScanToUsb As Boolean
+        Public Property IsUsbPrint As Boolean
+        Public Property IsUsbToBox As Boolean
         Public Property ScanToUsb As String = ""
         Public Property UsbPrint As String = ""
         Public Property UsbToBox As String = ""
@@ -996,7 +1010,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property LearningSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting
         Public Property LunchTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime
         Public Property OffPowerMode As String = ""
-        Public Property OverTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COverTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COverTime
+        Public Property OverTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime
         Public Property WeeklyTimerSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSettingList

@@ -7,22 +7,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
             Return CType(DeepCopy(Me), CBonjour)
         End Function
         Public Property BonjourName As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsWideAreaBonjourSetting As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsWideAreaBonjourSetting As Boolean
     End Class
     <Serializable()> Partial Public Class CClientFuncSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CClientFuncSetting
             Return CType(DeepCopy(Me), CClientFuncSetting)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CCommonPaperHandling
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCommonPaperHandling
             Return CType(DeepCopy(Me), CCommonPaperHandling)
         End Function
-        Public Property IsManualTrayPCPrintOverwrite As String = ""
+        Public Property IsManualTrayPCPrintOverwrite As Boolean
     End Class
     <Serializable()> Partial Public Class CDeviceFaxSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -96,8 +96,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
             Return CType(DeepCopy(Me), CFtpd)
         End Function
         Public Property CommandProhibition As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsPortCommandSecurity As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsPortCommandSecurity As Boolean
     End Class
     <Serializable()> Partial Public Class CHttp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -196,11 +196,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
             Return CType(DeepCopy(Me), CSmime)
         End Function
         Public Property Encryption As String = ""
-        Public Property IsAutomaticObtain As String = ""
-        Public Property IsCondition As String = ""
-        Public Property IsEnable As String = ""
-        Public Property IsPrintInfomation As String = ""
-        Public Property IsUntrustedMail As String = ""
+        Public Property IsAutomaticObtain As Boolean
+        Public Property IsCondition As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsPrintInfomation As Boolean
+        Public Property IsUntrustedMail As Boolean
         Public Property Signature As String = ""
         Public Property SignatureMethod As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
@@ -210,7 +210,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
         Public Function Copy() As CStorageFuncSetting
             Return CType(DeepCopy(Me), CStorageFuncSetting)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CSystemPermanentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -234,8 +234,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
         End Function
         Public Property CertificationCharSet As String = ""
         Public Property HTTPVersionSetting As String = ""
-        Public Property IsChunkSendEnable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsChunkSendEnable As Boolean
+        Public Property IsEnable As Boolean
         Public Property Proxy As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy
         Public Property TimeOut As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength

@@ -11,7 +11,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box
         Public Property CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property IsGenFormatAutoCnv As Boolean
-        Public Property IsSmbEncryption As String = ""
+        Public Property IsSmbEncryption As Boolean
         Public Property ServerName As String = ""
         Public Property TrackID As String = ""
     End Class

@@ -30,30 +30,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Return CType(DeepCopy(Me), CAddressRangeCollection)
         End Function
     End Class
-    <Serializable()> Partial Public Class CAttachmentOption
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CAttachmentOption
-            Return CType(DeepCopy(Me), CAttachmentOption)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CBindDirectionName
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CBindDirectionName
-            Return CType(DeepCopy(Me), CBindDirectionName)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CBooKCopyBind
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CBooKCopyBind
-            Return CType(DeepCopy(Me), CBooKCopyBind)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CBooKCopyType
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CBooKCopyType
-            Return CType(DeepCopy(Me), CBooKCopyType)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CBoxAttribute
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CBoxAttribute
@@ -62,12 +38,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Property Attribute As String = ""
         Public Property Category As String = ""
         Public Property [Type] As String = ""
-    End Class
-    <Serializable()> Partial Public Class CBoxType
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CBoxType
-            Return CType(DeepCopy(Me), CBoxType)
-        End Function
     End Class
     <Serializable()> Partial Public Class CCommonTimeAccessValue
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -79,42 +49,56 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Property Minute As String = ""
         Public Property MinuteValue As String = ""
     End Class
-    <Serializable()> Partial Public Class CDeviceType
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CDeviceType
-            Return CType(DeepCopy(Me), CDeviceType)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CDirectionName
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CDirectionName
-            Return CType(DeepCopy(Me), CDirectionName)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CEnumDefine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CEnumDefine
             Return CType(DeepCopy(Me), CEnumDefine)
         End Function
-        Public Property AttachmentOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CAttachmentOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CAttachmentOption
-        Public Property BindDirectionName As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBindDirectionName = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBindDirectionName
-        Public Property BooKCopyBind As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBooKCopyBind = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBooKCopyBind
-        Public Property BooKCopyType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBooKCopyType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBooKCopyType
-        Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute
-        Public Property BoxType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxType
-        Public Property DeviceType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CDeviceType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CDeviceType
-        Public Property DirectionName As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CDirectionName = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CDirectionName
-        Public Property FaxMarketAreaType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFaxMarketAreaType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFaxMarketAreaType
-        Public Property MarketAreaType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CMarketAreaType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CMarketAreaType
-        Public Property MarketAreaType2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CMarketAreaType2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CMarketAreaType2
-        Public Property PacketType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPacketType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPacketType
-        Public Property PageCopyBindName As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPageCopyBindName = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPageCopyBindName
-        Public Property PageFormatName As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPageFormatName = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CPageFormatName
-        Public Property SearchKey As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSearchKey = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSearchKey
-        Public Property SendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSendGroup = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSendGroup
-        Public Property SendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSendMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSendMode
-        Public Property SpecialOriginName As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSpecialOriginName = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CSpecialOriginName
-        Public Property Status As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CStatus
+        Public Enum AttachmentOption
+            allSame = 0
+            onebyOne = 1
+        End Enum
+        Public Enum BindDirectionName
+            Left = 0
+            Top = 1
+        End Enum
+        Public Enum BooKCopyBind
+            LeftBind = 0
+            RightBind = 1
+        End Enum
+        Public Enum BooKCopyType
+            Book = 0
+            Divide = 1
+            FrontCover = 2
+            FrontRearCover = 3
+        End Enum
+        Public Enum BoxAttribute
+            Attribute = 0
+            Category = 1
+            [Type] = 2
+            AllAttribute = 3
+            Group = 4
+            GroupAndPrivate = 5
+            GroupAndPublic = 6
+            [Private] = 7
+            PrivateAndPublic = 8
+            [Public] = 9
+        End Enum
+        Public Enum BoxType
+            BulletinBoard = 0
+            Relay = 1
+            User = 2
+        End Enum
+        Public Enum DeviceType
+            Color = 0
+            Monochrome = 1
+        End Enum
+        Public Enum DirectionName
+            Bottom = 0
+            Left = 1
+            Right = 2
+            Top = 3
+        End Enum
         Public Enum EEditFlag
             NORMAL = 0
             OK = 1
@@ -268,6 +252,63 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             ModifiedDeleted = 149
             Modified_to_Delete = 150
         End Enum
+        Public Enum FaxMarketAreaType
+            Japan = 0
+            USA = 1
+            Canada = 2
+            China = 3
+            HK = 4
+            TW = 5
+            KOREA = 6
+            AUSTRALIA = 7
+            NZ_AU = 8
+            INDIA = 9
+            Israel = 10
+            Mexico = 11
+            Switzerland = 12
+            UK = 13
+            FRANCE = 14
+            GERMAN = 15
+            OTHER_EUROPE = 16
+            VietNam = 17
+            FaxMarketAreaLithuania = 18
+            FaxMarketAreaNorwey = 19
+            FaxMarketAreaScandinavia = 20
+            JP = Japan
+            US = USA
+            KoreaRepublicOf = KOREA
+            Kor = KOREA
+            UnitedKingdom = UK
+            DE = GERMAN
+            FaxMarketAreaBritain = UK
+            FaxMarketAreaFrance = FRANCE
+        End Enum
+        Public Enum FoolsCapType
+            Other = 0
+            Fools1 = 1
+            Fools2 = 2
+            Fools3 = 3
+            Fools4 = 4
+            Fools5 = 5
+            Fools6 = 6
+        End Enum
+        Public Enum MarketAreaType
+            Japan = 0
+            JapanArea = Japan
+            JP = Japan
+            Abroad = 1
+            China = 2
+        End Enum
+        Public Enum MarketAreaType2
+            Japan = 0
+            Abroad = 1
+        End Enum
+        Public Enum MfpAddressInfo
+            None = 0
+        End Enum
+        Public Enum MfpAddressInfoVLAN
+            None = 0
+        End Enum
         Public Enum NumericType
             Height = 0
             Numeric_signed14 = 1
@@ -278,12 +319,73 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Width = 6
             X = 7
         End Enum
+        Public Enum PacketType
+            Allow = 0
+            Deny = 1
+            Disabled = 2
+            Enabled = 3
+            Receive = 4
+            Send = 5
+        End Enum
+        Public Enum PageCopyBindName
+            LeftBind = 0
+            RightBind = 1
+        End Enum
+        Public Enum PageFormatName
+            AllPage = 0
+            PerPage = 1
+            SeparationPage = 2
+        End Enum
+        Public Enum SearchKey
+            Aa = 0
+            Abc = 1
+            Ascii = 2
+            Def = 3
+            Ghi = 4
+            Ha = 5
+            Jkl = 6
+            Ka = 7
+            Ma = 8
+            Mno = 9
+            Na = 10
+            NoSetting = 11
+            Other = 12
+            Pqrs = 13
+            RaWa = 14
+            Sa = 15
+            Ta = 16
+            Tuv = 17
+            Wxyz = 18
+            Ya = 19
+        End Enum
+        Public Enum SendGroup
+            DoNotCare = 0
+            Fax = 1
+            Scan = 2
+        End Enum
         Public Enum SendGroupType
             FAX = 0
             FILE_EX = 1
             OTHERS = 2
             Scan = 3
             SendGroup_All = 4
+            SendGroup_Fax = 5
+        End Enum
+        Public Enum SendMode
+            Abbr = 0
+            Box = 1
+            Email = 2
+            Fax = 3
+            Ftp = 4
+            GroupAbbr = 5
+            IPAddressFax = 6
+            IPFaxT38 = 7
+            Ifax = 8
+            SipFax = 9
+            Smb = 10
+            UniversalSend = 11
+            WebDav = 12
+            None = 13
         End Enum
         Public Enum SendModeType
             ABBR = 0
@@ -302,11 +404,62 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             SendMode_GroupAbbr = 13
             TYPE_FAX = 14
             eSendModeFax = 15
+            AbbrFax = 16
+            AbbrIPFax = 17
+            BOX = 18
+            DPF = 19
+            FAX_CentralManagement = 20
+            FTP = 21
+            FTP_Abbr_Transmission = 22
+            Fax_G3_Image_Abbr_Transmission = 23
+            Fax_G3_PC_Fax_RX_Abbr_Transmission = 24
+            Fax_IP_FAX_Direct_Image_Abbr_Transmission = 25
+            Fax_SIP_FAX_Direct_Image_Abbr_Transmission = 26
+            GroupFax = 27
+            IFaxDirectSmtpNo = 28
+            IFaxSmtp = 29
+            IPAddressFax = 30
+            IPFaxT38 = 31
+            I_FAX = 32
+            I_FAX_Abbr_Transmission = 33
+            I_FAX_MANUAL = 34
+            Ifax = 35
+            Image_Abbr_Transmission = 36
+            Live = 37
+            Mail_Abbr_Transmission = 38
+            SMB = 39
+            SMB_Abbr_Transmission = 40
+            SendMode_Box = 41
+            SendMode_IPAddressFax = 42
+            SendMode_IPFax = 43
+            SendMode_Ifax = 44
+            SendMode_None = 45
+            SendMode_SipFax = 46
+            SendMode_WebDav = 47
+            SipFax = 48
+            SipIpFax = 49
+            WSD_Abbr_Transmission = 50
+            WebDAV_Abbr_Transmission = 51
+            WebDav = 52
+        End Enum
+        Public Enum SpecialOriginName
+            MixedOrigin = 0
+            None = 1
+        End Enum
+        Public Enum Status
+            All = 0
+            BlackOnly = 1
+            [Off] = 2
+            [On] = 3
+            ToUpper = 4
         End Enum
         Public Enum TargetModelType
             ModelType_Color = 0
             Color = 1
             Monochrome = 2
+            Cv = 3
+            ModelType_Monochrome = 4
+            Standard = 5
         End Enum
         Public Enum UnitType
             Inch = 0
@@ -320,49 +473,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Return CType(DeepCopy(Me), CFaxMarketAreaType)
         End Function
     End Class
-    <Serializable()> Partial Public Class CFilteringAddressRange
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CFilteringAddressRange
-            Return CType(DeepCopy(Me), CFilteringAddressRange)
-        End Function
-        Public Property AddressInOut As String = ""
-        Public Property AddressPolicy As String = ""
-        Public Property AddressType As String = ""
-        Public Property EditFlag As String = ""
-        Public Property EndAddress As String = ""
-        Public Property IPv4Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address
-        Public Property IPv6Address As String = ""
-        Public Property Index As String = ""
-        Public Property IsEnable As String = ""
-        Public Property MacAddress As String = ""
-        Public Property StartAddress As String = ""
-    End Class
     <Serializable()> Partial Public Class CFilteringAddressRangeList
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange
-            Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange)
-            End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange)
-                List(index) = value
-            End Set
-        End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange) As Integer
-            Return List.Add(value)
-        End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange)
-            List.Insert(index, value)
-        End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange)
-            List.Remove(value)
-        End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange) As Integer
-            Return List.IndexOf(value)
-        End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRange) As Boolean
-            Return List.Contains(value)
-        End Function
-        Public Function Copy() As CFilteringAddressRangeList
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CAddressRangeCollection
+        Public Shadows Function Copy() As CFilteringAddressRangeList
             Return CType(DeepCopy(Me), CFilteringAddressRangeList)
         End Function
     End Class
@@ -373,6 +486,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         End Function
         Public Property OffTime As String = ""
         Public Property OnTime As String = ""
+        Public Property Week As String = ""
     End Class
     <Serializable()> Partial Public Class CMarketAreaType
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -384,48 +498,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMarketAreaType2
             Return CType(DeepCopy(Me), CMarketAreaType2)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CPacketType
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CPacketType
-            Return CType(DeepCopy(Me), CPacketType)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CPageCopyBindName
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CPageCopyBindName
-            Return CType(DeepCopy(Me), CPageCopyBindName)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CPageFormatName
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CPageFormatName
-            Return CType(DeepCopy(Me), CPageFormatName)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CSearchKey
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSearchKey
-            Return CType(DeepCopy(Me), CSearchKey)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CSendGroup
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSendGroup
-            Return CType(DeepCopy(Me), CSendGroup)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CSendMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSendMode
-            Return CType(DeepCopy(Me), CSendMode)
-        End Function
-    End Class
-    <Serializable()> Partial Public Class CSpecialOriginName
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSpecialOriginName
-            Return CType(DeepCopy(Me), CSpecialOriginName)
         End Function
     End Class
     <Serializable()> Partial Public Class CStatus

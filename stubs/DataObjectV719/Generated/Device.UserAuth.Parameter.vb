@@ -23,8 +23,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property AdminType As String = ""
         Public Property DetailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CDetailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CDetailMode
-        Public Property IsAdminType_AdminAll As String = ""
-        Public Property IsAdminType_AdminIndividual As String = ""
+        Public Property IsAdminType_AdminAll As Boolean
+        Public Property IsAdminType_AdminIndividual As Boolean
         Public Property IsAdminType_NoAdmin As Boolean
     End Class
     <Serializable()> Partial Public Class CAuthCounter
@@ -48,10 +48,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property CardInformationWriteSetting As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsEdited As String = ""
         Public Property IsEnable As Boolean
-        Public Property IsError As String = ""
-        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting
+        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
     End Class
     <Serializable()> Partial Public Class CAuthMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -72,17 +70,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EnableURLDestination As String = ""
         Public Property ExtServerAllocation As String = ""
         Public Property IdPCacheUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIdPCacheUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIdPCacheUserSetting
+        Public Property IsAuthTypeServer As Boolean
         Public Property IsAuthenticationCash As Boolean
         Public Property IsAuthorityPermission As Boolean
         Public Property IsBluetoothLeAuthentication As Boolean
-        Public Property IsCashExpirationDateSetting As String = ""
-        Public Property IsEnableHomeAddress As String = ""
+        Public Property IsCashExpirationDateSetting As Boolean
+        Public Property IsEnableHomeAddress As Boolean
         Public Property IsEnableURLDestination As Boolean
         Public Property IsIdPAuthSetting As Boolean
         Public Property IsListOn As Boolean
         Public Property IsMiddleServerUse As Boolean
         Public Property IsNfcAuthentication As Boolean
-        Public Property IsOverWriteUserInfo As String = ""
+        Public Property IsOverWriteUserInfo As Boolean
         Public Property IsPublicUser As Boolean
         Public Property IsPublicUserDefaultLogin As Boolean
         Public Property IsSendAddressLimit As Boolean
@@ -95,7 +94,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property ServerDownLimitSetting As String = ""
         Public Property ServerDownLimitSettingInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerDownLimitSettingInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerDownLimitSettingInfo
         Public Property ServerReconnectSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting
-        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting
+        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
     End Class
     <Serializable()> Partial Public Class CAuthUserSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -116,8 +115,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EmpowermentAuthority As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CEmpowermentAuthority = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CEmpowermentAuthority
         Public Property FunctionLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit
         Public Property IconID As String = ""
-        Public Property IsAccountStop As String = ""
-        Public Property IsSynchronizedTrack As String = ""
+        Public Property IsAccountStop As Boolean
+        Public Property IsSynchronizedTrack As Boolean
         Public Property PINCode As String = ""
         Public Property Password As String = ""
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence
@@ -139,8 +138,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEdited As String = ""
-        Public Property IsEntryInfo As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property LdapServerInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapServerInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapServerInfo
         Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo
@@ -204,7 +203,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CCardInformationWriteSetting
             Return CType(DeepCopy(Me), CCardInformationWriteSetting)
         End Function
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property RegistIccInfoServer As String = ""
         Public Property Server1UserName As String = ""
         Public Property Server2UserName As String = ""
@@ -274,9 +273,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CDetailMode)
         End Function
         Public Property Authentication As String = ""
-        Public Property IsAuthentication As String = ""
-        Public Property IsNetwork As String = ""
-        Public Property IsSecurity As String = ""
+        Public Property IsAuthentication As Boolean
+        Public Property IsNetwork As Boolean
+        Public Property IsSecurity As Boolean
         Public Property Network As String = ""
         Public Property Security As String = ""
     End Class
@@ -288,9 +287,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property Admin As String = ""
         Public Property AdminEx As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAdminEx = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAdminEx
         Public Property BoxAdmin As String = ""
-        Public Property IsAdmin As String = ""
-        Public Property IsBoxAdmin As String = ""
-        Public Property IsEditAdminType As String = ""
+        Public Property IsAdmin As Boolean
+        Public Property IsBoxAdmin As Boolean
+        Public Property IsEditAdminType As Boolean
     End Class
     <Serializable()> Partial Public Class CFunctionLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -320,7 +319,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsEnableFaxSend As Boolean
         Public Property IsEnableFileDownload As Boolean
         Public Property IsEnableFileUpload As Boolean
-        Public Property IsEnableMobilePrint As String = ""
+        Public Property IsEnableMobilePrint As Boolean
         Public Property IsEnablePrint As Boolean
         Public Property IsEnablePrintSend As Boolean
         Public Property IsEnableScan As Boolean
@@ -373,7 +372,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property IPAddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeList
         Public Property IPFilterAllow As String = ""
-        Public Property IsIPFilterAllow As String = ""
+        Public Property IsIPFilterAllow As Boolean
     End Class
     <Serializable()> Partial Public Class CIccServerGroupInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -385,7 +384,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntryInfo As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsEntryInfo As Boolean
+        Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
         Public Property ServerReconnectSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting
@@ -432,9 +433,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property Entry As String = ""
         Public Property GetUserName As String = ""
         Public Property Index As String = ""
-        Public Property IsDeleted As String = ""
-        Public Property IsEntryInfo As String = ""
-        Public Property IsExist As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsEntryInfo As Boolean
+        Public Property IsExist As Boolean
         Public Property IsSslOn As Boolean
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser
         Public Property PINCodeSearch As String = ""
@@ -526,7 +527,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CLdapServerInfo)
         End Function
         Public Property AuthenticationMethod As String = ""
-        Public Property IsSslOn As String = ""
+        Public Property IsSslOn As Boolean
         Public Property PortNo As String = ""
         Public Property SearchAttribute As String = ""
         Public Property SearchAttributeAuth As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSearchAttributeAuth = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSearchAttributeAuth
@@ -557,14 +558,76 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property NtlmDomain As String = ""
     End Class
-    <Serializable()> Partial Public Class COtherCounterList
+    <Serializable()> Partial Public Class COtherCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COtherCounter
+            Return CType(DeepCopy(Me), COtherCounter)
+        End Function
+        Public Property Count As String = ""
+        Public Property CounterType As String = ""
+    End Class
+    <Serializable()> Partial Public Class COtherCounterList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherCounter) As Boolean
+            Return List.Contains(value)
+        End Function
         Public Function Copy() As COtherCounterList
             Return CType(DeepCopy(Me), COtherCounterList)
         End Function
     End Class
-    <Serializable()> Partial Public Class COtherTrackCounterList
+    <Serializable()> Partial Public Class COtherTrackCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COtherTrackCounter
+            Return CType(DeepCopy(Me), COtherTrackCounter)
+        End Function
+        Public Property Count As String = ""
+        Public Property CounterType As String = ""
+    End Class
+    <Serializable()> Partial Public Class COtherTrackCounterList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.COtherTrackCounter) As Boolean
+            Return List.Contains(value)
+        End Function
         Public Function Copy() As COtherTrackCounterList
             Return CType(DeepCopy(Me), COtherTrackCounterList)
         End Function
@@ -606,39 +669,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CPrintCounterList)
         End Function
     End Class
-    <Serializable()> Partial Public Class CPrintEasyAuthServerSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CPrintEasyAuthServerSetting
-            Return CType(DeepCopy(Me), CPrintEasyAuthServerSetting)
-        End Function
-        Public Property ActiveDirectoryTicket As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CActiveDirectoryTicket = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CActiveDirectoryTicket
-        Public Property AuthenticationMethod As String = ""
-        Public Property AuthenticationServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList
-        Public Property FunctionLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit
-        Public Property GetUserName As String = ""
-        Public Property IsReferral As String = ""
-        Public Property IsSearchAttributeAuthPermission As Boolean
-        Public Property IsSslOn As String = ""
-        Public Property LdapUser As String = ""
-        Public Property NtlmDomain As String = ""
-        Public Property PortNo As String = ""
-        Public Property Referral As String = ""
-        Public Property SearchAttribute As String = ""
-        Public Property SearchBase As String = ""
-        Public Property SearchBase2 As String = ""
-        Public Property SearchBase3 As String = ""
-        Public Property SearchRange As String = ""
-        Public Property SearchRange2 As String = ""
-        Public Property SearchRange3 As String = ""
-        Public Property ServerAddress As String = ""
-        Public Property ServerReconnectSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting
-        Public Property SslOn As String = ""
-        Public Property SslPortNo As String = ""
-        Public Property SynchronizedServer As String = ""
-        Public Property TimeOut As String = ""
-        Public Property UserNameAttribute As String = ""
-        Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
-    End Class
     <Serializable()> Partial Public Class CPrintEasyAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPrintEasyAuthentication
@@ -646,7 +676,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property IsEnable As Boolean
-        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting
+        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
     End Class
     <Serializable()> Partial Public Class CScanFaxCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -709,8 +739,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsDeleted As String = ""
-        Public Property IsEntryInfo As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
@@ -769,7 +799,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CServerReconnectSetting)
         End Function
         Public Property IntervalTime As String = ""
-        Public Property IsServerLogin As String = ""
+        Public Property IsServerLogin As Boolean
         Public Property IsServerReconnect As Boolean
         Public Property ServerReconnect As String = ""
     End Class
@@ -779,9 +809,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CServerSetting)
         End Function
         Public Property ActiveDirectoryTicket As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CActiveDirectoryTicket = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CActiveDirectoryTicket
+        Public Property AuthenticationMethod As String = ""
         Public Property AuthenticationServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList
         Public Property FunctionLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CFunctionLimit
+        Public Property GetUserName As String = ""
+        Public Property IsReferral As Boolean
+        Public Property IsSearchAttributeAuthPermission As Boolean
+        Public Property IsSslOn As Boolean
+        Public Property LdapUser As String = ""
+        Public Property NtlmDomain As String = ""
+        Public Property PortNo As String = ""
+        Public Property Referral As String = ""
+        Public Property SearchAttribute As String = ""
+        Public Property SearchBase As String = ""
+        Public Property SearchBase2 As String = ""
+        Public Property SearchBase3 As String = ""
+        Public Property SearchRange As String = ""
+        Public Property SearchRange2 As String = ""
+        Public Property SearchRange3 As String = ""
+        Public Property ServerAddress As String = ""
         Public Property ServerReconnectSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting
+        Public Property SslOn As String = ""
+        Public Property SslPortNo As String = ""
+        Public Property SynchronizedServer As String = ""
+        Public Property TimeOut As String = ""
+        Public Property UserNameAttribute As String = ""
+        Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -791,6 +844,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
+        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
@@ -838,7 +892,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntryInfo As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsEntryInfo As Boolean
+        Public Property IsExist As Boolean
         Public Property IsSslOn As Boolean
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser
         Public Property PortNo As String = ""
@@ -863,8 +919,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CSimpleServerGroupServerInfoList)
         End Function
         Public Property Count As String = ""
-        Public Property IsEdited As Boolean
-        Public Property IsError As Boolean
         Public Property Item As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CItem = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CItem
     End Class
     <Serializable()> Partial Public Class CTotalCounter
@@ -986,12 +1040,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property TrackName As String = ""
         Public Property TrackPassword As String = ""
     End Class
+    <Serializable()> Partial Public Class CTypeCounter
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTypeCounter
+            Return CType(DeepCopy(Me), CTypeCounter)
+        End Function
+        Public Property Count As String = ""
+    End Class
     <Serializable()> Partial Public Class CUserAndTrack
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CUserAndTrack
             Return CType(DeepCopy(Me), CUserAndTrack)
         End Function
         Public Property ColorManage As String = ""
+    End Class
+    <Serializable()> Partial Public Class CUserBoxLimit
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CUserBoxLimit
+            Return CType(DeepCopy(Me), CUserBoxLimit)
+        End Function
+        Public Property IsLimitOn As Boolean
     End Class
     <Serializable()> Partial Public Class CUserNameAttribute
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -1021,5 +1089,50 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CUserNameAttribute
             Return CType(DeepCopy(Me), CUserNameAttribute)
         End Function
+    End Class
+    <Serializable()> Partial Public Class CUserReferGroup
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CUserReferGroup
+            Return CType(DeepCopy(Me), CUserReferGroup)
+        End Function
+        Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property ReferGroupNo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CUserReferGroupCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CUserReferGroupCollection
+            Return CType(DeepCopy(Me), CUserReferGroupCollection)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CUserReferLicenceGroup
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserReferGroup
+        Public Shadows Function Copy() As CUserReferLicenceGroup
+            Return CType(DeepCopy(Me), CUserReferLicenceGroup)
+        End Function
+        Public Property ReferGroupNo As String = ""
     End Class
 End Namespace

@@ -24,7 +24,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property BoxOperation As String = ""
         Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsTrackWithAuthentication As String = ""
+        Public Property IsTrackWithAuthentication As Boolean
         Public Property JobExecutionEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication
         Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
@@ -216,9 +216,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         End Function
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property ExecuteCounterClear As String = ""
-        Public Property IsDeleted As Boolean
         Public Property IsDisplayValue As Boolean
-        Public Property IsError As Boolean
+        Public Property IsEntry As Boolean
         Public Property IsExecuteCounterClear As Boolean
         Public Property IsExist As Boolean
         Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter
@@ -261,7 +260,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             Return CType(DeepCopy(Me), CTrackMode)
         End Function
         Public Property CanWithUserAuthentication As String = ""
-        Public Property IsWithUserAuthentication As String = ""
+        Public Property IsWithUserAuthentication As Boolean
         Public Property TrackType As String = ""
     End Class
     <Serializable()> Partial Public Class CUserAuthData
@@ -276,8 +275,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property AuthNo As String = ""
         Public Property BiometricAuthDeviceType As String = ""
         Public Property CardType As String = ""
+        Public Property DeviceAuthMethod As String = ""
         Public Property IsAndroid As Boolean
         Public Property IsExtraCardType As Boolean
+        Public Property IsFcfCampus As Boolean
+        Public Property IsFcfGeneral As Boolean
         Public Property IsFelicaPrivate As Boolean
         Public Property IsHid As Boolean
         Public Property IsHidiClass As Boolean
@@ -295,10 +297,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property ExecuteCounterClear As String = ""
-        Public Property IsDeleted As Boolean
-        Public Property IsDisplayValue As String = ""
-        Public Property IsError As Boolean
-        Public Property IsExecuteCounterClear As String = ""
+        Public Property IsDisplayValue As Boolean
+        Public Property IsEntry As Boolean
+        Public Property IsExecuteCounterClear As Boolean
+        Public Property IsExist As Boolean
         Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserAuthData
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection

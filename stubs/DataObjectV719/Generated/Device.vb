@@ -38,7 +38,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CAuthCustomPatternSetting)
         End Function
         Public Property CopyCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern
-        Public Property IsEveryUserPatternEnable As String = ""
+        Public Property IsEveryUserPatternEnable As Boolean
         Public Property ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
     End Class
     <Serializable()> Partial Public Class CAuthSystemSetting
@@ -46,12 +46,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CAuthSystemSetting
             Return CType(DeepCopy(Me), CAuthSystemSetting)
         End Function
-        Public Property IsCram_Md5 As String = ""
-        Public Property IsDigest_Md5 As String = ""
-        Public Property IsKerberos As String = ""
-        Public Property IsLogin As String = ""
-        Public Property IsNtlm_v1 As String = ""
-        Public Property IsPlain As String = ""
+        Public Property IsCram_Md5 As Boolean
+        Public Property IsDigest_Md5 As Boolean
+        Public Property IsKerberos As Boolean
+        Public Property IsLogin As Boolean
+        Public Property IsNtlm_v1 As Boolean
+        Public Property IsPlain As Boolean
     End Class
     <Serializable()> Partial Public Class CAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -78,7 +78,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         End Function
         Public Property Enable As String = ""
         Public Property Index As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CAutoConfigList
@@ -115,6 +115,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CAutoConfigListCollection
             Return CType(DeepCopy(Me), CAutoConfigListCollection)
         End Function
+    End Class
+    <Serializable()> Partial Public Class CAutoPowerOff
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAutoPowerOff
+            Return CType(DeepCopy(Me), CAutoPowerOff)
+        End Function
+        Public Property Enable As String = ""
+        Public Property IsEnable As String = ""
+        Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue
     End Class
     <Serializable()> Partial Public Class CBulletinBoardBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -178,8 +187,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CDeviceAdminSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CDeviceAdminSetting
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDeviceAdmin
+        Public Shadows Function Copy() As CDeviceAdminSetting
             Return CType(DeepCopy(Me), CDeviceAdminSetting)
         End Function
         Public Property DeviceDetailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo
@@ -223,8 +232,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CExtensionFunction
             Return CType(DeepCopy(Me), CExtensionFunction)
         End Function
-        Public Property IsCompactXps As String = ""
-        Public Property IsVoiceData As String = ""
+        Public Property IsCompactXps As Boolean
+        Public Property IsVoiceData As Boolean
     End Class
     <Serializable()> Partial Public Class CHdd
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -247,7 +256,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CInterfaceSetting
             Return CType(DeepCopy(Me), CInterfaceSetting)
         End Function
-        Public Property Ethernet As String = ""
+        Public Property Ethernet As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet
     End Class
     <Serializable()> Partial Public Class CLoadingOption
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -331,18 +340,50 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property CustomPattern As String = ""
         Public Property IsEnable As Boolean
     End Class
+    <Serializable()> Partial Public Class CSleepMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSleepMode
+            Return CType(DeepCopy(Me), CSleepMode)
+        End Function
+        Public Property DispValue As String = ""
+        Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property Value As String = ""
+    End Class
     <Serializable()> Partial Public Class CSmtpAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSmtpAuthSetting
             Return CType(DeepCopy(Me), CSmtpAuthSetting)
         End Function
         Public Property AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting
-        Public Property IsPasswordEnable As String = ""
+        Public Property IsPasswordEnable As Boolean
         Public Property MailFromSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting
         Public Property Password As String = ""
         Public Property Realm As String = ""
         Public Property UseUserAuthentication As String = ""
         Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSupportFunctionSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSupportFunctionSetting
+            Return CType(DeepCopy(Me), CSupportFunctionSetting)
+        End Function
+        Public Property AppOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption
+        Public Property IsAllowIPFilterSetting As Boolean
+        Public Property IsLocalInterfaceKit As Boolean
+        Public Property IsManualStapleFunction As Boolean
+        Public Property IsSlidePanel As Boolean
+        Public Property IsSupportCustomDocumentMode As String = ""
+        Public Property IsSupportFax As Boolean
+        Public Property IsSupportFax2nd As Boolean
+        Public Property IsSupportFax3rd As Boolean
+        Public Property IsSupportFax4th As Boolean
+        Public Property IsSupportIfax As String = ""
+        Public Property IsSupportScan As String = ""
+        Public Property IsSupportSipAdapter As String = ""
+        Public Property MfpEquipModel As String = ""
+        Public Property PanelSizeInDouble As String = ""
+        Public Property TouchPanel As String = ""
     End Class
     <Serializable()> Partial Public Class CSystemConnection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -350,6 +391,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CSystemConnection)
         End Function
         Public Property IsPrefixSuffix As Boolean
+    End Class
+    <Serializable()> Partial Public Class CTimeValue
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CTimeValue
+            Return CType(DeepCopy(Me), CTimeValue)
+        End Function
+        Public Property Hour As String = ""
+        Public Property Minute As String = ""
     End Class
     <Serializable()> Partial Public Class CTray
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

@@ -17,20 +17,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Function Copy() As CCounterInfo
             Return CType(DeepCopy(Me), CCounterInfo)
         End Function
-        Public Property CopyCounterInfoList As String = ""
+        Public Property CopyCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CCopyCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CCopyCounterInfoList
         Public Property DetailCounterInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.CDetailCounterInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.CDetailCounterInfo
         Public Property PaperSheetInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.CPaperSheetInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.CPaperSheetInfo
-        Public Property PrintCounterInfoList As String = ""
-        Public Property ScanFaxCounterInfoList As String = ""
-        Public Property TotalCounterInfoList As String = ""
+        Public Property PrintCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPrintCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPrintCounterInfoList
+        Public Property ScanFaxCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CScanFaxCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CScanFaxCounterInfoList
+        Public Property TotalCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CTotalCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CTotalCounterInfoList
     End Class
     <Serializable()> Partial Public Class CDetailCounterInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDetailCounterInfo
             Return CType(DeepCopy(Me), CDetailCounterInfo)
         End Function
-        Public Property BySizeCounterInfoList As String = ""
-        Public Property ModeCounterInfoList As String = ""
+        Public Property BySizeCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CBySizeCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CBySizeCounterInfoList
+        Public Property ModeCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CModeCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CModeCounterInfoList
     End Class
     <Serializable()> Partial Public Class CDevice
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -44,9 +44,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Property DeviceDataB02 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData
         Public Property DeviceDataB02VLAN As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData
         Public Property DeviceDataVLAN As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData
-        Public Property DeviceModelType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.CDeviceModelType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.CDeviceModelType
         Public Property FWVersion As String = ""
-        Public Property GetMyModelType As String = ""
+        Public Property FoolsCap As String = ""
         Public Property HostAddress As String = ""
         Public Property IsA4Device As Boolean
         Public Property IsMonoMachine As Boolean
@@ -55,7 +54,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Property ModelName As String = ""
         Public Property SysName As String = ""
         Public Property SysObjectId As String = ""
-        Public Property WhatIsMyMarketArea2 As String = ""
+        Public Enum DeviceModelType
+            DeviceType_Mosel20 = 0
+            DeviceType_Mosel08 = 1
+            DeviceType_Mosel17 = 2
+        End Enum
     End Class
     <Serializable()> Partial Public Class CDeviceModelType
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -120,34 +123,34 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         End Function
         Public Property IsHighiyEfficient As Boolean
         Public Property IsLinearized_Pdf As Boolean
-        Public Property IsOcr As String = ""
+        Public Property IsOcr As Boolean
         Public Property IsPdf_A As Boolean
         Public Property IsSEARCHABLE_PDF As Boolean
-        Public Property IsVoiceGuidance As String = ""
-        Public Property IsWebBrowser As String = ""
+        Public Property IsVoiceGuidance As Boolean
+        Public Property IsWebBrowser As Boolean
     End Class
     <Serializable()> Partial Public Class CPaperSheetInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPaperSheetInfo
             Return CType(DeepCopy(Me), CPaperSheetInfo)
         End Function
-        Public Property BlackCounterInfoList As String = ""
-        Public Property DoubleColorCounterInfoList As String = ""
-        Public Property FullColorCounterInfoList As String = ""
+        Public Property BlackCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property DoubleColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property FullColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
     End Class
     <Serializable()> Partial Public Class CStorage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CStorage
             Return CType(DeepCopy(Me), CStorage)
         End Function
-        Public Property RamList As String = ""
+        Public Property RamList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage.CRamList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage.CRamList
     End Class
     <Serializable()> Partial Public Class CStorageInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CStorageInf
             Return CType(DeepCopy(Me), CStorageInf)
         End Function
-        Public Property HardDiskList As String = ""
+        Public Property HardDiskList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage.CHardDiskList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage.CHardDiskList
         Public Property Storage As Global.DRADEVIO.bt.psa.v4.DataObjectV719.CStorage = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.CStorage
     End Class
 End Namespace

@@ -70,9 +70,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property IsMmr As Boolean
         Public Property IsMr As Boolean
     End Class
-    <Serializable()> Partial Public Class CConnectionMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-    End Class
     <Serializable()> Partial Public Class CDirectMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IPAddressURI As String = ""

@@ -7,7 +7,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.DetailInfo
     End Class
     <Serializable()> Partial Public Class CLoadingOption
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BiometricAuthDeviceType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBiometricAuthDeviceType = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBiometricAuthDeviceType()
+        Public Property BiometricAuthDeviceType As String = ""
         Public Property BiometricAuthenticationDevice As String = ""
         Public Property EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardType()
         Public Property Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CHdd()

@@ -174,6 +174,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
         Public Enum MarketAreaType2
             [NorthAmerica] = 0
         End Enum
+        Public Enum NumericType
+            [Adjustment] = 0
+            [Document] = 1
+            [Margin] = 2
+            [Resolution] = 3
+        End Enum
         Public Enum SendGroupType
             [Fax] = 0
             [Other] = 1
@@ -250,6 +256,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Mono] = 1
             [Monochrome] = 2
             [PS3] = 3
+        End Enum
+        Public Enum UnitType
+            [Inch] = 0
+            [InchFraction] = 1
+            [Metric] = 2
         End Enum
     End Class
 End Namespace

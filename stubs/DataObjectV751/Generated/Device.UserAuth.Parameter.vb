@@ -94,6 +94,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerName As String = ""
         Public Property ServerType As String = ""
         Public Property WhatIsMyServerType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType
+        Public Function Copy() As CAuthenticationServerInfo
+            Return CType(DeepCopy(Me), CAuthenticationServerInfo)
+        End Function
     End Class
     <Serializable()> Partial Public Class CAuthenticationServerInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -215,6 +218,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
         Public Property ServerSelect2 As String = ""
+        Public Function Copy() As CIccServerGroupInfo
+            Return CType(DeepCopy(Me), CIccServerGroupInfo)
+        End Function
     End Class
     <Serializable()> Partial Public Class CIccServerGroupInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -379,9 +385,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property Password As String = ""
         Public Property User As String = ""
     End Class
-    <Serializable()> Partial Public Class CServerDownLimitSettingInfo
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-    End Class
     <Serializable()> Partial Public Class CServerGroupInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
@@ -429,6 +432,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property AuthenticationServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfoList()
         Public Property DefaultServerGroup As String = ""
         Public Property DefaultServerGroupNumber As Integer
+        Public Property DefaultServerModifyFlag As Boolean
         Public Property IccServerGroupInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupInfoList()
         Public Property IccServerGroupServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupServerInfoList()
         Public Property ServerGroupInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupInfoList()
@@ -442,6 +446,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property FunctionLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CFunctionLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CFunctionLimit()
         Public Property IsSearchAttributeAuthPermission As Boolean
         Public Property NtlmDomain As String = ""
+        Public Property SynchronizedServer As String = ""
         Public Function Copy() As CServerSetting
             Return CType(DeepCopy(Me), CServerSetting)
         End Function
@@ -458,6 +463,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
         Public Property ServerSelect2 As String = ""
+        Public Function Copy() As CSimpleServerGroupInfo
+            Return CType(DeepCopy(Me), CSimpleServerGroupInfo)
+        End Function
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -497,6 +505,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser()
         Public Property ServerAddress As String = ""
         Public Property ServerKind As String = ""
+        Public Function Copy() As CSimpleServerGroupServerInfo
+            Return CType(DeepCopy(Me), CSimpleServerGroupServerInfo)
+        End Function
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupServerInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection

@@ -188,6 +188,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property IsDeleted As Boolean
         Public Property IsEntry As Boolean
         Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData()
+        Public Function Copy() As CUserInfo
+            Return CType(DeepCopy(Me), CUserInfo)
+        End Function
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection

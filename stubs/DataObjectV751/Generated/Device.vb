@@ -55,13 +55,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property DispDivisionSize As String = ""
     End Class
-    <Serializable()> Partial Public Class CBiometricAuthDeviceType
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ToUpper As String = ""
-    End Class
     <Serializable()> Partial Public Class CCircuitMonitorSound
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Enable As Boolean
+        Public Property Enable As String = ""
         Public Property IsEnable As Boolean
         Public Property ReceiveVolume As String = ""
         Public Property SendVolume As String = ""
@@ -107,6 +103,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CDeviceBox
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property BulletinBoardBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList()
+        Public Property RelayBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList()
         Public Property UserBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CUserBoxList()
         Public Function Copy() As CDeviceBox
             Return CType(DeepCopy(Me), CDeviceBox)
@@ -194,6 +192,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CInputUnit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property TrayList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTrayCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTrayCollection()
     End Class
     <Serializable()> Partial Public Class CLowPower
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -422,6 +421,36 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Hour As String = ""
         Public Property Minute As String = ""
+    End Class
+    <Serializable()> Partial Public Class CTray
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CTrayCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CTray) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CUsbList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -9,6 +9,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
     <Serializable()> Partial Public Class CCounterInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property CopyCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CCopyCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CCopyCounterInfoList()
+        Public Property DetailCounterInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDetailCounterInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDetailCounterInfo()
+        Public Property PaperSheetInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CPaperSheetInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CPaperSheetInfo()
+        Public Property PrintCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPrintCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPrintCounterInfoList()
+        Public Property ScanFaxCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CScanFaxCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CScanFaxCounterInfoList()
+        Public Property TotalCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CTotalCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CTotalCounterInfoList()
+    End Class
+    <Serializable()> Partial Public Class CDetailCounterInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property BySizeCounterInfoList As String = ""
+        Public Property ModeCounterInfoList As String = ""
     End Class
     <Serializable()> Partial Public Class CDevice
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -71,8 +82,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         Public Property IsExist As Boolean
         Public Property IsInstalled As Boolean
     End Class
+    <Serializable()> Partial Public Class CPaperSheetInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property BlackCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList()
+        Public Property DoubleColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList()
+        Public Property FullColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CPaperSheetInfoList()
+    End Class
+    <Serializable()> Partial Public Class CPowerStatus
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property LowPower As String = ""
+        Public Property Sleep As String = ""
+        Public Property SubPower As String = ""
+        Public Property SuperWarp As String = ""
+    End Class
     <Serializable()> Partial Public Class CProgramKeyConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property MaxValue As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageNameInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -81,5 +106,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
     <Serializable()> Partial Public Class CStatusInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PowerStatus As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CPowerStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CPowerStatus()
+        Public Property PrinterStatus As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus()
+        Public Property ScannerStatus As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CScannerStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CScannerStatus()
+        Public Property SystemStatus As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CSystemStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CSystemStatus()
+    End Class
+    <Serializable()> Partial Public Class CSystemStatus
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property AdminMode As String = ""
+        Public Property DeviceLock As String = ""
+        Public Property Interrupt As String = ""
+        Public Property ProgramUpdate As String = ""
+        Public Property ServiceMode As String = ""
+        Public Property TwainLock As String = ""
     End Class
 End Namespace

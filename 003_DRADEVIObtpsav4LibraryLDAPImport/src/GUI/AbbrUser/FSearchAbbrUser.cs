@@ -651,6 +651,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
         // 検索結果データ
         this.mySearchArrayData
           = this.myLDAPImportData.SettingData.SearchAbbrUser.SearchArrayData;
+        this.myX509CertList = this.myLDAPImportData.Request.X509List;
       }
       else
       {

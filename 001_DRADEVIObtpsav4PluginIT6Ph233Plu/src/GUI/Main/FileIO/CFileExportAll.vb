@@ -54,7 +54,7 @@ Namespace GUI.Main.FileIO
 
             ' Nothing is written before this point, so cancelling any earlier dialog leaves an
             ' existing file untouched.
-            Return CLocalFileConctol.ExportToFile(_Device, _DeviceManagementInfo, FolderPath, CryptoKey)
+            Return MainControl.CLocalFileConctol.ExportToFile(_Device, _DeviceManagementInfo, FolderPath, CryptoKey)
 
         End Function
     End Class

@@ -4,6 +4,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.Setting.Address.UserControl
+Imports CEnumDefine = DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine
 
 Namespace GUI.MdiChild.AddressSettingVLAN
 ''' <summary>

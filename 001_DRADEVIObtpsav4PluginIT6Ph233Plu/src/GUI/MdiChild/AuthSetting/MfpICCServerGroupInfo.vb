@@ -69,7 +69,7 @@ Namespace GUI.MdiChild.AuthSetting
         ''' Inits the list view.
         ''' </summary>
         Private Sub InitListView()
-            Dim columnList As List(Of CListColumn)
+            Dim columnList As CListColumnCollection
 
             CFormUtility.SetListViewStyle(lstTitle, EditContextMenu, ctlIconList.Items, True)
 

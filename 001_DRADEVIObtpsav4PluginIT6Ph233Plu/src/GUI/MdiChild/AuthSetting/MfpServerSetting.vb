@@ -353,7 +353,7 @@ Partial Public Class MfpServerSetting
         ' group stops the whole delete before the confirmation, so nothing is changed.
         For intSelectedIndex = 0 To Me.lstTitle.SelectedItems.Count - 1
             Call SelectedObject(intSelectedIndex)
-            For Each objServerGroupInfo As CServerGroupInfo In m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
+            For Each objServerGroupInfo As DataObjectV751.Device.UserAuth.Parameter.CServerGroupInfo In m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
                 If objServerGroupInfo.IsEntryInfo Then
                     ' Both sides are compared as strings, so "1" and "01" do not match.
                     If objServerGroupInfo.ServerSelect1.ToString = SelectedObject(intSelectedIndex).Index.ToString Then

@@ -26,7 +26,7 @@ Namespace Define.Objects.DeviceInfoDetail
                 Public Property SslOn As New CDefineItem
                 Public Property PortNo As New CDefineItem
                 Public Property SslPortNo As New CDefineItem
-                Public Property VerificationStrength As New CVerificationStrength
+                Public Property VerificationStrength As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.CVerificationStrength
                 Public Property AuthenticationMethod As New CDefineItem
                 Public Property ServerAuthenticationMethod As New CDefineItem
                 Public Property Referral As New CDefineItem
@@ -37,36 +37,6 @@ Namespace Define.Objects.DeviceInfoDetail
                 Public Property SearchBase As New CDefineItem
                 Public Property MaxResult As New CDefineItem
                 Public Property SearchAttributeAuth As New CSearchAttributeAuth
-
-                ''' <summary>
-                ''' Definition items of VerificationStrength (limits read by Validater from the definition file).
-                ''' </summary>
-                Public Class CVerificationStrength
-                    Public Property ExpirationDate As New CDefineItem
-                    Public Property CN As New CDefineItem
-                    Public Property KeyDirections As New CDefineItem
-                    Public Property Chain As New CDefineItem
-                    Public Property LapseConfirmation As New CDefineItem
-
-                    Public Function Copy() As CVerificationStrength
-                        Dim objCopy As New CVerificationStrength
-                        objCopy.ExpirationDate = Me.ExpirationDate.Copy()
-                        objCopy.CN = Me.CN.Copy()
-                        objCopy.KeyDirections = Me.KeyDirections.Copy()
-                        objCopy.Chain = Me.Chain.Copy()
-                        objCopy.LapseConfirmation = Me.LapseConfirmation.Copy()
-                        Return objCopy
-                    End Function
-
-                    Public Overloads Function Equals(ByVal objInfo As CVerificationStrength) As Boolean
-                        If Me.ExpirationDate.Equals(objInfo.ExpirationDate) = False Then Return False
-                        If Me.CN.Equals(objInfo.CN) = False Then Return False
-                        If Me.KeyDirections.Equals(objInfo.KeyDirections) = False Then Return False
-                        If Me.Chain.Equals(objInfo.Chain) = False Then Return False
-                        If Me.LapseConfirmation.Equals(objInfo.LapseConfirmation) = False Then Return False
-                        Return True
-                    End Function
-                End Class
 
                 ''' <summary>
                 ''' Definition items of SearchAttributeAuth (limits read by Validater from the definition file).

@@ -13,42 +13,12 @@ Namespace Define.Objects.DeviceInfoDetail
         Public Property TimeOut As New CDefineItem
         Public Property Apop As New CDefineItem
         Public Property UserSslTsl As New CDefineItem
-        Public Property VerificationStrength As New CVerificationStrength
+        Public Property VerificationStrength As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.CVerificationStrength
         Public Property SslTslPortNo As New CDefineItem
         Public Property MdnResult As New CDefineItem
         Public Property AutoReceiveCheck As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.MailReceive.CAutoReceiveCheck
         Public Property MailReceivePrint As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.MailReceive.CMailReceivePrint
         Public Property ReplayMdn As New CDefineItem
-
-        ''' <summary>
-        ''' Definition items of VerificationStrength (limits read by Validater from the definition file).
-        ''' </summary>
-        Public Class CVerificationStrength
-            Public Property ExpirationDate As New CDefineItem
-            Public Property CN As New CDefineItem
-            Public Property KeyDirections As New CDefineItem
-            Public Property Chain As New CDefineItem
-            Public Property LapseConfirmation As New CDefineItem
-
-            Public Function Copy() As CVerificationStrength
-                Dim objCopy As New CVerificationStrength
-                objCopy.ExpirationDate = Me.ExpirationDate.Copy()
-                objCopy.CN = Me.CN.Copy()
-                objCopy.KeyDirections = Me.KeyDirections.Copy()
-                objCopy.Chain = Me.Chain.Copy()
-                objCopy.LapseConfirmation = Me.LapseConfirmation.Copy()
-                Return objCopy
-            End Function
-
-            Public Overloads Function Equals(ByVal objInfo As CVerificationStrength) As Boolean
-                If Me.ExpirationDate.Equals(objInfo.ExpirationDate) = False Then Return False
-                If Me.CN.Equals(objInfo.CN) = False Then Return False
-                If Me.KeyDirections.Equals(objInfo.KeyDirections) = False Then Return False
-                If Me.Chain.Equals(objInfo.Chain) = False Then Return False
-                If Me.LapseConfirmation.Equals(objInfo.LapseConfirmation) = False Then Return False
-                Return True
-            End Function
-        End Class
 
         Public Function Copy() As CMailReceive
             Dim objCopy As New CMailReceive

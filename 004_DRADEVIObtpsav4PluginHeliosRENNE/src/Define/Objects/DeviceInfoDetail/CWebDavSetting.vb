@@ -10,7 +10,7 @@ Namespace Define.Objects.DeviceInfoDetail
         Public Property TimeOut As New CDefineItem
         Public Property CertificationCharSet As New CDefineItem
         Public Property HTTPVersionSetting As New CDefineItem
-        Public Property VerificationStrength As New CVerificationStrength
+        Public Property VerificationStrength As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.CVerificationStrength
 
         ''' <summary>
         ''' Definition items of Proxy (limits read by Validater from the definition file).
@@ -35,36 +35,6 @@ Namespace Define.Objects.DeviceInfoDetail
                 If Me.PortNo.Equals(objInfo.PortNo) = False Then Return False
                 If Me.UserName.Equals(objInfo.UserName) = False Then Return False
                 If Me.Password.Equals(objInfo.Password) = False Then Return False
-                Return True
-            End Function
-        End Class
-
-        ''' <summary>
-        ''' Definition items of VerificationStrength (limits read by Validater from the definition file).
-        ''' </summary>
-        Public Class CVerificationStrength
-            Public Property ExpirationDate As New CDefineItem
-            Public Property CN As New CDefineItem
-            Public Property KeyDirections As New CDefineItem
-            Public Property Chain As New CDefineItem
-            Public Property LapseConfirmation As New CDefineItem
-
-            Public Function Copy() As CVerificationStrength
-                Dim objCopy As New CVerificationStrength
-                objCopy.ExpirationDate = Me.ExpirationDate.Copy()
-                objCopy.CN = Me.CN.Copy()
-                objCopy.KeyDirections = Me.KeyDirections.Copy()
-                objCopy.Chain = Me.Chain.Copy()
-                objCopy.LapseConfirmation = Me.LapseConfirmation.Copy()
-                Return objCopy
-            End Function
-
-            Public Overloads Function Equals(ByVal objInfo As CVerificationStrength) As Boolean
-                If Me.ExpirationDate.Equals(objInfo.ExpirationDate) = False Then Return False
-                If Me.CN.Equals(objInfo.CN) = False Then Return False
-                If Me.KeyDirections.Equals(objInfo.KeyDirections) = False Then Return False
-                If Me.Chain.Equals(objInfo.Chain) = False Then Return False
-                If Me.LapseConfirmation.Equals(objInfo.LapseConfirmation) = False Then Return False
                 Return True
             End Function
         End Class

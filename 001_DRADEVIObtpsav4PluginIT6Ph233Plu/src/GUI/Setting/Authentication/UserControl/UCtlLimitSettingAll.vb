@@ -503,8 +503,8 @@ Public Class UCtlLimitSettingAll
         ' Appends on every call: "上限値設定" becomes "上限値設定*:", and a second InitControl would give
         ' "上限値設定*:*:".
         Me.LabelLimitSetting += "*:"
-        CCheckBox.InitControl(chkClearCounter_Acs, objToolTip)
-        CCheckBox.InitControl(chkEdit_Acs, objToolTip)
+        GUI.UserComponent.CCheckBox.InitControl(chkClearCounter_Acs, objToolTip)
+        GUI.UserComponent.CCheckBox.InitControl(chkEdit_Acs, objToolTip)
 
     End Sub
 
@@ -517,8 +517,8 @@ Public Class UCtlLimitSettingAll
         Me.ctlColor.InitControl(objDefine.ColorPrint.Limit, objToolTip)
         Me.ctlBw.InitControl(objDefine.BwPrint.Limit, objToolTip)
         Me.LabelLimitSetting += "*:"
-        CCheckBox.InitControl(chkClearCounter_Acs, objToolTip)
-        CCheckBox.InitControl(chkEdit_Acs, objToolTip)
+        GUI.UserComponent.CCheckBox.InitControl(chkClearCounter_Acs, objToolTip)
+        GUI.UserComponent.CCheckBox.InitControl(chkEdit_Acs, objToolTip)
 
     End Sub
 

@@ -1,7 +1,7 @@
-Namespace GUI.MdiChild.AdminSetting.Common
 ''' <summary>
 ''' Kinds of the admin-setting and program-key controls (one per control on the screens, named as the
-''' control), and the switches the user controls' InitControl take.
+''' control), and the switches the user controls' InitControl take. The code names it both at the
+''' root (CConst) and as GUI.MdiChild.AdminSetting.Common.CConst, which inherits it.
 ''' </summary>
 Public Class CConst
 
@@ -27,6 +27,14 @@ Public Class CConst
 
     Public Shared Function GetDoDispValueOnSpread(ByVal enmDispSpread As DoDispValueOnSpread) As Boolean
         Return enmDispSpread = DoDispValueOnSpread.Yes
+    End Function
+
+    Public Shared Function GetReadOnly(ByVal enmReadOnly As IsReadOnly) As Boolean
+        Return enmReadOnly = IsReadOnly.Yes
+    End Function
+
+    Public Shared Function GetDoControlEnable(ByVal enmControlEnable As DoControlEnable) As Boolean
+        Return enmControlEnable = DoControlEnable.Yes
     End Function
 
     Public Enum TypeAdminSetting
@@ -587,4 +595,12 @@ Public Class CConst
     End Enum
 
 End Class
+
+Namespace GUI.MdiChild.AdminSetting.Common
+    ''' <summary>
+    ''' The same constants under the admin-setting screens' namespace.
+    ''' </summary>
+    Public Class CConst
+        Inherits Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.CConst
+    End Class
 End Namespace

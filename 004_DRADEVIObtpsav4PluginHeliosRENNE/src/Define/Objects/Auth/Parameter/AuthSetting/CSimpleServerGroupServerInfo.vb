@@ -19,65 +19,11 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
         Public Property SearchRange3 As New CDefineItem
         Public Property SearchAttribute As New CDefineItem
         Public Property SslOn As New CDefineItem
-        Public Property VerificationStrength As New CVerificationStrength
+        Public Property VerificationStrength As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.CVerificationStrength
         Public Property SslPortNo As New CDefineItem
         Public Property AuthenticationMethod As New CDefineItem
         Public Property Referral As New CDefineItem
-        Public Property LdapUser As New CLdapUser
-
-        ''' <summary>
-        ''' Definition items of VerificationStrength (limits read by Validater from the definition file).
-        ''' </summary>
-        Public Class CVerificationStrength
-            Public Property ExpirationDate As New CDefineItem
-            Public Property CN As New CDefineItem
-            Public Property KeyDirections As New CDefineItem
-            Public Property Chain As New CDefineItem
-            Public Property LapseConfirmation As New CDefineItem
-
-            Public Function Copy() As CVerificationStrength
-                Dim objCopy As New CVerificationStrength
-                objCopy.ExpirationDate = Me.ExpirationDate.Copy()
-                objCopy.CN = Me.CN.Copy()
-                objCopy.KeyDirections = Me.KeyDirections.Copy()
-                objCopy.Chain = Me.Chain.Copy()
-                objCopy.LapseConfirmation = Me.LapseConfirmation.Copy()
-                Return objCopy
-            End Function
-
-            Public Overloads Function Equals(ByVal objInfo As CVerificationStrength) As Boolean
-                If Me.ExpirationDate.Equals(objInfo.ExpirationDate) = False Then Return False
-                If Me.CN.Equals(objInfo.CN) = False Then Return False
-                If Me.KeyDirections.Equals(objInfo.KeyDirections) = False Then Return False
-                If Me.Chain.Equals(objInfo.Chain) = False Then Return False
-                If Me.LapseConfirmation.Equals(objInfo.LapseConfirmation) = False Then Return False
-                Return True
-            End Function
-        End Class
-
-        ''' <summary>
-        ''' Definition items of LdapUser (limits read by Validater from the definition file).
-        ''' </summary>
-        Public Class CLdapUser
-            Public Property User As New CDefineItem
-            Public Property Password As New CDefineItem
-            Public Property DomainName As New CDefineItem
-
-            Public Function Copy() As CLdapUser
-                Dim objCopy As New CLdapUser
-                objCopy.User = Me.User.Copy()
-                objCopy.Password = Me.Password.Copy()
-                objCopy.DomainName = Me.DomainName.Copy()
-                Return objCopy
-            End Function
-
-            Public Overloads Function Equals(ByVal objInfo As CLdapUser) As Boolean
-                If Me.User.Equals(objInfo.User) = False Then Return False
-                If Me.Password.Equals(objInfo.Password) = False Then Return False
-                If Me.DomainName.Equals(objInfo.DomainName) = False Then Return False
-                Return True
-            End Function
-        End Class
+        Public Property LdapUser As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.Auth.Parameter.AuthSetting.CLdapUser
 
         Public Function Copy() As CSimpleServerGroupServerInfo
             Dim objCopy As New CSimpleServerGroupServerInfo

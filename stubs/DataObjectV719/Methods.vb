@@ -1,0 +1,426 @@
+' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719: the members of its
+' data objects that compute an answer from the values they hold (model and market questions, lookups
+' in fixed-slot lists, counters). The plain values are in Generated/.
+Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719
+
+    Partial Public Class CDevice
+        Implements DRADEVIO.bt.psa.v2.DataObject.IDevice
+
+        ''' <summary>The key a device of this data version is known by (file import, clipboard).</summary>
+        Public Function Key() As Object Implements DRADEVIO.bt.psa.v2.DataObject.IDevice.Key
+            Return Me.GetType().FullName
+        End Function
+
+        Private ReadOnly Property MarketAreaText As String
+            Get
+                Return DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea
+            End Get
+        End Property
+
+        Public Function GetMyModelType() As DeviceModelType
+            Dim name As String = If(ModelName, "")
+            If name.IndexOf("Mosel08", StringComparison.OrdinalIgnoreCase) >= 0 Then Return DeviceModelType.DeviceType_Mosel08
+            If name.IndexOf("Mosel17", StringComparison.OrdinalIgnoreCase) >= 0 Then Return DeviceModelType.DeviceType_Mosel17
+            Return DeviceModelType.DeviceType_Mosel20
+        End Function
+
+        Public Function WhatIsMyMarketArea() As MarketAreaType
+            Select Case If(MarketAreaText, "").ToLowerInvariant()
+                Case "japan", "jp", "" : Return MarketAreaType.Japan
+                Case "china" : Return MarketAreaType.China
+                Case Else : Return MarketAreaType.Abroad
+            End Select
+        End Function
+
+        Public Function WhatIsMyMarketArea2() As MarketAreaType2
+            Return If(WhatIsMyMarketArea() = MarketAreaType.Japan, MarketAreaType2.Japan, MarketAreaType2.Abroad)
+        End Function
+
+        ''' <summary>The fax market: the market area text when it names one, else the area's usual one.</summary>
+        Public Function WhatIsMyFaxMarketArea() As FaxMarketAreaType
+            Dim ret As FaxMarketAreaType
+            If [Enum].TryParse(If(MarketAreaText, ""), True, ret) Then Return ret
+            Select Case If(MarketAreaText, "").ToLowerInvariant()
+                Case "northamerica" : Return FaxMarketAreaType.USA
+                Case "europe" : Return FaxMarketAreaType.OTHER_EUROPE
+                Case Else : Return FaxMarketAreaType.Japan
+            End Select
+        End Function
+
+        Public Function WhatIsMyFoolsCap() As FoolsCapType
+            Dim ret As FoolsCapType
+            If [Enum].TryParse(If(FoolsCap, ""), True, ret) Then Return ret
+            Return FoolsCapType.Other
+        End Function
+
+        Public Function IsDenebDevice() As Boolean
+            Return If(ModelName, "").IndexOf("Deneb", StringComparison.OrdinalIgnoreCase) >= 0
+        End Function
+
+        Public Function IsSparrow_2_AIO_Device() As Boolean
+            Return If(ModelName, "").IndexOf("Sparrow", StringComparison.OrdinalIgnoreCase) >= 0
+        End Function
+
+        Public Function IsHeliosRENNEVO_Chinese_Device() As Boolean
+            Return WhatIsMyMarketArea() = MarketAreaType.China
+        End Function
+
+        Public Function IsGeneric() As Boolean
+            Return If(ModelName, "").IndexOf("Generic", StringComparison.OrdinalIgnoreCase) >= 0
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
+    Friend Module CSendModeText
+        ''' <summary>The send mode a destination's SendMode text names.</summary>
+        Function Parse(ByVal text As String) As SendModeType
+            Dim ret As SendModeType
+            If [Enum].TryParse(If(text, ""), True, ret) Then Return ret
+            Select Case If(text, "").ToLowerInvariant()
+                Case "box" : Return SendModeType.BoxFolder
+                Case "email", "mail" : Return SendModeType.EMAIL
+                Case "smb" : Return SendModeType.Samba
+                Case "ftp" : Return SendModeType.File
+                Case Else : Return SendModeType.FAX
+            End Select
+        End Function
+
+        Function GroupOf(ByVal mode As SendModeType) As SendGroupType
+            Select Case mode
+                Case SendModeType.FAX, SendModeType.TYPE_FAX, SendModeType.SENDMODE_TYP_FAX, SendModeType.SendMode_Fax, SendModeType.eSendModeFax, SendModeType.NetworkFax
+                    Return SendGroupType.FAX
+                Case Else
+                    Return SendGroupType.Scan
+            End Select
+        End Function
+    End Module
+
+    Partial Public Class CAbbr
+        Public Function WhatIsMySendMode() As SendModeType
+            Return CSendModeText.Parse(SendConfiguration.AddressInfo.SendMode)
+        End Function
+    End Class
+
+    Partial Public Class CProgramKey
+        Public Function WhatIsMySendMode() As SendModeType
+            Return CSendModeText.Parse(SendConfiguration.AddressInfo.SendMode)
+        End Function
+
+        Public Function WhatIsMySendGroup() As SendGroupType
+            Return CSendModeText.GroupOf(WhatIsMySendMode())
+        End Function
+
+        Public Function WhatIsMyTargetModel() As TargetModelType
+            Dim ret As TargetModelType
+            If [Enum].TryParse(If(TargetModel, ""), True, ret) Then Return ret
+            Return TargetModelType.ModelType_Color
+        End Function
+
+        Public Function DispKeyNo() As String
+            Return KeyNo
+        End Function
+    End Class
+
+    Partial Public Class CGroupAbbr
+        Public Function WhatIsMySendGroup() As SendGroupType
+            Dim ret As SendGroupType
+            If [Enum].TryParse(If(SendGroup, ""), True, ret) Then Return ret
+            Return SendGroupType.FAX
+        End Function
+    End Class
+
+    Partial Public Class COriginalSize
+        Public Sub SetDefaultForA4()
+            SizeCode = "A4"
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
+    Partial Public Class CReferLicenceGroupList
+        Public Function GetItemByIndex(ByVal index As Object) As CReferLicenceGroup
+            Return CType(FindOrAdd(GetType(CReferLicenceGroup), "Index", index), CReferLicenceGroup)
+        End Function
+    End Class
+
+    Partial Public Class CWeeklyTimerSettingList
+        Public Function GetItemByWeek(ByVal week As String) As Parameter.CWeeklyTimerSetting
+            Return CType(FindOrAdd(GetType(Parameter.CWeeklyTimerSetting), "Week", week), Parameter.CWeeklyTimerSetting)
+        End Function
+    End Class
+
+    Partial Public Class CLearningTimerList
+        Public Function GetItemByWeek(ByVal week As String) As Device.Common.CLearningTimer
+            Return CType(FindOrAdd(GetType(Device.Common.CLearningTimer), "Week", week), Device.Common.CLearningTimer)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
+    Partial Public Class CRawPort
+        Public Function GetItemByIndex(ByVal index As Object) As CPortSetting
+            Return PortSettingList.GetItemByIndex(index)
+        End Function
+    End Class
+
+    Partial Public Class CPortSettingList
+        Public Function GetItemByIndex(ByVal index As Object) As CPortSetting
+            Return CType(FindOrAdd(GetType(CPortSetting), "Index", index), CPortSetting)
+        End Function
+    End Class
+
+    Partial Public Class CRejection
+        Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
+            Return AddressRangeList.GetItemByIndex(index)
+        End Function
+    End Class
+
+    Partial Public Class CAdmission
+        Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
+            Return AddressRangeList.GetItemByIndex(index)
+        End Function
+    End Class
+
+    Partial Public Class CIPv6Rejection
+        Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
+            Return AddressRangeList.GetItemByIndex(index)
+        End Function
+    End Class
+
+    Partial Public Class CIPv6Admission
+        Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
+            Return AddressRangeList.GetItemByIndex(index)
+        End Function
+    End Class
+
+    Partial Public Class CPrinterUriList
+        Public Function GetItemByIndex(ByVal index As Object) As CPrinterUri
+            Return CType(FindOrAdd(GetType(CPrinterUri), "Index", index), CPrinterUri)
+        End Function
+    End Class
+
+    Partial Public Class COperationList
+        Public Function GetItemByType(ByVal type As Object) As COperation
+            Return CType(FindOrAdd(GetType(COperation), "Type", type), COperation)
+        End Function
+    End Class
+
+    Partial Public Class CWinsServerList
+        Public Function GetItemByPriority(ByVal priority As String) As CWinsServer
+            Return CType(FindOrAdd(GetType(CWinsServer), "Priority", priority), CWinsServer)
+        End Function
+    End Class
+
+    Partial Public Class CUserList
+        ''' <summary>The SNMP user of that access type, Nothing when there is none.</summary>
+        Public Function GetItemByAccessType(ByVal accessType As String) As Parameter.CSnmpUser
+            Return CType(FindBy("AccessType", accessType), Parameter.CSnmpUser)
+        End Function
+
+        Public Function GetIndexByAccessTypeIndex(ByVal accessType As String) As Integer
+            Return List.IndexOf(FindBy("AccessType", accessType))
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter
+    Partial Public Class CCommunityList
+        Public Function GetItemByAccessRight(ByVal accessRight As String) As CCommunity
+            Return CType(FindBy("AccessRight", accessRight), CCommunity)
+        End Function
+    End Class
+
+    Partial Public Class CIPv4Address
+        ''' <summary>The address, or "start-end" for a range.</summary>
+        Public Function GetAddresss() As String
+            If String.IsNullOrEmpty(EndAddress) OrElse EndAddress = StartAddress Then Return StartAddress
+            Return StartAddress & "-" & EndAddress
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
+    Partial Public Class CAddressRangeCollection
+        Public Function GetItemByIndex(ByVal index As Object) As Device.AdminSetting.Network.Parameter.CAddressRange
+            Return CType(FindOrAdd(GetType(Device.AdminSetting.Network.Parameter.CAddressRange), "Index", index), Device.AdminSetting.Network.Parameter.CAddressRange)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box
+    Partial Public Class CUserBoxList
+        ''' <summary>The boxes owned by that user.</summary>
+        Public Function ItemByOwner(ByVal userName As String) As CUserBoxList
+            Dim ret As New CUserBoxList
+            For Each b As CBoxInfo In List
+                If b.CreateInf.UserName = userName Then ret.Add(b)
+            Next
+            Return ret
+        End Function
+
+        ''' <summary>The boxes of that department (track).</summary>
+        Public Function ItemByTrackID(ByVal trackID As String) As CUserBoxList
+            Dim ret As New CUserBoxList
+            For Each b As CBoxInfo In List
+                If b.TrackID = trackID Then ret.Add(b)
+            Next
+            Return ret
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
+    Partial Public Class CUserInfoCollection
+        Public Function ItemByAuthNo(ByVal authNo As Integer) As CUserInfo
+            For Each u As CUserInfo In List
+                If u.AuthUserSetting.AuthNo = CStr(authNo) Then Return u
+            Next
+            Return Nothing
+        End Function
+    End Class
+
+    Partial Public Class CAuthSetting
+        Public Function IsServerEdited() As Boolean
+            Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.EditedFlags) OrElse Array.IndexOf(CDataObjectUtil.EditedFlags, ServerEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsServerError() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsServerDetailEdited() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.EditedFlags, ServerDetailEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsServerDetailError() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerDetailEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsServerDownEdited() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.EditedFlags, ServerDownEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsServerDownError() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerDownEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsJobExecutionEdited() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.EditedFlags, JobExecutionEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsJobExecutionError() As Boolean
+            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, JobExecutionEditFlag.ToString().ToUpperInvariant()) >= 0
+        End Function
+
+        Public Function IsExtensionServerEdited() As Boolean
+            Return CDataObjectUtil.AnyFlag(StrengthenAuthSetting, CDataObjectUtil.EditedFlags)
+        End Function
+
+        Public Function IsExtensionServerError() As Boolean
+            Return CDataObjectUtil.AnyFlag(StrengthenAuthSetting, CDataObjectUtil.ErrorFlags)
+        End Function
+
+        ''' <summary>True when the authentication server settings of both are the same.</summary>
+        Public Function IsSameServerSetting(ByVal other As CAuthSetting) As Boolean
+            Return other IsNot Nothing AndAlso CDataObjectUtil.ValueEquals(ServerGroupSetting, other.ServerGroupSetting) AndAlso CDataObjectUtil.ValueEquals(AuthMode, other.AuthMode)
+        End Function
+
+        Public Function IsSameJobExecutionSetting(ByVal other As CAuthSetting) As Boolean
+            Return other IsNot Nothing AndAlso CDataObjectUtil.ValueEquals(AuthAndPrintSetting, other.AuthAndPrintSetting)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+    Friend Module CCounterText
+        ''' <summary>The count of the counter of that type in a counter list, "0" when it has none.</summary>
+        Function ValueOf(ByVal list As IList, ByVal counterType As String) As String
+            For Each c As Object In list
+                If CDataObjectUtil.TextOf(c, "CounterType").Equals(counterType, StringComparison.OrdinalIgnoreCase) Then
+                    Dim v As String = CDataObjectUtil.TextOf(c, "Count")
+                    Return If(v = "", "0", v)
+                End If
+            Next
+            Return "0"
+        End Function
+    End Module
+
+    Partial Public Class CTotalCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CCopyCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CPrintCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CScanFaxCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class COtherCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class COtherTrackCounterList
+        Public Function GetCounterValue(ByVal counterType As String) As String
+            Return CCounterText.ValueOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CAuthCounter
+        ''' <summary>Black-and-white total of the user (the counter area the setting names is the one kept).</summary>
+        Public Function BwCounter(ByVal userAndTrack As Object) As String
+            Return TotalCounterList.GetCounterValue("Bw")
+        End Function
+
+        Public Function ColorCounter(ByVal userAndTrack As Object) As String
+            Return TotalCounterList.GetCounterValue("Color")
+        End Function
+
+        Public Function TotalCounter(ByVal userAndTrack As Object) As String
+            Return CStr(CLng(TotalCounterList.GetCounterValue("Bw")) + CLng(TotalCounterList.GetCounterValue("Color")))
+        End Function
+    End Class
+
+    Partial Public Class CTrackCounter
+        Public Function BwCounter(ByVal userAndTrack As Object) As String
+            Return TotalCounterList.GetCounterValue("Bw")
+        End Function
+
+        Public Function ColorCounter(ByVal userAndTrack As Object) As String
+            Return TotalCounterList.GetCounterValue("Color")
+        End Function
+
+        Public Function TotalCounter(ByVal userAndTrack As Object) As String
+            Return CStr(CLng(TotalCounterList.GetCounterValue("Bw")) + CLng(TotalCounterList.GetCounterValue("Color")))
+        End Function
+    End Class
+
+    Partial Public Class CIPAddressRange
+        Public Function IsInit() As Boolean
+            Return String.IsNullOrEmpty(StartAddress) AndAlso String.IsNullOrEmpty(EndAddress)
+        End Function
+
+        Public Sub ClearRange()
+            StartAddress = ""
+            EndAddress = ""
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,110 @@
+' Stand-in for DRADEVIO.bt.psa.v4.DataObjectV751 (device data library), added by plugin 001's
+' own-code owner: members that only 001's dialogs taken over from plugin 004 read or write
+' (server reconnection of the server groups, the authentication custom patterns, the number of
+' a prefix entry). Plain values, copied and compared like the other data objects.
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
+
+    ''' <summary>Reconnection to the authentication server: on/off and the interval (minutes).</summary>
+    <Serializable()> Public Class CServerReconnectSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IsServerReconnect As Boolean
+        Public Property IntervalTime As String = "60"
+    End Class
+
+    Partial Public Class CServerGroupInfo
+        Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
+    End Class
+
+    Partial Public Class CSimpleServerGroupInfo
+        Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
+        ''' <summary>Number of the server whose data the group's servers follow ("" for none).</summary>
+        Public Property SynchronizedServer As String = ""
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
+
+    ''' <summary>One custom function pattern of the device: whether it is offered and its name.</summary>
+    <Serializable()> Public Class CCustomPatternItem
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IsEnable As Boolean
+        Public Property Name As String = ""
+    End Class
+
+    <Serializable()> Public Class CCustomPatternList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Custom1 As CCustomPatternItem = New CCustomPatternItem()
+        Public Property Custom2 As CCustomPatternItem = New CCustomPatternItem()
+        Public Property Custom3 As CCustomPatternItem = New CCustomPatternItem()
+    End Class
+
+    ''' <summary>The custom copy/scan patterns accounts can be given, and whether every user may have one.</summary>
+    <Serializable()> Public Class CAuthCustomPatternSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IsEveryUserPatternEnable As Boolean
+        Public Property CopyCustomPattern As CCustomPatternList = New CCustomPatternList()
+        Public Property ScanCustomPattern As CCustomPatternList = New CCustomPatternList()
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
+
+    Partial Public Class CAuthentication
+        Public Property AuthCustomPatternSetting As UserAuth.CAuthCustomPatternSetting = New UserAuth.CAuthCustomPatternSetting()
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
+
+    Partial Public Class CPrefixSetting
+        ''' <summary>Number of the prefix/suffix entry (1-based, as text).</summary>
+        Public Property Index As String = ""
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
+
+    Partial Public Class CWindowsNetwork
+        ''' <summary>The device's SMB (NetBIOS) host name and workgroup.</summary>
+        Public Property Host As String = ""
+        Public Property WorkGroup As String = ""
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
+
+    Partial Public Class CAuthDataSearch
+        ''' <summary>True when an edit flag below this object marks an edit.</summary>
+        Public Function IsEdited() As Boolean
+            Return DRADEVIO.bt.psa.v4.DataObjectV751.CDataObjectUtil.IsEditedBelow(Me)
+        End Function
+
+        ''' <summary>True when an edit flag below this object marks an error.</summary>
+        Public Function IsError() As Boolean
+            Return DRADEVIO.bt.psa.v4.DataObjectV751.CDataObjectUtil.IsErrorBelow(Me)
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box
+
+    Partial Public Class CUserBoxList
+        ''' <summary>True when a box of the list is marked edited.</summary>
+        Public Function IsEdited() As Boolean
+            Return DRADEVIO.bt.psa.v4.DataObjectV751.CDataObjectUtil.IsEditedBelow(Me)
+        End Function
+
+        ''' <summary>True when a box of the list is marked in error.</summary>
+        Public Function IsError() As Boolean
+            Return DRADEVIO.bt.psa.v4.DataObjectV751.CDataObjectUtil.IsErrorBelow(Me)
+        End Function
+    End Class
+
+End Namespace

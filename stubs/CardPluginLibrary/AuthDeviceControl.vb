@@ -238,6 +238,16 @@ Namespace DRADEVIO.bt.Library.UserAuth.CardPluginLibrary.AuthDeviceControl
             Return New CAuthDeviceController(_IsVLAN)
         End Function
 
+        ''' <summary>
+        ''' The IDs of the card reader plugins the host has: those named in the setting
+        ''' DRADEVIO_CARD_PLUGINS (comma separated), else the keyboard-emulation reader.
+        ''' </summary>
+        Public Function AuthPluginList() As List(Of String)
+            Dim setting As String = Environment.GetEnvironmentVariable("DRADEVIO_CARD_PLUGINS")
+            If String.IsNullOrEmpty(setting) Then setting = "KeyBoardEmulation"
+            Return setting.Split(","c).Select(Function(x) x.Trim()).Where(Function(x) x <> "").ToList()
+        End Function
+
         ''' <summary>The plugin of SelectedPluginID (made when first asked for), Nothing when none is selected.</summary>
         Public Function GetSelectedPlugin() As CAuthDevicePlugin
             If String.IsNullOrEmpty(SelectedPluginID) Then Return Nothing

@@ -444,6 +444,11 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V50toV719.UserAuth
         Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
+        Public Shared Function ConvertAuthUserSetting(ByVal source As Object, ByRef target As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
+            If target Is Nothing Then target = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
+            CSameNameCopy.CopyInto(source, target)
+            Return target
+        End Function
     End Class
 End Namespace
 

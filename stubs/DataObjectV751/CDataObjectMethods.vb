@@ -31,12 +31,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
             End Get
         End Property
     End Class
-    Partial Public Class CFaxCommonMode
-        ''' <summary>Puts every value back to a new entry's default; the entry's number stays.</summary>
-        Public Sub SetDefault()
-            ResetValues(False)
-        End Sub
-    End Class
     Partial Public Class CGroupAbbr
         ''' <summary>True when an edit flag here or below marks an error.</summary>
         Public ReadOnly Property IsError() As Boolean
@@ -94,6 +88,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
+    Partial Public Class CFaxCommonMode
+        ''' <summary>Puts every value back to a new entry's default; the entry's number stays.</summary>
+        Public Sub SetDefault()
+            ResetValues(False)
+        End Sub
+    End Class
     Partial Public Class CAddressInfo
         ''' <summary>Puts every value back to a new entry's default; the entry's number stays.</summary>
         Public Sub SetDefault()
@@ -807,7 +807,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         ''' <summary>The six application groups.</summary>
         Public Sub New()
             For i As Integer = 1 To 6
-                OpenapiAppGroupList.Add(New COpenapiAppGroup)
+                OpenapiAppGroupList.Add(New AdminSetting.Permanent.Parameter.COpenapiAppGroup)
             Next
         End Sub
     End Class

@@ -164,7 +164,8 @@ Namespace Host
         ''' <summary>Loads the plugin assembly, finds its plugin class and gives it what the host gives a plugin.</summary>
         Public Function CreatePlugin(ByVal part As String, ByVal options As Dictionary(Of String, String)) As AbstractDevicePlugin
             Dim asm As Assembly = Assembly.Load(PluginAssemblies(part))
-            Dim pluginType As Type = asm.GetTypes().First(Function(t) GetType(AbstractDevicePlugin).IsAssignableFrom(t) AndAlso Not t.IsAbstract)
+            Dim pluginType As Type = asm.GetTypes().FirstOrDefault(Function(t) GetType(AbstractDevicePlugin).IsAssignableFrom(t) AndAlso Not t.IsAbstract)
+            If pluginType Is Nothing Then Throw New InvalidOperationException(asm.GetName().Name & " holds no AbstractDevicePlugin class")
             Dim plugin As AbstractDevicePlugin = CType(Activator.CreateInstance(pluginType), AbstractDevicePlugin)
 
             Dim baseDir As String = AppDomain.CurrentDomain.BaseDirectory

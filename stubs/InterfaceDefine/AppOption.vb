@@ -13,7 +13,7 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption
             Area2 = 3
             SecondArea = Area2
             BIO_FORMAT_TYPE2 = 4
-            use_auth_area_ = 5
+            use_auth_area_2nd = 5
             AppOption = 6
         End Enum
 

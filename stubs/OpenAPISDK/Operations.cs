@@ -1,4 +1,6 @@
-// Part of the OpenAPISDK stand-in device: answers the OpenAPI operations.
+// Part of the OpenAPISDK stand-in device: answers the OpenAPI operations. Replies are SOAP envelopes
+// whose body element is in the message namespace and whose children are unqualified; an Ack carries
+// ResultInfo/Result "Success", a failure is a SOAP Fault with detail/m:Result.
 using System;
 using System.IO;
 using System.Xml;
@@ -11,6 +13,7 @@ namespace DRADEVIO.OpenAPISDK.Device
         /// <summary>Answers one operation with an Ack reply or a Fault.</summary>
         public string Handle(string operation, string body, string attachFile, bool attachOutput, ExVersion version)
         {
+            string ns = string.Format("http://www.dradevio.com/service/OpenAPI-{0}-{1}", GetSetting("Major"), GetSetting("Minor"));
             XmlDocument req = new XmlDocument();
             try
             {
@@ -18,25 +21,53 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             catch (XmlException ex)
             {
-                return Fault("InvalidMessage", ex.Message);
+                return Fault(ns, operation, "InvalidMessage", ex.Message);
             }
-            string ns = string.Format("http://www.dradevio.com/service/OpenAPI-{0}-{1}", GetSetting("Major"), GetSetting("Minor"));
+
+            if (operation == "AppReqLogin")
+            {
+                return Login(req, ns);
+            }
+            // Every other operation needs the key of the current login.
+            string authKey = Text(req, "AuthKey");
+            if (string.IsNullOrEmpty(authKey) || Array.IndexOf(GetSetting("AuthKey").Split(' '), authKey) < 0)
+            {
+                return Fault(ns, operation, "AuthenticationError", "Not logged in or the login has expired");
+            }
             switch (operation)
             {
-                case "AppReqLogin":
-                    return Login(req, ns);
                 case "AppReqLogout":
-                    SetSetting("AuthKey", "");
+                    SetSetting("AuthKey", (" " + GetSetting("AuthKey") + " ").Replace(" " + authKey + " ", " ").Trim());
                     Save();
-                    return Ack("AppResLogout", ns, "");
+                    return Ack(operation, ns, "");
+                case "AppReqEnterDeviceLock":
+                    return EnterLock(ns, operation);
+                case "AppReqExitDeviceLock":
+                    return ExitLock(req, ns, operation);
+                case "AppReqSetPackageData":
+                case "AppReqSyncSetPackageData":
+                    return SetPackageData(req, ns, operation, attachFile);
+                case "AppReqSyncGetPackageData":
+                    return GetPackageData(req, ns, operation, attachFile);
                 default:
-                    return Fault("NotSupported", "The device does not support " + operation);
+                    return Fault(ns, operation, "NotSupported", "The device does not support " + operation);
             }
         }
 
-        public static string Ack(string resName, string ns, string inner)
+        /// <summary>An Ack reply: the body element named after the request, with Result "Success".</summary>
+        public static string Ack(string operation, string ns, string inner)
         {
-            return Envelope("<" + resName + " xmlns=\"" + ns + "\"><Result><ResultInfo>Ack</ResultInfo></Result>" + inner + "</" + resName + ">");
+            string res = operation.Replace("AppReq", "AppRes");
+            return Envelope("<m:" + res + " xmlns:m=\"" + ns + "\"><ResultInfo><Result>Success</Result></ResultInfo>" + inner + "</m:" + res + ">");
+        }
+
+        /// <summary>A SOAP fault naming the failed request and the reason.</summary>
+        public static string Fault(string ns, string operation, string code, string text)
+        {
+            return Envelope("<SOAP-ENV:Fault><faultcode>SOAP-ENV:Client</faultcode><faultstring>" + Escape(code)
+                + "</faultstring><detail><m:Result xmlns:m=\"" + ns + "\"><ResultInfo>" + Escape(code) + "</ResultInfo><FaultRequest>"
+                + Escape(operation) + "</FaultRequest><ErrorDetails>" + Escape(text) + "</ErrorDetails><ErrorDescription>"
+                + Escape(text) + "</ErrorDescription></m:Result></detail></SOAP-ENV:Fault>");
         }
 
         private string Login(XmlDocument req, string ns)
@@ -44,23 +75,103 @@ namespace DRADEVIO.OpenAPISDK.Device
             string password = Text(req, "Password");
             if (password != GetSetting("AdminPassword"))
             {
-                return Fault("AuthenticationError", "Wrong password");
+                return Fault(ns, "AppReqLogin", "AuthenticationError", "Wrong administrator password");
             }
             string key = Guid.NewGuid().ToString("N");
-            SetSetting("AuthKey", key);
+            // Each login holds its own key until it logs out.
+            SetSetting("AuthKey", (GetSetting("AuthKey") + " " + key).Trim());
             Save();
-            return Ack("AppResLogin", ns, "<AuthKey>" + key + "</AuthKey>");
+            return Ack("AppReqLogin", ns, "<AuthKey>" + key + "</AuthKey>");
+        }
+
+        /// <summary>Locks the device for this login; a device locked by someone else refuses.</summary>
+        private string EnterLock(string ns, string operation)
+        {
+            if (GetSetting("Locked") == "true")
+            {
+                return Fault(ns, operation, "DeviceLocked", "The device is locked by another operation");
+            }
+            string lockKey = Guid.NewGuid().ToString("N");
+            SetSetting("Locked", "true");
+            SetSetting("LockKey", lockKey);
+            Save();
+            return Ack(operation, ns, "<LockKey>" + lockKey + "</LockKey>");
+        }
+
+        private string ExitLock(XmlDocument req, string ns, string operation)
+        {
+            if (GetSetting("Locked") != "true" || Text(req, "LockKey") != GetSetting("LockKey"))
+            {
+                return Fault(ns, operation, "LockKeyError", "The lock key does not hold the device lock");
+            }
+            SetSetting("Locked", "false");
+            SetSetting("LockKey", "");
+            Save();
+            return Ack(operation, ns, "");
+        }
+
+        private string PackageFile(string item)
+        {
+            return Path.Combine(Folder, "package-" + item + ".csv");
+        }
+
+        /// <summary>
+        /// Keeps the package data (the attached CSV) under its request item; a write needs the
+        /// device lock when the device is locked. The asynchronous form reports its result to the
+        /// registered DevRptSetPackageDataResult handler.
+        /// </summary>
+        private string SetPackageData(XmlDocument req, string ns, string operation, string attachFile)
+        {
+            if (GetSetting("Locked") == "true" && Text(req, "LockKey") != GetSetting("LockKey"))
+            {
+                return Fault(ns, operation, "DeviceLocked", "The device is locked by another operation");
+            }
+            string item = Text(req, "RequestItem");
+            if (string.IsNullOrEmpty(item) || attachFile == null || !File.Exists(attachFile))
+            {
+                return Fault(ns, operation, "InvalidParameter", "RequestItem and the package file are required");
+            }
+            string op = Text(req, "Operation") ?? "Add";
+            string target = PackageFile(item);
+            if (op == "Delete")
+            {
+                if (File.Exists(target)) File.Delete(target);
+            }
+            else
+            {
+                File.Copy(attachFile, target, true);
+            }
+            if (operation == "AppReqSetPackageData")
+            {
+                XmlDocument rpt = new XmlDocument();
+                rpt.LoadXml("<DevRptSetPackageDataResult><RequestItem>" + Escape(item) + "</RequestItem><FileID>" + Escape(Text(req, "FileID"))
+                    + "</FileID><ResultInfo><Result>Success</Result></ResultInfo></DevRptSetPackageDataResult>");
+                CReportHub.Raise("DevRptSetPackageDataResult", Address, rpt.DocumentElement);
+            }
+            return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
+        }
+
+        /// <summary>Writes the stored package data of the request item to the attachment file; an item never written gives an empty list.</summary>
+        private string GetPackageData(XmlDocument req, string ns, string operation, string attachFile)
+        {
+            string item = Text(req, "RequestItem");
+            if (string.IsNullOrEmpty(item))
+            {
+                return Fault(ns, operation, "InvalidParameter", "RequestItem is required");
+            }
+            string source = PackageFile(item);
+            if (attachFile != null)
+            {
+                if (File.Exists(source)) File.Copy(source, attachFile, true);
+                else File.WriteAllText(attachFile, "@End" + Environment.NewLine);
+            }
+            return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }
 
         public static string Text(XmlDocument doc, string localName)
         {
-            XmlNodeList l = doc.GetElementsByTagName(localName);
-            if (l.Count == 0)
-            {
-                foreach (XmlNode n in doc.SelectNodes("//*[local-name()='" + localName + "']")) return n.InnerText;
-                return null;
-            }
-            return l[0].InnerText;
+            XmlNode n = doc.SelectSingleNode("//*[local-name()='" + localName + "']");
+            return n == null ? null : n.InnerText;
         }
     }
 }

@@ -122,13 +122,6 @@ namespace DRADEVIO.OpenAPISDK.Device
                 + bodyXml + "</SOAP-ENV:Body></SOAP-ENV:Envelope>";
         }
 
-        /// <summary>A SOAP fault with the device's error code and text.</summary>
-        public static string Fault(string code, string text)
-        {
-            return Envelope("<SOAP-ENV:Fault><faultcode>SOAP-ENV:Client</faultcode><faultstring>" + Escape(text)
-                + "</faultstring><detail><ErrorCode>" + Escape(code) + "</ErrorCode></detail></SOAP-ENV:Fault>");
-        }
-
         public static string Escape(string s)
         {
             return System.Security.SecurityElement.Escape(s ?? "");

@@ -8,6 +8,8 @@ Namespace DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent
     Public Class DeviceAccessEventArgs
         Inherits EventArgs
         Public ReadOnly Property AccessInfo As Bean
+        ''' <summary>False when the access starts, True when it has ended.</summary>
+        Public Property IsEnd As Boolean
         Public Sub New(ByVal _AccessInfo As Bean)
             AccessInfo = _AccessInfo
         End Sub

@@ -26,6 +26,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property BiometricAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting
         Public Property CardAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting
         Public Property DeviceAuthMethod As String = ""
+        Public Property IsAndroid As String = ""
         Public Property IsBiometric As Boolean
         Public Property IsCard As Boolean
         Public Property IsCardAuth As Boolean
@@ -39,6 +40,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsMifarePid As Boolean
         Public Property IsSsfc As Boolean
         Public Property PrinterJobStoreMode As String = ""
+        Public Property isMultiple As String = ""
     End Class
     <Serializable()> Partial Public Class CBiometricAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -484,6 +486,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsFaxTypeSipFax As Boolean
         Public Property SipFax As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax
         Public Property TypeInfo As String = ""
+    End Class
+    <Serializable()> Partial Public Class COffPowerModeEnum
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COffPowerModeEnum
+            Return CType(DeepCopy(Me), COffPowerModeEnum)
+        End Function
     End Class
     <Serializable()> Partial Public Class COpenapiApp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -1010,6 +1018,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property LearningSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting
         Public Property LunchTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime
         Public Property OffPowerMode As String = ""
+        Public Property OffPowerModeEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COffPowerModeEnum = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COffPowerModeEnum
         Public Property OverTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime
         Public Property WeeklyTimerSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList
     End Class

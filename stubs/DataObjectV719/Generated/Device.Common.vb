@@ -441,6 +441,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             WSD_Abbr_Transmission = 50
             WebDAV_Abbr_Transmission = 51
             WebDav = 52
+            SEP_FAX = 53
         End Enum
         Public Enum SpecialOriginName
             MixedOrigin = 0
@@ -460,11 +461,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Cv = 3
             ModelType_Monochrome = 4
             Standard = 5
+            MFP = 6
+            Other = 7
         End Enum
         Public Enum UnitType
             Inch = 0
             InchFraction = 1
             Milli = 2
+        End Enum
+        Public Enum UsePassiveModeType
+            None = 0
+        End Enum
+        Public Enum UseProxyType
+            None = 0
         End Enum
     End Class
     <Serializable()> Partial Public Class CFaxMarketAreaType

@@ -171,6 +171,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CCustom1)
         End Function
         Public Property IsEnable As Boolean
+        Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CCustom2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -178,6 +179,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CCustom2)
         End Function
         Public Property IsEnable As Boolean
+        Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CCustom3
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -185,6 +187,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CCustom3)
         End Function
         Public Property IsEnable As Boolean
+        Public Property Name As String = ""
     End Class
     <Serializable()> Partial Public Class CDeviceAdminSetting
         Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDeviceAdmin

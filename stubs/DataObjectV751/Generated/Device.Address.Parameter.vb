@@ -34,8 +34,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property DispAbbrNo As String = ""
         Public Property DispGroupAbbrNo As String = ""
         Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode()
-        Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxMode()
-        Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFtpServerMode()
+        Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode()
+        Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode()
         Public Property GroupAbbrNo As String = ""
         Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode()
         Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38()
@@ -78,6 +78,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     <Serializable()> Partial Public Class CEmailMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property ToInfo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFaxCommonMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
+    End Class
+    <Serializable()> Partial Public Class CFaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PhoneNumber As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFtpServerMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Address As String = ""
+        Public Property PortNo As String = ""
     End Class
     <Serializable()> Partial Public Class CIPAddressFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -78,24 +78,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property X As String = ""
         Public Property Y As String = ""
     End Class
-    <Serializable()> Partial Public Class CFaxCommonMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
-    End Class
     <Serializable()> Partial Public Class CFaxConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxCommonMode()
+        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode()
         Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
         Public Property NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode()
-    End Class
-    <Serializable()> Partial Public Class CFaxMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PhoneNumber As String = ""
-    End Class
-    <Serializable()> Partial Public Class CFtpServerMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Address As String = ""
-        Public Property PortNo As String = ""
     End Class
     <Serializable()> Partial Public Class CGroupAbbr
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -129,6 +129,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Property Kind As String = ""
         Public Property TargetNo As String = ""
     End Class
+    <Serializable()> Partial Public Class CGroupAffiliationApp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
     <Serializable()> Partial Public Class CLearningTimer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
@@ -196,6 +199,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property HourValue As String = ""
         Public Property MinuteValue As String = ""
+    End Class
+    <Serializable()> Partial Public Class COpenapiAppGroup
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
     End Class
     <Serializable()> Partial Public Class COuterTelephone
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

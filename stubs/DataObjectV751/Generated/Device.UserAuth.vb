@@ -23,8 +23,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting()
         Public Property ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting()
-        Public Property SimpleAuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple
-        Public Property SimpleAuthenticateMode_ZusBK As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK
+        Public Property SimpleAuthenticateMode As Integer
+        Public Property SimpleAuthenticateMode_ZusBK As Integer
         Public Property StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting()
         Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode()
         Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack()
@@ -42,71 +42,71 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [TitleSetting] = 7
         End Enum
         Public Enum EAuthModeSimple
-            [None] = 0
-            [AccessManageAdaptor] = 1
-            [AuthCard] = 2
-            [AuthOff] = 3
-            [AuthTrackOnly] = 4
-            [AuthUserAndTrack] = 5
-            [AuthUserOnly] = 6
-            [Disable] = 7
+            [None] = 5
+            [AccessManageAdaptor] = 6
+            [AuthCard] = 7
+            [AuthOff] = 0
+            [AuthTrackOnly] = 3
+            [AuthUserAndTrack] = 2
+            [AuthUserOnly] = 1
+            [Disable] = 0
             [ExternalAuth] = 8
             [MiddleServer] = 9
             [Password] = 10
             [SECURITY_PRT] = 11
             [SoftwareAuth] = 12
-            [TrackAccount] = 13
-            [TrackPasswordOnly] = 14
-            [UserAuth] = 15
-            [UserAuthAndTrack] = 16
-            [UserAuth_And_TrackPasswordOnly] = 17
-            [UserAuth_Device] = 18
+            [TrackAccount] = 3
+            [TrackPasswordOnly] = 4
+            [UserAuth] = 1
+            [UserAuthAndTrack] = 2
+            [UserAuth_And_TrackPasswordOnly] = 13
+            [UserAuth_Device] = 1
         End Enum
         Public Enum EAuthModeSimple_ZusBK
-            [NONE] = 0
-            [AMAAuth] = 1
-            [AUTO] = 2
-            [AuthCard] = 3
-            [Disable] = 4
-            [ExtentionServerAllocation] = 5
-            [ExtentionServerAuthADAll] = 6
-            [ExtentionServerAuthDefault] = 7
-            [ExtentionServerAuthDefaultUSER] = 8
-            [LocalDeviceAuth_ZUS_BC] = 9
-            [LocalDeviceAuth_ZUS_BK] = 10
-            [MiddleServer] = 11
-            [PUBLIC] = 12
-            [ProgramKeySetting] = 13
-            [Server] = 14
-            [ServerAuth] = 15
-            [ServerAuthADAll] = 16
-            [ServerAuthADDefault] = 17
-            [ServerAuthADDefaultUSER] = 18
-            [ServerAuthADUSER] = 19
-            [TextSetting] = 20
-            [TitleSetting] = 21
-            [TrackAccount] = 22
-            [TrackAccountUserAuth] = 23
-            [TrackAccountUserAuth_Temp] = 24
-            [TrackAndServer] = 25
-            [TrackPasswordOnly] = 26
-            [TrackPasswordUserAuth] = 27
-            [USER] = 28
-            [UserAndTrackAuth] = 29
-            [UserAndTrackAuth_Temp] = 30
-            [UserAndTrackPasswordAuth_Temp] = 31
-            [UserAuth] = 32
-            [UserAuthAndExtServer] = 33
-            [UserAuthAndServer] = 34
-            [UserAuthAndTrack] = 35
-            [UserAuthAndTrackAndExtServer] = 36
-            [UserAuthAndTrackAndServer] = 37
-            [UserAuth_Device] = 38
-            [UserAuth_Temp] = 39
-            [UserInformationLink] = 40
-            [UserInformationLinkAndTrack] = 41
-            [UserNumberNuthenticationAndTrack] = 42
-            [UserNumberNuthenticationOnly] = 43
+            [NONE] = 5
+            [AMAAuth] = 13
+            [AUTO] = 12
+            [AuthCard] = 14
+            [Disable] = 0
+            [ExtentionServerAllocation] = 15
+            [ExtentionServerAuthADAll] = 16
+            [ExtentionServerAuthDefault] = 17
+            [ExtentionServerAuthDefaultUSER] = 18
+            [LocalDeviceAuth_ZUS_BC] = 19
+            [LocalDeviceAuth_ZUS_BK] = 20
+            [MiddleServer] = 21
+            [PUBLIC] = 22
+            [ProgramKeySetting] = 23
+            [Server] = 6
+            [ServerAuth] = 24
+            [ServerAuthADAll] = 25
+            [ServerAuthADDefault] = 26
+            [ServerAuthADDefaultUSER] = 27
+            [ServerAuthADUSER] = 28
+            [TextSetting] = 29
+            [TitleSetting] = 30
+            [TrackAccount] = 3
+            [TrackAccountUserAuth] = 31
+            [TrackAccountUserAuth_Temp] = 32
+            [TrackAndServer] = 7
+            [TrackPasswordOnly] = 4
+            [TrackPasswordUserAuth] = 33
+            [USER] = 34
+            [UserAndTrackAuth] = 35
+            [UserAndTrackAuth_Temp] = 36
+            [UserAndTrackPasswordAuth_Temp] = 37
+            [UserAuth] = 1
+            [UserAuthAndExtServer] = 10
+            [UserAuthAndServer] = 8
+            [UserAuthAndTrack] = 2
+            [UserAuthAndTrackAndExtServer] = 11
+            [UserAuthAndTrackAndServer] = 9
+            [UserAuth_Device] = 1
+            [UserAuth_Temp] = 38
+            [UserInformationLink] = 39
+            [UserInformationLinkAndTrack] = 40
+            [UserNumberNuthenticationAndTrack] = 41
+            [UserNumberNuthenticationOnly] = 42
         End Enum
     End Class
     <Serializable()> Partial Public Class CCommonMode

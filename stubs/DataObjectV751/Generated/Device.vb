@@ -146,32 +146,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
         Public Property IsInputTwiceSend As Boolean
         Public Property SendAuthPassword As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendAuthPassword = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendAuthPassword()
     End Class
-    <Serializable()> Partial Public Class CGroupAffiliationApp
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-    End Class
     <Serializable()> Partial Public Class CGroupAffiliationAppCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CGroupAffiliationApp) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Boolean
             Return List.Contains(value)
         End Function
     End Class
@@ -285,32 +282,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
             Return List.Contains(value)
         End Function
     End Class
-    <Serializable()> Partial Public Class COpenapiAppGroup
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-    End Class
     <Serializable()> Partial Public Class COpenapiAppGroupCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COpenapiAppGroup) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup) As Boolean
             Return List.Contains(value)
         End Function
     End Class

@@ -1,0 +1,30 @@
+' Stand-in for the maker's converters DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity: AllToMonochrom
+' (department settings made fit for a monochrome machine: every colour setting under a department
+' is put back to its default) and V50toV719 user settings (same-named copy).
+Imports System.Reflection
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption
+Imports V719 = DRADEVIO.bt.psa.v4.DataObjectV719
+
+Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.AllToMonochrom.UserAuth
+    Public NotInheritable Class CTrack
+        Public Shared Sub UpdateCollection(ByVal tracks As V719.Device.UserAuth.CTrackInfoCollection, ByVal appOption As CAppOption)
+            If tracks Is Nothing Then Return
+            For Each t As V719.Device.UserAuth.CTrackInfo In tracks
+                ResetColour(t)
+            Next
+        End Sub
+
+        Private Shared Sub ResetColour(ByVal o As Object)
+            If o Is Nothing Then Return
+            Dim fresh As Object = Activator.CreateInstance(o.GetType())
+            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
+                If p.Name.IndexOf("Color", StringComparison.OrdinalIgnoreCase) >= 0 Then
+                    p.SetValue(o, p.GetValue(fresh, Nothing), Nothing)
+                ElseIf TypeOf p.GetValue(o, Nothing) Is V719.CDataObject Then
+                    ResetColour(p.GetValue(o, Nothing))
+                End If
+            Next
+        End Sub
+    End Class
+End Namespace

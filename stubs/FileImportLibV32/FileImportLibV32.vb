@@ -1,0 +1,729 @@
+' Stand-in for the maker's import library DRADEVIO.bt.psa.v3.Library.FileImportLibV32: the request a plugin fills, the
+' controller that runs the import, and the result it reads. file import: a "file" import reads a
+' CSV file (first line: the item members to fill, e.g. Name,AbbrNo,SendConfiguration.AddressInfo.MailAddress
+' or AuthUserSetting.UserName,...), a "device" import reads another device of the stand-in device
+' (SdkLibV719). The entries come back as a V719 device (Result.DataObject, and by its key).
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports V719 = DRADEVIO.bt.psa.v4.DataObjectV719
+
+Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32.Constant.Fixed
+        Public Enum EStatus
+            Success
+            NG
+            FileFormatError
+            OK
+            Cancel
+            FileEmpty
+            FileDataNothing
+            FileNothing
+            FileUsing
+            FilePasswordError
+            UnsuportedFormat
+            FAILED
+            ERROR_FILE_FORMAT
+            CancelByUser
+            ERROR_FILE_EMPTY
+            ERROR_FILE_DATA_NOTHING
+            ERROR_FILE_SELECT
+            ERROR_FILE_USING
+            ERROR_FILE_UNMATCH_PASSWORD
+            ERROR_FILE_UNSUPORTED_FORMAT
+            OtherFormatFile
+            Succeed
+            EmptyFile
+            NullDataFile
+            UnselectedFile
+            UnexportFile
+            UnmatchPasswordFile
+            UnsupportFormatFile
+            ySuccess
+            yError
+            yCancel
+            Failure
+            Canceld
+            Successful
+            CanceldFileLoad
+            NgResourceUnknown
+            NoFileData
+            NothingData
+            OnUsingDataImportFile
+            UnmatchDataPasswordError
+            UnsuportedFileDataError
+            ESTATUS_SUCCESS
+            ESTATUS_FAILED
+            ESTATUS_CANCEL
+        End Enum
+        Public Enum ELimit
+            All
+            Non
+            LimitRowCount
+            ySelect
+            yMaxRow
+            IgnoreLimit
+            Valid
+            ELIMIT_COMP
+            ELIMIT_UNCOMP
+        End Enum
+        Public Enum ELimitListSelect
+            StartRow
+            Non
+            [Select]
+            All
+            LimitCountFromSelectedRow
+            yStartRow
+            ySelectRow
+            [Off]
+            [On]
+            ELIMITLISTSELECT_COMP
+            ELIMITLISTSELECT_SELECTROW
+            Head
+        End Enum
+        Public Enum EImportItem
+            All
+            Address
+            TrackMode
+            AbbrOnly
+            Abbr
+            Track
+            Users
+            EIMPORT_ITEM_ABBR
+            EIMPORT_ITEM_USER
+            EIMPORT_ITEM_TRACK
+            Abbreviation
+        End Enum
+        Public Enum EFileClass
+            Hdd
+            Bin
+            v200
+            v212
+            BinaryFile
+            EFILECLASS_DEVICE_BIN
+        End Enum
+        Public Enum ESendMode
+            Email
+            Smb
+            Non
+            Unknown
+            Fax
+            IFax
+            Ftp
+            IPAddressFax
+            Box
+            WebDav
+            IPFaxT38
+            IPFax
+            [None]
+        End Enum
+        Public Enum EAuthType
+            Device
+            Server
+            DeviceAndServer
+            NoUse
+            [Nothing]
+        End Enum
+        Public Enum ETrackType
+            Un
+            [ON]
+            ID
+            Pw
+            US
+            UserName_Password
+            Track_Password
+            Password
+            [Nothing]
+        End Enum
+        Public Enum EAbbrKey
+            SendMode
+            AbbrNo
+            Name
+            MailAddress
+            Fax
+            IFax
+            FolderPath
+            FolderFullPath
+            LoginName
+            Password
+            FTPServer
+            FTPFolder
+            FTPLoginName
+            FTPPassword
+            FaxDirectHost
+            FaxDirectPortNo
+            WebDAVServer
+            WebDAVFolder
+            WebDAVLoginName
+            WebDAVPassword
+            FaxIP_LineSet
+            FaxIP_TransMethod
+            FaxIP_Direct_AddressURI
+            FaxIP_Direct_Port
+            FaxIP_Server_SipName
+            FaxIP_ConnMode
+            EditFlag
+            SearchKey
+            AbbrObject
+            Mode
+            NumberD
+            Email
+            SmbHost
+            SmbPath
+            SmbUserName
+            SmbPassword
+            FtpHost
+            FtpPath
+            FtpUserName
+            IPAddressFaxHost
+            IPAddressFaxPort
+            WebDAVHost
+            WebDAVPath
+            WebDAVUserName
+            IPFaxT38SetLineSetting
+            IPFaxT38TransmissionMethod
+            IPFaxT38DirectIPAddressURI
+            IPFaxT38DirectPortNumber
+            IPFaxT38SipServerSipUserName
+            IPFaxT38ConnectionMode
+            [Edit]
+            Abbr
+            FtpPort
+            WebDAVPort
+            eName
+            eSendMode
+            eSearchKey
+            eToMailAddress
+            eCertBinaryFile
+            eCertFileSize
+            eAddressType
+            EABBRKEY_NAME
+            EABBRKEY_SENDMODE
+            EABBRKEY_SEARCHKEY
+            EABBRKEY_TO
+            EABBRKEY_CERTDATA
+            EABBRKEY_CERTSIZE
+            EABBRKEY_ADDTYPE
+            EABBRKEY_FAX
+            EABBRKEY_IFAXADDRESS
+            No
+            EmailAddress
+            FaxNumber
+            IFaxAddress
+            SmbServerName
+            SmbFolder
+            FTPServerName
+            IpAddressNumber
+            WebDavServerName
+            IPFaxT38LineSetting
+            IPFaxT38DirectMethodIPAddressURI
+            IPFaxT38DirectMethodPortNumber
+            IPFaxT38SipServerMethodSipUserName
+            objAbbr
+        End Enum
+        Public Enum EUserKey
+            UserName
+            Password
+            Email
+            TrackingID
+            [Delete]
+            ObjUser
+            IcCard
+            ServerName
+            CardType
+            EUSERKEY_USERNAME
+            EUSERKEY_PASSWORD
+            EUSERKEY_ADDRESS
+            EUSERKEY_TRACKNAME
+            UserPassword
+            UserMailAddress
+            TrackName
+            EditFlag
+            User
+            CardInfo
+        End Enum
+        Public Enum ETrackKey
+            TrackName
+            TrackPassword
+            TrackID
+            EditFlg
+            SrcData
+            ETRACKKEY_TRACKNAME
+            ETRACKKEY_TRACKPASSWORD
+            ETRACKKEY_TRACKINFO
+            TrackInfo
+            EditFlag
+            Track
+        End Enum
+        Public Enum ECardType
+            LeastRecentlyUsed
+            ExtraCardType_143
+            USB_CARDTYPE
+            ExtraCardType_117
+            [NONE]
+            AsukaCBPRLG
+            FelicaPrivate
+            Felica
+            Mifare
+            FcfCampus
+            FcfGeneral
+            Ssfc
+            Hid
+            HidIClass
+            MifarePid
+            Multiple
+            Android
+            ExtraCardType_120
+            ExtraCardType_121
+            ExtraCardType_122
+            Multi
+            MifareID
+            HIDICodeOrHIDICLASS
+            [Private]
+            AndroidHCE
+            ExtraCardType_100
+            ExtraCardType_101
+            ExtraCardType_102
+            ExtraCardType_103
+            ExtraCardType_104
+            ExtraCardType_105
+            ExtraCardType_106
+            ExtraCardType_107
+            ExtraCardType_108
+            ExtraCardType_109
+            ExtraCardType_110
+            ExtraCardType_111
+            ExtraCardType_112
+            ExtraCardType_113
+            ExtraCardType_114
+            ExtraCardType_115
+            ExtraCardType_116
+            ExtraCardType_118
+            ExtraCardType_119
+            ExtraCardType_123
+            ExtraCardType_124
+            ExtraCardType_125
+            ExtraCardType_126
+            ExtraCardType_127
+            ExtraCardType_128
+            ExtraCardType_129
+            ExtraCardType_130
+            ExtraCardType_131
+            ExtraCardType_132
+            ExtraCardType_133
+            ExtraCardType_134
+            ExtraCardType_135
+            ExtraCardType_136
+            ExtraCardType_137
+            ExtraCardType_138
+            ExtraCardType_139
+            ExtraCardType_140
+            ExtraCardType_141
+            ExtraCardType_142
+            ExtraCardType_144
+            ExtraCardType_145
+            ExtraCardType_146
+            ExtraCardType_147
+            ExtraCardType_148
+            ExtraCardType_149
+            ExtraCardType_150
+            ExtraCardType_151
+            ExtraCardType_152
+            ExtraCardType_153
+            ExtraCardType_154
+            ExtraCardType_155
+            ExtraCardType_156
+            ExtraCardType_157
+            ExtraCardType_158
+            ExtraCardType_159
+            ExtraCardType_160
+            ExtraCardType_161
+            ExtraCardType_162
+            ExtraCardType_163
+            ExtraCardType_164
+            ExtraCardType_165
+            ExtraCardType_166
+            ExtraCardType_167
+            ExtraCardType_168
+            ExtraCardType_169
+            ExtraCardType_170
+            ExtraCardType_171
+            ExtraCardType_172
+            ExtraCardType_173
+            ExtraCardType_174
+            ExtraCardType_175
+            ExtraCardType_176
+            ExtraCardType_177
+            ExtraCardType_178
+            ExtraCardType_179
+            ExtraCardType_180
+            ExtraCardType_181
+            ExtraCardType_182
+            ExtraCardType_183
+            ExtraCardType_184
+            ExtraCardType_185
+            ExtraCardType_186
+            ExtraCardType_187
+            ExtraCardType_188
+            ExtraCardType_189
+            ExtraCardType_190
+            ExtraCardType_191
+            ExtraCardType_192
+            ExtraCardType_193
+            ExtraCardType_194
+            ExtraCardType_195
+            ExtraCardType_196
+            ExtraCardType_197
+            ExtraCardType_198
+            ExtraCardType_199
+            ExtraCardType_200
+            ExtraCardType_201
+            ExtraCardType_202
+            ExtraCardType_203
+            ExtraCardType_204
+            ExtraCardType_205
+            ExtraCardType_206
+            ExtraCardType_207
+            ExtraCardType_208
+            ExtraCardType_209
+            ExtraCardType_210
+            ExtraCardType_211
+            ExtraCardType_212
+            ExtraCardType_213
+            ExtraCardType_214
+            ExtraCardType_215
+            ExtraCardType_216
+            ExtraCardType_217
+            ExtraCardType_218
+            ExtraCardType_219
+            ExtraCardType_220
+            ExtraCardType_221
+            ExtraCardType_222
+            ExtraCardType_223
+            ExtraCardType_224
+            ExtraCardType_225
+            ExtraCardType_226
+            ExtraCardType_227
+            ExtraCardType_228
+            ExtraCardType_229
+            ExtraCardType_230
+            ExtraCardType_231
+            ExtraCardType_232
+            ExtraCardType_233
+            ExtraCardType_234
+            ExtraCardType_235
+            ExtraCardType_236
+            ExtraCardType_237
+            ExtraCardType_238
+            ExtraCardType_239
+            ExtraCardType_240
+            ExtraCardType_241
+            ExtraCardType_242
+            ExtraCardType_243
+            ExtraCardType_244
+            ExtraCardType_245
+            ExtraCardType_246
+            ExtraCardType_247
+            ExtraCardType_248
+            ExtraCardType_249
+            ExtraCardType_250
+            ExtraCardType_251
+            ExtraCardType_252
+            ExtraCardType_253
+            ExtraCardType_254
+            ExtraCardType_255
+        End Enum
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32.Data.Info.Parameter
+    Public Class CCommonSetting
+        Public Property ParentForm As Form
+        Public Property MessageBoxTitle As String = ""
+        Public Property HelpPath As String = ""
+        Public Property IsJapan As Boolean
+    End Class
+
+    Public Class CDeviceData
+        Public Property AbbrCollection As New V719.Device.Address.CAbbrCollection
+        Public Property UserCollection As New V719.Device.UserAuth.CUserInfoCollection
+        Public Property TrackCollection As New V719.Device.UserAuth.CTrackInfoCollection
+        Public Property TrackType As Object
+        Public Property AuthType As Object
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32.Data
+    Public Class CImportLimitSetting
+        Public Property Limit As Constant.Fixed.ELimit
+        Public Property ListStartRowCount As Integer
+        Public Property ListSelectRowCount As Integer
+        Public Property LimitMaxRowCount As Integer
+    End Class
+
+    Public Class CSendModeOptions
+        Public Property Email As Boolean = True
+        Public Property IFax As Boolean = True
+        Public Property Fax As Boolean = True
+        Public Property FAX2Support As Boolean
+        Public Property Ftp As Boolean = True
+        Public Property Smb As Boolean = True
+        Public Property WebDav As Boolean = True
+        Public Property IPAddressFax As Boolean = True
+        Public Property IPFaxT38 As Boolean = True
+        Public Property Scanner As Boolean
+        Public Property IsJapan As Boolean
+    End Class
+
+    Public Class CAbbrRequestItems
+        Public Property SendModeOptions As New CSendModeOptions
+        Public Property AutoChange As Boolean
+    End Class
+
+    Public Class CUserRequestItems
+        Public Property TrackOnWith As Boolean
+        Public Property KeyList As New ArrayList
+        Public Property AuthTypeServer As Boolean
+    End Class
+
+    Public Class CTrackRequestItems
+        Public Property TrackTypePassword As Boolean
+        Public Property KeyList As New ArrayList
+    End Class
+
+    Public Class CImportData
+        Public Property DeviceData As New Info.Parameter.CDeviceData
+    End Class
+
+    Public Class CRequest
+        Public Property CommonSetting As New Info.Parameter.CCommonSetting
+        Public Property ImportLimitSetting As New CImportLimitSetting
+        Public Property ImportItem As Constant.Fixed.EImportItem
+        Public Property AbbrRequestItems As New CAbbrRequestItems
+        Public Property UserRequestItems As New CUserRequestItems
+        Public Property TrackRequestItems As New CTrackRequestItems
+        Public Property ImportData As New CImportData
+        Public Property VersionKey As String = ""
+        Public Property IsPKIMode As Boolean
+        ''' <summary>Card imports: the card type the card IDs are for, and whether card IDs are read.</summary>
+        Public Property CardType As Constant.Fixed.ECardType
+        Public Property IsImportCardId As Boolean
+        ''' <summary>The file to read (file imports); asked for with a dialog when empty.</summary>
+        Public Property FileName As String = ""
+        ''' <summary>The device to read (device import); asked for when empty.</summary>
+        Public Property HostAddress As String = ""
+
+        ''' <summary>Takes over the same-named settings of another import library's request.</summary>
+        Public Sub SetV3DataObject(ByVal source As Object)
+            CImportCommon.CopySameNamed(source, Me)
+        End Sub
+    End Class
+
+    Public Class CResult
+        Private ReadOnly m_Devices As New Dictionary(Of String, Object)
+        Public Property Status As Constant.Fixed.EStatus
+        Public Property LimitListSelect As Constant.Fixed.ELimitListSelect
+        Public Property FileClass As Constant.Fixed.EFileClass
+        Public Property DataObject As Object
+        Public Property DeviceData As New Info.Parameter.CDeviceData
+
+        Public Function ContainsDevice(ByVal key As Object) As Boolean
+            Return m_Devices.ContainsKey(Convert.ToString(key))
+        End Function
+
+        Public Function GetDevice(ByVal key As Object) As Object
+            Dim d As Object = Nothing
+            m_Devices.TryGetValue(Convert.ToString(key), d)
+            Return d
+        End Function
+
+        Public Sub AddDevice(ByVal device As V719.CDevice)
+            m_Devices(Convert.ToString(device.Key())) = device
+        End Sub
+
+        Public Sub SetV3DataObject(ByVal source As Object)
+            CImportCommon.CopySameNamed(source, Me)
+            Dim r As Object = source
+            If r IsNot Nothing AndAlso r.GetType().GetMethod("GetDevice") IsNot Nothing Then
+                Dim key As String = GetType(V719.CDevice).FullName
+                If CBool(CallByName(r, "ContainsDevice", CallType.Method, key)) Then m_Devices(key) = CallByName(r, "GetDevice", CallType.Method, key)
+            End If
+        End Sub
+    End Class
+
+    Friend NotInheritable Class CImportCommon
+        ''' <summary>Copies the same-named readable values of source into target (objects member by member).</summary>
+        Public Shared Sub CopySameNamed(ByVal source As Object, ByVal target As Object)
+            If source Is Nothing OrElse target Is Nothing Then Return
+            For Each p As PropertyInfo In target.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If p.GetIndexParameters().Length > 0 Then Continue For
+                Dim sp As PropertyInfo = source.GetType().GetProperty(p.Name, BindingFlags.Public Or BindingFlags.Instance)
+                If sp Is Nothing OrElse Not sp.CanRead OrElse sp.GetIndexParameters().Length > 0 Then Continue For
+                Dim v As Object = sp.GetValue(source, Nothing)
+                If v Is Nothing Then Continue For
+                If p.PropertyType.IsAssignableFrom(v.GetType()) AndAlso p.CanWrite Then
+                    p.SetValue(target, v, Nothing)
+                ElseIf p.PropertyType.IsEnum AndAlso p.CanWrite Then
+                    Dim names As String() = [Enum].GetNames(p.PropertyType)
+                    Dim n As String = v.ToString()
+                    If names.Contains(n, StringComparer.OrdinalIgnoreCase) Then p.SetValue(target, [Enum].Parse(p.PropertyType, n, True), Nothing)
+                ElseIf p.PropertyType.IsClass AndAlso p.PropertyType IsNot GetType(String) Then
+                    CopySameNamed(v, p.GetValue(target, Nothing))
+                End If
+            Next
+        End Sub
+
+        ''' <summary>The enum value of the first of the names the enum has.</summary>
+        Public Shared Function EnumValue(ByVal t As Type, ParamArray names As String()) As Object
+            For Each n As String In names
+                For Each e As String In [Enum].GetNames(t)
+                    If String.Equals(e, n, StringComparison.OrdinalIgnoreCase) Then Return [Enum].Parse(t, e)
+                Next
+            Next
+            Return [Enum].ToObject(t, 0)
+        End Function
+
+        Public Shared Function SplitCsv(ByVal line As String) As List(Of String)
+            Dim ret As New List(Of String)
+            Dim sb As New System.Text.StringBuilder
+            Dim inQ As Boolean = False
+            Dim i As Integer = 0
+            While i < line.Length
+                Dim c As Char = line(i)
+                If inQ Then
+                    If c = """"c AndAlso i + 1 < line.Length AndAlso line(i + 1) = """"c Then
+                        sb.Append(""""c) : i += 1
+                    ElseIf c = """"c Then
+                        inQ = False
+                    Else
+                        sb.Append(c)
+                    End If
+                ElseIf c = """"c Then
+                    inQ = True
+                ElseIf c = ","c Then
+                    ret.Add(sb.ToString()) : sb.Clear()
+                Else
+                    sb.Append(c)
+                End If
+                i += 1
+            End While
+            ret.Add(sb.ToString())
+            Return ret
+        End Function
+
+        ''' <summary>Sets the member at a dotted path (objects on the way must exist).</summary>
+        Public Shared Sub SetPath(ByVal item As Object, ByVal path As String, ByVal value As String)
+            Dim parts As String() = path.Split("."c)
+            Dim o As Object = item
+            For i As Integer = 0 To parts.Length - 2
+                Dim p0 As PropertyInfo = o.GetType().GetProperty(parts(i))
+                If p0 Is Nothing Then Return
+                o = p0.GetValue(o, Nothing)
+                If o Is Nothing Then Return
+            Next
+            Dim p As PropertyInfo = o.GetType().GetProperty(parts(parts.Length - 1))
+            If p Is Nothing OrElse Not p.CanWrite Then Return
+            If p.PropertyType Is GetType(String) Then
+                p.SetValue(o, value, Nothing)
+            ElseIf p.PropertyType.IsEnum Then
+                p.SetValue(o, EnumValue(p.PropertyType, value), Nothing)
+            ElseIf p.PropertyType Is GetType(Boolean) Then
+                p.SetValue(o, value.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse value = "1" OrElse value.Equals("on", StringComparison.OrdinalIgnoreCase), Nothing)
+            ElseIf value <> "" Then
+                p.SetValue(o, Convert.ChangeType(value, p.PropertyType, Globalization.CultureInfo.InvariantCulture), Nothing)
+            End If
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32
+    Public Class CFileImportController
+        Private m_ImportFile As String = ""
+        Public Property Request As New Data.CRequest
+        Public Property Result As New Data.CResult
+
+        Public Sub setImportFile(ByVal fileName As String)
+            m_ImportFile = fileName
+        End Sub
+
+        Public Sub Execute(ByVal _Request As Data.CRequest)
+            Request = _Request
+            Execute()
+        End Sub
+
+        ''' <summary>Runs the import; Result.Status tells success, cancel or failure.</summary>
+        Public Sub Execute()
+            Result = New Data.CResult
+            Dim fixedStatus As Type = GetType(Constant.Fixed.EStatus)
+            Try
+                Dim device As V719.CDevice = ReadFile()
+                If device Is Nothing Then
+                    Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Cancel", "yCancel", "Canceld", "CanceldFileLoad", "ESTATUS_CANCEL"), Constant.Fixed.EStatus)
+                    Return
+                End If
+                device.DeviceDataB02 = device.DeviceData.Copy()
+                Result.DataObject = device
+                Result.AddDevice(device)
+                Result.DeviceData.AbbrCollection = device.DeviceData.Address.AbbrCollection
+                Result.DeviceData.UserCollection = device.DeviceData.Authentication.UserCollection
+                Result.DeviceData.TrackCollection = device.DeviceData.Authentication.TrackCollection
+                Dim selectRow As Boolean = Request.ImportLimitSetting.Limit.ToString().IndexOf("select", StringComparison.OrdinalIgnoreCase) >= 0
+                Result.LimitListSelect = CType(Data.CImportCommon.EnumValue(GetType(Constant.Fixed.ELimitListSelect), If(selectRow, "ySelectRow", "yStartRow"), If(selectRow, "Select", "StartRow"), If(selectRow, "ELIMITLISTSELECT_SELECTROW", "Head")), Constant.Fixed.ELimitListSelect)
+                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Success", "ySuccess", "SUCCESS", "ESTATUS_SUCCESS", "OK"), Constant.Fixed.EStatus)
+            Catch ex As IOException
+                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Failed", "Failure", "yError", "FileFormatError", "ESTATUS_FAILED"), Constant.Fixed.EStatus)
+            Catch ex As FormatException
+                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "FileFormatError", "Failed", "Failure", "yError", "ESTATUS_FAILED"), Constant.Fixed.EStatus)
+            End Try
+        End Sub
+
+        ''' <summary>How many entries the request's limit lets in.</summary>
+        Private Function RowLimit() As Integer
+            Dim lim As String = Request.ImportLimitSetting.Limit.ToString().ToLowerInvariant()
+            If (lim.Contains("max") OrElse lim.Contains("rowcount")) AndAlso Request.ImportLimitSetting.LimitMaxRowCount > 0 Then Return Request.ImportLimitSetting.LimitMaxRowCount
+            If lim.Contains("select") AndAlso Request.ImportLimitSetting.ListSelectRowCount > 0 Then Return Request.ImportLimitSetting.ListSelectRowCount
+            Return Integer.MaxValue
+        End Function
+
+        Private Function ReadFile() As V719.CDevice
+            Dim file As String = If(m_ImportFile <> "", m_ImportFile, Request.FileName)
+            If String.IsNullOrEmpty(file) Then
+                Using dlg As New OpenFileDialog With {.Filter = "CSV file (*.csv)|*.csv|All files (*.*)|*.*"}
+                    If dlg.ShowDialog(Request.CommonSetting.ParentForm) <> DialogResult.OK Then Return Nothing
+                    file = dlg.FileName
+                End Using
+            End If
+            Dim lines As String() = IO.File.ReadAllLines(file, System.Text.Encoding.UTF8)
+            If lines.Length = 0 Then Throw New FormatException("empty file")
+            Dim header As List(Of String) = Data.CImportCommon.SplitCsv(lines(0))
+            Dim kind As String = Request.ImportItem.ToString().ToLowerInvariant()
+            If Not (kind.Contains("abbr") OrElse kind.Contains("address") OrElse kind.Contains("user") OrElse kind.Contains("track")) Then
+                kind = If(header(0).StartsWith("AuthUserSetting"), "user", If(header(0).StartsWith("Track"), "track", "abbr"))
+            End If
+            Dim device As New V719.CDevice
+            Dim limit As Integer = RowLimit()
+            Dim n As Integer = 0
+            For Each line As String In lines.Skip(1)
+                If line.Trim() = "" Then Continue For
+                If n >= limit Then Exit For
+                Dim f As List(Of String) = Data.CImportCommon.SplitCsv(line)
+                Dim item As Object
+                If kind.Contains("user") Then
+                    item = New V719.Device.UserAuth.CUserInfo
+                    device.DeviceData.Authentication.UserCollection.Add(CType(item, V719.Device.UserAuth.CUserInfo))
+                ElseIf kind.Contains("track") Then
+                    item = New V719.Device.UserAuth.CTrackInfo
+                    device.DeviceData.Authentication.TrackCollection.Add(CType(item, V719.Device.UserAuth.CTrackInfo))
+                Else
+                    item = New V719.Device.Address.CAbbr
+                    device.DeviceData.Address.AbbrCollection.Add(CType(item, V719.Device.Address.CAbbr))
+                End If
+                For c As Integer = 0 To Math.Min(header.Count, f.Count) - 1
+                    Data.CImportCommon.SetPath(item, header(c).Trim(), f(c))
+                Next
+                n += 1
+            Next
+            Return device
+        End Function
+
+
+    End Class
+End Namespace

@@ -29,3 +29,44 @@ Namespace DRADEVIO.bt.Library.UserAuth
         End Function
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.Library.UserAuth
+    ''' <summary>A card reader plugin; it is installed when the setting DRADEVIO_CARD_PLUGINS names its kind.</summary>
+    Public MustInherit Class CCardReaderPluginBase
+        Protected MustOverride ReadOnly Property Kind As String
+
+        Public ReadOnly Property IsInstalled As Boolean
+            Get
+                Dim setting As String = If(Environment.GetEnvironmentVariable("DRADEVIO_CARD_PLUGINS"), "")
+                Return setting.Split(","c).Any(Function(x) x.Trim().Equals(Kind, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
+    End Class
+
+    Public Class CLegicPidCardPlugin
+        Inherits CCardReaderPluginBase
+        Protected Overrides ReadOnly Property Kind As String
+            Get
+                Return "LegicPid"
+            End Get
+        End Property
+    End Class
+
+    Public Class CMifarePidCardPlugin
+        Inherits CCardReaderPluginBase
+        Protected Overrides ReadOnly Property Kind As String
+            Get
+                Return "MifarePid"
+            End Get
+        End Property
+    End Class
+
+    Public Class CICCardPlugin
+        Inherits CCardReaderPluginBase
+        Protected Overrides ReadOnly Property Kind As String
+            Get
+                Return "ICCard"
+            End Get
+        End Property
+    End Class
+End Namespace

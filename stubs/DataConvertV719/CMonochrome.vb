@@ -14,6 +14,10 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.AllToMonochrom.UserAut
             Next
         End Sub
 
+        Friend Shared Sub ResetColourOf(ByVal o As Object)
+            ResetColour(o)
+        End Sub
+
         Private Shared Sub ResetColour(ByVal o As Object)
             If o Is Nothing Then Return
             Dim fresh As Object = Activator.CreateInstance(o.GetType())
@@ -24,6 +28,17 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.AllToMonochrom.UserAut
                 ElseIf TypeOf p.GetValue(o, Nothing) Is V719.CDataObject Then
                     ResetColour(p.GetValue(o, Nothing))
                 End If
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.AllToMonochrom.UserAuth
+    Public NotInheritable Class CUser
+        Public Shared Sub UpdateCollection(ByVal users As V719.Device.UserAuth.CUserInfoCollection, ByVal appOption As CAppOption)
+            If users Is Nothing Then Return
+            For Each u As V719.Device.UserAuth.CUserInfo In users
+                CTrack.ResetColourOf(u)
             Next
         End Sub
     End Class

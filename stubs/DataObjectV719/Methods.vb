@@ -424,3 +424,56 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Sub
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
+    Friend Module CCounterInfoText
+        ''' <summary>The count of the entry of that counter type, 0 when the list has none.</summary>
+        Function CountOf(ByVal list As IList, ByVal counterType As Object) As Long
+            For Each c As Object In list
+                If CDataObjectUtil.TextOf(c, "CounterType").Equals(counterType.ToString(), StringComparison.OrdinalIgnoreCase) Then
+                    Dim v As Long
+                    If Long.TryParse(CDataObjectUtil.TextOf(c, "Count"), v) Then Return v
+                End If
+            Next
+            Return 0
+        End Function
+    End Module
+
+    Partial Public Class CTotalCounterInfoList
+        Public Function GetByType(ByVal counterType As ETotalCounterType2) As Long
+            Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CPaperSheetInfoList
+        Public Function GetByType(ByVal counterType As EPaperSheetType) As Long
+            Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+
+        Public Function GetByTypeA4(ByVal counterType As EPaperSheetTypeA4) As Long
+            Return CCounterInfoText.CountOf(List, "A4" & counterType.ToString())
+        End Function
+    End Class
+
+    Partial Public Class CPrintCounterInfoList
+        Public Function GetByType(ByVal counterType As ETotalPrintCounterType) As Long
+            Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+
+        Public Function GetByTypeA4(ByVal counterType As ETotalPrintCounterTypeA4) As Long
+            Return CCounterInfoText.CountOf(List, "A4" & counterType.ToString())
+        End Function
+    End Class
+
+    Partial Public Class CScanFaxCounterInfoList
+        Public Function GetByType(ByVal counterType As ETotalScanFaxCounterType) As Long
+            Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+    End Class
+
+    Partial Public Class CCopyCounterInfoList
+        Public Function GetByType(ByVal counterType As ETotalCopyCounterType) As Long
+            Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+    End Class
+End Namespace

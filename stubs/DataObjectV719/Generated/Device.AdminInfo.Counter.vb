@@ -44,6 +44,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CCopyCounterInfo
             Return CType(DeepCopy(Me), CCopyCounterInfo)
         End Function
+        Public Property Count As Long
+        Public Property CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CCopyCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -143,9 +145,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         End Function
         Public Enum EPaperSheetType
             Total = 0
+            TotalLarge = 1
         End Enum
         Public Enum EPaperSheetTypeA4
-            None = 0
+            Total = 0
+            TotalLarge = 1
         End Enum
     End Class
     <Serializable()> Partial Public Class CPrintCounterInfo
@@ -153,6 +157,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CPrintCounterInfo
             Return CType(DeepCopy(Me), CPrintCounterInfo)
         End Function
+        Public Property Count As Long
+        Public Property CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CPrintCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -196,6 +202,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CScanFaxCounterInfo
             Return CType(DeepCopy(Me), CScanFaxCounterInfo)
         End Function
+        Public Property Count As Long
+        Public Property CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CScanFaxCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -235,6 +243,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CTotalCounterInfo
             Return CType(DeepCopy(Me), CTotalCounterInfo)
         End Function
+        Public Property Count As Long
+        Public Property CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CTotalCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -264,5 +274,28 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CTotalCounterInfoList
             Return CType(DeepCopy(Me), CTotalCounterInfoList)
         End Function
+        Public Enum ETotalCounterType2
+            Print = 0
+            DuplexCount = 1
+            OriginalCount = 2
+            PaperCount = 3
+            PrintPageTotal = 4
+            Nin1Other = 5
+            Nin1_2In1 = 6
+            Nin1_4In1 = 7
+            PaperSizeA3 = 8
+            PaperSizeA4 = 9
+            PaperSizeB4 = 10
+            PaperSizeB5 = 11
+            PaperSizeLedger = 12
+            PaperSizeLegal = 13
+            PaperSizeLetter = 14
+            PaperSizeLong = 15
+            PaperSizeOther = 16
+            PaperSizeStatement = 17
+            PaperTypeNormal = 18
+            PaperTypeOther = 19
+            PaperTypeUser = 20
+        End Enum
     End Class
 End Namespace

@@ -507,6 +507,28 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property TimeOut As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
     End Class
+    <Serializable()> Partial Public Class CMailReceiveSmtpAuthSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CMailReceiveSmtpAuthSetting
+            Return CType(DeepCopy(Me), CMailReceiveSmtpAuthSetting)
+        End Function
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+        Public Property IsEntry As Boolean
+        Public Property IsPasswordEnable As Boolean
+        Public Property Password As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CMailReceiveSmtpDomainInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CMailReceiveSmtpDomainInfo
+            Return CType(DeepCopy(Me), CMailReceiveSmtpDomainInfo)
+        End Function
+        Public Property Domain As String = ""
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+        Public Property IsEntry As Boolean
+    End Class
     <Serializable()> Partial Public Class CMailSendAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMailSendAuthentication

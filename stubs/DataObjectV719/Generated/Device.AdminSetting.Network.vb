@@ -248,27 +248,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CDomainInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpDomainInfo) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CDomainInfoList
@@ -438,18 +438,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property SslType As String = ""
         Public Property TimeOut As String = ""
     End Class
-    <Serializable()> Partial Public Class CMailReceiveSmtpAuthSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CMailReceiveSmtpAuthSetting
-            Return CType(DeepCopy(Me), CMailReceiveSmtpAuthSetting)
-        End Function
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsPasswordEnable As Boolean
-        Public Property Password As String = ""
-        Public Property User As String = ""
-    End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMailReceiveSmtpAuthentication
@@ -467,16 +455,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDomainInfoList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
-    End Class
-    <Serializable()> Partial Public Class CMailReceiveSmtpDomainInfo
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CMailReceiveSmtpDomainInfo
-            Return CType(DeepCopy(Me), CMailReceiveSmtpDomainInfo)
-        End Function
-        Public Property Domain As String = ""
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
     End Class
     <Serializable()> Partial Public Class CMailSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -902,27 +880,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CSmtpAuthSettingList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CMailReceiveSmtpAuthSetting) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CSmtpAuthSettingList

@@ -211,6 +211,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property OffTime As String = ""
         Public Property OnTime As String = ""
     End Class
+    <Serializable()> Partial Public Class CManualStapleSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CManualStapleSetting
+            Return CType(DeepCopy(Me), CManualStapleSetting)
+        End Function
+        Public Property IsManualStaplePriority As Boolean
+        Public Property ManualStaplePriority As String = ""
+        Public Property StapleStartTime As String = ""
+    End Class
     <Serializable()> Partial Public Class CMultiLinesLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMultiLinesLineSetting

@@ -722,7 +722,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsFaxPowerSave As Boolean
         Public Property IsFaxScanPowerSave As Boolean
         Public Property LowPower As String = ""
-        Public Property ManualStapleSetting As String = ""
+        Public Property ManualStapleSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CManualStapleSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CManualStapleSetting
         Public Property SavePowerKey As String = ""
         Public Property SleepMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode
     End Class

@@ -551,6 +551,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property Password As String = ""
         Public Property User As String = ""
     End Class
+    <Serializable()> Partial Public Class CLimitSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CLimitSetting
+            Return CType(DeepCopy(Me), CLimitSetting)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CNtlmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CNtlmInfo
@@ -1053,6 +1059,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CUserAndTrack)
         End Function
         Public Property ColorManage As String = ""
+    End Class
+    <Serializable()> Partial Public Class CUserAuthData
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CUserAuthData
+            Return CType(DeepCopy(Me), CUserAuthData)
+        End Function
+        Public Property AuthData As String = ""
+        Public Property AuthData2 As String = ""
+        Public Property AuthDataSize As String = ""
+        Public Property AuthDataType As String = ""
+        Public Property AuthDataTypeEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum
+        Public Property AuthNo As String = ""
+        Public Property BiometricAuthDeviceType As String = ""
+        Public Property CardType As String = ""
+        Public Property DeviceAuthMethod As String = ""
+        Public Property IsAndroid As Boolean
+        Public Property IsExtraCardType As Boolean
+        Public Property IsFcfCampus As Boolean
+        Public Property IsFcfGeneral As Boolean
+        Public Property IsFelicaPrivate As Boolean
+        Public Property IsHid As Boolean
+        Public Property IsHidiClass As Boolean
+        Public Property IsLegicPid As Boolean
+        Public Property IsMifarePid As Boolean
+        Public Property IsMultiple As Boolean
+        Public Property IsSsfc As Boolean
     End Class
     <Serializable()> Partial Public Class CUserBoxLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

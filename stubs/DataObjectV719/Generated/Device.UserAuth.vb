@@ -263,31 +263,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property IsWithUserAuthentication As Boolean
         Public Property TrackType As String = ""
     End Class
-    <Serializable()> Partial Public Class CUserAuthData
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CUserAuthData
-            Return CType(DeepCopy(Me), CUserAuthData)
-        End Function
-        Public Property AuthData As String = ""
-        Public Property AuthData2 As String = ""
-        Public Property AuthDataSize As String = ""
-        Public Property AuthDataType As String = ""
-        Public Property AuthNo As String = ""
-        Public Property BiometricAuthDeviceType As String = ""
-        Public Property CardType As String = ""
-        Public Property DeviceAuthMethod As String = ""
-        Public Property IsAndroid As Boolean
-        Public Property IsExtraCardType As Boolean
-        Public Property IsFcfCampus As Boolean
-        Public Property IsFcfGeneral As Boolean
-        Public Property IsFelicaPrivate As Boolean
-        Public Property IsHid As Boolean
-        Public Property IsHidiClass As Boolean
-        Public Property IsLegicPid As Boolean
-        Public Property IsMifarePid As Boolean
-        Public Property IsMultiple As Boolean
-        Public Property IsSsfc As Boolean
-    End Class
     <Serializable()> Partial Public Class CUserInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CUserInfo
@@ -301,7 +276,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property IsEntry As Boolean
         Public Property IsExecuteCounterClear As Boolean
         Public Property IsExist As Boolean
-        Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserAuthData
+        Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

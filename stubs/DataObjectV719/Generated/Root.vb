@@ -135,6 +135,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             Return CType(DeepCopy(Me), CPaperSheetInfo)
         End Function
         Public Property BlackCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property Count As Long
+        Public Property CounterType As String = ""
         Public Property DoubleColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
         Public Property FullColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
     End Class

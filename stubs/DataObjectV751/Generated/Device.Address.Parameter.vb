@@ -42,10 +42,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
         Public Property SendMode As String = ""
         Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode()
-        Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSmbMode()
+        Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode()
         Public Property SmimeData As String = ""
         Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting()
-        Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CWebDavMode()
+        Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode()
     End Class
     <Serializable()> Partial Public Class CBoxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -82,6 +82,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     <Serializable()> Partial Public Class CFaxCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
+        Public Property IsCheck As Boolean
+        Public Property IsEcmOFF As Boolean
+        Public Property IsFaxCapability As Boolean
+        Public Property IsOverseas As Boolean
+        Public Property IsV34ModemOFF As Boolean
     End Class
     <Serializable()> Partial Public Class CFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -90,7 +95,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     <Serializable()> Partial Public Class CFtpServerMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Address As String = ""
+        Public Property Folder As String = ""
+        Public Property IsAnonymous As Boolean
+        Public Property IsPassive As Boolean
+        Public Property IsProxy As Boolean
+        Public Property Password As String = ""
         Public Property PortNo As String = ""
+        Public Property User As String = ""
     End Class
     <Serializable()> Partial Public Class CIPAddressFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -198,5 +209,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     <Serializable()> Partial Public Class CSipServerMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property SipUserName As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSmbMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Folder As String = ""
+        Public Property Host As String = ""
+        Public Property Password As String = ""
+        Public Property User As String = ""
+    End Class
+    <Serializable()> Partial Public Class CWebDavMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Address As String = ""
+        Public Property Folder As String = ""
+        Public Property IsProxy As Boolean
+        Public Property IsSsl As Boolean
+        Public Property Password As String = ""
+        Public Property PortNo As String = ""
+        Public Property User As String = ""
     End Class
 End Namespace

@@ -250,12 +250,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property AddressInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo()
         Public Property SendGroup As String = ""
     End Class
-    <Serializable()> Partial Public Class CSmbMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Host As String = ""
-        Public Property Password As String = ""
-        Public Property User As String = ""
-    End Class
     <Serializable()> Partial Public Class CStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
@@ -269,11 +263,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class CVertical
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
-    End Class
-    <Serializable()> Partial Public Class CWebDavMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Address As String = ""
-        Public Property PortNo As String = ""
     End Class
     <Serializable()> Partial Public Class CXYZoom
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -8,10 +8,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter
             [Total_Large] = 1
         End Enum
     End Class
+    <Serializable()> Partial Public Class CModeCounterInfoList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
     <Serializable()> Partial Public Class CPaperSheetInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Enum EPaperSheetType
             [Total] = 0
+        End Enum
+        Public Enum EPaperSheetTypeA4
+            [PLACEHOLDER_] = 0
         End Enum
     End Class
     <Serializable()> Partial Public Class CPrintCounterInfoList

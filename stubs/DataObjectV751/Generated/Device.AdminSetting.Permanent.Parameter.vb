@@ -1,6 +1,9 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV751 (namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter):
 ' plain holders of a device's values; Copy is a deep copy, Equals compares values (CDataObject).
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
+    <Serializable()> Partial Public Class CAppGroupIndex
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Content As String = ""
@@ -131,6 +134,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CGroupAffiliationApp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property AppGroupIndex As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CAppGroupIndex = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CAppGroupIndex()
+        Public Property AppId As String = ""
     End Class
     <Serializable()> Partial Public Class CLearningTimer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -190,6 +195,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
         Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
     End Class
+    <Serializable()> Partial Public Class CMultiLinesLineSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Line2Setting As String = ""
+        Public Property Line3Setting As String = ""
+        Public Property Line4Setting As String = ""
+    End Class
     <Serializable()> Partial Public Class COffTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property HourValue As String = ""
@@ -202,6 +213,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class COpenapiAppGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property GroupName As String = ""
+        Public Property Index As String = ""
     End Class
     <Serializable()> Partial Public Class COuterTelephone
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -273,6 +286,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     <Serializable()> Partial Public Class CSearchablePdfLanguage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Language As String = ""
+    End Class
+    <Serializable()> Partial Public Class CSearchablePdfLanguageCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CSoftKeySetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -42,6 +42,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
         Public Property ContentNo As String = ""
         Public Property SubjectNo As String = ""
     End Class
+    <Serializable()> Partial Public Class CFileListStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterInf
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
     <Serializable()> Partial Public Class CLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Line2Setting As String = ""

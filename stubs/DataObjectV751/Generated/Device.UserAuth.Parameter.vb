@@ -148,6 +148,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsSend As Boolean
     End Class
+    <Serializable()> Partial Public Class CCommonMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property IPAddressRangeSettings As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CIPAddressRangeSettings = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CIPAddressRangeSettings()
+        Public Property IsLogoutDisplaySetting As Boolean
+        Public Property IsNoAuthPrintOn As Boolean
+        Public Property LimitAction As String = ""
+        Public Property NoAuthPrintOn As String = ""
+    End Class
     <Serializable()> Partial Public Class CCopyCounterList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
         Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTypeCounter

@@ -16,7 +16,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode()
         Public Property AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthMode
         Public Property BoxOperation As String = ""
-        Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CCommonMode()
+        Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode()
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property IsTrackWithAuthentication As Boolean
         Public Property PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication()
@@ -108,14 +108,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [UserNumberNuthenticationAndTrack] = 41
             [UserNumberNuthenticationOnly] = 42
         End Enum
-    End Class
-    <Serializable()> Partial Public Class CCommonMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IPAddressRangeSettings As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CIPAddressRangeSettings = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CIPAddressRangeSettings()
-        Public Property IsLogoutDisplaySetting As Boolean
-        Public Property IsNoAuthPrintOn As Boolean
-        Public Property LimitAction As String = ""
-        Public Property NoAuthPrintOn As String = ""
     End Class
     <Serializable()> Partial Public Class CIPAddressRangeSettings
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

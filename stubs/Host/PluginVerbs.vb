@@ -193,6 +193,12 @@ Namespace Host
                 info.LocalFileName = localFile
             End If
             plugin.TargetDeviceManagementInfo = info
+            ' The host runs a plugin window's file imports with the file import library.
+            plugin.FileImportHandler = Function(request As Object) As Object
+                                           Dim controller As New DRADEVIO.bt.psa.v2.Library.FileImportLib.CFileImportController
+                                           controller.Execute(CType(request, DRADEVIO.bt.psa.v2.Library.FileImportLib.Data.CRequest))
+                                           Return controller.Result
+                                       End Function
             AddHandler plugin.DeviceManagementChanged, Sub(s As Object, changed As CDeviceManagementInfo) Console.WriteLine("host: device management info changed (" & changed.HostAddress & ")")
             Return plugin
         End Function

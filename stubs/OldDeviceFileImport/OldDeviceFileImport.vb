@@ -1,7 +1,9 @@
 ' Stand-in for the maker's import library DRADEVIO.bt.psa.v3.Library.OldDeviceFileImport: the request a plugin fills, the
 ' controller that runs the import, and the result it reads. file import: a "file" import reads a
-' CSV file (first line: the item members to fill, e.g. Name,AbbrNo,SendConfiguration.AddressInfo.MailAddress
-' or AuthUserSetting.UserName,...), a "device" import reads another device of the stand-in device
+' CSV file (first line: the names of the columns; each entry comes back as a Hashtable keyed by the
+' library's EAbbrKey / EUserKey / ETrackKey for the columns so named, and as a V719 item whose members
+' named by the columns' dotted paths, e.g. SendConfiguration.AddressInfo.MailAddress, are filled),
+' a "device" import reads another device of the stand-in device
 ' (SdkLibV719). The entries come back as a V719 device (Result.DataObject, and by its key).
 Imports System.IO
 Imports System.Reflection
@@ -442,10 +444,11 @@ Namespace DRADEVIO.bt.psa.v3.Library.OldDeviceFileImport.Data.Info.Parameter
         Public Property IsJapan As Boolean
     End Class
 
+    ''' <summary>Imported entries, one Hashtable each, keyed by the library's EAbbrKey / EUserKey / ETrackKey.</summary>
     Public Class CDeviceData
-        Public Property AbbrCollection As New V719.Device.Address.CAbbrCollection
-        Public Property UserCollection As New V719.Device.UserAuth.CUserInfoCollection
-        Public Property TrackCollection As New V719.Device.UserAuth.CTrackInfoCollection
+        Public Property AbbrCollection As New ArrayList
+        Public Property UserCollection As New ArrayList
+        Public Property TrackCollection As New ArrayList
         Public Property TrackType As Object
         Public Property AuthType As Object
     End Class
@@ -637,6 +640,7 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v3.Library.OldDeviceFileImport
     Public Class COldDeviceFileImportController
         Private m_ImportFile As String = ""
+        Private m_Rows As New Data.Info.Parameter.CDeviceData
         Public Property Request As New Data.CRequest
         Public Property Result As New Data.CResult
 
@@ -662,9 +666,7 @@ Namespace DRADEVIO.bt.psa.v3.Library.OldDeviceFileImport
                 device.DeviceDataB02 = device.DeviceData.Copy()
                 Result.DataObject = device
                 Result.AddDevice(device)
-                Result.DeviceData.AbbrCollection = device.DeviceData.Address.AbbrCollection
-                Result.DeviceData.UserCollection = device.DeviceData.Authentication.UserCollection
-                Result.DeviceData.TrackCollection = device.DeviceData.Authentication.TrackCollection
+                Result.DeviceData = m_Rows
                 Dim selectRow As Boolean = Request.ImportLimitSetting.Limit.ToString().IndexOf("select", StringComparison.OrdinalIgnoreCase) >= 0
                 Result.LimitListSelect = CType(Data.CImportCommon.EnumValue(GetType(Constant.Fixed.ELimitListSelect), If(selectRow, "ySelectRow", "yStartRow"), If(selectRow, "Select", "StartRow"), If(selectRow, "ELIMITLISTSELECT_SELECTROW", "Head")), Constant.Fixed.ELimitListSelect)
                 Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Success", "ySuccess", "SUCCESS", "ESTATUS_SUCCESS", "OK"), Constant.Fixed.EStatus)
@@ -706,6 +708,25 @@ Namespace DRADEVIO.bt.psa.v3.Library.OldDeviceFileImport
                 If n >= limit Then Exit For
                 Dim f As List(Of String) = Data.CImportCommon.SplitCsv(line)
                 Dim item As Object
+                Dim keyType As Type = If(kind.Contains("user"), GetType(Constant.Fixed.EUserKey), If(kind.Contains("track"), GetType(Constant.Fixed.ETrackKey), GetType(Constant.Fixed.EAbbrKey)))
+                Dim row As New Hashtable
+                For c As Integer = 0 To Math.Min(header.Count, f.Count) - 1
+                    Dim name As String = header(c).Trim()
+                    If Not [Enum].GetNames(keyType).Contains(name, StringComparer.OrdinalIgnoreCase) Then Continue For
+                    Dim key As Object = [Enum].Parse(keyType, name, True)
+                    If name.Equals("SendMode", StringComparison.OrdinalIgnoreCase) Then
+                        row(key) = Data.CImportCommon.EnumValue(GetType(Constant.Fixed.ESendMode), f(c))
+                    Else
+                        row(key) = f(c)
+                    End If
+                Next
+                If kind.Contains("user") Then
+                    m_Rows.UserCollection.Add(row)
+                ElseIf kind.Contains("track") Then
+                    m_Rows.TrackCollection.Add(row)
+                Else
+                    m_Rows.AbbrCollection.Add(row)
+                End If
                 If kind.Contains("user") Then
                     item = New V719.Device.UserAuth.CUserInfo
                     device.DeviceData.Authentication.UserCollection.Add(CType(item, V719.Device.UserAuth.CUserInfo))

@@ -19,6 +19,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
         ReadOnly Property ExecuteResult As Boolean
         ReadOnly Property LogFileName As String
         ReadOnly Property LastErrorInfo As CSdkSequence.ESDKLIBERROR
+        ''' <summary>1: a wizard's write also removes the users' boxes.</summary>
+        Property BoxDeleteOption As Integer
         Sub Execute()
     End Interface
 
@@ -63,6 +65,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
         Protected m_LogFileName As String = ""
 
         Public Property Parent As Form
+        Public Property BoxDeleteOption As Integer Implements IComExecutable.BoxDeleteOption
         Public Property SysOID_Collection As CDeviceKeyCollection
 
         Protected Sub New(ByVal _LogFolderPath As String, ByVal _DataFolderPath As String, ByVal _CryptoKey As String)

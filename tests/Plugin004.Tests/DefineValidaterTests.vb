@@ -185,6 +185,22 @@ Public Class DefineExecuteTests
     End Sub
 
     <Fact>
+    Public Sub BonjourNameLongerThanItsLimitIsListed()
+        Validater.InitDevicePermanentSetting_Bonjour()
+        Dim objBonjour As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CBonjour
+        objBonjour.IsEnable = True
+        objBonjour.BonjourName = New String("b"c, 64)
+        Assert.True(Validater.Executes(objBonjour))
+
+        objBonjour.BonjourName = New String("b"c, 65)
+        Assert.False(Validater.Executes(objBonjour))
+        Dim objItem = DirectCast(Assert.Single(Validater.ErrorLists), ErrorListItem)
+        Assert.Equal(Fixed.CATEGORY.BONJOUR, objItem.ErrorCatecory)
+        Assert.Equal(Fixed.BONJOUR.BonjourName, objItem.ErrorItem_BONJOUR)
+        Assert.Equal(Fixed.ERR_STATUS.MaxLength, objItem.ErrorStatus)
+    End Sub
+
+    <Fact>
     Public Sub AbbreviatedDialNeedsAName()
         Validater.InitAddress_Abbr(False)
         Dim objAbbr As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbr

@@ -70,6 +70,13 @@ Namespace Define
             Return Valid.DeviceInfoDetail.SystemInfo.Valids(objCheckObject, DefDeviceInfoDetail_System)
         End Function
         ''' <summary>Bonjour: every failing item is recorded.</summary>
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.CBonjour) As Boolean
+            ErrorLists.Clear()
+            If Not chkDefineItem(objCheckObject.IsEnable, DefDeviceInfoDetail_Bonjour.Enable) Then setErrorItem(Fixed.BONJOUR.Enable)
+            If Not chkDefineItem(objCheckObject.BonjourName, DefDeviceInfoDetail_Bonjour.BonjourName) Then setErrorItem(Fixed.BONJOUR.BonjourName)
+            If Not chkDefineItem(objCheckObject.IsWideAreaBonjourSetting, DefDeviceInfoDetail_Bonjour.WideAreaBonjourSetting) Then setErrorItem(Fixed.BONJOUR.WideAreaBonjourSetting)
+            Return ErrorLists.Count = 0
+        End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CIPFiltering) As Boolean
             Return Valid.DeviceInfoDetail.Filtering.Valids(objCheckObject, DefDeviceInfoDetail_Filtering)
         End Function
@@ -92,6 +99,15 @@ Namespace Define
         End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CMailSend) As Boolean
             Return Valid.DeviceInfoDetail.MailSend.Valids(objCheckObject, DefDeviceInfoDetail_MailSend)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CMailReceiveSmtp) As Boolean
+            Return Valid.DeviceInfoDetail.MailReceiveSmtp.Valids(objCheckObject, DefDeviceInfoDetail_MailReceiveSmtp)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting) As Boolean
+            Return Valid.DeviceInfoDetail.MailReceiveSmtp.Valid(objCheckObject, DefDeviceInfoDetail_MailReceiveSmtp)
+        End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo) As Boolean
+            Return Valid.DeviceInfoDetail.MailReceiveSmtp.Valid(objCheckObject, DefDeviceInfoDetail_MailReceiveSmtp)
         End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Network.CNtp) As Boolean
             Return Valid.DeviceInfoDetail.Ntp.Valids(objCheckObject, DefDeviceInfoDetail_Ntp)

@@ -40,30 +40,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Property UtilityLink As String = ""
     End Class
     <Serializable()> Partial Public Class CSupportFunction
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSupportFunction
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSupportFunctionSetting
+        Public Shadows Function Copy() As CSupportFunction
             Return CType(DeepCopy(Me), CSupportFunction)
         End Function
-        Public Property AppOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption
         Public Property Fax As String = ""
         Public Property Fax2 As String = ""
-        Public Property IsAllowIPFilterSetting As Boolean
-        Public Property IsLocalInterfaceKit As Boolean
-        Public Property IsManualStapleFunction As Boolean
-        Public Property IsSlidePanel As Boolean
-        Public Property IsSupportCustomDocumentMode As Boolean
         Public Property IsSupportDsc As Boolean
         Public Property IsSupportDsc2 As Boolean
-        Public Property IsSupportFax As Boolean
-        Public Property IsSupportFax2nd As Boolean
-        Public Property IsSupportFax3rd As Boolean
-        Public Property IsSupportFax4th As Boolean
-        Public Property IsSupportIfax As Boolean
-        Public Property IsSupportScan As Boolean
-        Public Property IsSupportSipAdapter As Boolean
-        Public Property MfpEquipModel As String = ""
-        Public Property PanelSizeInDouble As String = ""
-        Public Property TouchPanel As String = ""
     End Class
     <Serializable()> Partial Public Class CTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

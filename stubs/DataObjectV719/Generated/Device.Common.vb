@@ -493,8 +493,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Function Copy() As CLearningTimer
             Return CType(DeepCopy(Me), CLearningTimer)
         End Function
-        Public Property OffTime As String = ""
-        Public Property OnTime As String = ""
+        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
         Public Property Week As String = ""
     End Class
     <Serializable()> Partial Public Class CMarketAreaType

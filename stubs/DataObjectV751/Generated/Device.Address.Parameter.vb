@@ -87,6 +87,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Public Property IsFaxCapability As Boolean
         Public Property IsOverseas As Boolean
         Public Property IsV34ModemOFF As Boolean
+        Public Property Overseas As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

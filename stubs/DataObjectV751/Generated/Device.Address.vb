@@ -68,6 +68,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property CommLine As String = ""
         Public Property IsAutoInfo As Boolean
+        Public Property Line As String = ""
     End Class
     <Serializable()> Partial Public Class CDateStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

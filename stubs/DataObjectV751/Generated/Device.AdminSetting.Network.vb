@@ -152,9 +152,47 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
         Public Property TimeOut As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength()
     End Class
+    <Serializable()> Partial Public Class CPrintFunction
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
+        Public Property SmbPrinterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList()
+        Public Function Copy() As CPrintFunction
+            Return CType(DeepCopy(Me), CPrintFunction)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CProtocolAssign
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property ProtocolAssignList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList()
+    End Class
+    <Serializable()> Partial Public Class CSmbPrinter
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+    End Class
+    <Serializable()> Partial Public Class CSmbPrinterList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinter) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CTcpipGeneral
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -166,6 +204,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CWindowsNetwork
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property PrintFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction()
         Public Property SmbServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting()
     End Class
 End Namespace

@@ -93,6 +93,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Entry As String = ""
         Public Property Index As String = ""
         Public Property IsEntry As Boolean
         Public Property Name As String = ""

@@ -44,9 +44,41 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     End Class
     <Serializable()> Partial Public Class CFileListStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property RegistFileStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection()
     End Class
     <Serializable()> Partial Public Class CHeaderFooterInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property HeaderFooterStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection()
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property Enable As String = ""
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterStampCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStamp) As Boolean
+            Return List.Contains(value)
+        End Function
     End Class
     <Serializable()> Partial Public Class CLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -86,6 +118,38 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
         Public Property ReferLicenceGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
         Public Function Copy() As CReferLicenceSetting
             Return CType(DeepCopy(Me), CReferLicenceSetting)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CRegistFileStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property DownloadFileID As String = ""
+        Public Property Entry As String = ""
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CRegistFileStampCollection
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStamp) As Boolean
+            Return List.Contains(value)
         End Function
     End Class
     <Serializable()> Partial Public Class CScan

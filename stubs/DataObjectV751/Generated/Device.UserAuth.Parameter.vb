@@ -128,12 +128,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsLimitOn As Boolean
         Public Property Limit As String = ""
+        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CBwPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsLimitOn As Boolean
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
+        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CCardInformationWriteSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -143,6 +145,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property IsLimitOn As Boolean
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
+        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CColorSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -573,6 +576,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property IsLimitOn As Boolean
         Public Property Limit As String = ""
+        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CTotalSizeCounterList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection

@@ -179,6 +179,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property ExecuteCounterClear As String = ""
         Public Property IsDeleted As Boolean
         Public Property IsEntry As Boolean
+        Public Property IsExecuteCounterClear As Boolean
         Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData()
         Public Function Copy() As CUserInfo
             Return CType(DeepCopy(Me), CUserInfo)

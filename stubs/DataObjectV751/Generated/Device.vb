@@ -54,6 +54,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     <Serializable()> Partial Public Class CBinaryDivision
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property DispDivisionSize As String = ""
+        Public Property DivisionSize As String = ""
     End Class
     <Serializable()> Partial Public Class CCircuitMonitorSound
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

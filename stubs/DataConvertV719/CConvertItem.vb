@@ -30,7 +30,7 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V20toV719.Address
             CSameNameCopy.CopyInto(source, target)
             Return target
         End Function
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -87,7 +87,7 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V20toV719.UserAuth
             CSameNameCopy.CopyInto(source, target)
             Return target
         End Function
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -95,7 +95,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V20toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -103,7 +103,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V23toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -111,7 +111,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V23toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -119,7 +119,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V23toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -127,7 +127,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V30toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -135,7 +135,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V30toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -143,7 +143,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V30toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -151,7 +151,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V31toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -159,7 +159,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V31toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -167,7 +167,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V31toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -175,7 +175,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V322toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -183,7 +183,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V322toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -191,7 +191,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V322toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -199,7 +199,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V32toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -207,7 +207,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V32toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -215,7 +215,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V32toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -223,7 +223,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V345toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -231,7 +231,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V345toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -239,7 +239,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V345toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -247,7 +247,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V34toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -255,7 +255,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V34toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -263,7 +263,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V34toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -271,7 +271,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V401toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -279,7 +279,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V401toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -287,7 +287,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V401toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -295,7 +295,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V40toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -303,7 +303,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V40toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -311,7 +311,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V40toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -319,7 +319,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V41toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -327,7 +327,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V41toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -335,7 +335,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V41toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -343,7 +343,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V421toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -351,7 +351,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V421toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -359,7 +359,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V421toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -367,7 +367,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V422toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -375,7 +375,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V422toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -383,7 +383,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V422toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -391,7 +391,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V42toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -399,7 +399,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V42toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -407,7 +407,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V42toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -415,7 +415,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V50toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -428,7 +428,7 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V50toV719.UserAuth
             CSameNameCopy.CopyInto(source, target)
             Return target
         End Function
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -441,7 +441,7 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V50toV719.UserAuth
             CSameNameCopy.CopyInto(source, target)
             Return target
         End Function
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
         Public Shared Function ConvertAuthUserSetting(ByVal source As Object, ByRef target As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
@@ -454,7 +454,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V511stoV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -462,7 +462,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V511stoV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -470,7 +470,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V511stoV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -478,7 +478,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V512stoV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -486,7 +486,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V512stoV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -494,7 +494,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V512stoV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -502,7 +502,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V515stoV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -510,7 +510,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V515stoV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -518,7 +518,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V515stoV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -526,7 +526,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V51toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -534,7 +534,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V51toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -542,7 +542,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V51toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -550,7 +550,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V521toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -558,7 +558,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V521toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -566,7 +566,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V521toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -574,7 +574,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V52toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -582,7 +582,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V52toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -590,7 +590,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V52toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -598,7 +598,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V53toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -606,7 +606,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V53toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -614,7 +614,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V53toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -622,7 +622,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V54toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -630,7 +630,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V54toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -638,7 +638,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V54toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -646,7 +646,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V55toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -654,7 +654,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V55toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -662,7 +662,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V55toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -670,7 +670,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V60toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -678,7 +678,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V60toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -686,7 +686,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V60toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -694,7 +694,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V611toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -702,7 +702,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V611toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -710,7 +710,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V611toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -718,7 +718,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V612toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -726,7 +726,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V612toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -734,7 +734,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V612toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -742,7 +742,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V613toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -750,7 +750,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V613toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -758,7 +758,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V613toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -766,7 +766,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V61toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -774,7 +774,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V61toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -782,7 +782,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V61toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -790,7 +790,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V62toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -798,7 +798,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V62toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -806,7 +806,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V62toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -814,7 +814,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V63toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -822,7 +822,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V63toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -830,7 +830,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V63toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -838,7 +838,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V64toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -846,7 +846,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V64toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -854,7 +854,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V64toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -862,7 +862,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V65toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -870,7 +870,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V65toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -878,7 +878,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V65toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -886,7 +886,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66stoV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -894,7 +894,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66stoV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -902,7 +902,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66stoV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -910,7 +910,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -918,7 +918,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -926,7 +926,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V66toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -934,7 +934,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V67toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -942,7 +942,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V67toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -950,7 +950,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V67toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -958,7 +958,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V70toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -966,7 +966,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V70toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -974,7 +974,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V70toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -982,7 +982,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V711toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -990,7 +990,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V711toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -998,7 +998,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V711toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -1006,7 +1006,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V716toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -1014,7 +1014,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V716toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -1022,7 +1022,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V716toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -1030,7 +1030,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV20.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObject.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1062,7 +1062,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV20.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1070,7 +1070,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV20.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1078,7 +1078,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV23.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObjectV23.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1086,7 +1086,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV23.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObjectV23.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1094,7 +1094,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV23.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v2.DataObjectV23.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1102,7 +1102,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV30.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1110,7 +1110,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV30.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1118,7 +1118,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV30.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1126,7 +1126,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV31.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV31.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1134,7 +1134,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV31.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1142,7 +1142,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV31.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1150,7 +1150,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV32.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV32.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1158,7 +1158,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV32.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1166,7 +1166,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV32.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1174,7 +1174,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV322.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV322.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1182,7 +1182,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV322.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV322.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1190,7 +1190,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV322.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV322.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1198,7 +1198,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV34.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV34.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1206,7 +1206,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV34.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1214,7 +1214,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV34.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1222,7 +1222,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV345.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV345.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1230,7 +1230,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV345.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1238,7 +1238,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV345.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1246,7 +1246,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV40.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV40.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1254,7 +1254,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV40.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV40.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1262,7 +1262,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV40.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV40.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1270,7 +1270,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV401.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV401.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1278,7 +1278,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV401.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV401.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1286,7 +1286,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV401.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV401.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1294,7 +1294,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV41.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV41.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1302,7 +1302,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV41.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV41.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1310,7 +1310,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV41.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV41.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1318,7 +1318,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV42.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV42.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1326,7 +1326,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV42.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV42.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1334,7 +1334,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV42.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV42.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1342,7 +1342,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV421.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV421.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1350,7 +1350,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV421.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV421.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1358,7 +1358,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV421.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV421.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1366,7 +1366,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV422.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV422.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1374,7 +1374,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV422.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV422.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1382,7 +1382,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV422.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV422.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1390,7 +1390,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV50.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV50.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1398,7 +1398,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV50.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV50.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1406,7 +1406,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV50.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV50.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1414,7 +1414,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV51.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV51.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1422,7 +1422,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV51.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV51.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1430,7 +1430,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV51.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV51.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1438,7 +1438,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV511s.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1446,7 +1446,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV511s.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1454,7 +1454,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV511s.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1462,7 +1462,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV512s.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV512s.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1470,7 +1470,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV512s.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV512s.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1478,7 +1478,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV512s.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV512s.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1486,7 +1486,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV515s.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV515s.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1494,7 +1494,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV515s.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV515s.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1502,7 +1502,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV515s.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV515s.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1510,7 +1510,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV52.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV52.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1518,7 +1518,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV52.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV52.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1526,7 +1526,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV52.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV52.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1534,7 +1534,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV521.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV521.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1542,7 +1542,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV521.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV521.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1550,7 +1550,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV521.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV521.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1558,7 +1558,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV53.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV53.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1566,7 +1566,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV53.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV53.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1574,7 +1574,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV53.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV53.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1582,7 +1582,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV54.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV54.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1590,7 +1590,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV54.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV54.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1598,7 +1598,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV54.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV54.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1606,7 +1606,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV55.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV55.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1614,7 +1614,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV55.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV55.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1622,7 +1622,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV55.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV55.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1630,7 +1630,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV60.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV60.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1638,7 +1638,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV60.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV60.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1646,7 +1646,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV60.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV60.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1654,7 +1654,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV61.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV61.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1662,7 +1662,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV61.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV61.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1670,7 +1670,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV61.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV61.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1678,7 +1678,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV611.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV611.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1686,7 +1686,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV611.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV611.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1694,7 +1694,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV611.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV611.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1702,7 +1702,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV612.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV612.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1710,7 +1710,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV612.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV612.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1718,7 +1718,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV612.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV612.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1726,7 +1726,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV613.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV613.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1734,7 +1734,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV613.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV613.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1742,7 +1742,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV613.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV613.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1750,7 +1750,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV62.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV62.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1758,7 +1758,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV62.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV62.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1766,7 +1766,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV62.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV62.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1774,7 +1774,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV63.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV63.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1782,7 +1782,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV63.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV63.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1790,7 +1790,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV63.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV63.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1798,7 +1798,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV64.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV64.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1806,7 +1806,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV64.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV64.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1814,7 +1814,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV64.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV64.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1822,7 +1822,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV65.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV65.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1830,7 +1830,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV65.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV65.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1838,7 +1838,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV65.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV65.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1846,7 +1846,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1854,7 +1854,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1862,7 +1862,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1870,7 +1870,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66s.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66s.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1878,7 +1878,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66s.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1886,7 +1886,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV66s.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV66s.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1894,7 +1894,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV67.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1902,7 +1902,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV67.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV67.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1910,7 +1910,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV67.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV67.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1918,7 +1918,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV70.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV70.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1926,7 +1926,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV70.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV70.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1934,7 +1934,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV70.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV70.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1942,7 +1942,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV71.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV71.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1950,7 +1950,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV71.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1958,7 +1958,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV71.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1966,7 +1966,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV711.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV711.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1974,7 +1974,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV711.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV711.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -1982,7 +1982,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV711.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV711.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -1990,7 +1990,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV716.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV716.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -1998,7 +1998,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV716.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV716.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -2006,7 +2006,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV716.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV716.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -2014,7 +2014,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV74.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV74.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -2022,7 +2022,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV74.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -2030,7 +2030,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV74.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV74.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -2038,7 +2038,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV77.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV77.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -2046,7 +2046,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV77.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV77.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -2054,7 +2054,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV77.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV77.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -2062,7 +2062,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV79.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV79.Device.Address.CAbbrCollection"))
         End Function
     End Class
@@ -2070,7 +2070,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV79.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV79.Device.UserAuth.CTrackInfoCollection"))
         End Function
     End Class
@@ -2078,7 +2078,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV79.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection) As Object
+        Public Shared Function CreateCollection(ByVal source As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Object
             Return CSameNameCopy.Convert(source, CVersionTypes.Find("DRADEVIO.bt.psa.v4.DataObjectV79.Device.UserAuth.CUserInfoCollection"))
         End Function
     End Class
@@ -2086,7 +2086,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V71toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -2094,7 +2094,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V71toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -2102,7 +2102,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V71toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -2110,7 +2110,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V74toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -2118,7 +2118,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V74toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -2126,7 +2126,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V74toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -2134,7 +2134,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V77toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -2142,7 +2142,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V77toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -2150,7 +2150,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V77toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class
@@ -2158,7 +2158,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V79toV719.Address
     Public NotInheritable Class CAbbr
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection)
         End Function
     End Class
@@ -2166,7 +2166,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V79toV719.UserAuth
     Public NotInheritable Class CTrack
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
         End Function
     End Class
@@ -2174,7 +2174,7 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V79toV719.UserAuth
     Public NotInheritable Class CUser
-        Public Shared Function CreateCollection(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection)
         End Function
     End Class

@@ -7,6 +7,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.Parameter
     public partial class CAbbrNoList : global::System.Collections.CollectionBase
     {
         public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
-        public void Add(string p0) { throw new global::System.NotImplementedException(); }  // TODO
+        public int Add(object value) { return List.Add(value); }
     }
 }

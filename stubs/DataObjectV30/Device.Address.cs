@@ -30,7 +30,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.Parameter.CAbbrNoList AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.Parameter.CAbbrNoList();
         public string Model { get; set; } = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
@@ -42,7 +41,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public void SetDefault(bool p0) { throw new global::System.NotImplementedException(); }  // TODO
         public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
@@ -50,7 +48,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CProgramKey this[int index] { get { return (global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CProgramKey)List[index]; } set { List[index] = value; } }
         public int Add(global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CProgramKey value) { return List.Add(value); }
-        public int GetSmimeDataCount() { throw new global::System.NotImplementedException(); }  // TODO
     }
     [global::System.Serializable]
     public partial class stringCollection : global::System.Collections.CollectionBase

@@ -13,6 +13,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.Common
             Delete,
             Update,
             NoUpdate,
+            New,
         }
     }
 }

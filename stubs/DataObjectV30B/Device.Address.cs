@@ -98,10 +98,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration AbbrConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration GroupAbbrConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration ProgramKeyConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollection;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection GroupAbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection ProgramKeyCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollectionVLAN;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollectionVLAN = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection();
     }
     [global::System.Serializable]
     public partial class CAddressInfo
@@ -739,7 +739,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint BwPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint ColorPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint TotalPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend ColorSend { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend();
         public string TrackID { get; set; } = "";
         public string TrackName { get; set; } = "";

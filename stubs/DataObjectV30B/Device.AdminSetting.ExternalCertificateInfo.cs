@@ -12,8 +12,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertific
         public string CertId { get; set; } = "";
         public string Issuer { get; set; } = "";
         public string Subject { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidStart;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidEnd;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidStart = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidEnd = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]

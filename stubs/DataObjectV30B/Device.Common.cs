@@ -17,12 +17,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     public partial class CAlternativeServerSetting
     {
         public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail Detail { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail Detail { get; set; }
     }
     [global::System.Serializable]
     public partial class CDetail
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; }
         public string AlternativeServerSelect { get; set; } = "";
     }
     [global::System.Serializable]
@@ -142,8 +142,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
         public object ServerReconnectSetting { get; set; }
         public string DefaultServer { get; set; } = "";
         public object SearchAttributeAuthPermission { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser LdapUser { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();
         public object DefaultActiveDirectoryDomain { get; set; }

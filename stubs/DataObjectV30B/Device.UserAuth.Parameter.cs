@@ -200,7 +200,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public bool IsNoAuthPrintOn { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
         public string LogoutDisplaySetting { get; set; } = "";
-        public string NoAuthPrintOn;
+        public string NoAuthPrintOn = "";
         public object IsLogoutDisplaySetting { get; set; }
         public object LogOutSetting { get; set; }
         public object NoAuthPullScanOn { get; set; }

@@ -77,7 +77,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode CommonMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode AuthMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting PublicUserSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting PublicUserSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack UserAndTrack { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting AuthAndPrintSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting();
         public object BoxOperation { get; set; }
@@ -132,12 +132,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     public partial class CAuthentication
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability AuthCapability { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection();
         public bool ThreeWayFunctionSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSettingVLAN;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCustomPatternSetting AuthCustomPatternSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSettingVLAN = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCustomPatternSetting AuthCustomPatternSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCustomPatternSetting();
     }
     [global::System.Serializable]
     public partial class CBillingCounter
@@ -159,7 +159,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CCommonMode
     {
-        public string NoAuthPrintOn;
+        public string NoAuthPrintOn = "";
         public object LogOutSetting { get; set; }
         public object NoAuthPullScanOn { get; set; }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
@@ -171,9 +171,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CCopyCustomPattern
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom1;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom2;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom3;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom1 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom2 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom3 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
     }
     [global::System.Serializable]
     public partial class CCustom1
@@ -237,9 +237,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CScanCustomPattern
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom1;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom2;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom3;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom1 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom2 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail Custom3 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CCustomPatternSettingDetail();
     }
     [global::System.Serializable]
     public partial class CSelectData

@@ -39,14 +39,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     public partial class CDeviceAdminSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPermanentSetting PermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CPermanentSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting NetworkSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting NetworkSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceDetailInfo DeviceDetailInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceDetailInfo();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfoList ExternalCertificateInfoList;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfoList ExternalCertificateInfoList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfoList();
     }
     [global::System.Serializable]
     public partial class CDeviceData
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddress Address;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddress Address = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddress();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthentication();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting();
         public bool SourceDeviceIsMonochrome { get; set; }
@@ -110,7 +110,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     public partial class CNetworkSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CNetworkSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CNetworkSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Ntp;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Ntp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp();
     }
     [global::System.Serializable]
     public partial class CPanel
@@ -120,9 +120,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     [global::System.Serializable]
     public partial class CPermanentSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting AuthDeviceSetting;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting DateTimeSetting;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi Tsi;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting AuthDeviceSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting DateTimeSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CDateTimeSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi Tsi = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting SystemPermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSystemPermanentSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity Security { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CSecurity();
@@ -130,11 +130,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_SummerTime DateTimeSetting_SummerTime { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_SummerTime();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDateTimeSetting_Time DateTimeSetting_Time { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.CDateTimeSetting_Time();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_NotGmt DateTimeSetting_NotGmt { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDateTimeSetting_NotGmt();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CScan Scan;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentIfax Ifax;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentFax Fax;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CInternalWebServer InternalWebServer;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf NetworkFaxPermanentInf;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CScan Scan = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CScan();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentIfax Ifax = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentIfax();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentFax Fax = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CPermanentFax();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CInternalWebServer InternalWebServer = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CInternalWebServer();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf NetworkFaxPermanentInf = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf();
     }
     [global::System.Serializable]
     public partial class CPowerStatus

@@ -47,6 +47,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             CDataObjectUtil.ResetToDefault(Me)
         End Sub
 
+        ''' <summary>As SetDefault(); on an A4 model the paper sizes under the item take their A4 defaults.</summary>
+        Public Overridable Sub SetDefault(ByVal isA4Device As Boolean)
+            CDataObjectUtil.ResetToDefault(Me)
+            If isA4Device Then CDataObjectUtil.CallOnAll(Me, "SetDefaultForA4")
+        End Sub
+
         Public Overridable Sub ClearData()
             CDataObjectUtil.ResetToDefault(Me)
         End Sub
@@ -130,8 +136,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
     End Class
 
     Public NotInheritable Class CDataObjectUtil
-        Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY"}
-        Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED"}
+        Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
+        Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE"}
         Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "MISMATCHING"}
         Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
@@ -200,6 +206,24 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                 If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse IsKey(p) Then Continue For
                 p.SetValue(item, p.GetValue(fresh, Nothing), Nothing)
             Next
+        End Sub
+
+        ''' <summary>Calls the parameterless method of that name on every data object under item.</summary>
+        Public Shared Sub CallOnAll(ByVal item As Object, ByVal methodName As String)
+            If item Is Nothing Then Return
+            Dim m As MethodInfo = item.GetType().GetMethod(methodName, Type.EmptyTypes)
+            If m IsNot Nothing Then m.Invoke(item, Nothing)
+            If TypeOf item Is CDataCollection Then
+                For Each x As Object In CType(item, IList)
+                    CallOnAll(x, methodName)
+                Next
+            ElseIf TypeOf item Is CDataObject Then
+                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
+                    Dim v As Object = p.GetValue(item, Nothing)
+                    If TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then CallOnAll(v, methodName)
+                Next
+            End If
         End Sub
 
         Public Shared Function IsDefaultValue(ByVal item As Object) As Boolean

@@ -639,14 +639,23 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32
     Public Class CFileImportController
-        Private m_ImportFile As String = ""
         Private m_Rows As New Data.Info.Parameter.CDeviceData
         Public Property Request As New Data.CRequest
         Public Property Result As New Data.CResult
 
-        Public Sub setImportFile(ByVal fileName As String)
-            m_ImportFile = fileName
-        End Sub
+        Private m_ReadDevice As V719.CDevice
+
+        ''' <summary>
+        ''' Asks for the file to import (Request.FileName when set) and reads it into importData;
+        ''' False when none was chosen. Execute then imports what was read.
+        ''' </summary>
+        Public Function setImportFile(ByVal parentForm As Form, ByVal importData As Data.CImportData) As Boolean
+            Request.CommonSetting.ParentForm = If(parentForm, Request.CommonSetting.ParentForm)
+            m_ReadDevice = ReadFile()
+            If m_ReadDevice Is Nothing Then Return False
+            If importData IsNot Nothing Then importData.DeviceData = m_Rows
+            Return True
+        End Function
 
         Public Sub Execute(ByVal _Request As Data.CRequest)
             Request = _Request
@@ -658,7 +667,7 @@ Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32
             Result = New Data.CResult
             Dim fixedStatus As Type = GetType(Constant.Fixed.EStatus)
             Try
-                Dim device As V719.CDevice = ReadFile()
+                Dim device As V719.CDevice = If(m_ReadDevice, ReadFile())
                 If device Is Nothing Then
                     Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Cancel", "yCancel", "Canceld", "CanceldFileLoad", "ESTATUS_CANCEL"), Constant.Fixed.EStatus)
                     Return
@@ -686,7 +695,8 @@ Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32
         End Function
 
         Private Function ReadFile() As V719.CDevice
-            Dim file As String = If(m_ImportFile <> "", m_ImportFile, Request.FileName)
+            m_Rows = New Data.Info.Parameter.CDeviceData
+            Dim file As String = Request.FileName
             If String.IsNullOrEmpty(file) Then
                 Using dlg As New OpenFileDialog With {.Filter = "CSV file (*.csv)|*.csv|All files (*.*)|*.*"}
                     If dlg.ShowDialog(Request.CommonSetting.ParentForm) <> DialogResult.OK Then Return Nothing

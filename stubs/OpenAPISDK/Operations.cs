@@ -50,8 +50,44 @@ namespace DRADEVIO.OpenAPISDK.Device
                 case "AppReqSyncGetPackageData":
                     return GetPackageData(req, ns, operation, attachFile);
                 default:
+                    if (operation.StartsWith("AppReqSet") || operation.StartsWith("AppReqGet"))
+                    {
+                        return Setting(req, ns, operation);
+                    }
                     return Fault(ns, operation, "NotSupported", "The device does not support " + operation);
             }
+        }
+
+        /// <summary>
+        /// Settings and information kept as XML per area (the operation's subject and its
+        /// RequestItem): a Set stores what the request carries besides OperatorInfo, RequestItem
+        /// and LockKey; a Get returns what the last Set stored, or an empty element named after
+        /// the item for a device where nothing was set yet.
+        /// </summary>
+        private string Setting(XmlDocument req, string ns, string operation)
+        {
+            bool isSet = operation.StartsWith("AppReqSet");
+            string subject = operation.Substring("AppReqSet".Length);
+            string item = Text(req, "RequestItem");
+            string key = subject + (string.IsNullOrEmpty(item) ? "" : "-" + item);
+            string file = Path.Combine(Folder, "setting-" + key + ".xml");
+            if (isSet)
+            {
+                if (GetSetting("Locked") == "true" && Text(req, "LockKey") != GetSetting("LockKey"))
+                {
+                    return Fault(ns, operation, "DeviceLocked", "The device is locked by another operation");
+                }
+                System.Text.StringBuilder sb = new System.Text.StringBuilder();
+                foreach (XmlNode n in req.DocumentElement.ChildNodes)
+                {
+                    if (n.LocalName == "OperatorInfo" || n.LocalName == "RequestItem" || n.LocalName == "LockKey") continue;
+                    sb.Append(n.OuterXml);
+                }
+                File.WriteAllText(file, sb.ToString());
+                return Ack(operation, ns, "");
+            }
+            string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
+            return Ack(operation, ns, stored);
         }
 
         /// <summary>An Ack reply: the body element named after the request, with Result "Success".</summary>

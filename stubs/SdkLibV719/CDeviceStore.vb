@@ -82,8 +82,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         ' ---- applying a write item by item by EditFlag ----
 
-        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY"}
-        Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED"}
+        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
+        Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE"}
 
         Private Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing

@@ -254,7 +254,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
                 End If
                 If m_DeviceManagementInfo.MacAddress = "" Then m_DeviceManagementInfo.MacAddress = MacOf(Host())
                 m_DeviceManagementInfo.OpenApiInfo.IsConnected = True
+                ' the device object carries the same identity
+                dev.MacAddress = m_DeviceManagementInfo.MacAddress
+                dev.ModelName = m_DeviceManagementInfo.ModelName
+                dev.FWVersion = m_DeviceManagementInfo.FWVersion
+                dev.SysName = m_DeviceManagementInfo.SysName
             End If
+            dev.HostAddress = Host()
             Log("read " & Host() & " " & dev.SysObjectId)
             Return True
         End Function

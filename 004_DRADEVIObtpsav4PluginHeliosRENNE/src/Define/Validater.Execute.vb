@@ -195,6 +195,9 @@ Namespace Define
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.Parameter.CLine) As Boolean
             Return Valid.DevicePermanentSetting.Fax.Valids(objCheckObject, DefDevicePermanentSetting_FaxLineList.Line)
         End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CWeeklyTimer) As Boolean
+            Return Valid.DevicePermanentSetting.WeeklyTimer.Valids(objCheckObject, DefDevicePermanentSetting_WeeklyTimer)
+        End Function
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CWorkingDaySetting) As Boolean
             Return Valid.DevicePermanentSetting.WorkingDayInf.Valids(objCheckObject, DefDevicePermanentSetting_WorkingDayInf)
         End Function

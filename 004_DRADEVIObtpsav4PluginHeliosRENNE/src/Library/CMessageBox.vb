@@ -73,6 +73,11 @@ Public Class CMessageBox
         Return Show(Nothing, AddDetail(strText, strDetail), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Function
 
+    ''' <summary>Error message of a text already made (not a key), for failures of the system.</summary>
+    Public Function ShowSystemErrorMsg(ByVal strText As String) As DialogResult
+        Return Show(Nothing, strText, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+    End Function
+
     Public Function ShowYesNoMsg(ByVal strResource As String) As DialogResult
         Return Show(Nothing, CResource.GetResource(strResource), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
     End Function

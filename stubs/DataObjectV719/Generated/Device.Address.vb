@@ -486,9 +486,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Center As String = ""
         Public Property FrameErase As String = ""
         Public Property IsFrameErase As Boolean
-        Public Property Left As String = ""
-        Public Property Right As String = ""
-        Public Property Top As String = ""
+        Public Property Left As Integer
+        Public Property Right As Integer
+        Public Property Top As Integer
     End Class
     <Serializable()> Partial Public Class COriginalImage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

@@ -7,7 +7,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage
             Return CType(DeepCopy(Me), CHardDisk)
         End Function
         Public Property Name As String = ""
-        Public Property Size As String = ""
+        Public Property Size As Integer
         Public Property Used As String = ""
     End Class
     <Serializable()> Partial Public Class CHardDiskList
@@ -44,7 +44,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage
         Public Function Copy() As CRam
             Return CType(DeepCopy(Me), CRam)
         End Function
-        Public Property Size As String = ""
+        Public Property Size As Integer
     End Class
     <Serializable()> Partial Public Class CRamList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

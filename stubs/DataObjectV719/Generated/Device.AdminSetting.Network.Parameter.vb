@@ -354,7 +354,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
             Return CType(DeepCopy(Me), CIpsecPolicyInfo)
         End Function
         Public Property Action As String = ""
-        Public Property CorrespondencePartAddressNo As String = ""
+        Public Property CorrespondencePartAddressNo As Integer
         Public Property Detection As String = ""
         Public Property Index As String = ""
         Public Property IpsecSaNo As String = ""

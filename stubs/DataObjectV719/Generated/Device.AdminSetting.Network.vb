@@ -29,13 +29,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
             Return CType(DeepCopy(Me), CAndroidPanel)
         End Function
         Public Property AddressBookCollaboration As String = ""
-        Public Property AddressLink As String = ""
+        Public Property AddressLink As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressLink = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressLink
         Public Property AllowConnection As String = ""
         Public Property ConnectConfirmationScreen As String = ""
         Public Property ConnectionTimeout As String = ""
         Public Property ContinuedOperationCheckDisplay As String = ""
         Public Property DisplayMethod As String = ""
-        Public Property KeyboardLink As String = ""
+        Public Property KeyboardLink As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CKeyboardLink = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CKeyboardLink
         Public Property PreferredBootMode As String = ""
         Public Property RemoteKeyboard As String = ""
         Public Property ScanToAndroid As String = ""

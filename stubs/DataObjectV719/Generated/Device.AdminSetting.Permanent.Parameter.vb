@@ -208,8 +208,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         End Function
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
-        Public Property OffTime As String = ""
-        Public Property OnTime As String = ""
+        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
     End Class
     <Serializable()> Partial Public Class CManualStapleSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

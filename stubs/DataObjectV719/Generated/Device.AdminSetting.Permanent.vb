@@ -107,6 +107,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
             Return CType(DeepCopy(Me), CCircuitMonitorSound)
         End Function
         Public Property Enable As String = ""
+        Public Property IsEnable As Boolean
         Public Property IsEnable_OnOff As Boolean
         Public Property ReceiveVolume As String = ""
         Public Property SendVolume As String = ""

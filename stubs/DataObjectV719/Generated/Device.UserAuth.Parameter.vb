@@ -46,7 +46,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CAuthDataSearch
             Return CType(DeepCopy(Me), CAuthDataSearch)
         End Function
-        Public Property CardInformationWriteSetting As String = ""
+        Public Property CardInformationWriteSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CCardInformationWriteSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CCardInformationWriteSetting
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property IsEnable As Boolean
         Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
@@ -203,7 +203,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CCardInformationWriteSetting
             Return CType(DeepCopy(Me), CCardInformationWriteSetting)
         End Function
+        Public Property AlternateUserName As String = ""
+        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property IsEnable As Boolean
+        Public Property PriorityUserName As String = ""
         Public Property RegistIccInfoServer As String = ""
         Public Property Server1UserName As String = ""
         Public Property Server2UserName As String = ""
@@ -790,7 +793,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property AuthenticationServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList
         Public Property DefaultServerGroup As String = ""
-        Public Property DefaultServerGroupNumber As String = ""
+        Public Property DefaultServerGroupNumber As Integer
         Public Property DefaultServerModifyFlag As String = ""
         Public Property IccServerGroupInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupInfoList
         Public Property IccServerGroupServerInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupServerInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupServerInfoList

@@ -18,8 +18,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
     <Serializable()> Partial Public Class CDetailCounterInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BySizeCounterInfoList As String = ""
-        Public Property ModeCounterInfoList As String = ""
+        Public Property BySizeCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.Parameter.CBySizeCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.Parameter.CBySizeCounterInfoList()
+        Public Property ModeCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CModeCounterInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.CModeCounterInfoList()
     End Class
     <Serializable()> Partial Public Class CDevice
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

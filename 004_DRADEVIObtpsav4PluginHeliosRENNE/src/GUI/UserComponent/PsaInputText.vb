@@ -21,6 +21,11 @@ Namespace GUI.UserComponent
             Password
             Yomigana
             Context
+            AdminSnmpPassword
+            ZoomSetting
+            OnlyNumericJustDigit
+            FaxNumber
+            AlphabetAndNumericWithSupplement
         End Enum
 
         Friend WithEvents txtData As TextBox
@@ -140,7 +145,7 @@ Namespace GUI.UserComponent
             myControlType = enmControlType
             If objLabelTitle IsNot Nothing Then myLabelTitle = objLabelTitle
 
-            If enmControlType = ControlType.Password AndAlso Me.txtData.PasswordChar = Chr(0) Then
+            If (enmControlType = ControlType.Password OrElse enmControlType = ControlType.AdminSnmpPassword) AndAlso Me.txtData.PasswordChar = Chr(0) Then
                 Me.txtData.PasswordChar = "*"c
             End If
 
@@ -175,13 +180,15 @@ Namespace GUI.UserComponent
 
         Friend Shared Function IsAccepted(ByVal enmControlType As ControlType, ByVal c As Char) As Boolean
             Select Case enmControlType
-                Case ControlType.OnlyNumeric, ControlType.PortNumber
+                Case ControlType.OnlyNumeric, ControlType.PortNumber, ControlType.OnlyNumericJustDigit, ControlType.ZoomSetting
                     Return c >= "0"c AndAlso c <= "9"c
+                Case ControlType.FaxNumber
+                    Return (c >= "0"c AndAlso c <= "9"c) OrElse "-*#P ".IndexOf(c) >= 0
                 Case ControlType.ValueArea
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "-"c
                 Case ControlType.IpAddress
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "."c
-                Case ControlType.AlphabetAndNumeric, ControlType.Password
+                Case ControlType.AlphabetAndNumeric, ControlType.Password, ControlType.AdminSnmpPassword, ControlType.AlphabetAndNumericWithSupplement
                     Return AscW(c) >= &H20 AndAlso AscW(c) < &H7F
                 Case Else
                     Return True

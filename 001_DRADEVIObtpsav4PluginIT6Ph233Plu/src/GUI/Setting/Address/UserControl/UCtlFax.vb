@@ -174,7 +174,7 @@ Public Class UCtlFax
                             ByVal objDevice As CDevice)
         ' objDevice must not be Nothing. IsDisplay comes from whether the device has an HDD, and
         ' it decides whether the overseas, check and V34/ECM controls are shown at all.
-        Dim objDeviceAdmin As CDeviceAdmin = objDevice.DeviceData.DeviceAdminSetting
+        Dim objDeviceAdmin As Device.CDeviceAdminSetting = objDevice.DeviceData.DeviceAdminSetting
         IsDisplay = objDevice.AdminDeviceInfo.DevicePartStatus.Hdd.IsExist
 
         '(3.2)全てのコントロールに対してContainerクラス.InitControlの呼び出し      

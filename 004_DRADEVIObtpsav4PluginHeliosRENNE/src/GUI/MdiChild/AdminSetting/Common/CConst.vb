@@ -1,9 +1,11 @@
 ''' <summary>
 ''' Kinds of the admin-setting and program-key controls (one per control on the screens, named as the
 ''' control), and the switches the user controls' InitControl take. The code names it both at the
-''' root (CConst) and as GUI.MdiChild.AdminSetting.Common.CConst, which inherits it.
+''' root (CConst) and as GUI.MdiChild.AdminSetting.Common.CConst, which inherits it; it carries the
+''' file constants of Utility.CConst too.
 ''' </summary>
 Public Class CConst
+    Inherits Utility.CConst
 
     Public Const STR_EMPTY As String = ""
 

@@ -1,0 +1,27 @@
+using System;
+using System.IO;
+
+namespace Sdk2Com.Tests
+{
+    /// <summary>A temporary device folder for one test; the stand-in device keeps its files there.</summary>
+    public sealed class DeviceFolder : IDisposable
+    {
+        private readonly string myOld;
+
+        public DeviceFolder()
+        {
+            Path_ = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "sdk2com-test-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(Path_);
+            myOld = Environment.GetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER");
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Path_);
+        }
+
+        public string Path_ { get; private set; }
+
+        public void Dispose()
+        {
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", myOld);
+            try { Directory.Delete(Path_, true); } catch (IOException) { }
+        }
+    }
+}

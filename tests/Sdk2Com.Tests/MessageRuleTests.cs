@@ -1,0 +1,53 @@
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
+using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
+using Xunit;
+
+namespace Sdk2Com.Tests
+{
+    /// <summary>Rules of the reply parsing and the function-limit conversion the jobs rest on.</summary>
+    public class MessageRuleTests
+    {
+        private const string Ns = "http://www.dradevio.com/service/OpenAPI-6-9";
+        private const string Env = "<SOAP-ENV:Envelope xmlns:SOAP-ENV=\"http://schemas.xmlsoap.org/soap/envelope/\"><SOAP-ENV:Body>{0}</SOAP-ENV:Body></SOAP-ENV:Envelope>";
+
+        [Fact]
+        public void AResultOtherThanSuccessIsNoAckAndItsErrorListIsRead()
+        {
+            string ok = string.Format(Env, "<m:AppResGetAbbr xmlns:m=\"" + Ns + "\"><ResultInfo><Result>Success</Result></ResultInfo></m:AppResGetAbbr>");
+            string failed = string.Format(Env, "<m:AppResSyncSetPackageData xmlns:m=\"" + Ns + "\"><ResultInfo><Result>SetError</Result>"
+                + "<SetErrorList><SetErrorInfo><ID>12</ID><SetErrorCode>Duplicate</SetErrorCode></SetErrorInfo></SetErrorList></ResultInfo></m:AppResSyncSetPackageData>");
+
+            Assert.True(CMessageUtility.IsAck(ok, Ns));
+            Assert.False(CMessageUtility.IsAck(failed, Ns));
+            var fault = CMessageUtility.GetFault(failed, Ns);
+            Assert.Equal("SetError", fault.faultcode);
+            Assert.Equal("12", fault.ErrorList[0].ID);
+            Assert.Equal("Duplicate", fault.ErrorList[0].SetErrorCode);
+        }
+
+        [Fact]
+        public void AReplyWithoutEntriesGivesAnEmptyList()
+        {
+            string empty = string.Format(Env, "<m:AppResGetAbbr xmlns:m=\"" + Ns + "\"><ResultInfo><Result>Success</Result></ResultInfo></m:AppResGetAbbr>");
+            var list = new CAbbrCollection();
+            Assert.Equal(0, CMessageUtility.SetAbbrList(empty, Ns, list));
+            Assert.Equal(0, list.Count);
+        }
+
+        [Fact]
+        public void MonochromeDevicesGetBlackOnlyAsAllAndUnknownLimitsOff()
+        {
+            var track = new CTrackInfo();
+            track.TrackSetting.FunctionLimit.EnableCopy2 = "BlackOnly";
+            track.TrackSetting.FunctionLimit.EnablePrint2 = "Off";
+            track.TrackSetting.FunctionLimit.EnablePrintSend2 = "Colour";
+
+            CVersionConvertUtility.updateTrackFunctionLimitForV5Monochrom(track);
+
+            Assert.Equal("All", track.TrackSetting.FunctionLimit.EnableCopy2);
+            Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrint2);
+            Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrintSend2);
+        }
+    }
+}

@@ -1,0 +1,23 @@
+using DRADEVIO.bt.psa.v3.Library.Sdk2Com;
+using Xunit;
+
+namespace Sdk2Com.Tests
+{
+    /// <summary>Job 7: sample data for templates.</summary>
+    public class SampleDataTests
+    {
+        [Fact]
+        public void SampleAddressesAndUsersAreNumberedFromTheIndex()
+        {
+            var abbr = CMakeSampleAbbr.GetAbbr(4);
+            Assert.Equal("5", abbr.AbbrNo);
+            Assert.Equal("Mail_0005", abbr.Name);
+            Assert.Equal("To_0005@abc.com", abbr.SendConfiguration.AddressInfo.EmailMode.ToInfo);
+
+            var user = CMakeSampleAuthentication.GetUserInfo(0);
+            Assert.Equal("1", user.AuthUserSetting.AuthNo);
+            Assert.Equal("user_0001", user.AuthUserSetting.UserName);
+            Assert.Equal("Device", CMakeSampleAuthentication.GetAuthSetting().AuthMode.AuthType);
+        }
+    }
+}

@@ -6,6 +6,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent
     [global::System.Serializable]
     public partial class CReferLicenceSetting
     {
-        public global::System.Collections.ArrayList ReferLicenceGroupList { get; set; }
+        public global::System.Collections.ArrayList ReferLicenceGroupList { get; set; } = new global::System.Collections.ArrayList();
     }
 }

@@ -33,8 +33,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     public partial class CDeviceData
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CAddress Address { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CAddress();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthentication();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceAdminSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CAuthentication();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.CDeviceAdminSetting();
     }
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
@@ -61,5 +61,31 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     [global::System.Serializable]
     public partial class CProgramKeyData
     {
+    }
+    [global::System.Serializable]
+    public partial class CDeviceAdminSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CPermanentSetting PermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CPermanentSetting();
+    }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent
+{
+    [global::System.Serializable]
+    public partial class CPermanentSetting
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting();
+    }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth
+{
+    [global::System.Serializable]
+    public partial class CAuthentication
+    {
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CUserInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CTrackInfoCollection();
     }
 }

@@ -4,10 +4,6 @@
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
 {
     [global::System.Serializable]
-    public partial class CActiveDirectoryDomainInfo
-    {
-    }
-    [global::System.Serializable]
     public partial class CAuthAndPrintSetting
     {
         public bool IsAuthAndPrintEnable { get; set; }

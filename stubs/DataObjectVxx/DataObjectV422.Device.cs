@@ -99,7 +99,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV422.Device
     public partial class CPermanentSetting
     {
         public global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.CAuthDeviceSetting();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV42.Device.AdminSetting.Permanent.CReferLicenceSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV422.Device.AdminSetting.Permanent.CReferLicenceSetting();
     }
     [global::System.Serializable]
     public partial class CSsfc

@@ -49,8 +49,8 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV5211.Device
     [global::System.Serializable]
     public partial class CTrackCollection : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CTrack this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CTrack)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CTrack value) { return List.Add(value); }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CTrackInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CTrackInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CTrackInfo value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CUser
@@ -60,7 +60,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV5211.Device
     [global::System.Serializable]
     public partial class CUserCollection : global::System.Collections.CollectionBase
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CUser this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CUser)List[index]; } set { List[index] = value; } }
-        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.CUser value) { return List.Add(value); }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CUserInfo this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CUserInfo)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV5211.Device.UserAuth.CUserInfo value) { return List.Add(value); }
     }
 }

@@ -4,10 +4,123 @@
 namespace DRADEVIO.bt.psa.v4.DataObjectV66.Device
 {
     [global::System.Serializable]
+    public partial class CAddress
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CAbbrCollection AbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CAbbrCollection();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CGroupAbbrCollection GroupAbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CGroupAbbrCollection();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CProgramKeyCollection ProgramKeyCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.Address.CProgramKeyCollection();
+    }
+    [global::System.Serializable]
+    public partial class CAuthDeviceSetting
+    {
+        public object PrinterJobStoreMode { get; set; }
+        public string DeviceAuthMethod { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CCardAuthSetting CardAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CCardAuthSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CBiometricAuthSetting BiometricAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CBiometricAuthSetting();
+        public bool IsPrinterJobStoreMode { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CAuthentication
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CAuthSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CUserInfoCollection();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.UserAuth.CTrackInfoCollection();
+    }
+    [global::System.Serializable]
+    public partial class CBiometricAuthSetting
+    {
+        public object AlarmSound { get; set; }
+        public string BiometricAuthDeviceType { get; set; } = "";
+        public object SecurityLevel { get; set; }
+        public object IsAlarmSound { get; set; }
+        public object BioActionSetting { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CCardAuthAttributeSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CSsfc Ssfc { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CSsfc();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CLegicPid LegicPid { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CLegicPid();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CMifarePid MifarePid { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CMifarePid();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CHidIClass HidIClass { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CHidIClass();
+    }
+    [global::System.Serializable]
+    public partial class CCardAuthSetting
+    {
+        public string CardType { get; set; } = "";
+        public string CardType2 { get; set; } = "";
+        public string CardActionSetting { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CCardAuthAttributeSetting CardAuthAttributeSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CCardAuthAttributeSetting();
+    }
+    [global::System.Serializable]
+    public partial class CDeviceAdminSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDeviceDetailInfo DeviceDetailInfo { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDeviceDetailInfo();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CPermanentSetting PermanentSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CPermanentSetting();
+    }
+    [global::System.Serializable]
     public partial class CDeviceData
     {
-        public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAddress Address { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAddress();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CAuthentication();
-        public global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66s.Device.CDeviceAdminSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAddress Address { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAddress();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAuthentication Authentication { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAuthentication();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDeviceAdminSetting DeviceAdminSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDeviceAdminSetting();
+    }
+    [global::System.Serializable]
+    public partial class CDeviceDetailInfo
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CSupportFunction SupportFunction { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CSupportFunction();
+    }
+    [global::System.Serializable]
+    public partial class CDiscriminationCode
+    {
+        public string DiscriminationCode { get; set; } = "";
+    }
+    [global::System.Serializable]
+    public partial class CDiscriminationCodeListCollection : global::System.Collections.CollectionBase
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDiscriminationCode this[int index] { get { return (global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDiscriminationCode)List[index]; } set { List[index] = value; } }
+        public int Add(global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDiscriminationCode value) { return List.Add(value); }
+    }
+    [global::System.Serializable]
+    public partial class CHidIClass
+    {
+        public object IdLength { get; set; }
+        public object IdByteAddress { get; set; }
+        public object IdBlockNumber { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CLegicPid
+    {
+        public object PidLength { get; set; }
+        public object IdStamp { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CMifarePid
+    {
+        public object KeyNo { get; set; }
+        public object BlockNo { get; set; }
+        public object MifareKey2 { get; set; }
+        public object MifareKey1 { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CPermanentSetting
+    {
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAuthDeviceSetting AuthDeviceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CAuthDeviceSetting();
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.AdminSetting.Permanent.CReferLicenceSetting ReferLicenceSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.AdminSetting.Permanent.CReferLicenceSetting();
+    }
+    [global::System.Serializable]
+    public partial class CSsfc
+    {
+        public object CompanyCode { get; set; }
+        public object SecurityLevel { get; set; }
+        public object AreaNo { get; set; }
+        public object BuildingrNo { get; set; }
+        public object FloorNo { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDiscriminationCodeListCollection DiscriminationCodeList { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV66.Device.CDiscriminationCodeListCollection();
+        public object RoomNo { get; set; }
+    }
+    [global::System.Serializable]
+    public partial class CSupportFunction
+    {
+        public bool IsAllowIPFilterSetting { get; set; }
     }
 }

@@ -5,6 +5,7 @@
 '   Host Sdk2Com getauth <address> [password]             read users, auth settings and tracks
 '   Host Sdk2Com vlan <address> [password]                VLAN capability probe
 '   Host Sdk2Com getdatetime <address> [password]         background date/time read
+'   Host Sdk2Com writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]   set the device clock (and time zone)
 ' The device is the OpenAPISDK stand-in: its data lives under DRADEVIO_DEVICE_FOLDER (default
 ' "devices" beside Host.exe). The admin password of a new device is 12345678.
 Imports System.ComponentModel
@@ -16,7 +17,7 @@ Namespace Host
     Public Module Sdk2ComVerbs
         Public Function Run(args As String()) As Integer
             If args.Length = 0 Then
-                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password]")
+                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
                 Return 2
             End If
             Dim logFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "sdk2com-log")
@@ -44,6 +45,13 @@ Namespace Host
                     job = New CDeviceVLANSupportConfirm(logFolder)
                 Case "getdatetime"
                     job = New CGetDateTimeSetting(New BackgroundWorker(), logFolder)
+                Case "writedatetime"
+                    Dim op As New DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation()
+                    op.Operation = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation.DateTimeSettingOperationEnum.Manual
+                    op.DateTimeforManual = DateTime.ParseExact(args(3), "yyyy-MM-ddTHH:mm", Globalization.CultureInfo.InvariantCulture)
+                    op.chekedGmt = args.Length > 4
+                    If op.chekedGmt Then op.DateTimeGmt = args(4)
+                    job = New CWriteDateTimeSetting(op, New BackgroundWorker(), logFolder)
                 Case Else
                     Console.WriteLine("unknown verb: " & args(0))
                     Return 2
@@ -55,6 +63,10 @@ Namespace Host
             Console.WriteLine("{0} on {1}: {2}", args(0), args(1), If(job.Result, "done", "failed at " & job.LastErrorApi))
             If job.Fault IsNot Nothing AndAlso job.Fault.detail IsNot Nothing Then
                 Console.WriteLine("device answer: {0} {1}", job.Fault.detail.Result.ResultInfo, job.Fault.detail.Result.ErrorDetails)
+            End If
+            If args(0).EndsWith("datetime") Then
+                Dim c = job.TargetDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
+                Console.WriteLine("device date/time: {0}-{1}-{2} {3}:{4} GMT {5} {6}:{7}", c.Year, c.Month, c.Day, c.Hour, c.Minute, c.TimeZone2.GmtDirection, c.TimeZone2.Hour, c.TimeZone2.Minute)
             End If
             Console.WriteLine("log: " & job.LogFileName)
             Return If(job.Result, 0, 1)

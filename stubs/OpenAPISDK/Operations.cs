@@ -83,9 +83,11 @@ namespace DRADEVIO.OpenAPISDK.Device
                     if (n.LocalName == "OperatorInfo" || n.LocalName == "RequestItem" || n.LocalName == "LockKey") continue;
                     sb.Append(n.OuterXml);
                 }
-                File.WriteAllText(file, sb.ToString());
+                if (key == "DevicePermanentSetting-DateTime") DateTimeSet(req);
+                else File.WriteAllText(file, sb.ToString());
                 return Ack(operation, ns, "");
             }
+            if (key == "DevicePermanentSetting-DateTime") return Ack(operation, ns, DateTimeGet());
             string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
             return Ack(operation, ns, stored);
         }

@@ -78,6 +78,10 @@ namespace DRADEVIO.OpenAPISDK.Device
             { "Locked", "false" },
             { "LockKey", "" },
             { "AuthKey", "" },
+            { "GmtDirection", "Plus" },
+            { "GmtHour", "0" },
+            { "GmtMinute", "0" },
+            { "ClockOffsetMinutes", "0" },
         };
 
         public string GetSetting(string name)

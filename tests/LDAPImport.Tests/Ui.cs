@@ -23,9 +23,9 @@ namespace LDAPImport.Tests
     internal sealed class Ui
     {
         /// <summary>Without progress for this long, a run fails and its dialogs are closed.</summary>
-        private static readonly TimeSpan StepTimeout = TimeSpan.FromSeconds(20);
+        private static readonly TimeSpan StepTimeout = TimeSpan.FromSeconds(15);
         /// <summary>After a failure, how long closing the dialogs may take before the thread is given up.</summary>
-        private static readonly TimeSpan CloseTimeout = TimeSpan.FromSeconds(10);
+        private static readonly TimeSpan CloseTimeout = TimeSpan.FromSeconds(5);
 
         private static BlockingCollection<Action> ourWork;
 
@@ -79,7 +79,7 @@ namespace LDAPImport.Tests
             });
             // The UI thread moves each deadline on as the steps go; it is given up only when it
             // lets one pass by more than this much (stuck in a dialog that will not close).
-            TimeSpan grace = CloseTimeout + TimeSpan.FromSeconds(10);
+            TimeSpan grace = CloseTimeout + TimeSpan.FromSeconds(5);
             DateTime start = DateTime.Now + StepTimeout;
             while (!done.Wait(TimeSpan.FromSeconds(1)))
             {

@@ -1708,7 +1708,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 
             CTransferByReflection.Transfer(V719Data, ref V30Set, CTransferByReflection.CopyMethod.FieldToField);
 
-            if (V719Data.EditFlag == DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete)
+            if (V719Data.EditFlag == DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.DELETE)
             {
                 V30Data.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Delete;
             }
@@ -1719,7 +1719,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             if (V719Data.SendConfiguration.AddressInfo.SmimeData == "Exist" && V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData != null)
             {
                 string certificationData = string.Empty;
-                certificationData = CMessageUtility.byteArrayToHexString(V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData);
+                certificationData = V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData;
                 V30Data.SendConfiguration.AddressInfo.CertificationData = certificationData;
             }
 

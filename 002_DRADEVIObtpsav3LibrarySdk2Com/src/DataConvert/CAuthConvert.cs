@@ -38,6 +38,17 @@ using DataObjectV613 = DRADEVIO.bt.psa.v4.DataObjectV613;
 using DataObjectV71 = DRADEVIO.bt.psa.v4.DataObjectV71;
 using DataObjectV70 = DRADEVIO.bt.psa.v4.DataObjectV70;
 using DataObjectV74 = DRADEVIO.bt.psa.v4.DataObjectV74;
+using DataObjectV711 = DRADEVIO.bt.psa.v4.DataObjectV711;
+using DataObjectV716 = DRADEVIO.bt.psa.v4.DataObjectV716;
+using DataObjectV719 = DRADEVIO.bt.psa.v4.DataObjectV719;
+using DataObjectV722 = DRADEVIO.bt.psa.v4.DataObjectV722;
+using DataObjectV727 = DRADEVIO.bt.psa.v4.DataObjectV727;
+using DataObjectV734 = DRADEVIO.bt.psa.v4.DataObjectV734;
+using DataObjectV742 = DRADEVIO.bt.psa.v4.DataObjectV742;
+using DataObjectV745 = DRADEVIO.bt.psa.v4.DataObjectV745;
+using DataObjectV751 = DRADEVIO.bt.psa.v4.DataObjectV751;
+using DataObjectV77 = DRADEVIO.bt.psa.v4.DataObjectV77;
+using DataObjectV79 = DRADEVIO.bt.psa.v4.DataObjectV79;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {
@@ -3166,5 +3177,1886 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV711(
+            DataObjectV711.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV711.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV711.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV716(
+            DataObjectV716.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV716.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV716.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV719(
+            DataObjectV719.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV722(
+            DataObjectV722.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV722.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV722.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV727(
+            DataObjectV727.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV727.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV727.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV734(
+            DataObjectV734.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV734.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV734.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV742(
+            DataObjectV742.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV742.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV742.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV745(
+            DataObjectV745.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV745.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV745.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV751(
+            DataObjectV751.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV751.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV77(
+            DataObjectV77.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV77.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV77.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
+
+        /// <summary>
+        /// Ver7.4→Ver3.0.B
+        /// </summary>
+        /// <param name="source">変換元データ</param>
+        /// <returns>変換結果</returns>
+        [CLSCompliant(false)]
+        public static CAuthSetting ConvertItemFromV79(
+            DataObjectV79.Device.UserAuth.CAuthSetting source
+            , bool IsAllowIPFilter
+        )
+        {
+            // 転換クラスインスタンス
+            CAuthSetting retAuthSetting = new CAuthSetting();
+            // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
+            object inout = retAuthSetting;
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+
+            // IPアドレスフィルター対応
+            if(IsAllowIPFilter){
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = source.CommonMode.IPAddressRangeSettings.IsIPFilterAllow;
+            } else {
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = false;
+            }
+            retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Clear();
+            DataObjectV30B.Device.UserAuth.Parameter.CAddressRange retIPAddressRange = null;
+            for (int addressCount = 0; addressCount < 5; addressCount++)
+            {
+                retIPAddressRange = new CAddressRange();
+                retIPAddressRange.ClearRange();
+                retIPAddressRange.Index = Convert.ToString(addressCount + 1);
+                // IPアドレスの数によってどこまで取ってくるか
+                if (source.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Count == 5) {
+                    retIPAddressRange.StartAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].StartAddress;
+                    retIPAddressRange.EndAddress = source.CommonMode.IPAddressRangeSettings.IPAddressRangeList[addressCount].EndAddress;
+                }
+                retAuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(retIPAddressRange.Copy());
+            }
+
+            // 値が文字列の場合、true/false表現に変換
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableCopy2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableFaxSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrint2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnablePrintSend2);
+            retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan = ConvertServerFunctionLimit(retAuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableScan2);
+
+            // Active Directoryドメインリスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo retActiveDirectoryDomainInfo = null;
+            retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo wkActiveDirectoryDomainInfo in source.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList)
+            {
+                retActiveDirectoryDomainInfo = new DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo();
+                retActiveDirectoryDomainInfo.ActiveDirectoryDomain = wkActiveDirectoryDomainInfo.ActiveDirectoryDomain;
+                retActiveDirectoryDomainInfo.Entry = wkActiveDirectoryDomainInfo.Entry;
+                retActiveDirectoryDomainInfo.Index = wkActiveDirectoryDomainInfo.Index;
+                retAuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(retActiveDirectoryDomainInfo);
+            }
+
+            // 認証サーバー情報リスト情報
+            DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfo retAuthenticationServerInfo = null;
+            object inner = null;
+
+            retAuthSetting.ServerGroupSetting = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+            retAuthSetting.ServerGroupSetting.DefaultServerGroup = source.ServerGroupSetting.DefaultServerGroup;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CAuthenticationServerInfo wkAuthenticationServerInfo in source.ServerGroupSetting.AuthenticationServerInfoList)
+            {
+                retAuthenticationServerInfo = new CAuthenticationServerInfo();
+
+                inner = retAuthenticationServerInfo;
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(retAuthenticationServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo retServerGroupInfo = null;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CServerGroupInfo wkServerGroupInfo in source.ServerGroupSetting.ServerGroupInfoList)
+            {
+                retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
+
+                inner = retServerGroupInfo;
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkServerGroupInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(retServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo retIccServerGroupServerInfo = null;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CIccServerGroupServerInfo wkIccServerGroupServerInfo in source.ServerGroupSetting.IccServerGroupServerInfoList)
+            {
+                retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
+
+                inner = retIccServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.Add(retIccServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo retIccServerGroupInfo = null;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CIccServerGroupInfo wkIccServerGroupInfo in source.ServerGroupSetting.IccServerGroupInfoList)
+            {
+                retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
+
+                inner = retIccServerGroupInfo;
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
+            {
+                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
+
+                inner = retSimpleServerGroupServerInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
+            }
+            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
+            foreach (DataObjectV79.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
+            {
+                retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
+
+                inner = retSimpleServerGroupInfo;
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+
+                // 2009/05/27項番901バーション管理制御
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV79.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                {
+                    retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
+                }
+
+                retAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.Add(retSimpleServerGroupInfo);
+            }
+
+
+
+            // 代替サーバ設定がないので設定追加
+            retAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.AuthDataSearch.AlternativeServerSetting.IsEnable = false;
+            retAuthSetting.PrintEasyAuthentication.AlternativeServerSetting.IsEnable = false;
+            // トラック情報
+            retAuthSetting.TrackMode.TrackType = source.TrackMode.TrackType;
+
+            return retAuthSetting;
+        }
     }
 }

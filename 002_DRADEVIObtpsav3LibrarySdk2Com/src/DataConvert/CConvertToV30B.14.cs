@@ -1,3 +1,5 @@
+using DataObjectV66s = DRADEVIO.bt.psa.v4.DataObjectV66s;
+using DataObjectV67 = DRADEVIO.bt.psa.v4.DataObjectV67;
 using System;
 
 namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert

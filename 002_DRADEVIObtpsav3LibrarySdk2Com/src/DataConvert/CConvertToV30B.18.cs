@@ -68,8 +68,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             // Whether IP filter handling is supported is taken from the source device and passed
             // in, so the converted authentication setting follows the source device's capability.
             dest.Authentication.AuthSetting = CAuthConvert.ConvertItemFromV71(
-                sourceAuth: source.Authentication.AuthSetting,
-                isIPFilterHandleSupported: source.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting);
+                source.Authentication.AuthSetting,
+                source.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting);
 
             // ユーザー認証設定
             dest.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting = source.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting;

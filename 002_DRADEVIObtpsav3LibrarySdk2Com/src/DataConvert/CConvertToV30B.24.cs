@@ -40,7 +40,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             {
                 // Only entries marked Add are converted. Entries with any other edit flag are
                 // dropped, and an empty source gives an empty but non-null target collection.
-                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.Add)
+                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     //個人短縮情報へ変換
                     abbr = CAbbrConvert.V719ToV30B(item);
@@ -61,7 +61,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             foreach (DV719.Device.Address.CGroupAbbr item in source.Address.GroupAbbrCollection)
             {
                 // Same rule as the personal entries: only items flagged Add are carried over.
-                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.Add)
+                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     //グループ短縮情報へ変換
                     group = CGroupAbbrConvert.V719ToV30B(item);
@@ -80,7 +80,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             foreach (DV719.Device.Address.CProgramKey item in source.Address.ProgramKeyCollection)
             {
                 // Same rule: only program keys flagged Add are carried over.
-                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.Add)
+                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     //プログラムキー情報へ変換
                     programKey = CProgramKeyConvert.V719ToV30B(item);
@@ -342,7 +342,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             {
                 // Only users flagged Add are converted. Users with other flags never reach the
                 // target collection.
-                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.Add)
+                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     //個人認証情報へ変換
                     user = CUserConvert.V719ToV30B(item);
@@ -366,7 +366,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             {
                 // Track records follow the same Add-only rule as users. ThreeWayFunctionSetting is
                 // forced to true on each one.
-                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.Add)
+                if (item.EditFlag == DV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     //トラック認証情報へ変換
                     DV30B.Device.UserAuth.CTrackInfo trackInfo = CTrackConvert.V719ToV30B(item);

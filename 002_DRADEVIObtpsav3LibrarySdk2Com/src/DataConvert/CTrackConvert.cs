@@ -1479,7 +1479,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 			CTransferByReflection.Transfer(source, ref v30o, CTransferByReflection.CopyMethod.FieldToField);
 
 			// Only Del is mapped, after the copy.
-			if (source.EditFlag == v4CommonV751.CEnumDefine.EEditFlag.Del)
+			if (source.EditFlag == v4CommonV751.CEnumDefine.EEditFlag.Delete)
 			{
 				v30.EditFlag = v3Common.CEnumDefine.EEditFlag.Del;
 			}

@@ -1957,7 +1957,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             CTransferByReflection.Transfer(source, ref destination, CTransferByReflection.CopyMethod.FieldToField);
 
             // 削除
-            if (source.EditFlag == v719.Device.Common.CEnumDefine.EEditFlag.Delete)
+            if (source.EditFlag == v719.Device.Common.CEnumDefine.EEditFlag.DELETE)
             {
                 ret.EditFlag = v30B.Device.Common.CEnumDefine.EEditFlag.Delete;
             }

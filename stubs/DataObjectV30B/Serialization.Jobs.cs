@@ -1,0 +1,31 @@
+// Part of the DataObjectV30B stand-in (DRADEVIO.bt.psa.v3.DataObjectV30B): the element names under
+// which Sdk2Com's CMessageUtility sends and reads these settings (it selects "//DateTime" and "//Ntp"
+// and serializes the date/time holders into the DateTime request item).
+using System.Xml.Serialization;
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
+{
+    [XmlRoot("DateTime")]
+    public partial class CDateTimeSetting { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
+{
+    [XmlRoot("DateTime")]
+    public partial class CDateTimeSetting_NotGmt { }
+
+    [XmlRoot("DateTime")]
+    public partial class CDateTimeSetting_SummerTime { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B
+{
+    [XmlRoot("DateTime")]
+    public partial class CDateTimeSetting_Time { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network
+{
+    [XmlRoot("Ntp")]
+    public partial class CNtp { }
+}

@@ -1,0 +1,44 @@
+' Stand-in for DRADEVIO.bt.psa.v4.DataObjectV719 (data object library): further members Sdk2Com's
+' version conversion (002 DataConvert, FromV719 and the V719 item converters) reads.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
+
+    Partial Public Class CAuthDeviceSetting
+        Public Property IsPrinterJobStoreMode As Boolean
+    End Class
+
+    Partial Public Class CBiometricAuthSetting
+        Public Property IsAlarmSound As Boolean
+        Public Property AlarmSound As String = ""
+        Public Property SecurityLevel As String = ""
+    End Class
+
+    Partial Public Class CHidIClass
+        Public Property IdBlockNumber As String = ""
+        Public Property IdByteAddress As String = ""
+    End Class
+
+    Partial Public Class CMiFareE
+        Public Property IdExtensionFlags As String = ""
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
+
+    Partial Public Class CAbbr
+        Public Property Language As String = ""
+    End Class
+
+    Partial Public Class CGroupAbbr
+        ''' <summary>IsWellUse in the text form the older data objects carry ("true"/"false").</summary>
+        Public Property WellUse As String
+            Get
+                Return If(IsWellUse, "true", "false")
+            End Get
+            Set(ByVal value As String)
+                IsWellUse = String.Equals(value, "true", StringComparison.OrdinalIgnoreCase)
+            End Set
+        End Property
+        Public Property Furigana As String = ""
+        Public Property Language As String = ""
+    End Class
+End Namespace

@@ -29,3 +29,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network
     [XmlRoot("Ntp")]
     public partial class CNtp { }
 }
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
+{
+    [XmlRoot("Abbr")]
+    public partial class CAbbr { }
+}

@@ -42,3 +42,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Language As String = ""
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+
+    Partial Public Class CServerSetting
+        Public Property ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
+    End Class
+
+    ''' <summary>One Active Directory domain of the server setting's domain list.</summary>
+    <Serializable()> Public Class CActiveDirectoryDomainInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Property ActiveDirectoryDomain As String = ""
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+    End Class
+
+    <Serializable()> Public Class CActiveDirectoryDomainInfoList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As CActiveDirectoryDomainInfo
+            Get
+                Return CType(List(index), CActiveDirectoryDomainInfo)
+            End Get
+            Set(ByVal value As CActiveDirectoryDomainInfo)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As CActiveDirectoryDomainInfo) As Integer
+            Return List.Add(value)
+        End Function
+    End Class
+End Namespace

@@ -59,6 +59,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
         Public Property KeyNo As String = ""
         Public Property Length As String = ""
         Public Property MifareKey As String = ""
+        Public Property MifareKey1 As String = ""
+        Public Property MifareKey2 As String = ""
         Public Property Offset As String = ""
     End Class
 
@@ -67,6 +69,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
         Public Property BlockNo As String = ""
         Public Property KeyNo As String = ""
         Public Property MifareKey As String = ""
+        Public Property MifareKey1 As String = ""
+        Public Property MifareKey2 As String = ""
     End Class
 
     <Serializable()> Public Class CSsfc
@@ -156,5 +160,64 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
                 IsWellUse = String.Equals(value, "true", StringComparison.OrdinalIgnoreCase)
             End Set
         End Property
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
+
+    Partial Public Class CIPAddressRangeSettings
+        Public Property IPAddressRangeList As CIPAddressRangeList = New CIPAddressRangeList()
+    End Class
+
+    ''' <summary>One permitted IP address range (start to end).</summary>
+    <Serializable()> Public Class CIPAddressRange
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property StartAddress As String = ""
+        Public Property EndAddress As String = ""
+    End Class
+
+    <Serializable()> Public Class CIPAddressRangeList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As CIPAddressRange
+            Get
+                Return CType(List(index), CIPAddressRange)
+            End Get
+            Set(ByVal value As CIPAddressRange)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As CIPAddressRange) As Integer
+            Return List.Add(value)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
+
+    Partial Public Class CServerSetting
+        Public Property ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
+    End Class
+
+    ''' <summary>One Active Directory domain of the server setting's domain list.</summary>
+    <Serializable()> Public Class CActiveDirectoryDomainInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property ActiveDirectoryDomain As String = ""
+        Public Property Entry As String = ""
+        Public Property Index As String = ""
+    End Class
+
+    <Serializable()> Public Class CActiveDirectoryDomainInfoList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As CActiveDirectoryDomainInfo
+            Get
+                Return CType(List(index), CActiveDirectoryDomainInfo)
+            End Get
+            Set(ByVal value As CActiveDirectoryDomainInfo)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As CActiveDirectoryDomainInfo) As Integer
+            Return List.Add(value)
+        End Function
     End Class
 End Namespace

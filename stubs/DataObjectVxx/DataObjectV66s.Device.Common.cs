@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV66s.Device.Common
             Delete,
             AddAuthenticationServer,
             Del,
+            Set,
         }
     }
 }

@@ -52,7 +52,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address
         public string SendGroup { get; set; } = "";
         public string Name { get; set; } = "";
         public string GroupAbbrNo { get; set; } = "";
-        public object EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
     }
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
@@ -63,7 +63,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public object EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
         public global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address.CFaxConfiguration();
         public global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV67.Device.Address.CSendConfiguration();
     }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV67.Device.Common
             Delete,
             AddAuthenticationServer,
             Del,
+            Set,
         }
     }
 }

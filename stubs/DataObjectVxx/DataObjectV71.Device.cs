@@ -22,7 +22,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV71.Device
     [global::System.Serializable]
     public partial class CAuthentication
     {
-        public object AuthSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CAuthSetting AuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CAuthSetting();
         public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CUserInfoCollection();
         public global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v4.DataObjectV71.Device.UserAuth.CTrackInfoCollection();
     }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV711.Device.Common
             Delete,
             Del,
             Mod,
+            AddAuthenticationServer,
         }
     }
 }

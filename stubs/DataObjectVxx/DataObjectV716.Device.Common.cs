@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV716.Device.Common
             Delete,
             change,
             Del,
+            AddAuthenticationServer,
         }
     }
 }

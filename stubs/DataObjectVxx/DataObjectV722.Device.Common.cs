@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV722.Device.Common
             Set,
             Delete,
             Del,
+            AddAuthenticationServer,
         }
     }
 }

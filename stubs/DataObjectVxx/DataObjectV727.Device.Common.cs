@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV727.Device.Common
             Delete,
             Del,
             Flash_Change,
+            AddAuthenticationServer,
         }
     }
 }

@@ -10,6 +10,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV734.Device.Common
         {
             Delete,
             Del,
+            AddAuthenticationServer,
         }
     }
 }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV742.Device.Common
             Delete,
             Del,
             Edit,
+            AddAuthenticationServer,
         }
     }
 }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV745.Device.Common
             Delete,
             Del,
             Set,
+            AddAuthenticationServer,
         }
     }
 }

@@ -10,6 +10,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV77.Device.Common
         {
             Delete,
             Del,
+            AddAuthenticationServer,
         }
     }
 }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV79.Device.Common
             Delete,
             Del,
             Edited,
+            AddAuthenticationServer,
         }
     }
 }

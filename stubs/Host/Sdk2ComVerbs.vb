@@ -5,6 +5,7 @@
 '   Host Sdk2Com getauth <address> [password]             read users, auth settings and tracks
 '   Host Sdk2Com vlan <address> [password]                VLAN capability probe
 '   Host Sdk2Com getdatetime <address> [password]         background date/time read
+'   Host Sdk2Com maintain <address> <password> add|update|delete:<no>:<name>:<email> ...   address-book maintenance
 '   Host Sdk2Com writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]   set the device clock (and time zone)
 ' The device is the OpenAPISDK stand-in: its data lives under DRADEVIO_DEVICE_FOLDER (default
 ' "devices" beside Host.exe). The admin password of a new device is 12345678.
@@ -17,7 +18,7 @@ Namespace Host
     Public Module Sdk2ComVerbs
         Public Function Run(args As String()) As Integer
             If args.Length = 0 Then
-                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
+                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | maintain <address> <password> add|update|delete:<no>:<name>:<email> ... | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
                 Return 2
             End If
             Dim logFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "sdk2com-log")
@@ -38,13 +39,23 @@ Namespace Host
             Dim job As CAbstractMfpAccess
             Select Case args(0)
                 Case "getaddress"
-                    job = New CGetAddress(logFolder, CDevice.VLANCase.FIXED)
+                    job = New CGetAddress(logFolder, CDevice.VLANCase.None)
                 Case "getauth"
-                    job = New CGetAuthentication(logFolder, CDevice.VLANCase.FIXED)
+                    job = New CGetAuthentication(logFolder, CDevice.VLANCase.None)
                 Case "vlan"
                     job = New CDeviceVLANSupportConfirm(logFolder)
                 Case "getdatetime"
                     job = New CGetDateTimeSetting(New BackgroundWorker(), logFolder)
+                Case "maintain"
+                    job = New CWriteMaintenanceAbbr(logFolder, CDevice.VLANCase.TargetVLANDisable)
+                    For Each entry As String In args.Skip(3)
+                        Dim f = entry.Split(":"c)
+                        Dim a = CMakeSampleAbbr.GetAbbr(CInt(f(1)) - 1)
+                        If f.Length > 2 Then a.Name = f(2)
+                        If f.Length > 3 Then a.SendConfiguration.AddressInfo.EmailMode.ToInfo = f(3)
+                        a.EditFlag = CType([Enum].Parse(GetType(Device.Common.CEnumDefine.EEditFlag), If(f(0) = "add", "Append", If(f(0) = "update", "Update", "Delete"))), Device.Common.CEnumDefine.EEditFlag)
+                        job.TargetDevice.DeviceData.Address.AbbrCollection.Add(a)
+                    Next
                 Case "writedatetime"
                     Dim op As New DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation()
                     op.Operation = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation.DateTimeSettingOperationEnum.Manual
@@ -63,6 +74,11 @@ Namespace Host
             Console.WriteLine("{0} on {1}: {2}", args(0), args(1), If(job.Result, "done", "failed at " & job.LastErrorApi))
             If job.Fault IsNot Nothing AndAlso job.Fault.detail IsNot Nothing Then
                 Console.WriteLine("device answer: {0} {1}", job.Fault.detail.Result.ResultInfo, job.Fault.detail.Result.ErrorDetails)
+            End If
+            If args(0) = "getaddress" Then
+                For Each a As Device.Address.CAbbr In job.TargetDevice.DeviceDataB02.Address.AbbrCollection
+                    Console.WriteLine("abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+                Next
             End If
             If args(0).EndsWith("datetime") Then
                 Dim c = job.TargetDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime

@@ -49,6 +49,16 @@ namespace DRADEVIO.OpenAPISDK.Device
                     return SetPackageData(req, ns, operation, attachFile);
                 case "AppReqSyncGetPackageData":
                     return GetPackageData(req, ns, operation, attachFile);
+                case "AppReqGetAbbrConfiguration":
+                case "AppReqGetProgramKeyConfiguration":
+                    return AddressConfiguration(operation, ns);
+                case "AppReqSetAbbr":
+                case "AppReqSetAbbrList":
+                    return SetAbbr(req, ns, operation);
+                case "AppReqGetAbbr":
+                    return GetAbbr(req, ns, operation);
+                case "AppReqDeleteAbbr":
+                    return DeleteAbbr(req, ns, operation);
                 default:
                     if (operation.StartsWith("AppReqSet") || operation.StartsWith("AppReqGet"))
                     {

@@ -82,6 +82,9 @@ namespace DRADEVIO.OpenAPISDK.Device
             { "GmtHour", "0" },
             { "GmtMinute", "0" },
             { "ClockOffsetMinutes", "0" },
+            { "AbbrMax", "2000" },
+            { "GroupAbbrMax", "100" },
+            { "ProgramKeyMax", "400" },
         };
 
         public string GetSetting(string name)

@@ -97,7 +97,7 @@ namespace LDAPImport.Tests
             if (mySteps.Count > 0) throw new Exception("steps left, next on " + mySteps.Peek().Key + "; messages: " + string.Join(" | ", Messages));
         }
 
-        /// <summary>The visible forms of this thread, in the order they were opened.</summary>
+        /// <summary>The open forms of this thread (not those of a thread given up), in the order they were opened.</summary>
         private static List<Form> ownForms()
         {
             return Application.OpenForms.Cast<Form>().Where(f => !f.IsDisposed && f.IsHandleCreated && !f.InvokeRequired).ToList();

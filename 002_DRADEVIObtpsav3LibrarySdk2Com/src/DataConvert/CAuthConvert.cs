@@ -3179,7 +3179,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.11→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -3350,7 +3350,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.16→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -3521,7 +3521,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.19→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -3591,7 +3591,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkAuthenticationServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -3607,7 +3607,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -3623,7 +3623,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -3639,29 +3639,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkIccServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
 
                 retAuthSetting.ServerGroupSetting.IccServerGroupInfoList.Add(retIccServerGroupInfo);
             }
-            DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo retSimpleServerGroupServerInfo = null;
-            foreach (DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo wkSimpleServerGroupServerInfo in source.ServerGroupSetting.SimpleServerGroupServerInfoList)
-            {
-                retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
-
-                inner = retSimpleServerGroupServerInfo;
-                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
-
-                // 2009/05/27項番901バーション管理制御
-                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
-                {
-                    retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
-                }
-
-                retAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.Add(retSimpleServerGroupServerInfo);
-            }
+            // V7.19 holds SimpleServerGroupServerInfoList as a count and a list of names, not as server entries: nothing to carry.
             DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo retSimpleServerGroupInfo = null;
             foreach (DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupInfo wkSimpleServerGroupInfo in source.ServerGroupSetting.SimpleServerGroupInfoList)
             {
@@ -3671,7 +3656,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
                 {
                     retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -3692,7 +3677,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.22→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -3863,7 +3848,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.27→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4034,7 +4019,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.34→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4205,7 +4190,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.42→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4376,7 +4361,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.45→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4547,7 +4532,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.51→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4617,7 +4602,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkAuthenticationServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkAuthenticationServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retAuthenticationServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4633,7 +4618,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4649,7 +4634,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkIccServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retIccServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4665,7 +4650,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkIccServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkIccServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retIccServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4681,7 +4666,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retSimpleServerGroupServerInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4697,7 +4682,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
 
                 // 2009/05/27項番901バーション管理制御
-                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer)
+                if (wkSimpleServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
                 {
                     retSimpleServerGroupInfo.EditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.AddAuthenticationServer;
                 }
@@ -4718,7 +4703,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.7→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>
@@ -4889,7 +4874,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
         }
 
         /// <summary>
-        /// Ver7.4→Ver3.0.B
+        /// Ver7.9→Ver3.0.B
         /// </summary>
         /// <param name="source">変換元データ</param>
         /// <returns>変換結果</returns>

@@ -32,6 +32,9 @@ Namespace Define
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CTrackCounter) As Boolean
             Return Valid.UserAuth.TrackCounter.Valid(objCheckObject, DefAuth_TrackCounter)
         End Function
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CAuthUserSetting) As Boolean
+            Return Valid.UserAuth.AuthUserSetting.Valid(objCheckObject, DefAuth_AuthUserSetting)
+        End Function
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CAuthCounter) As Boolean
             Return Valid.UserAuth.AuthCounter.Valid(objCheckObject, DefAuth_AuthCounter)
         End Function

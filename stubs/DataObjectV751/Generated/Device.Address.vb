@@ -54,7 +54,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CBind
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CColorInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -137,7 +137,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CHorizontal
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CJobCommonConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -149,12 +149,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class COriginalErase
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Bottom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
-        Public Property Center As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Bottom As String = ""
+        Public Property Center As String = ""
         Public Property IsFrameErase As Boolean
-        Public Property Left As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
-        Public Property Right As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
-        Public Property Top As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Left As String = ""
+        Public Property Right As String = ""
+        Public Property Top As String = ""
     End Class
     <Serializable()> Partial Public Class COriginalImage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -263,7 +263,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CVertical
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.CDevice()
+        Public Property Value As String = ""
     End Class
     <Serializable()> Partial Public Class CXYZoom
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

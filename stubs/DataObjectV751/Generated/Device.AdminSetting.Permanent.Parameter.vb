@@ -1,9 +1,6 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV751 (namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter):
 ' plain holders of a device's values; Copy is a deep copy, Equals compares values (CDataObject).
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
-    <Serializable()> Partial Public Class CAppGroupIndex
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-    End Class
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Property Content As String = ""
@@ -135,7 +132,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CGroupAffiliationApp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AppGroupIndex As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CAppGroupIndex = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CAppGroupIndex()
+        Public Property AppGroupIndex As String
         Public Property AppId As String = ""
     End Class
     <Serializable()> Partial Public Class CLearningTimer

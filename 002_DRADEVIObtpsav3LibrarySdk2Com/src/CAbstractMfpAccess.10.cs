@@ -708,7 +708,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                     // This flag check runs after the job-execution check, so an entry with any
                     // flag can still produce that error log.
-                    if (Wk_Abbr.EditFlag != DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Noouch)
+                    if (Wk_Abbr.EditFlag != DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Update)
                     {
                         continue;
                     }

@@ -11,6 +11,7 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.Common
             Deleted,
             Delete,
             Update,
+            Edited,
         }
     }
 }

@@ -142,7 +142,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
         public object ServerReconnectSetting { get; set; }
         public string DefaultServer { get; set; } = "";
         public object SearchAttributeAuthPermission { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser LdapUser { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();

@@ -35,3 +35,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [XmlRoot("Abbr")]
     public partial class CAbbr { }
 }
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
+{
+    [XmlRoot("TsiConfiguration")]
+    public partial class CTsi { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
+{
+    [XmlRoot("Fax")]
+    public partial class CPermanentFax { }
+}

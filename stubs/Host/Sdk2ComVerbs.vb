@@ -6,6 +6,8 @@
 '   Host Sdk2Com vlan <address> [password]                VLAN capability probe
 '   Host Sdk2Com getdatetime <address> [password]         background date/time read
 '   Host Sdk2Com maintain <address> <password> add|update|delete:<no>:<name>:<email> ...   address-book maintenance
+'   Host Sdk2Com getrootcert <address> [password]         background root-certificate read
+'   Host Sdk2Com writeconfig <address> <password> <file>  send a configuration file to the device
 '   Host Sdk2Com writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]   set the device clock (and time zone)
 ' The device is the OpenAPISDK stand-in: its data lives under DRADEVIO_DEVICE_FOLDER (default
 ' "devices" beside Host.exe). The admin password of a new device is 12345678.
@@ -18,7 +20,7 @@ Namespace Host
     Public Module Sdk2ComVerbs
         Public Function Run(args As String()) As Integer
             If args.Length = 0 Then
-                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | maintain <address> <password> add|update|delete:<no>:<name>:<email> ... | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
+                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | getrootcert <address> [password] | writeconfig <address> <password> <file> | maintain <address> <password> add|update|delete:<no>:<name>:<email> ... | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
                 Return 2
             End If
             Dim logFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "sdk2com-log")
@@ -56,6 +58,14 @@ Namespace Host
                         a.EditFlag = CType([Enum].Parse(GetType(Device.Common.CEnumDefine.EEditFlag), If(f(0) = "add", "Append", If(f(0) = "update", "Update", "Delete"))), Device.Common.CEnumDefine.EEditFlag)
                         job.TargetDevice.DeviceData.Address.AbbrCollection.Add(a)
                     Next
+                Case "getrootcert"
+                    job = New CGetRootCertificateSetting(New BackgroundWorker(), logFolder)
+                Case "writeconfig"
+                    ' The library stages the file in the program's data folder, which the installer makes.
+                    IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DRADEVIO", "PSDA", "Systemdata", "data"))
+                    Dim cfg As New CWriteConfigFileSetting(New BackgroundWorker(), logFolder)
+                    cfg.ConfigFile = IO.File.ReadAllBytes(args(3))
+                    job = cfg
                 Case "writedatetime"
                     Dim op As New DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation()
                     op.Operation = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data.CDateTimeSettingOperation.DateTimeSettingOperationEnum.Manual
@@ -79,6 +89,9 @@ Namespace Host
                 For Each a As Device.Address.CAbbr In job.TargetDevice.DeviceDataB02.Address.AbbrCollection
                     Console.WriteLine("abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
                 Next
+            End If
+            If args(0) = "vlan" Then
+                Console.WriteLine("VLAN enabled: {0}", job.TargetDevice.IsVLANEnable)
             End If
             If args(0).EndsWith("datetime") Then
                 Dim c = job.TargetDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime

@@ -49,6 +49,8 @@ namespace DRADEVIO.OpenAPISDK.Device
                     return SetPackageData(req, ns, operation, attachFile);
                 case "AppReqSyncGetPackageData":
                     return GetPackageData(req, ns, operation, attachFile);
+                case "AppReqSetConfigFile":
+                    return SetConfigFile(req, ns, operation, attachFile);
                 case "AppReqGetAbbrConfiguration":
                 case "AppReqGetProgramKeyConfiguration":
                     return AddressConfiguration(operation, ns);
@@ -98,6 +100,20 @@ namespace DRADEVIO.OpenAPISDK.Device
                 return Ack(operation, ns, "");
             }
             if (key == "DevicePermanentSetting-DateTime") return Ack(operation, ns, DateTimeGet());
+            if (key == "DeviceInfo-SupportFunction") return Ack(operation, ns, SupportFunctionXml());
+            if (key == "DeviceInfo-Option") return Ack(operation, ns, OptionXml());
+            if (key == "DeviceInfoDetail-VLAN" && !File.Exists(file))
+            {
+                // A model without VLAN answers that it does not know the item.
+                if (GetSetting("VLANSupport") != "true") return Fault(ns, operation, "NotSupported", "The device does not support VLAN");
+                return Ack(operation, ns, "<VLAN><UsageSettings>" + Escape(GetSetting("VLANEnable")) + "</UsageSettings></VLAN>");
+            }
+            if (!File.Exists(file) && SettingAreaXml(key) != null) return Ack(operation, ns, SettingAreaXml(key));
+            // A single value the device keeps as setting "Info.<item>" (e.g. its market area).
+            if (!File.Exists(file) && !string.IsNullOrEmpty(item) && GetSetting("Info." + item) != "")
+            {
+                return Ack(operation, ns, "<" + item + ">" + Escape(GetSetting("Info." + item)) + "</" + item + ">");
+            }
             string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
             return Ack(operation, ns, stored);
         }

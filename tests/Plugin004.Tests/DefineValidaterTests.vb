@@ -201,6 +201,28 @@ Public Class DefineExecuteTests
     End Sub
 
     <Fact>
+    Public Sub UserNeedsANameThatIsNotReserved()
+        Validater.InitAuth_AuthUserSetting()
+        Dim objUser As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
+        objUser.AuthNo = "1"
+        objUser.UserName = ""
+        Assert.False(Validater.Execute(objUser))
+        Assert.Equal(Fixed.AUTH_USER_SETTING.UserName, Validater.ErrorItem_AUTH_USER_SETTING)
+        Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+
+        objUser.UserName = "admin"
+        Assert.False(Validater.Execute(objUser))
+        Assert.Equal(Fixed.ERR_STATUS.USER_NAME_WORD, Validater.ErrorStatus)
+
+        ' The checks stop at the first failure: a bad PIN is reported once the name is fine.
+        objUser.UserName = "Suzuki"
+        objUser.PINCode = "12x4"
+        Assert.False(Validater.Execute(objUser))
+        Assert.Equal(Fixed.AUTH_USER_SETTING.PINCode, Validater.ErrorItem_AUTH_USER_SETTING)
+        Assert.Equal("x", Validater.ErrorFormatPatternValue)
+    End Sub
+
+    <Fact>
     Public Sub AbbreviatedDialNeedsAName()
         Validater.InitAddress_Abbr(False)
         Dim objAbbr As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbr

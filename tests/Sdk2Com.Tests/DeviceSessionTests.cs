@@ -5,6 +5,7 @@ using Xunit;
 namespace Sdk2Com.Tests
 {
     /// <summary>Rules the device jobs rest on: login, Ack/Fault and the device lock.</summary>
+    [Collection("device")]
     public class DeviceSessionTests
     {
         private static CGetAddress Open(string password, string log)

@@ -217,5 +217,25 @@ Namespace Define
             Return Valid.DevicePermanentSetting.AppGroup.Valids(objCheckObject, IsVoiceGuidance, IsOpenApiAppli)
         End Function
 
+        ' These checks' files (Define/Valid) wait for the data object shapes they read; they join the build
+        ' with them (README, plugin 004 validator: still out).
+#If HELD_CHECKS Then
+        Public Shared Function Execute(ByVal objCheckObject As V719.Device.Address.CProgramKey, ByVal IsPrefixSuffix As Boolean) As Boolean
+            Return Valid.Address.ProgramKey.Valid(objCheckObject, DefAddress_ProgramKey, IsPrefixSuffix)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CAuthDataSearch) As Boolean
+            Return Valid.UserAuth.AuthDataSearch.Valid(objCheckObject, DefAuth_AuthDataSearch)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.UserAuth.Parameter.CPrintEasyAuthentication) As Boolean
+            Return Valid.UserAuth.PrintEasyAuthentication.Valid(objCheckObject, DefAuth_PrintEasyAuthentication)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CPower, ByVal IsManualStapleFunction As Boolean, ByVal IsChineseDevice As Boolean) As Boolean
+            Return Valid.DevicePermanentSetting.Power.Valids(objCheckObject, DefDevicePermanentSetting_Power, IsManualStapleFunction, IsChineseDevice)
+        End Function
+        Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CReferLicenceSetting) As Boolean
+            Return Valid.DevicePermanentSetting.ReferLicence.Valids(objCheckObject, DefDevicePermanentSetting_ReferLicence)
+        End Function
+#End If
+
     End Class
 End Namespace

@@ -1,0 +1,82 @@
+using DRADEVIO.bt.psa.v2.DataObject;
+using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
+using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert;
+using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
+using System.Collections.Specialized;
+using V30BAddress = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
+using Xunit;
+using V711 = DRADEVIO.bt.psa.v4.DataObjectV711;
+using V30BParameter = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
+
+namespace Sdk2Com.Tests
+{
+    /// <summary>The version conversion: an older device's data brought to the common V30B form.</summary>
+    public class ConvertTests
+    {
+        [Fact]
+        public void AV711DeviceIsConvertedToV30B()
+        {
+            var source = new V711.CDevice();
+            var data = source.DeviceDataB02;
+            var kept = new V711.Device.Address.CAbbr { EditFlag = V711.Device.Common.CEnumDefine.EEditFlag.Mod, Furigana = "YAMADA", Language = "Japanese" };
+            var dropped = new V711.Device.Address.CAbbr { EditFlag = V711.Device.Common.CEnumDefine.EEditFlag.Del, Furigana = "SUZUKI" };
+            data.Address.AbbrCollection.Add(kept);
+            data.Address.AbbrCollection.Add(dropped);
+
+            data.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting = true;
+            data.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth";
+            data.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Felica";
+            var auth = data.Authentication.AuthSetting;
+            auth.CommonMode.IPAddressRangeSettings.IsIPFilterAllow = true;
+            for (int i = 1; i <= 5; i++)
+            {
+                auth.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(new V711.Device.UserAuth.CIPAddressRange { StartAddress = "10.0.0." + i, EndAddress = "10.0.0." + (i + 10) });
+            }
+            auth.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList.Add(new V711.Device.UserAuth.Parameter.CActiveDirectoryDomainInfo { ActiveDirectoryDomain = "corp.example", Entry = "On", Index = "1" });
+            auth.TrackMode.TrackType = "Department";
+
+            var result = CDataObjectConverter.ConvertDevice(new CDevice(), new IDevice[] { source }, new CAppOption()).DeviceDataB02;
+
+            Assert.Single(result.Address.AbbrCollection);
+            Assert.Equal("YAMADA", result.Address.AbbrCollection[0].Furigana);
+            Assert.Equal("Japanese", result.Address.AbbrCollection[0].Language);
+            var ranges = result.Authentication.AuthSetting.CommonMode.IPAddressRangeSettings;
+            Assert.True(ranges.IsIPFilterAllow);
+            Assert.Equal(5, ranges.IPAddressRangeList.Count);
+            var third = (V30BParameter.CAddressRange)ranges.IPAddressRangeList[2];
+            Assert.Equal<object>("10.0.0.3", third.StartAddress);
+            Assert.Equal<object>("10.0.0.13", third.EndAddress);
+            Assert.Equal<object>("3", third.Index);
+            var domains = result.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryDomainInfoList;
+            Assert.Equal(1, domains.Count);
+            Assert.Equal<object>("corp.example", ((V30BParameter.CActiveDirectoryDomainInfo)domains[0]).ActiveDirectoryDomain);
+            Assert.Equal("Department", result.Authentication.AuthSetting.TrackMode.TrackType);
+            Assert.Equal("CardAuth", result.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod);
+            Assert.Equal("Felica", result.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType);
+        }
+
+        [Fact]
+        public void AProgramKeyIsAFaxKeyWhenItsSpeedDialOrGroupIsAFaxEntry()
+        {
+            var faxAbbrs = new StringCollection { "7" };
+            var faxGroups = new StringCollection { "3" };
+            var key = new V30BAddress.CProgramKey();
+            var address = key.SendConfiguration.AddressInfo;
+
+            address.SendMode = "Abbr";
+            address.AbbrNo = "007";
+            Assert.True(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
+            address.AbbrNo = "8";
+            Assert.False(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
+
+            address.SendMode = "GroupAbbr";
+            address.GroupAbbrNo = "03";
+            Assert.True(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
+
+            address.SendMode = "Email";
+            Assert.False(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
+            address.SendMode = "SipFax";
+            Assert.True(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
+        }
+    }
+}

@@ -11,6 +11,8 @@ Namespace DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary
         Public Enum EComparerMode
             STR
             NUM
+            FLGSORT_STRING = STR
+            FLGSORT_NUMERIC = NUM
         End Enum
 
         Private ReadOnly m_Modes As EComparerMode()
@@ -77,6 +79,7 @@ Namespace DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary
         Public Enum EComparerMode
             Text
             Number
+            [String] = Text
         End Enum
 
         Public ReadOnly Property ListViewColumnDefineCollection As New CListViewColumnDefineCollection

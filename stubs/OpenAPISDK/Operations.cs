@@ -73,8 +73,9 @@ namespace DRADEVIO.OpenAPISDK.Device
         /// <summary>
         /// Settings and information kept as XML per area (the operation's subject and its
         /// RequestItem): a Set stores what the request carries besides OperatorInfo, RequestItem
-        /// and LockKey; a Get returns what the last Set stored, or an empty element named after
-        /// the item for a device where nothing was set yet.
+        /// and LockKey; a Get returns what the last Set stored, or, where nothing was set yet, what
+        /// the device's settings give (date/time from its clock, support functions, options, VLAN,
+        /// the areas in SettingAreas, "Info.<item>" values), else an empty element named after the item.
         /// </summary>
         private string Setting(XmlDocument req, string ns, string operation)
         {

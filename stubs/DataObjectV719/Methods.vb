@@ -8,9 +8,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
     Partial Public Class CDevice
         Implements DRADEVIO.bt.psa.v2.DataObject.IDevice
 
-        ''' <summary>The key a device of this data version is known by (file import, clipboard).</summary>
+        ''' <summary>The key a device of this data version is known by: its version name (conversion, file import, clipboard).</summary>
         Public Function Key() As Object Implements DRADEVIO.bt.psa.v2.DataObject.IDevice.Key
-            Return Me.GetType().FullName
+            Return "DataObjectV719"
         End Function
 
         Private ReadOnly Property MarketAreaText As String

@@ -546,7 +546,7 @@ Namespace DRADEVIO.bt.psa.v3.Library.FileImportLibV32.Data
             CImportCommon.CopySameNamed(source, Me)
             Dim r As Object = source
             If r IsNot Nothing AndAlso r.GetType().GetMethod("GetDevice") IsNot Nothing Then
-                Dim key As String = GetType(V719.CDevice).FullName
+                Dim key As String = Convert.ToString(New V719.CDevice().Key())
                 If CBool(CallByName(r, "ContainsDevice", CallType.Method, key)) Then m_Devices(key) = CallByName(r, "GetDevice", CallType.Method, key)
             End If
         End Sub

@@ -1,0 +1,57 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Constant
+Imports Xunit
+
+''' <summary>
+''' The validator with the limits of the plugin's item define file: each rule of an item, the
+''' item it names, and the first error of several.
+''' </summary>
+Public Class ValidaterTest
+
+    Private Shared Function LoadedAbbr() As DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr
+        Validater.Init(AppDomain.CurrentDomain.BaseDirectory, "Japan", False, "127.0.0.1", "1.3.6.1.4.1.18334.1.1.1.2.1.233.1")
+        Dim objAbbr As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr
+        objAbbr.Name = "Office"
+        Return objAbbr
+    End Function
+
+    <Fact>
+    Public Sub AnAddressWithinItsLimitsPasses()
+        Assert.True(Validater.Execute(LoadedAbbr()))
+        Assert.Equal(0, Validater.ErrorLists.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EachRuleOfAnItemIsReportedWithTheItemItNames()
+        Dim objAbbr = LoadedAbbr()
+        objAbbr.Name = ""
+        Assert.False(Validater.Execute(objAbbr))
+        Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+
+        objAbbr.Name = New String("a"c, 25)
+        Assert.False(Validater.Execute(objAbbr))
+        Assert.Equal(Fixed.ERR_STATUS.MaxLength, Validater.ErrorStatus)
+
+        objAbbr.Name = "Office"
+        objAbbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo = "70000"
+        Assert.False(Validater.Execute(objAbbr))
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, Validater.ErrorStatus)
+        Assert.Equal(Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_PortNo, Validater.ErrorItem_ABBR)
+
+        objAbbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo = "21a"
+        Assert.False(Validater.Execute(objAbbr))
+        Assert.Equal(Fixed.ERR_STATUS.Numeric, Validater.ErrorStatus)
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstOfSeveralErrorsIsTheOneReported()
+        Dim objAbbr = LoadedAbbr()
+        objAbbr.Name = ""
+        objAbbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo = "0"
+        Assert.False(Validater.Execute(objAbbr))
+        Assert.Equal(2, Validater.ErrorLists.Count)
+        Assert.Equal(Fixed.ERR_STATUS.Necessary, Validater.ErrorStatus)
+        Assert.Equal(Fixed.ERR_STATUS.MinValue, CType(Validater.ErrorLists(1), ErrorListItem).ErrorStatus)
+    End Sub
+
+End Class

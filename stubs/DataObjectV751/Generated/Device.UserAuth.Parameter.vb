@@ -36,12 +36,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CAuthMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AssignedAuthUser As String = ""
+        Public Property AssignedAuthUser As String = "0"
         Public Property AuthDataClear As String = ""
         Public Property AuthType As String = ""
         Public Property CounterManagement As String = ""
         Public Property DefaultAuthType As String = ""
-        Public Property ExtServerAllocation As String = ""
+        Public Property ExtServerAllocation As String = "0"
         Public Property IdPAuthSetting As String = ""
         Public Property IsAuthTypeServer As Boolean
         Public Property IsAuthenticationCash As Boolean

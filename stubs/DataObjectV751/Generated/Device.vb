@@ -30,7 +30,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     End Class
     <Serializable()> Partial Public Class CAuthCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property MaxEntry As String = ""
+        Public Property MaxEntry As String = "1000"
     End Class
     <Serializable()> Partial Public Class CAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -1,5 +1,6 @@
-' Stand-in for the maker's import library DRADEVIO.bt.psa.v2.Library.DeviceImportLib: the request a plugin fills, the
-' controller that runs the import, and the result it reads. device import: a "file" import reads a
+' Stand-in for the maker's import libraries FileImportLib, FileImportLibV32, FileImportLibV40, OldDeviceFileImport
+' and DeviceImportLib (this one source is compiled into each, under the library's namespace as root namespace): the request a plugin fills, the
+' controller that runs the import, and the result it reads. file import: a "file" import reads a
 ' CSV file (first line: the names of the columns; each entry comes back as a Hashtable keyed by the
 ' library's EAbbrKey / EUserKey / ETrackKey for the columns so named, and as a V719 item whose members
 ' named by the columns' dotted paths, e.g. SendConfiguration.AddressInfo.MailAddress, are filled),
@@ -10,7 +11,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports V719 = DRADEVIO.bt.psa.v4.DataObjectV719
 
-Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Constant.Fixed
+Namespace Constant.Fixed
         Public Enum EStatus
             Success
             NG
@@ -436,7 +437,7 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Constant.Fixed
         End Enum
 End Namespace
 
-Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Data.Info.Parameter
+Namespace Data.Info.Parameter
     Public Class CCommonSetting
         Public Property ParentForm As Form
         Public Property MessageBoxTitle As String = ""
@@ -454,7 +455,7 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Data.Info.Parameter
     End Class
 End Namespace
 
-Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Data
+Namespace Data
     Public Class CImportLimitSetting
         Public Property Limit As Constant.Fixed.ELimit
         Public Property ListStartRowCount As Integer
@@ -637,8 +638,13 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib.Data
     End Class
 End Namespace
 
-Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib
+#If DEVICE_IMPORT Then
     Public Class CDeviceImportController
+#ElseIf OLD_DEVICE_IMPORT Then
+    Public Class COldDeviceFileImportController
+#Else
+    Public Class CFileImportController
+#End If
         Private m_Rows As New Data.Info.Parameter.CDeviceData
         Public Property Request As New Data.CRequest
         Public Property Result As New Data.CResult
@@ -667,7 +673,11 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib
             Result = New Data.CResult
             Dim fixedStatus As Type = GetType(Constant.Fixed.EStatus)
             Try
+                #If DEVICE_IMPORT Then
                 Dim device As V719.CDevice = If(m_ReadDevice, ReadDevice())
+#Else
+                Dim device As V719.CDevice = If(m_ReadDevice, ReadFile())
+#End If
                 If device Is Nothing Then
                     Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Cancel", "yCancel", "Canceld", "CanceldFileLoad", "ESTATUS_CANCEL"), Constant.Fixed.EStatus)
                     Return
@@ -755,6 +765,7 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib
             Return device
         End Function
 
+#If DEVICE_IMPORT Then
         Private Function ReadDevice() As V719.CDevice
             Dim host As String = Request.HostAddress
             If String.IsNullOrEmpty(host) Then host = Interaction.InputBox("Address of the device to import from", Request.CommonSetting.MessageBoxTitle, "127.0.0.1")
@@ -762,5 +773,5 @@ Namespace DRADEVIO.bt.psa.v2.Library.DeviceImportLib
             If Not DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Exists(host) Then Throw New IOException("no device at " & host)
             Return DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(host)
         End Function
+#End If
     End Class
-End Namespace

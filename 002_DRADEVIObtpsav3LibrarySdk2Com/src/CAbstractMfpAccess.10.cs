@@ -174,10 +174,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 {
                     trackInfo = collection[i];
 
-                    // Only entries flagged Noouch are sent in the update pass. Edit entries go
+                    // Only entries flagged Update are sent in the update pass. Edit entries go
                     // through WriteTrackSettingForAppend and Delete entries through
                     // DeleteTrackSetting.
-                    if (trackInfo.EditFlag != DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Noouch)
+                    if (trackInfo.EditFlag != DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Update)
                     {
                         continue;
                     }

@@ -54,8 +54,8 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V20toV719.Admin
     Public NotInheritable Class CWeeklyTimer
-        Public Shared Function ConvertList(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList
-            Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList)
+        Public Shared Function ConvertList(ByVal source As Object) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSettingCollection
+            Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSettingCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSettingCollection)
         End Function
         Public Shared Function ConvertLunchTime(ByVal source As Object, ByRef target As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime
             If target Is Nothing Then target = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime
@@ -430,6 +430,11 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V50toV719.UserAuth
         End Function
         Public Shared Function CreateCollection(ByVal source As Object, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
             Return CType(CSameNameCopy.Convert(source, GetType(Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection)
+        End Function
+        Public Shared Function ConvertTrackSetting(ByVal source As Object, ByRef target As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting, Optional ByVal [option] As Object = Nothing, Optional ByVal isMonoMachine As Boolean = False) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting
+            If target Is Nothing Then target = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting
+            CSameNameCopy.CopyInto(source, target)
+            Return target
         End Function
     End Class
 End Namespace

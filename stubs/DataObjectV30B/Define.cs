@@ -13,11 +13,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Define
     public partial class CTsiSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Define.CTsiSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string BoxNo { get; set; } = "";
-        public string GroupAbbrNo { get; set; } = "";
-        public string AbbrNo { get; set; } = "";
-        public string TsiInfo { get; set; } = "";
-        public string Destination { get; set; } = "";
-        public object Index { get; set; }
+        public string BoxNo = "";
+        public string GroupAbbrNo = "";
+        public string AbbrNo = "";
+        public string TsiInfo = "";
+        public string Destination = "";
+        public object Index;
     }
 }

@@ -13,14 +13,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter
     [global::System.Serializable]
     public partial class CTimeAccessValue
     {
-        public string Hour { get; set; } = "";
-        public string Minute { get; set; } = "";
+        public string Hour = "";
+        public string Minute = "";
     }
     [global::System.Serializable]
     public partial class CTimer
     {
-        public string Enable { get; set; } = "";
-        public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue TimeAccessValue { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue();
+        public string Enable = "";
+        public bool IsEnable;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue TimeAccessValue = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimeAccessValue();
     }
 }

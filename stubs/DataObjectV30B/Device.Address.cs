@@ -6,31 +6,31 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAbbr
     {
-        public string AbbrNo { get; set; } = "";
-        public string Name { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
-        public string SearchKey { get; set; } = "";
-        public string WellUse { get; set; } = "";
-        public object Language { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
-        public object Furigana { get; set; }
-        public object EnableCommunicationSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
+        public string AbbrNo = "";
+        public string Name = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
+        public string SearchKey = "";
+        public string WellUse = "";
+        public object Language;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
+        public object Furigana;
+        public object EnableCommunicationSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public bool IsWriteFailDuringJobExecution { get; set; }
-        public string AddressKind { get; set; } = "";
-        public bool IsLinkedToTsi { get; set; }
-        public bool IsLinkedToForward { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
+        public bool IsWriteFailDuringJobExecution;
+        public string AddressKind = "";
+        public bool IsLinkedToTsi;
+        public bool IsLinkedToForward;
         [global::System.Serializable]
         public partial class CIPFaxT38
         {
-            public string LineSetting { get; set; } = "";
-            public string TransmissionMethod { get; set; } = "";
-            public string ConnectionMode { get; set; } = "";
+            public string LineSetting = "";
+            public string TransmissionMethod = "";
+            public string ConnectionMode = "";
             public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod SipServerMethod { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod DirectMethod { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod SipServerMethod = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipServerMethod();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod DirectMethod = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDirectMethod();
         }
         [global::System.Serializable]
         public partial class CFaxConfiguration
@@ -38,7 +38,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
             [global::System.Serializable]
             public partial class CNetworkFaxMode
             {
-                public string Model { get; set; } = "";
+                public string Model = "";
                 public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
             }
         }
@@ -49,9 +49,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
             public partial class CNotificationMode
             {
                 public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-                public bool IsNotification { get; set; }
-                public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
-                public string Notification { get; set; } = "";
+                public bool IsNotification;
+                public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
+                public string Notification = "";
             }
         }
     }
@@ -64,13 +64,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAbbrCollectionVLAN
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
-        public bool IsWriteFailDuringJobExecution { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
+        public bool IsWriteFailDuringJobExecution;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollectionVLAN)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsLinkedToTsi { get; set; }
-        public bool IsLinkedToForward { get; set; }
+        public bool IsLinkedToTsi;
+        public bool IsLinkedToForward;
     }
     [global::System.Serializable]
     public partial class CAbbrCollectionVLANCollection : global::System.Collections.CollectionBase
@@ -81,9 +81,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAbbrConfiguration
     {
-        public string Support { get; set; } = "";
-        public string MaxValue { get; set; } = "";
-        public string UserEdit { get; set; } = "";
+        public string Support = "";
+        public string MaxValue = "";
+        public string UserEdit = "";
     }
     [global::System.Serializable]
     public partial class CAbbrNoListCollection : global::System.Collections.CollectionBase
@@ -95,35 +95,35 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAddress
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration AbbrConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration GroupAbbrConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration ProgramKeyConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration AbbrConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration GroupAbbrConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration ProgramKeyConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection GroupAbbrCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection ProgramKeyCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection GroupAbbrCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbrCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection ProgramKeyCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollectionVLAN = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection();
     }
     [global::System.Serializable]
     public partial class CAddressInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag CertEditFlag { get; set; }
-        public string SendMode { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 IPFaxT38 { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38();
-        public string CertificationData { get; set; } = "";
-        public string ImageType { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode SmbMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode();
-        public string AbbrNo { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode BoxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode FaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode FtpServerMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode();
-        public string GroupAbbrNo { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode IPAddressFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode SipFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode();
-        public string SmimeData { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode WebDavMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode();
-        public string IconID { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag CertEditFlag;
+        public string SendMode = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 IPFaxT38 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38();
+        public string CertificationData = "";
+        public string ImageType = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode SmbMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode();
+        public string AbbrNo = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode BoxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode FaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode FtpServerMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode();
+        public string GroupAbbrNo = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode IPAddressFaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode SipFaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSipFaxMode();
+        public string SmimeData = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode WebDavMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CWebDavMode();
+        public string IconID = "";
     }
     [global::System.Serializable]
     public partial class CAutoInfo
@@ -133,119 +133,119 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class CBind
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string AutoInfo { get; set; } = "";
-        public string Direction { get; set; } = "";
-        public string Enable { get; set; } = "";
-        public string Value { get; set; } = "";
-        public bool IsAutoInfo { get; set; }
+        public string AutoInfo = "";
+        public string Direction = "";
+        public string Enable = "";
+        public string Value = "";
+        public bool IsAutoInfo;
     }
     [global::System.Serializable]
     public partial class CBookCopy
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsEnable { get; set; }
-        public string Enable { get; set; } = "";
-        public string BookCopyType { get; set; } = "";
+        public bool IsEnable;
+        public string Enable = "";
+        public string BookCopyType = "";
     }
     [global::System.Serializable]
     public partial class CBoxMode
     {
-        public string Name { get; set; } = "";
-        public string BoxID { get; set; } = "";
+        public string Name = "";
+        public string BoxID = "";
     }
     [global::System.Serializable]
     public partial class CCapability
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolutionCapability ResolutionCapability { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolutionCapability();
-        public bool IsIfaxCapability { get; set; }
-        public string IfaxCapability { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPaperCapability PaperCapability { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPaperCapability();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCompression Compression { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCompression();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolutionCapability ResolutionCapability = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolutionCapability();
+        public bool IsIfaxCapability;
+        public string IfaxCapability = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPaperCapability PaperCapability = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPaperCapability();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCompression Compression = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCompression();
     }
     [global::System.Serializable]
     public partial class CColorInfo
     {
-        public string GlossMode { get; set; } = "";
-        public object Mode { get; set; }
-        public object AutoInfo { get; set; }
-        public bool IsAutoInfo { get; set; }
+        public string GlossMode = "";
+        public object Mode;
+        public object AutoInfo;
+        public bool IsAutoInfo;
     }
     [global::System.Serializable]
     public partial class CCommLine
     {
-        public object CommLine { get; set; }
-        public bool IsAutoInfo { get; set; }
-        public string AutoInfo { get; set; } = "";
+        public object CommLine;
+        public bool IsAutoInfo;
+        public string AutoInfo = "";
     }
     [global::System.Serializable]
     public partial class CCompression
     {
-        public bool IsMh { get; set; }
-        public string Mh { get; set; } = "";
-        public bool IsMr { get; set; }
-        public string Mr { get; set; } = "";
-        public bool IsMmr { get; set; }
-        public string Mmr { get; set; } = "";
-        public string JpegColor { get; set; } = "";
-        public string JpegGray { get; set; } = "";
+        public bool IsMh;
+        public string Mh = "";
+        public bool IsMr;
+        public string Mr = "";
+        public bool IsMmr;
+        public string Mmr = "";
+        public string JpegColor = "";
+        public string JpegGray = "";
     }
     [global::System.Serializable]
     public partial class CDateStamp
     {
-        public string CharacterSize { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public string CharacterSize = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object Enable { get; set; }
-        public bool IsEnable { get; set; }
+        public object Enable;
+        public bool IsEnable;
     }
     [global::System.Serializable]
     public partial class CDirectMethod
     {
-        public string IPAddressURI { get; set; } = "";
-        public string PortNumber { get; set; } = "";
+        public string IPAddressURI = "";
+        public string PortNumber = "";
     }
     [global::System.Serializable]
     public partial class CEmailInfo
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string SubjectNo { get; set; } = "";
-        public string ContentsNo { get; set; } = "";
+        public string SubjectNo = "";
+        public string ContentsNo = "";
     }
     [global::System.Serializable]
     public partial class CEmailMode
     {
-        public string ToInfo { get; set; } = "";
+        public string ToInfo = "";
     }
     [global::System.Serializable]
     public partial class CFaxCommonMode
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine CommLine { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine CommLine = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCommLine();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide InOutSide { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide();
-        public string NumberOfOriginal { get; set; } = "";
-        public bool IsV34ModemOFF { get; set; }
-        public bool IsEcmOFF { get; set; }
-        public string FaxCapability { get; set; } = "";
-        public bool IsOverseas { get; set; }
-        public bool IsFaxCapability { get; set; }
-        public string Overseas { get; set; } = "";
-        public string Ecm { get; set; } = "";
-        public string V34Modem { get; set; } = "";
-        public bool IsCheck { get; set; }
-        public string Check { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide InOutSide = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CInOutSide();
+        public string NumberOfOriginal = "";
+        public bool IsV34ModemOFF;
+        public bool IsEcmOFF;
+        public string FaxCapability = "";
+        public bool IsOverseas;
+        public bool IsFaxCapability;
+        public string Overseas = "";
+        public string Ecm = "";
+        public string V34Modem = "";
+        public bool IsCheck;
+        public string Check = "";
     }
     [global::System.Serializable]
     public partial class CFaxConfiguration
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode FaxCommonMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode NetworkFaxMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode FaxSendMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode FaxCommonMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxCommonMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode NetworkFaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CFaxConfiguration.CNetworkFaxMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode FaxSendMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode();
     }
     [global::System.Serializable]
     public partial class CFaxMode
     {
-        public string PhoneNumber { get; set; } = "";
+        public string PhoneNumber = "";
     }
     [global::System.Serializable]
     public partial class CFaxResolution
@@ -256,45 +256,45 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class CFaxSendMode
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxSendMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimer Timer { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimer();
-        public object PasswordSend { get; set; }
-        public object FCode { get; set; }
-        public string TxSUB { get; set; } = "";
-        public string TxPWD { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimer Timer = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CTimer();
+        public object PasswordSend;
+        public object FCode;
+        public string TxSUB = "";
+        public string TxPWD = "";
     }
     [global::System.Serializable]
     public partial class CFtpServerMode
     {
-        public string User { get; set; } = "";
-        public string Password { get; set; } = "";
-        public string Folder { get; set; } = "";
-        public string Address { get; set; } = "";
-        public string PortNo { get; set; } = "";
-        public bool IsProxy { get; set; }
-        public string Proxy { get; set; } = "";
-        public bool IsAnonymous { get; set; }
-        public string Anonymous { get; set; } = "";
-        public bool IsPassive { get; set; }
-        public string Passive { get; set; } = "";
-        public bool IsChangePassFlg { get; set; }
-        public bool IsLatinFolderPath { get; set; }
-        public bool IsLatinUserId { get; set; }
-        public bool IsLatinPass { get; set; }
+        public string User = "";
+        public string Password = "";
+        public string Folder = "";
+        public string Address = "";
+        public string PortNo = "";
+        public bool IsProxy;
+        public string Proxy = "";
+        public bool IsAnonymous;
+        public string Anonymous = "";
+        public bool IsPassive;
+        public string Passive = "";
+        public bool IsChangePassFlg;
+        public bool IsLatinFolderPath;
+        public bool IsLatinUserId;
+        public bool IsLatinPass;
     }
     [global::System.Serializable]
     public partial class CGroupAbbr
     {
-        public string GroupAbbrNo { get; set; } = "";
-        public string SendGroup { get; set; } = "";
-        public string Name { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList AbbrNoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList();
-        public object Language { get; set; }
-        public string Model { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
-        public object Furigana { get; set; }
-        public object SearchKey { get; set; }
-        public object WellUse { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public string GroupAbbrNo = "";
+        public string SendGroup = "";
+        public string Name = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList AbbrNoList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.Parameter.CAbbrNoList();
+        public object Language;
+        public string Model = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
+        public object Furigana;
+        public object SearchKey;
+        public object WellUse;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CGroupAbbr)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -306,63 +306,63 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CGroupAbbrConfiguration
     {
-        public string Support { get; set; } = "";
-        public string MaxValue { get; set; } = "";
-        public string UserEdit { get; set; } = "";
+        public string Support = "";
+        public string MaxValue = "";
+        public string UserEdit = "";
     }
     [global::System.Serializable]
     public partial class CHeaderFooterStamp
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object Enable { get; set; }
-        public bool IsEnable { get; set; }
+        public object Enable;
+        public bool IsEnable;
     }
     [global::System.Serializable]
     public partial class CHorizontal
     {
-        public string Direction { get; set; } = "";
-        public string Value { get; set; } = "";
+        public string Direction = "";
+        public string Value = "";
     }
     [global::System.Serializable]
     public partial class CIPAddressFaxMode
     {
-        public string Host { get; set; } = "";
-        public string PortNo { get; set; } = "";
+        public string Host = "";
+        public string PortNo = "";
     }
     [global::System.Serializable]
     public partial class CIPFaxT38
     {
-        public string LineSetting { get; set; } = "";
-        public string TransmissionMethod { get; set; } = "";
-        public string ConnectionMode { get; set; } = "";
+        public string LineSetting = "";
+        public string TransmissionMethod = "";
+        public string ConnectionMode = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPFaxT38 Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPFaxT38)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string SipServerMethod { get; set; } = "";
-        public string DirectMethod { get; set; } = "";
+        public string SipServerMethod = "";
+        public string DirectMethod = "";
     }
     [global::System.Serializable]
     public partial class CIfaxMode
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCapability Capability { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCapability();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCapability Capability = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CCapability();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string ToInfo { get; set; } = "";
+        public string ToInfo = "";
     }
     [global::System.Serializable]
     public partial class CImageAdjust
     {
-        public object Sharpness { get; set; }
-        public object GroundAdjustmentMode { get; set; }
-        public object MonochromeDensity { get; set; }
-        public object Brightness { get; set; }
-        public object BackGroundDensity { get; set; }
-        public object AutoExpo { get; set; }
-        public bool IsAutoExpo { get; set; }
-        public string Density { get; set; } = "";
+        public object Sharpness;
+        public object GroundAdjustmentMode;
+        public object MonochromeDensity;
+        public object Brightness;
+        public object BackGroundDensity;
+        public object AutoExpo;
+        public bool IsAutoExpo;
+        public string Density = "";
     }
     [global::System.Serializable]
     public partial class CInOutSide
     {
-        public object Side { get; set; }
-        public object Enable { get; set; }
+        public object Side;
+        public object Enable;
     }
     [global::System.Serializable]
     public partial class CIsEnableCommunicationSetting
@@ -376,29 +376,29 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class CJobCommonConfiguration
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobCommonConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobCommonConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo JobInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo ColorInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust ImageAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo JobInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo ColorInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust ImageAdjust = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust();
     }
     [global::System.Serializable]
     public partial class CJobInfo
     {
-        public string ProofPrint { get; set; } = "";
-        public object JobName { get; set; }
+        public string ProofPrint = "";
+        public object JobName;
     }
     [global::System.Serializable]
     public partial class CNetworkFaxMode
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNetworkFaxMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string Model { get; set; } = "";
+        public string Model = "";
     }
     [global::System.Serializable]
     public partial class CNotificationMode
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNotificationMode Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CNotificationMode)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsNotification { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
-        public string Notification { get; set; } = "";
+        public bool IsNotification;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode EmailMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailMode();
+        public string Notification = "";
     }
     [global::System.Serializable]
     public partial class COfficeOpenXml
@@ -409,81 +409,81 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class COriginalErase
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public bool IsFrameErase { get; set; }
-        public string FrameErase { get; set; } = "";
-        public string Center { get; set; } = "";
-        public string Top { get; set; } = "";
-        public string Bottom { get; set; } = "";
-        public string Right { get; set; } = "";
-        public string Left { get; set; } = "";
+        public bool IsFrameErase;
+        public string FrameErase = "";
+        public string Center = "";
+        public string Top = "";
+        public string Bottom = "";
+        public string Right = "";
+        public string Left = "";
     }
     [global::System.Serializable]
     public partial class COriginalImage
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string Type { get; set; } = "";
+        public string Type = "";
     }
     [global::System.Serializable]
     public partial class COriginalOrientation
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string Direction { get; set; } = "";
+        public string Direction = "";
     }
     [global::System.Serializable]
     public partial class COriginalSize
     {
-        public string SizeCode { get; set; } = "";
-        public string FeedDirection { get; set; } = "";
+        public string SizeCode = "";
+        public string FeedDirection = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string AutoInfo { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension Dimension { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension();
+        public string AutoInfo = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension Dimension = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration.COriginalSize.CDimension();
     }
     [global::System.Serializable]
     public partial class CPageStamp
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object Enable { get; set; }
+        public object Enable;
     }
     [global::System.Serializable]
     public partial class CPaperCapability
     {
-        public bool IsFaxOriginalWidth1 { get; set; }
-        public string FaxOriginalWidth1 { get; set; } = "";
-        public bool IsFaxOriginalWidth2 { get; set; }
-        public string FaxOriginalWidth2 { get; set; } = "";
-        public bool IsFaxOriginalWidth3 { get; set; }
-        public string FaxOriginalWidth3 { get; set; } = "";
+        public bool IsFaxOriginalWidth1;
+        public string FaxOriginalWidth1 = "";
+        public bool IsFaxOriginalWidth2;
+        public string FaxOriginalWidth2 = "";
+        public bool IsFaxOriginalWidth3;
+        public string FaxOriginalWidth3 = "";
     }
     [global::System.Serializable]
     public partial class CPositionAdjust
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CVertical Vertical { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CVertical();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHorizontal Horizontal { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHorizontal();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CVertical Vertical = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CVertical();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHorizontal Horizontal = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHorizontal();
     }
     [global::System.Serializable]
     public partial class CPrintConfiguration
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
     }
     [global::System.Serializable]
     public partial class CProgramKey
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
-        public string KeyNo { get; set; } = "";
-        public string Name { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration PrintConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
+        public string KeyNo = "";
+        public string Name = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration PrintConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration ScanConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration();
-        public bool IsEnableCommunicationSetting { get; set; }
-        public string EnableScanSetting { get; set; } = "";
-        public bool IsEnableScanSetting { get; set; }
-        public string EnableCommunicationSetting { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration JobCommonConfiguration { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration ScanConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration();
+        public bool IsEnableCommunicationSetting;
+        public string EnableScanSetting = "";
+        public bool IsEnableScanSetting;
+        public string EnableCommunicationSetting = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration JobCommonConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
         [global::System.Serializable]
         public partial class CAddressInfo
         {
@@ -503,51 +503,51 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         [global::System.Serializable]
         public partial class CScanConfiguration
         {
-            public string Thick { get; set; } = "";
-            public string NoImageAreaErase { get; set; } = "";
-            public string FullRangeImage { get; set; } = "";
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize OriginalSize { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom Zoom { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom();
+            public string Thick = "";
+            public string NoImageAreaErase = "";
+            public string FullRangeImage = "";
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize OriginalSize = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom Zoom = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom();
             public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-            public object NegPosReverse { get; set; }
-            public object Mirror { get; set; }
-            public object DuplexMode { get; set; }
-            public object CoverAndDuplex { get; set; }
-            public object DividedReading { get; set; }
-            public object DoneStamp { get; set; }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
-            public object SpecialOriginModeType { get; set; }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Resolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution FaxResolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution();
-            public object FileFormat { get; set; }
-            public object PdfMergeType { get; set; }
-            public object OutputPageMode { get; set; }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase OriginalErase { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Bind { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy BookCopy { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy();
-            public object PageUnit { get; set; }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf SearchablePdf { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf();
-            public object OutlinePdf { get; set; }
-            public object Pdf_A { get; set; }
-            public object LinearizedPdf { get; set; }
-            public object WhitePaperRemoval { get; set; }
-            public string ThinPaperOriginMode { get; set; } = "";
-            public string DespeckleOriginMode { get; set; } = "";
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml OfficeOpenXml { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml();
-            public bool IsDuplexMode { get; set; }
-            public bool IsCoverAndDuplex { get; set; }
-            public bool IsThick { get; set; }
-            public bool IsNoImageAreaErase { get; set; }
-            public bool IsDoneStamp { get; set; }
+            public object NegPosReverse;
+            public object Mirror;
+            public object DuplexMode;
+            public object CoverAndDuplex;
+            public object DividedReading;
+            public object DoneStamp;
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
+            public object SpecialOriginModeType;
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Resolution = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution FaxResolution = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution();
+            public object FileFormat;
+            public object PdfMergeType;
+            public object OutputPageMode;
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase OriginalErase = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Bind = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy BookCopy = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy();
+            public object PageUnit;
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf SearchablePdf = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf();
+            public object OutlinePdf;
+            public object Pdf_A;
+            public object LinearizedPdf;
+            public object WhitePaperRemoval;
+            public string ThinPaperOriginMode = "";
+            public string DespeckleOriginMode = "";
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml OfficeOpenXml = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml();
+            public bool IsDuplexMode;
+            public bool IsCoverAndDuplex;
+            public bool IsThick;
+            public bool IsNoImageAreaErase;
+            public bool IsDoneStamp;
             [global::System.Serializable]
             public partial class COriginalSize
             {
                 [global::System.Serializable]
                 public partial class CDimension
                 {
-                    public string X { get; set; } = "";
-                    public string Y { get; set; } = "";
+                    public string X = "";
+                    public string Y = "";
                 }
             }
         }
@@ -555,14 +555,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public partial class CJobCommonConfiguration
         {
             public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo JobInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo ColorInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo();
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust ImageAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo JobInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CJobInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo ColorInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CColorInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust ImageAdjust = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CImageAdjust();
         }
         [global::System.Serializable]
         public partial class CPrintConfiguration
         {
-            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
+            public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
             public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         }
     }
@@ -575,15 +575,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CProgramKeyConfiguration
     {
-        public string Support { get; set; } = "";
-        public string MaxValue { get; set; } = "";
-        public string UserEdit { get; set; } = "";
+        public string Support = "";
+        public string MaxValue = "";
+        public string UserEdit = "";
     }
     [global::System.Serializable]
     public partial class CReferGroup
     {
-        public bool IsEnable { get; set; }
-        public string ReferGroupNo { get; set; } = "";
+        public bool IsEnable;
+        public string ReferGroupNo = "";
     }
     [global::System.Serializable]
     public partial class CReferGroupListCollection : global::System.Collections.CollectionBase
@@ -594,85 +594,85 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CReferGroupSetting
     {
-        public object EnableReferGroup { get; set; }
-        public bool IsEnableReferGroup { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection ReferGroupList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection();
+        public object EnableReferGroup;
+        public bool IsEnableReferGroup;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection ReferGroupList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferGroupCollection();
     }
     [global::System.Serializable]
     public partial class CReferLevelSetting
     {
-        public bool IsEnableReferLevel { get; set; }
-        public string ReferLevel { get; set; } = "";
-        public object EnableReferLevel { get; set; }
+        public bool IsEnableReferLevel;
+        public string ReferLevel = "";
+        public object EnableReferLevel;
     }
     [global::System.Serializable]
     public partial class CReferLicence
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting ReferGroupSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting ReferLevelSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting();
-        public object UseReferLicence { get; set; }
-        public object ReferPossibleLevel { get; set; }
-        public object ReferGroupNo { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting ReferGroupSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferGroupSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting ReferLevelSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLevelSetting();
+        public object UseReferLicence;
+        public object ReferPossibleLevel;
+        public object ReferGroupNo;
     }
     [global::System.Serializable]
     public partial class CResolution
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string Dpi { get; set; } = "";
-        public string Type { get; set; } = "";
+        public string Dpi = "";
+        public string Type = "";
     }
     [global::System.Serializable]
     public partial class CResolutionCapability
     {
-        public string Resol600_600 { get; set; } = "";
-        public bool IsResol200_100 { get; set; }
-        public string Resol200_100 { get; set; } = "";
-        public bool IsResol200_200 { get; set; }
-        public string Resol200_200 { get; set; } = "";
-        public bool IsResol400_400 { get; set; }
-        public string Resol400_400 { get; set; } = "";
-        public bool IsResol600_600 { get; set; }
+        public string Resol600_600 = "";
+        public bool IsResol200_100;
+        public string Resol200_100 = "";
+        public bool IsResol200_200;
+        public string Resol200_200 = "";
+        public bool IsResol400_400;
+        public string Resol400_400 = "";
+        public bool IsResol600_600;
     }
     [global::System.Serializable]
     public partial class CScanConfiguration
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CScanConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CScanConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public string NegPosReverse { get; set; } = "";
-        public string Mirror { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom Zoom { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml OfficeOpenXml { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml();
-        public object WhitePaperRemoval { get; set; }
-        public object LinearizedPdf { get; set; }
-        public object Pdf_A { get; set; }
-        public object OutlinePdf { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf SearchablePdf { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf();
-        public object PageUnit { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy BookCopy { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Bind { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase OriginalErase { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase();
-        public object OutputPageMode { get; set; }
-        public object PdfMergeType { get; set; }
-        public object FileFormat { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution FaxResolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Resolution { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution();
-        public object SpecialOriginModeType { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize OriginalSize { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
-        public object DoneStamp { get; set; }
-        public string FullRangeImage { get; set; } = "";
-        public string NoImageAreaErase { get; set; } = "";
-        public string Thick { get; set; } = "";
-        public object DividedReading { get; set; }
-        public string ThinPaperOriginMode { get; set; } = "";
-        public string DespeckleOriginMode { get; set; } = "";
-        public object CoverAndDuplex { get; set; }
-        public bool IsDuplexMode { get; set; }
-        public bool IsCoverAndDuplex { get; set; }
-        public object DuplexMode { get; set; }
-        public bool IsThick { get; set; }
-        public bool IsNoImageAreaErase { get; set; }
-        public bool IsDoneStamp { get; set; }
+        public string NegPosReverse = "";
+        public string Mirror = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom Zoom = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CZoom();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml OfficeOpenXml = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COfficeOpenXml();
+        public object WhitePaperRemoval;
+        public object LinearizedPdf;
+        public object Pdf_A;
+        public object OutlinePdf;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf SearchablePdf = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSearchablePdf();
+        public object PageUnit;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy BookCopy = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBookCopy();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind Bind = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBind();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase OriginalErase = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalErase();
+        public object OutputPageMode;
+        public object PdfMergeType;
+        public object FileFormat;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution FaxResolution = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxResolution();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution Resolution = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CResolution();
+        public object SpecialOriginModeType;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize OriginalSize = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalSize();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage OriginalImage = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalImage();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation OriginalOrientation = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.COriginalOrientation();
+        public object DoneStamp;
+        public string FullRangeImage = "";
+        public string NoImageAreaErase = "";
+        public string Thick = "";
+        public object DividedReading;
+        public string ThinPaperOriginMode = "";
+        public string DespeckleOriginMode = "";
+        public object CoverAndDuplex;
+        public bool IsDuplexMode;
+        public bool IsCoverAndDuplex;
+        public object DuplexMode;
+        public bool IsThick;
+        public bool IsNoImageAreaErase;
+        public bool IsDoneStamp;
     }
     [global::System.Serializable]
     public partial class CSearchablePdf
@@ -682,50 +682,50 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CSendConfiguration
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo AddressInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo();
-        public string SendGroup { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode NotificationMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo EmailInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo();
-        public string TargetAddressType { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo AddressInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAddressInfo();
+        public string SendGroup = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode NotificationMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CSendConfiguration.CNotificationMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo EmailInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CEmailInfo();
+        public string TargetAddressType = "";
     }
     [global::System.Serializable]
     public partial class CSipFaxMode
     {
-        public string PhoneNumber { get; set; } = "";
+        public string PhoneNumber = "";
     }
     [global::System.Serializable]
     public partial class CSipServerMethod
     {
-        public string SipUserName { get; set; } = "";
+        public string SipUserName = "";
     }
     [global::System.Serializable]
     public partial class CSmbMode
     {
-        public string User { get; set; } = "";
-        public string Password { get; set; } = "";
-        public string Host { get; set; } = "";
-        public string Folder { get; set; } = "";
-        public bool IsLatinPass { get; set; }
-        public bool IsChangePassFlg { get; set; }
+        public string User = "";
+        public string Password = "";
+        public string Host = "";
+        public string Folder = "";
+        public bool IsLatinPass;
+        public bool IsChangePassFlg;
     }
     [global::System.Serializable]
     public partial class CStamp
     {
-        public string CharacterSize { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
+        public string CharacterSize = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust PositionAdjust = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPositionAdjust();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object Enable { get; set; }
-        public bool IsEnable { get; set; }
+        public object Enable;
+        public bool IsEnable;
     }
     [global::System.Serializable]
     public partial class CTextPrintInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp HeaderFooterStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp PageStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp DateStamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp HeaderFooterStamp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CHeaderFooterStamp();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp PageStamp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPageStamp();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp DateStamp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CDateStamp();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Stamp { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp();
-        public string Numbering { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp Stamp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CStamp();
+        public string Numbering = "";
     }
     [global::System.Serializable]
     public partial class CTrackPassword
@@ -735,40 +735,40 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     public partial class CTrackSetting
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit BoxNumberLimit { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint BwPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint ColorPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint TotalPrint { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit BoxNumberLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBoxNumberLimit();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint BwPrint = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CBwPrint();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint ColorPrint = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorPrint();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint TotalPrint = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CTotalPrint();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend ColorSend { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend();
-        public string TrackID { get; set; } = "";
-        public string TrackName { get; set; } = "";
-        public string TrackType { get; set; } = "";
-        public string TrackPassword { get; set; } = "";
-        public object TrackInfo { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend ColorSend = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CColorSend();
+        public string TrackID = "";
+        public string TrackName = "";
+        public string TrackType = "";
+        public string TrackPassword = "";
+        public object TrackInfo;
     }
     [global::System.Serializable]
     public partial class CVertical
     {
-        public string Direction { get; set; } = "";
-        public string Value { get; set; } = "";
+        public string Direction = "";
+        public string Value = "";
     }
     [global::System.Serializable]
     public partial class CWebDavMode
     {
-        public string User { get; set; } = "";
-        public string Password { get; set; } = "";
-        public string Folder { get; set; } = "";
-        public string Address { get; set; } = "";
-        public string PortNo { get; set; } = "";
-        public bool IsProxy { get; set; }
-        public string Proxy { get; set; } = "";
-        public bool IsSsl { get; set; }
-        public string Ssl { get; set; } = "";
-        public bool IsLatinFolderPath { get; set; }
-        public bool IsLatinUserId { get; set; }
-        public bool IsLatinPass { get; set; }
-        public bool IsChangePassFlg { get; set; }
+        public string User = "";
+        public string Password = "";
+        public string Folder = "";
+        public string Address = "";
+        public string PortNo = "";
+        public bool IsProxy;
+        public string Proxy = "";
+        public bool IsSsl;
+        public string Ssl = "";
+        public bool IsLatinFolderPath;
+        public bool IsLatinUserId;
+        public bool IsLatinPass;
+        public bool IsChangePassFlg;
     }
     [global::System.Serializable]
     public partial class CWhatIsMySendMode
@@ -777,15 +777,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CXYZoom
     {
-        public string X { get; set; } = "";
-        public string Y { get; set; } = "";
+        public string X = "";
+        public string Y = "";
     }
     [global::System.Serializable]
     public partial class CZoom
     {
-        public string MagType { get; set; } = "";
-        public bool IsAutoInfo { get; set; }
-        public string AutoInfo { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CXYZoom XYZoom { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CXYZoom();
+        public string MagType = "";
+        public bool IsAutoInfo;
+        public string AutoInfo = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CXYZoom XYZoom = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CXYZoom();
     }
 }

@@ -6,67 +6,68 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
     [global::System.Serializable]
     public partial class CAdf
     {
-        public string Installed { get; set; } = "";
-        public string Type { get; set; } = "";
+        public string Installed = "";
+        public string Type = "";
     }
     [global::System.Serializable]
     public partial class CDeviceGeneralInfo
     {
-        public string MarketArea { get; set; } = "";
-        public string ProductName { get; set; } = "";
-        public string Oem { get; set; } = "";
-        public string ExternalIfMode { get; set; } = "";
-        public string ProductID { get; set; } = "";
-        public string Company { get; set; } = "";
+        public string MarketArea = "";
+        public string ProductName = "";
+        public string Oem = "";
+        public string ExternalIfMode = "";
+        public string ProductID = "";
+        public string Company = "";
     }
     [global::System.Serializable]
     public partial class CDuplex
     {
-        public string Installed { get; set; } = "";
-        public string Type { get; set; } = "";
+        public string Installed = "";
+        public string Type = "";
     }
     [global::System.Serializable]
     public partial class CHdd
     {
-        public string Installed { get; set; } = "";
-        public string Exist { get; set; } = "";
-        public string Status { get; set; } = "";
-        public bool IsInstalled { get; set; }
+        public string Installed = "";
+        public string Exist = "";
+        public string Status = "";
+        // The flag form of Installed ("true"/"false"), as the device reports it.
+        public bool IsInstalled { get { return Installed == "true"; } set { Installed = value ? "true" : "false"; } }
     }
     [global::System.Serializable]
     public partial class CLoadingOption
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CHdd Hdd { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CHdd();
-        public string BiometricAuthenticationDevice { get; set; } = "";
-        public string CardAuthenticationDevice { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType EnableCardType { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex Duplex { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf Adf { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CHdd Hdd = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CHdd();
+        public string BiometricAuthenticationDevice = "";
+        public string CardAuthenticationDevice = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType EnableCardType = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CEnableCardType();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex Duplex = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf Adf = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf();
     }
     [global::System.Serializable]
     public partial class CSupportFunction
     {
-        public string CopyInfo { get; set; } = "";
-        public string Print { get; set; } = "";
-        public string Scan { get; set; } = "";
-        public string Fax { get; set; } = "";
-        public string Fax2 { get; set; } = "";
-        public string SipAdapter { get; set; } = "";
-        public string Ifax { get; set; } = "";
-        public string IpAddressFax { get; set; } = "";
-        public bool IsSupportFax3rd { get; set; }
-        public string Fax3 { get; set; } = "";
-        public bool IsSupportFax4th { get; set; }
-        public string Fax4 { get; set; } = "";
-        public bool IsAllowIPFilterSetting { get; set; }
-        public string AllowIPFilterSetting { get; set; } = "";
-        public bool IsMultiLanSupport { get; set; }
-        public string MultiLanSupport { get; set; } = "";
-        public bool IsSupportFax2nd { get; set; }
-        public bool IsSupportIpAddressFax { get; set; }
-        public bool IsSupportSipAdapter { get; set; }
-        public bool IsSupportIfax { get; set; }
-        public bool IsSupportFax { get; set; }
-        public string UsbHostBoard { get; set; } = "";
+        public string CopyInfo = "";
+        public string Print = "";
+        public string Scan = "";
+        public string Fax = "";
+        public string Fax2 = "";
+        public string SipAdapter = "";
+        public string Ifax = "";
+        public string IpAddressFax = "";
+        public bool IsSupportFax3rd;
+        public string Fax3 = "";
+        public bool IsSupportFax4th;
+        public string Fax4 = "";
+        public bool IsAllowIPFilterSetting;
+        public string AllowIPFilterSetting = "";
+        public bool IsMultiLanSupport;
+        public string MultiLanSupport = "";
+        public bool IsSupportFax2nd;
+        public bool IsSupportIpAddressFax;
+        public bool IsSupportSipAdapter;
+        public bool IsSupportIfax;
+        public bool IsSupportFax;
+        public string UsbHostBoard = "";
     }
 }

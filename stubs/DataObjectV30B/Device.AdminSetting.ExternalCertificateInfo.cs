@@ -6,15 +6,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertific
     [global::System.Serializable]
     public partial class CExternalCertificateInfo
     {
-        public object ExternalCertificateDetails { get; set; }
-        public byte[] CertRawData { get; set; }
-        public string CertType { get; set; } = "";
-        public string CertId { get; set; } = "";
-        public string Issuer { get; set; } = "";
-        public string Subject { get; set; } = "";
+        public object ExternalCertificateDetails;
+        public byte[] CertRawData;
+        public string CertType = "";
+        public string CertId = "";
+        public string Issuer = "";
+        public string Subject = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidStart = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate ValidEnd = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CValidDate();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
     }
     [global::System.Serializable]
     public partial class CExternalCertificateInfoList : global::System.Collections.CollectionBase
@@ -25,21 +25,21 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.ExternalCertific
     [global::System.Serializable]
     public partial class CValidEnd
     {
-        public string Year { get; set; } = "";
-        public string Month { get; set; } = "";
-        public string Day { get; set; } = "";
-        public string Hour { get; set; } = "";
-        public string Minute { get; set; } = "";
-        public string Second { get; set; } = "";
+        public string Year = "";
+        public string Month = "";
+        public string Day = "";
+        public string Hour = "";
+        public string Minute = "";
+        public string Second = "";
     }
     [global::System.Serializable]
     public partial class CValidStart
     {
-        public string Year { get; set; } = "";
-        public string Month { get; set; } = "";
-        public string Day { get; set; } = "";
-        public string Hour { get; set; } = "";
-        public string Minute { get; set; } = "";
-        public string Second { get; set; } = "";
+        public string Year = "";
+        public string Month = "";
+        public string Day = "";
+        public string Hour = "";
+        public string Minute = "";
+        public string Second = "";
     }
 }

@@ -7,9 +7,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network
     public partial class CNtp
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public object PollingTime { get; set; }
-        public string PortNo { get; set; } = "";
-        public bool IsAutoTimeSetting { get; set; }
-        public string ServerAddress { get; set; } = "";
+        public object PollingTime;
+        public string PortNo = "";
+        public bool IsAutoTimeSetting;
+        public string ServerAddress = "";
     }
 }

@@ -10,16 +10,16 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
     [global::System.Serializable]
     public partial class CAuthDeviceSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting CardAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting();
-        public string DeviceAuthMethod { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting BiometricAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting IccAuthenticatonSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting CardAuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CCardAuthSetting();
+        public string DeviceAuthMethod = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting BiometricAuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CBiometricAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting IccAuthenticatonSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CIccAuthenticatonSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType { get; set; }
-        public bool IsPrinterJobStoreMode { get; set; }
-        public object PrinterJobStoreMode { get; set; }
-        public string LoadAuthDeviceName { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType2 { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType;
+        public bool IsPrinterJobStoreMode;
+        public object PrinterJobStoreMode;
+        public string LoadAuthDeviceName = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CAuthDeviceSetting.AuthDataTypeEnum AuthDataType2;
         public enum AuthDataTypeEnum
         {
             None,
@@ -137,55 +137,55 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
     [global::System.Serializable]
     public partial class CIccAuthenticatonSetting
     {
-        public object NfcAuthInfo { get; set; }
-        public object MifarePidAuthInfo { get; set; }
-        public object MifareUidAuthInfo { get; set; }
-        public object FelicaPrivateAuthInfo { get; set; }
-        public object FcfCampusAuthInfo { get; set; }
-        public object FcfAuthInfo { get; set; }
-        public object SsfcAuthInfo { get; set; }
-        public object FelicaIdmAuthInfo { get; set; }
+        public object NfcAuthInfo;
+        public object MifarePidAuthInfo;
+        public object MifareUidAuthInfo;
+        public object FelicaPrivateAuthInfo;
+        public object FcfCampusAuthInfo;
+        public object FcfAuthInfo;
+        public object SsfcAuthInfo;
+        public object FelicaIdmAuthInfo;
     }
     [global::System.Serializable]
     public partial class CInspectLog
     {
-        public string Enable { get; set; } = "";
-        public string OverWrite { get; set; } = "";
+        public string Enable = "";
+        public string OverWrite = "";
     }
     [global::System.Serializable]
     public partial class CLineSetting
     {
-        public string Line2Setting { get; set; } = "";
-        public string Line3Setting { get; set; } = "";
-        public string Line4Setting { get; set; } = "";
+        public string Line2Setting = "";
+        public string Line3Setting = "";
+        public string Line4Setting = "";
     }
     [global::System.Serializable]
     public partial class CMultiLinesSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CLineSetting LineSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CLineSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CLineSetting LineSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CLineSetting();
     }
     [global::System.Serializable]
     public partial class CNetworkFaxPermanentInf
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxSetting NetworkFaxSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxSetting NetworkFaxSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CNetworkFaxSetting();
     }
     [global::System.Serializable]
     public partial class CNetworkFaxSetting
     {
-        public string TypeInfo { get; set; } = "";
-        public bool IsFaxTypeIPAddressFax { get; set; }
-        public bool IsFaxTypeSipFax { get; set; }
+        public string TypeInfo = "";
+        public bool IsFaxTypeIPAddressFax;
+        public bool IsFaxTypeSipFax;
     }
     [global::System.Serializable]
     public partial class CPermanentFax
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CMultiLinesSetting MultiLinesSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CMultiLinesSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CForwarding Forwarding { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CForwarding();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CMultiLinesSetting MultiLinesSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CMultiLinesSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CForwarding Forwarding = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CForwarding();
     }
     [global::System.Serializable]
     public partial class CPermanentIfax
     {
-        public object MaxResolutionSetting { get; set; }
+        public object MaxResolutionSetting;
     }
     [global::System.Serializable]
     public partial class CReferLicenceGroupListCollection : global::System.Collections.CollectionBase
@@ -196,25 +196,25 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
     [global::System.Serializable]
     public partial class CReferLicenceSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList ReferLicenceGroupList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList ReferLicenceGroupList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CReferLicenceSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
     public partial class CSecurity
     {
-        public string SecurityLevel { get; set; } = "";
-        public string HddOverwriteErase { get; set; } = "";
-        public string AdminSettingLevel { get; set; } = "";
-        public string PasswordAgreement { get; set; } = "";
-        public string HddEncipher { get; set; } = "";
-        public string MinPasswordLength { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CInspectLog InspectLog { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CInspectLog();
-        public string PkiMode { get; set; } = "";
-        public bool IsPkiMode { get; set; }
+        public string SecurityLevel = "";
+        public string HddOverwriteErase = "";
+        public string AdminSettingLevel = "";
+        public string PasswordAgreement = "";
+        public string HddEncipher = "";
+        public string MinPasswordLength = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CInspectLog InspectLog = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.CInspectLog();
+        public string PkiMode = "";
+        public bool IsPkiMode;
     }
     [global::System.Serializable]
     public partial class CSystemPermanentSetting
     {
-        public string KeyMode { get; set; } = "";
+        public string KeyMode = "";
     }
 }

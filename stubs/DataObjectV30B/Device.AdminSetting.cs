@@ -6,28 +6,28 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting
     [global::System.Serializable]
     public partial class CDeviceDetailInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor Sensor { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption LoadingOption { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo DeviceGeneralInfo { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction SupportFunction { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor Sensor = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CSensor();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption LoadingOption = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CLoadingOption();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo DeviceGeneralInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction SupportFunction = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CSupportFunction();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSystemConnection SystemConnection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CSystemConnection();
     }
     [global::System.Serializable]
     public partial class CDeviceNetworkSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav WebDav { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav WebDav = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CWebDav();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp Ntp = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Network.CNtp();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.CDeviceNetworkSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
     public partial class CSensor
     {
-        public string ColorSpace { get; set; } = "";
-        public bool IsColor { get; set; }
+        public string ColorSpace = "";
+        public bool IsColor;
     }
     [global::System.Serializable]
     public partial class CWebDav
     {
-        public string Enable { get; set; } = "";
+        public string Enable = "";
     }
 }

@@ -6,15 +6,15 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box
     [global::System.Serializable]
     public partial class CBoxAttribute
     {
-        public string Attribute { get; set; } = "";
+        public string Attribute = "";
     }
     [global::System.Serializable]
     public partial class CBoxInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute BoxAttribute { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute();
-        public string TrackID { get; set; } = "";
-        public object Name { get; set; }
-        public object BoxID { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute BoxAttribute = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxAttribute();
+        public string TrackID = "";
+        public object Name;
+        public object BoxID;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box.CBoxInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]

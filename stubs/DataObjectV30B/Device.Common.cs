@@ -10,20 +10,20 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     [global::System.Serializable]
     public partial class CActiveDirectoryTicket
     {
-        public string ReusableTime { get; set; } = "";
-        public string ReusableTimeV2 { get; set; } = "";
+        public string ReusableTime = "";
+        public string ReusableTimeV2 = "";
     }
     [global::System.Serializable]
     public partial class CAlternativeServerSetting
     {
-        public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail Detail { get; set; }
+        public bool IsEnable;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CDetail Detail;
     }
     [global::System.Serializable]
     public partial class CDetail
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; }
-        public string AlternativeServerSelect { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting;
+        public string AlternativeServerSelect = "";
     }
     [global::System.Serializable]
     public partial class CEnumDefine
@@ -50,12 +50,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             change,
             ADD,
             Change,
-            Noouch,
             Del,
             NoUpdate,
             Insert,
             InputUpdate,
-            NON,
             Modified,
             IsNotEdit,
             e_Set,
@@ -63,7 +61,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             CHANGE,
             kNew,
             kKeepOrNone,
-            NONE,
             AddUpdate,
             UPDATE,
             INSERT,
@@ -89,6 +86,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             Mod,
             Remake,
             update,
+            // An entry to be written as it is: the bulk copy counts NONE entries, sends the Update
+            // ones and packages the NON ones, so the three are one value.
+            NON = Update,
+            NONE = Update,
         }
         public enum MarketAreaType
         {
@@ -133,53 +134,53 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
     [global::System.Serializable]
     public partial class CLdapUser
     {
-        public string Password { get; set; } = "";
-        public string DomainName { get; set; } = "";
+        public string Password = "";
+        public string DomainName = "";
     }
     [global::System.Serializable]
     public partial class CServerSetting
     {
-        public object ServerReconnectSetting { get; set; }
-        public string DefaultServer { get; set; } = "";
-        public object SearchAttributeAuthPermission { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
+        public object ServerReconnectSetting;
+        public string DefaultServer = "";
+        public object SearchAttributeAuthPermission;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit FunctionLimit = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CFunctionLimit();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser LdapUser { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();
-        public object DefaultActiveDirectoryDomain { get; set; }
-        public object AuthenticationWithPassword { get; set; }
-        public object NdsContext { get; set; }
-        public object NdsTree { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList ActiveDirectoryDomainInfoList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket ActiveDirectoryTicket { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket();
-        public bool DefaultServerModifyFlag { get; set; }
-        public object NtlmDomain { get; set; }
-        public object ActiveDirectoryDomain { get; set; }
-        public string SearchRange { get; set; } = "";
-        public string SearchRange2 { get; set; } = "";
-        public string SearchRange3 { get; set; } = "";
-        public string SearchBase2 { get; set; } = "";
-        public string SearchBase3 { get; set; } = "";
-        public object ServerType { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser LdapUser = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CLdapUser();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList AuthenticationServerInfoList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthenticationServerInfoList();
+        public object DefaultActiveDirectoryDomain;
+        public object AuthenticationWithPassword;
+        public object NdsContext;
+        public object NdsTree;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList ActiveDirectoryDomainInfoList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CActiveDirectoryDomainInfoList();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket ActiveDirectoryTicket = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CActiveDirectoryTicket();
+        public bool DefaultServerModifyFlag;
+        public object NtlmDomain;
+        public object ActiveDirectoryDomain;
+        public string SearchRange = "";
+        public string SearchRange2 = "";
+        public string SearchRange3 = "";
+        public string SearchBase2 = "";
+        public string SearchBase3 = "";
+        public object ServerType;
     }
     [global::System.Serializable]
     public partial class CTsi
     {
-        public string Enable { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2 TsiConfiguration2 { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
-        public string AbbrNo { get; set; } = "";
-        public string Destination { get; set; } = "";
-        public string BoxNo { get; set; } = "";
-        public string GroupAbbrNo { get; set; } = "";
-        public string TsiInfo { get; set; } = "";
+        public string Enable = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2 TsiConfiguration2 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiConfiguration2();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
+        public string AbbrNo = "";
+        public string Destination = "";
+        public string BoxNo = "";
+        public string GroupAbbrNo = "";
+        public string TsiInfo = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsi)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
     public partial class CTsiConfiguration2
     {
-        public string Enable { get; set; } = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
+        public string Enable = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection TsiList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CTsiListCollection();
     }
     [global::System.Serializable]
     public partial class CTsiListCollection : global::System.Collections.CollectionBase

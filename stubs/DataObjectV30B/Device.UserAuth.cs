@@ -6,87 +6,87 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CAuthAndPrintSetting
     {
-        public bool IsAuthAndPrintEnable { get; set; }
-        public bool IsAuthActionForceToBasicDisplay { get; set; }
-        public string AuthDefaultAction { get; set; } = "";
-        public string AuthAndPrintAction { get; set; } = "";
-        public string PublicUserJob { get; set; } = "";
+        public bool IsAuthAndPrintEnable;
+        public bool IsAuthActionForceToBasicDisplay;
+        public string AuthDefaultAction = "";
+        public string AuthAndPrintAction = "";
+        public string PublicUserJob = "";
     }
     [global::System.Serializable]
     public partial class CAuthCapability
     {
-        public string MaxEntry { get; set; } = "";
-        public string MaxEntryVLAN { get; set; } = "";
+        public string MaxEntry = "";
+        public string MaxEntryVLAN = "";
     }
     [global::System.Serializable]
     public partial class CAuthCustomPatternSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCopyCustomPattern CopyCustomPattern { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCopyCustomPattern();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CScanCustomPattern ScanCustomPattern { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CScanCustomPattern();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CSelectData SelectData { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CSelectData();
-        public string EveryUserPatternEnable { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCopyCustomPattern CopyCustomPattern = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CCopyCustomPattern();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CScanCustomPattern ScanCustomPattern = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CScanCustomPattern();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CSelectData SelectData = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CSelectData();
+        public string EveryUserPatternEnable = "";
     }
     [global::System.Serializable]
     public partial class CAuthDataSearch
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
-        public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting CardInformationWriteSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
+        public bool IsEnable;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting CardInformationWriteSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCardInformationWriteSetting();
     }
     [global::System.Serializable]
     public partial class CAuthMode
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
-        public bool IsMiddleServerUse { get; set; }
-        public bool IsIdPAuthSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter BillingCounter { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter();
-        public bool IsPublicUser { get; set; }
-        public bool IsPublicUserDefaultLogin { get; set; }
-        public bool IsCashExpirationDateSetting { get; set; }
-        public string IdPAuthSetting { get; set; } = "";
-        public object BoxAdmin { get; set; }
-        public object PublicUser { get; set; }
-        public string AssignedAuthUser { get; set; } = "";
-        public object ListOn { get; set; }
-        public string AuthType { get; set; } = "";
-        public bool IsEnableHomeAddress { get; set; }
-        public bool IsEnableURLDestination { get; set; }
-        public bool IsSendAddressLimit { get; set; }
-        public bool IsListOn { get; set; }
-        public bool IsNfcAuthentication { get; set; }
-        public bool IsBluetoothLeAuthentication { get; set; }
-        public string EnableURLDestination { get; set; } = "";
-        public object DefaultAuthType { get; set; }
-        public string NoBalanceJobExecution { get; set; } = "";
-        public string AuthorityPermission { get; set; } = "";
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
+        public bool IsMiddleServerUse;
+        public bool IsIdPAuthSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter BillingCounter = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CBillingCounter();
+        public bool IsPublicUser;
+        public bool IsPublicUserDefaultLogin;
+        public bool IsCashExpirationDateSetting;
+        public string IdPAuthSetting = "";
+        public object BoxAdmin;
+        public object PublicUser;
+        public string AssignedAuthUser = "";
+        public object ListOn;
+        public string AuthType = "";
+        public bool IsEnableHomeAddress;
+        public bool IsEnableURLDestination;
+        public bool IsSendAddressLimit;
+        public bool IsListOn;
+        public bool IsNfcAuthentication;
+        public bool IsBluetoothLeAuthentication;
+        public string EnableURLDestination = "";
+        public object DefaultAuthType;
+        public string NoBalanceJobExecution = "";
+        public string AuthorityPermission = "";
     }
     [global::System.Serializable]
     public partial class CAuthServerReconnectSetting
     {
-        public string ReconnectionAuthServer { get; set; } = "";
-        public string ReconnectionTime { get; set; } = "";
+        public string ReconnectionAuthServer = "";
+        public string ReconnectionTime = "";
     }
     [global::System.Serializable]
     public partial class CAuthSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode CommonMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode AuthMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode CommonMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CCommonMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode AuthMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting PublicUserSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack UserAndTrack { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting AuthAndPrintSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting();
-        public object BoxOperation { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting ServerGroupSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch AuthDataSearch { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication PrintEasyAuthentication { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack UserAndTrack = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserAndTrack();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting AuthAndPrintSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthAndPrintSetting();
+        public object BoxOperation;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting ServerGroupSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CServerGroupSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch AuthDataSearch = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthDataSearch();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication PrintEasyAuthentication = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CPrintEasyAuthentication();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting TempSaveAuthDataSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting AuthServerReconnectSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting();
-        public bool IsTrackWithAuthentication { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting TempSaveAuthDataSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting AuthServerReconnectSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting();
+        public bool IsTrackWithAuthentication;
         public enum EAuthModeSimple
         {
             Oficio,
@@ -121,48 +121,48 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CAuthSettingVLAN
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode AuthMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode AuthMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode TrackMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackMode();
     }
     [global::System.Serializable]
     public partial class CAuthentication
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability AuthCapability { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability AuthCapability = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCapability();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection UserCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection TrackCollection { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection();
-        public bool ThreeWayFunctionSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection UserCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfoCollection();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection TrackCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfoCollection();
+        public bool ThreeWayFunctionSetting;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting AuthSettingVLAN = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCustomPatternSetting AuthCustomPatternSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthCustomPatternSetting();
     }
     [global::System.Serializable]
     public partial class CBillingCounter
     {
-        public object CloudNotification { get; set; }
+        public object CloudNotification;
     }
     [global::System.Serializable]
     public partial class CCardAuthAttributeSetting
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CFelicaPrivate FelicaPrivate { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CFelicaPrivate();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClass HidIClass { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClass();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CSsfc Ssfc { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CSsfc();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CLegicPid LegicPid { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CLegicPid();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMifarePid MifarePid { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMifarePid();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMiFareE MiFareE { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMiFareE();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClassE HidIClassE { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClassE();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidiClassSeos HidiClassSeos { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidiClassSeos();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CFelicaPrivate FelicaPrivate = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CFelicaPrivate();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClass HidIClass = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClass();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CSsfc Ssfc = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CSsfc();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CLegicPid LegicPid = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CLegicPid();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMifarePid MifarePid = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMifarePid();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMiFareE MiFareE = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CMiFareE();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClassE HidIClassE = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidIClassE();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidiClassSeos HidiClassSeos = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter.CHidiClassSeos();
     }
     [global::System.Serializable]
     public partial class CCommonMode
     {
         public string NoAuthPrintOn = "";
-        public object LogOutSetting { get; set; }
-        public object NoAuthPullScanOn { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
-        public bool IsNoAuthPrintOn { get; set; }
-        public object LimitAction { get; set; }
-        public string SelectLimitFunctionLogin { get; set; } = "";
-        public string LogoutDisplaySetting { get; set; } = "";
+        public object LogOutSetting;
+        public object NoAuthPullScanOn;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
+        public bool IsNoAuthPrintOn;
+        public object LimitAction;
+        public string SelectLimitFunctionLogin = "";
+        public string LogoutDisplaySetting = "";
     }
     [global::System.Serializable]
     public partial class CCopyCustomPattern
@@ -174,37 +174,37 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CCustom1
     {
-        public bool IsEnable { get; set; }
-        public string Enable { get; set; } = "";
-        public string Name { get; set; } = "";
+        public bool IsEnable;
+        public string Enable = "";
+        public string Name = "";
     }
     [global::System.Serializable]
     public partial class CCustom2
     {
-        public bool IsEnable { get; set; }
-        public string Enable { get; set; } = "";
-        public string Name { get; set; } = "";
+        public bool IsEnable;
+        public string Enable = "";
+        public string Name = "";
     }
     [global::System.Serializable]
     public partial class CCustom3
     {
-        public bool IsEnable { get; set; }
-        public string Enable { get; set; } = "";
-        public string Name { get; set; } = "";
+        public bool IsEnable;
+        public string Enable = "";
+        public string Name = "";
     }
     [global::System.Serializable]
     public partial class CDomainSetting
     {
-        public string ActiveDirectoryAdminAccount { get; set; } = "";
-        public string ActiveDirectoryAdminPassword { get; set; } = "";
-        public string ActiveDirectoryDomainName { get; set; } = "";
-        public string TimeOut { get; set; } = "";
+        public string ActiveDirectoryAdminAccount = "";
+        public string ActiveDirectoryAdminPassword = "";
+        public string ActiveDirectoryDomainName = "";
+        public string TimeOut = "";
     }
     [global::System.Serializable]
     public partial class CFelicaPrivate
     {
-        public string BinarySize { get; set; } = "";
-        public string LoadableDriverData { get; set; } = "";
+        public string BinarySize = "";
+        public string LoadableDriverData = "";
     }
     [global::System.Serializable]
     public partial class CIPAddressRangeListCollection : global::System.Collections.CollectionBase
@@ -215,20 +215,20 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CIPAddressRangeSettings
     {
-        public bool IsIPFilterAllow { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeListCollection IPAddressRangeList { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeListCollection();
+        public bool IsIPFilterAllow;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeListCollection IPAddressRangeList = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeListCollection();
     }
     [global::System.Serializable]
     public partial class CItemByAuthNo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData UserAuthData { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData UserAuthData = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData();
     }
     [global::System.Serializable]
     public partial class CPrintEasyAuthentication
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
-        public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting AlternativeServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CAlternativeServerSetting();
+        public bool IsEnable;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting ServerSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CServerSetting();
     }
     [global::System.Serializable]
     public partial class CScanCustomPattern
@@ -240,8 +240,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CSelectData
     {
-        public string ForCopy { get; set; } = "";
-        public string Scan { get; set; } = "";
+        public string ForCopy = "";
+        public string Scan = "";
     }
     [global::System.Serializable]
     public partial class CSimpleAuthenticateMode
@@ -250,14 +250,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CStrengthenAuthSetting
     {
-        public bool IsEnable { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CDomainSetting DomainSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CDomainSetting();
-        public string Enable { get; set; } = "";
+        public bool IsEnable;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CDomainSetting DomainSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CDomainSetting();
+        public string Enable = "";
     }
     [global::System.Serializable]
     public partial class CTempSaveAuthDataSetting
     {
-        public string TempSaveAuthData { get; set; } = "";
+        public string TempSaveAuthData = "";
     }
     [global::System.Serializable]
     public partial class CTrack
@@ -272,9 +272,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting TrackSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public bool ThreeWayFunctionSetting { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting TrackSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTrackSetting();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
+        public bool ThreeWayFunctionSetting;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTrackInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -286,8 +286,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackMode
     {
-        public string TrackType { get; set; } = "";
-        public bool IsWithUserAuthentication { get; set; }
+        public string TrackType = "";
+        public bool IsWithUserAuthentication;
     }
     [global::System.Serializable]
     public partial class CUser
@@ -296,7 +296,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserAndTrack
     {
-        public object ColorManage { get; set; }
+        public object ColorManage;
     }
     [global::System.Serializable]
     public partial class CUserCollection : global::System.Collections.CollectionBase
@@ -307,11 +307,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfo
     {
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting AuthUserSetting { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
-        public bool ThreeWayFunctionSetting { get; set; }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData UserAuthData { get; set; } = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData();
-        public bool IsLatinPass { get; set; }
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting AuthUserSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CAuthUserSetting();
+        public bool ThreeWayFunctionSetting;
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData UserAuthData = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.CUserAuthData();
+        public bool IsLatinPass;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserInfo)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
     [global::System.Serializable]
@@ -323,8 +323,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserReferGroup
     {
-        public bool IsEnable { get; set; }
-        public string ReferGroupNo { get; set; } = "";
+        public bool IsEnable;
+        public string ReferGroupNo = "";
     }
     [global::System.Serializable]
     public partial class CUserReferGroupCollection : global::System.Collections.CollectionBase
@@ -335,9 +335,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserReferLicenceGroup
     {
-        public string ReferGroupNo { get; set; } = "";
-        public object Enable { get; set; }
-        public bool IsEnable { get; set; }
+        public string ReferGroupNo = "";
+        public object Enable;
+        public bool IsEnable;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferLicenceGroup Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CUserReferLicenceGroup)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }
 }

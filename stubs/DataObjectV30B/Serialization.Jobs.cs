@@ -47,3 +47,47 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
     [XmlRoot("Fax")]
     public partial class CPermanentFax { }
 }
+
+// The authentication settings, users, tracks, groups, program keys, boxes and the internal web
+// server under the element names the device messages carry.
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
+{
+    [XmlRoot("AuthSetting")]
+    public partial class CAuthSetting { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
+{
+    [XmlRoot("AuthUserSetting")]
+    public partial class CAuthUserSetting { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent
+{
+    [XmlRoot("AuthDevice")]
+    public partial class CAuthDeviceSetting { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
+{
+    [XmlRoot("TrackSetting")]
+    public partial class CTrackSetting { }
+
+    [XmlRoot("GroupAbbr")]
+    public partial class CGroupAbbr { }
+
+    [XmlRoot("ProgramKey")]
+    public partial class CProgramKey { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Box
+{
+    [XmlRoot("BoxInfo")]
+    public partial class CBoxInfo { }
+}
+
+namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
+{
+    [XmlRoot("InternalWebServer")]
+    public partial class CInternalWebServer { }
+}

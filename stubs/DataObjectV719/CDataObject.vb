@@ -138,7 +138,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
     Public NotInheritable Class CDataObjectUtil
         Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
         Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE"}
-        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "MISMATCHING"}
+        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY"}
         Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
 
@@ -168,7 +168,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
 
         Public Shared Function HasFlag(ByVal item As Object, ByVal flags As String()) As Boolean
             Dim f As String = FlagOf(item)
-            Return f IsNot Nothing AndAlso Array.IndexOf(flags, f) >= 0
+            If f Is Nothing Then Return False
+            If Array.IndexOf(flags, f) >= 0 Then Return True
+            ' A flag known under several names (one value) has each of them.
+            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
+            If Not p.PropertyType.IsEnum Then Return False
+            Dim value As Object = p.GetValue(item, Nothing)
+            For Each name As String In [Enum].GetNames(p.PropertyType)
+                If [Enum].Parse(p.PropertyType, name).Equals(value) AndAlso Array.IndexOf(flags, name.ToUpperInvariant()) >= 0 Then Return True
+            Next
+            Return False
         End Function
 
         ''' <summary>True when the item or any data object or list under it has one of the flags.</summary>

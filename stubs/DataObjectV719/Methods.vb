@@ -67,6 +67,64 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             Return WhatIsMyMarketArea() = MarketAreaType.China
         End Function
 
+        Private Function ModelNameHas(ByVal part As String) As Boolean
+            Return If(ModelName, "").IndexOf(part, StringComparison.OrdinalIgnoreCase) >= 0
+        End Function
+
+        Public Function IsSparrowHDevice() As Boolean
+            Return ModelNameHas("SparrowH")
+        End Function
+
+        Public Function IsSparrow_1_2_SFP_Device() As Boolean
+            Return ModelNameHas("Sparrow") AndAlso ModelNameHas("SFP")
+        End Function
+
+        Public Function IsSparrow_MFP_Device() As Boolean
+            Return ModelNameHas("Sparrow") AndAlso ModelNameHas("MFP")
+        End Function
+
+        Public Function IsFalcon3Device() As Boolean
+            Return ModelNameHas("Falcon3")
+        End Function
+
+        Public Function IsFalconBK3Device() As Boolean
+            Return ModelNameHas("FalconBK3")
+        End Function
+
+        Public Function IsFalcon25And3Device() As Boolean
+            Return ModelNameHas("Falcon25") OrElse IsFalcon3Device()
+        End Function
+
+        Public Function IsSparrowDevice() As Boolean
+            Return ModelNameHas("Sparrow") AndAlso Not IsSparrowBKDevice()
+        End Function
+
+        Public Function IsSparrowBKDevice() As Boolean
+            Return ModelNameHas("SparrowBK")
+        End Function
+
+        ''' <summary>Outside Japan (the two-way market split), China included.</summary>
+        Public Function IsOthersMarketArea2() As Boolean
+            Return WhatIsMyMarketArea2() = MarketAreaType2.Abroad
+        End Function
+
+        Public Function IsOthersChinaMarketArea2() As Boolean
+            Return WhatIsMyMarketArea() = MarketAreaType.China
+        End Function
+
+        Public Function IsHeliosRENNEVO_Device() As Boolean
+            Return WhatIsMyMarketArea() = MarketAreaType.Japan
+        End Function
+
+        Public Function IsHeliosRENNEVO_Other_Device() As Boolean
+            Return WhatIsMyMarketArea() = MarketAreaType.Abroad
+        End Function
+
+        ''' <summary>Models whose name marks them as without IP fax (T.38).</summary>
+        Public Function IsHeliosRENNEVO_IPFaxT38_Unsupported_Device() As Boolean
+            Return ModelNameHas("NoT38")
+        End Function
+
         Public Function IsGeneric() As Boolean
             Return If(ModelName, "").IndexOf("Generic", StringComparison.OrdinalIgnoreCase) >= 0
         End Function
@@ -101,6 +159,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
     Partial Public Class CAbbr
         Public Function WhatIsMySendMode() As SendModeType
             Return CSendModeText.Parse(SendConfiguration.AddressInfo.SendMode)
+        End Function
+
+        ''' <summary>The model kind (colour or monochrome) the entry was made for; colour when it names none.</summary>
+        Public Function WhatIsMyTargetModel() As TargetModelType
+            Dim ret As TargetModelType
+            If [Enum].TryParse(If(TargetModel, ""), True, ret) Then Return ret
+            Return TargetModelType.ModelType_Color
         End Function
     End Class
 
@@ -146,16 +211,48 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
     End Class
 
-    Partial Public Class CWeeklyTimerSettingList
-        Public Function GetItemByWeek(ByVal week As String) As Parameter.CWeeklyTimerSetting
-            Return CType(FindOrAdd(GetType(Parameter.CWeeklyTimerSetting), "Week", week), Parameter.CWeeklyTimerSetting)
-        End Function
-    End Class
-
     Partial Public Class CLearningTimerList
         Public Function GetItemByWeek(ByVal week As String) As Device.Common.CLearningTimer
             Return CType(FindOrAdd(GetType(Device.Common.CLearningTimer), "Week", week), Device.Common.CLearningTimer)
         End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter
+    Partial Public Class CWeeklyTimerSettingCollection
+        Public Function GetItemByWeek(ByVal week As String) As CWeeklyTimerSetting
+            Return CType(FindOrAdd(GetType(CWeeklyTimerSetting), "Week", week), CWeeklyTimerSetting)
+        End Function
+    End Class
+
+    Partial Public Class CContentSetting
+        ''' <summary>This is the default entry: its number is the default's number.</summary>
+        Public Overloads Function IsDefault(ByVal defaultNo As String) As Boolean
+            Return String.Equals(ContentNo, defaultNo)
+        End Function
+    End Class
+
+    Partial Public Class CSubjectSetting
+        ''' <summary>This is the default entry: its number is the default's number.</summary>
+        Public Overloads Function IsDefault(ByVal defaultNo As String) As Boolean
+            Return String.Equals(SubjectNo, defaultNo)
+        End Function
+    End Class
+
+    Partial Public Class CFaxSenderInfo
+        ''' <summary>This is the default sender: its index is the default's index.</summary>
+        Public Overloads Function IsDefault(ByVal defaultNo As String) As Boolean
+            Return String.Equals(Index, defaultNo)
+        End Function
+    End Class
+
+    Partial Public Class CLowPower
+        ''' <summary>The low-power transition time as shown on screen: the stored minutes.</summary>
+        Public ReadOnly Property DispValue As String
+            Get
+                Return If(Value, "")
+            End Get
+        End Property
     End Class
 End Namespace
 
@@ -227,6 +324,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter
+    Partial Public Class CAddressRange
+        ''' <summary>The entry holds no address (neither start nor end).</summary>
+        Public Function IsEmptyPacketFilterData() As Boolean
+            Return String.IsNullOrEmpty(StartAddress) AndAlso String.IsNullOrEmpty(EndAddress)
+        End Function
+    End Class
+
     Partial Public Class CCommunityList
         Public Function GetItemByAccessRight(ByVal accessRight As String) As CCommunity
             Return CType(FindBy("AccessRight", accessRight), CCommunity)
@@ -247,6 +351,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Function GetItemByIndex(ByVal index As Object) As Device.AdminSetting.Network.Parameter.CAddressRange
             Return CType(FindOrAdd(GetType(Device.AdminSetting.Network.Parameter.CAddressRange), "Index", index), Device.AdminSetting.Network.Parameter.CAddressRange)
         End Function
+    End Class
+
+    Partial Public Class CEnumDefine
+        ''' <summary>The values a function-limit setting holds (compared and stored as text).</summary>
+        Public NotInheritable Class Status
+            Public Const All As String = "All"
+            Public Const BlackOnly As String = "BlackOnly"
+            Public Const Off As String = "Off"
+            Public Const [On] As String = "On"
+        End Class
     End Class
 End Namespace
 
@@ -335,6 +449,31 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+    Partial Public Class CServerGroupInfo
+        ''' <summary>This is the default server group: its index is the default's index.</summary>
+        Public Overloads Function IsDefault(ByVal defaultNo As String) As Boolean
+            Return String.Equals(Index, defaultNo)
+        End Function
+    End Class
+
+    Partial Public Class CAuthUserSetting
+        ''' <summary>The values a user's on/off function limit holds (compared and stored as text).</summary>
+        Public NotInheritable Class Status
+            Public Const [On] As String = "On"
+            Public Const Off As String = "Off"
+            Public Const FaxOnly As String = "FaxOnly"
+        End Class
+    End Class
+
+    Partial Public Class CAuthenticationServerInfo
+        ''' <summary>The kind of authentication server the entry's ServerType text names.</summary>
+        Public Function WhatIsMyServerType() As Device.Common.CEnumDefine.AuthServerType
+            Dim ret As Device.Common.CEnumDefine.AuthServerType
+            If [Enum].TryParse(If(ServerType, "").Replace("_", ""), True, ret) Then Return ret
+            Return Device.Common.CEnumDefine.AuthServerType.Ldap
+        End Function
+    End Class
+
     Friend Module CCounterText
         ''' <summary>The count of the counter of that type in a counter list, "0" when it has none.</summary>
         Function ValueOf(ByVal list As IList, ByVal counterType As String) As String
@@ -474,6 +613,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
     Partial Public Class CCopyCounterInfoList
         Public Function GetByType(ByVal counterType As ETotalCopyCounterType) As Long
             Return CCounterInfoText.CountOf(List, counterType)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
+    ' The counter area: the device's entries (AuthCapability.MaxEntry) are split between users and
+    ' departments. The users get AssignedAuthUser (when it is 1 .. the total, else all but one
+    ' entry), the departments get the rest.
+    Partial Public Class CAuthentication
+        Public Function GetUserMaxEntryCount() As Integer
+            Dim total As Integer = GetMaxEntryTotal()
+            Dim assigned As Integer
+            If Integer.TryParse(AuthSetting.AuthMode.AssignedAuthUser, assigned) AndAlso assigned >= 1 AndAlso assigned <= total Then
+                Return assigned
+            End If
+            Return Math.Max(total - 1, 0)
+        End Function
+
+        Public Function GetTrackMaxEntryCount() As Integer
+            Return GetMaxEntryTotal() - GetUserMaxEntryCount()
+        End Function
+
+        Private Function GetMaxEntryTotal() As Integer
+            Dim total As Integer
+            If Integer.TryParse(AuthCapability.MaxEntry, total) AndAlso total > 0 Then Return total
+            Return 0
         End Function
     End Class
 End Namespace

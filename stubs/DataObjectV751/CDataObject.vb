@@ -126,8 +126,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
             End Try
         End Function
 
-        ' Edit flags that say an item was left as the device has it.
-        Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
+        ' Edit flags that say an item was left as the device has it (UPDATE: how a local file marks every
+        ' item it holds, so that all of it is written again; not an edit of the user's).
+        Private Shared ReadOnly UnchangedFlags As String() = {"UPDATE", "NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
             "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "ENTRY_EMPTY", "EMPTY", "NULL", "AT_NONE",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
 

@@ -738,15 +738,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
-    ' How many users and departments the device can register.
+    ' How many users and departments the device can register: the device's total (AuthCapability.MaxEntry)
+    ' is shared between them; the users' share is AuthMode.AssignedAuthUser (when it is a number from 1
+    ' to the total, else all but one entry), the departments get the rest.
     Partial Public Class CAuthentication
-        Public Property UserMaxEntryCount As Integer = 1000
-        Public Property TrackMaxEntryCount As Integer = 1000
         Public Function GetUserMaxEntryCount() As Integer
-            Return UserMaxEntryCount
+            Dim total As Integer = GetMaxEntryTotal()
+            Dim assigned As Integer
+            If Integer.TryParse(AuthSetting.AuthMode.AssignedAuthUser, assigned) AndAlso assigned >= 1 AndAlso assigned <= total Then
+                Return assigned
+            End If
+            Return Math.Max(total - 1, 0)
         End Function
         Public Function GetTrackMaxEntryCount() As Integer
-            Return TrackMaxEntryCount
+            Return GetMaxEntryTotal() - GetUserMaxEntryCount()
+        End Function
+        Private Function GetMaxEntryTotal() As Integer
+            Dim total As Integer
+            If Integer.TryParse(AuthCapability.MaxEntry, total) AndAlso total > 0 Then
+                Return total
+            End If
+            Return 0
         End Function
     End Class
 End Namespace

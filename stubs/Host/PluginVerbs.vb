@@ -59,6 +59,7 @@ Namespace Host
                         Return 1
                     End If
                     Console.WriteLine("window: " & f.Text)
+                    StartAsAction(f, plugin)
                     Application.Run(f)
                     Return 0
                 Case "savelocalfile"
@@ -161,6 +162,29 @@ Namespace Host
             Return If(String.IsNullOrEmpty(v), defaultValue, v)
         End Function
 
+        ''' <summary>
+        ''' A window that is a host action (psda IAction, as 004's device window is) is driven the
+        ''' way the host drives its action windows: it is given the device (key = the device's
+        ''' address, its registration name) and its context (plugin, extension and action IDs),
+        ''' and is run (Execute) once it is shown.
+        ''' </summary>
+        Private Sub StartAsAction(ByVal f As Form, ByVal plugin As AbstractDevicePlugin)
+            Dim action As DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction = TryCast(f, DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction)
+            If action Is Nothing Then Return
+            Dim info As CDeviceManagementInfo = plugin.TargetDeviceManagementInfo
+            Dim device As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+            device.SetValue("Key", If(String.IsNullOrEmpty(info.HostAddress), info.MacAddress, info.HostAddress))
+            device.SetValue("RegistrationName", info.RegisterName)
+            action.SetTargetDevice(device)
+            Dim context As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+            Dim pluginId As String = plugin.GetType().Name
+            context.SetValue("pluginid", pluginId)
+            context.SetValue("extensionid", pluginId)
+            context.SetValue("actionid", "DeviceInfo")
+            action.Init(context, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+            AddHandler f.Shown, Sub() action.Execute(f)
+        End Sub
+
         ''' <summary>Loads the plugin assembly, finds its plugin class and gives it what the host gives a plugin.</summary>
         Public Function CreatePlugin(ByVal part As String, ByVal options As Dictionary(Of String, String)) As AbstractDevicePlugin
             Dim asm As Assembly = Assembly.Load(PluginAssemblies(part))
@@ -192,6 +216,13 @@ Namespace Host
                 info.IsLocalFileManagement = True
                 info.LocalFileName = localFile
             End If
+            ' The host keeps a device's super-restore state (a wizard's write that did not end)
+            ' between runs, in SuperRestoreInfo_<address>.txt in the data folder: the backup file.
+            Dim superRestoreFile As String = Path.Combine(dataFolder, "SuperRestoreInfo_" & info.HostAddress.Replace(":", "_") & ".txt")
+            If File.Exists(superRestoreFile) Then
+                info.SuperRestoreInfo.Enable = True
+                info.SuperRestoreInfo.FileName = File.ReadAllText(superRestoreFile).Trim()
+            End If
             plugin.TargetDeviceManagementInfo = info
             ' The host runs a plugin window's file imports with the file import library.
             plugin.FileImportHandler = Function(request As Object) As Object
@@ -199,7 +230,14 @@ Namespace Host
                                            controller.Execute(CType(request, DRADEVIO.bt.psa.v2.Library.FileImportLib.Data.CRequest))
                                            Return controller.Result
                                        End Function
-            AddHandler plugin.DeviceManagementChanged, Sub(s As Object, changed As CDeviceManagementInfo) Console.WriteLine("host: device management info changed (" & changed.HostAddress & ")")
+            AddHandler plugin.DeviceManagementChanged, Sub(s As Object, changed As CDeviceManagementInfo)
+                                                           Console.WriteLine("host: device management info changed (" & changed.HostAddress & ")")
+                                                           If changed.SuperRestoreInfo.Enable Then
+                                                               File.WriteAllText(superRestoreFile, changed.SuperRestoreInfo.FileName)
+                                                           ElseIf File.Exists(superRestoreFile) Then
+                                                               File.Delete(superRestoreFile)
+                                                           End If
+                                                       End Sub
             Return plugin
         End Function
 

@@ -9,6 +9,10 @@
 '   Host Sdk2Com getrootcert <address> [password]         background root-certificate read
 '   Host Sdk2Com writeconfig <address> <password> <file>  send a configuration file to the device
 '   Host Sdk2Com writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]   set the device clock (and time zone)
+'   Host Sdk2Com writerootcert <address> <password> <file.der> ...   add root certificates to the device
+'   Host Sdk2Com writesample <address> <password> <count>   write sample users, tracks and addresses (job 7's data) with the bulk-copy writer
+'   Host Sdk2Com bulkcopy <source> <target> [password]    bulk copy: load the source, confirm the target's destinations,
+'                                                         write the target, read the target back and look for the source's entries
 ' The device is the OpenAPISDK stand-in: its data lives under DRADEVIO_DEVICE_FOLDER (default
 ' "devices" beside Host.exe). The admin password of a new device is 12345678.
 Imports System.ComponentModel
@@ -20,7 +24,7 @@ Namespace Host
     Public Module Sdk2ComVerbs
         Public Function Run(args As String()) As Integer
             If args.Length = 0 Then
-                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | getrootcert <address> [password] | writeconfig <address> <password> <file> | maintain <address> <password> add|update|delete:<no>:<name>:<email> ... | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm]")
+                Console.WriteLine("usage: Host Sdk2Com samples [count] | getaddress|getauth|vlan|getdatetime <address> [password] | getrootcert <address> [password] | writeconfig <address> <password> <file> | maintain <address> <password> add|update|delete:<no>:<name>:<email> ... | writedatetime <address> <password> <yyyy-MM-ddTHH:mm> [+hh:mm] | writerootcert <address> <password> <file.der> ... | writesample <address> <password> <count> | bulkcopy <source> <target> [password]")
                 Return 2
             End If
             Dim logFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "sdk2com-log")
@@ -38,12 +42,14 @@ Namespace Host
                 Console.WriteLine("a device address is needed")
                 Return 2
             End If
+            If args(0) = "bulkcopy" AndAlso args.Length > 2 Then Return BulkCopy(logFolder, args(1), args(2), If(args.Length > 3, args(3), "12345678"))
+            If args(0) = "writesample" AndAlso args.Length > 3 Then Return WriteSample(logFolder, args(1), args(2), CInt(args(3)))
             Dim job As CAbstractMfpAccess
             Select Case args(0)
                 Case "getaddress"
                     job = New CGetAddress(logFolder, CDevice.VLANCase.None)
                 Case "getauth"
-                    job = New CGetAuthentication(logFolder, CDevice.VLANCase.None)
+                    job = New CGetAuthentication(logFolder, CDevice.VLANCase.BulkMaintenance)
                 Case "vlan"
                     job = New CDeviceVLANSupportConfirm(logFolder)
                 Case "getdatetime"
@@ -60,6 +66,15 @@ Namespace Host
                     Next
                 Case "getrootcert"
                     job = New CGetRootCertificateSetting(New BackgroundWorker(), logFolder)
+                Case "writerootcert"
+                    job = New CWriteRootCertificateSetting(New BackgroundWorker(), logFolder)
+                    For Each file As String In args.Skip(3)
+                        Dim cert As New Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo()
+                        cert.CertType = "Root"
+                        cert.CertRawData = IO.File.ReadAllBytes(file)
+                        cert.EditFlag = CType([Enum].Parse(GetType(Device.Common.CEnumDefine.EEditFlag), "Add"), Device.Common.CEnumDefine.EEditFlag)
+                        job.TargetDevice.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Add(cert)
+                    Next
                 Case "writeconfig"
                     ' The library stages the file in the program's data folder, which the installer makes.
                     IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DRADEVIO", "PSDA", "Systemdata", "data"))
@@ -77,9 +92,7 @@ Namespace Host
                     Console.WriteLine("unknown verb: " & args(0))
                     Return 2
             End Select
-            job.HostAddress = args(1)
-            job.AdminPassword = If(args.Length > 2, args(2), "12345678")
-            job.TargetDevice.HostAddress = args(1)
+            Prepare(job, args(1), If(args.Length > 2, args(2), "12345678"))
             job.Execute()
             Console.WriteLine("{0} on {1}: {2}", args(0), args(1), If(job.Result, "done", "failed at " & job.LastErrorApi))
             If job.Fault IsNot Nothing AndAlso job.Fault.detail IsNot Nothing Then
@@ -88,6 +101,12 @@ Namespace Host
             If args(0) = "getaddress" Then
                 For Each a As Device.Address.CAbbr In job.TargetDevice.DeviceDataB02.Address.AbbrCollection
                     Console.WriteLine("abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+                Next
+            End If
+            If args(0) = "getauth" AndAlso job.Result Then PrintAuthentication(job.TargetDevice.DeviceDataB02)
+            If args(0) = "getrootcert" Then
+                For Each c As Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo In job.TargetDevice.DeviceDataB02.DeviceAdminSetting.ExternalCertificateInfoList
+                    Console.WriteLine("certificate {0} {1} {2} valid {3}-{4}-{5} to {6}-{7}-{8}", c.CertId, c.CertType, c.Subject, c.ValidStart.Year, c.ValidStart.Month, c.ValidStart.Day, c.ValidEnd.Year, c.ValidEnd.Month, c.ValidEnd.Day)
                 Next
             End If
             If args(0) = "vlan" Then
@@ -99,6 +118,111 @@ Namespace Host
             End If
             Console.WriteLine("log: " & job.LogFileName)
             Return If(job.Result, 0, 1)
+        End Function
+
+        Private Function Prepare(Of T As CAbstractMfpAccess)(job As T, address As String, password As String) As T
+            job.HostAddress = address
+            job.AdminPassword = password
+            job.TargetDevice.HostAddress = address
+            ' The host hands every job its application options.
+            job.AppOption = DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption.CreateInstance(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DRADEVIO", "PSDA", "Systemdata", "AppOption.xml"))
+            Return job
+        End Function
+
+        Private Function Report(name As String, job As CAbstractMfpAccess) As Boolean
+            Console.WriteLine("{0} on {1}: {2}", name, job.HostAddress, If(job.Result, "done", "failed at " & job.LastErrorApi))
+            If Not job.Result AndAlso job.Fault IsNot Nothing AndAlso job.Fault.detail IsNot Nothing Then
+                Console.WriteLine("device answer: {0} {1}", job.Fault.detail.Result.ResultInfo, job.Fault.detail.Result.ErrorDetails)
+            End If
+            Return job.Result
+        End Function
+
+        Private Sub PrintAuthentication(data As Device.CDeviceData)
+            Dim auth = data.Authentication
+            Console.WriteLine("auth type {0}, track type {1}", auth.AuthSetting.AuthMode.AuthType, auth.AuthSetting.TrackMode.TrackType)
+            For Each u As Device.UserAuth.CUserInfo In auth.UserCollection
+                Console.WriteLine("user {0} {1} {2}", u.AuthUserSetting.AuthNo, u.AuthUserSetting.UserName, u.AuthUserSetting.Address)
+            Next
+            For Each t As Device.UserAuth.CTrackInfo In auth.TrackCollection
+                Console.WriteLine("track {0} {1}", t.TrackSetting.TrackID, t.TrackSetting.TrackName)
+            Next
+        End Sub
+
+        ''' <summary>Writes the sample data for templates to a device the way a bulk copy writes a loaded source.</summary>
+        Private Function WriteSample(logFolder As String, address As String, password As String, count As Integer) As Integer
+            Dim confirm = Prepare(New CBulkCopyDestinationConfirm(logFolder, True, True, CDevice.VLANCase.BulkCopy, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo()), address, password)
+            confirm.Execute()
+            If Not Report("confirm", confirm) Then Return 1
+            Dim source As New CDevice()
+            source.HostAddress = address
+            source.SysObjectId = confirm.TargetDevice.SysObjectId
+            source.DeviceDataB02 = New Device.CDeviceData()
+            source.DeviceDataB02.Authentication.AuthSetting = CMakeSampleAuthentication.GetAuthSetting()
+            For i As Integer = 0 To count - 1
+                source.DeviceDataB02.Authentication.UserCollection.Add(CMakeSampleAuthentication.GetUserInfo(i))
+                source.DeviceDataB02.Authentication.TrackCollection.Add(CMakeSampleAuthentication.GetTrackInfo(i))
+                source.DeviceDataB02.Address.AbbrCollection.Add(CMakeSampleAbbr.GetAbbr(i))
+            Next
+            Return Write(logFolder, source, confirm.TargetDevice, password)
+        End Function
+
+        Private Function Write(logFolder As String, source As CDevice, target As CDevice, password As String) As Integer
+            Dim job = Prepare(New CBulkCopyWrite(source, logFolder, True, True, False, False, CDevice.VLANCase.kCaseSave), target.HostAddress, password)
+            job.TargetDevice = target
+            ' The loaded source's data is what the target gets; the host marks every entry to be written as it is
+            ' (the flag the writer counts, sends and packages: NONE, Update and NON are one value).
+            target.DeviceData = source.DeviceDataB02
+            Dim update = CType([Enum].Parse(GetType(Device.Common.CEnumDefine.EEditFlag), "Update"), Device.Common.CEnumDefine.EEditFlag)
+            For Each u As Device.UserAuth.CUserInfo In target.DeviceData.Authentication.UserCollection
+                u.EditFlag = update
+            Next
+            For Each t As Device.UserAuth.CTrackInfo In target.DeviceData.Authentication.TrackCollection
+                t.EditFlag = update
+            Next
+            For Each a As Device.Address.CAbbr In target.DeviceData.Address.AbbrCollection
+                a.EditFlag = update
+            Next
+            For Each g As Device.Address.CGroupAbbr In target.DeviceData.Address.GroupAbbrCollection
+                g.EditFlag = update
+            Next
+            For Each k As Device.Address.CProgramKey In target.DeviceData.Address.ProgramKeyCollection
+                k.EditFlag = update
+            Next
+            job.Execute()
+            Console.WriteLine("log: " & job.LogFileName)
+            Return If(Report("write", job), 0, 1)
+        End Function
+
+        ''' <summary>Bulk copy from one device to another, then the target read back.</summary>
+        Private Function BulkCopy(logFolder As String, sourceAddress As String, targetAddress As String, password As String) As Integer
+            Dim load = Prepare(New CBulkCopyLoad(Nothing, logFolder, True, True, False, False), sourceAddress, password)
+            load.Execute()
+            If Not Report("load", load) Then Return 1
+            PrintAuthentication(load.TargetDevice.DeviceDataB02)
+            Dim userNames = load.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Select(Function(x) x.AuthUserSetting.UserName).ToList()
+            Dim abbrNames = load.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Select(Function(x) x.Name).ToList()
+            Dim confirm = Prepare(New CBulkCopyDestinationConfirm(logFolder, True, True, CDevice.VLANCase.BulkCopy, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo()), targetAddress, password)
+            confirm.Execute()
+            If Not Report("confirm", confirm) Then Return 1
+            If Write(logFolder, load.TargetDevice, confirm.TargetDevice, password) <> 0 Then Return 1
+            Dim readAuth = Prepare(New CGetAuthentication(logFolder, CDevice.VLANCase.BulkMaintenance), targetAddress, password)
+            readAuth.Execute()
+            Dim readAddress = Prepare(New CGetAddress(logFolder, CDevice.VLANCase.None), targetAddress, password)
+            readAddress.Execute()
+            If Not Report("read back users", readAuth) Or Not Report("read back addresses", readAddress) Then Return 1
+            PrintAuthentication(readAuth.TargetDevice.DeviceDataB02)
+            Dim missing As Integer = 0
+            For Each n As String In userNames
+                If Not readAuth.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Any(Function(x) x.AuthUserSetting.UserName = n) Then missing += 1
+            Next
+            For Each a As Device.Address.CAbbr In readAddress.TargetDevice.DeviceDataB02.Address.AbbrCollection
+                Console.WriteLine("abbr {0} {1}", a.AbbrNo, a.Name)
+            Next
+            For Each n As String In abbrNames
+                If Not readAddress.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Any(Function(x) x.Name = n) Then missing += 1
+            Next
+            Console.WriteLine("source entries missing on the target: {0}", missing)
+            Return If(missing = 0, 0, 1)
         End Function
     End Module
 End Namespace

@@ -505,7 +505,8 @@ Namespace Data
         Public Property UserRequestItems As New CUserRequestItems
         Public Property TrackRequestItems As New CTrackRequestItems
         Public Property ImportData As New CImportData
-        Public Property VersionKey As String = ""
+        ''' <summary>The data version's key of the device the entries are for (the plugin hands its CDevice.Key).</summary>
+        Public Property VersionKey As Object = ""
         Public Property IsPKIMode As Boolean
         ''' <summary>Card imports: the card type the card IDs are for, and whether card IDs are read.</summary>
         Public Property CardType As Constant.Fixed.ECardType
@@ -526,7 +527,11 @@ Namespace Data
         Public Property Status As Constant.Fixed.EStatus
         Public Property LimitListSelect As Constant.Fixed.ELimitListSelect
         Public Property FileClass As Constant.Fixed.EFileClass
+#If FILE_IMPORT_V2 Then
+        Public Property DataObject As DRADEVIO.bt.psa.v2.DataObject.CDevice
+#Else
         Public Property DataObject As Object
+#End If
         Public Property DeviceData As New Info.Parameter.CDeviceData
 
         Public Function ContainsDevice(ByVal key As Object) As Boolean
@@ -539,7 +544,7 @@ Namespace Data
             Return d
         End Function
 
-        Public Sub AddDevice(ByVal device As V719.CDevice)
+        Public Sub AddDevice(ByVal device As DRADEVIO.bt.psa.v2.DataObject.IDevice)
             m_Devices(Convert.ToString(device.Key())) = device
         End Sub
 
@@ -663,13 +668,13 @@ End Namespace
             Return True
         End Function
 
-        Public Sub Execute(ByVal _Request As Data.CRequest)
+        Public Function Execute(ByVal _Request As Data.CRequest) As Data.CResult
             Request = _Request
-            Execute()
-        End Sub
+            Return Execute()
+        End Function
 
-        ''' <summary>Runs the import; Result.Status tells success, cancel or failure.</summary>
-        Public Sub Execute()
+        ''' <summary>Runs the import and returns its Result; Result.Status tells success, cancel or failure.</summary>
+        Public Function Execute() As Data.CResult
             Result = New Data.CResult
             Dim fixedStatus As Type = GetType(Constant.Fixed.EStatus)
             Try
@@ -680,10 +685,17 @@ End Namespace
 #End If
                 If device Is Nothing Then
                     Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Cancel", "yCancel", "Canceld", "CanceldFileLoad", "ESTATUS_CANCEL"), Constant.Fixed.EStatus)
-                    Return
+                    Return Result
                 End If
                 device.DeviceDataB02 = device.DeviceData.Copy()
+#If FILE_IMPORT_V2 Then
+                ' This library hands its entries over in the V20 format (its own data version).
+                Dim deviceV20 As DRADEVIO.bt.psa.v2.DataObject.CDevice = CType(DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.V719toV20.CConvertDevice.DeviceToV20(device), DRADEVIO.bt.psa.v2.DataObject.CDevice)
+                Result.DataObject = deviceV20
+                Result.AddDevice(deviceV20)
+#Else
                 Result.DataObject = device
+#End If
                 Result.AddDevice(device)
                 Result.DeviceData = m_Rows
                 Dim selectRow As Boolean = Request.ImportLimitSetting.Limit.ToString().IndexOf("select", StringComparison.OrdinalIgnoreCase) >= 0
@@ -694,7 +706,8 @@ End Namespace
             Catch ex As FormatException
                 Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "FileFormatError", "Failed", "Failure", "yError", "ESTATUS_FAILED"), Constant.Fixed.EStatus)
             End Try
-        End Sub
+            Return Result
+        End Function
 
         ''' <summary>How many entries the request's limit lets in.</summary>
         Private Function RowLimit() As Integer

@@ -23,7 +23,9 @@ namespace DRADEVIO.OpenAPISDK.Device
         /// <summary>The device's local time now.</summary>
         public DateTime Clock()
         {
-            return DateTime.UtcNow.AddMinutes(ZoneMinutes() + Num(GetSetting("ClockOffsetMinutes")));
+            double offset;
+            double.TryParse(GetSetting("ClockOffsetMinutes"), NumberStyles.Float, CultureInfo.InvariantCulture, out offset);
+            return DateTime.UtcNow.AddMinutes(ZoneMinutes() + offset);
         }
 
         /// <summary>The DateTime element a read answers.</summary>
@@ -54,7 +56,8 @@ namespace DRADEVIO.OpenAPISDK.Device
             {
                 DateTime given = new DateTime(Num(Child(dt, "Year")), Num(Child(dt, "Month")), Num(Child(dt, "Day")), Num(Child(dt, "Hour")), Num(Child(dt, "Minute")), 0);
                 DateTime zoneNow = DateTime.UtcNow.AddMinutes(ZoneMinutes());
-                SetSetting("ClockOffsetMinutes", ((int)Math.Round((given - zoneNow).TotalMinutes)).ToString(CultureInfo.InvariantCulture));
+                // Kept to the second, so the clock reads the given minute right after the write.
+                SetSetting("ClockOffsetMinutes", (given - zoneNow).TotalMinutes.ToString("R", CultureInfo.InvariantCulture));
             }
             XmlNode summer = req.SelectSingleNode("//*[local-name()='DateTime']/*[local-name()='SummerTime']");
             if (summer != null && Child(summer, "Enable") != "")

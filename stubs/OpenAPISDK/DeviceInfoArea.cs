@@ -27,6 +27,10 @@ namespace DRADEVIO.OpenAPISDK.Device
             { "DevicePermanentSetting-Tsi", new KeyValuePair<string, string[]>("TsiConfiguration", new string[0]) },
             { "DevicePermanentSetting-Fax", new KeyValuePair<string, string[]>("Fax", new string[0]) },
             { "DevicePermanentSetting-NetworkFax", new KeyValuePair<string, string[]>("", new string[0]) },
+            { "DeviceInfoDetail-System", new KeyValuePair<string, string[]>("System", new[] { "ProductName", "Oem", "ExternalIfMode" }) },
+            { "DeviceInfoDetail-Sensor", new KeyValuePair<string, string[]>("Sensor", new[] { "ColorSpace" }) },
+            { "DevicePermanentSetting-System", new KeyValuePair<string, string[]>("System", new[] { "KeyMode" }) },
+            { "LogStatus", new KeyValuePair<string, string[]>("LogStatus", new[] { "AuditLog" }) },
         };
 
         /// <summary>The reply content of a setting area listed in SettingAreas, or null for another area.</summary>

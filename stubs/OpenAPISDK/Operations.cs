@@ -28,6 +28,11 @@ namespace DRADEVIO.OpenAPISDK.Device
             {
                 return Login(req, ns);
             }
+            // What the device can authenticate is told without a login.
+            if (operation == "AppReqGetAuthCapability")
+            {
+                return Ack(operation, ns, AuthCapabilityXml());
+            }
             // Every other operation needs the key of the current login.
             string authKey = Text(req, "AuthKey");
             if (string.IsNullOrEmpty(authKey) || Array.IndexOf(GetSetting("AuthKey").Split(' '), authKey) < 0)
@@ -61,7 +66,19 @@ namespace DRADEVIO.OpenAPISDK.Device
                     return GetAbbr(req, ns, operation);
                 case "AppReqDeleteAbbr":
                     return DeleteAbbr(req, ns, operation);
+                case "AppReqSetExternalCertificate":
+                    return SetExternalCertificate(req, ns, operation, attachFile);
+                case "AppReqDeleteExternalCertificate":
+                    return DeleteExternalCertificate(req, ns, operation);
+                case "AppReqGetExternalCertificateInfo":
+                    return GetExternalCertificateInfo(req, ns, operation);
                 default:
+                    string verb;
+                    CEntryList list = EntryListOf(operation, out verb);
+                    if (list != null)
+                    {
+                        return EntryListOperation(list, verb, req, ns, operation);
+                    }
                     if (operation.StartsWith("AppReqSet") || operation.StartsWith("AppReqGet"))
                     {
                         return Setting(req, ns, operation);
@@ -102,6 +119,9 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             if (key == "DevicePermanentSetting-DateTime") return Ack(operation, ns, DateTimeGet());
             if (key == "DeviceInfo-SupportFunction") return Ack(operation, ns, SupportFunctionXml());
+            if (key == "SupportMessage") return Ack(operation, ns, SupportMessageXml());
+            if (key == "DevicePermanentSetting-Authentication" && !File.Exists(file)) return Ack(operation, ns, DefaultAuthSettingXml());
+            if (key == "DevicePermanentSetting-AuthDevice" && !File.Exists(file)) return Ack(operation, ns, DefaultAuthDeviceXml());
             if (key == "DeviceInfo-Option") return Ack(operation, ns, OptionXml());
             if (key == "DeviceInfoDetail-VLAN" && !File.Exists(file))
             {
@@ -182,8 +202,8 @@ namespace DRADEVIO.OpenAPISDK.Device
 
         /// <summary>
         /// Keeps the package data (the attached CSV) under its request item; a write needs the
-        /// device lock when the device is locked. The asynchronous form reports its result to the
-        /// registered DevRptSetPackageDataResult handler.
+        /// device lock when the device is locked. The asynchronous form is taken into the device's
+        /// lists at its start request and reports through the registered callbacks (PackageArea).
         /// </summary>
         private string SetPackageData(XmlDocument req, string ns, string operation, string attachFile)
         {
@@ -196,6 +216,10 @@ namespace DRADEVIO.OpenAPISDK.Device
             {
                 return Fault(ns, operation, "InvalidParameter", "RequestItem and the package file are required");
             }
+            if (operation == "AppReqSetPackageData")
+            {
+                return SetPackageDataAsync(req, ns, operation, item, attachFile);
+            }
             string op = Text(req, "Operation") ?? "Add";
             string target = PackageFile(item);
             if (op == "Delete")
@@ -205,13 +229,6 @@ namespace DRADEVIO.OpenAPISDK.Device
             else
             {
                 File.Copy(attachFile, target, true);
-            }
-            if (operation == "AppReqSetPackageData")
-            {
-                XmlDocument rpt = new XmlDocument();
-                rpt.LoadXml("<DevRptSetPackageDataResult><RequestItem>" + Escape(item) + "</RequestItem><FileID>" + Escape(Text(req, "FileID"))
-                    + "</FileID><ResultInfo><Result>Success</Result></ResultInfo></DevRptSetPackageDataResult>");
-                CReportHub.Raise("DevRptSetPackageDataResult", Address, rpt.DocumentElement);
             }
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }

@@ -109,6 +109,20 @@ namespace DRADEVIO.OpenAPISDK.Device
             { "Option.HddInstalled", "true" },
             { "Option.CardAuthenticationDevice", "None" },
             { "Option.BiometricAuthenticationDevice", "None" },
+            { "ApiList", DefaultApiList },
+            { "System.ProductName", "MFP" },
+            { "System.Oem", "false" },
+            { "System.ExternalIfMode", "Off" },
+            { "System.KeyMode", "Standard" },
+            { "Sensor.ColorSpace", "Color" },
+            { "LogStatus.AuditLog", "Normal" },
+            { "Auth.MaxEntry", "1000" },
+            { "Auth.MaxEntryNW2", "1000" },
+            { "Auth.AuthType", "None" },
+            { "Auth.TrackType", "None" },
+            { "Auth.SimpleAuthenticateMode", "Local" },
+            { "Auth.FunctionLimit", "On" },
+            { "Auth.DeviceAuthMethod", "None" },
         };
 
         public string GetSetting(string name)

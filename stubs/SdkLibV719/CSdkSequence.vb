@@ -15,10 +15,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
         Event PauseProgress(ByVal onOff As Boolean)
         Event TaskEnd()
         Property DeviceManagementInfo As CDeviceManagementInfo
-        ReadOnly Property Device As CDevice
+        Property Device As CDevice
         ReadOnly Property ExecuteResult As Boolean
         ReadOnly Property LogFileName As String
         ReadOnly Property LastErrorInfo As CSdkSequence.ESDKLIBERROR
+        ReadOnly Property LastOpenAPIErrorDetail As String
         ''' <summary>1: a wizard's write also removes the users' boxes.</summary>
         Property BoxDeleteOption As Integer
         Sub Execute()
@@ -83,10 +84,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             End Set
         End Property
 
-        Public ReadOnly Property Device As CDevice Implements IComExecutable.Device
+        ''' <summary>The data the sequence works on; a sequence made without it (super restore) is handed it here.</summary>
+        Public Property Device As CDevice Implements IComExecutable.Device
             Get
                 Return m_Device
             End Get
+            Set(ByVal value As CDevice)
+                m_Device = value
+            End Set
         End Property
 
         Public ReadOnly Property ExecuteResult As Boolean Implements IComExecutable.ExecuteResult
@@ -113,7 +118,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             End Get
         End Property
 
-        Public ReadOnly Property LastOpenAPIErrorDetail As String
+        Public ReadOnly Property LastOpenAPIErrorDetail As String Implements IComExecutable.LastOpenAPIErrorDetail
             Get
                 Return m_LastOpenAPIErrorDetail
             End Get

@@ -3,7 +3,9 @@
 ' of the plugin's wizards. Each comes in two forms: *Sequence writes to the stand-in device
 ' (CDeviceStore) and reads it back; *WriteLocal applies the same change to the data of a device
 ' kept in a local file, as if the device had taken it (the base copies B01/B02 take the new values),
-' and the wizard then saves that data to its file.
+' and the wizard then saves that data to its file. While a wizard writes to the device, the device's
+' data before the write is kept as a super-restore backup (named by the management info's
+' SuperRestoreInfo) until the write has ended.
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.DataObjectV719
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device
@@ -41,14 +43,52 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             End If
             If Not Login() Then Return False
             Dim stored As CDevice = CDeviceStore.Load(Host())
+            Dim backupFile As String = SaveBackup(stored)
             RaiseNextProgress(30)
             Apply(m_Device, stored)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = m_Device.SysObjectId
             CDeviceStore.Save(Host(), stored)
+            ClearBackup(backupFile)
             RaiseNextProgress(70)
             Log("written " & Host())
             Return ReadDevice()
         End Function
+
+        ''' <summary>The kind of backup the wizard leaves while it writes (Normal: none).</summary>
+        Protected Overridable ReadOnly Property BackupKind As BackupV719.CBackupConst.EFunctionType
+            Get
+                Return BackupV719.CBackupConst.EFunctionType.Normal
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Before a wizard writes, the device's data is saved (encrypted with the crypto key) to
+        ''' SuperRestore_&lt;address&gt;.bin in the data folder, and the management info's
+        ''' SuperRestoreInfo names it: a write that does not end leaves it for the super restore
+        ''' at the next first load. "" when the wizard leaves none.
+        ''' </summary>
+        Private Function SaveBackup(ByVal stored As CDevice) As String
+            If BackupKind = BackupV719.CBackupConst.EFunctionType.Normal OrElse m_DeviceManagementInfo Is Nothing Then Return ""
+            Dim file As String = IO.Path.Combine(If(m_DataFolderPath, ""), "SuperRestore_" & Host().Replace(":", "_") & ".bin")
+            Dim container As BackupV719.CCommonBackupContainer = BackupV719.CBackupDataFactory.CreateBackupContainer(Nothing, stored)
+            container.FileHeader.FunctionType = BackupKind
+            If Not BackupV719.CBackupDataFactory.SaveWithCryptoTo(container, file, m_CryptoKey) Then Return ""
+            m_DeviceManagementInfo.SuperRestoreInfo.Enable = True
+            m_DeviceManagementInfo.SuperRestoreInfo.FileName = file
+            Log("backup " & file)
+            Return file
+        End Function
+
+        ''' <summary>The write has ended: the backup is no longer needed.</summary>
+        Private Sub ClearBackup(ByVal file As String)
+            If file = "" Then Return
+            Try
+                IO.File.Delete(file)
+            Catch
+            End Try
+            m_DeviceManagementInfo.SuperRestoreInfo.Enable = False
+            m_DeviceManagementInfo.SuperRestoreInfo.FileName = ""
+        End Sub
 
         ''' <summary>The data set a wizard edits: the VLAN one when it works on the VLAN side.</summary>
         Protected Shared Function DataOf(ByVal dev As CDevice, ByVal vlan As Boolean) As CDeviceData
@@ -75,6 +115,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
     ''' with or without their counters, reference licences and authentication-device data.</summary>
     Public Class CAuthRestoreWriteSequence
         Inherits CWizardWriteSequence
+
+        Protected Overrides ReadOnly Property BackupKind As BackupV719.CBackupConst.EFunctionType
+            Get
+                Return BackupV719.CBackupConst.EFunctionType.AuthRestore
+            End Get
+        End Property
 
         Private m_RestoreCounter As Boolean
         Private m_RestoreReferLicence As Boolean
@@ -134,6 +180,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
     Public Class CChangeAuthModeWriteSequence
         Inherits CWizardWriteSequence
 
+        Protected Overrides ReadOnly Property BackupKind As BackupV719.CBackupConst.EFunctionType
+            Get
+                Return BackupV719.CBackupConst.EFunctionType.ChangeMode
+            End Get
+        End Property
+
         Private m_VLAN As Boolean
 
         Public Sub New(ByVal _Device As CDevice, ByVal _LogFolderPath As String, ByVal _DataFolderPath As String, ByVal _CryptoKey As String, ByVal _IsVLAN As Boolean)
@@ -170,6 +222,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
     ''' <summary>Change of counter area: the users and departments with the counters the wizard set.</summary>
     Public Class CChangeCounterWriteSequence
         Inherits CWizardWriteSequence
+
+        Protected Overrides ReadOnly Property BackupKind As BackupV719.CBackupConst.EFunctionType
+            Get
+                Return BackupV719.CBackupConst.EFunctionType.ChangeCounter
+            End Get
+        End Property
 
         Public Sub New(ByVal _Device As CDevice, ByVal _LogFolderPath As String, ByVal _DataFolderPath As String, ByVal _CryptoKey As String)
             Me.New(_Device, _LogFolderPath, _DataFolderPath, _CryptoKey, False)

@@ -238,6 +238,28 @@ Public Class DefineExecuteTests
         Assert.Equal(Fixed.ERR_STATUS.Numeric, Validater.ErrorStatus)
     End Sub
 
+    <Fact>
+    Public Sub PrintEasyServerChecksSslPortOnlyWithSslAndTheLdapUser()
+        Validater.InitAuth_PrintEasyAuthentication()
+        Dim objPrintEasy As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication
+        objPrintEasy.ServerSetting.TimeOut = "30"
+        objPrintEasy.ServerSetting.ServerAddress = "ldap.example.com"
+        objPrintEasy.ServerSetting.PortNo = "389"
+        objPrintEasy.ServerSetting.SslPortNo = "0"
+        objPrintEasy.ServerSetting.IsSslOn = False
+        Assert.True(Validater.Executes(objPrintEasy))
+
+        ' The SSL port is checked once SSL is on.
+        objPrintEasy.ServerSetting.IsSslOn = True
+        Assert.False(Validater.Executes(objPrintEasy))
+        Assert.Equal(Fixed.AUTH_SETTING.AuthMode_PrintEasyAuthenticationServerSetting_SslPortNo, Validater.ErrorItem_AUTH_SETTING)
+
+        objPrintEasy.ServerSetting.SslPortNo = "636"
+        objPrintEasy.ServerSetting.LdapUser.DomainName = New String("d"c, 65)
+        Assert.False(Validater.Executes(objPrintEasy))
+        Assert.Equal(Fixed.AUTH_SETTING.AuthMode_PrintEasyAuthenticationServerSetting_LdapUser_DomainName, Validater.ErrorItem_AUTH_SETTING)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

@@ -56,6 +56,18 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void TheReflectionCopyCarriesANewerVersionsPropertiesIntoTheV30BFieldsNestedObjectsIncluded()
+        {
+            var source = new V711.Device.UserAuth.CAuthSetting();
+            source.TrackMode.TrackType = "Department";
+            object target = new DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting();
+
+            CTransferByReflection.Transfer(source, ref target, CTransferByReflection.CopyMethod.PropToField);
+
+            Assert.Equal("Department", ((DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)target).TrackMode.TrackType);
+        }
+
+        [Fact]
         public void AProgramKeyIsAFaxKeyWhenItsSpeedDialOrGroupIsAFaxEntry()
         {
             var faxAbbrs = new StringCollection { "7" };

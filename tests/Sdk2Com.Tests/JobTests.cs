@@ -4,6 +4,9 @@ using System.Linq;
 using DRADEVIO.bt.psa.v3.DataObjectV30B;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common;
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
+using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
+using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Data;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence;
@@ -15,12 +18,90 @@ namespace Sdk2Com.Tests
     [Collection("device")]
     public class JobTests
     {
-        private static T Prepare<T>(T job) where T : CAbstractMfpAccess
+        private static T Prepare<T>(T job, string address = "127.0.0.1") where T : CAbstractMfpAccess
         {
-            job.HostAddress = "127.0.0.1";
+            job.HostAddress = address;
             job.AdminPassword = "12345678";
-            job.TargetDevice.HostAddress = "127.0.0.1";
+            job.TargetDevice.HostAddress = address;
+            job.AppOption = new CAppOption();
             return job;
+        }
+
+        /// <summary>Writes data to a device as the host does after a load: the target's current state confirmed, every entry marked for writing.</summary>
+        private static void Write(string logFolder, string address, CDevice source)
+        {
+            var info = new CDeviceManagementInfo();
+            var confirm = Prepare(new CBulkCopyDestinationConfirm(logFolder, true, true, CDevice.VLANCase.BulkCopy, ref info), address);
+            confirm.Execute();
+            Assert.True(confirm.Result, confirm.LastErrorApi);
+            var write = Prepare(new CBulkCopyWrite(source, logFolder, true, true, false, false, CDevice.VLANCase.kCaseSave), address);
+            write.TargetDevice = confirm.TargetDevice;
+            write.TargetDevice.DeviceData = source.DeviceDataB02;
+            foreach (CUserInfo u in source.DeviceDataB02.Authentication.UserCollection) u.EditFlag = CEnumDefine.EEditFlag.Update;
+            foreach (CTrackInfo t in source.DeviceDataB02.Authentication.TrackCollection) t.EditFlag = CEnumDefine.EEditFlag.Update;
+            foreach (CAbbr a in source.DeviceDataB02.Address.AbbrCollection) a.EditFlag = CEnumDefine.EEditFlag.Update;
+            write.Execute();
+            Assert.True(write.Result, write.LastErrorApi);
+        }
+
+        /// <summary>The sample users, tracks and addresses written to the device.</summary>
+        private static void WriteSamples(string logFolder, string address, int count)
+        {
+            var source = new CDevice();
+            source.DeviceDataB02.Authentication.AuthSetting = CMakeSampleAuthentication.GetAuthSetting();
+            for (int i = 0; i < count; i++)
+            {
+                source.DeviceDataB02.Authentication.UserCollection.Add(CMakeSampleAuthentication.GetUserInfo(i));
+                source.DeviceDataB02.Authentication.TrackCollection.Add(CMakeSampleAuthentication.GetTrackInfo(i));
+                source.DeviceDataB02.Address.AbbrCollection.Add(CMakeSampleAbbr.GetAbbr(i));
+            }
+            Write(logFolder, address, source);
+        }
+
+        [Fact]
+        public void TheAuthenticationReadFindsTheUsersTracksAndSettingsWritten()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                WriteSamples(dev.Path_, "127.0.0.1", 2);
+
+                var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance));
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                var auth = read.TargetDevice.DeviceDataB02.Authentication;
+                Assert.Equal("Device", auth.AuthSetting.AuthMode.AuthType);
+                Assert.Equal(new[] { "1 user_0001", "2 user_0002" }, auth.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.AuthNo + " " + u.AuthUserSetting.UserName).ToArray());
+                Assert.Equal(new[] { "1 tr1_0001", "2 tr1_0002" }, auth.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackID + " " + t.TrackSetting.TrackName).ToArray());
+            }
+        }
+
+        [Theory]
+        [InlineData(true)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
+        [InlineData(false)]  // a target without one takes the entries one by one
+        public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd)
+        {
+            using (var dev = new DeviceFolder())
+            {
+                WriteSamples(dev.Path_, "127.0.0.1", 2);
+                System.IO.Directory.CreateDirectory(System.IO.Path.Combine(dev.Path_, "127.0.0.2"));
+                System.IO.File.WriteAllText(System.IO.Path.Combine(dev.Path_, "127.0.0.2", "device.xml"),
+                    "<Device><Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled></Device>");
+
+                var load = Prepare(new CBulkCopyLoad(null, dev.Path_, true, true, false, false));
+                load.Execute();
+                Assert.True(load.Result, load.LastErrorApi);
+                Write(dev.Path_, "127.0.0.2", load.TargetDevice);
+
+                var auth = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance), "127.0.0.2");
+                auth.Execute();
+                var address = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None), "127.0.0.2");
+                address.Execute();
+                Assert.True(auth.Result && address.Result, auth.LastErrorApi + address.LastErrorApi);
+                var target = auth.TargetDevice.DeviceDataB02.Authentication;
+                Assert.Equal(new[] { "user_0001", "user_0002" }, target.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName).ToArray());
+                Assert.Equal(new[] { "tr1_0001", "tr1_0002" }, target.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackName).ToArray());
+                Assert.Equal(new[] { "Mail_0001", "Mail_0002" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.Name).ToArray());
+            }
         }
 
         [Fact]

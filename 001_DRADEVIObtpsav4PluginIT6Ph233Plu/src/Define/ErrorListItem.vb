@@ -12,6 +12,15 @@ Namespace Define
                 Return Constant.Fixed.PROGRAM_KEY.None
             End Get
         End Property
+        ''' <summary>The item in error as an IPsec item (when the checked root is the TCP/IP general setting).</summary>
+        Public ReadOnly Property ErrorItem_TCPIP_GENERAL_IPSEC As Constant.Fixed.TCPIP_GENERAL_IPSEC
+            Get
+                If TypeOf ErrorItem Is Constant.Fixed.TCPIP_GENERAL_IPSEC Then
+                    Return CType(ErrorItem, Constant.Fixed.TCPIP_GENERAL_IPSEC)
+                End If
+                Return Constant.Fixed.TCPIP_GENERAL_IPSEC.None
+            End Get
+        End Property
         Public Property ErrorStatus As Constant.Fixed.ERR_STATUS
         Public Property ErrorFormatPatternValue As String = ""
         Public Property ErrorCatecory As Constant.Fixed.CATEGORY

@@ -198,7 +198,7 @@ Namespace GUI
                                 Case EEditFlag.OnError
                                     'No Action
 
-                                Case EEditFlag.Edited
+                                Case EEditFlag.Edited, EEditFlag.ENone
                                     '  編集
                                     '    子Nodeに[設定エラー]の状態がある場合、[設定エラー]の状態にする
                                     If (enmDeviceEditFlag(i) = EEditFlag.OnError) Then
@@ -209,7 +209,7 @@ Namespace GUI
                                     '  未編集
                                     '    子Nodeの[編集]・[設定エラー]の状態を反映する
                                     Select Case enmDeviceEditFlag(i)
-                                        Case EEditFlag.Edited
+                                        Case EEditFlag.Edited, EEditFlag.ENone
                                             enmDeviceEditFlag(Index) = EEditFlag.Edited
                                         Case EEditFlag.OnError
                                             enmDeviceEditFlag(Index) = EEditFlag.OnError
@@ -231,7 +231,7 @@ Namespace GUI
                         Case EEditFlag.Camouflage
                             SetNodeText(NodeType.Normal, j)
 
-                        Case EEditFlag.Edited
+                        Case EEditFlag.Edited, EEditFlag.ENone
                             SetNodeText(NodeType.Edited, j)
 
                         Case EEditFlag.OnError

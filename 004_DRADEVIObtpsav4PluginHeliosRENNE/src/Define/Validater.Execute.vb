@@ -217,9 +217,6 @@ Namespace Define
             Return Valid.DevicePermanentSetting.AppGroup.Valids(objCheckObject, IsVoiceGuidance, IsOpenApiAppli)
         End Function
 
-        ' These checks' files (Define/Valid) wait for the data object shapes they read; they join the build
-        ' with them (README, plugin 004 validator: still out).
-#If HELD_CHECKS Then
         Public Shared Function Execute(ByVal objCheckObject As V719.Device.Address.CProgramKey, ByVal IsPrefixSuffix As Boolean) As Boolean
             Return Valid.Address.ProgramKey.Valid(objCheckObject, DefAddress_ProgramKey, IsPrefixSuffix)
         End Function
@@ -235,7 +232,6 @@ Namespace Define
         Public Shared Function Executes(ByVal objCheckObject As V719.Device.AdminSetting.Permanent.CReferLicenceSetting) As Boolean
             Return Valid.DevicePermanentSetting.ReferLicence.Valids(objCheckObject, DefDevicePermanentSetting_ReferLicence)
         End Function
-#End If
 
     End Class
 End Namespace

@@ -154,14 +154,14 @@ Namespace GUI
             ' listed below.
             If objAuthenticationServerInfo.IsEntry() Then
                 Select Case objAuthenticationServerInfo.WhatIsMyServerType
-                    Case CEnumDefine.AuthServerType.ActiveDirectory
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.ActiveDirectory
                         Return objAuthenticationServerInfo.ActiveDirectoryInfo.ActiveDirectoryDomain
-                    Case CEnumDefine.AuthServerType.Ldap
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.Ldap
                         Return objAuthenticationServerInfo.LdapServerInfo.ServerAddress
                     ' Both NTLM versions read the same NTLM domain field.
-                    Case CEnumDefine.AuthServerType.NtlmV1
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.NtlmV1
                         Return objAuthenticationServerInfo.NtlmInfo.NtlmDomain
-                    Case CEnumDefine.AuthServerType.NtlmV2
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.NtlmV2
                         Return objAuthenticationServerInfo.NtlmInfo.NtlmDomain
                     Case Else
                         Return ("")
@@ -342,13 +342,13 @@ Namespace GUI
                 ' myServerType must hold at least four captions in this order: Active Directory,
                 ' LDAP, NTLM v1, NTLM v2.
                 Select Case objAuthenticationServerInfo.WhatIsMyServerType
-                    Case CEnumDefine.AuthServerType.ActiveDirectory
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.ActiveDirectory
                         Return (myServerType(0))
-                    Case CEnumDefine.AuthServerType.Ldap
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.Ldap
                         Return (myServerType(1))
-                    Case CEnumDefine.AuthServerType.NtlmV1
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.NtlmV1
                         Return (myServerType(2))
-                    Case CEnumDefine.AuthServerType.NtlmV2
+                    Case DataObjectV719.Device.Common.CEnumDefine.AuthServerType.NtlmV2
                         Return (myServerType(3))
                     Case Else
                         Return ("")

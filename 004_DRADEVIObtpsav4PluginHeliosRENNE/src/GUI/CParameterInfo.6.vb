@@ -59,24 +59,24 @@ Namespace GUI
             Call UpdateAddressTree(objDevice)
 
             'アドレス帳設定のラウンドトリップ処理を、ここでも実行(ex:ILIST更新時) 
-            If Not myAbstractMfpView(CStandardSetting.TreeItem_AddressInfo) Is Nothing Then
+            If Not myAbstractMfpView(TreeItem_AddressInfo) Is Nothing Then
                 ' The address view is redisplayed on every call whatever the flags are. Views that
                 ' are not open are Nothing and are skipped.
-                CType(myAbstractMfpView(CStandardSetting.TreeItem_AddressInfo), MfpAddressInfo).DispData()
+                CType(myAbstractMfpView(TreeItem_AddressInfo), MfpAddressInfo).DispData()
             End If
 
             'トラック情報一覧 ILIST更新
             If blnUpdateTrackList = True Then
                 ' List views reload only when the caller asks for it, and only if they are open.
-                If Not myAbstractMfpView(CStandardSetting.TreeItem_TrackIDInfo) Is Nothing Then
-                    CType(myAbstractMfpView(CStandardSetting.TreeItem_TrackIDInfo), MfpTrackSetting).DispListView()
+                If Not myAbstractMfpView(TreeItem_TrackSetting) Is Nothing Then
+                    CType(myAbstractMfpView(TreeItem_TrackSetting), MfpTrackSetting).DispListView()
                 End If
             End If
 
             '機器登録ユーザ情報一覧 ILIST更新
             If blnUpdateUserList = True Then
-                If Not myAbstractMfpView(CStandardSetting.TreeItem_MfpUserInfo) Is Nothing Then
-                    CType(myAbstractMfpView(CStandardSetting.TreeItem_MfpUserInfo), MfpUserSetting).DispListView()
+                If Not myAbstractMfpView(TreeItem_UserSetting) Is Nothing Then
+                    CType(myAbstractMfpView(TreeItem_UserSetting), MfpUserSetting).DispListView()
                 End If
             End If
 

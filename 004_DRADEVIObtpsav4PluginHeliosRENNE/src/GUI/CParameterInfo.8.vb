@@ -850,13 +850,13 @@ Namespace GUI
             ' This is called only when the tree has the PrintEasy node.
             Dim node As Integer = TreeItem_PrintEasyAuthentication
 
-            If CPrintEasyAuthServerSetting.IsError(objPrintEasyAuth) Then
+            If Utility.CPrintEasyAuthServerSetting.IsError(objPrintEasyAuth) Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
                 Return
             End If
 
-            If CPrintEasyAuthServerSetting.IsEdited(objPrintEasyAuth) Then
+            If Utility.CPrintEasyAuthServerSetting.IsEdited(objPrintEasyAuth) Then
                 SetNodeText(NodeType.Edited, node)
                 myIsEditedNode(node) = True
             Else
@@ -901,13 +901,13 @@ Namespace GUI
             ' IsBoxInfoError and IsBoxInfoEdited read only this node's flags.
             Dim node As Integer = TreeItem_BoxInfo
 
-            If CBox.IsError(objUserBoxList) Then
+            If Utility.CBox.IsError(objUserBoxList) Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
                 Return
             End If
 
-            If CBox.IsEdited(objUserBoxList) Then
+            If Utility.CBox.IsEdited(objUserBoxList) Then
                 SetNodeText(NodeType.Edited, node)
                 myIsEditedNode(node) = True
             Else

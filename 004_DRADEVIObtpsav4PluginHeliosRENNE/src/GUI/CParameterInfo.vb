@@ -600,7 +600,7 @@ Namespace GUI
         Public Const HELP_FILE_NAME As String = "\AdminToolHelp.chm"
 
         'S18-001059対応 Start '21/04/28 AddLine
-        Public IconImageLst As ImageList
+        Public Shared IconImageLst As ImageList
         'S18-001059対応 End
 
         '2014/01/27 依頼No.156 SSFC機能対応 Add Start

@@ -27,17 +27,10 @@ Public Class CResource
     End Sub
 
     ''' <summary>
-    ''' Text of a key, or "" when the key is not found.
-    ''' </summary>
-    Public Shared Function GetResource(ByVal strResource As String) As String
-        Return GetResource(strResource, "", "")
-    End Function
-
-    ''' <summary>
     ''' Text of a key. When the key is not found the message number in strTag is tried,
     ''' then strDefault (the control's own text) is returned.
     ''' </summary>
-    Public Shared Function GetResource(ByVal strResource As String, ByVal strTag As String, ByVal strDefault As String) As String
+    Public Shared Function GetResource(ByVal strResource As String, Optional ByVal strTag As String = "", Optional ByVal strDefault As String = "") As String
         Dim strText As String = FindResource(strResource)
         If strText Is Nothing AndAlso Not String.IsNullOrEmpty(strTag) Then
             strText = FindResource(strTag)

@@ -329,7 +329,7 @@ Namespace Utility
         ''' <returns>子項目一覧</returns>
         ''' <remarks></remarks>
         Public Shared Function GetComLineItemList(ByVal objDevice As DataObjectV719.CDevice) As ArrayList
-            Dim objDeviceAdmin As DataObjectV719.Device.AdminSetting.CDeviceAdminSetting = objDevice.DeviceData.DeviceAdminSetting
+            Dim objDeviceAdmin As DataObjectV719.Device.CDeviceAdminSetting = objDevice.DeviceData.DeviceAdminSetting
             ' 回線選択子項目
             Dim strItemlist As New ArrayList
 
@@ -677,12 +677,12 @@ Namespace Utility
 
             ' Only SipFax converts anything. FAX and all other modes leave the collection
             ' unchanged.
-            If _SendMode = CEnumDefine.SendModeType.FAX Then
+            If _SendMode = DataObjectV719.Device.Common.CEnumDefine.SendModeType.FAX Then
 
                 Exit Sub
 
             Else
-                If _SendMode = CEnumDefine.SendModeType.SipFax Then
+                If _SendMode = DataObjectV719.Device.Common.CEnumDefine.SendModeType.SipFax Then
                     '短縮データ
                     For Each objAbbr As DataObjectV719.Device.Address.CAbbr In objAbbrCollection
                         '変換元のSendModeを変換先(IPAddress→SipFax)に設定

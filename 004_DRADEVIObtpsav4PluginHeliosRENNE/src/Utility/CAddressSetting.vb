@@ -21,7 +21,7 @@ Public Class CAddressSetting
 
     Private Shared Sub AllClearAbbr(ByVal objAbbrCollection As CAbbrCollection, ByVal objAbbrOriginalCollection As CAbbrCollection)
         Dim nCount As Int32 = 0
-        For Each objAbbr As CAbbr In objAbbrCollection
+        For Each objAbbr As Address.CAbbr In objAbbrCollection
             'IsError or IsEntry
             If objAbbr.IsError Then
                 Call objAbbr.SetDefault(False)
@@ -55,7 +55,7 @@ Public Class CAddressSetting
 
     Private Shared Sub AllClearGroupAbbr(ByVal objGroupAbbrCollection As CGroupAbbrCollection, ByVal objGroupAbbrOriginalCollection As CGroupAbbrCollection)
         Dim nCount As Int32 = 0
-        For Each objGroupAbbr As CGroupAbbr In objGroupAbbrCollection
+        For Each objGroupAbbr As Address.CGroupAbbr In objGroupAbbrCollection
             'IsError or IsEntry
             If objGroupAbbr.IsError Then
                 Call objGroupAbbr.SetDefault(False)
@@ -80,7 +80,7 @@ Public Class CAddressSetting
 
     Private Shared Sub AllClearProgramKey(ByVal objProgramKeyCollection As CProgramKeyCollection, ByVal objProgramKeyOriginalCollection As CProgramKeyCollection)
         Dim nCount As Int32 = 0
-        For Each objProgramKey As CProgramKey In objProgramKeyCollection
+        For Each objProgramKey As Address.CProgramKey In objProgramKeyCollection
             'IsError or IsEntry
             If objProgramKey.IsError Then
                 Call objProgramKey.SetDefault(False)

@@ -41,6 +41,12 @@ Namespace Utility
                     End With
                 Next
             End If
+            ' The SNMP users and communities the screens and checks look up by access type.
+            SettingDefaultUser(objDeviceAdminSetting.NetworkSetting.Snmp.UserList, 1, "Discovery")
+            SettingDefaultUser(objDeviceAdminSetting.NetworkSetting.Snmp.UserList, 2, "ReadOnly")
+            SettingDefaultUser(objDeviceAdminSetting.NetworkSetting.Snmp.UserList, 3, "ReadWrite")
+            SettingDefaultCommunity(objDeviceAdminSetting.NetworkSetting.Snmp.CommunityList, 1, "ReadOnly")
+            SettingDefaultCommunity(objDeviceAdminSetting.NetworkSetting.Snmp.CommunityList, 2, "ReadWrite")
         End Sub
 
         Public Shared Sub SettingDefaultCommunity(ByRef objCommunityList As DataObjectV719.Device.AdminSetting.Network.Parameter.CCommunityList, intIndex As Integer, strAccessRight As String)

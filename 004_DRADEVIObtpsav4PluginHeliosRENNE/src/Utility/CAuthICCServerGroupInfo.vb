@@ -227,7 +227,7 @@ Public Class CAuthICCServerGroupInfo
         Dim AvailableValues As New StringCollection
         Dim editflag As CEnumDefine.EEditFlag
         'サーバーグループのサーバー選択に表示する値の設定
-        For Each objAuthICCServerGroupServerInfo As CServerGroupInfo In objDevice.DeviceDataB02.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
+        For Each objAuthICCServerGroupServerInfo As DataObjectV719.Device.UserAuth.Parameter.CServerGroupInfo In objDevice.DeviceDataB02.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
             editflag = objAuthICCServerGroupServerInfo.EditFlag
             If (editflag = CEnumDefine.EEditFlag.NoEdit) OrElse (editflag = CEnumDefine.EEditFlag.Modify) OrElse (editflag = CEnumDefine.EEditFlag.Add) Then
                 AvailableValues.Add(objAuthICCServerGroupServerInfo.Index)

@@ -15,14 +15,14 @@ Namespace Utility
         Public Shared Sub SettingDefaultCollection(ByRef objDevice As DataObjectV719.CDevice, ByVal IsA4Device As Boolean)
             ' Main data gets program keys, tracks, users and admin settings reset, while VLAN data
             ' gets only program keys and users. IsA4Device affects only the program key defaults.
-            CProgramKey.SettingDefaultCollection(objDevice.DeviceData.Address.ProgramKeyCollection, IsA4Device)
-            CTrack.SettingDefaultCollection(objDevice.DeviceData.Authentication.TrackCollection)
-            CUser.SettingDefaultCollection(objDevice.DeviceData.Authentication.UserCollection)
-            CAdmin.SettingDefaultCollection(objDevice.DeviceData.DeviceAdminSetting)
+            CProgramKey.SettingDefaultCollection(objDevice.DeviceDataB02.Address.ProgramKeyCollection, IsA4Device)
+            CTrack.SettingDefaultCollection(objDevice.DeviceDataB02.Authentication.TrackCollection)
+            CUser.SettingDefaultCollection(objDevice.DeviceDataB02.Authentication.UserCollection)
+            CAdmin.SettingDefaultCollection(objDevice.DeviceDataB02.DeviceAdminSetting)
 
             ' VLAN用デバイス情報
-            CProgramKey.SettingDefaultCollection(objDevice.DeviceDataVLAN.Address.ProgramKeyCollection, IsA4Device)
-            CUser.SettingDefaultCollection(objDevice.DeviceDataVLAN.Authentication.UserCollection)
+            CProgramKey.SettingDefaultCollection(objDevice.DeviceDataB02VLAN.Address.ProgramKeyCollection, IsA4Device)
+            CUser.SettingDefaultCollection(objDevice.DeviceDataB02VLAN.Authentication.UserCollection)
 
         End Sub
 

@@ -54,7 +54,7 @@ Namespace Utility
         ''' <param name="strErrorResource">エラーメッセージ格納リソース文字列</param>
         ''' <returns>True:成功、False:失敗</returns>
         ''' <remarks></remarks>
-        Public Shared Function Validator(ByVal objAuthSetting As CAuthSetting, ByVal objSecurity As CSecurity, _
+        Public Shared Function Validator(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, ByVal objSecurity As CSecurity, _
                                         ByRef objTrackInfo As CTrackInfo, ByVal intListIndex As Integer, _
                                         ByVal objTrackCollection As CTrackInfoCollection, ByRef strErrorResource As String) As Boolean
 
@@ -119,7 +119,7 @@ Namespace Utility
         ''' <param name="objTrackCollection">バリデート操作対象コレクション</param>
         ''' <param name="IsMonochrome">モノクロ機かどうか</param>
         ''' <remarks></remarks>
-        Public Shared Sub ImportDataValidator(ByVal objAuthSetting As CAuthSetting, _
+        Public Shared Sub ImportDataValidator(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
          ByVal objSecurity As CSecurity, ByVal objTrackCollection As CTrackInfoCollection, _
          ByVal IsMonochrome As Boolean)
 
@@ -170,7 +170,7 @@ Namespace Utility
         ''' <param name="objTrackCollection">バリデート操作対象コレクション</param>
         ''' <param name="objOriginalTrackCollection">初期コレクション</param>
         ''' <remarks></remarks>
-        Public Shared Sub AllValidator(ByVal objAuthSetting As CAuthSetting, _
+        Public Shared Sub AllValidator(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
            ByVal objSecurity As CSecurity, _
            ByVal objTrackCollection As CTrackInfoCollection, _
            ByVal objOriginalTrackCollection As CTrackInfoCollection, _

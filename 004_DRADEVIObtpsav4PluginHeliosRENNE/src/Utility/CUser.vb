@@ -52,7 +52,7 @@ Namespace Utility
 
 		Public Shared Function Validator(ByRef objUserInfo As CUserInfo, _
 											ByVal objSecurity As CSecurity, _
-											ByVal objAuthSetting As CAuthSetting, _
+											ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
 											ByVal intListIndex As Integer, _
 											ByVal objUserCollection As CUserInfoCollection, _
 											ByVal objTrackCollection As CTrackInfoCollection, _
@@ -386,7 +386,7 @@ Namespace Utility
 
 		Public Shared Sub ImportDataValidator(ByVal objUserCollection As CUserInfoCollection, _
 												  ByVal objSecurity As CSecurity, _
-												  ByVal objAuthSetting As CAuthSetting, _
+												  ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
 												  ByVal objTrackCollection As CTrackInfoCollection, _
 												  ByVal blnDoTrackSetting As Boolean, _
 												  ByVal objDeviceInfo As CAuthDeviceSetting, _
@@ -415,7 +415,7 @@ Namespace Utility
 
 		Public Shared Sub AllValidator(ByVal objUserCollection As CUserInfoCollection, _
 												  ByVal objSecurity As CSecurity, _
-												  ByVal objAuthSetting As CAuthSetting, _
+												  ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
 												  ByVal objTrackCollection As CTrackInfoCollection, _
 												  ByVal blnDoTrackSetting As Boolean, _
 												  ByVal objDeviceInfo As CAuthDeviceSetting, _
@@ -449,7 +449,7 @@ Namespace Utility
 		''' <param name="objDeviceInfo"></param>
 		''' <param name="IsMonochrome"></param>
 		''' <remarks></remarks>
-		Public Shared Sub AllValidator(ByVal objAuthSetting As CAuthSetting, _
+		Public Shared Sub AllValidator(ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting, _
 										  ByVal objSecurity As CSecurity, _
 										  ByVal objTrackCollection As CTrackInfoCollection, _
 										  ByVal blnDoTrackSetting As Boolean, _
@@ -496,7 +496,7 @@ Namespace Utility
 		'	備考	:	オブジェクトが削除状態の場合Falseにする
 		'-------------------------------------------------------------------------------
 
-		Public Shared Function IsDuplicate(ByVal objUserInfo As CUserInfo, ByVal intListIndex As Integer, ByVal objUserDataCollection As CUserInfoCollection, ByVal objAuthSetting As CAuthSetting) As Boolean
+		Public Shared Function IsDuplicate(ByVal objUserInfo As CUserInfo, ByVal intListIndex As Integer, ByVal objUserDataCollection As CUserInfoCollection, ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting) As Boolean
 
 			'Server利用時チェックしない
 			If objAuthSetting.AuthMode.AuthType = "Server" Then Return False
@@ -1324,7 +1324,7 @@ Namespace Utility
 		'	備考	:
 		'-------------------------------------------------------------------------------
 
-		Public Shared Function IsDuplicate_IcCard(ByVal objUserInfo As CUserInfo, ByVal intListIndex As Integer, ByVal objUserDataCollection As CUserInfoCollection, ByVal objAuthSetting As CAuthSetting) As Boolean
+		Public Shared Function IsDuplicate_IcCard(ByVal objUserInfo As CUserInfo, ByVal intListIndex As Integer, ByVal objUserDataCollection As CUserInfoCollection, ByVal objAuthSetting As DataObjectV719.Device.UserAuth.CAuthSetting) As Boolean
 
 			' Only other rows that use card auth and have card data count. A match needs equal
 			' card data (case-sensitive here) and equal card type.

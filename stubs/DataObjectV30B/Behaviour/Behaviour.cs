@@ -108,7 +108,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
             CAbbr d = new CAbbr();
             d.AbbrNo = AbbrNo;
             d.EditFlag = isNew ? CEnumDefine.EEditFlag.NEW : EditFlag;
-            foreach (System.Reflection.PropertyInfo p in GetType().GetProperties()) if (p.CanWrite) p.SetValue(this, p.GetValue(d, null), null);
+            foreach (System.Reflection.FieldInfo f in GetType().GetFields()) f.SetValue(this, f.GetValue(d));
         }
         public string WhatIsMySendMode() { return SendModeOf.Get(SendConfiguration); }
         public bool IsSendModeTypeBox() { return "Box".Equals(WhatIsMySendMode(), StringComparison.OrdinalIgnoreCase); }
@@ -166,7 +166,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         {
             string no = GroupAbbrNo;
             CGroupAbbr d = new CGroupAbbr();
-            foreach (System.Reflection.PropertyInfo p in GetType().GetProperties()) if (p.CanWrite) p.SetValue(this, p.GetValue(d, null), null);
+            foreach (System.Reflection.FieldInfo f in GetType().GetFields()) f.SetValue(this, f.GetValue(d));
             GroupAbbrNo = no;
             if (isNew) EditFlag = CEnumDefine.EEditFlag.NEW;
         }
@@ -198,7 +198,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         {
             string no = KeyNo;
             CProgramKey d = new CProgramKey();
-            foreach (System.Reflection.PropertyInfo p in GetType().GetProperties()) if (p.CanWrite) p.SetValue(this, p.GetValue(d, null), null);
+            foreach (System.Reflection.FieldInfo f in GetType().GetFields()) f.SetValue(this, f.GetValue(d));
             KeyNo = no;
             if (isNew) EditFlag = CEnumDefine.EEditFlag.NEW;
         }

@@ -171,7 +171,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         {
             object name = ServerName;
             CAuthenticationServerInfo d = new CAuthenticationServerInfo();
-            foreach (System.Reflection.PropertyInfo p in GetType().GetProperties()) if (p.CanWrite) p.SetValue(this, p.GetValue(d, null), null);
+            foreach (System.Reflection.FieldInfo f in GetType().GetFields()) f.SetValue(this, f.GetValue(d));
             ServerName = name;
         }
         public bool IsEntry() { return !string.IsNullOrEmpty(Convert.ToString(ServerName)); }

@@ -16,7 +16,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property GroupAbbrNo As String = ""
         Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode
         Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38
-        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode
+        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode
         Public Property SendMode As String = ""
         Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode
         Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode
@@ -34,6 +34,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property IsSmbEncryption As Boolean
         Public Property Name As String = ""
         Public Property Password As String = ""
+    End Class
+    <Serializable()> Partial Public Class CCapability
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CCapability
+            Return CType(DeepCopy(Me), CCapability)
+        End Function
+        Public Property Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression
+        Public Property IfaxCapability As String = ""
+        Public Property IsIfaxCapability As Boolean
+        Public Property PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability
+        Public Property ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability
     End Class
     <Serializable()> Partial Public Class CDeviceAdmin
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -55,6 +66,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
             Return CType(DeepCopy(Me), CEmailMode)
         End Function
         Public Property ToInfo As String = ""
+    End Class
+    <Serializable()> Partial Public Class CFaxCommonMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CFaxCommonMode
+            Return CType(DeepCopy(Me), CFaxCommonMode)
+        End Function
+        Public Property Check As String = ""
+        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine
+        Public Property Ecm As String = ""
+        Public Property FaxCapability As String = ""
+        Public Property InOutSide As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide
+        Public Property IsCheck As Boolean
+        Public Property IsEcmOFF As Boolean
+        Public Property IsFaxCapability As Boolean
+        Public Property IsOverseas As Boolean
+        Public Property IsV34ModemOFF As Boolean
+        Public Property NumberOfOriginal As String = ""
+        Public Property Overseas As String = ""
+        Public Property V34Modem As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -98,6 +128,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Property LineSetting As String = ""
         Public Property SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod
         Public Property TransmissionMethod As String = ""
+    End Class
+    <Serializable()> Partial Public Class CIfaxMode
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CIfaxMode
+            Return CType(DeepCopy(Me), CIfaxMode)
+        End Function
+        Public Property Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability
+        Public Property ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageName
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

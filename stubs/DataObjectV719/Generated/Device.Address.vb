@@ -19,6 +19,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence
         Public Property SearchKey As String = ""
         Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration
+        Public Property TargetModel As String = ""
         Public Property WellUse As String = ""
     End Class
     <Serializable()> Partial Public Class CAbbrCollection
@@ -129,50 +130,34 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
-    <Serializable()> Partial Public Class CBoxJobID
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CBoxJobID
-            Return CType(DeepCopy(Me), CBoxJobID)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CBoxJobIDList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID
+        Default Public Property Item(ByVal index As Integer) As String
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID)
+                Return CType(List(index), String)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID)
+            Set(ByVal value As String)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID) As Integer
+        Public Function Add(ByVal value As String) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID)
+        Public Sub Insert(ByVal index As Integer, ByVal value As String)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID)
+        Public Sub Remove(ByVal value As String)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID) As Integer
+        Public Function IndexOf(ByVal value As String) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CBoxJobID) As Boolean
+        Public Function Contains(ByVal value As String) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CBoxJobIDList
             Return CType(DeepCopy(Me), CBoxJobIDList)
         End Function
-    End Class
-    <Serializable()> Partial Public Class CCapability
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CCapability
-            Return CType(DeepCopy(Me), CCapability)
-        End Function
-        Public Property Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression
-        Public Property IfaxCapability As String = ""
-        Public Property PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability
-        Public Property ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability
     End Class
     <Serializable()> Partial Public Class CColorInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -202,6 +187,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Function Copy() As CCompression
             Return CType(DeepCopy(Me), CCompression)
         End Function
+        Public Property IsJpegColor As Boolean
+        Public Property IsJpegGray As Boolean
+        Public Property IsMh As Boolean
+        Public Property IsMmr As Boolean
+        Public Property IsMr As Boolean
         Public Property Jbig As String = ""
         Public Property Mh As String = ""
         Public Property Mmr As String = ""
@@ -259,28 +249,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property EncipherLevel As String = ""
         Public Property OpenPassword As String = ""
     End Class
-    <Serializable()> Partial Public Class CFaxCommonMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CFaxCommonMode
-            Return CType(DeepCopy(Me), CFaxCommonMode)
-        End Function
-        Public Property Check As String = ""
-        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine
-        Public Property Ecm As String = ""
-        Public Property FaxCapability As String = ""
-        Public Property InOutSide As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide
-        Public Property NumberOfOriginal As String = ""
-        Public Property Overseas As String = ""
-        Public Property V34Modem As String = ""
-    End Class
     <Serializable()> Partial Public Class CFaxConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFaxConfiguration
             Return CType(DeepCopy(Me), CFaxConfiguration)
         End Function
-        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxCommonMode
+        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxCommonMode
         Public Property FaxSendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxSendMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxSendMode
-        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CIfaxMode
+        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode
         Public Property NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CNetworkFaxMode
     End Class
     <Serializable()> Partial Public Class CFaxResolution
@@ -372,14 +348,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
         Public Property Value As String = ""
-    End Class
-    <Serializable()> Partial Public Class CIfaxMode
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CIfaxMode
-            Return CType(DeepCopy(Me), CIfaxMode)
-        End Function
-        Public Property Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCapability
-        Public Property ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CImageAdjust
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -541,6 +509,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property FaxOriginalWidth1 As String = ""
         Public Property FaxOriginalWidth2 As String = ""
         Public Property FaxOriginalWidth3 As String = ""
+        Public Property IsFaxOriginalWidth1 As Boolean
+        Public Property IsFaxOriginalWidth2 As Boolean
+        Public Property IsFaxOriginalWidth3 As Boolean
     End Class
     <Serializable()> Partial Public Class CPositionAdjust
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -688,6 +659,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Function Copy() As CResolutionCapability
             Return CType(DeepCopy(Me), CResolutionCapability)
         End Function
+        Public Property IsResol200_100 As Boolean
+        Public Property IsResol200_200 As Boolean
+        Public Property IsResol400_400 As Boolean
+        Public Property IsResol600_600 As Boolean
         Public Property Resol200_100 As String = ""
         Public Property Resol200_200 As String = ""
         Public Property Resol300_300 As String = ""

@@ -39,6 +39,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Property SupplyInfo As String = ""
         Public Property UtilityLink As String = ""
     End Class
+    <Serializable()> Partial Public Class CLoadingOption
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CLoadingOption
+            Return CType(DeepCopy(Me), CLoadingOption)
+        End Function
+        Public Property Adf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf
+        Public Property BiometricAuthDeviceType As String = ""
+        Public Property BiometricAuthenticationDevice As String = ""
+        Public Property Duplex As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex
+        Public Property EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType
+        Public Property Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd
+        Public Property InputUnit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit
+        Public Property IsSupportHddFunction As Boolean
+    End Class
     <Serializable()> Partial Public Class CSupportFunction
         Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSupportFunctionSetting
         Public Shadows Function Copy() As CSupportFunction

@@ -32,8 +32,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property Index As String = ""
         Public Property IsEnable As Boolean
         Public Property IsEntry As Boolean
+        Public Property IsExist As Boolean
         Public Property MacAddress As String = ""
         Public Property StartAddress As String = ""
+    End Class
+    <Serializable()> Partial Public Class CAuthSystemSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAuthSystemSetting
+            Return CType(DeepCopy(Me), CAuthSystemSetting)
+        End Function
+        Public Property IsCram_Md5 As Boolean
+        Public Property IsDigest_Md5 As Boolean
+        Public Property IsKerberos As Boolean
+        Public Property IsLogin As Boolean
+        Public Property IsNtlm_v1 As Boolean
+        Public Property IsPlain As Boolean
     End Class
     <Serializable()> Partial Public Class CAutoConfigListCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -275,6 +288,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Function Copy() As CIkeInfoList
             Return CType(DeepCopy(Me), CIkeInfoList)
         End Function
+    End Class
+    <Serializable()> Partial Public Class CIppAuthentication
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CIppAuthentication
+            Return CType(DeepCopy(Me), CIppAuthentication)
+        End Function
+        Public Property AuthenticationType As String = ""
+        Public Property Enable As String = ""
+        Public Property ExpirationDate As String = ""
+        Public Property IsEnable As Boolean
+        Public Property IsPasswordEnable As Boolean
+        Public Property IsUserAuthSyncEnable As Boolean
+        Public Property Password As String = ""
+        Public Property Realm As String = ""
+        Public Property UserAuthLogin As String = ""
+        Public Property UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CIpsec
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -752,6 +781,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property ScannerName As String = ""
         Public Property TimeOut As String = ""
     End Class
+    <Serializable()> Partial Public Class CSecurityContext
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CSecurityContext
+            Return CType(DeepCopy(Me), CSecurityContext)
+        End Function
+        Public Property LifeTime As String = ""
+        Public Property ServiceID As String = ""
+    End Class
     <Serializable()> Partial Public Class CSnmpUser
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSnmpUser
@@ -762,6 +799,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property AuthPasswordRe As String = ""
         Public Property CurrentAuthPassword As String = ""
         Public Property CurrentPrivacyPassword As String = ""
+        Public Property Index As String = ""
         Public Property IsEnableAuthPassword As Boolean
         Public Property IsEnablePrivacyPassword As Boolean
         Public Property PrivacyPassword As String = ""

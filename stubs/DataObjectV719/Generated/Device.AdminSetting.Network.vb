@@ -6,7 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CAdmission
             Return CType(DeepCopy(Me), CAdmission)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -320,7 +320,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CIPv6Admission
             Return CType(DeepCopy(Me), CIPv6Admission)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -329,7 +329,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CIPv6Rejection
             Return CType(DeepCopy(Me), CIPv6Rejection)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -342,7 +342,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Enable As String = ""
         Public Property HTTPVersionSetting As String = ""
         Public Property Info As String = ""
-        Public Property IppAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CIppAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CIppAuthentication
+        Public Property IppAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIppAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIppAuthentication
         Public Property IppSslSetting As String = ""
         Public Property IsAcceptingJob As Boolean
         Public Property IsEnable As Boolean
@@ -350,22 +350,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property OperationList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.COperationList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.COperationList
         Public Property PrinterName As String = ""
         Public Property PrinterUriList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUriList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPrinterUriList
-    End Class
-    <Serializable()> Partial Public Class CIppAuthentication
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CIppAuthentication
-            Return CType(DeepCopy(Me), CIppAuthentication)
-        End Function
-        Public Property AuthenticationType As String = ""
-        Public Property Enable As String = ""
-        Public Property ExpirationDate As String = ""
-        Public Property IsEnable As Boolean
-        Public Property IsPasswordEnable As Boolean
-        Public Property IsUserAuthSyncEnable As Boolean
-        Public Property Password As String = ""
-        Public Property Realm As String = ""
-        Public Property UserAuthLogin As String = ""
-        Public Property UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CLdap
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -541,7 +525,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CPacketFiltering
             Return CType(DeepCopy(Me), CPacketFiltering)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property IsDefaultPolicyEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CPermissionAddress
@@ -708,7 +692,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Function Copy() As CRejection
             Return CType(DeepCopy(Me), CRejection)
         End Function
-        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
+        Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CFilteringAddressRangeList
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
     End Class
@@ -868,13 +852,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property AddressNo As String = ""
         Public Property AddressType As String = ""
         Public Property AutomaticObtain As String = ""
-        Public Property CertData As String = ""
+        Public Property CertData As Byte()
         Public Property CertSize As String = ""
         Public Property Condition As String = ""
         Public Property Enable As String = ""
         Public Property Encryption As String = ""
+        Public Property IsAutomaticObtain As Boolean
+        Public Property IsCondition As Boolean
+        Public Property IsEnable As Boolean
+        Public Property IsPrintInfomation As Boolean
+        Public Property IsUntrustedMail As Boolean
         Public Property PrintInfomation As String = ""
         Public Property Signature As String = ""
+        Public Property SignatureMethod As String = ""
         Public Property UntrustedMail As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
     End Class
@@ -1028,6 +1018,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property CertificationCharSet As String = ""
         Public Property Enable As String = ""
         Public Property HTTPVersionSetting As String = ""
+        Public Property IsChunkSendEnable As Boolean
+        Public Property IsEnable As Boolean
         Public Property Proxy As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CProxy
         Public Property TimeOut As String = ""
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength

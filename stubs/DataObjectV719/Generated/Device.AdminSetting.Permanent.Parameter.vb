@@ -154,6 +154,51 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CFaxSenderInfoList)
         End Function
     End Class
+    <Serializable()> Partial Public Class CGroupAffiliationApp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CGroupAffiliationApp
+            Return CType(DeepCopy(Me), CGroupAffiliationApp)
+        End Function
+        Public Property AppGroupIndex As String = ""
+        Public Property AppId As String = ""
+        Public Property AppName As String = ""
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CHeaderFooterStamp
+            Return CType(DeepCopy(Me), CHeaderFooterStamp)
+        End Function
+        Public Property Enable As String = ""
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterStampList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CHeaderFooterStampList
+            Return CType(DeepCopy(Me), CHeaderFooterStampList)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CLine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLine
@@ -201,6 +246,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CLineList)
         End Function
     End Class
+    <Serializable()> Partial Public Class CLowPower
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CLowPower
+            Return CType(DeepCopy(Me), CLowPower)
+        End Function
+        Public Property Value As String = ""
+    End Class
     <Serializable()> Partial Public Class CLunchTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLunchTime
@@ -240,6 +292,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property Index As String = ""
         Public Property IsEnable As Boolean
         Public Property IsIconRegistration As Boolean
+    End Class
+    <Serializable()> Partial Public Class COuterTelephone
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As COuterTelephone
+            Return CType(DeepCopy(Me), COuterTelephone)
+        End Function
+        Public Property CallTime As String = ""
+        Public Property IsSound As Boolean
+        Public Property Sound As String = ""
     End Class
     <Serializable()> Partial Public Class COverTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -296,6 +357,44 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         End Function
         Public Function Copy() As CPrefixSettingCollection
             Return CType(DeepCopy(Me), CPrefixSettingCollection)
+        End Function
+    End Class
+    <Serializable()> Partial Public Class CRegistFileStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CRegistFileStamp
+            Return CType(DeepCopy(Me), CRegistFileStamp)
+        End Function
+        Public Property DownloadFileID As String = ""
+        Public Property Entry As String = ""
+        Public Property Name As String = ""
+    End Class
+    <Serializable()> Partial Public Class CRegistFileStampList
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStamp) As Boolean
+            Return List.Contains(value)
+        End Function
+        Public Function Copy() As CRegistFileStampList
+            Return CType(DeepCopy(Me), CRegistFileStampList)
         End Function
     End Class
     <Serializable()> Partial Public Class CSoftKeySetting

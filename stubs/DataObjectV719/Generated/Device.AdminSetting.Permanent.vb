@@ -10,19 +10,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property InternalTelephone As String = ""
         Public Property Name As String = ""
     End Class
-    <Serializable()> Partial Public Class CAuthDataTypeEnum
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CAuthDataTypeEnum
-            Return CType(DeepCopy(Me), CAuthDataTypeEnum)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CAuthDeviceSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthDeviceSetting
             Return CType(DeepCopy(Me), CAuthDeviceSetting)
         End Function
         Public Property AuthDataCardType2 As String = ""
-        Public Property AuthDataTypeEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum
         Public Property BiometricAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CBiometricAuthSetting
         Public Property CardAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CCardAuthSetting
         Public Property DeviceAuthMethod As String = ""
@@ -41,6 +34,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsSsfc As Boolean
         Public Property PrinterJobStoreMode As String = ""
         Public Property isMultiple As String = ""
+        Public Enum AuthDataTypeEnum
+            Felica_Multi = 0
+            NONE = 1
+            Felica = 2
+            MifareSerialId = 3
+            HID = 4
+            HidIClass = 5
+            FcfCampus = 6
+            FcfGeneral = 7
+            LEOCode = 8
+            FelicaPrivate = 9
+            MifarePid = 10
+            Multiple = 11
+            Android = 12
+        End Enum
     End Class
     <Serializable()> Partial Public Class CBiometricAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -133,7 +141,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property ManualReceptionV34 As String = ""
         Public Property NumberOfReDial As String = ""
         Public Property NumberOfReceive As String = ""
-        Public Property OuterTelephone As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COuterTelephone = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COuterTelephone
+        Public Property OuterTelephone As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COuterTelephone = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COuterTelephone
         Public Property Pausetime As String = ""
         Public Property ReceiveType As String = ""
         Public Property RingPattern As String = ""
@@ -267,6 +275,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
         Public Property LoadableDriverData As String = ""
     End Class
+    <Serializable()> Partial Public Class CFileListStamp
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CFileListStamp
+            Return CType(DeepCopy(Me), CFileListStamp)
+        End Function
+        Public Property RegistFileStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStampList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CRegistFileStampList
+    End Class
     <Serializable()> Partial Public Class CForwarding
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CForwarding
@@ -292,43 +307,41 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property NumberDisplay As String = ""
         Public Property SendAuthPassword As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSendAuthPassword = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSendAuthPassword
     End Class
-    <Serializable()> Partial Public Class CGroupAffiliationApp
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CGroupAffiliationApp
-            Return CType(DeepCopy(Me), CGroupAffiliationApp)
-        End Function
-        Public Property AppGroupIndex As String = ""
-        Public Property AppId As String = ""
-        Public Property AppName As String = ""
-    End Class
     <Serializable()> Partial Public Class CGroupAffiliationAppList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CGroupAffiliationApp) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CGroupAffiliationAppList
             Return CType(DeepCopy(Me), CGroupAffiliationAppList)
         End Function
+    End Class
+    <Serializable()> Partial Public Class CHeaderFooterInf
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CHeaderFooterInf
+            Return CType(DeepCopy(Me), CHeaderFooterInf)
+        End Function
+        Public Property HeaderFooterStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStampList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStampList
     End Class
     <Serializable()> Partial Public Class CHidIClass
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -488,12 +501,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property SipFax As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSipFax
         Public Property TypeInfo As String = ""
     End Class
-    <Serializable()> Partial Public Class COffPowerModeEnum
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As COffPowerModeEnum
-            Return CType(DeepCopy(Me), COffPowerModeEnum)
-        End Function
-    End Class
     <Serializable()> Partial Public Class COpenapiApp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As COpenapiApp
@@ -620,15 +627,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsPriorityJobChangeLock As Boolean
         Public Property IsProgramFunctionByUser As Boolean
     End Class
-    <Serializable()> Partial Public Class COuterTelephone
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As COuterTelephone
-            Return CType(DeepCopy(Me), COuterTelephone)
-        End Function
-        Public Property CallTime As String = ""
-        Public Property IsSound As Boolean
-        Public Property Sound As String = ""
-    End Class
     <Serializable()> Partial Public Class CPanel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPanel
@@ -722,7 +720,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsElectrostaticSensor As Boolean
         Public Property IsFaxPowerSave As Boolean
         Public Property IsFaxScanPowerSave As Boolean
-        Public Property LowPower As String = ""
+        Public Property LowPower As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLowPower = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLowPower
         Public Property ManualStapleSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CManualStapleSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CManualStapleSetting
         Public Property SavePowerKey As String = ""
         Public Property SleepMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSleepMode
@@ -830,7 +828,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CScanFunction
         Public Property ScanToUsb As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CScanToUsb = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CScanToUsb
         Public Property SearchablePdfFileNameCreate As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfFileNameCreate = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfFileNameCreate
-        Public Property SearchablePdfLanguageList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguageList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguageList
+        Public Property SearchablePdfLanguageList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguageCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguageCollection
         Public Property SubjectSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection
         Public Property SuffixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection
     End Class
@@ -875,7 +873,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         End Function
         Public Property Language As String = ""
     End Class
-    <Serializable()> Partial Public Class CSearchablePdfLanguageList
+    <Serializable()> Partial Public Class CSearchablePdfLanguageCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
         Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguage
             Get
@@ -900,8 +898,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CSearchablePdfLanguage) As Boolean
             Return List.Contains(value)
         End Function
-        Public Function Copy() As CSearchablePdfLanguageList
-            Return CType(DeepCopy(Me), CSearchablePdfLanguageList)
+        Public Function Copy() As CSearchablePdfLanguageCollection
+            Return CType(DeepCopy(Me), CSearchablePdfLanguageCollection)
         End Function
     End Class
     <Serializable()> Partial Public Class CSecurity
@@ -1019,38 +1017,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property LearningSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CLearningSetting
         Public Property LunchTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLunchTime
         Public Property OffPowerMode As String = ""
-        Public Property OffPowerModeEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COffPowerModeEnum = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COffPowerModeEnum
         Public Property OverTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COverTime
-        Public Property WeeklyTimerSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWeeklyTimerSettingList
-    End Class
-    <Serializable()> Partial Public Class CWeeklyTimerSettingList
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting
-            Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
-            End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
-                List(index) = value
-            End Set
-        End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting) As Integer
-            Return List.Add(value)
-        End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
-            List.Insert(index, value)
-        End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
-            List.Remove(value)
-        End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting) As Integer
-            Return List.IndexOf(value)
-        End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting) As Boolean
-            Return List.Contains(value)
-        End Function
-        Public Function Copy() As CWeeklyTimerSettingList
-            Return CType(DeepCopy(Me), CWeeklyTimerSettingList)
-        End Function
+        Public Property WeeklyTimerSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSettingCollection
+        Public Enum OffPowerModeEnum
+            ErPAutoPowerOff = 0
+            Sleep = 1
+        End Enum
     End Class
     <Serializable()> Partial Public Class CWorkingDaySetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

@@ -53,11 +53,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
         Public Property Ntp As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CNtp = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CNtp
         Public Property RawPort As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRawPort = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CRawPort
         Public Property SingleSignOnService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSingleSignOnService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSingleSignOnService
-        Public Property Smime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSmime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSmime
+        Public Property Smime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSmimeSetting
         Public Property Snmp As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSnmp = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSnmp
         Public Property TcpSocket As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpSocket = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpSocket
         Public Property TcpipGeneral As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral
-        Public Property WebDav As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CWebDav = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CWebDav
+        Public Property WebDav As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWebDavSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWebDavSetting
         Public Property WebDavSever As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebDavServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebDavServerSetting
         Public Property WebService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService
         Public Property WindowsNetwork As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWindowsNetwork = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CWindowsNetwork
@@ -73,8 +73,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
         Public Property CommonPaperHandling As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CCommonPaperHandling = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CCommonPaperHandling
         Public Property DateTimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CDateTimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CDateTimeSetting
         Public Property Fax As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CPermanentFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CPermanentFax
-        Public Property FileListStamp As String = ""
-        Public Property HeaderFooterInf As String = ""
+        Public Property FileListStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CFileListStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CFileListStamp
+        Public Property HeaderFooterInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CHeaderFooterInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CHeaderFooterInf
         Public Property Ifax As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CIfax = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CIfax
         Public Property InternalWebServer As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CInternalWebServer = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CInternalWebServer
         Public Property NetworkFaxPermanentInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf
@@ -148,35 +148,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
         End Function
         Public Property SignalDetectionMode As String = ""
     End Class
-    <Serializable()> Partial Public Class CSecurityContext
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CSecurityContext
-            Return CType(DeepCopy(Me), CSecurityContext)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CSecurityContextList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext
             Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext)
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext)
             End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext)
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext)
                 List(index) = value
             End Set
         End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext) As Integer
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext) As Integer
             Return List.Add(value)
         End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext)
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext)
             List.Insert(index, value)
         End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext)
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext)
             List.Remove(value)
         End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext) As Integer
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext) As Integer
             Return List.IndexOf(value)
         End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CSecurityContext) As Boolean
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext) As Boolean
             Return List.Contains(value)
         End Function
         Public Function Copy() As CSecurityContextList

@@ -6,8 +6,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CActiveDirectoryInfo
             Return CType(DeepCopy(Me), CActiveDirectoryInfo)
         End Function
+        Public Property ActiveDirectoryDCHostName As String = ""
         Public Property ActiveDirectoryDomain As String = ""
+        Public Property ActiveDirectorySiteName As String = ""
         Public Property ActiveDirectoryTimeout As String = ""
+        Public Property IsActiveDirectorySRVRecord As Boolean
+        Public Property IsSPNEGOAuthServerNameChange As Boolean
+        Public Property SPNEGOAuthServerName As String = ""
     End Class
     <Serializable()> Partial Public Class CActiveDirectoryTicket
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -56,7 +61,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CAuthMode
             Return CType(DeepCopy(Me), CAuthMode)
         End Function
-        Public Property AssignedAuthUser As String = ""
+        Public Property AssignedAuthUser As String = "0"
         Public Property AuthCasheFunction As String = ""
         Public Property AuthDataClear As String = ""
         Public Property AuthType As String = ""
@@ -68,7 +73,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property DefaultAuthType As String = ""
         Public Property EnableHomeAddress As String = ""
         Public Property EnableURLDestination As String = ""
-        Public Property ExtServerAllocation As String = ""
+        Public Property ExtServerAllocation As String = "0"
         Public Property IdPCacheUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIdPCacheUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIdPCacheUserSetting
         Public Property IsAuthTypeServer As Boolean
         Public Property IsAuthenticationCash As Boolean
@@ -122,7 +127,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence
         Public Property ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
         Public Property ServerName As String = ""
-        Public Property Status As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CStatus
         Public Property TotalPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTotalPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTotalPrint
         Public Property TrackID As String = ""
         Public Property TrackName As String = ""
@@ -145,7 +149,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo
         Public Property ServerName As String = ""
         Public Property ServerType As String = ""
-        Public Property WhatIsMyServerType As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthenticationServerInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -495,35 +498,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsCacheOperation As Boolean
         Public Property IsCacheSetting As Boolean
     End Class
-    <Serializable()> Partial Public Class CItem
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As String
-            Get
-                Return CType(List(index), String)
-            End Get
-            Set(ByVal value As String)
-                List(index) = value
-            End Set
-        End Property
-        Public Function Add(ByVal value As String) As Integer
-            Return List.Add(value)
-        End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As String)
-            List.Insert(index, value)
-        End Sub
-        Public Sub Remove(ByVal value As String)
-            List.Remove(value)
-        End Sub
-        Public Function IndexOf(ByVal value As String) As Integer
-            Return List.IndexOf(value)
-        End Function
-        Public Function Contains(ByVal value As String) As Boolean
-            Return List.Contains(value)
-        End Function
-        Public Function Copy() As CItem
-            Return CType(DeepCopy(Me), CItem)
-        End Function
-    End Class
     <Serializable()> Partial Public Class CLdapServerInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLdapServerInfo
@@ -678,6 +652,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             Return CType(DeepCopy(Me), CPrintCounterList)
         End Function
     End Class
+    <Serializable()> Partial Public Class CPrintEasyAuthServerSetting
+        Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
+        Public Shadows Function Copy() As CPrintEasyAuthServerSetting
+            Return CType(DeepCopy(Me), CPrintEasyAuthServerSetting)
+        End Function
+    End Class
     <Serializable()> Partial Public Class CPrintEasyAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPrintEasyAuthentication
@@ -685,7 +665,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         End Function
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property IsEnable As Boolean
-        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerSetting
+        Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthServerSetting
     End Class
     <Serializable()> Partial Public Class CScanFaxCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -825,7 +805,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsReferral As Boolean
         Public Property IsSearchAttributeAuthPermission As Boolean
         Public Property IsSslOn As Boolean
-        Public Property LdapUser As String = ""
+        Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapUser
         Public Property NtlmDomain As String = ""
         Public Property PortNo As String = ""
         Public Property Referral As String = ""
@@ -923,12 +903,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
     End Class
     <Serializable()> Partial Public Class CSimpleServerGroupServerInfoList
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
+        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
+            Get
+                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+            End Get
+            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+                List(index) = value
+            End Set
+        End Property
+        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) As Integer
+            Return List.Add(value)
+        End Function
+        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+            List.Insert(index, value)
+        End Sub
+        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+            List.Remove(value)
+        End Sub
+        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) As Integer
+            Return List.IndexOf(value)
+        End Function
+        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) As Boolean
+            Return List.Contains(value)
+        End Function
         Public Function Copy() As CSimpleServerGroupServerInfoList
             Return CType(DeepCopy(Me), CSimpleServerGroupServerInfoList)
         End Function
-        Public Property Count As String = ""
-        Public Property Item As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CItem = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CItem
     End Class
     <Serializable()> Partial Public Class CTotalCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -1072,7 +1073,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property AuthData2 As String = ""
         Public Property AuthDataSize As String = ""
         Public Property AuthDataType As String = ""
-        Public Property AuthDataTypeEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CAuthDataTypeEnum
         Public Property AuthNo As String = ""
         Public Property BiometricAuthDeviceType As String = ""
         Public Property CardType As String = ""
@@ -1088,6 +1088,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsMifarePid As Boolean
         Public Property IsMultiple As Boolean
         Public Property IsSsfc As Boolean
+        Public Enum AuthDataTypeEnum
+            Felica_Multi = 0
+            NONE = 1
+            Felica = 2
+            MifareSerialId = 3
+            HID = 4
+            HidIClass = 5
+            FcfCampus = 6
+            FcfGeneral = 7
+            LEOCode = 8
+            FelicaPrivate = 9
+            MifarePid = 10
+            Multiple = 11
+            Android = 12
+        End Enum
     End Class
     <Serializable()> Partial Public Class CUserBoxLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

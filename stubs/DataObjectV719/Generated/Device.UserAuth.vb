@@ -54,6 +54,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             DeviceAuth_UserBarcode = 13
             UserAuth = 14
             UserAuthOnly = 15
+            YsAtestaService = 16
         End Enum
         Public Enum EAuthModeSimple
             AuthModeNone = 0
@@ -89,6 +90,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             TrackOnly = 30
             UserAuthAndExtServer = 31
             UserBarcodeAuth = 32
+            AccountInputMode = 33
+            AccountInputUser = 34
+            AccountMode = 35
+            CardMode = 36
+            FunctionSetMode = 37
+            SECURITY_PRT = 38
+            ServerMode = 39
+            UserAndFunctionSet = 40
         End Enum
         Public Enum EAuthModeSimple_ZusBK
             DevAndExtSrv = 0
@@ -144,36 +153,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             UserAuthOnly = 50
             UserBarcodeAuth = 51
             UserNameAndExternalServerAuth = 52
+            AccountHybridMode = 53
+            AccountHybridServerMode = 54
+            AccountMode = 55
+            AccountServerMode = 56
+            CardHybridMode = 57
+            CardHybridServerMode = 58
+            CardMode = 59
+            ExRICOHSmartCardUnlockService = 60
+            HybridAccountMode = 61
+            HybridAccountServerMode = 62
+            HybridMode = 63
+            IDCardUnlockService = 64
+            NoAuth = 65
+            OpenSecurity = 66
+            ServerMode = 67
         End Enum
-    End Class
-    <Serializable()> Partial Public Class CAuthSettingCollection
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
-            Get
-                Return CType(List(index), Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting)
-            End Get
-            Set(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting)
-                List(index) = value
-            End Set
-        End Property
-        Public Function Add(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting) As Integer
-            Return List.Add(value)
-        End Function
-        Public Sub Insert(ByVal index As Integer, ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting)
-            List.Insert(index, value)
-        End Sub
-        Public Sub Remove(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting)
-            List.Remove(value)
-        End Sub
-        Public Function IndexOf(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting) As Integer
-            Return List.IndexOf(value)
-        End Function
-        Public Function Contains(ByVal value As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting) As Boolean
-            Return List.Contains(value)
-        End Function
-        Public Function Copy() As CAuthSettingCollection
-            Return CType(DeepCopy(Me), CAuthSettingCollection)
-        End Function
     End Class
     <Serializable()> Partial Public Class CCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

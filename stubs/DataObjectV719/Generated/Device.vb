@@ -25,12 +25,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf
         Public Property Subnetmask As String = ""
     End Class
+    <Serializable()> Partial Public Class CAdf
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CAdf
+            Return CType(DeepCopy(Me), CAdf)
+        End Function
+        Public Property Installed As String = ""
+    End Class
     <Serializable()> Partial Public Class CAuthCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthCapability
             Return CType(DeepCopy(Me), CAuthCapability)
         End Function
-        Public Property MaxEntry As String = ""
+        Public Property MaxEntry As String = "1000"
     End Class
     <Serializable()> Partial Public Class CAuthCustomPatternSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -41,18 +48,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property IsEveryUserPatternEnable As Boolean
         Public Property ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
     End Class
-    <Serializable()> Partial Public Class CAuthSystemSetting
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CAuthSystemSetting
-            Return CType(DeepCopy(Me), CAuthSystemSetting)
-        End Function
-        Public Property IsCram_Md5 As Boolean
-        Public Property IsDigest_Md5 As Boolean
-        Public Property IsKerberos As Boolean
-        Public Property IsLogin As Boolean
-        Public Property IsNtlm_v1 As Boolean
-        Public Property IsPlain As Boolean
-    End Class
     <Serializable()> Partial Public Class CAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthentication
@@ -61,8 +56,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability
         Public Property AuthCustomPatternSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting
         Public Property AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
-        Public Property GetTrackMaxEntryCount As String = ""
-        Public Property GetUserMaxEntryCount As String = ""
         Public Property PopBeforeSmtpSetting As String = ""
         Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting
         Public Property TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
@@ -226,9 +219,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         End Function
         Public Property DeviceGeneralInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo
         Public Property ExtensionFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction
-        Public Property LoadingOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CLoadingOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CLoadingOption
+        Public Property LoadingOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption
         Public Property SupportFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction
         Public Property SystemConnection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection
+    End Class
+    <Serializable()> Partial Public Class CDuplex
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CDuplex
+            Return CType(DeepCopy(Me), CDuplex)
+        End Function
+        Public Property Installed As String = ""
     End Class
     <Serializable()> Partial Public Class CExtensionFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -260,18 +260,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CInterfaceSetting)
         End Function
         Public Property Ethernet As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet
-    End Class
-    <Serializable()> Partial Public Class CLoadingOption
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Function Copy() As CLoadingOption
-            Return CType(DeepCopy(Me), CLoadingOption)
-        End Function
-        Public Property BiometricAuthDeviceType As String = ""
-        Public Property BiometricAuthenticationDevice As String = ""
-        Public Property EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType
-        Public Property Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd
-        Public Property InputUnit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit
-        Public Property IsSupportHddFunction As Boolean
     End Class
     <Serializable()> Partial Public Class CMailFromSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -358,7 +346,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CSmtpAuthSetting
             Return CType(DeepCopy(Me), CSmtpAuthSetting)
         End Function
-        Public Property AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthSystemSetting
+        Public Property AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting
         Public Property IsPasswordEnable As Boolean
         Public Property MailFromSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting
         Public Property Password As String = ""

@@ -200,14 +200,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         Public Property Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class COffTime
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property HourValue As String = ""
-        Public Property MinuteValue As String = ""
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTimeAccessValue
     End Class
     <Serializable()> Partial Public Class COnTime
-        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property HourValue As String = ""
-        Public Property MinuteValue As String = ""
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTimeAccessValue
     End Class
     <Serializable()> Partial Public Class COpenapiAppGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

@@ -7,6 +7,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
         Public Property Month As String = ""
         Public Property Year As String = ""
     End Class
+    ' A time of day (hour and minute); the timer settings' on and off times are of this kind.
+    <Serializable()> Partial Public Class CCommonTimeAccessValue
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Property HourValue As String = ""
+        Public Property MinuteValue As String = ""
+    End Class
     <Serializable()> Partial Public Class CEnumDefine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public Enum AuthServerType
@@ -49,7 +55,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Different] = 28
             [EDIT_ENTRY] = 29
             [EDIT_EXIST] = 30
-            [EEditContent] = 31
+            [EEditContent] = [Camouflage] ' the admin tree reads these as one state: unchanged
             [ERROR] = 32
             [Edit] = 33
             [EditDelete] = 34
@@ -60,7 +66,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Edited] = 39
             [EditedAndDeleted] = 40
             [Empty] = 41
-            [Enable] = 42
+            [Enable] = [Camouflage]
             [Entry] = 43
             [Equality] = 44
             [ErrorData] = 45
@@ -75,7 +81,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [ImportedAndEdited] = 54
             [ImportedModify] = 55
             [Insert] = 56
-            [InvalidUpdate] = 57
+            [InvalidUpdate] = [OnError] ' error
             [MODIFY] = 58
             [MODIFY_NOTVIEW] = 59
             [ModHold] = 60
@@ -112,7 +118,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [REGISTE] = 91
             [REMOVE] = 92
             [REVERT] = 93
-            [RangeOverError] = 94
+            [RangeOverError] = [OnError]
             [Reference] = 95
             [Replace] = 96
             [SAME_NOTVIEW] = 97

@@ -61,6 +61,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [UserAuthAndTrack] = 2
             [UserAuth_And_TrackPasswordOnly] = 13
             [UserAuth_Device] = 1
+            [NormalAuthentication] = 14
+            [NormalAdminAuth] = 15
+            [LocalAuth] = 16
         End Enum
         Public Enum EAuthModeSimple_ZusBK
             [NONE] = 5
@@ -107,6 +110,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [UserInformationLinkAndTrack] = 40
             [UserNumberNuthenticationAndTrack] = 41
             [UserNumberNuthenticationOnly] = 42
+            [Off_ZusBK] = [Disable]
+            [UserAuth_ZusBK] = [UserAuth]
+            [UserAuthAndTrack_ZusBK] = [UserAuthAndTrack]
+            [Track_ZusBK] = [TrackAccount]
+            [LocalAuth_ZusBK] = 43
+            [LocalAuthAndTrack_ZusBK] = 44
+            [NormalAuthentication_ZusBK] = 45
+            [NormalAdminAuthentication_ZusBK] = 46
+            [ExternalServerAuth_ZusBK] = [Server]
+            [ExternalServerAuthAndTrack_ZusBK] = [TrackAndServer]
+            [IEEE802Dot1xAuth_ZusBK] = 49
+            [IEEE802Dot1xAuthAndTrack_ZusBK] = 50
+            [Specify_ZusBK] = 51
         End Enum
     End Class
     <Serializable()> Partial Public Class CIPAddressRangeSettings

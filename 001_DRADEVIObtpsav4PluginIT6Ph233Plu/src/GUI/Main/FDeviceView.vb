@@ -40,6 +40,10 @@ Namespace GUI.Main
         Friend WithEvents mnuEditSetDefault As ToolStripMenuItem
         Friend WithEvents mnuView As ToolStripMenuItem
         Friend WithEvents mnuListColumnSetting As ToolStripMenuItem
+        Friend WithEvents mnuTool As ToolStripMenuItem
+        Friend WithEvents mnuAuthModeChange As ToolStripMenuItem
+        Friend WithEvents mnuAuthRestore As ToolStripMenuItem
+        Friend WithEvents mnuAuthCounterDivisionChange As ToolStripMenuItem
         Friend WithEvents pnlTool As Panel
         Friend WithEvents btnLoad_AcsD As Button
         Friend WithEvents btnWrite_AcsD As Button
@@ -73,10 +77,15 @@ Namespace GUI.Main
             Me.mnuEditSetDefault = New ToolStripMenuItem("Set default")
             Me.mnuView = New ToolStripMenuItem("View")
             Me.mnuListColumnSetting = New ToolStripMenuItem("List columns...")
+            Me.mnuTool = New ToolStripMenuItem("Tools")
+            Me.mnuAuthModeChange = New ToolStripMenuItem("Change authentication mode...")
+            Me.mnuAuthRestore = New ToolStripMenuItem("Restore authentication settings...")
+            Me.mnuAuthCounterDivisionChange = New ToolStripMenuItem("Change counter area...")
             Me.mnuFile.DropDownItems.AddRange(New ToolStripItem() {mnuLoadFromDevice, mnuWriteToDevice, New ToolStripSeparator, mnuFileExportAll, mnuFileImport, New ToolStripSeparator, mnuClose})
             Me.mnuEdit.DropDownItems.AddRange(New ToolStripItem() {mnuEditAdd, mnuEditModify, mnuEditRemove, mnuEditCopy, mnuEditPaste, mnuEditSearch, mnuEditSetDefault})
             Me.mnuView.DropDownItems.Add(mnuListColumnSetting)
-            Me.mnuMain.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit, mnuView})
+            Me.mnuTool.DropDownItems.AddRange(New ToolStripItem() {mnuAuthModeChange, mnuAuthRestore, mnuAuthCounterDivisionChange})
+            Me.mnuMain.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit, mnuView, mnuTool})
 
             Me.pnlTool = New Panel
             Me.btnLoad_AcsD = New Button
@@ -343,6 +352,7 @@ Namespace GUI.Main
             Dim blnLoaded As Boolean = (m_TargetDevice IsNot Nothing)
             mnuFileExportAll.Enabled = blnLoaded
             mnuFileImport.Enabled = blnLoaded
+            mnuTool.Enabled = blnLoaded
             mnuLoadFromDevice.Enabled = True
             btnLoad_AcsD.Enabled = True
             If TypeOf Me.ActiveMdiChild Is MdiChild.AbstractMfpView Then
@@ -470,6 +480,64 @@ Namespace GUI.Main
                 If tvwFunction.SelectedNode IsNot Nothing Then
                     ShowView(CType(tvwFunction.SelectedNode.Tag, FunctionTreeNodeType))
                 End If
+            ElseIf Not objImport.UserCancel Then
+                Dim objMessage As New Library.CMessageBox(m_Plugin.MessageBoxTitle)
+                objMessage.ShowErrorMsg("Error_FailedImport", "")
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' The authentication-mode change wizard (ChangeAuthMode.CWizardControl) on the loaded device;
+        ''' it writes the new mode to the device (or the local file) itself, so after it the device is
+        ''' loaded again.
+        ''' </summary>
+        Private Sub mnuAuthModeChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthModeChange.Click
+            Dim objWizard As New ChangeAuthMode.CWizardControl(m_TargetDeviceManagementInfo, m_TargetDevice, m_Plugin.Template, Me, m_LogFolderPath, m_Plugin.DataFolderPath, m_Plugin.CryptoKey, m_Plugin.MessageBoxTitle, m_Plugin.HelpFolderPath, False)
+            If objWizard.Execute() Then
+                LoadDevice(True)
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Restores the authentication settings of a backup file (FileIO.CFileImport picks and reads
+        ''' it) through the AuthRestore wizard, which writes them to the device (or the local file);
+        ''' the device is then loaded again. A failed import shows why.
+        ''' </summary>
+        Private Sub mnuAuthRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthRestore.Click
+            Dim objImport As New FileIO.CFileImport(Me)
+            Dim objOutput As DataObjectV751.CDevice = Nothing
+            Dim objDevice As DataObjectV751.CDevice = m_TargetDevice.Copy()
+            If objImport.ExecuteImportAuthSetting(objOutput, objDevice, m_TargetDeviceManagementInfo, m_Plugin.HelpFolderPath, False) Then
+                objDevice.DeviceData.Authentication = objOutput.DeviceDataB02.Authentication
+                objDevice.DeviceData.DeviceAdminSetting = objOutput.DeviceDataB02.DeviceAdminSetting
+                Dim objRestore As New AuthRestore.AuthRestoreControl(m_TargetDeviceManagementInfo, objDevice, Me, m_LogFolderPath, m_Plugin.DataFolderPath, m_Plugin.CryptoKey, m_Plugin.MessageBoxTitle, m_Plugin.HelpFolderPath, objImport.bDeviceConflict, objImport.CanUseAuthDevice, m_TargetDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsAllowIPFilterSetting, m_TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.SystemPermanentSetting.KeyMode.Equals("VendorKM"), False)
+                If objRestore.Execute() Then
+                    LoadDevice(True)
+                End If
+            ElseIf Not objImport.UserCancel Then
+                Dim objMessage As New Library.CMessageBox(m_Plugin.MessageBoxTitle)
+                If objImport.bDeviceConflict Then
+                    objMessage.ShowErrorMsg("Error_DeviceConflict", "")
+                ElseIf objImport.bOptionConflict Then
+                    objMessage.ShowErrorMsg("Error_OptionConflict", "")
+                ElseIf objImport.OnSecurity Then
+                    objMessage.ShowErrorMsg("Error_SecurityModeUnmatch", "")
+                ElseIf objImport.bAuthType Then
+                    objMessage.ShowErrorMsg("Error_AuthType", "")
+                Else
+                    objMessage.ShowErrorMsg("Error_FailedImport", "")
+                End If
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' The counter-area change wizard (ChangeCounterArea.CWizardControl) on the loaded device; it
+        ''' writes the new share of users and tracks itself, so after it the device is loaded again.
+        ''' </summary>
+        Private Sub mnuAuthCounterDivisionChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthCounterDivisionChange.Click
+            Dim objWizard As New ChangeCounterArea.CWizardControl(m_TargetDeviceManagementInfo, m_TargetDevice, Me, m_LogFolderPath, m_Plugin.DataFolderPath, m_Plugin.CryptoKey, m_Plugin.MessageBoxTitle, m_Plugin.HelpFolderPath)
+            If objWizard.Execute() Then
+                LoadDevice(True)
             End If
         End Sub
 

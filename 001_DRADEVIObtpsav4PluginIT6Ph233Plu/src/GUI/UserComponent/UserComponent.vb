@@ -66,6 +66,13 @@ Namespace GUI.UserComponent
             End Set
         End Property
 
+        ''' <summary>The text box itself (for callers that switch it on and off apart from the label).</summary>
+        Public ReadOnly Property TextControl() As System.Windows.Forms.TextBox
+            Get
+                Return txtData
+            End Get
+        End Property
+
         Public Property MaxLength() As Integer
             Get
                 Return txtData.MaxLength

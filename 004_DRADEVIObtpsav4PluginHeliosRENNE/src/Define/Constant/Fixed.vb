@@ -363,6 +363,7 @@ Namespace Define.Constant.Fixed
         ActiveDirectoryInfo_ActiveDirectoryTimeout
         ActiveDirectoryInfo_ActiveDirectorySiteName
         ActiveDirectoryInfo_ActiveDirectoryDCHostName
+        ActiveDirectoryInfo_SPNEGOAuthServerName
         NtlmInfo_NtlmDomain
         LdapServerInfo_ServerAddress
         LdapServerInfo_SslOn

@@ -137,7 +137,7 @@ Partial Public Class FDeviceView
     ''' <remarks></remarks>
     Private Sub SetAuthSettingEditFlag(ByVal objDeviceInfo As CDevice)
 
-        Dim authsettingEditFlag As CEnumDefine.EEditFlag _
+        Dim authsettingEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag _
                                         = objDeviceInfo.DeviceData.Authentication.AuthSetting.EditFlag
         ' Only the first edited server resets the flag. The Select below still updates IsEntryInfo
         ' for every server, whatever bEnvet is.
@@ -148,17 +148,17 @@ Partial Public Class FDeviceView
                                           .AuthMode.ServerSetting.AuthenticationServerInfoList
             '認証サーバー情報に変更があれば、認証サーバ詳細情報のEditFlagを0（共通設定反映）に設定する
             If objAuthSvrList.IsEdited AndAlso Not bEnvet Then
-                authsettingEditFlag = CEnumDefine.EEditFlag.None
+                authsettingEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
                 bEnvet = True
             End If
 
             Select Case objAuthSvrList.EditFlag
-                Case CEnumDefine.EEditFlag.None, CEnumDefine.EEditFlag.Added
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added
                     objAuthSvrList.IsEntryInfo = True
                 ' Modified servers keep whatever IsEntryInfo they already had.
-                Case CEnumDefine.EEditFlag.Modified
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified
                     '無処理
-                Case CEnumDefine.EEditFlag.Deleted
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Deleted
                     objAuthSvrList.IsEntryInfo = False
             End Select
         Next
@@ -167,7 +167,7 @@ Partial Public Class FDeviceView
         ' With an empty server list, this is the only path that resets the flag.
         If Not bEnvet AndAlso Not objDeviceInfo.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit _
                .Equals(objDeviceInfo.DeviceDataB02.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit) Then
-            authsettingEditFlag = CEnumDefine.EEditFlag.None
+            authsettingEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
         End If
 
         ' The flag is always written back, even when it keeps the value read at the start.
@@ -184,7 +184,7 @@ Partial Public Class FDeviceView
 
         ' This mirrors SetAuthSettingEditFlag for the VLAN data and compares against
         ' DeviceDataB02VLAN. Changes to one should be made to both.
-        Dim authsettingEditFlag As CEnumDefine.EEditFlag _
+        Dim authsettingEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag _
                                         = objDeviceInfo.DeviceDataVLAN.Authentication.AuthSetting.EditFlag
         Dim bEnvet As Boolean = False
 
@@ -193,23 +193,23 @@ Partial Public Class FDeviceView
                                           .AuthMode.ServerSetting.AuthenticationServerInfoList
             '認証サーバー情報に変更があれば、認証サーバ詳細情報のEditFlagを0（共通設定反映）に設定する
             If objAuthSvrList.IsEdited AndAlso Not bEnvet Then
-                authsettingEditFlag = CEnumDefine.EEditFlag.None
+                authsettingEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
                 bEnvet = True
             End If
 
             Select Case objAuthSvrList.EditFlag
-                Case CEnumDefine.EEditFlag.None, CEnumDefine.EEditFlag.Added
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added
                     objAuthSvrList.IsEntryInfo = True
-                Case CEnumDefine.EEditFlag.Modified
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified
                     '無処理
-                Case CEnumDefine.EEditFlag.Deleted
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Deleted
                     objAuthSvrList.IsEntryInfo = False
             End Select
         Next
 
         If Not bEnvet AndAlso Not objDeviceInfo.DeviceDataVLAN.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit _
                .Equals(objDeviceInfo.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit) Then
-            authsettingEditFlag = CEnumDefine.EEditFlag.None
+            authsettingEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
         End If
 
         objDeviceInfo.DeviceDataVLAN.Authentication.AuthSetting.EditFlag = authsettingEditFlag
@@ -304,9 +304,9 @@ Partial Public Class FDeviceView
                 m_DeviceInfo.DeviceData.Authentication.UserCollection
             ' Users with any other EditFlag, such as Deleted or Editing, are left out of both the
             ' existing-card list and the matching.
-            If objUser.EditFlag = CEnumDefine.EEditFlag.Added _
-                OrElse objUser.EditFlag = CEnumDefine.EEditFlag.None _
-                OrElse objUser.EditFlag = CEnumDefine.EEditFlag.Modified Then
+            If objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added _
+                OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None _
+                OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified Then
                 objUserAuthInfo(objUser.AuthUserSetting.UserName) = objUser.UserAuthData.AuthData
             End If
         Next
@@ -352,9 +352,9 @@ Partial Public Class FDeviceView
         ' The stored value is the position in the full UserCollection, not in the filtered list,
         ' so UserCollection(dataIndex) below reaches the same user.
         For i = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-            If m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = CEnumDefine.EEditFlag.Added _
-                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = CEnumDefine.EEditFlag.None _
-                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = CEnumDefine.EEditFlag.Modified Then
+            If m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added _
+                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None _
+                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified Then
                 Dim userName As String = _
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(i).AuthUserSetting.UserName
 
@@ -423,16 +423,16 @@ Partial Public Class FDeviceView
 
                     ' チェックしたデータがおかしかった場合、編集状態を「編集」状態（５:編集）にする
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex).EditFlag _
-                        = CEnumDefine.EEditFlag.Editing
+                        = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Editing
 
                 Else
                     '' チェックしたデータが正常値だった場合
 
                     ' １の場合、それは残す。それ以外の場合、編集状態を「変更なし」状態（０:変更なし）にする
                     If Not m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex).EditFlag = _
-                            CEnumDefine.EEditFlag.Added Then
+                            DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added Then
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex).EditFlag _
-                                        = CEnumDefine.EEditFlag.None
+                                        = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
 
                     End If
                 End If

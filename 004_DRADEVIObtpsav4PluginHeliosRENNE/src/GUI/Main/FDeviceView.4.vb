@@ -199,11 +199,11 @@ Namespace GUI.Main
         Private Sub CheckPrintEasyAuthUpdate(ByVal objPrintEasyAuthentication As CPrintEasyAuthentication, ByRef blnEdited As Boolean, ByRef blnError As Boolean)
             blnEdited = False
             blnError = False
-            If CPrintEasyAuthServerSetting.IsError(objPrintEasyAuthentication) = True Then
+            If Utility.CPrintEasyAuthServerSetting.IsError(objPrintEasyAuthentication) = True Then
                 blnError = True
                 Exit Sub
             End If
-            If CPrintEasyAuthServerSetting.IsEdited(objPrintEasyAuthentication) = True Then
+            If Utility.CPrintEasyAuthServerSetting.IsEdited(objPrintEasyAuthentication) = True Then
                 blnEdited = True
             End If
         End Sub

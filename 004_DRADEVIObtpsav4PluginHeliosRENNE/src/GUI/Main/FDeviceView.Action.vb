@@ -285,25 +285,21 @@ Namespace GUI.Main
 
             ' Checks the edited track collection against the one held in DeviceDataB02 of the
             ' device, taking account of whether it is a mono machine.
-            If Utility.CTrack.AllValidator(objDeviceData.Authentication.AuthSetting _
+            Call Utility.CTrack.AllValidator(objDeviceData.Authentication.AuthSetting _
                                     , objDeviceData.DeviceAdminSetting.PermanentSetting.Security _
                                     , objDeviceData.Authentication.TrackCollection _
                                     , objDeviceInfo.DeviceDataB02.Authentication.TrackCollection _
-                                    , objDeviceInfo.IsMonoMachine) = True Then
-
-
-            End If
+                                    , objDeviceInfo.IsMonoMachine)
             ' Checks the edited user collection against DeviceDataB02's, using the edited track
             ' collection and the auth device setting.
-            If Utility.CUser.AllValidator(objDeviceData.Authentication.AuthSetting _
+            Call Utility.CUser.AllValidator(objDeviceData.Authentication.AuthSetting _
                                     , objDeviceData.DeviceAdminSetting.PermanentSetting.Security _
                                     , objDeviceData.Authentication.TrackCollection _
                                     , Utility.CUser.IsVisibleTrackSetting(objDeviceInfo) _
                                     , objDeviceData.Authentication.UserCollection _
                                     , objDeviceInfo.DeviceDataB02.Authentication.UserCollection _
                                     , objDeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting _
-                                    , objDeviceInfo.IsMonoMachine) = True Then
-            End If
+                                    , objDeviceInfo.IsMonoMachine)
 
         End Sub
 

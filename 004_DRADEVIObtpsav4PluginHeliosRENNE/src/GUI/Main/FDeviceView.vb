@@ -273,6 +273,7 @@ Namespace GUI.Main
 
         Public Sub New(ByVal _Phase3Plugin As CHeliosRENNEVOPh21MRPlugin)
             InitializeComponent()
+            JoinHandlers()
             myInit(_Phase3Plugin)
         End Sub
 

@@ -26,6 +26,8 @@ Namespace GUI.UserComponent
             OnlyNumericJustDigit
             FaxNumber
             AlphabetAndNumericWithSupplement
+            DigitStringRange
+            AdminFaxID
         End Enum
 
         Friend WithEvents txtData As TextBox
@@ -184,7 +186,9 @@ Namespace GUI.UserComponent
                     Return c >= "0"c AndAlso c <= "9"c
                 Case ControlType.FaxNumber
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse "-*#P ".IndexOf(c) >= 0
-                Case ControlType.ValueArea
+                Case ControlType.AdminFaxID
+                    Return (c >= "0"c AndAlso c <= "9"c) OrElse "+ ".IndexOf(c) >= 0
+                Case ControlType.ValueArea, ControlType.DigitStringRange
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "-"c
                 Case ControlType.IpAddress
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "."c

@@ -37,7 +37,7 @@ Public Class AuthRestoreConfirmPanel
 
     Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
 
-    Private Event OnButtonEnableChanged As IWizardPanel.OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
+    Private Event OnButtonEnableChanged()
 
 
     ''' <summary>認証復元情報</summary>
@@ -52,9 +52,9 @@ Public Class AuthRestoreConfirmPanel
         End Set
     End Property
 
-    Private Property SuperRestoreSetting As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+    Private Property SuperRestoreSetting As SuperRestore.CSuperRestoreSetting
 
-    Private Property WizardSetting As CWizardSetting Implements IWizardPanel.WizardSetting
+    Private Property WizardSetting As ChangeAuthMode.CWizardSetting
 
     ''' <summary>「次へ」ボタンのCaption</summary>
     Private ReadOnly Property CaptionNext() As String Implements IWizardPanel.CaptionNext
@@ -94,7 +94,7 @@ Public Class AuthRestoreConfirmPanel
         End Get
     End Property
 
-    Private Function DoNext(ByVal strMessageBoxTitle As String) As Boolean Implements IWizardPanel.DoNext
+    Private Function DoNext(ByVal strMessageBoxTitle As String) As Boolean
         ' Always True: nothing is checked or written when leaving this page; moving on is gated
         ' only by EnableNext.
         Return True

@@ -63,9 +63,9 @@ Public Class ChangeAuthModeWriteCompletePanel
 
     Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 
-    Private Property AuthRestoreSetting() As AuthRestoreSetting Implements IWizardPanel.AuthRestoreSetting
+    Private Property AuthRestoreSetting() As AuthRestore.AuthRestoreSetting
 
-    Private Property SuperRestoreSetting() As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+    Private Property SuperRestoreSetting() As SuperRestore.CSuperRestoreSetting
 
 #End Region
 

@@ -85,8 +85,8 @@ Public Class ChangeAuthModeWriteProgressPanel
             m_WizardSetting = Value
         End Set
     End Property
-    Private Property AuthRestoreSetting() As AuthRestoreSetting Implements IWizardPanel.AuthRestoreSetting
-    Private Property SuperRestoreSetting() As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+    Private Property AuthRestoreSetting() As AuthRestore.AuthRestoreSetting
+    Private Property SuperRestoreSetting() As SuperRestore.CSuperRestoreSetting
 #End Region
 
     Private Sub FCommonProgress_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown

@@ -7,7 +7,7 @@ Public Class ChangeCounterAreaCompletePanel
     Implements IWizardPanel
 #Region "Variables"
     Private Const OverInspectLogLimit As String = "GeneralOverInspectLogLimit"
-    Private m_WizardSetting As CWizardSetting
+    Private m_WizardSetting As ChangeAuthMode.CWizardSetting
     Private m_Min As Integer
     Private m_Max As Integer
     Private m_maxEntry As Integer
@@ -41,12 +41,12 @@ Public Class ChangeCounterAreaCompletePanel
     ''' <summary>
     ''' Reading this property also refreshes the log button's visibility.
     ''' </summary>
-    Public Property WizardSetting() As CWizardSetting Implements IWizardPanel.WizardSetting
+    Public Property WizardSetting() As ChangeAuthMode.CWizardSetting Implements IWizardPanel.WizardSetting
         Get
             updateToData()
             Return m_WizardSetting
         End Get
-        Set(ByVal Value As CWizardSetting)
+        Set(ByVal Value As ChangeAuthMode.CWizardSetting)
             ' Assigning the setting redraws the page, so assign it before the control loads. The
             ' Load handler reads it and fails if it is Nothing.
             m_WizardSetting = Value
@@ -84,9 +84,9 @@ Public Class ChangeCounterAreaCompletePanel
                     String.Format("({0}-{1})", TrackCount, m_maxEntry - UserCount)
             m_Min = UserCount
             m_Max = m_maxEntry - TrackCount
-            lblResult_No.Text = CWizardResource.SuccessMessage
+            lblResult_No.Text = ChangeAuthMode.CWizardResource.SuccessMessage
         Else
-            lblResult_No.Text = CWizardResource.FailsMessage
+            lblResult_No.Text = ChangeAuthMode.CWizardResource.FailsMessage
             pnlResult.Visible = False
             ' The inspection-log warning appears only when the error code matches this exact
             ' string. Any other failure shows just the generic message.

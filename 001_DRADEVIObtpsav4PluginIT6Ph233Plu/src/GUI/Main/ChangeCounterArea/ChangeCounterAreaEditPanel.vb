@@ -5,9 +5,9 @@ Namespace GUI.Main.ChangeCounterArea
 ''' holds the user count, and departments get the remainder.
 ''' </summary>
 Public Class ChangeCounterAreaEditPanel
-    Implements GUI.Wizard.IWizardPanel
+    Implements IWizardPanel
 
-    Private m_WizardSetting As CWizardSetting
+    Private m_WizardSetting As ChangeAuthMode.CWizardSetting
 
     Private m_Min As Integer
     Private m_Max As Integer
@@ -49,7 +49,7 @@ Public Class ChangeCounterAreaEditPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property CaptionCancel() As String Implements GUI.Wizard.IWizardPanel.CaptionCancel
+    Private ReadOnly Property CaptionCancel() As String Implements IWizardPanel.CaptionCancel
         Get
             Return ""
         End Get
@@ -61,7 +61,7 @@ Public Class ChangeCounterAreaEditPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property CaptionNext() As String Implements GUI.Wizard.IWizardPanel.CaptionNext
+    Private ReadOnly Property CaptionNext() As String Implements IWizardPanel.CaptionNext
         Get
             Return ""
         End Get
@@ -73,7 +73,7 @@ Public Class ChangeCounterAreaEditPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableBack() As Boolean Implements GUI.Wizard.IWizardPanel.EnableBack
+    Private ReadOnly Property EnableBack() As Boolean Implements IWizardPanel.EnableBack
         Get
             Return True
         End Get
@@ -85,7 +85,7 @@ Public Class ChangeCounterAreaEditPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableCancel() As Boolean Implements GUI.Wizard.IWizardPanel.EnableCancel
+    Private ReadOnly Property EnableCancel() As Boolean Implements IWizardPanel.EnableCancel
         Get
             Return True
         End Get
@@ -97,7 +97,7 @@ Public Class ChangeCounterAreaEditPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableNext() As Boolean Implements GUI.Wizard.IWizardPanel.EnableNext
+    Private ReadOnly Property EnableNext() As Boolean Implements IWizardPanel.EnableNext
         Get
             Return m_NextButtonEnable
         End Get
@@ -107,15 +107,15 @@ Public Class ChangeCounterAreaEditPanel
     ''' 次のページへボタンに関連するイベント
     ''' </summary>
     ''' <remarks></remarks>
-    Public Event OnNextEvent() Implements GUI.Wizard.IWizardPanel.OnNextEvent
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
 
 
     ''' <summary>
     ''' Assigning loads the limits and labels. Reading writes the slider value back first, so every
     ''' read returns the edited count.
     ''' </summary>
-    Private Property WizardSetting() As CWizardSetting Implements GUI.Wizard.IWizardPanel.WizardSetting
-        Set(ByVal setting As CWizardSetting)
+    Private Property WizardSetting() As ChangeAuthMode.CWizardSetting Implements IWizardPanel.WizardSetting
+        Set(ByVal setting As ChangeAuthMode.CWizardSetting)
             Me.m_WizardSetting = setting
 
             updateToDisplay()
@@ -247,6 +247,6 @@ Public Class ChangeCounterAreaEditPanel
     ''' ボタンの活性関連イベント
     ''' </summary>
     ''' <remarks></remarks>
-    Public Event OnButtonEnableChanged() Implements GUI.Wizard.IWizardPanel.OnButtonEnableChanged
+    Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 End Class
 End Namespace

@@ -3,9 +3,9 @@ Namespace GUI.Main.ChangeCounterArea
 ''' First wizard page. It only shows the start message and reads or changes no settings.
 ''' </summary>
 Public Class ChangeCounterAreaStartPanel
-    Implements GUI.Wizard.IWizardPanel
+    Implements IWizardPanel
 
-    Private m_WizardSetting As CWizardSetting
+    Private m_WizardSetting As ChangeAuthMode.CWizardSetting
 
     '**********************<Constructor>**********************
 
@@ -39,7 +39,7 @@ Public Class ChangeCounterAreaStartPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property CaptionCancel() As String Implements GUI.Wizard.IWizardPanel.CaptionCancel
+    Private ReadOnly Property CaptionCancel() As String Implements IWizardPanel.CaptionCancel
         Get
             Return ""
         End Get
@@ -51,7 +51,7 @@ Public Class ChangeCounterAreaStartPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property CaptionNext() As String Implements GUI.Wizard.IWizardPanel.CaptionNext
+    Private ReadOnly Property CaptionNext() As String Implements IWizardPanel.CaptionNext
         Get
             Return ""
         End Get
@@ -63,7 +63,7 @@ Public Class ChangeCounterAreaStartPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableBack() As Boolean Implements GUI.Wizard.IWizardPanel.EnableBack
+    Private ReadOnly Property EnableBack() As Boolean Implements IWizardPanel.EnableBack
         Get
             ' Back is disabled because nothing comes before this page.
             Return False
@@ -76,7 +76,7 @@ Public Class ChangeCounterAreaStartPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableCancel() As Boolean Implements GUI.Wizard.IWizardPanel.EnableCancel
+    Private ReadOnly Property EnableCancel() As Boolean Implements IWizardPanel.EnableCancel
         Get
             Return True
         End Get
@@ -88,7 +88,7 @@ Public Class ChangeCounterAreaStartPanel
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private ReadOnly Property EnableNext() As Boolean Implements GUI.Wizard.IWizardPanel.EnableNext
+    Private ReadOnly Property EnableNext() As Boolean Implements IWizardPanel.EnableNext
         Get
             ' Next is always enabled because this page has nothing to validate.
             Return True
@@ -99,15 +99,15 @@ Public Class ChangeCounterAreaStartPanel
     ''' 次のページへボタンに関連するイベント
     ''' </summary>
     ''' <remarks></remarks>
-    Public Event OnNextEvent() Implements GUI.Wizard.IWizardPanel.OnNextEvent
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
 
 
     ''' <summary>
     ''' The setting is stored and returned unchanged. Unlike the edit page, no display refresh or
     ''' write-back happens here.
     ''' </summary>
-    Private Property WizardSetting() As CWizardSetting Implements GUI.Wizard.IWizardPanel.WizardSetting
-        Set(ByVal setting As CWizardSetting)
+    Private Property WizardSetting() As ChangeAuthMode.CWizardSetting Implements IWizardPanel.WizardSetting
+        Set(ByVal setting As ChangeAuthMode.CWizardSetting)
             m_WizardSetting = setting
 
         End Set
@@ -120,6 +120,6 @@ Public Class ChangeCounterAreaStartPanel
     ''' ボタンの活性関連イベント
     ''' </summary>
     ''' <remarks></remarks>
-    Public Event OnButtonEnableChanged() Implements GUI.Wizard.IWizardPanel.OnButtonEnableChanged
+    Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 End Class
 End Namespace

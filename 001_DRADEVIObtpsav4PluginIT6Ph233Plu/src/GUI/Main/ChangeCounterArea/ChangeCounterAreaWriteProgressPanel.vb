@@ -4,7 +4,7 @@ Imports DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Namespace GUI.Main.ChangeCounterArea
 Partial Public Class ChangeCounterAreaWriteProgressPanel
-    Implements GUI.Wizard.IWizardPanel
+    Implements IWizardPanel
 
     ''' <summary>
     ''' Set in the Load handler: a local-file writer when the device is managed through a local
@@ -26,7 +26,7 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
     Private m_ProgressTimer As System.Threading.Timer
     Private m_StartTimer As System.Threading.Timer
 
-    Private m_WizardSetting As CWizardSetting
+    Private m_WizardSetting As ChangeAuthMode.CWizardSetting
 
     Private Delegate Sub CallDelegate()
 
@@ -60,44 +60,44 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
 #End Region
 #Region "<Property>"
 
-    Public Event OnNextEvent() Implements GUI.Wizard.IWizardPanel.OnNextEvent
-    Public Event OnButtonEnableChanged() Implements GUI.Wizard.IWizardPanel.OnButtonEnableChanged
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
+    Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 
-    Private ReadOnly Property EnableBack() As Boolean Implements GUI.Wizard.IWizardPanel.EnableBack
+    Private ReadOnly Property EnableBack() As Boolean Implements IWizardPanel.EnableBack
         Get
             Return False
         End Get
     End Property
 
-    Private ReadOnly Property EnableNext() As Boolean Implements GUI.Wizard.IWizardPanel.EnableNext
+    Private ReadOnly Property EnableNext() As Boolean Implements IWizardPanel.EnableNext
         Get
             Return False
         End Get
     End Property
 
-    Private ReadOnly Property CaptionCancel() As String Implements GUI.Wizard.IWizardPanel.CaptionCancel
+    Private ReadOnly Property CaptionCancel() As String Implements IWizardPanel.CaptionCancel
         Get
             Return ""
         End Get
     End Property
 
-    Private ReadOnly Property CaptionNext() As String Implements GUI.Wizard.IWizardPanel.CaptionNext
+    Private ReadOnly Property CaptionNext() As String Implements IWizardPanel.CaptionNext
         Get
             Return ""
         End Get
     End Property
 
-    Private ReadOnly Property EnableCancel() As Boolean Implements GUI.Wizard.IWizardPanel.EnableCancel
+    Private ReadOnly Property EnableCancel() As Boolean Implements IWizardPanel.EnableCancel
         Get
             Return False
         End Get
     End Property
 
-    Public Property WizardSetting() As CWizardSetting Implements GUI.Wizard.IWizardPanel.WizardSetting
+    Public Property WizardSetting() As ChangeAuthMode.CWizardSetting Implements IWizardPanel.WizardSetting
         Get
             Return (Me.m_WizardSetting)
         End Get
-        Set(ByVal value As CWizardSetting)
+        Set(ByVal value As ChangeAuthMode.CWizardSetting)
             m_WizardSetting = value
 
         End Set

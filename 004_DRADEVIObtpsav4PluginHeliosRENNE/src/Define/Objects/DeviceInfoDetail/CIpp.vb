@@ -12,6 +12,9 @@ Namespace Define.Objects.DeviceInfoDetail
         Public Property AcceptingJob As New CDefineItem
         Public Property IppAuthentication As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.Ipp.CIppAuthentication
         Public Property OperationList As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.Ipp.COperationList
+        Public Property PrinterUriList As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.Ipp.CPrinterUriList
+        Public Property IppSslSetting As New CDefineItem
+        Public Property HTTPVersionSetting As New CDefineItem
 
         Public Function Copy() As CIpp
             Dim objCopy As New CIpp
@@ -22,6 +25,9 @@ Namespace Define.Objects.DeviceInfoDetail
             objCopy.AcceptingJob = Me.AcceptingJob.Copy()
             objCopy.IppAuthentication = Me.IppAuthentication.Copy()
             objCopy.OperationList = Me.OperationList.Copy()
+            objCopy.PrinterUriList = Me.PrinterUriList.Copy()
+            objCopy.IppSslSetting = Me.IppSslSetting.Copy()
+            objCopy.HTTPVersionSetting = Me.HTTPVersionSetting.Copy()
             Return objCopy
         End Function
 
@@ -33,6 +39,9 @@ Namespace Define.Objects.DeviceInfoDetail
             If Me.AcceptingJob.Equals(objInfo.AcceptingJob) = False Then Return False
             If Me.IppAuthentication.Equals(objInfo.IppAuthentication) = False Then Return False
             If Me.OperationList.Equals(objInfo.OperationList) = False Then Return False
+            If Me.PrinterUriList.Equals(objInfo.PrinterUriList) = False Then Return False
+            If Me.IppSslSetting.Equals(objInfo.IppSslSetting) = False Then Return False
+            If Me.HTTPVersionSetting.Equals(objInfo.HTTPVersionSetting) = False Then Return False
             Return True
         End Function
     End Class

@@ -13,6 +13,7 @@ Namespace Define.Objects.DeviceInfoDetail
         Public Property PrintFunction As New CPrintFunction
         Public Property Wins As New Global.DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.DeviceInfoDetail.Parameter.WindowsNetwork.CWins
         Public Property DirectHosting As New CDefineItem
+        Public Property SmbBrowsing As New CDefineItem
 
         ''' <summary>
         ''' Definition items of SmbServerCommon (limits read by Validater from the definition file).
@@ -63,6 +64,7 @@ Namespace Define.Objects.DeviceInfoDetail
             objCopy.PrintFunction = Me.PrintFunction.Copy()
             objCopy.Wins = Me.Wins.Copy()
             objCopy.DirectHosting = Me.DirectHosting.Copy()
+            objCopy.SmbBrowsing = Me.SmbBrowsing.Copy()
             Return objCopy
         End Function
 
@@ -75,6 +77,7 @@ Namespace Define.Objects.DeviceInfoDetail
             If Me.PrintFunction.Equals(objInfo.PrintFunction) = False Then Return False
             If Me.Wins.Equals(objInfo.Wins) = False Then Return False
             If Me.DirectHosting.Equals(objInfo.DirectHosting) = False Then Return False
+            If Me.SmbBrowsing.Equals(objInfo.SmbBrowsing) = False Then Return False
             Return True
         End Function
     End Class

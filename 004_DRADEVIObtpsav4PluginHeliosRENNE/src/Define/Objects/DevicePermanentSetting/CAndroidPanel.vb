@@ -14,6 +14,8 @@ Namespace Define.Objects.DevicePermanentSetting
         Public Property AddressBookCollaboration As New CDefineItem
         Public Property ScanToAndroid As New CDefineItem
         Public Property PreferredBootMode As New CDefineItem
+        Public Property KeyboardLinkNfcRestriction As New CDefineItem
+        Public Property AddressLinkNfcRestriction As New CDefineItem
 
         Public Function Copy() As CAndroidPanel
             Dim objCopy As New CAndroidPanel
@@ -26,6 +28,8 @@ Namespace Define.Objects.DevicePermanentSetting
             objCopy.AddressBookCollaboration = Me.AddressBookCollaboration.Copy()
             objCopy.ScanToAndroid = Me.ScanToAndroid.Copy()
             objCopy.PreferredBootMode = Me.PreferredBootMode.Copy()
+            objCopy.KeyboardLinkNfcRestriction = Me.KeyboardLinkNfcRestriction.Copy()
+            objCopy.AddressLinkNfcRestriction = Me.AddressLinkNfcRestriction.Copy()
             Return objCopy
         End Function
 
@@ -39,6 +43,8 @@ Namespace Define.Objects.DevicePermanentSetting
             If Me.AddressBookCollaboration.Equals(objInfo.AddressBookCollaboration) = False Then Return False
             If Me.ScanToAndroid.Equals(objInfo.ScanToAndroid) = False Then Return False
             If Me.PreferredBootMode.Equals(objInfo.PreferredBootMode) = False Then Return False
+            If Me.KeyboardLinkNfcRestriction.Equals(objInfo.KeyboardLinkNfcRestriction) = False Then Return False
+            If Me.AddressLinkNfcRestriction.Equals(objInfo.AddressLinkNfcRestriction) = False Then Return False
             Return True
         End Function
     End Class

@@ -98,6 +98,7 @@ Namespace Define.Objects.DevicePermanentSetting
             Public Property BoxError As New CBoxError
             Public Property AddressCheckDisplay As New CDefineItem
             Public Property ProhibitMultiSend As New CDefineItem
+            Public Property ReceivePrintPermission As New CDefineItem
 
             ''' <summary>
             ''' Definition items of BoxError (limits read by Validater from the definition file).
@@ -138,6 +139,7 @@ Namespace Define.Objects.DevicePermanentSetting
                 objCopy.BoxError = Me.BoxError.Copy()
                 objCopy.AddressCheckDisplay = Me.AddressCheckDisplay.Copy()
                 objCopy.ProhibitMultiSend = Me.ProhibitMultiSend.Copy()
+                objCopy.ReceivePrintPermission = Me.ReceivePrintPermission.Copy()
                 Return objCopy
             End Function
 
@@ -158,6 +160,7 @@ Namespace Define.Objects.DevicePermanentSetting
                 If Me.BoxError.Equals(objInfo.BoxError) = False Then Return False
                 If Me.AddressCheckDisplay.Equals(objInfo.AddressCheckDisplay) = False Then Return False
                 If Me.ProhibitMultiSend.Equals(objInfo.ProhibitMultiSend) = False Then Return False
+                If Me.ReceivePrintPermission.Equals(objInfo.ReceivePrintPermission) = False Then Return False
                 Return True
             End Function
         End Class

@@ -46,11 +46,11 @@ Namespace Define.Valid.UserAuth
                         Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SERVER_INFO = obj_HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.AUTH_SETTING_AUTHENTICATION_SERVER_INFO.ActiveDirectoryInfo_ActiveDirectoryTimeout
                         Return False
                     End If
-                    If Not chkDefineItem(objCheckObject.ActiveDirectoryInfo.ActiveDirectoryTimeout, objDefObject.ActiveDirectoryInfo.ActiveDirectorySiteName) Then
+                    If Not chkDefineItem(objCheckObject.ActiveDirectoryInfo.ActiveDirectorySiteName, objDefObject.ActiveDirectoryInfo.ActiveDirectorySiteName) Then
                         Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SERVER_INFO = obj_HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.AUTH_SETTING_AUTHENTICATION_SERVER_INFO.ActiveDirectoryInfo_ActiveDirectorySiteName
                         Return False
                     End If
-                    If Not chkDefineItem(objCheckObject.ActiveDirectoryInfo.ActiveDirectoryTimeout, objDefObject.ActiveDirectoryInfo.ActiveDirectoryDCHostName) Then
+                    If Not chkDefineItem(objCheckObject.ActiveDirectoryInfo.ActiveDirectoryDCHostName, objDefObject.ActiveDirectoryInfo.ActiveDirectoryDCHostName) Then
                         Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SERVER_INFO = obj_HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.AUTH_SETTING_AUTHENTICATION_SERVER_INFO.ActiveDirectoryInfo_ActiveDirectoryDCHostName
                         Return False
                     End If

@@ -66,7 +66,7 @@ Public Class AuthRestoreProgressPanel
     ''' <summary>
     ''' Raised only through Invoke, so wizard handlers run on the UI thread.
     ''' </summary>
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
 
     ''' <summary>
     ''' Set/Get AuthRestoreSetting from parent to child and child to parent

@@ -114,7 +114,7 @@ Public Class AuthRestoreStartPanel
         CFormUtility.SetControlStyle(Me, Me.ToolTip1)
     End Sub
 
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
 
     Private Function GetMessage() As String
         Dim msg As New StringBuilder

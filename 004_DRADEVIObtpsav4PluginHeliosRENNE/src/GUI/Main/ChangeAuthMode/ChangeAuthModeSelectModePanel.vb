@@ -2,7 +2,7 @@ Imports DRADEVIO.bt.psa.v2.Library.GUI
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device
-Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
+Imports CAuthSetting = DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility
 
@@ -631,9 +631,9 @@ Public Class ChangeAuthModeSelectModePanel
         End Set
     End Property
 
-    Private Property AuthRestoreSetting() As AuthRestoreSetting Implements IWizardPanel.AuthRestoreSetting
+    Private Property AuthRestoreSetting() As AuthRestore.AuthRestoreSetting
 
-    Private Property SuperRestoreSetting() As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+    Private Property SuperRestoreSetting() As SuperRestore.CSuperRestoreSetting
 
     Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 End Class

@@ -12,8 +12,8 @@ Public Class ChangeAuthModeWriteStartPanel
 
 
     Private m_WizardSetting As CWizardSetting
-    Public Event OnNextEvent As OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
-    Public Event OnButtonEnableChanged As OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
+    Public Event OnNextEvent() Implements IWizardPanel.OnNextEvent
+    Public Event OnButtonEnableChanged() Implements IWizardPanel.OnButtonEnableChanged
 
 
     ''' <summary>

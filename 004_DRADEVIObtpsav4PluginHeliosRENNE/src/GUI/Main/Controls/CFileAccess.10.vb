@@ -66,7 +66,7 @@ Namespace GUI.Main.Controls
                 Case OldFile.Constant.Fixed.EStatus.Success
 
                     '20130904-->
-                    Dim authSetToV719 As DataObjectV719.Device.UserAuth.Parameter.CTrackInfoCollection = DataConvertV719.UnityToUnity.V20toV719.UserAuth.CTrack.CreateCollection(oController.Result.DataObject.DeviceData.Authentication.TrackCollection)
+                    Dim authSetToV719 As DataObjectV719.Device.UserAuth.CTrackInfoCollection = DataConvertV719.UnityToUnity.V20toV719.UserAuth.CTrack.CreateCollection(oController.Result.DataObject.DeviceData.Authentication.TrackCollection)
                     ' A positive return from the merge counts as success. Zero or a negative value
                     ' is reported as a failed load.
                     Dim iRetVal As Integer = Utility.CTrack.AuthTrack(authSetToV719, objDeviceInfo.DeviceData.Authentication.TrackCollection, True)
@@ -177,7 +177,7 @@ Namespace GUI.Main.Controls
         ''' <param name="blnZenkaku">日本かどうか</param>
         ''' <remarks>
         ''' </remarks>
-        Private Sub setCommonSetting(ByVal objCommonSetting As OldFile.Data.Info.Parameter.CCommonSetting, _
+        Private Overloads Sub setCommonSetting(ByVal objCommonSetting As OldFile.Data.Info.Parameter.CCommonSetting, _
                                      ByVal blnZenkaku As Boolean)
             objCommonSetting.ParentForm = myParentForm
             objCommonSetting.MessageBoxTitle = myParameterInfo.MessageBoxTitle

@@ -35,11 +35,11 @@ Partial Public Class CFileAccess
 
         ' The flag is True only when the market area equals "Japan".
         setCommonSetting(request.Request.CommonSetting, objDeviceInfo.DeviceDataVLAN.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "Japan")
-        request.Request.ImportLimitSetting.Limit = DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimit.IgnoreLimit
+        request.Request.ImportLimitSetting.Limit = DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimit.LIMIT_NO
         request.Request.ImportLimitSetting.ListStartRowCount = intListStartRowCount
         request.Request.ImportLimitSetting.ListSelectRowCount = intListSelectRowCount
 
-        request.Request.ImportItem = DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EImportItem.All
+        request.Request.ImportItem = DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EImportItem.ABBR
         request.Request.AbbrRequestItems.SendModeOptions.Email = myParameterInfo.IsSupportEmail(objDeviceInfo)
         request.Request.AbbrRequestItems.AutoChange = False
 
@@ -49,14 +49,14 @@ Partial Public Class CFileAccess
         ' apart from success.
         Select Case request.Result.Status
 
-            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.Success
+            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.OK
                 'First row for address add option
                 Select Case request.Result.LimitListSelect
                     ' Gives the starting row passed to AddressAbbr. It is 0 when the list
                     ' selection is off, and otherwise the row the caller selected.
-                    Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimitListSelect.Off
+                    Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimitListSelect.START_ROW
                         intAbbrCollect = 0
-                    Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimitListSelect.On
+                    Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ELimitListSelect.SELECT_ROW
                         intAbbrCollect = intSelectRow
                 End Select
 
@@ -69,24 +69,24 @@ Partial Public Class CFileAccess
 
                     For Each objAbbr As Hashtable In request.Result.DeviceData.AbbrCollection
                         Dim abbrEmail = New DataObjectV719.Device.Address.CAbbr
-                        abbrEmail.Name = Convert.ToString(objAbbr(EAbbrKey.eName))
-                        abbrEmail.SendConfiguration.AddressInfo.SendMode = Convert.ToString(objAbbr(EAbbrKey.eSendMode))
-                        abbrEmail.SearchKey = Convert.ToString(objAbbr(EAbbrKey.eSearchKey))
+                        abbrEmail.Name = Convert.ToString(objAbbr(EAbbrKey.AbbrName))
+                        abbrEmail.SendConfiguration.AddressInfo.SendMode = Convert.ToString(objAbbr(EAbbrKey.SendMode))
+                        abbrEmail.SearchKey = Convert.ToString(objAbbr(EAbbrKey.SerchKey))
 
                         ' Only e-mail entries are collected. Entries with any other send mode are
                         ' dropped from this import.
                         If abbrEmail.SendConfiguration.AddressInfo.SendMode = "Email" Then
 
-                            abbrEmail.SendConfiguration.AddressInfo.EmailMode.ToInfo = Convert.ToString(objAbbr(EAbbrKey.eToMailAddress))
+                            abbrEmail.SendConfiguration.AddressInfo.EmailMode.ToInfo = Convert.ToString(objAbbr(EAbbrKey.EmailToInfo))
 
                             ' Smime Cert Import From LDAP
-                            abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertData = CType(objAbbr(EAbbrKey.eCertBinaryFile), Byte())
+                            abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertData = CType(objAbbr(EAbbrKey.CertData), Byte())
                             ' Entries without certificate bytes are imported with their S/MIME
                             ' fields left as constructed.
                             If Not abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertData Is Nothing Then
-                                abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertSize = Convert.ToString(objAbbr(EAbbrKey.eCertFileSize))
+                                abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertSize = Convert.ToString(objAbbr(EAbbrKey.CertSize))
                                 If IsNumeric(abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertSize) AndAlso Convert.ToDouble(abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.CertSize) <= SMIME_MAX_SIZE Then
-                                    abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.AddressType = Convert.ToString(objAbbr(EAbbrKey.eAddressType))
+                                    abbrEmail.SendConfiguration.AddressInfo.SmimeSetting.AddressType = Convert.ToString(objAbbr(EAbbrKey.CertAddressType))
                                     abbrEmail.SendConfiguration.AddressInfo.SmimeData = "Exist"
                                 Else
                                     ' The oversized or unreadable certificate is cleared, but the
@@ -123,9 +123,9 @@ Partial Public Class CFileAccess
                     strResultMessage = "Message_FailedDataLoad"
                 End If
 
-            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.Failure
+            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.NONE
                 strResultMessage = "Message_FailedDataLoad"
-            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.Cancel
+            Case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.EStatus.CANCEL
                 strResultMessage = "Message_CancelDataLoad"
         End Select
 

@@ -48,13 +48,13 @@ Namespace GUI.Main.Controls
             setCommonSetting(objAbbrImporter.Request.CommonSetting, objDeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "Japan")
 
             'Limiting Setting
-            objAbbrImporter.Request.ImportLimitSetting.Limit = ELimit.ELIMIT_COMP
+            objAbbrImporter.Request.ImportLimitSetting.Limit = Constant.Fixed.ELimit.LIST_SELECT
             ' Under ELIMIT_COMP the importer works with a start row and a selected row count,
             ' unlike user and track imports, which use a row cap.
             objAbbrImporter.Request.ImportLimitSetting.ListStartRowCount = intListStartRowCount
             objAbbrImporter.Request.ImportLimitSetting.ListSelectRowCount = intListSelectRowCount
 
-            objAbbrImporter.Request.ImportItem = EImportItem.EIMPORT_ITEM_ABBR
+            objAbbrImporter.Request.ImportItem = Constant.Fixed.EImportItem.ABBR
 
             objAbbrImporter.Request.AbbrRequestItems.SendModeOptions.Email = myParameterInfo.IsSupportEmail(objDeviceInfo)
             objAbbrImporter.Request.AbbrRequestItems.SendModeOptions.IFax = myParameterInfo.IsSupportIfax(objDeviceInfo)
@@ -64,13 +64,13 @@ Namespace GUI.Main.Controls
             objAbbrImporter.Execute()
             Dim bolFaxFlag As Boolean
             Select Case objAbbrImporter.Result.Status
-                Case EStatus.ESTATUS_SUCCESS
+                Case Constant.Fixed.EStatus.OK
                     ' Where the merge starts in the device list: 0 for COMP, the caller's
                     ' intSelectRow for SELECTROW. Any other value keeps 0.
                     Select Case objAbbrImporter.Result.LimitListSelect
-                        Case ELimitListSelect.ELIMITLISTSELECT_COMP
+                        Case Constant.Fixed.ELimitListSelect.START_ROW
                             intStartSelectAbbr = 0
-                        Case ELimitListSelect.ELIMITLISTSELECT_SELECTROW
+                        Case Constant.Fixed.ELimitListSelect.SELECT_ROW
                             intStartSelectAbbr = intSelectRow
                     End Select
 
@@ -82,25 +82,25 @@ Namespace GUI.Main.Controls
                         For Each objAbbrImportDic As Hashtable In objAbbrImporter.Result.DeviceData.AbbrCollection
 
                             objAbbr = New CAbbr
-                            objAbbr.Name = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_NAME))
-                            objAbbr.SendConfiguration.AddressInfo.SendMode = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_SENDMODE))
-                            objAbbr.SearchKey = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_SEARCHKEY))
+                            objAbbr.Name = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.AbbrName))
+                            objAbbr.SendConfiguration.AddressInfo.SendMode = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.SendMode))
+                            objAbbr.SearchKey = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.SerchKey))
                             Select Case objAbbr.SendConfiguration.AddressInfo.SendMode
                                 Case "Email"
-                                    objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_TO))
-                                    objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertData = CType(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_CERTDATA), Byte())
+                                    objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.EmailToInfo))
+                                    objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertData = CType(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.CertData), Byte())
                                     ' With no certificate data, CertSize, AddressType and
                                     ' SmimeData stay at their defaults.
                                     If objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertData Is Nothing Then
                                         'Nothing
                                     Else
-                                        objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertSize = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_CERTSIZE))
+                                        objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertSize = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.CertSize))
                                         ' IsNumeric comes first so CDbl never sees a non-numeric
                                         ' size; AndAlso skips the conversion when it is not
                                         ' numeric. For example, "4096" keeps the certificate,
                                         ' while "9000" or "abc" drops it.
                                         If IsNumeric(objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertSize) AndAlso CDbl(objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertSize) <= SMIME_MAX_SIZE Then
-                                            objAbbr.SendConfiguration.AddressInfo.SmimeSetting.AddressType = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_ADDTYPE))
+                                            objAbbr.SendConfiguration.AddressInfo.SmimeSetting.AddressType = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.CertAddressType))
                                             objAbbr.SendConfiguration.AddressInfo.SmimeData = "Exist"
                                         Else
                                             objAbbr.SendConfiguration.AddressInfo.SmimeSetting.CertData = Nothing
@@ -113,12 +113,12 @@ Namespace GUI.Main.Controls
                                 ' fax entry came in.
                                 Case "Fax"
                                     bolFaxFlag = True
-                                    objAbbr.SendConfiguration.AddressInfo.FaxMode.PhoneNumber = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_FAX))
+                                    objAbbr.SendConfiguration.AddressInfo.FaxMode.PhoneNumber = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.FaxPhoneNumber))
                                     objAbbrCollectionFromFile.Add(objAbbr)
                                     Continue For
 
                                 Case "Ifax"
-                                    objAbbr.SendConfiguration.AddressInfo.IfaxMode.ToInfo = Convert.ToString(objAbbrImportDic.Item(EAbbrKey.EABBRKEY_IFAXADDRESS))
+                                    objAbbr.SendConfiguration.AddressInfo.IfaxMode.ToInfo = Convert.ToString(objAbbrImportDic.Item(Constant.Fixed.EAbbrKey.IFaxToInfo))
                                 ' Entries with any other send mode are dropped without being
                                 ' reported.
                                 Case Else
@@ -154,9 +154,9 @@ Namespace GUI.Main.Controls
                     Else
                         strErrorMessage = "Message_FailedDataLoad"
                     End If
-                Case EStatus.ESTATUS_FAILED
+                Case Constant.Fixed.EStatus.NONE
                     strErrorMessage = "Message_FailedDataLoad"
-                Case EStatus.ESTATUS_CANCEL
+                Case Constant.Fixed.EStatus.CANCEL
                     strErrorMessage = "Message_CancelDataLoad"
             End Select
 
@@ -176,12 +176,12 @@ Namespace GUI.Main.Controls
             setCommonSetting(objUserImporter.Request.CommonSetting, objDeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "Japan")
 
             'Limiting Setting
-            objUserImporter.Request.ImportLimitSetting.Limit = ELimit.ELIMIT_UNCOMP
+            objUserImporter.Request.ImportLimitSetting.Limit = Constant.Fixed.ELimit.LIMIT_YES
             ' The import is capped at the count from Utility.CUser.GetEmptyCount for the device
             ' authentication data.
             objUserImporter.Request.ImportLimitSetting.LimitMaxRowCount = Utility.CUser.GetEmptyCount(objDeviceInfo.DeviceData.Authentication)
 
-            objUserImporter.Request.ImportItem = EImportItem.EIMPORT_ITEM_USER
+            objUserImporter.Request.ImportItem = Constant.Fixed.EImportItem.USER
 
             objUserImporter.Request.UserRequestItems.AuthTypeServer = myParameterInfo.IsAuthTypeServer(objDeviceInfo, False)
             objUserImporter.Request.UserRequestItems.TrackOnWith = myParameterInfo.IsTrackOnWith(objDeviceInfo)
@@ -196,7 +196,7 @@ Namespace GUI.Main.Controls
             objUserImporter.Execute()
 
             Select Case objUserImporter.Result.Status
-                Case EStatus.ESTATUS_SUCCESS
+                Case Constant.Fixed.EStatus.OK
                     Dim strServerAddress As String = objUserImporter.Result.ServerAddress
                     Dim strSelectServerName As String = ""
                     Dim bolIsRegistedServer As Boolean = False
@@ -265,10 +265,10 @@ Namespace GUI.Main.Controls
                         Dim objUsrInfo As CUserInfo
                         For Each objUserImportDic As Hashtable In objUserImporter.Result.DeviceData.UserCollection
                             objUsrInfo = New CUserInfo()
-                            objUsrInfo.AuthUserSetting.UserName = Convert.ToString(objUserImportDic.Item(EUserKey.EUSERKEY_USERNAME))
-                            objUsrInfo.AuthUserSetting.Password = Convert.ToString(objUserImportDic.Item(EUserKey.EUSERKEY_PASSWORD))
-                            objUsrInfo.AuthUserSetting.Address = Convert.ToString(objUserImportDic.Item(EUserKey.EUSERKEY_ADDRESS))
-                            objUsrInfo.AuthUserSetting.TrackName = Convert.ToString(objUserImportDic.Item(EUserKey.EUSERKEY_TRACKNAME))
+                            objUsrInfo.AuthUserSetting.UserName = Convert.ToString(objUserImportDic.Item(Constant.Fixed.EUserKey.UserName))
+                            objUsrInfo.AuthUserSetting.Password = Convert.ToString(objUserImportDic.Item(Constant.Fixed.EUserKey.Password))
+                            objUsrInfo.AuthUserSetting.Address = Convert.ToString(objUserImportDic.Item(Constant.Fixed.EUserKey.Address))
+                            objUsrInfo.AuthUserSetting.TrackName = Convert.ToString(objUserImportDic.Item(Constant.Fixed.EUserKey.TrackName))
                             If myParameterInfo.IsAuthTypeServer(objDeviceInfo, False) And bolIsRegistedServer Then
                                 objUsrInfo.AuthUserSetting.ServerName = strSelectServerName
                             End If
@@ -295,9 +295,9 @@ Namespace GUI.Main.Controls
                     Else
                         strErrorMessage = "Message_FailedDataLoad"
                     End If
-                Case EStatus.ESTATUS_FAILED
+                Case Constant.Fixed.EStatus.NONE
                     strErrorMessage = "Message_FailedDataLoad"
-                Case EStatus.ESTATUS_CANCEL
+                Case Constant.Fixed.EStatus.CANCEL
                     strErrorMessage = "Message_CancelDataLoad"
             End Select
 
@@ -318,12 +318,12 @@ Namespace GUI.Main.Controls
             setCommonSetting(objTrackImporter.Request.CommonSetting, objDeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "Japan")
 
             'Limiting Setting
-            objTrackImporter.Request.ImportLimitSetting.Limit = ELimit.ELIMIT_UNCOMP
+            objTrackImporter.Request.ImportLimitSetting.Limit = Constant.Fixed.ELimit.LIMIT_YES
             ' The import is capped at the count from Utility.CTrack.GetEmptyCount, matching the
             ' user import.
             objTrackImporter.Request.ImportLimitSetting.LimitMaxRowCount = Utility.CTrack.GetEmptyCount(objDeviceInfo.DeviceData.Authentication)
 
-            objTrackImporter.Request.ImportItem = EImportItem.EIMPORT_ITEM_TRACK
+            objTrackImporter.Request.ImportItem = Constant.Fixed.EImportItem.TRACK
 
             objTrackImporter.Request.TrackRequestItems.TrackTypePassword = myParameterInfo.IsTrackTypePassword(objDeviceInfo)
 
@@ -337,7 +337,7 @@ Namespace GUI.Main.Controls
             objTrackImporter.Execute()
 
             Select Case objTrackImporter.Result.Status
-                Case EStatus.ESTATUS_SUCCESS
+                Case Constant.Fixed.EStatus.OK
                     Dim objTrackInfoCollectionFromFile As CTrackInfoCollection = New CTrackInfoCollection
                     If objTrackImporter.Result.DeviceData.TrackCollection.Count > 0 Then
 
@@ -345,9 +345,9 @@ Namespace GUI.Main.Controls
                         For Each objTrackImportDic As Hashtable In objTrackImporter.Result.DeviceData.TrackCollection
 
                             objTrkInfo = New CTrackInfo()
-                            objTrkInfo.TrackSetting.TrackName = Convert.ToString(objTrackImportDic.Item(ETrackKey.ETRACKKEY_TRACKNAME))
-                            objTrkInfo.TrackSetting.TrackPassword = Convert.ToString(objTrackImportDic.Item(ETrackKey.ETRACKKEY_TRACKPASSWORD))
-                            objTrkInfo.TrackSetting.TrackInfo = Convert.ToString(objTrackImportDic.Item(ETrackKey.ETRACKKEY_TRACKINFO))
+                            objTrkInfo.TrackSetting.TrackName = Convert.ToString(objTrackImportDic.Item(Constant.Fixed.ETrackKey.TrackName))
+                            objTrkInfo.TrackSetting.TrackPassword = Convert.ToString(objTrackImportDic.Item(Constant.Fixed.ETrackKey.TrackPassword))
+                            objTrkInfo.TrackSetting.TrackInfo = Convert.ToString(objTrackImportDic.Item(Constant.Fixed.ETrackKey.TrackInfo))
 
                             objTrackInfoCollectionFromFile.Add(objTrkInfo)
                         Next
@@ -367,9 +367,9 @@ Namespace GUI.Main.Controls
                     Else
                         strErrorMessage = "Message_FailedDataLoad"
                     End If
-                Case EStatus.ESTATUS_FAILED
+                Case Constant.Fixed.EStatus.NONE
                     strErrorMessage = "Message_FailedDataLoad"
-                Case EStatus.ESTATUS_CANCEL
+                Case Constant.Fixed.EStatus.CANCEL
                     strErrorMessage = "Message_CancelDataLoad"
             End Select
 

@@ -10,7 +10,7 @@ Namespace GUI.Main.Controls
 
 #Region "定数"
 
-        Private Const LDAP_REGISTRY_HKEY_PLACE As Global.DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace = Global.DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace.LOCAL_MAHCINE
+        Private Const LDAP_REGISTRY_HKEY_PLACE As Global.DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace = Global.DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace.LOCAL_MACHINE
         Private Const LDAP_REGISTRY_PATH As String = "\SOFTWARE\DRADEVIO\PSDAV4\CORE"
         Private Const SMIME_MAX_SIZE As Double = 8192                                ''S/MIMEファイルの上限設定
 #End Region

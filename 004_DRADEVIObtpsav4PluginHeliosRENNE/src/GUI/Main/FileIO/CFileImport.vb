@@ -262,12 +262,12 @@ Public Class CFileImport
 
                 ' Files using YsAtestaService or a middle server are always refused as option
                 ' conflicts.
-                If (myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.AuthenticateMode = CAuthSetting.EAuthMode.YsAtestaService) OrElse (myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.IsMiddleServerUse) Then
+                If (myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.YsAtestaService) OrElse (myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.IsMiddleServerUse) Then
                     bRet = False
                     Me.bOptionConflict = True
                 End If
-                If myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
-                   myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
+                If myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
+                   myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
                     ' Together with the next check, this refuses the file whenever either side
                     ' uses one of the two unlock services and the modes differ. For example, a
                     ' file set to IDCardUnlockService restored onto a device using neither service
@@ -279,8 +279,8 @@ Public Class CFileImport
                 End If
                 ' The mirror of the previous check, driven by the current device's mode rather
                 ' than the file's.
-                If _CurrentDevice.DeviceDataVLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
-                  _CurrentDevice.DeviceDataVLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
+                If _CurrentDevice.DeviceDataVLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
+                  _CurrentDevice.DeviceDataVLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
                     If (myDevice.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _CurrentDevice.DeviceDataVLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK) Then
                         bRet = False
                         Me.bAuthType = True
@@ -361,14 +361,14 @@ Public Class CFileImport
 
                 End If
 
-                If (myDevice.DeviceDataB02.Authentication.AuthSetting.AuthenticateMode = CAuthSetting.EAuthMode.YsAtestaService) OrElse (myDevice.DeviceDataB02.Authentication.AuthSetting.AuthMode.IsMiddleServerUse) Then
+                If (myDevice.DeviceDataB02.Authentication.AuthSetting.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.YsAtestaService) OrElse (myDevice.DeviceDataB02.Authentication.AuthSetting.AuthMode.IsMiddleServerUse) Then
                     bRet = False
                     Me.bOptionConflict = True
                 End If
 
 
-                If myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
-                   myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
+                If myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
+                   myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
                     ' The non-VLAN branch compares the file's B02 mode with the current device's
                     ' DeviceData, not its B02 data.
                     If (myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK) Then
@@ -376,8 +376,8 @@ Public Class CFileImport
                         Me.bAuthType = True
                     End If
                 End If
-                If _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
-                  _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
+                If _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExRICOHSmartCardUnlockService OrElse _
+                  _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.IDCardUnlockService Then
                     If (myDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _CurrentDevice.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK) Then
                         bRet = False
                         Me.bAuthType = True
@@ -477,57 +477,57 @@ Public Class CFileImport
         For idxA = 0 To _Device.DeviceData.Address.AbbrCollection.Count - 1
             ' An entry that was pending deletion when the file was saved is restored as an
             ' existing entry instead of being dropped.
-            If _Device.DeviceData.Address.AbbrCollection.Item(idxA).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.Address.AbbrCollection.Item(idxA).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.Address.AbbrCollection.Item(idxA).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.Address.AbbrCollection.Item(idxA).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxB As Integer
         For idxB = 0 To _Device.DeviceData.Address.GroupAbbrCollection.Count - 1
-            If _Device.DeviceData.Address.GroupAbbrCollection.Item(idxB).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.Address.GroupAbbrCollection.Item(idxB).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.Address.GroupAbbrCollection.Item(idxB).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.Address.GroupAbbrCollection.Item(idxB).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxC As Integer
         For idxC = 0 To _Device.DeviceData.Address.ProgramKeyCollection.Count - 1
-            If _Device.DeviceData.Address.ProgramKeyCollection.Item(idxC).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.Address.ProgramKeyCollection.Item(idxC).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.Address.ProgramKeyCollection.Item(idxC).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.Address.ProgramKeyCollection.Item(idxC).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxD As Integer
         For idxD = 0 To _Device.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Count - 1
-            If _Device.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxD).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxD).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxD).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxD).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxE As Integer
         For idxE = 0 To _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Count - 1
-            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxE).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxE).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxE).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxE).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxF As Integer
         For idxF = 0 To _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Count - 1
-            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxF).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxF).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxF).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxF).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxG As Integer
         For idxG = 0 To _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Count - 1
-            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxG).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxG).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxG).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxG).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxH As Integer
         For idxH = 0 To _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Count - 1
-            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxH).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxH).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxH).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxH).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
@@ -537,49 +537,49 @@ Public Class CFileImport
         Dim idxI As Integer
         For idxI = 0 To _Device.DeviceDataB02.Address.AbbrCollection.Count - 1
             _Device.DeviceDataB02.Address.AbbrCollection.Item(idxI) = New DataObjectV719.Device.Address.CAbbr
-            _Device.DeviceDataB02.Address.AbbrCollection.Item(idxI).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.Address.AbbrCollection.Item(idxI).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxJ As Integer
         For idxJ = 0 To _Device.DeviceDataB02.Address.GroupAbbrCollection.Count - 1
             _Device.DeviceDataB02.Address.GroupAbbrCollection.Item(idxJ) = New DataObjectV719.Device.Address.CGroupAbbr
-            _Device.DeviceDataB02.Address.GroupAbbrCollection.Item(idxJ).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.Address.GroupAbbrCollection.Item(idxJ).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxK As Integer
         For idxK = 0 To _Device.DeviceDataB02.Address.ProgramKeyCollection.Count - 1
             _Device.DeviceDataB02.Address.ProgramKeyCollection.Item(idxK) = New DataObjectV719.Device.Address.CProgramKey
-            _Device.DeviceDataB02.Address.ProgramKeyCollection.Item(idxK).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.Address.ProgramKeyCollection.Item(idxK).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxL As Integer
         For idxL = 0 To _Device.DeviceDataB02.Address.ProgramPageNameInf.ProgramPageNameList.Count - 1
             _Device.DeviceDataB02.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxL) = New DataObjectV719.Device.Address.Parameter.CProgramPageName
-            _Device.DeviceDataB02.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxL).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxL).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxM As Integer
         For idxM = 0 To _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Count - 1
             _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxM) = New DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSubjectSetting
-            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxM).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Item(idxM).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxN As Integer
         For idxN = 0 To _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Count - 1
             _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxN) = New DataObjectV719.Device.AdminSetting.Permanent.Parameter.CContentSetting
-            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxN).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Item(idxN).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxO As Integer
         For idxO = 0 To _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Count - 1
             _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxO) = New DataObjectV719.Device.AdminSetting.Permanent.Parameter.CPrefixSetting
-            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxO).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(idxO).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxP As Integer
         For idxP = 0 To _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Count - 1
             _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxP) = New DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSuffixSetting
-            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxP).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(idxP).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
 
@@ -589,54 +589,54 @@ Public Class CFileImport
         ' The VLAN working set gets the same DELETE-to-ORIGINAL pass, limited to the four address
         ' lists.
         For idxVLAN_A = 0 To _Device.DeviceDataVLAN.Address.AbbrCollection.Count - 1
-            If _Device.DeviceDataVLAN.Address.AbbrCollection.Item(idxVLAN_A).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceDataVLAN.Address.AbbrCollection.Item(idxVLAN_A).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceDataVLAN.Address.AbbrCollection.Item(idxVLAN_A).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceDataVLAN.Address.AbbrCollection.Item(idxVLAN_A).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxVLAN_B As Integer
         For idxVLAN_B = 0 To _Device.DeviceDataVLAN.Address.GroupAbbrCollection.Count - 1
-            If _Device.DeviceDataVLAN.Address.GroupAbbrCollection.Item(idxVLAN_B).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceDataVLAN.Address.GroupAbbrCollection.Item(idxVLAN_B).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceDataVLAN.Address.GroupAbbrCollection.Item(idxVLAN_B).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceDataVLAN.Address.GroupAbbrCollection.Item(idxVLAN_B).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxVLAN_C As Integer
         For idxVLAN_C = 0 To _Device.DeviceDataVLAN.Address.ProgramKeyCollection.Count - 1
-            If _Device.DeviceDataVLAN.Address.ProgramKeyCollection.Item(idxVLAN_C).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceDataVLAN.Address.ProgramKeyCollection.Item(idxVLAN_C).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceDataVLAN.Address.ProgramKeyCollection.Item(idxVLAN_C).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceDataVLAN.Address.ProgramKeyCollection.Item(idxVLAN_C).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxVLAN_D As Integer
         For idxVLAN_D = 0 To _Device.DeviceDataVLAN.Address.ProgramPageNameInf.ProgramPageNameList.Count - 1
-            If _Device.DeviceDataVLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_D).EditFlag = DataObject.CDeviceData.EEditFlag.DELETE Then
-                _Device.DeviceDataVLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_D).EditFlag = DataObject.CDeviceData.EEditFlag.ORIGINAL
+            If _Device.DeviceDataVLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_D).EditFlag = Device.Common.CEnumDefine.EEditFlag.DELETE Then
+                _Device.DeviceDataVLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_D).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
             End If
         Next
 
         Dim idxVLAN_I As Integer
         For idxVLAN_I = 0 To _Device.DeviceDataB02VLAN.Address.AbbrCollection.Count - 1
             _Device.DeviceDataB02VLAN.Address.AbbrCollection.Item(idxVLAN_I) = New DataObjectV719.Device.Address.CAbbr
-            _Device.DeviceDataB02VLAN.Address.AbbrCollection.Item(idxVLAN_I).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02VLAN.Address.AbbrCollection.Item(idxVLAN_I).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxVLAN_J As Integer
         For idxVLAN_J = 0 To _Device.DeviceDataB02VLAN.Address.GroupAbbrCollection.Count - 1
             _Device.DeviceDataB02VLAN.Address.GroupAbbrCollection.Item(idxVLAN_J) = New DataObjectV719.Device.Address.CGroupAbbr
-            _Device.DeviceDataB02VLAN.Address.GroupAbbrCollection.Item(idxVLAN_J).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02VLAN.Address.GroupAbbrCollection.Item(idxVLAN_J).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxVLAN_K As Integer
         For idxVLAN_K = 0 To _Device.DeviceDataB02VLAN.Address.ProgramKeyCollection.Count - 1
             _Device.DeviceDataB02VLAN.Address.ProgramKeyCollection.Item(idxVLAN_K) = New DataObjectV719.Device.Address.CProgramKey
-            _Device.DeviceDataB02VLAN.Address.ProgramKeyCollection.Item(idxVLAN_K).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02VLAN.Address.ProgramKeyCollection.Item(idxVLAN_K).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         Dim idxVLAN_L As Integer
         For idxVLAN_L = 0 To _Device.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramPageNameList.Count - 1
             _Device.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_L) = New DataObjectV719.Device.Address.Parameter.CProgramPageName
-            _Device.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_L).EditFlag = DataObject.CDeviceData.EEditFlag.CREATED
+            _Device.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramPageNameList.Item(idxVLAN_L).EditFlag = Device.Common.CEnumDefine.EEditFlag.ADD
         Next
 
         ' This must follow the B02 resets, so that B01 receives the blank CREATED placeholders

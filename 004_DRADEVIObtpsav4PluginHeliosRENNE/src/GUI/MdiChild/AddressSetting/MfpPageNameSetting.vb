@@ -370,7 +370,7 @@ Public Class MfpPageNameSetting
 
     Private Sub btnEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         '---Display edit form to insert change data
-        Dim fAdd_Edit As New FPageNameEdit(m_ParameterInfo, m_DeviceInfo, DefAddress_PageName.Name)
+        Dim fAdd_Edit As New FPageNameEdit(m_ParameterInfo, m_DeviceInfo, DefAddress_PageNameList.Name)
 
         '---Init value for edit form
         intObjectIndex = SelectedObjectIndex(0)

@@ -79,25 +79,25 @@ Partial Public Class MfpPrefixSuffixSetting
     ''' paired with ENTRY, in either order, gives HASDATA. Any other pair gives the prefix flag.
     ''' Setting it writes the same flag to both lists.
     ''' </summary>
-    Private Property EditFlagData() As Common.CEnumDefine.EEditFlag
+    Private Property EditFlagData() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Get
-            Dim eEditFlag1 As Common.CEnumDefine.EEditFlag
-            Dim eEditFlag2 As Common.CEnumDefine.EEditFlag
+            Dim eEditFlag1 As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+            Dim eEditFlag2 As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
 
             eEditFlag1 = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag
             eEditFlag2 = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag
 
-            If eEditFlag1 = Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = Common.CEnumDefine.EEditFlag.ENTRY Then
-                Return Common.CEnumDefine.EEditFlag.ENTRY
-            ElseIf eEditFlag1 = Common.CEnumDefine.EEditFlag.HASDATA And eEditFlag2 = Common.CEnumDefine.EEditFlag.ENTRY Then
-                Return Common.CEnumDefine.EEditFlag.HASDATA
-            ElseIf eEditFlag1 = Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = Common.CEnumDefine.EEditFlag.HASDATA Then
-                Return Common.CEnumDefine.EEditFlag.HASDATA
+            If eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+                Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
+            ElseIf eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+                Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
+            ElseIf eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA Then
+                Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
             Else
                 Return eEditFlag1
             End If
         End Get
-        Set(ByVal Value As Common.CEnumDefine.EEditFlag)
+        Set(ByVal Value As DataObjectV719.Device.Common.CEnumDefine.EEditFlag)
             MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag = Value
             MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag = Value
         End Set
@@ -107,13 +107,13 @@ Partial Public Class MfpPrefixSuffixSetting
     ''' Flag of the entry as read from the device (DeviceDataB02). It is ENTRY only when both halves
     ''' are ENTRY, otherwise HASDATA. It never returns any other value.
     ''' </summary>
-    Private ReadOnly Property OriginalEditFlagData() As Common.CEnumDefine.EEditFlag
+    Private ReadOnly Property OriginalEditFlagData() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Get
-            If MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag = Common.CEnumDefine.EEditFlag.ENTRY And _
-                MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag = Common.CEnumDefine.EEditFlag.ENTRY Then
-                Return Common.CEnumDefine.EEditFlag.ENTRY
+            If MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And _
+                MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+                Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
             Else
-                Return Common.CEnumDefine.EEditFlag.HASDATA
+                Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
             End If
         End Get
     End Property
@@ -182,7 +182,7 @@ Partial Public Class MfpPrefixSuffixSetting
                 ' The default row gets "*" only while it holds data (HASDATA, MODIFY or NON).
                 ' Every other case pads with a space so all numbers keep the same width.
                 If ConvertPrefSufSettNoToInt() = intIndex1 Then
-                    If (EditFlagData.Equals(Common.CEnumDefine.EEditFlag.HASDATA) Or EditFlagData.Equals(Common.CEnumDefine.EEditFlag.MODIFY) Or EditFlagData.Equals(Common.CEnumDefine.EEditFlag.NON)) Then
+                    If (EditFlagData.Equals(DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA) Or EditFlagData.Equals(DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY) Or EditFlagData.Equals(DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON)) Then
                         Return strIndexNo & "*"
                     Else
                         Return strIndexNo & StrDup(1, " ")
@@ -204,11 +204,11 @@ Partial Public Class MfpPrefixSuffixSetting
         Dim intImageIndex As Integer = 2
         intIndex = intIndex1
         Select Case EditFlagData
-            Case Common.CEnumDefine.EEditFlag.ENTRY
+            Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
                 intImageIndex = 2
-            Case Common.CEnumDefine.EEditFlag.REMOVE
+            Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.REMOVE
                 intImageIndex = 1
-            Case Common.CEnumDefine.EEditFlag.ENTRY_MODIFY
+            Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY_MODIFY
                 intImageIndex = 2
             Case Else
                 intImageIndex = 0
@@ -301,7 +301,7 @@ Partial Public Class MfpPrefixSuffixSetting
                 intIndexTemp = System.Convert.ToInt32(lstData.SelectedItems(0).Tag)
                 intIndex = intIndexTemp
                 Select Case EditFlagData
-                    Case Common.CEnumDefine.EEditFlag.REMOVE, Common.CEnumDefine.EEditFlag.ENTRY
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.REMOVE, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
                         SetEnabledDeleteButton(False)
                         SetEnabledDefaultButton(False)
                         SetEnabledRemoveDefaultButton(False)
@@ -394,14 +394,14 @@ Partial Public Class MfpPrefixSuffixSetting
                 ' NON and HASDATA become REMOVE. MODIFY, ENTRY_MODIFY and ENTRY_REMOVE go back to
                 ' ENTRY. ENTRY and REMOVE stay as they are.
                 Select Case EditFlagData
-                    Case Common.CEnumDefine.EEditFlag.NON, Common.CEnumDefine.EEditFlag.HASDATA
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.REMOVE
-                    Case Common.CEnumDefine.EEditFlag.MODIFY
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.ENTRY
-                    Case Common.CEnumDefine.EEditFlag.ENTRY_MODIFY
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.ENTRY
-                    Case Common.CEnumDefine.EEditFlag.ENTRY_REMOVE
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.ENTRY
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.REMOVE
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY_MODIFY
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY_REMOVE
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
                 End Select
 
                 PrefixData = ""
@@ -440,7 +440,7 @@ Partial Public Class MfpPrefixSuffixSetting
         fSingleEdit.OriginalScan = MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.Copy()
         If fSingleEdit.ShowDialog = DialogResult.OK Then
             '変更する前のeditflag
-            Dim eEditFlag As Common.CEnumDefine.EEditFlag
+            Dim eEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
             ' This is only ENTRY or HASDATA, so the Select below covers every case.
             eEditFlag = OriginalEditFlagData()
 
@@ -451,10 +451,10 @@ Partial Public Class MfpPrefixSuffixSetting
                 Me.EditFlagData = eEditFlag
             Else
                 Select Case eEditFlag
-                    Case Common.CEnumDefine.EEditFlag.HASDATA
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.NON
-                    Case Common.CEnumDefine.EEditFlag.ENTRY
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.MODIFY
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY
                 End Select
             End If
             PrefixData = fSingleEdit.EditScan.PrefixSettingList.Item(intIndex).Prefix
@@ -475,10 +475,10 @@ Partial Public Class MfpPrefixSuffixSetting
         Dim IntIndexTemp As Integer
         For intItemIndex = 0 To lstData.SelectedItems.Count - 1
             IntIndexTemp = lstData.SelectedItems.Item(intItemIndex).Index
-            If MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = Common.CEnumDefine.EEditFlag.NON Or _
-                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = Common.CEnumDefine.EEditFlag.ENTRY_MODIFY Or _
-                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = Common.CEnumDefine.EEditFlag.HASDATA Or _
-                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = Common.CEnumDefine.EEditFlag.MODIFY Then
+            If MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON Or _
+                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY_MODIFY Or _
+                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA Or _
+                MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(IntIndexTemp).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY Then
                 Return True
             End If
         Next
@@ -492,30 +492,30 @@ Partial Public Class MfpPrefixSuffixSetting
         ' flags.
         For index As Integer = 0 To lstData.Items.Count - 1
             intIndex = index
-            If OriginalEditFlagData = Common.CEnumDefine.EEditFlag.ENTRY AndAlso EditFlagData = Common.CEnumDefine.EEditFlag.MODIFY Then
+            If OriginalEditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY AndAlso EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY Then
                 Exit For
             Else
-                Dim eEditFlagTmp As Common.CEnumDefine.EEditFlag = OriginalEditFlagData
+                Dim eEditFlagTmp As DataObjectV719.Device.Common.CEnumDefine.EEditFlag = OriginalEditFlagData
                 If myOriginalDefaultPrefixSuffixDefaultNo.Equals(ConvertIntToPrefSufSettNo(index)) AndAlso myDefaultPrefixSuffixDefaultNo.Equals(myOriginalDefaultPrefixSuffixDefaultNo) Then
                     'ユーザがデフォルトを設定していない場合
                     Me.EditFlagData = eEditFlagTmp
                 ElseIf myOriginalDefaultPrefixSuffixDefaultNo.Equals(ConvertIntToPrefSufSettNo(index)) OrElse myDefaultPrefixSuffixDefaultNo.Equals(ConvertIntToPrefSufSettNo(index)) Then
                     ' A row that held or now holds the default is marked as changed (NON) when it
                     ' held data unchanged.
-                    If EditFlagData = Common.CEnumDefine.EEditFlag.HASDATA OrElse EditFlagData = Common.CEnumDefine.EEditFlag.ENTRY Then
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.NON
+                    If EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA OrElse EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON
                     End If
                 ElseIf OriginalDataEqualsCurretnData(index) Then
                     Me.EditFlagData = eEditFlagTmp
                 Else
                     If index = 4 Then
-                        Me.EditFlagData = Common.CEnumDefine.EEditFlag.MODIFY
+                        Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY
                     Else
                         ' A row that differs from the original and has no text becomes REMOVE.
                         If Not haveData(index) Then
-                            Me.EditFlagData = Common.CEnumDefine.EEditFlag.REMOVE
+                            Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.REMOVE
                         Else
-                            Me.EditFlagData = Common.CEnumDefine.EEditFlag.NON
+                            Me.EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NON
                         End If
                     End If
                 End If

@@ -701,9 +701,9 @@ Public Class MfpProgramKeySetting
     ''' </summary>
     Private Sub btnEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click, ctmEdit.Click
 
-        Dim objFNOneTouchEdit As FSingleEdit
+        Dim objFNOneTouchEdit As Setting.Address.ProgramKey.FSingleEdit
 
-        objFNOneTouchEdit = New FSingleEdit(m_ParameterInfo, m_DeviceInfo, False)
+        objFNOneTouchEdit = New Setting.Address.ProgramKey.FSingleEdit(m_ParameterInfo, m_DeviceInfo, False)
 
         '現在選択している行にある(Disabledの状態でもよい)送信方法のデータを取得する
         '    SelectedObjectメソッドは使わない
@@ -720,9 +720,9 @@ Public Class MfpProgramKeySetting
 
             'Program Keyがない場合Select Modeを実行する
             If SelectedObject(0).IsExist = False Then
-                Dim objFNSelectMode As FSelectMode
+                Dim objFNSelectMode As Setting.Address.ProgramKey.FSelectMode
 
-                objFNSelectMode = New FSelectMode(m_ParameterInfo, m_DeviceInfo, False)
+                objFNSelectMode = New Setting.Address.ProgramKey.FSelectMode(m_ParameterInfo, m_DeviceInfo, False)
                 objFNSelectMode.EditProgramKey = Me.GetObject.Copy
                 If objFNSelectMode.ShowDialog() = DialogResult.OK Then
                     '他番号使用あり

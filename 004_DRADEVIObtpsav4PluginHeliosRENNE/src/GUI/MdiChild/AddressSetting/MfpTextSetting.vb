@@ -120,10 +120,10 @@ Public Class MfpTextSetting
 
         Select Case objContentSetting.EditFlag
 
-            Case CEnumDefine.EEditFlag.Delete
+            Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
                 intIndex = IMAGE_INDEX_DELETE
 
-            Case CEnumDefine.EEditFlag.NoEntry
+            Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry
                 intIndex = IMAGE_INDEX_NO_ENTRY
 
             Case Else
@@ -414,12 +414,12 @@ Public Class MfpTextSetting
 
                     ' Entries present in the original become Delete. Entries created in this
                     ' session return to NoEntry. Other flags are unchanged.
-                    Case CEnumDefine.EEditFlag.None, CEnumDefine.EEditFlag.Overwrite
-                        SelectedObject(i).EditFlag = CEnumDefine.EEditFlag.Delete
-                    Case CEnumDefine.EEditFlag.Add
-                        SelectedObject(i).EditFlag = CEnumDefine.EEditFlag.NoEntry
-                    Case CEnumDefine.EEditFlag.Modify, CEnumDefine.EEditFlag.Copy
-                        SelectedObject(i).EditFlag = CEnumDefine.EEditFlag.NoEntry
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Overwrite
+                        SelectedObject(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
+                        SelectedObject(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modify, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Copy
+                        SelectedObject(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry
                 End Select
 
                 ' A cleared entry can no longer be the default.
@@ -474,7 +474,7 @@ Public Class MfpTextSetting
             If (GetOriginalInfo(intLoop).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry AndAlso GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add) Then
                 Exit For
             End If
-            Dim objEditFlag As CEnumDefine.EEditFlag = GetOriginalInfo(intLoop).EditFlag
+            Dim objEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag = GetOriginalInfo(intLoop).EditFlag
             ' If the entry matches the original and the default is unchanged, the original flag
             ' comes back, so undoing a change shows no change.
             If (GetObject.Equals(GetOriginalInfo(intLoop)) AndAlso myOriginalDefaultContentNo.Equals(myDefaultContentNo)) Then
@@ -498,13 +498,13 @@ Public Class MfpTextSetting
 
             ElseIf (objEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry) Then
                 ' An entry that did not exist originally and now differs counts as added.
-                GetObject.EditFlag = CEnumDefine.EEditFlag.Add
+                GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
 
             ElseIf Not GetObject.IsEntry Then
                 ' An entry that differs and has no content registered counts as deleted.
-                GetObject.EditFlag = CEnumDefine.EEditFlag.Delete
+                GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
             Else
-                GetObject.EditFlag = CEnumDefine.EEditFlag.None
+                GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
             End If
 
             DispListViewItem(lstTitle.Items(intLoop))
@@ -536,7 +536,7 @@ Public Class MfpTextSetting
         objEdit.OriginalScan = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.Copy
         If objEdit.ShowDialog = DialogResult.OK Then
 
-            Dim objContentInfo As CEnumDefine.EEditFlag = GetOriginalInfo(intObjectIndex).EditFlag
+            Dim objContentInfo As DataObjectV719.Device.Common.CEnumDefine.EEditFlag = GetOriginalInfo(intObjectIndex).EditFlag
             ' Text equal to the original restores the original flag, so editing back to the
             ' original is not flagged.
             If (objEdit.EditScan.ContentSettingList(intObjectIndex).Content.Equals(GetOriginalInfo(intObjectIndex).Content)) Then
@@ -544,9 +544,9 @@ Public Class MfpTextSetting
             Else
                 ' Only Overwrite and NoEntry are remapped. Any other flag is kept as it is.
                 Select Case objContentInfo
-                    Case CEnumDefine.EEditFlag.Overwrite
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Overwrite
                         GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
-                    Case CEnumDefine.EEditFlag.NoEntry
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry
                         GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
                 End Select
 

@@ -123,13 +123,13 @@ Public Class MfpGroupSettingVLAN
     Private Function GetItemData(ByVal objGroupAbbr As CGroupAbbr, ByVal intItemNo As Integer) As String
 
         Select Case intItemNo
-            Case Utility.CGroupAbbr.ItemNumberEdit
+            Case Utility.CGroupAbbr.SUBITEM_EDIT_MODE
                 Return m_ParameterInfo.GetStatusMessage(objGroupAbbr.EditFlag)
-            Case Utility.CGroupAbbr.ItemNumberGroupAbbrNo
+            Case Utility.CGroupAbbr.SUBITEM_NUMBER
                 Return objGroupAbbr.DispGroupAbbrNo
-            Case Utility.CGroupAbbr.ItemNumberName
+            Case Utility.CGroupAbbr.SUBITEM_NAME
                 Return objGroupAbbr.Name
-            Case Utility.CGroupAbbr.ItemNumberMember
+            Case Utility.CGroupAbbr.SUBITEM_ADDRESS
                 ' Add process for member 
                 Dim aCount As Integer
                 Dim strAbbrList As String = ""
@@ -144,9 +144,9 @@ Public Class MfpGroupSettingVLAN
                     Next
                 End If
                 Return strAbbrList
-            Case Utility.CGroupAbbr.ItemNumerUsePermission
+            Case Utility.CGroupAbbr.SUBITEM_WELL_USE
                 Return m_ParameterInfo.GetWellUse(objGroupAbbr.IsWellUse)
-            Case Utility.CGroupAbbr.ItemNumerSearchKey
+            Case Utility.CGroupAbbr.SUBITEM_SEARCH_KEY
                 ' The search key is shown only for slots that hold data.
                 If objGroupAbbr.IsExist Then
                     Return m_ParameterInfo.GetSearchKey(objGroupAbbr.SearchKey)
@@ -177,7 +177,7 @@ Public Class MfpGroupSettingVLAN
         For Each objGroupAbbr As CGroupAbbr In m_DeviceInfo.DeviceDataVLAN.Address.GroupAbbrCollection
             If (IsView(objGroupAbbr)) Then
                 With lstGroup.Items
-                    objListViewItem = .Add(GetItemData(objGroupAbbr, Utility.CGroupAbbr.ItemNumberEdit), UCtlIconListAddress.GetImageIndex(objGroupAbbr))
+                    objListViewItem = .Add(GetItemData(objGroupAbbr, Utility.CGroupAbbr.SUBITEM_EDIT_MODE), UCtlIconListAddress.GetImageIndex(objGroupAbbr))
 
                     ' The Add call fills column 0 with the edit status. Sub-items are then
                     ' appended only for visible columns, in column order. DispListViewItem writes
@@ -221,9 +221,9 @@ Public Class MfpGroupSettingVLAN
 
         ' Sub-item positions follow the order DispListView used: the edit status first, then one
         ' position per visible column.
-        intSubItemIndex = Utility.CGroupAbbr.ItemNumberEdit
+        intSubItemIndex = Utility.CGroupAbbr.SUBITEM_EDIT_MODE
 
-        objListViewItem.SubItems(intSubItemIndex).Text = GetItemData(objGroupAbbr, Utility.CGroupAbbr.ItemNumberEdit)
+        objListViewItem.SubItems(intSubItemIndex).Text = GetItemData(objGroupAbbr, Utility.CGroupAbbr.SUBITEM_EDIT_MODE)
 
         For intItemNumber = 1 To m_ParameterInfo.GroupAbbrListColumn.Count - 1
             If m_ParameterInfo.GroupAbbrListColumn(intItemNumber).ColumnVisible Then
@@ -326,9 +326,9 @@ Public Class MfpGroupSettingVLAN
         ' The finder gets the list plus the edit-status and name columns. The keyword is stored in
         ' m_ParameterInfo, so it is kept between searches.
         Dim objFindForm As New FFindKeyWord(m_ParameterInfo.MessageBoxTitle, m_ParameterInfo.HelpFolderPath, _
-                                       lstGroup, m_ParameterInfo.GetFindColumn(Utility.CGroupAbbr.ItemNumberEdit, _
+                                       lstGroup, m_ParameterInfo.GetFindColumn(Utility.CGroupAbbr.SUBITEM_EDIT_MODE, _
                                                             m_ParameterInfo.GroupAbbrListColumn), _
-                                       m_ParameterInfo.GetFindColumn(Utility.CGroupAbbr.ItemNumberName, _
+                                       m_ParameterInfo.GetFindColumn(Utility.CGroupAbbr.SUBITEM_NAME, _
                                                             m_ParameterInfo.GroupAbbrListColumn), _
                                                             "")
         objFindForm.FindWord = m_ParameterInfo.FindKeyWord
@@ -969,9 +969,9 @@ Public Class MfpGroupSettingVLAN
 
         ' Sub-item positions follow the order DispListView used: the edit status first, then one
         ' position per visible column.
-        intSubItemIndex = Utility.CGroupAbbr.ItemNumberEdit
+        intSubItemIndex = Utility.CGroupAbbr.SUBITEM_EDIT_MODE
 
-        objListViewItem.SubItems(intSubItemIndex).Text = GetItemData(objGroupAbbr, Utility.CGroupAbbr.ItemNumberEdit)
+        objListViewItem.SubItems(intSubItemIndex).Text = GetItemData(objGroupAbbr, Utility.CGroupAbbr.SUBITEM_EDIT_MODE)
 
         For intItemNumber = 1 To m_ParameterInfo.GroupAbbrListColumn.Count - 1
             If m_ParameterInfo.GroupAbbrListColumn(intItemNumber).ColumnVisible Then

@@ -281,7 +281,7 @@ Public Class MfpAppSetting
         ' Returns Cancel when mySelectIndex is not a current row, which includes an empty list.
         If lstSetting.Items.Count > mySelectIndex Then
             Dim myComboList As ArrayList
-            myComboList = CAdmin.GetAppGroupItemList(True, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList)
+            myComboList = Utility.CAdmin.GetAppGroupItemList(True, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList)
             Dim objValue As String = ctlAppSetting.cmbAppGroup.SelectedValue.ToString()
             ' cmbReview is True only while the group items are replaced and the earlier value is
             ' restored.

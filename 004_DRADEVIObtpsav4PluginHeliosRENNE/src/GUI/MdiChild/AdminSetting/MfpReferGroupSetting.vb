@@ -64,7 +64,7 @@ Public Class MfpReferGroupSetting
         'パネルの初期化
         GUI.UserComponent.CTitle.InitPanel(lblName, lblTitle_Acs, lblDetail)
 
-        myControl.InitControl(FunctionTreeNodeType.AdminReferenceGroupSettingType, m_ParameterInfo, Nothing)
+        myControl.InitControl(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminReferenceGroupSettingType, m_ParameterInfo, Nothing)
 
         ' The editors are docked before the list view is set up. Until a row is chosen, all of
         ' them keep the visibility the designer gave them.

@@ -1030,7 +1030,7 @@ Partial Public Class MfpAuthSetting
 
             ' The count of public boxes in the saved box list; it is the lower bound for the box
             ' limit.
-            iPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo))
+            iPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo, False))
 
             ' Default auth type is editable only for DeviceAndServer and DeviceAndExtServer.
             ' ChangeEnableADReusableTime and ctlUserMethod_DataChanged use the same two values.
@@ -1126,7 +1126,7 @@ Partial Public Class MfpAuthSetting
             ' Not editable: values are shown disabled and the list is hidden. No rows are built
             ' and no handlers are attached on this branch.
             Dim intOldPublicBoxCount As Integer
-            intOldPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo))
+            intOldPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo, False))
 
             '16.  認証設定
             Me.ctlUserList.SetData(Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.AuthMode.IsListOn, False)
@@ -1682,7 +1682,7 @@ Partial Public Class MfpAuthSetting
                     End If
 
                     ' The lower bound comes from the saved box list, not the edited one.
-                    intPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo))
+                    intPublicBoxCount = CUser.GetPublicBoxCount(Me.m_DeviceInfo.DeviceDataB02.DeviceBox.UserBoxList, Me.m_ParameterInfo.IsAuthTypeServer(Me.m_DeviceInfo, False))
 
                     ' The limit must parse as a number, be whole digits with an optional leading
                     ' minus, be no smaller than the count of public boxes already present, and be

@@ -364,7 +364,7 @@ Public Class MfpServerSetting
         ' One match stops the whole clear, so no entry is cleared at all.
         For i = 0 To lstTitle.SelectedItems.Count - 1
             SelectedObject(i)
-            For Each objServerGroupInfo As CServerGroupInfo In m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
+            For Each objServerGroupInfo As DataObjectV719.Device.UserAuth.Parameter.CServerGroupInfo In m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList
                 If objServerGroupInfo.IsEntryInfo = True Then
                     ' Both sides go through ToString because ServerSelect1 and ServerSelect2 are
                     ' compared as text with Index.

@@ -312,12 +312,12 @@ Public Class MfpSimpleServerGroupServerInfo
                 ' Entry and Delete become NoEntry. Existing, Registered and Edit become Deleted.
                 ' Any other flag is kept, but SetDefault still clears the entry.
                 Select Case objSimpleServerGroupServerInfo.EditFlag
-                    Case Common.CEnumDefine.EEditFlag.Entry, Common.CEnumDefine.EEditFlag.Delete
-                        objSimpleServerGroupServerInfo.EditFlag = Common.CEnumDefine.EEditFlag.NoEntry
-                    Case Common.CEnumDefine.EEditFlag.Existing, Common.CEnumDefine.EEditFlag.Registered
-                        objSimpleServerGroupServerInfo.EditFlag = Common.CEnumDefine.EEditFlag.Deleted
-                    Case Common.CEnumDefine.EEditFlag.Edit
-                        objSimpleServerGroupServerInfo.EditFlag = Common.CEnumDefine.EEditFlag.Deleted
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Entry, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
+                        objSimpleServerGroupServerInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Existing, DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Registered
+                        objSimpleServerGroupServerInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Deleted
+                    Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
+                        objSimpleServerGroupServerInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Deleted
                 End Select
 
                 objSimpleServerGroupServerInfo.SetDefault()
@@ -378,11 +378,11 @@ Public Class MfpSimpleServerGroupServerInfo
             objSimpleServerGroupServerInfo.EditFlag = EditFlag
         Else
             Select Case EditFlag
-                Case Common.CEnumDefine.EEditFlag.Delete
-                    objSimpleServerGroupServerInfo.EditFlag = Common.CEnumDefine.EEditFlag.Entry
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
+                    objSimpleServerGroupServerInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Entry
                     objSimpleServerGroupServerInfo.IsEntryInfo = True
-                Case Common.CEnumDefine.EEditFlag.Deleted
-                    objSimpleServerGroupServerInfo.EditFlag = Common.CEnumDefine.EEditFlag.Edit
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Deleted
+                    objSimpleServerGroupServerInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
                     objSimpleServerGroupServerInfo.IsEntryInfo = True
             End Select
         End If

@@ -441,7 +441,7 @@ Partial Public Class MfpUserSetting
 
             If frmEdit.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
-                frmEdit.EditUserInfo.EditFlag = CEnumDefine.EEditFlag.Add
+                frmEdit.EditUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
                 frmEdit.EditUserInfo.IsDisplayValue = True
 
                 Dim objUserInfo As CUserInfo = frmEdit.EditUserInfo
@@ -835,18 +835,18 @@ Partial Public Class MfpUserSetting
                     , m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting _
                     ) = False Then
 
-                objUserInfo.EditFlag = CEnumDefine.EEditFlag.ErrorObject
+                objUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ErrorObject
             Else
 
                 ' Positions past the end of the original collection stay Add. Otherwise a user
                 ' equal to its original entry returns to Normal, so a batch edit that undoes a
                 ' change also clears the Edit flag.
                 If intSelectedObjectIndex + 1 > GetOriginalCollection.Count Then
-                    objUserInfo.EditFlag = CEnumDefine.EEditFlag.Add
+                    objUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
                 ElseIf objUserInfo.Equals(GetOriginalInfo(intSelectedObjectIndex)) Then
-                    objUserInfo.EditFlag = CEnumDefine.EEditFlag.Normal
+                    objUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Normal
                 Else
-                    objUserInfo.EditFlag = CEnumDefine.EEditFlag.Edit
+                    objUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
                 End If
 
             End If
@@ -1120,7 +1120,7 @@ Partial Public Class MfpUserSetting
             objOldUserInfo = New CUserInfo()
             objOldUserInfo.SetDefault()
 
-        ElseIf (GetObject.EditFlag = CEnumDefine.EEditFlag.Add) Then
+        ElseIf (GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add) Then
             objOldUserInfo = New CUserInfo()
             objOldUserInfo.SetDefault()
 
@@ -1143,11 +1143,11 @@ Partial Public Class MfpUserSetting
             ' Same flag rule as SetList: past the original collection means Add, equal to the
             ' original means Normal, and anything else means Edit.
             If intObjectIndex + 1 > GetOriginalCollection.Count Then
-                frmEdit.EditUserInfo.EditFlag = CEnumDefine.EEditFlag.Add
+                frmEdit.EditUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
             ElseIf frmEdit.EditUserInfo.Equals(GetOriginalInfo(intObjectIndex)) Then
-                frmEdit.EditUserInfo.EditFlag = CEnumDefine.EEditFlag.Normal
+                frmEdit.EditUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Normal
             Else
-                frmEdit.EditUserInfo.EditFlag = CEnumDefine.EEditFlag.Edit
+                frmEdit.EditUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
             End If
             ' Replaces the collection entry at the cursor with the dialog's object.
             GetObject = frmEdit.EditUserInfo
@@ -1337,7 +1337,7 @@ Partial Public Class MfpUserSetting
                     objListViewItem.Remove()
 
                 Else
-                    objUserInfo.EditFlag = CEnumDefine.EEditFlag.Delete
+                    objUserInfo.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete
 
                     objUserInfo.AuthUserSetting.AuthNo = strOldAuthNo
                     If bolFlag = False Then
@@ -1575,9 +1575,9 @@ Partial Public Class MfpUserSetting
             ' Moves the shared cursor for each selected row.
             intObjectIndex = GetObjectIndex(itm)
             Select Case GetObject.EditFlag
-                Case CEnumDefine.EEditFlag.ErrorObject
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ErrorObject
                     Return True
-                Case CEnumDefine.EEditFlag.Error_Illegal_CarType
+                Case DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Error_Illegal_CarType
                     Return True
             End Select
         Next
@@ -2057,7 +2057,7 @@ Partial Public Class MfpUserSetting
         Dim intObjectID As Integer
         Dim objWorkUserInfo As CUserInfo
         Dim strAuthNo As String
-        Dim objEditFlag As CEnumDefine.EEditFlag
+        Dim objEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Dim strError As String = ""
         Dim intDataCount As Integer = 0
         Dim intEntryCount As Integer = 0
@@ -2124,14 +2124,14 @@ Partial Public Class MfpUserSetting
                 ' An appended user's AuthNo is the new collection count as a string: with 40 users
                 ' after the add, it is "40".
                 strAuthNo = m_DeviceInfo.DeviceData.Authentication.UserCollection.Count.ToString()
-                objEditFlag = CEnumDefine.EEditFlag.Add
+                objEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add
 
             Else
                 intListIndex = intObjectID
                 ' Overwriting keeps the AuthNo of the replaced slot; every other setting comes
                 ' from the clipboard.
                 strAuthNo = m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(intListIndex).AuthUserSetting.AuthNo
-                objEditFlag = CEnumDefine.EEditFlag.Edit
+                objEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
 
                 m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(intListIndex) = objPasteData.Item(intObjectIndex).Copy
 
@@ -2155,7 +2155,7 @@ Partial Public Class MfpUserSetting
                         m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting) = False Then
 
                 ' An invalid pasted user stays in the collection, flagged ErrorObject.
-                m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(intListIndex).EditFlag = CEnumDefine.EEditFlag.ErrorObject
+                m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(intListIndex).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ErrorObject
 
             End If
 
@@ -2357,7 +2357,7 @@ Partial Public Class MfpUserSetting
                     Else
                         ' The flag becomes Edit only when the user no longer equals its original.
                         ' A user with no original entry keeps its flag.
-                        objUserInfoNow.EditFlag = CEnumDefine.EEditFlag.Edit
+                        objUserInfoNow.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edit
                     End If
                     intObjectIndex = GetObjectIndex(lvItem)
                     GetObject = objUserInfoNow

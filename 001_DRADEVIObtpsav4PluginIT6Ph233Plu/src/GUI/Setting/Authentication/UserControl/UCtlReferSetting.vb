@@ -170,7 +170,7 @@ Public Class UCtlReferSetting
     ''' <summary>
     ''' 画面部品初期化
     ''' </summary>
-    Public Sub InitControl(ByVal objDefine As CAuthUserSetting, _
+    Public Sub InitControl(ByVal objDefine As Define.Objects.Auth.CAuthUserSetting, _
                             ByRef objToolTip As ToolTip)
 
         GUI.UserComponent.CCheckBox.InitControl(Me.chkReferLevelEnable_Acs, objToolTip)

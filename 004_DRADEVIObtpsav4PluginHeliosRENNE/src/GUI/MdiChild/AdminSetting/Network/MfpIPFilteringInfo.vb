@@ -26,7 +26,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <param name="_DeviceInfo"></param>
         ''' <param name="_ParameterInfo"></param>
         ''' <remarks></remarks>
-        Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As CDevice, ByVal _ParameterInfo As CParameterInfo)
+        Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV719.CDevice, ByVal _ParameterInfo As CParameterInfo)
             MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
             ' この呼び出しは、Windows フォーム デザイナで必要です。
             InitializeComponent()

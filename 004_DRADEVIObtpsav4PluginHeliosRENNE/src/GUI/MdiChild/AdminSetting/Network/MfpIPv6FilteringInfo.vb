@@ -133,7 +133,7 @@ Public Class MfpIPv6FilteringInfo
 
 
     Private Sub btnSelectTemplate_AcsD_Click(sender As Object, e As EventArgs)
-        Dim ListForm As Fv6List = New Fv6List(m_ParameterInfo, m_DeviceInfo)
+        Dim ListForm As Template.Fv6List = New Template.Fv6List(m_ParameterInfo, m_DeviceInfo)
         If ListForm.ShowDialog() = DialogResult.OK Then
             Dim strTemp As CIPFiltering = Nothing
             Dim newTemp As CIPFiltering = New CIPFiltering()
@@ -166,7 +166,7 @@ Public Class MfpIPv6FilteringInfo
             myMessageBox.ShowErrorMsg("Message_MaxTemplateLimitReached", "")
             Return
         End If
-        Dim settingForm As FNameSetting = New FNameSetting(m_ParameterInfo, m_DeviceInfo)
+        Dim settingForm As Template.FNameSetting = New Template.FNameSetting(m_ParameterInfo, m_DeviceInfo)
 
         If settingForm.ShowDialog() = DialogResult.OK Then
             Dim tempChild As New v2.Plugin.InterfaceDefine.Template.CIPv6FilteringTemplate()

@@ -467,7 +467,7 @@ Public Class MfpMailReseiveSmtpSetting
     ''' 一覧情報の再表示を行う
     ''' </summary>
     ''' <remarks></remarks>
-    Public Overloads Function ReviewSubItem() As CEnumDefine.EEditFlag
+    Public Overloads Function ReviewSubItem() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         ' This passes -1 just as ObjectToGUI does, and returns the edit flag reported by
         ' myControl.
         Return myControl.ReviewSubItem(-1)

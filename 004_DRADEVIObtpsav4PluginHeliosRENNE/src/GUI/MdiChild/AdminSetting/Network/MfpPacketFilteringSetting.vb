@@ -366,12 +366,12 @@ Public Class MfpPacketFilteringSetting
             ' holds. Otherwise objEdit, the dialog result, is compared with the DeviceDataB02
             ' entry at the same index: unequal gives ReEntry, equal gives Original.
             If Not AddressRangeUtility.Validator(objTarget, ErrorString) Then
-                m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = EEditFlag.Err
+                m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.Err
             Else
                 If Not objEdit.Equals(m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index)) Then
-                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = EEditFlag.ReEntry
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.ReEntry
                 Else
-                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = EEditFlag.Original
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.Original
                 End If
             End If
 
@@ -844,7 +844,7 @@ Public Class MfpPacketFilteringSetting
                 If Not m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex).Equals( _
                     m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex)) Then
 
-                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex).EditFlag = EEditFlag.ReEntry
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex).EditFlag = CEnumDefine.EEditFlag.ReEntry
                 Else
                     m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex).EditFlag = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(intObjectIndex).EditFlag
                 End If
@@ -876,7 +876,7 @@ Public Class MfpPacketFilteringSetting
                 If Not m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).Equals( _
                              m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index)) Then
 
-                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = EEditFlag.ReEntry
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = CEnumDefine.EEditFlag.ReEntry
                 Else
                     m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag
                 End If
@@ -895,10 +895,10 @@ Public Class MfpPacketFilteringSetting
             For Each lviSelectedItem As ListViewItem In lvwListView.SelectedItems
                 ' SetDefault clears the entry's contents before it is marked Delete.
                 m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).SetDefault()
-                m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = EEditFlag.Delete
+                m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = CEnumDefine.EEditFlag.Delete
                 ' The baseline entry is flagged Delete as well. Move and enable/disable copy the
                 ' baseline flag back when an entry matches it, so the Delete mark survives them.
-                m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = EEditFlag.Delete
+                m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviSelectedItem.Index).EditFlag = CEnumDefine.EEditFlag.Delete
                 SelectedIndexes.Add(lviSelectedItem.Index)
             Next
             m_ParameterInfo.UpdateTree(Me.m_DeviceInfo, False, False, False)
@@ -913,23 +913,23 @@ Public Class MfpPacketFilteringSetting
     ''' <summary>
     ''' Reports the list's edit state (Err, ReEntry or Original) to the caller.
     ''' </summary>
-    Public Function ReviewSubItem() As EEditFlag
+    Public Function ReviewSubItem() As CEnumDefine.EEditFlag
         ' With packet filtering off the whole page is disabled and reports Original, whatever the
         ' list holds.
         If Not m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable Then
             Me.Enabled = False
-            Return EEditFlag.Original
+            Return CEnumDefine.EEditFlag.Original
         Else
             Me.Enabled = True
         End If
 
         ' Err takes precedence over edited.
         If m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.IsError Then
-            Return EEditFlag.Err
+            Return CEnumDefine.EEditFlag.Err
         ElseIf m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.IsEdited Then
-            Return EEditFlag.ReEntry
+            Return CEnumDefine.EEditFlag.ReEntry
         Else
-            Return EEditFlag.Original
+            Return CEnumDefine.EEditFlag.Original
         End If
     End Function
 

@@ -428,15 +428,15 @@ Public Class MfpRunSetting
     ''' Returns NoEdit only when Equals reports the working list equal to the DeviceDataB02 list.
     ''' Otherwise it returns UnKnown.
     ''' </summary>
-    Public Function ReviewSubItem() As CEnumDefine.EEditFlag
+    Public Function ReviewSubItem() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
 
         ' 修正チェック
         If MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.WorkingDaySetting.WorkingDaySettingList.Equals(MyBase.m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.WorkingDaySetting.WorkingDaySettingList) Then
             ' 修正なし
-            Return CEnumDefine.EEditFlag.EditFlag_NoEdit
+            Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.EditFlag_NoEdit
         End If
 
-        Return CEnumDefine.EEditFlag.EditFlag_UnKnown
+        Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.EditFlag_UnKnown
     End Function
 
 #End Region

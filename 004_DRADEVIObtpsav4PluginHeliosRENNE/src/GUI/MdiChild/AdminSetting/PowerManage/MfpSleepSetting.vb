@@ -67,6 +67,7 @@ Namespace GUI.MdiChild.AdminSetting.PowerManage
             ' The sleep check box stays disabled. Only SetControlEnable changes its checked state.
             ctlSleepMode.chkData_Acs.Enabled = False
             ctlFaxScanPowerSave.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.IsFaxScanPowerSave)
+            ctlPowerOff.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.IsEnable, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.Time.Hour, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.Time.Minute)
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsManualStapleFunction = True AndAlso Not m_DeviceInfo.IsHeliosRENNEVO_Chinese_Device() Then
                 ctlManualStapleSetting.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.ManualStapleSetting.IsManualStaplePriority, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.ManualStapleSetting.StapleStartTime)
             End If
@@ -100,6 +101,7 @@ Namespace GUI.MdiChild.AdminSetting.PowerManage
             End If
             objDeviceAdminSetting.PermanentSetting.Power.IsFaxPowerSave = ctlFaxPowerSave.GetData()
             objDeviceAdminSetting.PermanentSetting.Power.IsFaxScanPowerSave = ctlFaxScanPowerSave.GetData()
+            ctlPowerOff.GetData(objDeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.IsEnable, objDeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.Time.Hour, objDeviceAdminSetting.PermanentSetting.Power.AutoPowerOff.Time.Minute)
             ' This uses the same condition as InitForm and ObjectToGUI, so the staple row is
             ' created, loaded and saved together. Keep the three conditions in sync.
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsManualStapleFunction = True AndAlso Not m_DeviceInfo.IsHeliosRENNEVO_Chinese_Device() Then

@@ -50,7 +50,7 @@ Public Class UCtAdminlIpsecVerificationStrength
     ''' </summary>
     ''' <param name="objVerificationStrength">証明書検証強度設定(I/F)</param>
     ''' <remarks></remarks>
-    Public Sub ObjectToGUI(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub ObjectToGUI(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         ' Unlike SetData, this does not update the stored initial values. GetData and GetValue
         ' while disabled still report what SetData last set.
         Me.chkExpirationDate.Checked = objVerificationStrength.IsExpirationDate
@@ -68,7 +68,7 @@ Public Class UCtAdminlIpsecVerificationStrength
     ''' </summary>
     ''' <param name="objVerificationStrength">パラメータの情報を設定するパラメータオブジェクト</param>
     ''' <remarks></remarks>
-    Public Sub GUIToObject(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub GUIToObject(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         objVerificationStrength.IsExpirationDate = Me.chkExpirationDate.Checked
         objVerificationStrength.IsKeyDirections = Me.chkKeyDirections.Checked
         objVerificationStrength.IsChain = Me.chkChain.Checked

@@ -109,6 +109,11 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             InitControl(objToolTip)
         End Sub
 
+        ''' <summary>初期化 with the parameter info's on and off messages.</summary>
+        Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo, Optional ByVal enmDispSpread As Common.CConst.DoDispValueOnSpread = Common.CConst.DoDispValueOnSpread.Yes)
+            InitControl(objParameterInfo.OnMessage, objParameterInfo.OffMessage, objToolTip, objParameterInfo, enmDispSpread)
+        End Sub
+
         Public Sub InitControl(ByRef objToolTip As ToolTip)
             If objToolTip IsNot Nothing Then
                 GUI.UserComponent.CCheckBox.InitControl(Me.chkData_Acs, objToolTip)

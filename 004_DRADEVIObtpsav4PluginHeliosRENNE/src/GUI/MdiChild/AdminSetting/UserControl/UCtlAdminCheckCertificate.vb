@@ -35,7 +35,7 @@ Public Class UCtlAdminCheckCertificate
     ''' DB値をGUI情報にする
     ''' </summary>
     ''' <param name="objVerificationStrength">[in]Class 証明書検証強度設定</param>
-    Public Sub ObjectToGUI(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub ObjectToGUI(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         '有効期限
         chkExpirationDate.Checked = objVerificationStrength.IsExpirationDate
         'CN
@@ -54,7 +54,7 @@ Public Class UCtlAdminCheckCertificate
     ''' GUI情報をDB値にする
     ''' </summary>
     ''' <param name="objVerificationStrength">[in]Class 証明書検証強度設定</param>
-    Public Sub GUIToObject(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub GUIToObject(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         '有効期限
         objVerificationStrength.IsExpirationDate = chkExpirationDate.Checked
         'CN

@@ -32,7 +32,7 @@ Public Class UCtlAdminCheckCertificateOffCN
     ''' DB値をGUI情報にする
     ''' </summary>
     ''' <param name="objVerificationStrength">[in]Class 証明書検証強度設定</param>
-    Public Sub ObjectToGUI(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub ObjectToGUI(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         '有効期限
         chkExpirationDate.Checked = objVerificationStrength.IsExpirationDate
         '鍵使用法
@@ -49,7 +49,7 @@ Public Class UCtlAdminCheckCertificateOffCN
     ''' GUI情報をDB値にする
     ''' </summary>
     ''' <param name="objVerificationStrength">[in]Class 証明書検証強度設定</param>
-    Public Sub GUIToObject(ByVal objVerificationStrength As CVerificationStrength)
+    Public Sub GUIToObject(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
         '有効期限
         objVerificationStrength.IsExpirationDate = chkExpirationDate.Checked
         '鍵使用法

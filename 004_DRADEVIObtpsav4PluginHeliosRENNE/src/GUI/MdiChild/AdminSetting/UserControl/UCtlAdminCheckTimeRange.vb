@@ -26,7 +26,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' IsEditFlag.
         ''' </summary>
         Private myInitWeeklyTimerSetting As CWeeklyTimerSetting
-        Private myInitLearningTimer As CLearningTimer
+        Private myInitLearningTimer As DataObjectV719.Device.Common.CLearningTimer
 
         Public Sub New()
             ' この呼び出しは、Windows フォーム デザイナで必要です。
@@ -97,7 +97,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             Call Me.SetControlEnabled(_WeeklyTimerSetting.IsEnable)
         End Sub
 
-        Public Overloads Sub SetData(ByVal _LearningTimer As CLearningTimer)
+        Public Overloads Sub SetData(ByVal _LearningTimer As DataObjectV719.Device.Common.CLearningTimer)
             ' コピーする
             myInitLearningTimer = _LearningTimer.Copy()
 
@@ -144,7 +144,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             End If
         End Sub
 
-        Public Overloads Function GetData(ByVal _LearningTimerSetting As CLearningTimer) As CLearningTimer
+        Public Overloads Function GetData(ByVal _LearningTimerSetting As DataObjectV719.Device.Common.CLearningTimer) As DataObjectV719.Device.Common.CLearningTimer
             ' TimeRange
             Call Me.ctlTimeRange.GetData(_LearningTimerSetting)
 
@@ -225,7 +225,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' <summary>
         ''' There is no enable prefix here, only the range text.
         ''' </summary>
-        Public Overloads Function CreateValueList(ByVal _LearningTimerSetting As CLearningTimer) As String
+        Public Overloads Function CreateValueList(ByVal _LearningTimerSetting As DataObjectV719.Device.Common.CLearningTimer) As String
             ' On
             Dim strOnTime As String = UCtlAdminTimeSetting.CreateValueList(_LearningTimerSetting.OnTime.HourValue, _LearningTimerSetting.OnTime.MinuteValue)
             ' Off
@@ -258,7 +258,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         End Function
 
         Public Function GetValueLearningTimer() As String
-            Dim sLearningTimerSetting As New CLearningTimer
+            Dim sLearningTimerSetting As New DataObjectV719.Device.Common.CLearningTimer
             Call Me.GetData(sLearningTimerSetting)
 
             Return Me.CreateValueList(sLearningTimerSetting)

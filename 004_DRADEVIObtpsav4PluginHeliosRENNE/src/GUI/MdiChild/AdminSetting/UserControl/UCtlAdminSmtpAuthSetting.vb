@@ -325,6 +325,22 @@ Public Class UCtlAdminSmtpAuthSetting
     ''' <param name="objToolTip">ツールチップオブジェクト</param>
     ''' <param name="enmDispSpread">設定情報取得時、出力出来ないデフォルト値の場合は文字列を返します。</param>
     ''' <remarks></remarks>
+    ''' <summary>
+    ''' As plugin 004's CEmailSmtpSetting sets it up: the authentication type, user-authentication
+    ''' and mail-from type lists; the address-change and OAuth lists stay empty.
+    ''' </summary>
+    Public Sub InitControl(ByVal objDefineEmailAuthentication As CAuthentication _
+                           , ByVal AuthenticationTypeComboList As ArrayList _
+                           , ByVal UseUserAuthenticationComboList As ArrayList _
+                           , ByVal MailFromSettingTypeComboList As ArrayList _
+                           , ByVal objParameterInfo As CParameterInfo _
+                           , ByRef objToolTip As ToolTip _
+                           , Optional ByVal enmDispSpread As CConst.DoDispValueOnSpread = CConst.DoDispValueOnSpread.Yes _
+                           )
+        InitControl(objDefineEmailAuthentication, AuthenticationTypeComboList, UseUserAuthenticationComboList, MailFromSettingTypeComboList, _
+                    New ArrayList, New ArrayList, New ArrayList, "", objParameterInfo, objToolTip, enmDispSpread)
+    End Sub
+
     Public Sub InitControl(ByVal objDefineEmailAuthentication As CAuthentication _
                            , ByVal AuthenticationTypeComboList As ArrayList _
                            , ByVal UseUserAuthenticationComboList As ArrayList _
@@ -356,6 +372,8 @@ Public Class UCtlAdminSmtpAuthSetting
         CFormUtility.SetComboBoxItem(cmbOAuthProviderType, OAuthProviderTypeComboList)
         CFormUtility.SetComboBoxItem(cmbEnableTokenAutoDelete, EnableTokenAutoDeleteComboList)
 
+        ' The model defines no limits for the mail-from address change and OAuth items, so
+        ' those editors are set up without a definition item.
         ' GetText and GetTextSmtpAuthentication read their messages from this object, so
         ' InitControl must run before either is called.
         myParameterInfo = objParameterInfo
@@ -363,21 +381,21 @@ Public Class UCtlAdminSmtpAuthSetting
         'コントロール初期化
         CComboBox.InitControl(objDefineEmailAuthentication.Type, Me.cmbAuthenticationType, Me.lblAuthType_Acs, objToolTip)
         Me.myFromAddressLock2 = FromAddressLock2
-        CComboBox.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.MailFromSetting.FromAddressChange, Me.cmbFromAddressChange, Me.lblFromAddressChange_Acs, objToolTip)
+        CComboBox.InitControl(Nothing, Me.cmbFromAddressChange, Me.lblFromAddressChange_Acs, objToolTip)
         CComboBox.InitControl(objDefineEmailAuthentication.Type, Me.cmbUseUserAuthentication, Me.lblUseUserAuthentication_Acs, objToolTip)
         CComboBox.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.MailFromSetting.Type, Me.cmbMailFromType, Me.lblMailFromType_Acs, objToolTip)
-        CComboBox.InitControl(objDefineEmailAuthentication.OauthSetting.OAuthProviderType, Me.cmbOAuthProviderType, Me.lblOAuthProviderType_Acs, objToolTip)
-        CComboBox.InitControl(objDefineEmailAuthentication.OauthSetting.EnableTokenAutoDelete, Me.cmbEnableTokenAutoDelete, Me.lblEnableTokenAutoDelete_Acs, objToolTip)
+        CComboBox.InitControl(Nothing, Me.cmbOAuthProviderType, Me.lblOAuthProviderType_Acs, objToolTip)
+        CComboBox.InitControl(Nothing, Me.cmbEnableTokenAutoDelete, Me.lblEnableTokenAutoDelete_Acs, objToolTip)
         CCheckBox.InitControl(chkEnablePassword_Acs, objToolTip)
         Me.txtSmtpTime.InitControl(objDefineEmailAuthentication.PopBeforeSmtpSetting, PsaInputText.ControlType.ValueArea, Me.lblSmtpTime_Acs, objLblSmtpTime, objToolTip)
         Me.txtUserName.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.User, PsaInputText.ControlType.Yomigana, Me.lblUserName_Acs, objLblUserName, objToolTip)
         Me.txtPassword.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.Password, PsaInputText.ControlType.Yomigana, Me.lblPassword_Acs, objLblPassword, objToolTip)
         Me.txtRealm.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.Realm, PsaInputText.ControlType.Yomigana, Me.lblRealm_Acs, objLblRealm, objToolTip)
         Me.txtMailFromAddress.InitControl(objDefineEmailAuthentication.SmtpAuthSetting.MailFromSetting.MailFromAddress, PsaInputText.ControlType.Yomigana, Me.lblMailFromAddress_Acs, objLblMailFromAddress, objToolTip)
-        Me.txtClientID.InitControl(objDefineEmailAuthentication.OauthSetting.ClientID, PsaInputText.ControlType.Yomigana, Me.lblClientID_Acs, objLblClientID, objToolTip)
-        Me.txtAuthorizationURLBase.InitControl(objDefineEmailAuthentication.OauthSetting.AuthorizationURLBase, PsaInputText.ControlType.Yomigana, Me.lblAuthorizationURLBase_Acs, objLblAuthorizationURLBase, objToolTip)
-        Me.txtAccessTokenAcquisitionURL.InitControl(objDefineEmailAuthentication.OauthSetting.AccessTokenAcquisitionURL, PsaInputText.ControlType.Yomigana, Me.lblAccessTokenAcquisitionURL_Acs, objLblAccessTokenAcquisitionURL, objToolTip)
-        Me.txtAccessScope.InitControl(objDefineEmailAuthentication.OauthSetting.AccessScope, PsaInputText.ControlType.Yomigana, Me.lblAccessScope_Acs, objLblAccessScope, objToolTip)
+        Me.txtClientID.InitControl(Nothing, PsaInputText.ControlType.Yomigana, Me.lblClientID_Acs, objLblClientID, objToolTip)
+        Me.txtAuthorizationURLBase.InitControl(Nothing, PsaInputText.ControlType.Yomigana, Me.lblAuthorizationURLBase_Acs, objLblAuthorizationURLBase, objToolTip)
+        Me.txtAccessTokenAcquisitionURL.InitControl(Nothing, PsaInputText.ControlType.Yomigana, Me.lblAccessTokenAcquisitionURL_Acs, objLblAccessTokenAcquisitionURL, objToolTip)
+        Me.txtAccessScope.InitControl(Nothing, PsaInputText.ControlType.Yomigana, Me.lblAccessScope_Acs, objLblAccessScope, objToolTip)
 
         ' The titles are read once. GetText uses each one as the left side of a "title=value"
         ' pair.
@@ -420,7 +438,7 @@ Public Class UCtlAdminSmtpAuthSetting
     ''' 子コントロールの設定処理
     ''' </summary>
     ''' <param name="_MailSendAuthentication">ユーザー設定情報</param>
-    Public Sub SetData(ByVal _MailSendAuthentication As CMailSendAuthentication, ByVal objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice)
+    Public Sub SetData(ByVal _MailSendAuthentication As CMailSendAuthentication, Optional ByVal objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = Nothing)
         'コントロールに値を設定する。
         Me.cmbAuthenticationType.SelectedValue = _MailSendAuthentication.Type
 
@@ -465,8 +483,8 @@ Public Class UCtlAdminSmtpAuthSetting
 
         Me.txtMailFromAddress.Text = _MailSendAuthentication.SmtpAuthSetting.MailFromSetting.MailFromAddress
 
-        '機器の認証方式がなしで、機器のFromアドレス変更設定がユーザーアドレス優先の場合は、変更可に置き換える
-        If objDevice.DeviceData.Authentication.AuthSetting.AuthMode.AuthType = "None" AndAlso objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.Authentication.SmtpAuthSetting.MailFromSetting.FromAddressChange = "UserAddressPriority" Then
+        '機器の認証方式がなしで、機器のFromアドレス変更設定がユーザーアドレス優先の場合は、変更可に置き換える (when the device is given)
+        If objDevice IsNot Nothing AndAlso objDevice.DeviceData.Authentication.AuthSetting.AuthMode.AuthType = "None" AndAlso objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.Authentication.SmtpAuthSetting.MailFromSetting.FromAddressChange = "UserAddressPriority" Then
             ' The condition reads the device object, not _MailSendAuthentication, and the device
             ' object passed in is changed as well as this panel. The initial value gets the same
             ' replacement, so GetData and GetValue report "AllowUserToChange" even while the combo
@@ -913,6 +931,14 @@ Public Class UCtlAdminSmtpAuthSetting
     ''' <param name="_AccessScope">アクセストークン取得スコープ設定値</param>
     ''' <returns>各設定値組み合わせ文字列</returns>
     ''' <remarks></remarks>
+    ''' <summary>The value of stored settings without the address-change and OAuth items (left empty).</summary>
+    Public Function CreateValueList(ByVal _AuthenticationType As String, ByVal _Use As String, ByVal _SmtpTime As String, _
+                                    ByVal _MailFromSettingType As String, ByVal _MailFromSettingAddress As String, ByVal _UserName As String, _
+                                    ByVal _EnablePassword As Boolean, ByVal _Password As String, ByVal _Realm As String) As String
+        Return CreateValueList(_AuthenticationType, _Use, _SmtpTime, _MailFromSettingType, _MailFromSettingAddress, "", _UserName, _
+                               _EnablePassword, _Password, _Realm, "", "", "", "", "", "")
+    End Function
+
     Public Function CreateValueList(ByVal _AuthenticationType As String _
                                     , ByVal _Use As String _
                                     , ByVal _SmtpTime As String _

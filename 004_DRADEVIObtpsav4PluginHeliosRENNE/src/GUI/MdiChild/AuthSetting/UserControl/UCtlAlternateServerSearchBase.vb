@@ -43,7 +43,7 @@ Public Class UCtlAlternateServerSearchBase
     ''' <param name="_CheckedRdoSubTree">チェック状態</param>
     ''' <param name="_CheckedRdoOneLevel">チェック状態</param>
     ''' <param name="_Value">入力データ</param>
-    Public Sub SetData(ByVal _CheckedRdoSubTree As Boolean, ByVal _CheckedRdoOneLevel As Boolean, ByVal _Value As String, ByVal _Enabled As Boolean)
+    Public Sub SetData(ByVal _CheckedRdoSubTree As Boolean, ByVal _CheckedRdoOneLevel As Boolean, ByVal _Value As String, Optional ByVal _Enabled As Boolean = True)
         ' Enabled is set before the inner SetData so the inner control stores the same state. With
         ' _Enabled False, later reads return the values passed here.
         Me.Enabled = _Enabled

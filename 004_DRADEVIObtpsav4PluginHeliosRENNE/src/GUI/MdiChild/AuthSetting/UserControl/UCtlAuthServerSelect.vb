@@ -120,7 +120,7 @@ Public Class UCtlAuthServerSelect
     ''' <param name="_Enabled"></param>
     ''' <remarks></remarks>
     Public Sub SetData(ByVal _Value As String, _
-                       ByVal _Enabled As Boolean)
+                       Optional ByVal _Enabled As Boolean = True)
         Enabled = _Enabled
         Dim wValue As String
         wValue = _Value

@@ -67,7 +67,7 @@ Public Class UCtlCheck
     ''' <param name="_Enabled"></param>
     ''' <remarks></remarks>
     Public Sub SetData(ByVal _Checked As Boolean, _
-                       ByVal _Enabled As Boolean)
+                       Optional ByVal _Enabled As Boolean = True)
         Enabled = _Enabled
         ' Changing Checked raises CheckedChanged and so DataChanged, but only when the value
         ' actually differs.

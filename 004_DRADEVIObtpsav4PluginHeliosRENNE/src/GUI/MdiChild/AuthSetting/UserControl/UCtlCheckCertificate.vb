@@ -60,7 +60,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
         ' <summary>
         '     CVerificationStrength Object 値変換 </summary>
         ' -----------------------------------------------------------------------------
-        Public Sub ObjectToGUI(ByVal objVerificationStrength As CVerificationStrength)
+        Public Sub ObjectToGUI(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
             ' Setting Checked raises DataChanged for each box whose value differs. The myInit
             ' fields are left as they were, so a disabled control still reports the SetData
             ' values.
@@ -71,7 +71,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
             chkLapseConfirmation.Checked = objVerificationStrength.IsLapseConfirmation
         End Sub
 
-        Public Sub GUIToObject(ByVal objVerificationStrength As CVerificationStrength)
+        Public Sub GUIToObject(ByVal objVerificationStrength As DataObjectV719.Device.AdminSetting.Network.CVerificationStrength)
             objVerificationStrength.IsExpirationDate = chkExpirationDate.Checked
             objVerificationStrength.IsCN = chkCN.Checked
             objVerificationStrength.IsKeyDirections = chkKeyDirections.Checked

@@ -161,7 +161,7 @@ Public Class UCtlEmpowermentAuthority
     ''' <summary>
     ''' コントロール初期化
     ''' </summary>
-    Public Sub InitControl(ByVal objDefine As CAuthUserSetting, ByRef objToolTip As ToolTip)
+    Public Sub InitControl(ByVal objDefine As Define.Objects.Auth.CAuthUserSetting, ByRef objToolTip As ToolTip)
 
         UserComponent.CCheckBox.InitControl(Me.chkEdit_Acs, objToolTip)
         UserComponent.CCheckBox.InitControl(Me.chkAdmin_Acs, objToolTip)

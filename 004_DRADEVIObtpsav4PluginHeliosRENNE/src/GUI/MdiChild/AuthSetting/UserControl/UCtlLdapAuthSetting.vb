@@ -114,7 +114,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
         ''' </summary>
         ''' <param name="_LdapServer">指定されたデータ</param>
         ''' <remarks></remarks>
-        Public Sub SetData(ByVal _LdapServer As CLdapUser, ByVal _AuthenticationMethod As String, ByVal _Enabled As Boolean)
+        Public Sub SetData(ByVal _LdapServer As DataObjectV719.Device.UserAuth.Parameter.CLdapUser, ByVal _AuthenticationMethod As String, Optional ByVal _Enabled As Boolean = True)
 
             ' While disabled, GetData and GetValue return the values passed here instead of
             ' anything shown on screen.
@@ -287,7 +287,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
         ''' This writes into the CLdapUser passed in rather than creating a new one. The caller must
         ''' pass a non-null instance.
         ''' </summary>
-        Public Sub GetData(ByRef _LdapServer As CLdapUser, ByRef _AuthenticationMethod As String)
+        Public Sub GetData(ByRef _LdapServer As DataObjectV719.Device.UserAuth.Parameter.CLdapUser, ByRef _AuthenticationMethod As String)
             If Me.Enabled Then
                 _AuthenticationMethod = GetDispAuthenticationType()
 
@@ -431,7 +431,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
                        New System.EventHandler(AddressOf Me.cmbAuthenticationType_SelectedValueChanged)
         End Sub
 
-        Public Sub InitControl(ByVal objIccServerGroupServerInfo As CIccServerGroupServerInfo,
+        Public Sub InitControl(ByVal objIccServerGroupServerInfo As Define.Objects.Auth.Parameter.AuthSetting.CIccServerGroupServerInfo,
                                ByVal aryComboList As ArrayList, ByRef objToolTip As ToolTip,
                                ByVal objParameterInfo As CParameterInfo)
 
@@ -461,7 +461,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
                        New System.EventHandler(AddressOf Me.cmbAuthenticationType_SelectedValueChanged)
         End Sub
 
-        Public Sub InitControl(ByVal objSimpleServerGroupServerInfo As CSimpleServerGroupServerInfo,
+        Public Sub InitControl(ByVal objSimpleServerGroupServerInfo As Define.Objects.Auth.Parameter.AuthSetting.CSimpleServerGroupServerInfo,
                                   ByVal aryComboList As ArrayList, ByRef objToolTip As ToolTip,
                                   ByVal objParameterInfo As CParameterInfo)
 
@@ -497,7 +497,7 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
         ''' <param name="aryComboList"></param>
         ''' <param name="objToolTip"></param>
         ''' <remarks></remarks>
-        Public Sub InitControl(ByVal objDefineLdapCServer As CPrintEasyAuthServerSetting,
+        Public Sub InitControl(ByVal objDefineLdapCServer As Define.Objects.Auth.Parameter.AuthSetting.CPrintEasyAuthServerSetting,
                                ByVal aryComboList As ArrayList, ByRef objToolTip As ToolTip,
                                ByVal objParameterInfo As CParameterInfo)
 

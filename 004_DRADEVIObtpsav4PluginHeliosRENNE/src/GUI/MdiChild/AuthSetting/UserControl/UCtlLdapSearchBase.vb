@@ -76,7 +76,7 @@ Public Class UCtlLdapSearchBase
     ''' <param name="_CheckedRdoSubTree">チェック状態</param>
     ''' <param name="_CheckedRdoOneLevel">チェック状態</param>
     ''' <param name="_Value">入力データ</param>
-    Public Sub SetData(ByVal _CheckedRdoSubTree As Boolean, ByVal _CheckedRdoOneLevel As Boolean, ByVal _Value As String, ByVal _Enabled As Boolean)
+    Public Sub SetData(ByVal _CheckedRdoSubTree As Boolean, ByVal _CheckedRdoOneLevel As Boolean, ByVal _Value As String, Optional ByVal _Enabled As Boolean = True)
         Me.Enabled = _Enabled
         ' The UI keeps at most one radio button checked, while the stored originals keep both
         ' flags exactly as passed.

@@ -57,7 +57,7 @@ Public Class UCtlText
         End Set
     End Property
 
-    Public Sub SetData(ByVal _Value As String, ByVal _Enabled As Boolean)
+    Public Sub SetData(ByVal _Value As String, Optional ByVal _Enabled As Boolean = True)
         Enabled = _Enabled
         myOriginalValue = If(_Value, "")
         Me.txtData.Text = myOriginalValue

@@ -429,7 +429,7 @@ Public Class FEdit
 
         '一時利用停止-----------------------------------------------------------
         Dim isAccountStop As Boolean = objTrackInfo.TrackSetting.IsAccountStop
-        Dim checkAccountStop As CCheckBox = Me.myEditState.AccountStopSetting
+        Dim checkAccountStop As Parameter.CCheckBox = Me.myEditState.AccountStopSetting
         Me.ctlAccountStop.GetData(isAccountStop, checkAccountStop)
         ' --- 値を詰め替え
         objTrackInfo.TrackSetting.IsAccountStop = isAccountStop

@@ -13,7 +13,7 @@ Namespace GUI.MdiChild.AdminSetting.Network.SmtpSetting
         ''' The caller still has to set EditMailReceiveSmtpDomainInfo before the form loads, because
         ''' Load reads it.
         ''' </summary>
-        Public Sub New(ByVal _ParameterInfo As CParameterInfo, _
+        Friend Sub New(ByVal _ParameterInfo As CParameterInfo, _
                        ByVal _DomainModeType As UserControl.UCtlAdminListMailReceiveSmtpDomainFilter.DomainModeType, _
                        ByVal _TempMailReceiveSmtpDomainInfo As DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
             MyBase.New()

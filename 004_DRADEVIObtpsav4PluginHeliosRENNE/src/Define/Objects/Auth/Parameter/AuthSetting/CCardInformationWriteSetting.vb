@@ -10,6 +10,8 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
         Public Property Server2UserName As New CDefineItem
         Public Property UserNameSelect As New CDefineItem
         Public Property RegistIccInfoServer As New CDefineItem
+        Public Property PriorityUserName As New CDefineItem
+        Public Property AlternateUserName As New CDefineItem
 
         Public Function Copy() As CCardInformationWriteSetting
             Dim objCopy As New CCardInformationWriteSetting
@@ -18,6 +20,8 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
             objCopy.Server2UserName = Me.Server2UserName.Copy()
             objCopy.UserNameSelect = Me.UserNameSelect.Copy()
             objCopy.RegistIccInfoServer = Me.RegistIccInfoServer.Copy()
+            objCopy.PriorityUserName = Me.PriorityUserName.Copy()
+            objCopy.AlternateUserName = Me.AlternateUserName.Copy()
             Return objCopy
         End Function
 
@@ -27,6 +31,8 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
             If Me.Server2UserName.Equals(objInfo.Server2UserName) = False Then Return False
             If Me.UserNameSelect.Equals(objInfo.UserNameSelect) = False Then Return False
             If Me.RegistIccInfoServer.Equals(objInfo.RegistIccInfoServer) = False Then Return False
+            If Me.PriorityUserName.Equals(objInfo.PriorityUserName) = False Then Return False
+            If Me.AlternateUserName.Equals(objInfo.AlternateUserName) = False Then Return False
             Return True
         End Function
     End Class

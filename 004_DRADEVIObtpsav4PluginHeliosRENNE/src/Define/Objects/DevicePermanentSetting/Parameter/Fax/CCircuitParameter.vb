@@ -28,12 +28,14 @@ Namespace Define.Objects.DevicePermanentSetting.Parameter.Fax
             Public Property Enable As New CDefineItem
             Public Property ReceiveVolume As New CDefineItem
             Public Property SendVolume As New CDefineItem
+            Public Property Volume As New CDefineItem
 
             Public Function Copy() As CCircuitMonitorSound
                 Dim objCopy As New CCircuitMonitorSound
                 objCopy.Enable = Me.Enable.Copy()
                 objCopy.ReceiveVolume = Me.ReceiveVolume.Copy()
                 objCopy.SendVolume = Me.SendVolume.Copy()
+                objCopy.Volume = Me.Volume.Copy()
                 Return objCopy
             End Function
 
@@ -41,6 +43,7 @@ Namespace Define.Objects.DevicePermanentSetting.Parameter.Fax
                 If Me.Enable.Equals(objInfo.Enable) = False Then Return False
                 If Me.ReceiveVolume.Equals(objInfo.ReceiveVolume) = False Then Return False
                 If Me.SendVolume.Equals(objInfo.SendVolume) = False Then Return False
+                If Me.Volume.Equals(objInfo.Volume) = False Then Return False
                 Return True
             End Function
         End Class

@@ -168,10 +168,10 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         ''' -----------------------------------------------------------------------------
         Public Shared Sub InitControl(ByVal objControl As Control, _
                                       ByVal objParameterInfo As CParameterInfo, _
-                                      ByVal objDevice As CDevice)
+                                      ByVal objDevice As DataObjectV719.CDevice)
             ' The group choices are built from this device's stored OpenapiAppGroupList. The list
             ' therefore reflects the groups held on the device when the control is initialised.
-            Dim objAppGroupItemList As ArrayList = CAdmin.GetAppGroupItemList(True, _
+            Dim objAppGroupItemList As ArrayList = Utility.CAdmin.GetAppGroupItemList(True, _
                                                                               objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList)
             Dim objCastControl As MfpAppSetting = GetControlType(objControl)
             ' No validation item is passed. The control gets only the group item list, the tooltip
@@ -187,7 +187,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         ''' <param name="objDevice"></param>
         ''' <returns>判断結果</returns>
         ''' -----------------------------------------------------------------------------
-        Private Shared Function IsVoice(ByVal objDevice As CDevice) As Boolean
+        Private Shared Function IsVoice(ByVal objDevice As DataObjectV719.CDevice) As Boolean
             If (objDevice.AdminDeviceInfo.EnableFunctionInfo2.FunctionBitStatus.IsVoiceGuidance = True) And _
                 (objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.ExtensionFunction.IsVoiceData = True) Then
                 Return True
@@ -203,7 +203,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         ''' <param name="objDevice"></param>
         ''' <returns>判断結果</returns>
         ''' -----------------------------------------------------------------------------
-        Private Shared Function IsOpenapiAppli(ByVal objDevice As CDevice) As Boolean
+        Private Shared Function IsOpenapiAppli(ByVal objDevice As DataObjectV719.CDevice) As Boolean
             If objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiApplicationEntryList.Count > 0 Then
                 Return True
             End If

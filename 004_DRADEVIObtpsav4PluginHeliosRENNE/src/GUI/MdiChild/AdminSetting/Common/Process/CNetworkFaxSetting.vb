@@ -83,7 +83,7 @@ Public Class CNetworkFaxSetting
     ''' <param name="enmType">管理設定種類</param>
     ''' <returns>DefineItem</returns>
     ''' <remarks>DefineItemを返す</remarks>
-    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Defines.Parameter.CDefineItem
+    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Define.Objects.Defines.Parameter.CDefineItem
 
         ' Returns Nothing for every type.
         Return Nothing

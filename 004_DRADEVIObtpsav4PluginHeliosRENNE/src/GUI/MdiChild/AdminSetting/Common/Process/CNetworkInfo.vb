@@ -114,7 +114,7 @@ Public Class CNetworkInfo
     ''' <param name="enmType">管理設定種類</param>
     ''' <returns>DefineItem</returns>
     ''' <remarks>DefineItemを返す</remarks>
-    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Defines.Parameter.CDefineItem
+    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Define.Objects.Defines.Parameter.CDefineItem
 
         Return Nothing
     End Function

@@ -219,7 +219,7 @@ Public Class COnlineSupportSetting
     ''' <param name="enmType">管理設定種類</param>
     ''' <returns>DefineItem</returns>
     ''' <remarks>DefineItemを返す</remarks>
-    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Defines.Parameter.CDefineItem
+    Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Define.Objects.Defines.Parameter.CDefineItem
         ' Each define item comes from DefDeviceInfoDetail_System.GeneralContact. It matches the
         ' GeneralContact field that GetDefaultData reads for the same type, e.g. ctlCorpURL maps
         ' to CorpUrl in both.

@@ -80,7 +80,7 @@ Namespace GUI.MdiChild.AdminSetting.Network.IPFiltering
             UserComponent.CTitle.InitPanel(lblName, lblTitle_Acs, lblDetail)
 
             ' タイトル初期処理
-            myControl.InitControl(v4.Plugin.HeliosRENNEVOPh21MRPlugin.Common.CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType, m_ParameterInfo, Nothing)
+            myControl.InitControl(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType, m_ParameterInfo, Nothing)
 
             ' コントロール初期化
             AllInitialize()

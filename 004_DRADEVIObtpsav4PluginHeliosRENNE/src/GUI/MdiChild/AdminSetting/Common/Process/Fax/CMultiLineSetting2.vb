@@ -267,12 +267,12 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
             '初期化に必要な情報の取得
             '単位操作パネルの特定
             Dim ctl As MfpMultiLineSetting2 = GetControlType(objControl)
-            ctl.ctlLine2Setting.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlLine2Setting), CAdmin.GetLine2SettingItemList(), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+            ctl.ctlLine2Setting.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlLine2Setting), Utility.CAdmin.GetLine2SettingItemList(), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             ' The sender name item has no define item, because GetDefineItem has no case for it
             ' and would return Nothing. Its choices are built from the sender list of objDevice,
             ' so they reflect the device data as loaded.
-            ctl.ctlFaxIdName2.InitControl(Nothing, CAdmin.GetFaxIdNameItemList(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.FaxSenderInfoList), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
-            ctl.ctlDialType2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlDialType2nd), CAdmin.GetDialType2ndItemList(objDevice), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+            ctl.ctlFaxIdName2.InitControl(Nothing, Utility.CAdmin.GetFaxIdNameItemList(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.FaxSenderInfoList), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+            ctl.ctlDialType2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlDialType2nd), Utility.CAdmin.GetDialType2ndItemList(objDevice), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             ' Passing objDevice is what applies the regional ring-count cap in GetDefineItem. The
             ' line setting, dial type, Fax ID and ring pattern definitions are fetched without it.
             ctl.ctlNumberOfReceive2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlNumberOfReceive2nd, objDevice), ControlType.ValueArea, ctl.ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
@@ -300,7 +300,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
             ' choices, not a define item.
             ctl.ctlSoundEnable2nd.InitControl(objParameterInfo.MsgFuncSetting, objParameterInfo.MsgFuncNoSetting, ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             ctl.ctlFaxIDMulti2.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlFaxIDMulti2), ControlType.AdminFaxID, ctl.ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
-            ctl.ctlRingPattern2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlRingPattern2nd), CAdmin.GetRingPatternItemList(), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+            ctl.ctlRingPattern2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlRingPattern2nd), Utility.CAdmin.GetRingPatternItemList(), ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             ' objDevice has no effect on the pause time definition in GetDefineItem.
             ctl.ctlPausetime2nd.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlPausetime2nd, objDevice), ControlType.ValueArea, ctl.ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
         End Sub
@@ -320,9 +320,9 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
             ' unlisted type get Nothing.
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlLine2Setting
-                    Return CDftFax.MultiLinesSetting.LineSetting.Line2Setting
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.LineSetting.Line2Setting
                 Case CConst.TypeAdminSetting.ctlDialType2nd
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.DialType
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.DialType
                 Case CConst.TypeAdminSetting.ctlNumberOfReceive2nd
                     ' Only calls that pass a device change the ring-count limit. Canada caps it at
                     ' 2 rings and VietNam at 3.
@@ -334,22 +334,22 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
                                 ' regions other than Canada and VietNam, leave Max at whatever
                                 ' value it already holds, including a value set by an earlier
                                 ' call.
-                                CDftFax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
+                                Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
                             Case CdevCEnum.FaxMarketAreaType.VietNam
-                                CDftFax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+                                Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
                         End Select
                     End If
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.NumberOfReceive
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive
                 Case CConst.TypeAdminSetting.ctlTimeOfReceive2nd
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.TimeOfReceive
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.TimeOfReceive
                 Case CConst.TypeAdminSetting.ctlSoundEnable2nd
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.CircuitMonitorSound.Enable
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.CircuitMonitorSound.Enable
                 Case CConst.TypeAdminSetting.ctlFaxIDMulti2
-                    Return CDftFax.MultiLinesSetting.MultiLinesFaxID
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.MultiLinesFaxID
                 Case CConst.TypeAdminSetting.ctlRingPattern2nd
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.RingPattern
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.RingPattern
                 Case CConst.TypeAdminSetting.ctlPausetime2nd
-                    Return CDftFax.MultiLinesSetting.CircuitParameter.Pausetime
+                    Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.Pausetime
                 Case Else
                     Return Nothing
             End Select

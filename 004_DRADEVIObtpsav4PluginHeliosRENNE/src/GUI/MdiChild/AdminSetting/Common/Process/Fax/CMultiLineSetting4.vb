@@ -248,7 +248,7 @@ Public Class CMultiLineSetting4
     ''' Every control is given the same ToolTip1 and parameter info. Items that depend on the market
     ''' area take objDevice, so it must be set before this runs.
     ''' </summary>
-    Public Shared Sub InitControl(ByVal objControl As Control, ByVal objParameterInfo As CParameterInfo, ByVal objDevice As CDevice)
+    Public Shared Sub InitControl(ByVal objControl As Control, ByVal objParameterInfo As CParameterInfo, ByVal objDevice As DataObjectV719.CDevice)
         Dim objControlConcreteType As MfpMultiLineSetting4 = CMultiLineSetting4.GetControlType(objControl)
 
         objControlConcreteType.ctlLine4Setting.InitControl(CMultiLineSetting4.GetDefineItem(CConst.TypeAdminSetting.ctlLine4Setting), _
@@ -257,7 +257,7 @@ Public Class CMultiLineSetting4
                                                            objParameterInfo, _
                                                            CConst.DoDispValueOnSpread.Yes)
 
-        Dim objFaxSenderInfoList As CFaxSenderInfoList
+        Dim objFaxSenderInfoList As DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList
         ' The sender ID choices come from the sender list of the device being edited, so the list
         ' reflects that device's registered senders.
         objFaxSenderInfoList = objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.FaxSenderInfoList
@@ -323,7 +323,7 @@ Public Class CMultiLineSetting4
     ''' definition here, such as ctlFaxIdName4, give Nothing.
     ''' </summary>
     Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting, _
-                                          Optional ByVal objDevice As CDevice = Nothing) As CDefineItem
+                                          Optional ByVal objDevice As DataObjectV719.CDevice = Nothing) As CDefineItem
         Select Case enmType
             Case CConst.TypeAdminSetting.ctlLine4Setting
                 Return DefDevicePermanentSetting_Fax.MultiLinesSetting.LineSetting.Line2Setting

@@ -173,7 +173,7 @@ Public Class CSendAuth
     ''' not read.
     ''' </summary>
     Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting, _
-                                          Optional ByVal objDevice As CDevice = Nothing) As CDefineItem
+                                          Optional ByVal objDevice As DataObjectV719.CDevice = Nothing) As CDefineItem
         Select Case enmType
             Case CConst.TypeAdminSetting.ctlAdminSendAuthPassword
                 Return DefDevicePermanentSetting_Fax.FunctionInfo.Bind

@@ -355,25 +355,25 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「SNMP機能」
                 CType(.ctlSnmpEnable, _
-                      PsaComboBox).InitControl _
+                      UCtlAdminCheck).InitControl _
                     (objParameterInfo.OnMessage, objParameterInfo.OffMessage, .ToolTip1, objParameterInfo, _
                      CConst.DoDispValueOnSpread.Yes)
 
                 '「SNMP V1/V2」
                 CType(.ctlSnmpV1V2,
-                      PsaComboBox).InitControl _
+                      UCtlAdminCheck).InitControl _
                     (objParameterInfo.OnMessage, objParameterInfo.OffMessage, .ToolTip1, objParameterInfo, _
                      CConst.DoDispValueOnSpread.Yes)
 
                 '「SNMP V3」
                 CType(.ctlSnmpV3,
-                      PsaComboBox).InitControl _
+                      UCtlAdminCheck).InitControl _
                     (objParameterInfo.OnMessage, objParameterInfo.OffMessage, .ToolTip1, objParameterInfo, _
                      CConst.DoDispValueOnSpread.Yes)
 
                 '「UDPポート番号」
                 CType(.ctlSnmpUdpPortNo,
-                      PsaInputText).InitControl _
+                      UCtlAdminText).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlSnmpUdpPortNo), _
                      PsaInputText.ControlType.PortNumber, _
                      .ToolTip1, _
@@ -382,13 +382,13 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「Write権限」
                 CType(.ctlSnmpWriteCommunityPermission,
-                      PsaComboBox).InitControl _
+                      UCtlAdminCheck).InitControl _
                     (objParameterInfo.OnMessage, objParameterInfo.OffMessage, .ToolTip1, objParameterInfo, _
                      CConst.DoDispValueOnSpread.Yes)
 
                 '「Read Community Name」
                 CType(.ctlSnmpReadCommunityName,
-                      PsaInputText).InitControl _
+                      UCtlAdminText).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlSnmpReadCommunityName), _
                      PsaInputText.ControlType.AlphabetAndNumeric, _
                      .ToolTip1, _
@@ -397,7 +397,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「Write Community Name」
                 CType(.ctlSnmpWriteCommunityName,
-                      PsaInputText).InitControl _
+                      UCtlAdminText).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlSnmpWriteCommunityName), _
                      PsaInputText.ControlType.AlphabetAndNumeric, _
                      .ToolTip1, _
@@ -406,7 +406,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「Context Name」
                 CType(.ctlSnmpContextName,
-                      PsaInputText).InitControl _
+                      UCtlAdminText).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlSnmpContextName), _
                      PsaInputText.ControlType.AlphabetAndNumeric, _
                      .ToolTip1, _
@@ -415,7 +415,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「Discovery User」
                 CType(.ctlSnmpDiscoveryUser,
-                      PsaCheckBoxWithTextInput).InitControl _
+                      UCtlAdminCheckText).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlSnmpDiscoveryUserName), PsaInputText.ControlType.AlphabetAndNumeric, _
                      .ToolTip1, objParameterInfo, _
                      objParameterInfo.OnMessage, objParameterInfo.OffMessage, _
@@ -452,14 +452,14 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 
                 '「V3 Authentication Type」
                 CType(.ctlV3AuthType,
-                      PsaComboBox).InitControl _
+                      UCtlAdminCombo).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlV3AuthType),
                      CAdmin.GetV3AuthTypeItemList(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Security.IsFipsModeEnable),
                      .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
 
                 '「V3 Encryption」
                 CType(.ctlV3Encryption,
-                      PsaComboBox).InitControl _
+                      UCtlAdminCombo).InitControl _
                     (GetDefineItem(CConst.TypeAdminSetting.ctlV3Encryption),
                      CAdmin.GetV3EncryptionItemList(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Security.IsFipsModeEnable),
                      .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)

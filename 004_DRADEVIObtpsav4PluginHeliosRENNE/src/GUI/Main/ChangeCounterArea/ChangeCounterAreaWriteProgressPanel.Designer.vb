@@ -1,0 +1,61 @@
+Namespace GUI.Main.ChangeCounterArea
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ChangeCounterAreaWriteProgressPanel
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl はコンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.lblDescription = New System.Windows.Forms.Label()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.SuspendLayout()
+        '
+        'ProgressBar1
+        '
+        Me.ProgressBar1.Location = New System.Drawing.Point(14, 116)
+        Me.ProgressBar1.Maximum = 10000
+        Me.ProgressBar1.Name = "ProgressBar1"
+        Me.ProgressBar1.Size = New System.Drawing.Size(560, 23)
+        Me.ProgressBar1.TabIndex = 0
+        '
+        'lblDescription
+        '
+        Me.lblDescription.Location = New System.Drawing.Point(22, 24)
+        Me.lblDescription.Name = "lblDescription"
+        Me.lblDescription.Size = New System.Drawing.Size(546, 66)
+        Me.lblDescription.TabIndex = 1
+        '
+        'ChangeCounterAreaWriteProgressPanel
+        '
+        Me.Controls.Add(Me.lblDescription)
+        Me.Controls.Add(Me.ProgressBar1)
+        Me.Name = "ChangeCounterAreaWriteProgressPanel"
+        Me.Size = New System.Drawing.Size(594, 319)
+        AddHandler Me.Load, AddressOf Me.FCommonProgress_Load
+        AddHandler Me.KeyDown, AddressOf Me.FCommonProgress_KeyDown
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend lblDescription As System.Windows.Forms.Label
+    Friend ToolTip1 As System.Windows.Forms.ToolTip
+
+End Class
+End Namespace

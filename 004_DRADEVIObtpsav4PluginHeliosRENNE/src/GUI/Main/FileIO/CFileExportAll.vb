@@ -1,0 +1,61 @@
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+
+Namespace GUI.Main.FileIO
+    ''' <summary>
+    ''' Export all (whole-device backup): asks for the file and the crypto key, then writes the
+    ''' device and its management info to the encrypted file (CLocalFileConctol.ExportToFile).
+    ''' </summary>
+    Public Class CFileExportAll
+        Private m_ParentForm As System.Windows.Forms.Form
+        Public UserCancel As Boolean
+
+        Public Sub New(ByVal _parent As System.Windows.Forms.Form)
+            m_ParentForm = _parent
+        End Sub
+
+        Public Function Execute(ByVal _Device As DataObjectV719.CDevice, ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _HelpFolderPath As String, ByVal _MessageBoxTitle As String) As Boolean
+            ' Reset on every call so that a False result with UserCancel still False means the
+            ' export itself failed, not that the user backed out.
+            Me.UserCancel = False
+
+            Dim FolderPath As String
+            Dim CryptoKey As String
+            Dim diaSave As System.Windows.Forms.SaveFileDialog
+            '' SaveFilePanel
+            diaSave = New System.Windows.Forms.SaveFileDialog()
+            diaSave.DefaultExt = Utility.CConst.MFP_FILE_EXT
+            diaSave.Filter = Utility.CConst.MFP_FILE_FILTER
+            ' The built-in prompt is off because overwriting is confirmed with the plugin's own
+            ' message box below, which would otherwise ask twice.
+            diaSave.OverwritePrompt = False
+            If diaSave.ShowDialog(m_ParentForm) = System.Windows.Forms.DialogResult.Cancel Then
+                Me.UserCancel = True
+                Return False
+            End If
+            If System.IO.File.Exists(diaSave.FileName) Then
+                Dim msgObj As Library.CMessageBox = New Library.CMessageBox(_MessageBoxTitle)
+                If msgObj.ShowYesNoMsg("Message_FileExists") = System.Windows.Forms.DialogResult.No Then
+                    Me.UserCancel = True
+                    Return False
+                End If
+            End If
+            FolderPath = diaSave.FileName
+
+            '' CryptoKeyInputForm
+            Dim frm As FInputCryptoKey
+            frm = New FInputCryptoKey(_HelpFolderPath, FInputCryptoKey.OpenMode.DoBackUp)
+            frm.EnableConfirm = True
+            If frm.ShowDialog(m_ParentForm) <> System.Windows.Forms.DialogResult.OK Then
+                Me.UserCancel = True
+                Return False
+            End If
+            CryptoKey = frm.Key
+
+            ' Nothing is written before this point, so cancelling any earlier dialog leaves an
+            ' existing file untouched.
+            Return MainControl.CLocalFileConctol.ExportToFile(_Device, _DeviceManagementInfo, FolderPath, CryptoKey)
+
+        End Function
+    End Class
+
+End Namespace

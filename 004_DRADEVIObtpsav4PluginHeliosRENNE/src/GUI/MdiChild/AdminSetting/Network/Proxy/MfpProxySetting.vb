@@ -1,0 +1,141 @@
+Namespace GUI.MdiChild.AdminSetting.Network.Proxy
+    ''' <summary>
+    ''' Admin-setting screen of node AdminProxySetting1 (ProxySetting). The first commit names it (its process
+    ''' class Common.Process.CProxySetting and the function tree) but holds no file for it; this is the plainest form
+    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
+    ''' (shown for the selected row), and the device values read into the editors and written
+    ''' back by GUIToObject.
+    ''' </summary>
+    Public Class MfpProxySetting
+        Inherits AbstractMfpView
+
+        Friend lstSetting As System.Windows.Forms.ListView
+        Friend grpSetting As System.Windows.Forms.GroupBox
+        Friend ToolTip1 As System.Windows.Forms.ToolTip
+        Friend ctlEnableSsl As UserControl.UCtlAdminCheck
+        Friend ctlAddress As UserControl.UCtlAdminText
+        Friend ctlPortNo As UserControl.UCtlAdminText
+        Friend ctlDirectory As UserControl.UCtlAdminText
+
+        Private myControl As Common.CControl
+        Private myTypeList() As Common.CConst.TypeAdminSetting
+        Private myIndex As Integer = -1
+
+        Public Sub New(ByVal _DeviceManagementInfo As DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+                       ByVal _DeviceInfo As DataObjectV719.CDevice, _
+                       ByVal _ParameterInfo As CParameterInfo, _
+                       ByVal _Index As Integer)
+            MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+            myIndex = _Index
+            InitializeComponent()
+            myInit()
+        End Sub
+
+        Private Sub InitializeComponent()
+            Me.ToolTip1 = New System.Windows.Forms.ToolTip()
+            Me.lstSetting = New System.Windows.Forms.ListView()
+            Me.grpSetting = New System.Windows.Forms.GroupBox()
+            Me.SuspendLayout()
+            Me.lstSetting.Name = "lstSetting"
+            Me.lstSetting.Dock = System.Windows.Forms.DockStyle.Top
+            Me.lstSetting.Height = 200
+            Me.grpSetting.Name = "grpSetting"
+            Me.grpSetting.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.ctlEnableSsl = New UserControl.UCtlAdminCheck()
+            Me.ctlEnableSsl.Name = "ctlEnableSsl"
+            Me.ctlEnableSsl.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.ctlEnableSsl.Visible = False
+            Me.grpSetting.Controls.Add(Me.ctlEnableSsl)
+            Me.ctlAddress = New UserControl.UCtlAdminText()
+            Me.ctlAddress.Name = "ctlAddress"
+            Me.ctlAddress.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.ctlAddress.Visible = False
+            Me.grpSetting.Controls.Add(Me.ctlAddress)
+            Me.ctlPortNo = New UserControl.UCtlAdminText()
+            Me.ctlPortNo.Name = "ctlPortNo"
+            Me.ctlPortNo.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.ctlPortNo.Visible = False
+            Me.grpSetting.Controls.Add(Me.ctlPortNo)
+            Me.ctlDirectory = New UserControl.UCtlAdminText()
+            Me.ctlDirectory.Name = "ctlDirectory"
+            Me.ctlDirectory.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.ctlDirectory.Visible = False
+            Me.grpSetting.Controls.Add(Me.ctlDirectory)
+            Me.Controls.Add(Me.grpSetting)
+            Me.Controls.Add(Me.lstSetting)
+            Me.Name = "MfpProxySetting"
+            Me.ClientSize = New System.Drawing.Size(560, 480)
+            Me.ResumeLayout(False)
+        End Sub
+
+        Private Sub myInit()
+            myControl = New Common.CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, lstSetting, m_ParameterInfo, myIndex)
+            Library.CFormUtility.SetControlStyle(Me, ToolTip1)
+            myControl.InitControl(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1, m_ParameterInfo, m_DeviceInfo)
+            myControl.InitListView(22, False)
+        End Sub
+
+        Private Sub MfpProxySetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+            ObjectToGUI()
+        End Sub
+
+        ''' <summary>The device's values into the editors, then the list; changes are handled only after.</summary>
+        Private Sub ObjectToGUI()
+            ctlEnableSsl.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).IsSsl)
+            ctlAddress.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Address)
+            ctlPortNo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).PortNo)
+            ctlDirectory.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Directory)
+            InitForm()
+            myControl.ReviewSubItem(-1)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
+            AddHandler ctlEnableSsl.DataChanged, AddressOf Editor_DataChanged
+            AddHandler ctlAddress.DataChanged, AddressOf Editor_DataChanged
+            AddHandler ctlPortNo.DataChanged, AddressOf Editor_DataChanged
+            AddHandler ctlDirectory.DataChanged, AddressOf Editor_DataChanged
+        End Sub
+
+        Private Sub InitForm()
+            myTypeList = Nothing
+            myControl.BeginUpdateListView()
+            myControl.CreateViewSubItem("ColumnName_DpwsExtensionUseSsl", Common.CConst.TypeAdminSetting.ctlDpwsExtensionUseSsl, myTypeList)
+            myControl.CreateViewSubItem("ColumnName_DpwsExtensionAddress", Common.CConst.TypeAdminSetting.ctlDpwsExtensionAddress, myTypeList)
+            myControl.CreateViewSubItem("ColumnName_DpwsExtensionPortNo", Common.CConst.TypeAdminSetting.ctlDpwsExtensionPortNo, myTypeList)
+            myControl.CreateViewSubItem("ColumnName_DpwsExtensionDirectory", Common.CConst.TypeAdminSetting.ctlDpwsExtensionDirectory, myTypeList)
+            myControl.EndUpdateListView()
+        End Sub
+
+        Private Sub lstSetting_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+            If lstSetting.SelectedIndices.Count > 0 Then
+                For Each objEditor As System.Windows.Forms.Control In grpSetting.Controls
+                    objEditor.Visible = False
+                Next
+                myControl.VisibleTargetPanel(myTypeList(lstSetting.SelectedIndices(0)))
+            End If
+        End Sub
+
+        ''' <summary>An editor changed: its setting (named as the editor's type) goes through CControl.</summary>
+        Private Sub Editor_DataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+            Dim enmType As Common.CConst.TypeAdminSetting = myTypeList(Array.IndexOf(myEditors, sender))
+            myControl.DataChengedProcess(enmType, m_ParameterInfo, m_DeviceInfo)
+        End Sub
+
+        Private ReadOnly Property myEditors() As Object()
+            Get
+                Return New Object() {ctlEnableSsl, ctlAddress, ctlPortNo, ctlDirectory}
+            End Get
+        End Property
+
+        ''' <summary>The editors' values into objDeviceAdminSetting.</summary>
+        Public Sub GUIToObject(ByRef objDeviceAdminSetting As DataObjectV719.Device.CDeviceAdminSetting)
+            objDeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).IsSsl = ctlEnableSsl.GetData()
+            ctlAddress.GetData(objDeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Address)
+            ctlPortNo.GetData(objDeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).PortNo)
+            ctlDirectory.GetData(objDeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Directory)
+        End Sub
+
+        Public Function ReviewSubItem() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+            Return myControl.ReviewSubItem(-1)
+        End Function
+
+    End Class
+End Namespace

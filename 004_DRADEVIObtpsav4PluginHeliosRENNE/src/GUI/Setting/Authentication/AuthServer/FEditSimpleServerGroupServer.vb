@@ -1,0 +1,70 @@
+Namespace GUI.Setting.Authentication.AuthServer
+    ''' <summary>
+    ''' Edits one server of the simple-login authentication server groups: the kind of server (Windows
+    ''' server or other), its address and port, SSL, and the account and method used to log in to
+    ''' it (UCtlLdapAuthSetting). Checked with Define.Validater before OK closes.
+    ''' </summary>
+    Public Class FEditSimpleServerGroupServer
+        Inherits CServerGroupEditForm
+
+        Friend rdoServerKind As RadioButton()
+        Friend txtServerAddress As TextBox
+        Friend txtPortNo As TextBox
+        Friend chkSslOn As CheckBox
+        Friend ctlLdapUser As GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting
+        Private myEditInfo As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
+        Private myOriginalInfo As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
+
+        Public Sub New(ByVal objParameterInfo As CParameterInfo, ByVal objDeviceInfo As DataObjectV719.CDevice)
+            MyBase.New(objParameterInfo, objDeviceInfo, "FEditSimpleServerGroupServer")
+            Dim objDefine As Define.Objects.Auth.Parameter.AuthSetting.CSimpleServerGroupServerInfo = Define.Validater.DefAuth_SimpleServerGroupServerInfo
+            Me.rdoServerKind = AddChoice("ServerKind", "WinServer", "Other")
+            Me.txtServerAddress = AddText("ServerAddress", objDefine.ServerAddress)
+            Me.txtPortNo = AddText("PortNo", objDefine.PortNo)
+            Me.chkSslOn = AddCheck("SslOn")
+            Me.ctlLdapUser = New GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting With {.Name = "ctlLdapUser"}
+            AddRow(Me.ctlLdapUser)
+            Me.ctlLdapUser.InitControl(objDefine, Utility.CAuthLdapServerSetting.GetAuthenticationMethodItemList(objDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security.IsFipsModeEnable), Me.ToolTip1, objParameterInfo)
+        End Sub
+
+        Public Property EditSimpleServerGroupServerInfo() As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
+            Get
+                Return myEditInfo
+            End Get
+            Set(ByVal Value As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+                myEditInfo = Value
+                ' Only an exact "Other" is the other kind, as the list shows it (CParameterInfo).
+                Me.rdoServerKind(1).Checked = Value.ServerKind.Equals("Other")
+                Me.rdoServerKind(0).Checked = Not Me.rdoServerKind(1).Checked
+                Me.txtServerAddress.Text = Value.ServerAddress
+                Me.txtPortNo.Text = Value.PortNo
+                Me.chkSslOn.Checked = Value.IsSslOn
+                Me.ctlLdapUser.SetData(Value.LdapUser, Value.AuthenticationMethod)
+            End Set
+        End Property
+
+        ''' <summary>The entry as the device holds it.</summary>
+        Public Property OriginalSimpleServerGroupServerInfo() As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
+            Get
+                Return myOriginalInfo
+            End Get
+            Set(ByVal Value As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo)
+                myOriginalInfo = Value
+            End Set
+        End Property
+
+        Protected Overrides Sub GUIToObject()
+            myEditInfo.ServerKind = If(Me.rdoServerKind(1).Checked, "Other", "WinServer")
+            myEditInfo.ServerAddress = Me.txtServerAddress.Text
+            myEditInfo.PortNo = Me.txtPortNo.Text
+            myEditInfo.IsSslOn = Me.chkSslOn.Checked
+            Dim strMethod As String = myEditInfo.AuthenticationMethod
+            Me.ctlLdapUser.GetData(myEditInfo.LdapUser, strMethod)
+            myEditInfo.AuthenticationMethod = strMethod
+        End Sub
+
+        Protected Overrides Function IsValid() As Boolean
+            Return Define.Validater.Execute(myEditInfo)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,182 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
+Imports Xunit
+
+''' <summary>
+''' The device window's jobs as a user runs them: a change on a screen written to the stand-in device
+''' and seen again after a new start; the same in local-file mode; export to a backup file and import
+''' from it; the authentication-restore wizard writing a backup's users to the device.
+''' </summary>
+<Collection("StandInDeviceFolder")>
+Public Class DeviceJobsTest
+
+    Private Const OID As String = "1.3.6.1.4.1.18334.1.1.1.2.1.233.1"
+
+    Private Shared Function NewPlugin(ByVal strHost As String, ByVal strLogFolder As String) As CIT6Ph233Plugin
+        Dim objPlugin As New CIT6Ph233Plugin
+        ' The host hands the data folder with a closing separator (the plugin joins file names to it).
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = strLogFolder
+        objPlugin.CryptoKey = "device-key"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = strHost, .SysObjectId = OID, .RegisterName = "Test"}
+        objInfo.AdminInfo.Password = "admin"
+        objInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.ADMIN, True))
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Return objPlugin
+    End Function
+
+    ''' <summary>Opens the window on the plugin's device, switches "input twice (send)" on, writes.</summary>
+    Private Shared Function ChangeAndWrite(ByVal objPlugin As CIT6Ph233Plugin) As Boolean
+        Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+            Assert.True(objWindow.LoadDevice(False))
+            Assert.False(CBool(objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsInputTwiceSend))
+            objWindow.Show()
+            Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AdminFaxSendAuthType)
+            Dim objCheck As CheckBox = CType(objView.Controls.Find("ctlInputTwiceSend", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox)
+            objCheck.Checked = True
+            Return objWindow.WriteDevice()
+        End Using
+    End Function
+
+    Private Shared Function LoadedInputTwiceSend(ByVal objPlugin As CIT6Ph233Plugin) As Boolean
+        Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+            Assert.True(objWindow.LoadDevice(False))
+            Return CBool(objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsInputTwiceSend)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub WriteButtonKeepsAChangeForTheNextStart()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-write-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Assert.True(ChangeAndWrite(NewPlugin("10.0.0.21", strFolder)))
+            Assert.True(LoadedInputTwiceSend(NewPlugin("10.0.0.21", strFolder)))
+            Assert.True(CBool(DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.21").DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsInputTwiceSend))
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LocalFileModeWritesTheFileAndLoadsItAgain()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-local-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Dim strName As String = "it6-local-" & Guid.NewGuid().ToString("N") & ".bin"
+        Dim strFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName)
+        Try
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.22", strFolder)
+            objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+            objPlugin.TargetDeviceManagementInfo.LocalFileName = strName
+            ' The host makes a new local file for the device (no file to load from), with the crypto key.
+            Assert.True(objPlugin.SaveLocalFile("", "", strFile, objPlugin.CryptoKey))
+
+            Assert.True(ChangeAndWrite(objPlugin))
+            Assert.True(LoadedInputTwiceSend(objPlugin))
+            ' Written to the file (with the key), not to a device.
+            Assert.False(DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Exists("10.0.0.22"))
+            Assert.Null(MainControl.CLocalFileConctol.ImportLocalFile(strFile, "other-key"))
+        Finally
+            If File.Exists(strFile) Then File.Delete(strFile)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExportedFileImportsWithItsKeyOnly()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-export-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Try
+            Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV751.CDevice
+            Dim objGroup As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CGroupAbbr
+            objGroup.Name = "Sales"
+            objDevice.DeviceDataB02.Address.GroupAbbrCollection.Add(objGroup)
+            Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.0.23", .SysObjectId = OID, .MacAddress = "02:00:00:00:00:23"}
+            Dim strFile As String = Path.Combine(strFolder, "export.bin")
+
+            Assert.True(MainControl.CLocalFileConctol.ExportToFile(objDevice, objInfo, strFile, "k1"))
+            Assert.Null(MainControl.CLocalFileConctol.ImportLocalFile(strFile, "k2"))
+            Dim objImported As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = MainControl.CLocalFileConctol.ImportLocalFile(strFile, "k1")
+            Assert.Equal("Sales", objImported.DeviceDataB02.Address.GroupAbbrCollection(0).Name)
+            ' What CFileImport checks before taking the address book: same model and MAC address.
+            Assert.Equal(OID, objImported.SysObjectId)
+            Assert.Equal("02:00:00:00:00:23", objImported.MacAddress)
+        Finally
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AuthRestoreWizardWritesTheBackupsUsersToTheDevice()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-restore-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.24", strFolder)
+            Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV751.CDevice
+            Dim objUser As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfo
+            objUser.AuthUserSetting.UserName = "alice"
+            objDevice.DeviceData.Authentication.UserCollection.Add(objUser)
+
+            Dim objRestore As New Main.AuthRestore.AuthRestoreControl(objPlugin.TargetDeviceManagementInfo, objDevice, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "", False, True, True, False, False)
+            ' The user's part: Next on the confirm page; the progress page moves on by itself.
+            Using objTimer As New Timer With {.Interval = 300}
+                AddHandler objTimer.Tick, Sub()
+                                              For Each objForm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                  If TypeOf objForm Is Main.AuthRestore.AuthRestoreWizard Then
+                                                      Dim objNext As Button = CType(objForm.Controls.Find("btnNext_Acs", True)(0), Button)
+                                                      If objNext.Enabled AndAlso objForm.Controls.Find("pnlClient_No", True)(0).Controls(0).GetType().Name = "AuthRestoreConfirmPanel" Then objNext.PerformClick()
+                                                  End If
+                                              Next
+                                          End Sub
+                objTimer.Start()
+                Assert.True(objRestore.Execute())
+            End Using
+            Dim objStored = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.24")
+            Assert.Equal(1, objStored.DeviceData.Authentication.UserCollection.Count)
+            Assert.Equal("alice", objStored.DeviceData.Authentication.UserCollection(0).AuthUserSetting.UserName)
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CounterAreaWizardWritesTheUsersShareToTheDevice()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-counter-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.25", strFolder)
+            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
+            Dim objWizard As New Main.ChangeCounterArea.CWizardControl(objPlugin.TargetDeviceManagementInfo, objDevice, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "")
+            ' The user's part: Next on the start page, 600 users on the share page, Next; the write
+            ' page moves on by itself; Next on the last page closes the wizard.
+            Using objTimer As New Timer With {.Interval = 300}
+                AddHandler objTimer.Tick, Sub()
+                                              For Each objForm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                  If TypeOf objForm Is Main.ChangeCounterArea.FWizardMain Then
+                                                      Dim objPage As Control = objForm.Controls.Find("pnlClient_No", True)(0).Controls(0)
+                                                      If objPage.GetType().Name = "ChangeCounterAreaEditPanel" Then
+                                                          CType(objPage.Controls.Find("trbChangeArea", True)(0), TrackBar).Value = 600
+                                                      End If
+                                                      Dim objNext As Button = CType(objForm.Controls.Find("btnNext_Acs", True)(0), Button)
+                                                      If objNext.Enabled AndAlso objPage.GetType().Name <> "ChangeCounterAreaWriteProgressPanel" Then objNext.PerformClick()
+                                                  End If
+                                              Next
+                                          End Sub
+                objTimer.Start()
+                Assert.True(objWizard.Execute())
+            End Using
+            Dim objStored As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
+            Assert.Equal(600, objStored.DeviceData.Authentication.GetUserMaxEntryCount())
+            Assert.Equal(400, objStored.DeviceData.Authentication.GetTrackMaxEntryCount())
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+End Class

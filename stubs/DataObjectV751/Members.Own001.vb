@@ -12,6 +12,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property IntervalTime As String = "60"
     End Class
 
+    ''' <summary>The limits while the authentication server is down (checked as a whole by 001's validator).</summary>
+    <Serializable()> Public Class CServerDownLimitSettingInfo
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
+        Public Function Copy() As CServerDownLimitSettingInfo
+            Return CType(DeepCopy(Me), CServerDownLimitSettingInfo)
+        End Function
+    End Class
+
     Partial Public Class CServerGroupInfo
         Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
     End Class

@@ -54,6 +54,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Function
 
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
+            SetSimpleAuthMode(device)
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
@@ -61,6 +62,33 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             End Using
             If File.Exists(f) Then File.Delete(f)
             File.Move(f & ".tmp", f)
+        End Sub
+
+        ''' <summary>
+        ''' The simple authentication mode the device reports, as it follows from its settings: the
+        ''' authentication type (server, device and server, middle server, device and extension
+        ''' server) and the local mode (0 off, 1 users, 2 users and tracks, 3 tracks, 4 track
+        ''' password), for the plain and the VLAN data.
+        ''' </summary>
+        Public Shared Sub SetSimpleAuthMode(ByVal dev As CDevice)
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
+                If data Is Nothing Then Continue For
+                Dim a As Device.UserAuth.CAuthSetting = data.Authentication.AuthSetting
+                Dim local As Integer = a.SimpleAuthenticateMode
+                Dim track As Boolean = local >= 2 AndAlso local <= 4
+                Select Case a.AuthMode.AuthType
+                    Case "Server"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.TrackAndServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.Server)
+                    Case "DeviceAndServer"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrackAndServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndServer)
+                    Case "MiddleServer"
+                        a.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.MiddleServer
+                    Case "DeviceAndExtServer"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrackAndExtServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndExtServer)
+                    Case Else
+                        If local >= 0 AndAlso local <= 4 Then a.SimpleAuthenticateMode_ZusBK = local
+                End Select
+            Next
         End Sub
 
         Public Shared Function AdminPassword(ByVal hostAddress As String) As String

@@ -179,4 +179,47 @@ Public Class DeviceJobsTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ChangeAuthModeWizardWritesTheNewModeToTheDevice()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-authmode-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.26", strFolder)
+            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26")
+            Dim objWizard As New Main.ChangeAuthMode.CWizardControl(objPlugin.TargetDeviceManagementInfo, objDevice, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "", False)
+            Dim lstTexts As New List(Of String)
+            ' The user's part: on the select page the server mode, Next; Write Start; the progress
+            ' page moves on by itself; Complete on the last page.
+            Using objTimer As New Timer With {.Interval = 300}
+                AddHandler objTimer.Tick, Sub()
+                                              For Each objForm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                  If TypeOf objForm Is Main.ChangeAuthMode.FWizardMain Then
+                                                      Dim objPage As Control = objForm.Controls.Find("pnlClient_No", True)(0).Controls(0)
+                                                      If objPage.GetType().Name = "ChangeAuthModeSelectModePanel" Then
+                                                          Dim objList As ListView = CType(objPage.Controls.Find("lstAuthTemplate", True)(0), ListView)
+                                                          For Each objItem As ListViewItem In objList.Items
+                                                              lstTexts.Add(objItem.Text)
+                                                              objItem.Selected = (CInt(objItem.Tag) = DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExternalServerAuth_ZusBK)
+                                                          Next
+                                                      End If
+                                                      Dim objNext As Button = CType(objForm.Controls.Find("btnNext_Acs", True)(0), Button)
+                                                      If objNext.Enabled AndAlso objPage.GetType().Name <> "ChangeAuthModeWriteProgressPanel" Then objNext.PerformClick()
+                                                  End If
+                                              Next
+                                          End Sub
+                objTimer.Start()
+                Assert.True(objWizard.Execute())
+            End Using
+            ' Every mode offered from "off" has its text.
+            Assert.NotEmpty(lstTexts)
+            Assert.DoesNotContain("", lstTexts)
+            Dim objStored As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26")
+            Assert.Equal("Server", objStored.DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
+            Assert.Equal(CInt(DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExternalServerAuth_ZusBK), objStored.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK)
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
 End Class

@@ -977,6 +977,14 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
         Public Property SearchAttribute As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem
         Public Property SearchAttributeAuth As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CSearchAttributeAuth = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CSearchAttributeAuth
     End Class
+    Public Class CAuthDataSearchServerSetting
+        Public Property AuthenticationMethod As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem
+        Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CLdapUser = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CLdapUser
+    End Class
+    Public Class CPrintEasyAuthServerSetting
+        Public Property AuthenticationMethod As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem
+        Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CLdapUser = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting.CLdapUser
+    End Class
     Public Class CLdapUser
         Public Property User As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem
         Public Property Password As Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem = New Global.DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter.CDefineItem

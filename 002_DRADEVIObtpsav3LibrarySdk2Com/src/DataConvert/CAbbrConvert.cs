@@ -1719,7 +1719,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             if (V719Data.SendConfiguration.AddressInfo.SmimeData == "Exist" && V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData != null)
             {
                 string certificationData = string.Empty;
-                certificationData = V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData;
+                certificationData = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.byteArrayToHexString(V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData);
                 V30Data.SendConfiguration.AddressInfo.CertificationData = certificationData;
             }
 

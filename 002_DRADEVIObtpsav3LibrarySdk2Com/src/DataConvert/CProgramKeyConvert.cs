@@ -1777,7 +1777,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             if (V719Data.SendConfiguration.AddressInfo.SmimeData == "Exist" && V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData != null)
             {
                 string sCertificationData = string.Empty;
-                sCertificationData = V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData;
+                sCertificationData = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.byteArrayToHexString(V719Data.SendConfiguration.AddressInfo.SmimeSetting.CertData);
                 v30BData.SendConfiguration.AddressInfo.CertificationData = sCertificationData;
             }
             return v30BData;

@@ -184,7 +184,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         End Function
         Public Property AddressNo As String = ""
         Public Property AddressType As String = ""
-        Public Property CertData As String = ""
+        Public Property CertData As Byte()
         Public Property CertSize As String = ""
     End Class
     <Serializable()> Partial Public Class CSipFaxMode

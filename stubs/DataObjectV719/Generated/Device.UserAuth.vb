@@ -33,7 +33,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting
         Public Property SimpleAuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple
-        Public Property SimpleAuthenticateMode_ZusBK As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK
+        Public Property SimpleAuthenticateMode_ZusBK As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.OpenSecurity
         Public Property StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting
         Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode
         Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack

@@ -65,27 +65,30 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [NormalAdminAuth] = 15
             [LocalAuth] = 16
         End Enum
+        ' The simple modes are numbered as plugin 001's auth-restore page reads them (0 none, 1 user,
+        ' 2 user and track, 3 track, 4 track password, 5 middle server, 6-9 server, 10-11 extension
+        ' server); each name the plugin's pages give one mode has that mode's value.
         Public Enum EAuthModeSimple_ZusBK
-            [NONE] = 5
+            [NONE] = 0
             [AMAAuth] = 13
-            [AUTO] = 12
+            [AUTO] = 1
             [AuthCard] = 14
             [Disable] = 0
             [ExtentionServerAllocation] = 15
-            [ExtentionServerAuthADAll] = 16
-            [ExtentionServerAuthDefault] = 17
-            [ExtentionServerAuthDefaultUSER] = 18
+            [ExtentionServerAuthADAll] = 5
+            [ExtentionServerAuthDefault] = 10
+            [ExtentionServerAuthDefaultUSER] = 11
             [LocalDeviceAuth_ZUS_BC] = 19
             [LocalDeviceAuth_ZUS_BK] = 20
-            [MiddleServer] = 21
-            [PUBLIC] = 22
+            [MiddleServer] = 5
+            [PUBLIC] = 3
             [ProgramKeySetting] = 23
             [Server] = 6
-            [ServerAuth] = 24
-            [ServerAuthADAll] = 25
-            [ServerAuthADDefault] = 26
-            [ServerAuthADDefaultUSER] = 27
-            [ServerAuthADUSER] = 28
+            [ServerAuth] = 4
+            [ServerAuthADAll] = 6
+            [ServerAuthADDefault] = 8
+            [ServerAuthADDefaultUSER] = 9
+            [ServerAuthADUSER] = 7
             [TextSetting] = 29
             [TitleSetting] = 30
             [TrackAccount] = 3
@@ -94,7 +97,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [TrackAndServer] = 7
             [TrackPasswordOnly] = 4
             [TrackPasswordUserAuth] = 33
-            [USER] = 34
+            [USER] = 2
             [UserAndTrackAuth] = 35
             [UserAndTrackAuth_Temp] = 36
             [UserAndTrackPasswordAuth_Temp] = 37
@@ -114,14 +117,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
             [UserAuth_ZusBK] = [UserAuth]
             [UserAuthAndTrack_ZusBK] = [UserAuthAndTrack]
             [Track_ZusBK] = [TrackAccount]
-            [LocalAuth_ZusBK] = 43
-            [LocalAuthAndTrack_ZusBK] = 44
-            [NormalAuthentication_ZusBK] = 45
-            [NormalAdminAuthentication_ZusBK] = 46
+            [LocalAuth_ZusBK] = 1
+            [LocalAuthAndTrack_ZusBK] = 2
+            [NormalAuthentication_ZusBK] = 3
+            [NormalAdminAuthentication_ZusBK] = 4
             [ExternalServerAuth_ZusBK] = [Server]
             [ExternalServerAuthAndTrack_ZusBK] = [TrackAndServer]
-            [IEEE802Dot1xAuth_ZusBK] = 49
-            [IEEE802Dot1xAuthAndTrack_ZusBK] = 50
+            [IEEE802Dot1xAuth_ZusBK] = 10
+            [IEEE802Dot1xAuthAndTrack_ZusBK] = 11
             [Specify_ZusBK] = 51
         End Enum
     End Class

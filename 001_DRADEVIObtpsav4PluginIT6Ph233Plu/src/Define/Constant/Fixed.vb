@@ -146,6 +146,12 @@ Namespace Define.Constant
         Public Enum FAX
             None = 0
             FaxID_NameList
+            VoIPSetting_Line_V8V34ProtocolTx
+            VoIPSetting_Line_V8V34Protocol
+            VoIPSetting_Line_V17TxMaxSpeed
+            VoIPSetting_Line_V17RxMaxSpeed
+            VoIPSetting_Line_CordingAbility
+            VoIPSetting_Line_ECM
         End Enum
 
         Public Enum GROUP_ABBR

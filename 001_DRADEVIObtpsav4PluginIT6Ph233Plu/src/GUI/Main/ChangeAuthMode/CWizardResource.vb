@@ -67,8 +67,7 @@ Namespace GUI.Main.ChangeAuthMode
                     Return Library.CResource.GetResource("AuthModeSimple_UserAuthAndExtServer", "", "")
                 Case v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrackAndExtServer
                     Return Library.CResource.GetResource("AuthModeSimple_UserAuthAndTrackAndExtServer", "", "")
-                ' None is the initial value of CWizardSetting.AffterSimpleAuthenticateMode, so a
-                ' mode that has not been chosen yet displays as blank.
+                ' None has the value of Disable, so the Disable case above answers it first.
                 Case v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.None
                     Return ""
                 Case Else

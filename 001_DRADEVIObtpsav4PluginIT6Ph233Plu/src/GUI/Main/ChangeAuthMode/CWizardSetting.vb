@@ -41,8 +41,8 @@ Namespace GUI.Main.ChangeAuthMode
 
         Private m_logFileName As String
         ''' <summary>
-        ''' Starts at None, which the display helper renders as an empty string until a target mode
-        ''' is set.
+        ''' Starts at None, which has the value of Disable (no authentication), so the select page
+        ''' marks "None" as the choice when the list offers it.
         ''' </summary>
         Private m_AffterSimpleAuthenticateMode As CAuthSetting.EAuthModeSimple_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.None
         Private m_BoxDeleteOption As String

@@ -403,19 +403,20 @@ Public Class AuthRestoreProgressPanel
     End Sub
 
     Private Sub startTimer()
+        ' The start timer is periodic; the write runs once, so it is stopped at its first call.
+        m_StartTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)
         '  start command execution
         myThread = New System.Threading.Thread( _
          New System.Threading.ThreadStart(AddressOf ComExecutable.Execute))
         ' Background, so the worker does not keep the process alive once the application exits.
         myThread.IsBackground = True
-        myThread.Start()
 
         ' Start progress timer
         m_ProgressTimer = New System.Threading.Timer( _
          New System.Threading.TimerCallback(AddressOf progressByTimer), Nothing, 300, 300)
 
-        ' startTimer is invoked by a periodic timer. Remove-then-Add keeps each handler subscribed
-        ' once however often it runs, so taskEnd is not handled twice.
+        ' Remove-then-Add keeps each handler subscribed once, so taskEnd is not handled twice. The
+        ' handlers are in place before the thread starts, so a write that ends at once is seen.
         RemoveHandler Me.ComExecutable.TaskEnd, AddressOf taskEnd
         AddHandler Me.ComExecutable.TaskEnd, AddressOf taskEnd
 
@@ -424,6 +425,7 @@ Public Class AuthRestoreProgressPanel
 
         RemoveHandler Me.ComExecutable.PauseProgress, AddressOf OnPauseProgress
         AddHandler Me.ComExecutable.PauseProgress, AddressOf OnPauseProgress
+        myThread.Start()
     End Sub
 
     ''' <summary>

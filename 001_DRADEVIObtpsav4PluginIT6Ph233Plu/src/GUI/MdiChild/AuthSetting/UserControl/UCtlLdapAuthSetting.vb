@@ -2,7 +2,7 @@ Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.UserComponent
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
-Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
+Imports CLdapUser = DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser
 Imports System.DirectoryServices.Protocols
 
 Namespace GUI.MdiChild.AuthSetting.UserControl

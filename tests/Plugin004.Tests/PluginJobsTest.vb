@@ -1,0 +1,106 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin
+Imports Xunit
+
+''' <summary>
+''' The plugin class called the way the host calls it, on the stand-in device (kept in a temp folder):
+''' admin confirmation, the market-area combo, a local file made, re-saved under a new key and
+''' converted, and the device window the host opens.
+''' </summary>
+Public Class PluginJobsTest
+
+    Private Const COLOR_OID As String = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"
+
+    Private Shared Function NewPlugin(ByVal strHost As String, ByVal strFolder As String) As CHeliosRENNEVOPh21MRPlugin
+        Dim objPlugin As New CHeliosRENNEVOPh21MRPlugin
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = strFolder & Path.DirectorySeparatorChar
+        objPlugin.HelpFolderPath = strFolder & Path.DirectorySeparatorChar
+        objPlugin.CryptoKey = "device-key"
+        objPlugin.MessageBoxTitle = "Test"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = strHost, .SysObjectId = COLOR_OID, .RegisterName = "Test", .GroupName = "Group"}
+        objInfo.AdminInfo.Password = "admin"
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Return objPlugin
+    End Function
+
+    Private Shared Function NewFolder(ByVal strName As String) As String
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "helios-" & strName & "-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Return strFolder
+    End Function
+
+    Private Shared Sub DropFolder(ByVal strFolder As String)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+        If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmAdminChecksThePasswordOfTheDevice()
+        Dim strFolder As String = NewFolder("confirm")
+        Try
+            Dim objPlugin = NewPlugin("10.0.4.1", strFolder)
+            Assert.False(objPlugin.ConfirmAdmin("wrong", Nothing))
+            Assert.True(objPlugin.ConfirmAdmin("admin", Nothing))
+            DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.SetAdminPassword("10.0.4.1", "s3cret")
+            Assert.False(objPlugin.ConfirmAdmin("admin", Nothing))
+            Assert.True(objPlugin.ConfirmAdmin("s3cret", Nothing))
+        Finally
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MarketAreasAreBoundToTheCombo()
+        Using objCombo As New ComboBox
+            Dim objPlugin = NewPlugin("127.0.0.1", Path.GetTempPath())
+            Assert.Null(objPlugin.SetMarketAreaDataSource(objCombo))
+            Dim objList As ArrayList = CType(objCombo.DataSource, ArrayList)
+            Assert.Equal(3, objList.Count)
+            Assert.Equal("Japan", CType(objList(0), DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem).ValueMember)
+            Assert.Equal("Europe", CType(objList(2), DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem).ValueMember)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LocalFileIsMadeReSavedUnderANewKeyAndConverted()
+        Dim strFolder As String = NewFolder("local")
+        Try
+            Dim objPlugin = NewPlugin("10.0.4.2", strFolder)
+            Dim strFirst As String = Path.Combine(strFolder, "first.bin")
+            Dim strSecond As String = Path.Combine(strFolder, "second.bin")
+            ' No file to load from: a new local file with the model's defaults, under the key given.
+            Assert.True(objPlugin.SaveLocalFile("", "", strFirst, "key-1"))
+            ' Re-saved under a new key; a wrong key for the source is refused and writes nothing.
+            Assert.False(objPlugin.SaveLocalFile(strFirst, "wrong", strSecond, "key-2"))
+            Assert.False(File.Exists(strSecond))
+            Assert.True(objPlugin.SaveLocalFile(strFirst, "key-1", strSecond, "key-2"))
+            ' The second file opens with the new key and converts to the older formats.
+            Assert.NotNull(objPlugin.ConvertToV2DataFormat(strSecond, "key-2"))
+            Dim objAll As DRADEVIO.bt.psa.v2.DataObject.IDevice() = objPlugin.ConvertToAllDataFormat(strSecond, "key-2")
+            Assert.IsType(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice)(objAll(0))
+            Assert.Contains(objAll, Function(o) TypeOf o Is DRADEVIO.bt.psa.v2.DataObject.CDevice)
+        Finally
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheHostOpensTheDeviceWindowTitledWithTheDevice()
+        Dim strFolder As String = NewFolder("window")
+        Try
+            Dim objPlugin = NewPlugin("10.0.4.3", strFolder)
+            Using objWindow As Form = objPlugin.GetDeviceInfoForm()
+                Assert.IsType(Of GUI.Main.FDeviceView)(objWindow)
+                Assert.EndsWith("Group:Test:10.0.4.3", objWindow.Text)
+            End Using
+        Finally
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
+End Class

@@ -324,6 +324,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter
+    Partial Public Class CWebServiceSetting
+        ''' <summary>The device publishes its web services (the web service setting's own flag).</summary>
+        Public ReadOnly Property IsPublicationService As Boolean
+            Get
+                Return WebService.IsPublicationService
+            End Get
+        End Property
+    End Class
+
     Partial Public Class CAddressRange
         ''' <summary>The entry holds no address (neither start nor end).</summary>
         Public Function IsEmptyPacketFilterData() As Boolean

@@ -47,13 +47,40 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>The device's stored data, or a new device of the data objects' defaults.</summary>
         Public Shared Function Load(ByVal hostAddress As String) As CDevice
             Dim f As String = DataFile(hostAddress)
-            If Not File.Exists(f) Then Return New CDevice
+            If Not File.Exists(f) Then Return NewDevice()
             Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
                 Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
             End Using
         End Function
 
+        ''' <summary>Number of raw (port 9100 style) print ports a device has, each a fixed slot.</summary>
+        Private Const RawPortCount As Integer = 6
+
+        ''' <summary>Number of application groups of the panel's application list, each a fixed slot.</summary>
+        Private Const AppGroupCount As Integer = 6
+
+        ''' <summary>
+        ''' A device never written: the data objects' defaults, with the slots a device always has
+        ''' in each data set: its raw print ports and the panel's application groups (numbered from
+        ''' 1), and its (one) registered application list.
+        ''' </summary>
+        Private Shared Function NewDevice() As CDevice
+            Dim dev As New CDevice
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataB01, dev.DeviceDataB02, dev.DeviceDataVLAN, dev.DeviceDataB01VLAN, dev.DeviceDataB02VLAN}
+                For i As Integer = 1 To RawPortCount
+                    data.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex(i.ToString())
+                Next
+                Dim apps As Device.AdminSetting.Permanent.COpenapiAppSetting = data.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting
+                apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp)
+                For i As Integer = 1 To AppGroupCount
+                    apps.OpenapiAppGroupList.Add(New Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = i.ToString()})
+                Next
+            Next
+            Return dev
+        End Function
+
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
+            SetSimpleAuthMode(device)
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
@@ -61,6 +88,32 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             End Using
             If File.Exists(f) Then File.Delete(f)
             File.Move(f & ".tmp", f)
+        End Sub
+
+        ''' <summary>
+        ''' The simple authentication mode the device reports (SimpleAuthenticateMode_ZusBK), worked
+        ''' out from what it holds: the authentication type and the local mode the template gave
+        ''' (SimpleAuthenticateMode 0 none, 1 user, 2 user and track, 3 track, 4 track password).
+        ''' </summary>
+        Public Shared Sub SetSimpleAuthMode(ByVal dev As CDevice)
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
+                If data Is Nothing Then Continue For
+                Dim a As Device.UserAuth.CAuthSetting = data.Authentication.AuthSetting
+                Dim local As Integer = a.SimpleAuthenticateMode
+                Dim track As Boolean = local >= 2 AndAlso local <= 4
+                Select Case a.AuthMode.AuthType
+                    Case "Server"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.TrackAndServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.Server)
+                    Case "DeviceAndServer"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrackAndServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndServer)
+                    Case "MiddleServer"
+                        a.SimpleAuthenticateMode_ZusBK = Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.MiddleServer
+                    Case "DeviceAndExtServer"
+                        a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrackAndExtServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndExtServer)
+                    Case Else
+                        If local >= 0 AndAlso local <= 4 Then a.SimpleAuthenticateMode_ZusBK = CType(local, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK)
+                End Select
+            Next
         End Sub
 
         Public Shared Function AdminPassword(ByVal hostAddress As String) As String

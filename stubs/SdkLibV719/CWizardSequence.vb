@@ -33,6 +33,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
                 Dim dev As CDevice = m_Device.Copy()
                 RaiseNextProgress(50)
                 Apply(m_Device, dev)
+                CDeviceStore.SetSimpleAuthMode(dev)
                 dev.DeviceDataB01 = dev.DeviceData.Copy()
                 dev.DeviceDataB02 = dev.DeviceData.Copy()
                 dev.DeviceDataB01VLAN = dev.DeviceDataVLAN.Copy()

@@ -128,7 +128,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
             Return CType(DeepCopy(Me), CDiffieHellman)
         End Function
         Public Property DiffieHellmanGroup As String = ""
-        Public Property DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDiffieHellmanList
+        Public Property DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDiffieHellmanList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDiffieHellmanList
     End Class
     <Serializable()> Partial Public Class CDiffieHellman2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -694,7 +694,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property IsEntry As Boolean
         Public Property Name As String = ""
         Public Property PortAssign As String = ""
-        Public Property ProtocolAssignList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProtocolAssignList
+        Public Property ProtocolAssignList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProtocolAssignList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProtocolAssignList
         Public Property ProtocolDiscrimination As String = ""
         Public Property SrcPortFrom As String = ""
         Public Property SrcPortTo As String = ""
@@ -836,16 +836,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Function Copy() As CWebService
             Return CType(DeepCopy(Me), CWebService)
         End Function
-        Public Property DistributedScanSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDistributedScanSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDistributedScanSetting
-        Public Property DpwsExtensionSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting
         Public Property EnableSsl As String = ""
         Public Property FriendlyName As String = ""
         Public Property IsEnableSsl As Boolean
         Public Property IsPublicationService As Boolean
-        Public Property PrintService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService
         Public Property PublicationService As String = ""
-        Public Property ScanService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService
         Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CVerificationStrength
-        Public Property WebService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService
+    End Class
+    <Serializable()> Partial Public Class CWebServiceSetting
+        Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
+        Public Function Copy() As CWebServiceSetting
+            Return CType(DeepCopy(Me), CWebServiceSetting)
+        End Function
+        Public Property DistributedScanSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDistributedScanSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDistributedScanSetting
+        Public Property DpwsExtensionSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CDpwsExtensionSetting
+        Public Property PrintService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintService
+        Public Property ScanService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CScanService
+        Public Property WebService As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService
     End Class
 End Namespace

@@ -533,9 +533,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Property GroupAbbrNo As String = ""
         Public Property IsDestinationAbbr As Boolean
         Public Property IsDestinationBox As Boolean
-        Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
+        Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
         Public Property TsiInfo As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
     End Class
     <Serializable()> Partial Public Class CTsiConfiguration2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -543,7 +543,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CTsiConfiguration2)
         End Function
         Public Property Enable As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
     End Class
     <Serializable()> Partial Public Class CTsiList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

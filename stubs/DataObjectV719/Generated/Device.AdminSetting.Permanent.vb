@@ -1033,7 +1033,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property Enable As String = ""
         Public Property IsEnable As Boolean
         Public Property Month As String = ""
-        Public Property WorkingDaySettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWorkingDaySettingList
+        Public Property WorkingDaySettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWorkingDaySettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CWorkingDaySettingList
         Public Property Year As String = ""
     End Class
     <Serializable()> Partial Public Class CWorkingDaySettingList

@@ -373,7 +373,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property IsSupportScan As String = ""
         Public Property IsSupportSipAdapter As String = ""
         Public Property MfpEquipModel As String = ""
-        Public Property PanelSizeInDouble As String = ""
+        Public Property PanelSizeInDouble As Double = 10.1
         Public Property TouchPanel As String = ""
     End Class
     <Serializable()> Partial Public Class CSystemConnection

@@ -134,11 +134,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Function Copy() As CPaperSheetInfo
             Return CType(DeepCopy(Me), CPaperSheetInfo)
         End Function
-        Public Property BlackCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property BlackCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
         Public Property Count As Long
         Public Property CounterType As String = ""
-        Public Property DoubleColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
-        Public Property FullColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property DoubleColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
+        Public Property FullColorCounterInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter.CPaperSheetInfoList
     End Class
     <Serializable()> Partial Public Class CStorage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

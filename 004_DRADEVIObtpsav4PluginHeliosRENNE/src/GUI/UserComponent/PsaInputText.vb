@@ -60,9 +60,15 @@ Namespace GUI.UserComponent
         <System.ComponentModel.Browsable(True), System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Always)>
         Public Overrides Property Text() As String
             Get
+                ' The base constructor reads the text before the text box exists.
+                If Me.txtData Is Nothing Then Return MyBase.Text
                 Return Me.txtData.Text
             End Get
             Set(ByVal value As String)
+                If Me.txtData Is Nothing Then
+                    MyBase.Text = value
+                    Return
+                End If
                 Me.txtData.Text = value
             End Set
         End Property

@@ -45,7 +45,7 @@ Namespace GUI.Main.ChangeAuthMode
                     Return Library.CResource.GetResource("AuthModeSimple_TrackAccount", "", "")
                 Case CAuthSetting.EAuthModeSimple_ZusBK.None  '利用中のバグ修正によるレジストリ取得内容変更
                     Return Library.CResource.GetResource("AuthModeSimple_None", "", "")
-                Case CAuthSetting.EAuthModeSimple_ZusBK.Server    '利用中のバグ修正によるレジストリ取得内容変更
+                Case CAuthSetting.EAuthModeSimple_ZusBK.TrackPasswordOnly    '利用中のバグ修正によるレジストリ取得内容変更
                     Return Library.CResource.GetResource("AuthModeSimple_TrackPasswordOnly", "", "")
                 Case CAuthSetting.EAuthModeSimple_ZusBK.Device
                     Return Library.CResource.GetResource("AuthModeSimple_UserAuth_Device", "", "")

@@ -318,7 +318,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
             For intIndex As Integer = 0 To aryParameter.Length - 1
                 Dim objType As Type = aryParameter(intIndex).ParameterType
                 If objType.IsByRef Then objType = objType.GetElementType()
-                If GetType(Control).IsAssignableFrom(objType) Then
+                ' The parameter info is a Control too, so it is told apart before the screen.
+                If objType Is GetType(CParameterInfo) Then
+                    aryArgument(intIndex) = myParameterInfo
+                ElseIf GetType(System.Windows.Forms.Control).IsAssignableFrom(objType) Then
                     aryArgument(intIndex) = myForm
                 ElseIf objType Is GetType(DataObjectV719.Device.CDeviceAdminSetting) Then
                     aryArgument(intIndex) = objSetting
@@ -326,8 +329,6 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     aryArgument(intIndex) = objSetting.PermanentSetting.ReferLicenceSetting
                 ElseIf objType Is GetType(CConst.TypeAdminSetting) Then
                     aryArgument(intIndex) = enmType
-                ElseIf objType Is GetType(CParameterInfo) Then
-                    aryArgument(intIndex) = myParameterInfo
                 ElseIf objType Is GetType(DataObjectV719.CDevice) Then
                     aryArgument(intIndex) = objDevice
                 ElseIf objType Is GetType(Integer) Then

@@ -1,4 +1,5 @@
 Namespace GUI.MdiChild.AdminSetting.UserControl
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UCtlAdminMailPlintMailReceivePrint
     Inherits System.Windows.Forms.UserControl
 

@@ -183,6 +183,11 @@ Namespace Host
             context.SetValue("actionid", "DeviceInfo")
             action.Init(context, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
             AddHandler f.Shown, Sub() action.Execute(f)
+            ' The host shows an action window's menu among its own menus; this host has none, so the
+            ' window's own (hidden) menu strip is shown in its place.
+            For Each menu As MenuStrip In f.Controls.OfType(Of MenuStrip)()
+                menu.Visible = True
+            Next
         End Sub
 
         ''' <summary>Loads the plugin assembly, finds its plugin class and gives it what the host gives a plugin.</summary>

@@ -59,16 +59,28 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>Number of application groups of the panel's application list, each a fixed slot.</summary>
         Private Const AppGroupCount As Integer = 6
 
+        ''' <summary>Number of LDAP servers a device holds (servers 1 to 5), each a fixed slot.</summary>
+        Private Const LdapServerCount As Integer = 5
+
+        ''' <summary>Number of proxies of the DPWS extension (proxies 1 to 3), each a fixed slot.</summary>
+        Private Const DpwsProxyCount As Integer = 3
+
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the slots a device always has
-        ''' in each data set: its raw print ports and the panel's application groups (numbered from
-        ''' 1), and its (one) registered application list.
+        ''' in each data set: its raw print ports, LDAP servers, DPWS proxies and the panel's application groups
+        ''' (numbered from 1), and its (one) registered application list.
         ''' </summary>
         Private Shared Function NewDevice() As CDevice
             Dim dev As New CDevice
             For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataB01, dev.DeviceDataB02, dev.DeviceDataVLAN, dev.DeviceDataB01VLAN, dev.DeviceDataB02VLAN}
                 For i As Integer = 1 To RawPortCount
                     data.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex(i.ToString())
+                Next
+                For i As Integer = 1 To LdapServerCount
+                    data.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(New Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = i.ToString()})
+                Next
+                For i As Integer = 1 To DpwsProxyCount
+                    data.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = i.ToString()})
                 Next
                 Dim apps As Device.AdminSetting.Permanent.COpenapiAppSetting = data.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting
                 apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp)

@@ -13,7 +13,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property Furigana As String = ""
         Public Property IsEntry As Boolean
         Public Property IsExist As Boolean
-        Public Property IsSendModeTypeBox As String = ""
+        Public Property IsSendModeTypeBox As Boolean
         Public Property Name As String = ""
         Public Property OldAbbrNo As String = ""
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CReferLicence

@@ -448,7 +448,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailSendAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CMailSendAuthentication
         Public Property BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CBinaryDivision
         Public Property Enable As String = ""
-        Public Property EnableEncryption As String = ""
+        Public Property EnableEncryption As Boolean
         Public Property EncryptionSetting As String = ""
         Public Property From As String = ""
         Public Property IsEnable As Boolean

@@ -115,7 +115,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
             Return CType(DeepCopy(Me), CAutoPowerOff)
         End Function
         Public Property Enable As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue
     End Class
     <Serializable()> Partial Public Class CBulletinBoardBoxList
@@ -364,14 +364,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Property IsLocalInterfaceKit As Boolean
         Public Property IsManualStapleFunction As Boolean
         Public Property IsSlidePanel As Boolean
-        Public Property IsSupportCustomDocumentMode As String = ""
+        Public Property IsSupportCustomDocumentMode As Boolean
         Public Property IsSupportFax As Boolean
         Public Property IsSupportFax2nd As Boolean
         Public Property IsSupportFax3rd As Boolean
         Public Property IsSupportFax4th As Boolean
-        Public Property IsSupportIfax As String = ""
-        Public Property IsSupportScan As String = ""
-        Public Property IsSupportSipAdapter As String = ""
+        Public Property IsSupportIfax As Boolean
+        Public Property IsSupportScan As Boolean
+        Public Property IsSupportSipAdapter As Boolean
         Public Property MfpEquipModel As String = ""
         Public Property PanelSizeInDouble As Double = 10.1
         Public Property TouchPanel As String = ""

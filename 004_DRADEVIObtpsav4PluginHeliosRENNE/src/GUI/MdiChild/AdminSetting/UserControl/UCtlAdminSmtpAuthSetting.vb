@@ -1061,15 +1061,15 @@ Public Class UCtlAdminSmtpAuthSetting
         Dim blnEnabledAccessScope As Boolean = False
 
         'Fromアドレス変更設定への入力指示によって
-        If cmbFromAddressChange.SelectedValue.Equals("FixedAdminAddress") _
-            OrElse cmbFromAddressChange.SelectedValue.Equals("UserAddressPriority") _
-            OrElse cmbFromAddressChange.SelectedValue.Equals("AllowUserToChange") Then
-            ' cmbFromAddressChange must have a selected value whenever SetEnabled runs, because
-            ' Equals is called on SelectedValue. For a value other than the four named here, the
+        If Equals(cmbFromAddressChange.SelectedValue, "FixedAdminAddress") _
+            OrElse Equals(cmbFromAddressChange.SelectedValue, "UserAddressPriority") _
+            OrElse Equals(cmbFromAddressChange.SelectedValue, "AllowUserToChange") Then
+            ' SelectedValue is Nothing while the list is empty (this model's screen passes no
+            ' address-change items). Then, as for a value other than the four named here, the
             ' address field keeps whatever Enabled state it already had.
             Me.lblMailFromAddress_Acs.Enabled = False
             Me.txtMailFromAddress.Enabled = False
-        ElseIf cmbFromAddressChange.SelectedValue.Equals("Specify") Then
+        ElseIf Equals(cmbFromAddressChange.SelectedValue, "Specify") Then
             Me.lblMailFromAddress_Acs.Enabled = True
             Me.txtMailFromAddress.Enabled = True
         End If
@@ -1102,8 +1102,8 @@ Public Class UCtlAdminSmtpAuthSetting
                 blnEnabledFromAddressChange = True
                 blnEnabledOAuthProvider = True
                 blnEnabledEnableTokenAutoDelete = True
-                ' In Oauth mode cmbOAuthProviderType must have a selected value, for the same
-                ' reason. Only "Microsoft" enables the client ID, both URLs and the scope. With
+                ' In Oauth mode cmbOAuthProviderType must have a selected value, as Equals is
+                ' called on it. Only "Microsoft" enables the client ID, both URLs and the scope. With
                 ' any other provider those fields stay disabled, so GetText leaves them out and
                 ' GetData and GetValue return their initial values.
                 If Me.cmbOAuthProviderType.SelectedValue.Equals("Microsoft") Then
@@ -1242,13 +1242,13 @@ Public Class UCtlAdminSmtpAuthSetting
         ' assignments in SetData run without focus, so loading data never rewrites cmbMailFromType
         ' here.
         If Me.cmbFromAddressChange.Focused Then
-            If cmbFromAddressChange.SelectedValue.Equals("FixedAdminAddress") _
-                OrElse cmbFromAddressChange.SelectedValue.Equals("UserAddressPriority") _
-                OrElse cmbFromAddressChange.SelectedValue.Equals("AllowUserToChange") Then
+            If Equals(cmbFromAddressChange.SelectedValue, "FixedAdminAddress") _
+                OrElse Equals(cmbFromAddressChange.SelectedValue, "UserAddressPriority") _
+                OrElse Equals(cmbFromAddressChange.SelectedValue, "AllowUserToChange") Then
                 Me.cmbMailFromType.SelectedValue = "Sender"
                 Me.lblMailFromAddress_Acs.Enabled = False
                 Me.txtMailFromAddress.Enabled = False
-            ElseIf cmbFromAddressChange.SelectedValue.Equals("Specify") Then
+            ElseIf Equals(cmbFromAddressChange.SelectedValue, "Specify") Then
                 Me.cmbMailFromType.SelectedValue = "MailFromAddress"
                 Me.lblMailFromAddress_Acs.Enabled = True
                 Me.txtMailFromAddress.Enabled = True

@@ -137,10 +137,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
 
     Public NotInheritable Class CDataObjectUtil
         Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
-        Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE"}
-        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY"}
-        Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
+        Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE", "DELETEDATA"}
+        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE"}
+        Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
+
+        ''' <summary>
+        ''' Flags of a fixed slot (address book entry, group, program key) that holds an entry, and
+        ''' of one that holds an entry in error; each list's screens name them in their own words.
+        ''' </summary>
+        Public Shared ReadOnly AbbrEntryFlags As String() = {"ENTRY", "EDITED", "REGISTERED"}
+        Public Shared ReadOnly AbbrErrorFlags As String() = {"ENTRYERROR", "EF_IMPORTED"}
+        Public Shared ReadOnly GroupEntryFlags As String() = {"EXIST", "ADD", "MODIFY", "EDIT", "UPDATE", "ENTRY", "EDITED", "REGISTERED"}
+        Public Shared ReadOnly GroupErrorFlags As String() = {"ERRORLOADDATA", "ERROREDIT", "ENTRYERROR"}
+        Public Shared ReadOnly ProgramKeyEntryFlags As String() = {"NORMAL", "ADD", "EDIT", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
+        Public Shared ReadOnly ProgramKeyErrorFlags As String() = {"ERR", "IMPORT"}
+
+        Public Shared Function IsListEntry(ByVal item As Object) As Boolean
+            Return Not HasFlag(item, DeletedFlags) AndAlso Not HasFlag(item, ErrorFlags)
+        End Function
 
         Public Shared Function DeepCopy(ByVal source As Object) As Object
             If source Is Nothing Then Return Nothing
@@ -173,11 +188,31 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             ' A flag known under several names (one value) has each of them.
             Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
             If Not p.PropertyType.IsEnum Then Return False
-            Dim value As Object = p.GetValue(item, Nothing)
-            For Each name As String In [Enum].GetNames(p.PropertyType)
-                If [Enum].Parse(p.PropertyType, name).Equals(value) AndAlso Array.IndexOf(flags, name.ToUpperInvariant()) >= 0 Then Return True
+            For Each name As String In NamesOf(p.PropertyType, p.GetValue(item, Nothing))
+                If Array.IndexOf(flags, name) >= 0 Then Return True
             Next
             Return False
+        End Function
+
+        Private Shared ReadOnly FlagNames As New Dictionary(Of Type, Dictionary(Of Long, List(Of String)))
+
+        ''' <summary>All names (upper case) an enum value goes by.</summary>
+        Private Shared Function NamesOf(ByVal enumType As Type, ByVal value As Object) As List(Of String)
+            Dim byValue As Dictionary(Of Long, List(Of String)) = Nothing
+            SyncLock FlagNames
+                If Not FlagNames.TryGetValue(enumType, byValue) Then
+                    byValue = New Dictionary(Of Long, List(Of String))
+                    For Each name As String In [Enum].GetNames(enumType)
+                        Dim v As Long = Convert.ToInt64([Enum].Parse(enumType, name))
+                        If Not byValue.ContainsKey(v) Then byValue(v) = New List(Of String)
+                        byValue(v).Add(name.ToUpperInvariant())
+                    Next
+                    FlagNames(enumType) = byValue
+                End If
+            End SyncLock
+            Dim names As List(Of String) = Nothing
+            If byValue.TryGetValue(Convert.ToInt64(value), names) Then Return names
+            Return New List(Of String)
         End Function
 
         ''' <summary>True when the item or any data object or list under it has one of the flags.</summary>

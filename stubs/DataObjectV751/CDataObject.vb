@@ -26,14 +26,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         ' Names of the members that number an entry: they stay when the entry is reset.
         Private Shared ReadOnly NumberNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "ContentNo", "SubjectNo", "BoxID", "TrackID", "AuthNo"}
 
-        ''' <summary>Every value back to a new object's default, except the entry's number (and its
-        ''' edit flag when keepEditFlag).</summary>
+        ''' <summary>Every value back to a new object's default, except the entry's number and its edit
+        ''' flag: the plugin marks an entry (e.g. Delete) and then clears its values with SetDefault(False).</summary>
         Protected Sub ResetValues(ByVal keepEditFlag As Boolean)
             Dim fresh As Object = Activator.CreateInstance(Me.GetType())
             For Each p As PropertyInfo In Me.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
                 If Array.IndexOf(NumberNames, p.Name) >= 0 Then Continue For
-                If keepEditFlag AndAlso p.Name = "EditFlag" Then Continue For
+                If p.Name = "EditFlag" Then Continue For
                 p.SetValue(Me, p.GetValue(fresh, Nothing), Nothing)
             Next
         End Sub
@@ -129,7 +129,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         ' Edit flags that say an item was left as the device has it (UPDATE: how a local file marks every
         ' item it holds, so that all of it is written again; not an edit of the user's).
         Private Shared ReadOnly UnchangedFlags As String() = {"UPDATE", "NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
-            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "ENTRY_EMPTY", "EMPTY", "NULL", "AT_NONE",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "UNDO", "NULL", "AT_NONE",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
 
         Private Shared Function IsErrorFlag(ByVal name As String) As Boolean

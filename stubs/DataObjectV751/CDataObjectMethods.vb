@@ -3,8 +3,8 @@
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     Partial Public Class CAbbr
-        ''' <summary>Puts every value back to a new entry's default; the entry's number stays. With
-        ''' isKeepEditFlag the entry keeps its edit flag.</summary>
+        ''' <summary>Puts every value back to a new entry's default; the entry's number and
+        ''' its edit flag stay (see ResetValues).</summary>
         Public Sub SetDefault(Optional ByVal isKeepEditFlag As Boolean = False)
             ResetValues(isKeepEditFlag)
         End Sub
@@ -38,8 +38,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
                 Return CDataObjectUtil.IsErrorBelow(Me)
             End Get
         End Property
-        ''' <summary>Puts every value back to a new entry's default; the entry's number stays. With
-        ''' isKeepEditFlag the entry keeps its edit flag.</summary>
+        ''' <summary>Puts every value back to a new entry's default; the entry's number and
+        ''' its edit flag stay (see ResetValues).</summary>
         Public Sub SetDefault(Optional ByVal isKeepEditFlag As Boolean = False)
             ResetValues(isKeepEditFlag)
         End Sub
@@ -65,8 +65,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
                 Return CDataObjectUtil.IsErrorBelow(Me)
             End Get
         End Property
-        ''' <summary>Puts every value back to a new entry's default; the entry's number stays. With
-        ''' isKeepEditFlag the entry keeps its edit flag.</summary>
+        ''' <summary>Puts every value back to a new entry's default; the entry's number and
+        ''' its edit flag stay (see ResetValues).</summary>
         Public Sub SetDefault(Optional ByVal isKeepEditFlag As Boolean = False)
             ResetValues(isKeepEditFlag)
         End Sub

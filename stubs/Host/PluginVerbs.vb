@@ -17,7 +17,8 @@
 ' Options (each also a setting in the environment): --host <address> (DRADEVIO_DEVICE_ADDRESS, default
 ' 127.0.0.1), --password <admin password> (DRADEVIO_ADMIN_PASSWORD, default "admin"), --key <crypto
 ' key> (DRADEVIO_CRYPTO_KEY), --local <file under the data folder> (DRADEVIO_LOCAL_FILE: local-file
-' mode), --data <folder> (DRADEVIO_DATA_FOLDER, default the program's folder), --market <area>.
+' mode; --model <sysObjectId> (DRADEVIO_MODEL) names its model, default the plugin's first), --data <folder>
+' (DRADEVIO_DATA_FOLDER, default the program's folder), --market <area>.
 Imports System.IO
 Imports System.Reflection
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
@@ -47,6 +48,11 @@ Namespace Host
                     i += 1
                 End If
             End While
+            ' The plugins read the local file as DataFolderPath & LocalFileName: a name under the data folder.
+            If options.ContainsKey("local") AndAlso Path.IsPathRooted(options("local")) Then
+                Console.Error.WriteLine("--local takes a file name under the data folder (--data, default the program's folder), not a full path")
+                Return 2
+            End If
 
             Dim plugin As AbstractDevicePlugin = CreatePlugin(args(0), options)
             Dim verb As String = args(1).ToLowerInvariant()
@@ -220,6 +226,10 @@ Namespace Host
             If localFile <> "" Then
                 info.IsLocalFileManagement = True
                 info.LocalFileName = localFile
+                ' A host registers a local file with its model (--model, else the plugin's first model);
+                ' a device's model comes from the device at its load.
+                Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
+                info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
             End If
             ' The host keeps a device's super-restore state (a wizard's write that did not end)
             ' between runs, in SuperRestoreInfo_<address>.txt in the data folder: the backup file.

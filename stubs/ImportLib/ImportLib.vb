@@ -12,51 +12,52 @@ Imports System.Windows.Forms
 Imports V719 = DRADEVIO.bt.psa.v4.DataObjectV719
 
 Namespace Constant.Fixed
+        ''' <summary>Each library names the outcomes its own way; every name of one outcome has its value.</summary>
         Public Enum EStatus
-            Success
-            NG
-            FileFormatError
-            OK
-            Cancel
-            FileEmpty
-            FileDataNothing
-            FileNothing
-            FileUsing
-            FilePasswordError
-            UnsuportedFormat
-            FAILED
-            ERROR_FILE_FORMAT
-            CancelByUser
-            ERROR_FILE_EMPTY
-            ERROR_FILE_DATA_NOTHING
-            ERROR_FILE_SELECT
-            ERROR_FILE_USING
-            ERROR_FILE_UNMATCH_PASSWORD
-            ERROR_FILE_UNSUPORTED_FORMAT
-            OtherFormatFile
-            Succeed
-            EmptyFile
-            NullDataFile
-            UnselectedFile
-            UnexportFile
-            UnmatchPasswordFile
-            UnsupportFormatFile
-            ySuccess
-            yError
-            yCancel
-            Failure
-            Canceld
-            Successful
-            CanceldFileLoad
-            NgResourceUnknown
-            NoFileData
-            NothingData
-            OnUsingDataImportFile
-            UnmatchDataPasswordError
-            UnsuportedFileDataError
-            ESTATUS_SUCCESS
-            ESTATUS_FAILED
-            ESTATUS_CANCEL
+            Success = 0
+            OK = 0
+            Succeed = 0
+            ySuccess = 0
+            Successful = 0
+            ESTATUS_SUCCESS = 0
+            Cancel = 1
+            CancelByUser = 1
+            yCancel = 1
+            Canceld = 1
+            CanceldFileLoad = 1
+            ESTATUS_CANCEL = 1
+            NG = 2
+            FAILED = 2
+            yError = 2
+            Failure = 2
+            NgResourceUnknown = 2
+            ESTATUS_FAILED = 2
+            FileFormatError = 3
+            ERROR_FILE_FORMAT = 3
+            OtherFormatFile = 3
+            FileEmpty = 4
+            ERROR_FILE_EMPTY = 4
+            EmptyFile = 4
+            NoFileData = 4
+            FileDataNothing = 5
+            ERROR_FILE_DATA_NOTHING = 5
+            NullDataFile = 5
+            NothingData = 5
+            FileNothing = 6
+            ERROR_FILE_SELECT = 6
+            UnselectedFile = 6
+            FileUsing = 7
+            ERROR_FILE_USING = 7
+            UnexportFile = 7
+            OnUsingDataImportFile = 7
+            FilePasswordError = 8
+            ERROR_FILE_UNMATCH_PASSWORD = 8
+            UnmatchPasswordFile = 8
+            UnmatchDataPasswordError = 8
+            UnsuportedFormat = 9
+            ERROR_FILE_UNSUPORTED_FORMAT = 9
+            UnsupportFormatFile = 9
+            UnsuportedFileDataError = 9
         End Enum
         Public Enum ELimit
             All
@@ -69,19 +70,20 @@ Namespace Constant.Fixed
             ELIMIT_COMP
             ELIMIT_UNCOMP
         End Enum
+        ''' <summary>Where imported entries go: from the head of the list, or from the selected row (each name of one has its value).</summary>
         Public Enum ELimitListSelect
-            StartRow
-            Non
-            [Select]
-            All
-            LimitCountFromSelectedRow
-            yStartRow
-            ySelectRow
-            [Off]
-            [On]
-            ELIMITLISTSELECT_COMP
-            ELIMITLISTSELECT_SELECTROW
-            Head
+            StartRow = 0
+            Non = 0
+            All = 0
+            yStartRow = 0
+            [Off] = 0
+            ELIMITLISTSELECT_COMP = 0
+            Head = 0
+            [Select] = 1
+            LimitCountFromSelectedRow = 1
+            ySelectRow = 1
+            [On] = 1
+            ELIMITLISTSELECT_SELECTROW = 1
         End Enum
         Public Enum EImportItem
             All
@@ -550,11 +552,25 @@ Namespace Data
 
         Public Sub SetV3DataObject(ByVal source As Object)
             CImportCommon.CopySameNamed(source, Me)
+            ' The entries come keyed by the other library's key enums; this library reads them by its own.
+            DeviceData.AbbrCollection = CImportCommon.OwnKeys(DeviceData.AbbrCollection, GetType(Constant.Fixed.EAbbrKey))
+            DeviceData.UserCollection = CImportCommon.OwnKeys(DeviceData.UserCollection, GetType(Constant.Fixed.EUserKey))
+            DeviceData.TrackCollection = CImportCommon.OwnKeys(DeviceData.TrackCollection, GetType(Constant.Fixed.ETrackKey))
             Dim r As Object = source
             If r IsNot Nothing AndAlso r.GetType().GetMethod("GetDevice") IsNot Nothing Then
                 Dim key As String = Convert.ToString(New V719.CDevice().Key())
                 If CBool(CallByName(r, "ContainsDevice", CallType.Method, key)) Then m_Devices(key) = CallByName(r, "GetDevice", CallType.Method, key)
             End If
+        End Sub
+    End Class
+
+    ''' <summary>A file that can not be imported, with the status that tells why.</summary>
+    Friend Class CImportFileException
+        Inherits Exception
+        Public ReadOnly Status As Constant.Fixed.EStatus
+        Public Sub New(ByVal _Status As Constant.Fixed.EStatus)
+            MyBase.New(_Status.ToString())
+            Status = _Status
         End Sub
     End Class
 
@@ -579,6 +595,123 @@ Namespace Data
                 End If
             Next
         End Sub
+
+        ''' <summary>A column named "path|Key" fills the item's member at path and the entry's Key; a plain name is both.</summary>
+        Public Shared Function ColumnPath(ByVal column As String) As String
+            Return column.Split("|"c)(0).Trim()
+        End Function
+
+        Public Shared Function ColumnKey(ByVal column As String) As String
+            Dim parts As String() = column.Split("|"c)
+            Return parts(parts.Length - 1).Trim()
+        End Function
+
+        Private Const AddressInfo As String = "SendConfiguration.AddressInfo."
+
+        ''' <summary>The address list export's columns from the fourth on, in its order, each block led by its send mode.</summary>
+        Private Shared ReadOnly AbbrTabColumns As String()() = {
+            New String() {"Fax", AddressInfo & "FaxMode.PhoneNumber|Fax"},
+            New String() {"IPAddressFax", AddressInfo & "IPAddressFaxMode.Host|IPAddressFaxHost", AddressInfo & "IPAddressFaxMode.PortNo|IPAddressFaxPort"},
+            New String() {"Ifax", AddressInfo & "IfaxMode.ToInfo|IFax"},
+            New String() {"Email", AddressInfo & "EmailMode.ToInfo|Email"},
+            New String() {"Smb", AddressInfo & "SmbMode.Host|SmbHost", AddressInfo & "SmbMode.Folder|SmbPath", AddressInfo & "SmbMode.User|SmbUserName", AddressInfo & "SmbMode.Password|SmbPassword"},
+            New String() {"Ftp", AddressInfo & "FtpServerMode.Address|FtpHost", AddressInfo & "FtpServerMode.Folder|FtpPath", AddressInfo & "FtpServerMode.PortNo|FtpPort", AddressInfo & "FtpServerMode.User|FtpUserName", AddressInfo & "FtpServerMode.Password|FtpPassword"},
+            New String() {"WebDav", AddressInfo & "WebDavMode.Address|WebDAVHost", AddressInfo & "WebDavMode.Folder|WebDAVPath", AddressInfo & "WebDavMode.PortNo|WebDAVPort", AddressInfo & "WebDavMode.User|WebDAVUserName", AddressInfo & "WebDavMode.Password|WebDAVPassword"},
+            New String() {"IPFaxT38", AddressInfo & "IPFaxT38.LineSetting|IPFaxT38SetLineSetting", AddressInfo & "IPFaxT38.TransmissionMethod|IPFaxT38TransmissionMethod", AddressInfo & "IPFaxT38.DirectMethod.IPAddressURI|IPFaxT38DirectIPAddressURI", AddressInfo & "IPFaxT38.DirectMethod.PortNumber|IPFaxT38DirectPortNumber", AddressInfo & "IPFaxT38.SipServerMethod.SipUserName|IPFaxT38SipServerSipUserName", AddressInfo & "IPFaxT38.ConnectionMode|IPFaxT38ConnectionMode"},
+            New String() {"Box", AddressInfo & "BoxMode.Name|BoxName"}}
+
+        Private Shared ReadOnly LimitNames As String() = {"TotalPrint", "ColorPrint", "BwPrint"}
+
+        ''' <summary>
+        ''' The columns of a plugin's list export (tab text) in their fixed order, as "path|Key":
+        ''' address (name, send mode, search key, then each send mode's columns), user (name, the
+        ''' server name when the file has that column, mail address) and track (name, or password
+        ''' and name), each followed by the three print limits and whether each is on; the
+        ''' counters after the limits are not imported.
+        ''' </summary>
+        Public Shared Function TabTextColumns(ByVal kind As String, ByVal count As Integer, ByVal trackPassword As Boolean) As List(Of String)
+            Dim ret As New List(Of String)
+            Dim owner As String = "TrackSetting."
+            If kind.Contains("user") Then
+                owner = "AuthUserSetting."
+                ret.Add("AuthUserSetting.UserName|UserName")
+                ' The user export has 43 columns (name, address, three limits, 38 counters), one more with the server name.
+                If count > 43 Then ret.Add("AuthUserSetting.ServerName|ServerName")
+                ret.Add("AuthUserSetting.Address|Email")
+            ElseIf kind.Contains("track") Then
+                If trackPassword Then ret.AddRange({"TrackSetting.TrackPassword|TrackPassword", "TrackSetting.TrackInfo|TrackID"}) Else ret.Add("TrackSetting.TrackName|TrackName")
+            Else
+                ret.AddRange({"Name|Name", AddressInfo & "SendMode|Mode", "SearchKey|SearchKey"})
+                For Each block As String() In AbbrTabColumns
+                    ret.AddRange(block.Skip(1))
+                Next
+                Return ret
+            End If
+            For Each n As String In LimitNames
+                ret.Add(owner & n & ".Limit")
+            Next
+            For Each n As String In LimitNames
+                ret.Add(owner & n & ".IsLimitOn")
+            Next
+            Return ret
+        End Function
+
+        ''' <summary>
+        ''' One row of a list export, its values in the order of TabTextColumns. An address row's
+        ''' send mode (the export writes its display text) is the block of columns the row fills;
+        ''' a limit that is no number (the export's "no limit" text) is off.
+        ''' </summary>
+        Public Shared Function TabTextRow(ByVal kind As String, ByVal line As String, ByVal columns As List(Of String)) As List(Of String)
+            Dim f As List(Of String) = line.Split(ControlChars.Tab).ToList()
+            If kind.Contains("user") OrElse kind.Contains("track") Then
+                Dim first As Integer = columns.Count - 2 * LimitNames.Length
+                Dim ret As List(Of String) = f.Take(first).ToList()
+                Dim onOff As New List(Of String)
+                For i As Integer = first To first + LimitNames.Length - 1
+                    Dim n As Long
+                    Dim value As String = If(i < f.Count, f(i), "")
+                    Dim isOn As Boolean = Long.TryParse(value, n)
+                    ret.Add(If(isOn, value, ""))
+                    onOff.Add(isOn.ToString())
+                Next
+                ret.AddRange(onOff)
+                Return ret
+            End If
+            Dim col As Integer = 3
+            Dim mode As String = ""
+            For Each block As String() In AbbrTabColumns
+                For c As Integer = col To Math.Min(col + block.Length - 2, f.Count - 1)
+                    If mode = "" AndAlso f(c) <> "" Then mode = block(0)
+                Next
+                col += block.Length - 1
+            Next
+            If f.Count > 1 Then f(1) = mode
+            ' The box column reads "ID:Name" when the box has an ID.
+            If mode = "Box" AndAlso f.Count > 28 AndAlso f(28).Contains(":") Then f(28) = f(28).Substring(f(28).IndexOf(":"c) + 1)
+            Return f
+        End Function
+
+        ''' <summary>The entries again, each keyed by keyType's member of the same name (a send mode value likewise becomes this library's).</summary>
+        Public Shared Function OwnKeys(ByVal rows As ArrayList, ByVal keyType As Type) As ArrayList
+            Dim ret As New ArrayList
+            For Each row As Object In rows
+                Dim table As Hashtable = TryCast(row, Hashtable)
+                If table Is Nothing Then
+                    ret.Add(row)
+                    Continue For
+                End If
+                Dim own As New Hashtable
+                For Each e As DictionaryEntry In table
+                    Dim key As Object = e.Key
+                    If key IsNot Nothing AndAlso key.GetType().IsEnum AndAlso key.GetType() IsNot keyType AndAlso [Enum].IsDefined(keyType, key.ToString()) Then key = [Enum].Parse(keyType, key.ToString())
+                    Dim value As Object = e.Value
+                    If value IsNot Nothing AndAlso value.GetType().IsEnum AndAlso value.GetType().Name = "ESendMode" AndAlso value.GetType() IsNot GetType(Constant.Fixed.ESendMode) Then value = EnumValue(GetType(Constant.Fixed.ESendMode), value.ToString())
+                    own(key) = value
+                Next
+                ret.Add(own)
+            Next
+            Return ret
+        End Function
 
         ''' <summary>The enum value of the first of the names the enum has.</summary>
         Public Shared Function EnumValue(ByVal t As Type, ParamArray names As String()) As Object
@@ -676,7 +809,6 @@ End Namespace
         ''' <summary>Runs the import and returns its Result; Result.Status tells success, cancel or failure.</summary>
         Public Function Execute() As Data.CResult
             Result = New Data.CResult
-            Dim fixedStatus As Type = GetType(Constant.Fixed.EStatus)
             Try
                 #If DEVICE_IMPORT Then
                 Dim device As V719.CDevice = If(m_ReadDevice, ReadDevice())
@@ -684,7 +816,7 @@ End Namespace
                 Dim device As V719.CDevice = If(m_ReadDevice, ReadFile())
 #End If
                 If device Is Nothing Then
-                    Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Cancel", "yCancel", "Canceld", "CanceldFileLoad", "ESTATUS_CANCEL"), Constant.Fixed.EStatus)
+                    Result.Status = Constant.Fixed.EStatus.Cancel
                     Return Result
                 End If
                 device.DeviceDataB02 = device.DeviceData.Copy()
@@ -699,12 +831,14 @@ End Namespace
                 Result.AddDevice(device)
                 Result.DeviceData = m_Rows
                 Dim selectRow As Boolean = Request.ImportLimitSetting.Limit.ToString().IndexOf("select", StringComparison.OrdinalIgnoreCase) >= 0
-                Result.LimitListSelect = CType(Data.CImportCommon.EnumValue(GetType(Constant.Fixed.ELimitListSelect), If(selectRow, "ySelectRow", "yStartRow"), If(selectRow, "Select", "StartRow"), If(selectRow, "ELIMITLISTSELECT_SELECTROW", "Head")), Constant.Fixed.ELimitListSelect)
-                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Success", "ySuccess", "SUCCESS", "ESTATUS_SUCCESS", "OK"), Constant.Fixed.EStatus)
+                Result.LimitListSelect = If(selectRow, Constant.Fixed.ELimitListSelect.Select, Constant.Fixed.ELimitListSelect.Head)
+                Result.Status = Constant.Fixed.EStatus.Success
+            Catch ex As Data.CImportFileException
+                Result.Status = ex.Status
             Catch ex As IOException
-                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "Failed", "Failure", "yError", "FileFormatError", "ESTATUS_FAILED"), Constant.Fixed.EStatus)
+                Result.Status = Constant.Fixed.EStatus.Failed
             Catch ex As FormatException
-                Result.Status = CType(Data.CImportCommon.EnumValue(fixedStatus, "FileFormatError", "Failed", "Failure", "yError", "ESTATUS_FAILED"), Constant.Fixed.EStatus)
+                Result.Status = Constant.Fixed.EStatus.FileFormatError
             End Try
             Return Result
         End Function
@@ -721,15 +855,18 @@ End Namespace
             m_Rows = New Data.Info.Parameter.CDeviceData
             Dim file As String = Request.FileName
             If String.IsNullOrEmpty(file) Then
-                Using dlg As New OpenFileDialog With {.Filter = "CSV file (*.csv)|*.csv|All files (*.*)|*.*"}
+                Using dlg As New OpenFileDialog With {.Filter = "List file (*.txt;*.csv)|*.txt;*.csv|All files (*.*)|*.*"}
                     If dlg.ShowDialog(Request.CommonSetting.ParentForm) <> DialogResult.OK Then Return Nothing
                     file = dlg.FileName
                 End Using
             End If
-            Dim lines As String() = IO.File.ReadAllLines(file, System.Text.Encoding.UTF8)
-            If lines.Length = 0 Then Throw New FormatException("empty file")
-            Dim header As List(Of String) = Data.CImportCommon.SplitCsv(lines(0))
+            Dim lines As String() = IO.File.ReadAllLines(file, System.Text.Encoding.UTF8).Where(Function(l) l.Trim() <> "").ToArray()
+            If lines.Length = 0 Then Throw New Data.CImportFileException(Constant.Fixed.EStatus.FileEmpty)
+            If lines.Length = 1 Then Throw New Data.CImportFileException(Constant.Fixed.EStatus.FileDataNothing)
             Dim kind As String = Request.ImportItem.ToString().ToLowerInvariant()
+            ' A tab-separated file is a plugin's own list export, whose columns stand in a fixed order.
+            Dim tabText As Boolean = lines(0).Contains(vbTab)
+            Dim header As List(Of String) = If(tabText, Data.CImportCommon.TabTextColumns(kind, lines(0).Split(ControlChars.Tab).Length, Request.TrackRequestItems.TrackTypePassword), Data.CImportCommon.SplitCsv(lines(0)))
             If Not (kind.Contains("abbr") OrElse kind.Contains("address") OrElse kind.Contains("user") OrElse kind.Contains("track")) Then
                 kind = If(header(0).StartsWith("AuthUserSetting"), "user", If(header(0).StartsWith("Track"), "track", "abbr"))
             End If
@@ -739,15 +876,15 @@ End Namespace
             For Each line As String In lines.Skip(1)
                 If line.Trim() = "" Then Continue For
                 If n >= limit Then Exit For
-                Dim f As List(Of String) = Data.CImportCommon.SplitCsv(line)
+                Dim f As List(Of String) = If(tabText, Data.CImportCommon.TabTextRow(kind, line, header), Data.CImportCommon.SplitCsv(line))
                 Dim item As Object
                 Dim keyType As Type = If(kind.Contains("user"), GetType(Constant.Fixed.EUserKey), If(kind.Contains("track"), GetType(Constant.Fixed.ETrackKey), GetType(Constant.Fixed.EAbbrKey)))
                 Dim row As New Hashtable
                 For c As Integer = 0 To Math.Min(header.Count, f.Count) - 1
-                    Dim name As String = header(c).Trim()
+                    Dim name As String = Data.CImportCommon.ColumnKey(header(c))
                     If Not [Enum].GetNames(keyType).Contains(name, StringComparer.OrdinalIgnoreCase) Then Continue For
                     Dim key As Object = [Enum].Parse(keyType, name, True)
-                    If name.Equals("SendMode", StringComparison.OrdinalIgnoreCase) Then
+                    If name.Equals("SendMode", StringComparison.OrdinalIgnoreCase) OrElse name.Equals("Mode", StringComparison.OrdinalIgnoreCase) Then
                         row(key) = Data.CImportCommon.EnumValue(GetType(Constant.Fixed.ESendMode), f(c))
                     Else
                         row(key) = f(c)
@@ -771,7 +908,7 @@ End Namespace
                     device.DeviceData.Address.AbbrCollection.Add(CType(item, V719.Device.Address.CAbbr))
                 End If
                 For c As Integer = 0 To Math.Min(header.Count, f.Count) - 1
-                    Data.CImportCommon.SetPath(item, header(c).Trim(), f(c))
+                    Data.CImportCommon.SetPath(item, Data.CImportCommon.ColumnPath(header(c)), f(c))
                 Next
                 n += 1
             Next
@@ -779,12 +916,40 @@ End Namespace
         End Function
 
 #If DEVICE_IMPORT Then
+        ''' <summary>
+        ''' The entries of the requested kind (departments, users or address entries) the device at
+        ''' Request.HostAddress holds, up to the request's limit; names in the request's KeyList
+        ''' (already on the target) are left out.
+        ''' </summary>
         Private Function ReadDevice() As V719.CDevice
             Dim host As String = Request.HostAddress
             If String.IsNullOrEmpty(host) Then host = Interaction.InputBox("Address of the device to import from", Request.CommonSetting.MessageBoxTitle, "127.0.0.1")
             If String.IsNullOrEmpty(host) Then Return Nothing
             If Not DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Exists(host) Then Throw New IOException("no device at " & host)
-            Return DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(host)
+            Dim source As V719.CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(host)
+            Dim device As New V719.CDevice
+            Dim kind As String = Request.ImportItem.ToString().ToLowerInvariant()
+            Dim limit As Integer = RowLimit()
+            If kind.Contains("track") Then
+                For Each t As V719.Device.UserAuth.CTrackInfo In source.DeviceData.Authentication.TrackCollection
+                    If device.DeviceData.Authentication.TrackCollection.Count >= limit Then Exit For
+                    If t.TrackSetting.TrackName = "" OrElse Request.TrackRequestItems.KeyList.Contains(t.TrackSetting.TrackName) Then Continue For
+                    device.DeviceData.Authentication.TrackCollection.Add(t.Copy())
+                Next
+            ElseIf kind.Contains("user") Then
+                For Each u As V719.Device.UserAuth.CUserInfo In source.DeviceData.Authentication.UserCollection
+                    If device.DeviceData.Authentication.UserCollection.Count >= limit Then Exit For
+                    If u.AuthUserSetting.UserName = "" OrElse Request.UserRequestItems.KeyList.Contains(u.AuthUserSetting.UserName) Then Continue For
+                    device.DeviceData.Authentication.UserCollection.Add(u.Copy())
+                Next
+            Else
+                For Each a As V719.Device.Address.CAbbr In source.DeviceData.Address.AbbrCollection
+                    If device.DeviceData.Address.AbbrCollection.Count >= limit Then Exit For
+                    If a.Name = "" Then Continue For
+                    device.DeviceData.Address.AbbrCollection.Add(a.Copy())
+                Next
+            End If
+            Return device
         End Function
 #End If
     End Class

@@ -178,10 +178,12 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 
     <Serializable()>
     Public Class CTemplate
-        Public Property UserTemplateList As New CUserSettingCollection
-        Public Property UserTemplateListV50 As New CUserSettingCollectionV50
-        Public Property TrackTemplateList As New CTrackSettingCollection
-        Public Property TrackTemplateListV50 As New CTrackSettingCollectionV50
+        ' A new template set holds the host's default user and department template (index 0 in
+        ' the v2 and the V50 list alike), which "use default" and the file imports take.
+        Public Property UserTemplateList As CUserSettingCollection = WithDefault(Of CUserSettingCollection, CUserSettingTemplate)()
+        Public Property UserTemplateListV50 As CUserSettingCollectionV50 = WithDefault(Of CUserSettingCollectionV50, CUserSettingTemplateV50)()
+        Public Property TrackTemplateList As CTrackSettingCollection = WithDefault(Of CTrackSettingCollection, CTrackSettingTemplate)()
+        Public Property TrackTemplateListV50 As CTrackSettingCollectionV50 = WithDefault(Of CTrackSettingCollectionV50, CTrackSettingTemplateV50)()
         Public Property AuthSettingTemplateList As New CAuthSettingCollection
         Public Property IPFilteringTemplateList As New CIPFilteringCollection
         Public Property IPv6FilteringTemplateList As New CIPv6FilteringCollection
@@ -194,6 +196,17 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 
         Public Function Copy() As CTemplate
             Return CType(Library.CDeepCopy.Copy(Me), CTemplate)
+        End Function
+
+        Private Shared Function WithDefault(Of L As {CTemplateList(Of T), New}, T As {CTemplateItem, New})() As L
+            Dim ret As New L
+            Dim item As New T
+            item.Index = 0
+            item.TemplateName = "Default"
+            item.IsDefault = True
+            item.IsSystemTemplate = True
+            ret.Add(item)
+            Return ret
         End Function
 
         Public Sub Save()

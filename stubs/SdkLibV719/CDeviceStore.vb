@@ -49,7 +49,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Dim f As String = DataFile(hostAddress)
             If Not File.Exists(f) Then Return NewDevice()
             Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
-                Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
+                Dim dev As CDevice = CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
+                For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataB01, dev.DeviceDataB02, dev.DeviceDataVLAN, dev.DeviceDataB01VLAN, dev.DeviceDataB02VLAN}
+                    FillSlots(data)
+                Next
+                Return dev
             End Using
         End Function
 
@@ -65,38 +69,231 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>Number of proxies of the DPWS extension (proxies 1 to 3), each a fixed slot.</summary>
         Private Const DpwsProxyCount As Integer = 3
 
+        ''' <summary>Slots of the address book: entries, groups and program keys (numbered from 1).</summary>
+        ''' (kept small: every slot is copied and walked on each load and write)
+        Public Const AbbrCount As Integer = 20
+        Public Const GroupAbbrCount As Integer = 5
+        Public Const ProgramKeyCount As Integer = 5
+
+        ''' <summary>Soft keys of the operation panel, DNS servers and DNS search domains: fixed slots.</summary>
+        Private Const SoftKeyCount As Integer = 6
+        Private Const DnsServerCount As Integer = 3
+        Private Const DnsSearchDomainCount As Integer = 3
+
+        ''' <summary>Months of the working-day calendar a device keeps, from the current one.</summary>
+        Private Const CalendarMonths As Integer = 13
+
+        ''' <summary>The IPP operations a device offers, each on until set otherwise.</summary>
+        Private Shared ReadOnly IppOperations As String() = {"PrintJob", "ValidateJob", "CancelJob", "GetJobAttributes", "GetJobs", "GetPrinterAttributes"}
+
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the slots a device always has
-        ''' in each data set: its raw print ports, LDAP servers, DPWS proxies and the panel's application groups
-        ''' (numbered from 1), and its (one) registered application list.
+        ''' in each data set (numbered from 1): its raw print ports, LDAP servers (each with its one
+        ''' authentication user), DPWS proxies, the panel's application groups and soft keys (not
+        ''' used), DNS servers and search domains, its SMB printer, the SNMP communities (read-only,
+        ''' read-write) and users (discovery, read-only, read-write), the IPP operations, the address
+        ''' book's empty entry, group and program key slots, its (one) registered application list
+        ''' and its working-day calendar (every day of this month and the next 12, each a working day).
         ''' </summary>
-        Private Shared Function NewDevice() As CDevice
+        Public Shared Function NewDevice() As CDevice
             Dim dev As New CDevice
-            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataB01, dev.DeviceDataB02, dev.DeviceDataVLAN, dev.DeviceDataB01VLAN, dev.DeviceDataB02VLAN}
-                For i As Integer = 1 To RawPortCount
-                    data.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex(i.ToString())
-                Next
-                For i As Integer = 1 To LdapServerCount
-                    data.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(New Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = i.ToString()})
-                Next
-                For i As Integer = 1 To DpwsProxyCount
-                    data.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = i.ToString()})
-                Next
-                Dim apps As Device.AdminSetting.Permanent.COpenapiAppSetting = data.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting
-                apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp)
-                For i As Integer = 1 To AppGroupCount
-                    apps.OpenapiAppGroupList.Add(New Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = i.ToString()})
-                Next
+            Dim data As New Device.CDeviceData
+            For i As Integer = 1 To RawPortCount
+                data.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex(i.ToString())
             Next
+            For i As Integer = 1 To LdapServerCount
+                Dim server As New Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = i.ToString()}
+                server.AuthenticationUserList.Add(New Device.AdminSetting.Network.CAuthenticationUser With {.Index = "1"})
+                data.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(server)
+            Next
+            For i As Integer = 1 To DpwsProxyCount
+                data.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = i.ToString()})
+            Next
+            Dim apps As Device.AdminSetting.Permanent.COpenapiAppSetting = data.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting
+            apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp)
+            For i As Integer = 1 To AppGroupCount
+                apps.OpenapiAppGroupList.Add(New Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = i.ToString()})
+            Next
+            For i As Integer = 1 To SoftKeyCount
+                data.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList.Add(New Device.AdminSetting.Permanent.Parameter.CSoftkey With {.Index = i.ToString(), .Key = "DoNotUse"})
+            Next
+            With data.DeviceAdminSetting.NetworkSetting
+                For i As Integer = 1 To DnsServerCount
+                    .TcpipGeneral.Dns.DNSServerList.Add(New Device.AdminSetting.Network.CDNSServer With {.Index = i.ToString(), .Priority = i.ToString()})
+                Next
+                For i As Integer = 1 To DnsSearchDomainCount
+                    .TcpipGeneral.Dns.DnsSearchDomainList.Add(New Device.AdminSetting.Network.CDnsSearchDomain)
+                Next
+                .WindowsNetwork.PrintFunction.SmbPrinterList.Add(New Device.AdminSetting.Network.CSmbPrinter With {.Index = "1"})
+                Dim n As Integer = 1
+                For Each right As String In {"ReadOnly", "ReadWrite"}
+                    .Snmp.CommunityList.Add(New Device.AdminSetting.Network.Parameter.CCommunity With {.Index = n.ToString(), .AccessRight = right})
+                    n += 1
+                Next
+                n = 1
+                For Each access As String In {"Discovery", "ReadOnly", "ReadWrite"}
+                    .Snmp.UserList.Add(New Device.AdminSetting.Network.Parameter.CSnmpUser With {.Index = n.ToString(), .AccessType = access})
+                    n += 1
+                Next
+                n = 1
+                For Each op As String In IppOperations
+                    .Ipp.OperationList.Add(New Device.AdminSetting.Network.COperation With {.Index = n.ToString(), .Type = op, .Enable = Boolean.TrueString, .IsEnable = True})
+                    n += 1
+                Next
+            End With
+            Dim day As New DateTime(DateTime.Today.Year, DateTime.Today.Month, 1)
+            Dim calendarEnd As DateTime = day.AddMonths(CalendarMonths)
+            While day < calendarEnd
+                data.DeviceAdminSetting.PermanentSetting.WorkingDaySetting.WorkingDaySettingList.Add(New Device.AdminSetting.Permanent.CWorkingDaySetting With {.Year = day.Year.ToString(), .Month = day.Month.ToString(), .Day = day.Day.ToString(), .Enable = Boolean.TrueString, .IsEnable = True})
+                day = day.AddDays(1)
+            End While
+            FillSlots(data)
+            dev.DeviceData = data
+            dev.DeviceDataB01 = data.Copy()
+            dev.DeviceDataB02 = data.Copy()
+            dev.DeviceDataVLAN = data.Copy()
+            dev.DeviceDataB01VLAN = data.Copy()
+            dev.DeviceDataB02VLAN = data.Copy()
             Return dev
         End Function
+
+        ' ---- the address book's fixed slots ----
+
+        ''' <summary>The flag an empty slot carries and the one a slot holding an entry carries, per list.</summary>
+        Private Shared Function EmptyFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
+            If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_Empty
+            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.None
+            Return CEnumDefine.EEditFlag.eEditFlagUnregistered
+        End Function
+
+        Private Shared Function RegisteredFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
+            If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_NoChanged
+            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.Exist
+            Return CEnumDefine.EEditFlag.eEditFlagOther
+        End Function
+
+        Private Shared Function SlotCountOf(ByVal list As Object) As Integer
+            If TypeOf list Is Device.Address.CAbbrCollection Then Return AbbrCount
+            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return GroupAbbrCount
+            Return ProgramKeyCount
+        End Function
+
+        Private Shared Function IsSlotList(ByVal list As Object) As Boolean
+            Return TypeOf list Is Device.Address.CAbbrCollection OrElse TypeOf list Is Device.Address.CGroupAbbrCollection OrElse TypeOf list Is Device.Address.CProgramKeyCollection
+        End Function
+
+        Private Shared Function NumberOf(ByVal item As Object) As String
+            If TypeOf item Is Device.Address.CAbbr Then Return CType(item, Device.Address.CAbbr).AbbrNo
+            If TypeOf item Is Device.Address.CGroupAbbr Then Return CType(item, Device.Address.CGroupAbbr).GroupAbbrNo
+            Return CType(item, Device.Address.CProgramKey).KeyNo
+        End Function
+
+        ''' <summary>An empty slot of that list with that number (an empty address book entry sends by no mode, "None").</summary>
+        Private Shared Function EmptySlot(ByVal list As Object, ByVal number As Integer) As Object
+            Dim no As String = number.ToString()
+            If TypeOf list Is Device.Address.CAbbrCollection Then
+                Dim abbr As New Device.Address.CAbbr With {.AbbrNo = no, .DispAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
+                abbr.SendConfiguration.AddressInfo.SendMode = "None"
+                Return abbr
+            End If
+            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return New Device.Address.CGroupAbbr With {.GroupAbbrNo = no, .DispGroupAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
+            Return New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list)}
+        End Function
+
+        ''' <summary>Puts the slots of a list in number order, 1 to the list's slot count (or the highest number held); a number none holds gets an empty slot.</summary>
+        Private Shared Sub FillSlots(ByVal list As CDataCollection, ByVal byNumber As Dictionary(Of String, Object))
+            Dim items As IList = CType(list, IList)
+            items.Clear()
+            Dim count As Integer = SlotCountOf(list)
+            For Each no As String In byNumber.Keys
+                Dim n As Integer
+                If Integer.TryParse(no, n) AndAlso n > count Then count = n
+            Next
+            For n As Integer = 1 To count
+                Dim item As Object = Nothing
+                If Not byNumber.TryGetValue(n.ToString(), item) Then item = EmptySlot(list, n)
+                items.Add(item)
+            Next
+        End Sub
+
+        ''' <summary>Gives a data set's address book all its slots (a device file from before they were kept).</summary>
+        Private Shared Sub FillSlots(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            For Each list As CDataCollection In New CDataCollection() {data.Address.AbbrCollection, data.Address.GroupAbbrCollection, data.Address.ProgramKeyCollection}
+                Dim byNumber As New Dictionary(Of String, Object)
+                For Each item As Object In CType(list, IList)
+                    byNumber(NumberOf(item)) = item
+                Next
+                FillSlots(list, byNumber)
+            Next
+        End Sub
+
+        ''' <summary>Flags of a slot the write leaves empty (besides those of a deleted item).</summary>
+        Private Shared ReadOnly EmptiedFlags As String() = {"EMPTY", "NONE", "CANCEL", "DEL_CNCL"}
+        ''' <summary>Flags of a slot the write leaves as the device holds it.</summary>
+        Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE"}
+
+        ''' <summary>
+        ''' A write to the address book's slots: a slot flagged deleted or emptied becomes an empty
+        ''' slot, one flagged unchanged keeps what the device holds, any other takes the written
+        ''' entry, which the device then holds as registered.
+        ''' </summary>
+        Private Shared Function MergeSlots(ByVal stored As CDataCollection, ByVal written As CDataCollection) As CDataCollection
+            Dim byNumber As New Dictionary(Of String, Object)
+            For Each s As Object In CType(stored, IList)
+                byNumber(NumberOf(s)) = s
+            Next
+            For Each w As Object In CType(written, IList)
+                Dim no As String = NumberOf(w)
+                Dim n As Integer
+                If Not Integer.TryParse(no, n) Then Continue For
+                If CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse CDataObjectUtil.HasFlag(w, EmptiedFlags) Then
+                    byNumber(no) = EmptySlot(stored, n)
+                ElseIf CDataObjectUtil.HasFlag(w, KeptSlotFlags) AndAlso byNumber.ContainsKey(no) Then
+                    ' unchanged: the device's entry stays
+                Else
+                    ResetAll(w)
+                    w.GetType().GetProperty("EditFlag").SetValue(w, RegisteredFlagOf(stored), Nothing)
+                    byNumber(no) = w
+                End If
+            Next
+            FillSlots(stored, byNumber)
+            Return stored
+        End Function
+
+        ''' <summary>
+        ''' Leaves the address book's empty slots out of what a device file keeps (Load puts them back
+        ''' by number): a file of every empty slot is large and slow to read.
+        ''' </summary>
+        Private Shared Sub DropEmptySlots(ByVal values As Object)
+            Dim device As Hashtable = TryCast(values, Hashtable)
+            If device Is Nothing Then Return
+            For Each setName As String In {"DeviceData", "DeviceDataB01", "DeviceDataB02", "DeviceDataVLAN", "DeviceDataB01VLAN", "DeviceDataB02VLAN"}
+                Dim data As Hashtable = TryCast(device(setName), Hashtable)
+                Dim address As Hashtable = If(data Is Nothing, Nothing, TryCast(data("Address"), Hashtable))
+                If address Is Nothing Then Continue For
+                For Each list As CDataCollection In New CDataCollection() {New Device.Address.CAbbrCollection, New Device.Address.CGroupAbbrCollection, New Device.Address.CProgramKeyCollection}
+                    Dim items As ArrayList = TryCast(address(list.GetType().Name), ArrayList)
+                    If items Is Nothing Then Continue For
+                    Dim empty As CEnumDefine.EEditFlag = EmptyFlagOf(list)
+                    For i As Integer = items.Count - 1 To 0 Step -1
+                        Dim item As Hashtable = TryCast(items(i), Hashtable)
+                        If item Is Nothing OrElse item("EditFlag") Is Nothing Then Continue For
+                        Dim flag As CEnumDefine.EEditFlag
+                        If [Enum].TryParse(item("EditFlag").ToString(), True, flag) AndAlso flag = empty Then items.RemoveAt(i)
+                    Next
+                Next
+            Next
+        End Sub
 
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
             SetSimpleAuthMode(device)
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
+            Dim values As Object = CDataObjectUtil.ToValues(device)
+            DropEmptySlots(values)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
-                Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(device))
+                Call New BinaryFormatter().Serialize(fs, values)
             End Using
             If File.Exists(f) Then File.Delete(f)
             File.Move(f & ".tmp", f)
@@ -147,8 +344,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         ' ---- applying a write item by item by EditFlag ----
 
-        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
-        Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE"}
+        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED", "UNDEFINED"}
 
         Private Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
@@ -178,10 +374,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             End If
             Dim flag As String = FlagOf(written)
             If flag IsNot Nothing Then
-                If Array.IndexOf(UnchangedFlags, flag) >= 0 Then Return stored
+                If CDataObjectUtil.HasFlag(written, UnchangedFlags) Then Return stored
                 ResetAll(written)
                 Return written
             End If
+            If IsSlotList(written) Then Return MergeSlots(CType(stored, CDataCollection), CType(written, CDataCollection))
             If TypeOf written Is CDataCollection Then
                 Return MergeCollection(CType(stored, CDataCollection), CType(written, CDataCollection))
             End If
@@ -204,9 +401,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim match As Object = FindMatch(storedItems, w, i)
                 If flag Is Nothing Then
                     merged.Add(Merge(match, w))
-                ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 Then
+                ElseIf CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) Then
                     ' deleted: the entry leaves the device
-                ElseIf Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso match IsNot Nothing Then
+                ElseIf CDataObjectUtil.HasFlag(w, UnchangedFlags) AndAlso match IsNot Nothing Then
                     merged.Add(match)
                 Else
                     ResetAll(w)

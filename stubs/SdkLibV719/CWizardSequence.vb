@@ -2,8 +2,9 @@
 ' stand-in's, on V719 data): the write sequences
 ' of the plugin's wizards. Each comes in two forms: *Sequence writes to the stand-in device
 ' (CDeviceStore) and reads it back; *WriteLocal applies the same change to the data of a device
-' kept in a local file, as if the device had taken it (the base copies B01/B02 take the new values),
-' and the wizard then saves that data to its file. While a wizard writes to the device, the device's
+' kept in a local file, as if the device had taken it, and the wizard then saves that data to its
+' file. Either way the result device holds the data before the write in DeviceDataB01 and the data
+' after it in DeviceDataB02 (the wizards' result pages show them as "before" and "after"). While a wizard writes to the device, the device's
 ' data before the write is kept as a super-restore backup (named by the management info's
 ' SuperRestoreInfo) until the write has ended.
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
@@ -34,9 +35,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
                 RaiseNextProgress(50)
                 Apply(m_Device, dev)
                 CDeviceStore.SetSimpleAuthMode(dev)
-                dev.DeviceDataB01 = dev.DeviceData.Copy()
+                dev.DeviceDataB01 = m_Device.DeviceDataB02.Copy()
                 dev.DeviceDataB02 = dev.DeviceData.Copy()
-                dev.DeviceDataB01VLAN = dev.DeviceDataVLAN.Copy()
+                dev.DeviceDataB01VLAN = m_Device.DeviceDataB02VLAN.Copy()
                 dev.DeviceDataB02VLAN = dev.DeviceDataVLAN.Copy()
                 m_Device = dev
                 Log("applied to the local data")
@@ -45,6 +46,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             If Not Login() Then Return False
             Dim stored As CDevice = CDeviceStore.Load(Host())
             Dim backupFile As String = SaveBackup(stored)
+            Dim before As CDevice = stored.Copy()
             RaiseNextProgress(30)
             Apply(m_Device, stored)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = m_Device.SysObjectId
@@ -52,7 +54,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             ClearBackup(backupFile)
             RaiseNextProgress(70)
             Log("written " & Host())
-            Return ReadDevice()
+            If Not ReadDevice() Then Return False
+            m_Device.DeviceDataB01 = before.DeviceData.Copy()
+            m_Device.DeviceDataB01VLAN = before.DeviceDataVLAN.Copy()
+            Return True
         End Function
 
         ''' <summary>The kind of backup the wizard leaves while it writes (Normal: none).</summary>

@@ -1,7 +1,7 @@
 ' Stand-in for the device behind the maker's SDK DRADEVIO.bt.psa.v4.SdkLibV751: each device's V751
 ' data is kept per address in files under one folder (environment variable DRADEVIO_DEVICE_FOLDER,
 ' default a folder "devices" beside the running program), so that what one run writes a later run
-' reads. A device never written starts from the data objects' defaults. The file holds the data's
+' reads. A device never written starts from the data objects' defaults and the slots a device has. The file holds the data's
 ' values by member name (CDataObjectUtil.ToValues), so it stays readable when the data objects change.
 Imports System.IO
 Imports System.Reflection
@@ -47,10 +47,62 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>The device's stored data, or a new device of the data objects' defaults.</summary>
         Public Shared Function Load(ByVal hostAddress As String) As CDevice
             Dim f As String = DataFile(hostAddress)
-            If Not File.Exists(f) Then Return New CDevice
+            If Not File.Exists(f) Then Return NewDevice()
             Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
                 Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
             End Using
+        End Function
+
+        ''' <summary>Slots of the address-book lists a device always has (numbered from 1).</summary>
+        Private Const GroupCount As Integer = 100
+        Private Const ProgramKeyCount As Integer = 100
+        Private Const ProgramPageCount As Integer = 10
+        Private Const SubjectCount As Integer = 10
+        Private Const ContentCount As Integer = 10
+        Private Const PrefixSuffixCount As Integer = 10
+        ''' <summary>Authentication server slots (free: NoEntry, of the type the screen offers first).</summary>
+        Private Const AuthServerCount As Integer = 20
+
+        ''' <summary>
+        ''' A device never written: the data objects' defaults, with the address-book slots a device
+        ''' always has (groups, program keys and their page names, also in the VLAN data; scan titles,
+        ''' texts, prefixes and suffixes; authentication servers), each unregistered.
+        ''' </summary>
+        Private Shared Function NewDevice() As CDevice
+            Dim dev As New CDevice
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
+                For i As Integer = 1 To GroupCount
+                    data.Address.GroupAbbrCollection.Add(New Device.Address.CGroupAbbr With {.GroupAbbrNo = i.ToString(), .DispGroupAbbrNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.Empty})
+                Next
+                For i As Integer = 1 To ProgramKeyCount
+                    data.Address.ProgramKeyCollection.Add(EmptyProgramKey(i.ToString()))
+                Next
+                For i As Integer = 1 To ProgramPageCount
+                    data.Address.ProgramPageNameInf.ProgramPageNameList.Add(New Device.Address.Parameter.CProgramPageName With {.Index = i.ToString()})
+                Next
+            Next
+            For i As Integer = 1 To AuthServerCount
+                dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = i.ToString(), .ServerType = "ActiveDirectory", .EditFlag = CEnumDefine.EEditFlag.NoEntry})
+            Next
+            Dim scan As Device.AdminSetting.Permanent.CScan = dev.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
+            For i As Integer = 1 To SubjectCount
+                scan.SubjectSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
+            Next
+            For i As Integer = 1 To ContentCount
+                scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
+            Next
+            For i As Integer = 1 To PrefixSuffixCount
+                scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
+                scan.SuffixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
+            Next
+            Return dev
+        End Function
+
+        ''' <summary>A free program key: number, no destination (send mode None).</summary>
+        Private Shared Function EmptyProgramKey(ByVal keyNo As String) As Device.Address.CProgramKey
+            Dim key As New Device.Address.CProgramKey With {.KeyNo = keyNo, .DispKeyNo = keyNo, .EditFlag = CEnumDefine.EEditFlag.Empty}
+            key.SendConfiguration.AddressInfo.SendMode = "None"
+            Return key
         End Function
 
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
@@ -113,7 +165,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ' The V751 edit flags (names in upper case) that leave an item as the device has it, and those
         ' that remove it from the device.
         Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
-            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "ENTRY_EMPTY", "EMPTY", "AT_NONE",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "UNDO", "AT_NONE",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
         Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DELETED", "DELETEFLAG", "EDELETE", "FLGDEL", "REMOVE", "EDITEDANDDELETED",
             "DELETEEDIT", "EDITDELETE", "DELETE_ENTRY", "DELETE_EXIST", "DELETE_EDIT_ENTRY", "DELETE_EDIT_EXIST", "EMPTY_DELETED",
@@ -147,9 +199,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             End If
             Dim flag As String = FlagOf(written)
             If flag IsNot Nothing Then
-                If Array.IndexOf(UnchangedFlags, flag) >= 0 Then Return stored
-                ResetAll(written)
-                Return written
+                ' an unchanged entry whose parts were edited (e.g. a server of the authentication settings) is merged part by part
+                If Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso Not CDataObjectUtil.IsEditedBelow(written) Then Return stored
+                If Array.IndexOf(UnchangedFlags, flag) < 0 Then
+                    ResetAll(written)
+                    Return written
+                End If
             End If
             If TypeOf written Is CDataCollection Then
                 Return MergeCollection(CType(stored, CDataCollection), CType(written, CDataCollection))
@@ -174,11 +229,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 If flag Is Nothing Then
                     merged.Add(Merge(match, w))
                 ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 Then
-                    ' deleted: the entry leaves the device
+                    ' deleted: the entry leaves the device; a numbered address-book slot stays, empty
+                    If SlotKey(w) IsNot Nothing Then merged.Add(EmptySlot(If(match, w)))
                 ElseIf Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso match IsNot Nothing Then
-                    merged.Add(match)
+                    merged.Add(Merge(match, w))
                 Else
                     ResetAll(w)
+                    If SlotKey(w) IsNot Nothing Then SetExist(w, True)
                     merged.Add(w)
                 End If
             Next
@@ -187,6 +244,43 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 result.Add(m)
             Next
             Return stored
+        End Function
+
+        ''' <summary>Keys of the numbered slots (speed dials, groups, program keys, scan titles and texts).</summary>
+        Private Shared ReadOnly SlotKeyNames As String() = {"AbbrNo", "GroupAbbrNo", "KeyNo", "SubjectNo", "ContentNo"}
+
+        Private Shared Function SlotKey(ByVal item As Object) As PropertyInfo
+            For Each k As String In SlotKeyNames
+                Dim p As PropertyInfo = item.GetType().GetProperty(k)
+                If p IsNot Nothing AndAlso p.PropertyType Is GetType(String) Then Return p
+            Next
+            Return Nothing
+        End Function
+
+        ''' <summary>A slot as the device reports it: registered (IsExist, IsEntry; a program key's flag
+        ''' Entry, which its screen calls NeedMatching) or not.</summary>
+        Private Shared Sub SetExist(ByVal item As Object, ByVal exist As Boolean)
+            For Each n As String In {"IsExist", "IsEntry"}
+                Dim p As PropertyInfo = item.GetType().GetProperty(n)
+                If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(item, exist, Nothing)
+            Next
+            If exist AndAlso TypeOf item Is Device.Address.CProgramKey Then CType(item, Device.Address.CProgramKey).EditFlag = CEnumDefine.EEditFlag.Entry
+        End Sub
+
+        ''' <summary>The empty slot a deleted entry leaves: a new entry of its kind with the stored entry's numbers.</summary>
+        Private Shared Function EmptySlot(ByVal deleted As Object) As Object
+            Dim slot As Object = If(TypeOf deleted Is Device.Address.CProgramKey, EmptyProgramKey(""), Activator.CreateInstance(deleted.GetType()))
+            For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "DispGroupAbbrNo", "KeyNo", "DispKeyNo", "SubjectNo", "ContentNo"}
+                Dim p As PropertyInfo = deleted.GetType().GetProperty(n)
+                If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(slot, p.GetValue(deleted, Nothing), Nothing)
+            Next
+            deleted.GetType().GetProperty("EditFlag").SetValue(slot, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty), Nothing)
+            Return slot
+        End Function
+
+        ''' <summary>Scan titles and texts: their screens name a free slot UnDo.</summary>
+        Private Shared Function IsScanText(ByVal item As Object) As Boolean
+            Return TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSubjectSetting OrElse TypeOf item Is Device.AdminSetting.Permanent.Parameter.CContentSetting
         End Function
 
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "ContentNo", "SubjectNo", "Number", "ID", "Id", "BoxID", "UserName", "Name"}

@@ -31,9 +31,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
                 RaiseNextProgress(50)
                 Apply(m_Device, dev)
                 CDeviceStore.SetSimpleAuthMode(dev)
-                dev.DeviceDataB01 = dev.DeviceData.Copy()
+                ' B01 keeps the data from before the wizard (its last page shows before and after).
+                dev.DeviceDataB01 = If(m_Device.DeviceDataB02, m_Device.DeviceData).Copy()
                 dev.DeviceDataB02 = dev.DeviceData.Copy()
-                dev.DeviceDataB01VLAN = dev.DeviceDataVLAN.Copy()
+                dev.DeviceDataB01VLAN = If(m_Device.DeviceDataB02VLAN, m_Device.DeviceDataVLAN).Copy()
                 dev.DeviceDataB02VLAN = dev.DeviceDataVLAN.Copy()
                 m_Device = dev
                 Log("applied to the local data")
@@ -41,13 +42,17 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             End If
             If Not Login() Then Return False
             Dim stored As CDevice = CDeviceStore.Load(Host())
+            Dim before As CDevice = stored.Copy()
             RaiseNextProgress(30)
             Apply(m_Device, stored)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = m_Device.SysObjectId
             CDeviceStore.Save(Host(), stored)
             RaiseNextProgress(70)
             Log("written " & Host())
-            Return ReadDevice()
+            If Not ReadDevice() Then Return False
+            m_Device.DeviceDataB01 = before.DeviceData.Copy()
+            m_Device.DeviceDataB01VLAN = before.DeviceDataVLAN.Copy()
+            Return True
         End Function
 
         ''' <summary>The data set a wizard edits: the VLAN one when it works on the VLAN side.</summary>
@@ -204,8 +209,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
         End Sub
 
         Protected Overrides Sub Apply(ByVal source As CDevice, ByVal target As CDevice)
-            target.DeviceData = source.DeviceData.Copy()
-            target.DeviceDataVLAN = source.DeviceDataVLAN.Copy()
+            ' a backup file holds only the device's data as read (B02)
+            target.DeviceData = If(source.DeviceData, source.DeviceDataB02).Copy()
+            target.DeviceDataVLAN = If(source.DeviceDataVLAN, source.DeviceDataB02VLAN).Copy()
             target.IsVLANEnable = source.IsVLANEnable
         End Sub
     End Class

@@ -288,3 +288,33 @@ Public Class DefineIpv6Tests
     End Sub
 
 End Class
+
+''' <summary>
+''' The power check (sleep screen): an entry of the error list names the definition item whose rule
+''' the value broke, by which the admin screens find the editor to mark; an entry of a check made
+''' without a definition item names none.
+''' </summary>
+Public Class DefinePowerTests
+
+    <Fact>
+    Public Sub ErrorEntriesNameTheBrokenDefinitionItem()
+        Validater.InitDevicePermanentSetting_Power(False, Nothing)
+        Dim objPower As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.CPower
+        objPower.LowPower.Value = "30"
+        objPower.SleepMode.Value = "30"
+        Assert.True(Validater.Executes(objPower, False, False))
+
+        objPower.LowPower.Value = "241"
+        Assert.False(Validater.Executes(objPower, False, False))
+        Dim objEntry = DirectCast(Validater.ErrorLists(0), ErrorListItem)
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, objEntry.ErrorStatus)
+        Assert.Same(Validater.DefDevicePermanentSetting_Power.LowPower.Value, objEntry.DefineItem)
+
+        Validater.InitDevicePermanentSetting_WebService()
+        Dim objWebService As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService
+        objWebService.FriendlyName = ""
+        Assert.False(Validater.Executes(objWebService))
+        Assert.Null(DirectCast(Validater.ErrorLists(0), ErrorListItem).DefineItem)
+    End Sub
+
+End Class

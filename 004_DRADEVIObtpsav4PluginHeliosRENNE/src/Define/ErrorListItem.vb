@@ -9,6 +9,8 @@ Namespace Define
         Public Property ErrorCatecory As Constant.Fixed.CATEGORY
         Public Property ErrorArrayPoint As Integer
         Public Property ErrorFormatPatternValue As String = ""
+        ''' <summary>The definition item whose rule the value broke (Nothing for a check made without one).</summary>
+        Public Property DefineItem As Objects.Defines.Parameter.CDefineItem
         ''' <summary>Other screen items that take part in a duplicate (CConst.TypeAdminSetting values).</summary>
         Public Property ErrorDuplicateItem As New ArrayList
 

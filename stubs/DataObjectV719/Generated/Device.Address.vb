@@ -11,8 +11,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property Furigana As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
         Public Property IsSendModeTypeBox As Boolean
         Public Property Name As String = ""
         Public Property OldAbbrNo As String = ""
@@ -20,7 +18,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property SearchKey As String = ""
         Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CSendConfiguration
         Public Property TargetModel As String = ""
-        Public Property WellUse As String = ""
+        Public Property WellUse As String = "False"
     End Class
     <Serializable()> Partial Public Class CAbbrCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -293,8 +291,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property DispGroupAbbrNo As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property GroupAbbrNo As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
         Public Property IsWellUse As Boolean
         Public Property Model As String = ""
         Public Property Name As String = ""
@@ -539,8 +535,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property IsEnableCommunicationSetting As Boolean
         Public Property IsEnableScanSetting As Boolean
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
         Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CJobCommonConfiguration
         Public Property KeyNo As String = ""
         Public Property Name As String = ""

@@ -41,12 +41,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Function Copy() As CAuthSystemSetting
             Return CType(DeepCopy(Me), CAuthSystemSetting)
         End Function
-        Public Property IsCram_Md5 As Boolean
-        Public Property IsDigest_Md5 As Boolean
-        Public Property IsKerberos As Boolean
-        Public Property IsLogin As Boolean
-        Public Property IsNtlm_v1 As Boolean
-        Public Property IsPlain As Boolean
+        Public Property IsCram_Md5 As Boolean = True
+        Public Property IsDigest_Md5 As Boolean = True
+        Public Property IsKerberos As Boolean = True
+        Public Property IsLogin As Boolean = True
+        Public Property IsNtlm_v1 As Boolean = True
+        Public Property IsPlain As Boolean = True
     End Class
     <Serializable()> Partial Public Class CAutoConfigListCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -488,7 +488,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
         End Function
         Public Property Enable As String = ""
         Public Property Index As String = ""
-        Public Property IsEnable As String = ""
+        Public Property IsEnable As Boolean
         Public Property [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class COperationList

@@ -33,7 +33,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Property IsMifarePid As Boolean
         Public Property IsSsfc As Boolean
         Public Property PrinterJobStoreMode As String = ""
-        Public Property isMultiple As String = ""
+        Public Property isMultiple As Boolean
         Public Enum AuthDataTypeEnum
             Felica_Multi = 0
             NONE = 1
@@ -114,7 +114,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
         Public Function Copy() As CCircuitMonitorSound
             Return CType(DeepCopy(Me), CCircuitMonitorSound)
         End Function
-        Public Property Enable As String = ""
+        Public Property Enable As String = "False"
         Public Property IsEnable As Boolean
         Public Property IsEnable_OnOff As Boolean
         Public Property ReceiveVolume As String = ""

@@ -44,10 +44,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Function Copy() As CCommonTimeAccessValue
             Return CType(DeepCopy(Me), CCommonTimeAccessValue)
         End Function
-        Public Property Hour As String = ""
-        Public Property HourValue As String = ""
-        Public Property Minute As String = ""
-        Public Property MinuteValue As String = ""
+        Public Property Hour As String = "0"
+        Public Property Minute As String = "0"
     End Class
     <Serializable()> Partial Public Class CEnumDefine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -117,12 +115,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             NO_TYPE = 7
             None = 8
             Update = 9
-            eEditFlagUnregistered = 10
-            eEditFlagOther = 11
             NG = 12
-            eEditFlagNew = 13
-            eEditFlagDelete = 14
-            eEditFlagModify = 15
             EditWithLimitAndCounter = 16
             EditWithCounter = 17
             EditWithLimit = 18
@@ -171,13 +164,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Duplicate_Error = 61
             E = 62
             EDIT_FLAG_DELETE = 63
-            EF_Added = 64
-            EF_Deleted = 65
-            EF_Empty = 66
             EF_Imported = 67
-            EF_Incomplete = 68
-            EF_NoChanged = 69
-            EF_Updated = 70
             ERR = 71
             EXIST = 72
             Empty = 73
@@ -199,8 +186,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             INVALID_MODIFY = 89
             Import = 90
             Individual = 91
-            Insert = 92
-            LoadData = 93
             MODIFY_DELETED = 94
             Mask = 95
             Minus = 96
@@ -274,6 +259,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             MISMATCHING = Edited
             Modify = OnError
             None_ = NoChange
+            EF_Added = Entry
+            EF_Deleted = Deleted
+            EF_Empty = Empty
+            EF_Incomplete = EntryError
+            EF_NoChanged = Registered
+            EF_Updated = Edited
+            eEditFlagOther = NORMAL
+            eEditFlagNew = ADD
+            eEditFlagModify = EDIT
+            eEditFlagDelete = DEL
+            eEditFlagUnregistered = DEL_CNCL
+            LoadData = EXIST
+            Insert = ADD
         End Enum
         Public Enum FaxMarketAreaType
             Japan = 0
@@ -388,22 +386,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             SendGroup_All = 4
             SendGroup_Fax = 5
         End Enum
-        Public Enum SendMode
-            Abbr = 0
-            Box = 1
-            Email = 2
-            Fax = 3
-            Ftp = 4
-            GroupAbbr = 5
-            IPAddressFax = 6
-            IPFaxT38 = 7
-            Ifax = 8
-            SipFax = 9
-            Smb = 10
-            UniversalSend = 11
-            WebDav = 12
-            None = 13
-        End Enum
+        ' A destination's send mode is text (CAddressInfo.SendMode); each name is its own text.
+        Public NotInheritable Class SendMode
+            Public Const Abbr As String = "Abbr"
+            Public Const Box As String = "Box"
+            Public Const Email As String = "Email"
+            Public Const Fax As String = "Fax"
+            Public Const Ftp As String = "Ftp"
+            Public Const GroupAbbr As String = "GroupAbbr"
+            Public Const IPAddressFax As String = "IPAddressFax"
+            Public Const IPFaxT38 As String = "IPFaxT38"
+            Public Const Ifax As String = "Ifax"
+            Public Const SipFax As String = "SipFax"
+            Public Const Smb As String = "Smb"
+            Public Const UniversalSend As String = "UniversalSend"
+            Public Const WebDav As String = "WebDav"
+            Public Const [None] As String = "None"
+        End Class
         Public Enum SendModeType
             ABBR = 0
             BoxFolder = 1

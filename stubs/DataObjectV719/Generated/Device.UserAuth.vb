@@ -20,7 +20,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property AuthAndPrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting
         Public Property AuthDataSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch
         Public Property AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode
-        Public Property AuthenticateMode As String = ""
+        Public Property AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode.NOAUTH
         Public Property BoxOperation As String = ""
         Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
@@ -38,23 +38,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode
         Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack
         Public Enum EAuthMode
-            CARDAUTH = 0
-            COINBILLAUTH = 1
+            NOAUTH = 0
             COINVEND = 2
-            DCAUTHLINK = 3
-            ICCSERVER = 4
-            IDPASSOLDAUTH = 5
-            LDAPAUTH = 6
+            LDAPAUTH = 4
+            CARDAUTH = 5
+            IDPASSOLDAUTH = 6
             LOCALDEVICE = 7
-            NOAUTH = 8
-            NTLMAUTH = 9
-            CardAuth_TrackAccount = 10
-            DeviceAuth = 11
-            DeviceAuth_BarcodeJobAuth = 12
-            DeviceAuth_UserBarcode = 13
-            UserAuth = 14
-            UserAuthOnly = 15
-            YsAtestaService = 16
+            NTLMAUTH = 8
+            COINBILLAUTH = 10
+            ICCSERVER = 11
+            DCAUTHLINK = 12
+            CardAuth_TrackAccount = 13
+            DeviceAuth = 14
+            DeviceAuth_BarcodeJobAuth = 15
+            DeviceAuth_UserBarcode = 16
+            UserAuth = 17
+            UserAuthOnly = 18
+            YsAtestaService = 19
         End Enum
         Public Enum EAuthModeSimple
             AuthModeNone = 0
@@ -88,16 +88,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             SSO_H = 17
             SSO_M = 18
             EcoPrintAdmin = 19
-            ForcedPrint = 20
             [Off] = 21
             OtherAuth = 22
             Others = 23
             TrackAuth = 24
-            TrackOnly = 25
             UserAuthAndExtServer = 26
-            UserBarcodeAuth = 27
             SECURITY_PRT = 28
             ServerMode = 29
+            UserBarcodeAuth = UserAuthAndTrack
+            TrackOnly = TrackAccount
+            ForcedPrint = TrackPasswordOnly
         End Enum
         Public Enum EAuthModeSimple_ZusBK
             [None] = 0
@@ -155,19 +155,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             DeviceAuth_BarcodeJobAuth = 19
             DeviceAuth_UserBarcode = 20
             ExtServer = 21
-            ForcedPrint = 22
             OtherAuth = 23
             Others = 24
             TrackLDAPAccount = 25
             TrackNameAndExternalServerAuth = 26
-            TrackOnly = 27
             UserAuthLDAPAccount = 28
             UserAuthOnly = 29
-            UserBarcodeAuth = 30
             UserNameAndExternalServerAuth = 31
             ExRICOHSmartCardUnlockService = 32
             IDCardUnlockService = 33
             NoAuth = 34
+            UserBarcodeAuth = UserAuthAndTrack
+            TrackOnly = TrackAccount
+            ForcedPrint = TrackPasswordOnly
         End Enum
     End Class
     <Serializable()> Partial Public Class CCommonMode
@@ -212,9 +212,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property ExecuteCounterClear As String = ""
         Public Property IsDisplayValue As Boolean
-        Public Property IsEntry As Boolean
         Public Property IsExecuteCounterClear As Boolean
-        Public Property IsExist As Boolean
         Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter
         Public Property TrackName As String = ""
         Public Property TrackPassword As String = ""
@@ -268,9 +266,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property ExecuteCounterClear As String = ""
         Public Property IsDisplayValue As Boolean
-        Public Property IsEntry As Boolean
         Public Property IsExecuteCounterClear As Boolean
-        Public Property IsExist As Boolean
         Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection

@@ -185,8 +185,24 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property EnableCommunicationSetting As String = ""
         Public Property EnableScanSetting As String = ""
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
+        ' IsEnableCommunicationSetting is EnableCommunicationSetting ("True"/"False", empty when never set) as a Boolean.
         Public Property IsEnableCommunicationSetting As Boolean
+            Get
+                Return EnableCommunicationSetting <> "" AndAlso Convert.ToBoolean(EnableCommunicationSetting)
+            End Get
+            Set(ByVal value As Boolean)
+                EnableCommunicationSetting = value.ToString()
+            End Set
+        End Property
+        ' IsEnableScanSetting is EnableScanSetting ("True"/"False", empty when never set) as a Boolean.
         Public Property IsEnableScanSetting As Boolean
+            Get
+                Return EnableScanSetting <> "" AndAlso Convert.ToBoolean(EnableScanSetting)
+            End Get
+            Set(ByVal value As Boolean)
+                EnableScanSetting = value.ToString()
+            End Set
+        End Property
         Public Property IsEntry As Boolean
         Public Property IsExist As Boolean
         Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()

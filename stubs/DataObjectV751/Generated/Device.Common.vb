@@ -34,9 +34,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [AddHold] = 7
             [AddNew] = 8
             [Added] = 9
-            [Addition] = 10
+            [Addition] = [Add] ' an empty slot filled (the list's status text reads Addition)
             [Aim] = 11
-            [Already] = 12
+            [Already] = [None] ' a registered entry, unchanged
             [CHANGE] = 13
             [Camouflage] = 14
             [Clear] = 15
@@ -74,7 +74,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [ErrorDuplicate] = 47
             [Error_Duplicate] = 48
             [Errored] = 49
-            [Exist] = 50
+            [Exist] = [Empty] ' the address book's group and title screens name an empty slot Exist
             [Import] = 51
             [Imported] = 52
             [ImportedAdd] = 53
@@ -82,7 +82,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [ImportedModify] = 55
             [Insert] = 56
             [InvalidUpdate] = [OnError] ' error
-            [MODIFY] = 58
+            [MODIFY] = [Edit] ' a registered entry, changed
             [MODIFY_NOTVIEW] = 59
             [ModHold] = 60
             [Modified] = 61
@@ -97,10 +97,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [NOCHANGE] = 70
             [NOTHING] = 71
             [NOT_VIEW] = 72
-            [NeedDeletion] = 73
-            [NeedInitialize] = 74
-            [NeedMatching] = 75
-            [NeedModification] = 76
+            [NeedDeletion] = [DELETED]
+            [NeedInitialize] = [Empty] ' the program-key screen's names: a free key
+            [NeedMatching] = [Entry] ' a registered key, unchanged
+            [NeedModification] = [Edited] ' a registered key, changed
             [NewReserved] = 77
             [NewReservedNoNeedDeletion] = 78
             [New_] = 79
@@ -142,7 +142,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [eOwner] = 115
             [empty_deleted] = 116
             [entry_edited] = 117
-            [entry_empty] = 118
+            [entry_empty] = [NewReserved] ' a key set on a free slot (Utility.CProgramKey counts it as an entry)
             [error_] = 119
             [flgChange] = 120
             [flgDel] = 121

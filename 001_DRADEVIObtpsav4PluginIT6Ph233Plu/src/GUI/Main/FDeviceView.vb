@@ -182,13 +182,18 @@ Namespace GUI.Main
 
         ''' <summary>
         ''' Loads the device (again) and rebuilds the tree and the views on the loaded data.
-        ''' Returns False when the load failed (the load control has shown why).
+        ''' Returns False when the load failed (a device load has shown why; a local file that can't
+        ''' be read - missing, another key - shows the load error here, as 004's window does).
         ''' </summary>
         Public Function LoadDevice(ByVal blnReload As Boolean) As Boolean
             Dim objLoad As New MainControl.CMfpLoadControl(m_TargetDeviceManagementInfo, m_Plugin.DataFolderPath, m_LogFolderPath, m_Plugin.HelpFolderPath, m_Plugin, Me, blnReload)
             prgSequence.Value = 0
             Dim objDevice As DataObjectV751.CDevice = objLoad.LoadDeviceSetting()
             If objDevice Is Nothing Then
+                If m_TargetDeviceManagementInfo.IsLocalFileManagement Then
+                    Dim objMessage As New Library.CMessageBox(m_Plugin.MessageBoxTitle)
+                    objMessage.ShowErrorMsg(Me, "Message_LoadError", m_Plugin.DataFolderPath & m_TargetDeviceManagementInfo.LocalFileName)
+                End If
                 Return False
             End If
             m_TargetDevice = objDevice
@@ -239,6 +244,11 @@ Namespace GUI.Main
             Dim objAdmin As TreeNode = AddNode(Nothing, FunctionTreeNodeType.AdminRootType)
             Dim objFax As TreeNode = AddNode(objAdmin, FunctionTreeNodeType.AdminFaxRootType)
             AddNode(objFax, FunctionTreeNodeType.AdminFaxSendAuthType)
+            AddNode(objFax, FunctionTreeNodeType.AdminFaxMultiLine2Type)
+            Dim objPowerManage As TreeNode = AddNode(objAdmin, FunctionTreeNodeType.AdminPowerManageRootType)
+            AddNode(objPowerManage, FunctionTreeNodeType.AdminSleepSettingType)
+            Dim objNetwork As TreeNode = AddNode(objAdmin, FunctionTreeNodeType.AdminNetworkRootType)
+            AddNode(objNetwork, FunctionTreeNodeType.AdminEMailSmtpType)
             tvwFunction.ExpandAll()
             tvwFunction.EndUpdate()
         End Sub
@@ -332,6 +342,14 @@ Namespace GUI.Main
                     Return New MdiChild.BoxInfo.MfpBoxList(objInfo, objDevice, m_ParameterInfo)
                 Case FunctionTreeNodeType.AdminFaxSendAuthType
                     Return New MdiChild.AdminSetting.Fax.MfpSendAuth(objInfo, objDevice, m_ParameterInfo)
+                Case FunctionTreeNodeType.AdminFaxRootType
+                    Return New MdiChild.AdminSetting.MfpFaxSetting(objInfo, objDevice, m_ParameterInfo)
+                Case FunctionTreeNodeType.AdminFaxMultiLine2Type
+                    Return New MdiChild.AdminSetting.Fax.MfpMultiLineSetting2(objInfo, objDevice, m_ParameterInfo)
+                Case FunctionTreeNodeType.AdminEMailSmtpType
+                    Return New MdiChild.AdminSetting.Network.MfpEmailSmtpSetting(objInfo, objDevice, m_ParameterInfo)
+                Case FunctionTreeNodeType.AdminSleepSettingType
+                    Return New MdiChild.AdminSetting.PowerManage.MfpSleepSetting(objInfo, objDevice, m_ParameterInfo)
             End Select
             Return Nothing
         End Function

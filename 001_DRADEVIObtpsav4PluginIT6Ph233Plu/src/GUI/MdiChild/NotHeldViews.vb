@@ -116,19 +116,6 @@ Namespace GUI.MdiChild.AdminSetting
             End Function
 
         End Class
-        Public Class MfpFaxSetting
-            Inherits GUI.MdiChild.AbstractMfpView
-
-            Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)
-                MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
-            End Sub
-
-            ''' <summary>Nothing of the device is edited on this screen.</summary>
-            Public Function ReviewSubItem() As DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-                Return DataObjectV751.Device.Common.CEnumDefine.EEditFlag.EEditContent
-            End Function
-
-        End Class
         Public Class MfpNetworkInfo
             Inherits GUI.MdiChild.AbstractMfpView
 
@@ -249,19 +236,6 @@ Namespace GUI.MdiChild.AdminSetting
 End Namespace
 
 Namespace GUI.MdiChild.AdminSetting.Fax
-        Public Class MfpMultiLineSetting2
-            Inherits GUI.MdiChild.AbstractMfpView
-
-            Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)
-                MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
-            End Sub
-
-            ''' <summary>Nothing of the device is edited on this screen.</summary>
-            Public Function ReviewSubItem() As DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-                Return DataObjectV751.Device.Common.CEnumDefine.EEditFlag.EEditContent
-            End Function
-
-        End Class
         Public Class MfpMultiLineSetting3
             Inherits GUI.MdiChild.AbstractMfpView
 
@@ -365,19 +339,6 @@ Namespace GUI.MdiChild.AdminSetting.Network
 
         End Class
         Public Class MfpEmailPopSetting
-            Inherits GUI.MdiChild.AbstractMfpView
-
-            Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)
-                MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
-            End Sub
-
-            ''' <summary>Nothing of the device is edited on this screen.</summary>
-            Public Function ReviewSubItem() As DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-                Return DataObjectV751.Device.Common.CEnumDefine.EEditFlag.EEditContent
-            End Function
-
-        End Class
-        Public Class MfpEmailSmtpSetting
             Inherits GUI.MdiChild.AbstractMfpView
 
             Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)
@@ -800,19 +761,6 @@ Namespace GUI.MdiChild.AdminSetting.PowerManage
 
         End Class
         Public Class MfpRunSetting
-            Inherits GUI.MdiChild.AbstractMfpView
-
-            Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)
-                MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
-            End Sub
-
-            ''' <summary>Nothing of the device is edited on this screen.</summary>
-            Public Function ReviewSubItem() As DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-                Return DataObjectV751.Device.Common.CEnumDefine.EEditFlag.EEditContent
-            End Function
-
-        End Class
-        Public Class MfpSleepSetting
             Inherits GUI.MdiChild.AbstractMfpView
 
             Public Sub New(ByVal _DeviceManagementInfo As CDeviceManagementInfo, ByVal _DeviceInfo As DataObjectV751.CDevice, ByVal _ParameterInfo As CParameterInfo)

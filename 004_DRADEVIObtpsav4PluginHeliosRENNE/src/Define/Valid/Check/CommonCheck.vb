@@ -19,6 +19,8 @@ Namespace Define.Valid.Check
         Public Shared ErrorArrayPoint As Integer
         ''' <summary>Characters of the value that the pattern did not allow (filled by setPatternUnMatch).</summary>
         Public Shared ErrorFormatPatternValue As String = ""
+        ''' <summary>The definition item the last chkDefineItem found broken (Nothing when it passed); setErrorItem hands it on.</summary>
+        Public Shared FailedDefineItem As CDefineItem
 
         Public Shared ErrorItem_ABBR As Fixed.ABBR
         Public Shared ErrorItem_ADMIN_NETWORK_IPFILTERING_ADDRESSRANGE_SETTING As Fixed.ADDRESSRANGE
@@ -47,6 +49,12 @@ Namespace Define.Valid.Check
         ''' ItemCheck off passes, and an empty value that is not required passes the other rules.
         ''' </summary>
         Public Shared Function chkDefineItem(ByVal strValue As String, ByVal objDefineItem As CDefineItem) As Boolean
+            Dim blnResult As Boolean = chkItemRules(strValue, objDefineItem)
+            FailedDefineItem = If(blnResult, Nothing, objDefineItem)
+            Return blnResult
+        End Function
+
+        Private Shared Function chkItemRules(ByVal strValue As String, ByVal objDefineItem As CDefineItem) As Boolean
             ErrorFormatPatternValue = ""
             If objDefineItem Is Nothing OrElse objDefineItem.ItemCheck = False Then
                 Return True
@@ -168,6 +176,8 @@ Namespace Define.Valid.Check
             objErrorListItem.ErrorStatus = ErrorStatus
             objErrorListItem.ErrorArrayPoint = ErrorArrayPoint
             objErrorListItem.ErrorFormatPatternValue = ErrorFormatPatternValue
+            objErrorListItem.DefineItem = FailedDefineItem
+            FailedDefineItem = Nothing
             Dim strArea As String = objItem.GetType().Name
             If [Enum].IsDefined(GetType(Fixed.CATEGORY), strArea) Then
                 objErrorListItem.ErrorCatecory = CType([Enum].Parse(GetType(Fixed.CATEGORY), strArea), Fixed.CATEGORY)

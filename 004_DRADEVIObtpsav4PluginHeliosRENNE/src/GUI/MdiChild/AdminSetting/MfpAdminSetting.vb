@@ -97,9 +97,9 @@ Namespace GUI.MdiChild.AdminSetting
             ctlAdminName.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Admin.Name)
             ctlAdminPhone.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Admin.InternalTelephone)
             ctlAdminEmail.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Admin.Address)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlDeviceName.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlSerialNumber.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlLocation.DataChanged, AddressOf Editor_DataChanged

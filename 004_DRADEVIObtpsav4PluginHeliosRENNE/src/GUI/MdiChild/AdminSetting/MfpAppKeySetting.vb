@@ -83,9 +83,9 @@ Namespace GUI.MdiChild.AdminSetting
             ctlAppKey2.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key2, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId2)
             ctlAppKey3.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key3, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId3)
             ctlAppKey4.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key4, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId4)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlAppKey1.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlAppKey2.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlAppKey3.DataChanged, AddressOf Editor_DataChanged

@@ -76,9 +76,9 @@ Namespace GUI.MdiChild.AdminSetting
             ctlBoxScanToUsb.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.IsScanToUsb)
             ctlUsbPrint.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.IsUsbPrint)
             ctlUsbToBox.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList.IsUsbToBox)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlBoxScanToUsb.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlUsbPrint.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlUsbToBox.DataChanged, AddressOf Editor_DataChanged

@@ -62,9 +62,9 @@ Namespace GUI.MdiChild.AdminSetting
         ''' <summary>The device's values into the editors, then the list; changes are handled only after.</summary>
         Private Sub ObjectToGUI()
             ctlNetworkFax.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.NetworkFaxPermanentInf.NetworkFaxSetting.TypeInfo)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlNetworkFax.DataChanged, AddressOf Editor_DataChanged
         End Sub
 

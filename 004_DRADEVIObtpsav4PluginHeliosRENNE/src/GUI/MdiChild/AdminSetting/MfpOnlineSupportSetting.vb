@@ -97,9 +97,9 @@ Namespace GUI.MdiChild.AdminSetting
             ctlCorpURL.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact.CorpUrl)
             ctlSupplyInfo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact.SupplyInfo)
             ctlOnlineURL.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact.OnlineHelpUrl)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlSiteName.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlSiteInfo.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlProductURL.DataChanged, AddressOf Editor_DataChanged

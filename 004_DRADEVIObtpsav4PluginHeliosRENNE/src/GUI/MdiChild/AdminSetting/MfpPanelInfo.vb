@@ -53,9 +53,9 @@ Namespace GUI.MdiChild.AdminSetting
 
         ''' <summary>The device's values into the editors, then the list; changes are handled only after.</summary>
         Private Sub ObjectToGUI()
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
         End Sub
 
         Private Sub InitForm()

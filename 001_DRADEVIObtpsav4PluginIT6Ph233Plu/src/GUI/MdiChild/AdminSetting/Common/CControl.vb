@@ -8,7 +8,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
     ''' (the screen's GUIToObject), shown in its row, and rolled up into the function tree. A row
     ''' whose value differs from the loaded one is shown in bold; the screen then reviews as edited.
     ''' </summary>
-    Public Class CControl
+    Partial Public Class CControl
 
         Private myForm As System.Windows.Forms.Form
         Private myOriginalDeviceAdminSetting As DataObjectV751.Device.CDeviceAdminSetting
@@ -28,10 +28,11 @@ Namespace GUI.MdiChild.AdminSetting.Common
             myLineIndex = intLineIndex
         End Sub
 
-        ''' <summary>Remembers the screen's tree node; the user controls start hidden.</summary>
+        ''' <summary>Remembers the screen's tree node; the screen's process class (if any) sets up its editors, which start hidden.</summary>
         Public Sub InitControl(ByVal enmNodeType As CIT6Ph233PluginTypes.FunctionTreeNodeType, ByVal objParameterInfo As CParameterInfo, ByVal objDevice As DataObjectV751.CDevice)
             myNodeType = enmNodeType
             myParameterInfo = objParameterInfo
+            InvokeProcess("InitControl", Nothing, CType(0, CConst.TypeAdminSetting), objDevice, Nothing)
         End Sub
 
         ''' <summary>Two columns, setting and value, intTitleWidth characters wide for the title.</summary>
@@ -72,6 +73,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
         End Sub
 
         Public Sub VisibleTargetPanel(ByVal enmType As CConst.TypeAdminSetting)
+            If InvokeProcess("VisibleTargetPanel", Nothing, enmType, Nothing, Nothing) Then Return
             Dim objControl As Control = GetControl(enmType)
             If objControl IsNot Nothing Then
                 objControl.Visible = True
@@ -84,7 +86,9 @@ Namespace GUI.MdiChild.AdminSetting.Common
         ''' </summary>
         Public Sub DataChengedProcess(ByVal enmType As CConst.TypeAdminSetting, ByVal objParameterInfo As CParameterInfo, ByVal objDevice As DataObjectV751.CDevice)
             Dim objForm As Object = myForm
-            objForm.GUIToObject(objDevice.DeviceData.DeviceAdminSetting)
+            If Not InvokeProcess("GUIToObject", objDevice.DeviceData.DeviceAdminSetting, enmType, objDevice, Nothing) Then
+                objForm.GUIToObject(objDevice.DeviceData.DeviceAdminSetting)
+            End If
             Dim intIndex As Integer = myTypes.IndexOf(enmType)
             If intIndex >= 0 Then
                 Dim objItem As ListViewItem = myListView.Items(intIndex)
@@ -106,6 +110,8 @@ Namespace GUI.MdiChild.AdminSetting.Common
         End Function
 
         Private Function GetControl(ByVal enmType As CConst.TypeAdminSetting) As Control
+            Dim objResult As Object = Nothing
+            If InvokeProcess("GetControl", Nothing, enmType, Nothing, objResult) AndAlso objResult IsNot Nothing Then Return CType(objResult, Control)
             Dim aryFound() As Control = myForm.Controls.Find(enmType.ToString(), True)
             If aryFound.Length = 0 Then
                 Return Nothing
@@ -115,6 +121,8 @@ Namespace GUI.MdiChild.AdminSetting.Common
 
         ''' <summary>The control's GetText (its value as shown in the list).</summary>
         Private Function GetDisplayText(ByVal enmType As CConst.TypeAdminSetting) As String
+            Dim objResult As Object = Nothing
+            If InvokeProcess("GetDisplayValue", Nothing, enmType, Nothing, objResult) Then Return Convert.ToString(objResult)
             Dim objControl As Object = GetControl(enmType)
             If objControl Is Nothing Then
                 Return ""
@@ -124,6 +132,8 @@ Namespace GUI.MdiChild.AdminSetting.Common
 
         ''' <summary>The control's GetValue (its value as compared).</summary>
         Private Function GetValueText(ByVal enmType As CConst.TypeAdminSetting) As String
+            Dim objResult As Object = Nothing
+            If InvokeProcess("GetDisplayData", Nothing, enmType, Nothing, objResult) Then Return Convert.ToString(objResult)
             Dim objControl As Object = GetControl(enmType)
             If objControl Is Nothing Then
                 Return ""
@@ -146,7 +156,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 Case CConst.TypeAdminSetting.ctlDialType2nd, CConst.TypeAdminSetting.ctlFaxIDMulti2, CConst.TypeAdminSetting.ctlFaxIdName2, CConst.TypeAdminSetting.ctlLine2Setting, CConst.TypeAdminSetting.ctlNumberOfReceive2nd, CConst.TypeAdminSetting.ctlPausetime2nd, CConst.TypeAdminSetting.ctlRingPattern2nd, CConst.TypeAdminSetting.ctlSoundEnable2nd, CConst.TypeAdminSetting.ctlTimeOfReceive2nd
                     Return CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminFaxMultiLine2Type
                 Case CConst.TypeAdminSetting.ctlMailSendAdminAuthSystemSetting, CConst.TypeAdminSetting.ctlMailSendAuthSetting, CConst.TypeAdminSetting.ctlMailSendBinaryDivision, CConst.TypeAdminSetting.ctlMailSendCN, CConst.TypeAdminSetting.ctlMailSendChain, CConst.TypeAdminSetting.ctlMailSendCheckCertificate, CConst.TypeAdminSetting.ctlMailSendEnable, CConst.TypeAdminSetting.ctlMailSendExpirationDate, CConst.TypeAdminSetting.ctlMailSendFrom, CConst.TypeAdminSetting.ctlMailSendKeyDirections, CConst.TypeAdminSetting.ctlMailSendLapseConfirmation, CConst.TypeAdminSetting.ctlMailSendPortNo, CConst.TypeAdminSetting.ctlMailSendScanSending, CConst.TypeAdminSetting.ctlMailSendServerAddress, CConst.TypeAdminSetting.ctlMailSendServerLimit, CConst.TypeAdminSetting.ctlMailSendSslTslPortNo, CConst.TypeAdminSetting.ctlMailSendStatusNotify, CConst.TypeAdminSetting.ctlMailSendTimeOut, CConst.TypeAdminSetting.ctlMailSendTotalCounterNotify, CConst.TypeAdminSetting.ctlMailSendUserEncryption, CConst.TypeAdminSetting.ctlSMTPServerLoadReductionSetting
-                    Return CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType
+                    Return CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType
                 Case Else
                     Return CIT6Ph233PluginTypes.FunctionTreeNodeType.AdminRootType
             End Select

@@ -57,6 +57,9 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 
         ''' <summary>The value as shown in the setting list (the function's on/off text).</summary>
         Public Function GetText() As String
+            If myOnMessage IsNot Nothing Then
+                Return If(GetData(), myOnMessage, myOffMessage)
+            End If
             Return Library.CResource.GetResource(If(GetData(), "Function_On", "Function_Off"), "", If(GetData(), "On", "Off"))
         End Function
 

@@ -116,7 +116,8 @@ Namespace GUI.MdiChild.AdminSetting.Common
             End If
             If myIsGroupList OrElse myListView Is Nothing Then Return
 
-            Dim objItem As New ListViewItem()
+            ' The row's Tag is its editor's name (the type's name), by which screens find the row.
+            Dim objItem As New ListViewItem() With {.Tag = enmType.ToString()}
             If myTitleColumn = 1 Then
                 objItem.Text = If(strCategory Is Nothing, "", Library.CResource.GetResource(strCategory, "", ""))
                 objItem.SubItems.Add(Library.CResource.GetResource(strResource, "", ""))
@@ -149,9 +150,9 @@ Namespace GUI.MdiChild.AdminSetting.Common
 
 #Region "変更"
         ''' <summary>
-        ''' A setting changed: the screen's values go into the device data, the node is validated
-        ''' (its errors replace the admin error list), the rows show the new values and the tree is
-        ''' updated.
+        ''' A setting changed: the screen's values go into the device data, all admin settings are
+        ''' validated (AllValidator clears the admin error list, so it is asked for AdminAll as the
+        ''' application screens do), the rows show the new values and the tree is updated.
         ''' </summary>
         Public Sub DataChengedProcess(ByVal enmType As CConst.TypeAdminSetting, ByVal objParameterInfo As CParameterInfo, ByVal objDevice As DataObjectV719.CDevice)
             If objDevice Is Nothing Then Return
@@ -160,7 +161,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
             If Not CallProcess("GUIToObject", objSetting, enmType, objDevice) Then
                 CallByName(myForm, "GUIToObject", CallType.Method, objSetting)
             End If
-            Utility.CAdmin.AllValidator(objSetting, objParameterInfo, myNodeType, objDevice)
+            Utility.CAdmin.AllValidator(objSetting, objParameterInfo, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminAll, objDevice)
             myParameterInfo = objParameterInfo
             For intIndex As Integer = 0 To myTypes.Count - 1
                 RefreshRow(intIndex)

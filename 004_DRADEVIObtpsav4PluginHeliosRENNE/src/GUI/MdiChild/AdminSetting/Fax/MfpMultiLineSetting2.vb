@@ -118,9 +118,9 @@ Namespace GUI.MdiChild.AdminSetting.Fax
             ctlFaxIDMulti2.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.MultiLinesFaxID)
             ctlRingPattern2nd.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.CircuitParameter.RingPattern)
             ctlPausetime2nd.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.CircuitParameter.Pausetime)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlLine2Setting.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlFaxIdName2.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlDialType2nd.DataChanged, AddressOf Editor_DataChanged

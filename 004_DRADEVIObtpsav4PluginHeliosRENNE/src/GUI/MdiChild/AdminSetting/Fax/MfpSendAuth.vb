@@ -76,9 +76,9 @@ Namespace GUI.MdiChild.AdminSetting.Fax
             ctlAdminSendAuthPassword.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsDisplayDestinationCheck, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.SendAuthPassword.IsEnable)
             ctlInputTwiceSend.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsInputTwiceSend)
             ctlInputTwiceRegistration.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FunctionInfo.IsInputTwiceRegistration)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlAdminSendAuthPassword.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlInputTwiceSend.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlInputTwiceRegistration.DataChanged, AddressOf Editor_DataChanged

@@ -136,9 +136,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             With m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.AndroidPanel.AddressLink
                 ctlAddressLinkNfcRestriction.SetData(LinkValue(.IsConnectionlimit, .IsNfc, .IsBluetoothLe))
             End With
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlDisplayMethod.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlConnectionTimeout.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlAllowConnection.DataChanged, AddressOf Editor_DataChanged

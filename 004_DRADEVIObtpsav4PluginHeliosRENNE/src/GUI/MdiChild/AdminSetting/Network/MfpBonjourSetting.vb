@@ -76,9 +76,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlBonjourEnable.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Bonjour.IsEnable)
             ctlBonjourName.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Bonjour.BonjourName)
             ctlWideAreaBonjourSetting.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Bonjour.IsWideAreaBonjourSetting)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlBonjourEnable.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlBonjourName.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlWideAreaBonjourSetting.DataChanged, AddressOf Editor_DataChanged

@@ -62,9 +62,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <summary>The device's values into the editors, then the list; changes are handled only after.</summary>
         Private Sub ObjectToGUI()
             ctlDistributedScanSettingEnable.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DistributedScanSetting.IsEnable)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             SetControlEnable()
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlDistributedScanSettingEnable.DataChanged, AddressOf Editor_DataChanged
         End Sub
 

@@ -62,9 +62,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <summary>The device's values into the editors, then the list; changes are handled only after.</summary>
         Private Sub ObjectToGUI()
             ctlDpwsExtensionEnable.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.IsEnable)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             SetControlEnable()
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlDpwsExtensionEnable.DataChanged, AddressOf Editor_DataChanged
         End Sub
 

@@ -118,9 +118,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlAdminFtpPrintPassword.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ftpd.PrintPassword)
             ctlPortCommandSecurity.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ftpd.IsPortCommandSecurity)
             ctlCommandProhibition.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ftpd.CommandProhibition)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlProxyServerAddress.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlProxyPortNo.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlFtpSending.DataChanged, AddressOf Editor_DataChanged

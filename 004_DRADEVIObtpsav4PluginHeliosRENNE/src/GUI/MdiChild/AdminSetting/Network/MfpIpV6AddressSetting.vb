@@ -90,9 +90,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlIpv6PrefixLength.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.PrefixLength)
             ctlIpv6LinkLocalAddress.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.LinkLocalAddress)
             ctlIpv6GatewayAddress.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.GatewayAddress)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlIpv6Auto.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlIpv6GlobalAddress.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlIpv6PrefixLength.DataChanged, AddressOf Editor_DataChanged

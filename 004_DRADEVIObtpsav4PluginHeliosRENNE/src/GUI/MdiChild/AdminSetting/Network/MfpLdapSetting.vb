@@ -76,9 +76,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlLdapEnable.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsEnable)
             ctlLdapDefaultServer.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.DefaultServer)
             ctlLdapDefaultDisplay.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsDefaultDispEmail)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlLdapEnable.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlLdapDefaultServer.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlLdapDefaultDisplay.DataChanged, AddressOf Editor_DataChanged

@@ -90,9 +90,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlPrintServicePlaceName.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.PrintService.PlaceName)
             ctlPrintServicePrinterInfo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.PrintService.PrinterInfo)
             ctlPrintServiceWsdPrint.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.PrintService.IsWsdPrint)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlPrintServiceEnable.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlPrintServicePrinterName.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlPrintServicePlaceName.DataChanged, AddressOf Editor_DataChanged

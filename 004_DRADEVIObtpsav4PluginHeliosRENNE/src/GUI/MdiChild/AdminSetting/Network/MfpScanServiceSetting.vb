@@ -90,9 +90,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlScanServicePlaceName.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.ScanService.PlaceName)
             ctlScanServiceScannerInfo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.ScanService.ScannerInfo)
             ctlScanServiceTimeOut.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.ScanService.TimeOut)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlScanServiceEnable.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlScanServiceScannerName.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlScanServicePlaceName.DataChanged, AddressOf Editor_DataChanged

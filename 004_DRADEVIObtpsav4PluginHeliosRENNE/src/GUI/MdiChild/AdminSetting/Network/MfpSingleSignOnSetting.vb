@@ -64,9 +64,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             For Each objContext As DataObjectV719.Device.AdminSetting.Network.Parameter.CSecurityContext In m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.SingleSignOnService.SecurityContextList
                 If objContext.ServiceID = "Printer" Then ctlSingleSignOnLifeTime.SetData(Convert.ToString(objContext.LifeTime))
             Next
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlSingleSignOnLifeTime.DataChanged, AddressOf Editor_DataChanged
         End Sub
 

@@ -90,9 +90,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlTcpSocketUserSslTsl.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpSocket.IsUserSslTsl)
             ctlTcpSocketSslPortNo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpSocket.SslPortNo)
             ctlTcpSocketAsciiMode.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpSocket.IsAsciiMode, m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.TcpSocket.AsciiModePortNo)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlTcpSocketEnable.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlTcpSocketPortNo.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlTcpSocketUserSslTsl.DataChanged, AddressOf Editor_DataChanged

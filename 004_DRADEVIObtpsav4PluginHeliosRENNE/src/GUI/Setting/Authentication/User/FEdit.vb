@@ -33,6 +33,7 @@ Namespace GUI.Setting.Authentication.User
         Friend cmbCopyCustomPattern As ComboBox
         Friend WithEvents chkScanCustomPatternEnable As CheckBox
         Friend cmbScanCustomPattern As ComboBox
+        Friend pnlContent As Panel
         Friend pnlButtons As Panel
         Friend WithEvents btnOK As Button
         Friend WithEvents btnCancel As Button
@@ -86,17 +87,17 @@ Namespace GUI.Setting.Authentication.User
             Me.chkAccountStop_Acs = New CheckBox With {.Name = "chkAccountStop_Acs", .Text = ResourceText("chkAccountStop_Acs")}
             Me.chkAccountStop_Acs.SetBounds(12, 150, 448, 24)
             Me.ctlLimit = New UserControl.UCtlLimitSettingAll With {.Name = "ctlLimit"}
-            Me.ctlLimit.Location = New Drawing.Point(12, 180)
+            Me.ctlLimit.Location = New Drawing.Point(12, 356)
             Me.ctlEmpowermentAuthority = New GUI.MdiChild.AuthSetting.UserControl.UCtlEmpowermentAuthority With {.Name = "ctlEmpowermentAuthority"}
-            Me.ctlEmpowermentAuthority.Location = New Drawing.Point(12, 410)
+            Me.ctlEmpowermentAuthority.Location = New Drawing.Point(12, 490)
             Me.chkCopyCustomPatternEnable = New CheckBox With {.Name = "chkCopyCustomPatternEnable", .Text = ResourceText("tbFuncLimit.tabCustomPattern.grpCustomPattern.chkCopyCustomPatternEnable")}
             Me.cmbCopyCustomPattern = New ComboBox With {.Name = "cmbCopyCustomPattern", .DropDownStyle = ComboBoxStyle.DropDownList}
             Me.chkScanCustomPatternEnable = New CheckBox With {.Name = "chkScanCustomPatternEnable", .Text = ResourceText("tbFuncLimit.tabCustomPattern.grpScanCustomPattern.chkScanCustomPatternEnable")}
             Me.cmbScanCustomPattern = New ComboBox With {.Name = "cmbScanCustomPattern", .DropDownStyle = ComboBoxStyle.DropDownList}
-            Me.chkCopyCustomPatternEnable.SetBounds(520, 410, 260, 22)
-            Me.cmbCopyCustomPattern.SetBounds(540, 434, 240, 20)
-            Me.chkScanCustomPatternEnable.SetBounds(520, 462, 260, 22)
-            Me.cmbScanCustomPattern.SetBounds(540, 486, 240, 20)
+            Me.chkCopyCustomPatternEnable.SetBounds(520, 490, 260, 22)
+            Me.cmbCopyCustomPattern.SetBounds(540, 514, 240, 20)
+            Me.chkScanCustomPatternEnable.SetBounds(520, 542, 260, 22)
+            Me.cmbScanCustomPattern.SetBounds(540, 566, 240, 20)
             Me.grpFunctionLimit = New GroupBox With {.Name = "grpFunctionLimit", .Text = CResource.GetResource("ListColumn_FunctionLimit")}
             AddFunctionCheck("ListColumn_ColorEnabled", Function(o) o.ColorPrint.IsPrint, Sub(o, v) o.ColorPrint.IsPrint = v, Function(st) st.ColorEnabledCheck)
             AddFunctionCheck("ListColumn_BwEnabled", Function(o) o.BwPrint.IsPrint, Sub(o, v) o.BwPrint.IsPrint = v, Function(st) st.BwEnabledCheck)
@@ -113,17 +114,18 @@ Namespace GUI.Setting.Authentication.User
             AddFunctionCheck("ListColumn_EnableUSBtoBox", Function(o) o.FunctionLimit.IsEnableUsbRead, Sub(o, v) o.FunctionLimit.IsEnableUsbRead = v, Function(st) st.EnableUsbRead)
             AddFunctionCheck("ListColumn_EnableAuthDevice", Function(o) o.FunctionLimit.IsEnableAuthDevice, Sub(o, v) o.FunctionLimit.IsEnableAuthDevice = v, Function(st) st.EnableAuthDevice)
             Me.pnlButtons = New Panel With {.Name = "pnlButtons", .Dock = DockStyle.Bottom, .Height = 40}
-            Me.btnOK = New Button With {.Name = "btnOK"}
-            Me.btnCancel = New Button With {.Name = "btnCancel", .DialogResult = DialogResult.Cancel}
+            Me.btnOK = New Button With {.Name = "btnOK", .Text = "OK"}
+            Me.btnCancel = New Button With {.Name = "btnCancel", .Text = "Cancel", .DialogResult = DialogResult.Cancel}
             Me.btnOK.SetBounds(376, 8, 100, 26)
             Me.btnCancel.SetBounds(484, 8, 100, 26)
             Me.ToolTip1 = New ToolTip
             Me.pnlButtons.Controls.AddRange(New Control() {Me.btnOK, Me.btnCancel})
-            Me.Controls.AddRange(New Control() {Me.lblUserName_Acs, Me.txtUserName, Me.lblPassword_Acs, Me.txtPassword, Me.lblMailAddress_Acs, Me.txtMailAddress, _
+            Me.pnlContent = New Panel With {.Name = "pnlContent", .Dock = DockStyle.Fill, .AutoScroll = True}
+            Me.pnlContent.Controls.AddRange(New Control() {Me.lblUserName_Acs, Me.txtUserName, Me.lblPassword_Acs, Me.txtPassword, Me.lblMailAddress_Acs, Me.txtMailAddress, _
                                                 Me.lblPINCode_Acs, Me.txtPINCode, Me.lblTrack_Acs, Me.cmbTrack, Me.chkAccountStop_Acs, Me.ctlLimit, Me.grpFunctionLimit, Me.ctlEmpowermentAuthority, _
-                                                Me.chkCopyCustomPatternEnable, Me.cmbCopyCustomPattern, Me.chkScanCustomPatternEnable, Me.cmbScanCustomPattern, Me.pnlButtons})
-            ' The admin rights sit below the limits; the form scrolls when it is smaller.
-            Me.AutoScroll = True
+                                                Me.chkCopyCustomPatternEnable, Me.cmbCopyCustomPattern, Me.chkScanCustomPatternEnable, Me.cmbScanCustomPattern})
+            ' The admin rights sit below the limits; the fields scroll above the buttons when the form is smaller.
+            Me.Controls.AddRange(New Control() {Me.pnlContent, Me.pnlButtons})
             Me.Name = "FEdit"
             Library.CFormUtility.SetFormStyle(Me, Library.CFormUtility.FormSizeType.Size_800_600, Me.btnOK, Me.btnCancel, Nothing, Me.ToolTip1, Nothing, objParameterInfo.HelpFolderPath, True)
             Me.Text = ResourceText("")

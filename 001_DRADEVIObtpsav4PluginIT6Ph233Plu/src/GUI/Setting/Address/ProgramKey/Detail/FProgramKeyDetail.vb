@@ -36,8 +36,8 @@ Namespace GUI.Setting.Address.ProgramKey.Detail
             myDeviceInfo = objDeviceInfo
             pnlMain = New TableLayoutPanel With {.Name = "pnlMain", .Dock = DockStyle.Fill, .ColumnCount = 2, .Padding = New Padding(12)}
             pnlFooter = New Panel With {.Name = "pnlFooter", .Dock = DockStyle.Bottom, .Height = 40}
-            btnOK = New Button With {.Name = "btnOK"}
-            btnCancel = New Button With {.Name = "btnCancel", .DialogResult = DialogResult.Cancel}
+            btnOK = New Button With {.Name = "btnOK", .Text = "OK"}
+            btnCancel = New Button With {.Name = "btnCancel", .Text = "Cancel", .DialogResult = DialogResult.Cancel}
             ToolTip1 = New ToolTip
             btnOK.SetBounds(348, 8, 108, 26)
             btnCancel.SetBounds(464, 8, 108, 26)
@@ -125,6 +125,8 @@ Namespace GUI.Setting.Address.ProgramKey.Detail
                 Case "FileFormat" : objProgramKey.ScanConfiguration.FileFormat = strValue
                 Case Else : objProgramKey.JobCommonConfiguration.ColorInfo.Mode = strValue
             End Select
+            ' Set on this dialog's OK: the key has its own scan settings (the edit dialog shows "On").
+            objProgramKey.EnableScanSetting = Boolean.TrueString
         End Sub
     End Class
 
@@ -157,6 +159,7 @@ Namespace GUI.Setting.Address.ProgramKey.Detail
             Else
                 objProgramKey.FaxConfiguration.FaxCommonMode.IsOverseas = strValue
             End If
+            objProgramKey.EnableCommunicationSetting = Boolean.TrueString
         End Sub
     End Class
 End Namespace

@@ -42,6 +42,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
         ''' first word and the item's last part; else the first holding the category's first word.
         ''' </summary>
         Private Shared Function ToAdminType(ByVal objErrorListItem As Define.ErrorListItem) As CConst.TypeAdminSetting
+            Dim objEditor As Object = FindEditor(objErrorListItem.DefineItem)
+            If objEditor IsNot Nothing Then Return CType(objEditor, CConst.TypeAdminSetting)
             Dim strCategory As String = objErrorListItem.ErrorCatecory.ToString()
             Dim strArea As String = ToPascal(strCategory)
             Dim strAreaFirst As String = ToPascal(strCategory.Split("_"c)(0))
@@ -79,6 +81,44 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
                 End If
             Next
             Return CType(0, CConst.TypeAdminSetting)
+        End Function
+
+        ''' <summary>Definition item -> the control type whose editor the process classes' GetDefineItem gives it (Nothing: none).</summary>
+        Private Shared myEditors As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Define.Objects.Defines.Parameter.CDefineItem, Object)
+
+        ''' <summary>
+        ''' The control type that edits the definition item a failed check names: the process classes
+        ''' (Common.Process) hand each editor its item through GetDefineItem, which is asked for every
+        ''' control type once the item is unknown (the definitions are loaded anew by Validater.Init).
+        ''' </summary>
+        Private Shared Function FindEditor(ByVal objDefineItem As Define.Objects.Defines.Parameter.CDefineItem) As Object
+            If objDefineItem Is Nothing Then Return Nothing
+            Dim objFound As Object = Nothing
+            If myEditors.TryGetValue(objDefineItem, objFound) Then Return objFound
+            Dim strNamespace As String = GetType(Process.CAdminSetting).Namespace
+            For Each objType As Type In GetType(Process.CAdminSetting).Assembly.GetTypes()
+                If objType.Namespace Is Nothing OrElse Not objType.Namespace.StartsWith(strNamespace) Then Continue For
+                For Each objMethod As Reflection.MethodInfo In objType.GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                    Dim aryParameter() As Reflection.ParameterInfo = objMethod.GetParameters()
+                    If objMethod.Name <> "GetDefineItem" OrElse aryParameter.Length = 0 OrElse aryParameter(0).ParameterType IsNot GetType(CConst.TypeAdminSetting) Then Continue For
+                    Dim aryArgument(aryParameter.Length - 1) As Object
+                    For intIndex As Integer = 1 To aryParameter.Length - 1
+                        If aryParameter(intIndex).IsOptional Then aryArgument(intIndex) = aryParameter(intIndex).DefaultValue
+                    Next
+                    For Each enmType As CConst.TypeAdminSetting In [Enum].GetValues(GetType(CConst.TypeAdminSetting))
+                        aryArgument(0) = enmType
+                        Dim objItem As Define.Objects.Defines.Parameter.CDefineItem = Nothing
+                        Try
+                            objItem = TryCast(objMethod.Invoke(Nothing, aryArgument), Define.Objects.Defines.Parameter.CDefineItem)
+                        Catch ex As Reflection.TargetInvocationException
+                        End Try
+                        Dim objKnown As Object = Nothing
+                        If objItem IsNot Nothing AndAlso Not myEditors.TryGetValue(objItem, objKnown) Then myEditors.Add(objItem, enmType)
+                    Next
+                Next
+            Next
+            If Not myEditors.TryGetValue(objDefineItem, objFound) Then myEditors.Add(objDefineItem, Nothing)
+            Return objFound
         End Function
 
         ''' <summary>TCP_SOCKET gives TcpSocket.</summary>

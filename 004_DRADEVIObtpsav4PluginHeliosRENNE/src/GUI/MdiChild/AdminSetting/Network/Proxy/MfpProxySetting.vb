@@ -85,9 +85,9 @@ Namespace GUI.MdiChild.AdminSetting.Network.Proxy
             ctlAddress.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Address)
             ctlPortNo.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).PortNo)
             ctlDirectory.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Item(myIndex).Directory)
+            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
-            AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             AddHandler ctlEnableSsl.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlAddress.DataChanged, AddressOf Editor_DataChanged
             AddHandler ctlPortNo.DataChanged, AddressOf Editor_DataChanged

@@ -1,0 +1,106 @@
+' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719: what an entry's
+' EditFlag says about it. Address book entries (CAbbr), groups (CGroupAbbr) and program keys
+' (CProgramKey) are a device's fixed slots: IsEntry when the slot holds an entry, IsExist when it
+' holds one, in error or not (the flags of each list in CDataObjectUtil; e.g. an address book slot
+' holds an entry when flagged Entry = EF_Added, Edited = EF_Updated or Registered = EF_NoChanged, one
+' in error when EntryError = EF_Incomplete; Empty and Deleted slots hold none). Users and departments
+' (tracks) are entries of a list: each is there until flagged deleted, and is an entry while it is
+' not in error. The time of day's number forms are its text (0 while it holds none).
+Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
+
+    Partial Public Class CAbbr
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.AbbrEntryFlags)
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry OrElse CDataObjectUtil.HasFlag(Me, CDataObjectUtil.AbbrErrorFlags)
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class CGroupAbbr
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.GroupEntryFlags)
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry OrElse CDataObjectUtil.HasFlag(Me, CDataObjectUtil.GroupErrorFlags)
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class CProgramKey
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.ProgramKeyEntryFlags)
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry OrElse CDataObjectUtil.HasFlag(Me, CDataObjectUtil.ProgramKeyErrorFlags)
+            End Get
+        End Property
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
+
+    Partial Public Class CUserInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.IsListEntry(Me)
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return Not CDataObjectUtil.HasFlag(Me, CDataObjectUtil.DeletedFlags)
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class CTrackInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.IsListEntry(Me)
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return Not CDataObjectUtil.HasFlag(Me, CDataObjectUtil.DeletedFlags)
+            End Get
+        End Property
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
+
+    Partial Public Class CCommonTimeAccessValue
+        Public Property HourValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Hour, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                Hour = value.ToString()
+            End Set
+        End Property
+        Public Property MinuteValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Minute, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                Minute = value.ToString()
+            End Set
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,71 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
+Imports Xunit
+Imports Dev = DRADEVIO.bt.psa.v4.DataObjectV751
+
+''' <summary>
+''' An admin screen driven by its process class (Common.Process.CSleepSetting): the sleep screen the
+''' tree opens shows the device's power-save key through the process class, a choice made on it goes
+''' into the device data, is written, and is there again after a new start.
+''' </summary>
+<Collection("StandInDeviceFolder")>
+Public Class AdminProcessTest
+
+    Private Const OID As String = "1.3.6.1.4.1.18334.1.1.1.2.1.233.1"
+    Private Const HOST As String = "10.0.0.41"
+
+    Private Shared Function NewWindow(ByVal strLogFolder As String) As Main.FDeviceView
+        Dim objPlugin As New CIT6Ph233Plugin
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = strLogFolder
+        objPlugin.CryptoKey = "admin-process-key"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = HOST, .SysObjectId = OID, .RegisterName = "Test"}
+        objInfo.AdminInfo.Password = "admin"
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Return CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+    End Function
+
+    Private Shared Function FindControl(Of T As Control)(ByVal objParent As Control, ByVal strName As String) As T
+        Return CType(objParent.Controls.Find(strName, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub SleepScreenShowsWritesAndKeepsThePowerSaveKey()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-sleep-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load(HOST)
+            objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.SavePowerKey = "LowPower"
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save(HOST, objDevice)
+
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AdminSleepSettingType)
+                Dim objList As ListView = FindControl(Of ListView)(objView, "lstSetting")
+                ' The first row is the power-save key, its value the text of the device's choice.
+                Assert.Equal(Library.CResource.GetResource("SavePowerKey_LowPower", "", "Low power"), objList.Items(0).SubItems(1).Text)
+
+                FindControl(Of ComboBox)(FindControl(Of Control)(objView, "ctlSavePowerKey"), "cmbData").SelectedValue = "SleepMode"
+                Assert.Equal("SleepMode", objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.SavePowerKey)
+                Assert.Equal(Library.CResource.GetResource("SavePowerKey_SleepMode", "", "Sleep mode"), objList.Items(0).SubItems(1).Text)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AdminSleepSettingType)
+                Assert.Equal("SleepMode", FindControl(Of ComboBox)(FindControl(Of Control)(objView, "ctlSavePowerKey"), "cmbData").SelectedValue)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,142 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
+Imports Xunit
+Imports Dev = DRADEVIO.bt.psa.v4.DataObjectV751
+Imports EEditFlag = DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+
+''' <summary>
+''' The window's screens as a user reaches them from the tree on a device of the stand-in SDK: the
+''' counter and box lists show what the device holds; a group added on the address-book screen is
+''' written and found again after a new start; a local file that can't be read is refused.
+''' </summary>
+<Collection("StandInDeviceFolder")>
+Public Class ScreensJobsTest
+
+    Private Const OID As String = "1.3.6.1.4.1.18334.1.1.1.2.1.233.1"
+
+    Private Shared Function NewPlugin(ByVal strHost As String, ByVal strLogFolder As String) As CIT6Ph233Plugin
+        Dim objPlugin As New CIT6Ph233Plugin
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = strLogFolder
+        objPlugin.CryptoKey = "screens-key"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = strHost, .SysObjectId = OID, .RegisterName = "Test"}
+        objInfo.AdminInfo.Password = "admin"
+        objInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.ADDRESS_BOOK, True))
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Return objPlugin
+    End Function
+
+    Private Shared Function FindControl(Of T As Control)(ByVal objParent As Control, ByVal strName As String) As T
+        Return CType(objParent.Controls.Find(strName, True)(0), T)
+    End Function
+
+    Private Shared Sub InFolder(ByVal strPrefix As String, ByVal job As Action(Of String))
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), strPrefix & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            job(strFolder)
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CounterAndBoxListsShowTheDevicesValues()
+        InFolder("it6-counter-", Sub(strFolder)
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.31")
+            objDevice.AdminDeviceInfo.CounterInfo.TotalCounterInfoList.Counts(CInt(Dev.Device.AdminInfo.Counter.CTotalCounterInfoList.ETotalCounterType2.Total)) = 12345
+            Dim objBox As New Dev.Device.Box.CBoxInfo With {.BoxID = "7"}
+            objBox.ComInf.BoxName = "SalesBox"
+            objDevice.DeviceData.DeviceBox.UserBoxList.Add(objBox)
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.31", objDevice)
+
+            Using objWindow As Main.FDeviceView = CType(NewPlugin("10.0.0.31", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objCounter As ListView = FindControl(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.DeviceCounterType), "lstCounter")
+                Assert.Equal("12345", objCounter.Items(0).SubItems(3).Text)
+                Dim objBoxes As ListView = FindControl(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.BoxList), "lstBox")
+                Assert.Equal(1, objBoxes.Items.Count)
+                Assert.Contains(objBoxes.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "SalesBox")
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GroupAddedOnTheAddressBookIsWrittenAndLoadedAgain()
+        InFolder("it6-group-", Sub(strFolder)
+            Using objWindow As Main.FDeviceView = CType(NewPlugin("10.0.0.32", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressGroupType)
+                ' A new device has its group slots, all free.
+                Assert.Equal(100, FindControl(Of ListView)(objView, "lstGroup").Items.Count)
+                Assert.StartsWith("0 / 100", FindControl(Of Label)(objView, "lblGroupItemCount").Text)
+                ' What the group dialog leaves in slot 1 on OK: a name, one member, the slot's Exist turned Add.
+                Dim objGroup As Dev.Device.Address.CGroupAbbr = objWindow.TargetDevice.DeviceData.Address.GroupAbbrCollection(0)
+                Assert.Equal(EEditFlag.Exist, objGroup.EditFlag)
+                objGroup.Name = "Sales"
+                objGroup.AbbrNoList.Add("2")
+                objGroup.EditFlag = EEditFlag.Add
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = CType(NewPlugin("10.0.0.32", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressGroupType)
+                Assert.StartsWith("1 / 100", FindControl(Of Label)(objView, "lblGroupItemCount").Text)
+                Assert.Equal("Sales", FindControl(Of ListView)(objView, "lstGroup").Items(0).SubItems(2).Text)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAGroupKeepsOrClearsItsSlotByWhetherTheDeviceHasIt()
+        Dim objKeys As New Dev.Device.Address.CProgramKeyCollection
+        ' On the device (unchanged or changed): marked for deletion at the next write.
+        For Each eFlag As EEditFlag In {EEditFlag.Already, EEditFlag.MODIFY}
+            Dim objGroup As New Dev.Device.Address.CGroupAbbr With {.GroupAbbrNo = "3", .Name = "Old", .EditFlag = eFlag}
+            Utility.CGroupAbbr.DeleteGroupAbbr(objGroup, objKeys)
+            Assert.Equal(EEditFlag.Delete, objGroup.EditFlag)
+            Assert.Equal("", objGroup.Name)
+            Assert.Equal("3", objGroup.GroupAbbrNo)
+        Next
+        ' Only added here: the slot is simply free again.
+        Dim objNew As New Dev.Device.Address.CGroupAbbr With {.GroupAbbrNo = "4", .Name = "New", .EditFlag = EEditFlag.Add}
+        Utility.CGroupAbbr.DeleteGroupAbbr(objNew, objKeys)
+        Assert.Equal(EEditFlag.Exist, objNew.EditFlag)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramKeysTheScreenMarkedAreCountedAsItsEntries()
+        ' The program-key screen's states: free, set here, registered, registered and changed, to be deleted.
+        Dim objKeys As New Dev.Device.Address.CProgramKeyCollection
+        For Each eFlag As EEditFlag In {EEditFlag.NeedInitialize, EEditFlag.NewReserved, EEditFlag.NeedMatching, EEditFlag.NeedModification, EEditFlag.NeedDeletion}
+            objKeys.Add(New Dev.Device.Address.CProgramKey With {.KeyNo = (objKeys.Count + 1).ToString(), .EditFlag = eFlag})
+        Next
+        Dim intEntry, intEmpty, intError As Integer
+        Utility.CProgramKey.DataCount(objKeys, intEntry, intEmpty, intError)
+        Assert.Equal(3, intEntry)
+        Assert.Equal(2, intEmpty)
+    End Sub
+
+    <Fact>
+    Public Sub ALocalFileThatCannotBeReadIsNotLoaded()
+        InFolder("it6-nofile-", Sub(strFolder)
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.33", strFolder)
+            objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+            ' A name that is not a file under the data folder (as an absolute path joined to it).
+            objPlugin.TargetDeviceManagementInfo.LocalFileName = Path.Combine(strFolder, "none.bin")
+            Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+                Dim objLoad As New MainControl.CMfpLoadControl(objPlugin.TargetDeviceManagementInfo, objPlugin.DataFolderPath, strFolder, "", objPlugin, objWindow, False)
+                Assert.Null(objLoad.LoadDeviceSetting())
+            End Using
+        End Sub)
+    End Sub
+
+End Class

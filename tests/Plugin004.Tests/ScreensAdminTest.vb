@@ -1,0 +1,204 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
+Imports DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin
+Imports Xunit
+
+''' <summary>
+''' The device window of a stand-in device that scans and faxes, opened once as the host opens it;
+''' the admin screens are opened from their tree nodes (the window makes them through
+''' AbstractMfpView.CreateView).
+''' </summary>
+Public Class AdminWindowFixture
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "helios-admin-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Window As GUI.Main.FDeviceView
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
+        ' A device with the fixed slots a real one has (six raw ports, LDAP servers 1-5, DPWS proxies 1-3, the application list).
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        objDevice.SysObjectId = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"
+        For intPort As Integer = 1 To 6
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.RawPort.PortSettingList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CPortSetting With {.Index = intPort.ToString(), .PortNo = (9100 + intPort).ToString()})
+        Next
+        For intServer As Integer = 1 To 5
+            Dim objServer As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = intServer.ToString()}
+            objServer.AuthenticationUserList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAuthenticationUser With {.Index = "1"})
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(objServer)
+        Next
+        For intProxy As Integer = 1 To 3
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = intProxy.ToString()})
+        Next
+        objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.COpenapiApp With {.AppListName = "Apps"})
+        With objDevice.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo
+            .SupportFunction.IsSupportScan = True
+            .SupportFunction.IsSupportFax = True
+            .LoadingOption.IsSupportHddFunction = True
+        End With
+        ' As a device reports them: an SMTP authentication method, the web service's and the application list's names.
+        objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailSend.Authentication.SmtpAuthSetting.AuthSystemSetting.IsPlain = True
+        objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.WebService.FriendlyName = "MFP"
+        objDevice.DeviceData = objDevice.DeviceDataB02.Copy()
+        DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save("10.0.4.8", objDevice)
+
+        Dim objPlugin As New CHeliosRENNEVOPh21MRPlugin
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = Folder & Path.DirectorySeparatorChar
+        objPlugin.HelpFolderPath = Folder & Path.DirectorySeparatorChar
+        objPlugin.MessageBoxTitle = "Test"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.4.8", .RegisterName = "Test", .GroupName = "Group"}
+        objInfo.AdminInfo.Password = "admin"
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Window = CType(objPlugin.GetDeviceInfoForm(), GUI.Main.FDeviceView)
+        Dim objAction As IAction = Window
+        Dim objTarget As New Bean
+        objTarget.SetValue("Key", "10.0.4.8")
+        objTarget.SetValue("RegistrationName", "Test")
+        objAction.SetTargetDevice(objTarget)
+        Dim objContext As New Bean
+        objContext.SetValue("pluginid", "CHeliosRENNEVOPh21MRPlugin")
+        objAction.Init(objContext, New Bean)
+        Window.Show()
+        objAction.Execute(Window)
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        Dim dtEnd As DateTime = DateTime.Now.AddSeconds(90)
+        While objTree.Nodes.Count = 0 AndAlso DateTime.Now < dtEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Selects the node of the screen in the window's tree, as a click does; the screen shown.</summary>
+    Public Function OpenNode(ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As GUI.MdiChild.AbstractMfpView
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        Dim objNode As TreeNode = FindNode(objTree.Nodes, enmType)
+        Assert.NotNull(objNode)
+        objTree.SelectedNode = objNode
+        Application.DoEvents()
+        SelectedNode = objNode
+        For Each objControl As Control In Window.Controls.Find("pnlView", True)(0).Controls
+            If TypeOf objControl Is GUI.MdiChild.AbstractMfpView AndAlso objControl.Visible Then Return CType(objControl, GUI.MdiChild.AbstractMfpView)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function FindNode(ByVal objNodes As TreeNodeCollection, ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As TreeNode
+        For Each objNode As TreeNode In objNodes
+            If objNode.Tag IsNot Nothing AndAlso Convert.ToInt32(objNode.Tag) = CInt(enmType) Then Return objNode
+            Dim objFound As TreeNode = FindNode(objNode.Nodes, enmType)
+            If objFound IsNot Nothing Then Return objFound
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The text box of a screen's editor, where a user types.</summary>
+    Public Shared Function EditorText(ByVal objView As Control, ByVal strEditor As String) As TextBox
+        For Each objControl As Control In objView.Controls.Find(strEditor, True)(0).Controls.Find("txtData", True)
+            If TypeOf objControl Is TextBox Then Return CType(objControl, TextBox)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The error column of the editor's row in the screen's setting list.</summary>
+    Public Shared Function RowError(ByVal objView As Control, ByVal strEditor As String) As String
+        For Each objList As ListView In objView.Controls.Find("lstSetting", True)
+            For Each objItem As ListViewItem In objList.Items
+                If Convert.ToString(objItem.Tag) = strEditor Then Return objItem.SubItems(objItem.SubItems.Count - 1).Text
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The device data the screen edits.</summary>
+    Public Shared Function DeviceOf(ByVal objView As GUI.MdiChild.AbstractMfpView) As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        Return CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_DeviceInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), DRADEVIO.bt.psa.v4.DataObjectV719.CDevice)
+    End Function
+
+    ''' <summary>The tree node of the screen opened last; its text tells the screen's state.</summary>
+    Public SelectedNode As TreeNode
+
+    Public ReadOnly Property WriteEnabled As Boolean
+        Get
+            Return Window.Controls.Find("btnWrite_AcsD", True)(0).Enabled
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Window.Dispose()
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' One admin screen of each group (general/panel, fax, power, network) opened from its node: a
+''' value typed into its editor goes into the device data; a wrong one is shown in the error column
+''' of its row, marks its node as in error and Write is refused.
+''' </summary>
+Public Class ScreensAdminTest
+    Implements IClassFixture(Of AdminWindowFixture)
+
+    Private ReadOnly myFixture As AdminWindowFixture
+
+    Public Sub New(ByVal objFixture As AdminWindowFixture)
+        myFixture = objFixture
+    End Sub
+
+    <Fact>
+    Public Sub ScannerTwainLockTimeIsTakenAndAnOutOfRangeOneRefused()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminScanType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpScannerSetting)(objView)
+        AssertTakenThenRefused(objView, "ctlTwainLockTime", "120", "999", _
+            Function(d) d.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ScanFunction.RealTwainDefault.PanelLockTimeOut)
+    End Sub
+
+    <Fact>
+    Public Sub FaxIdIsTakenAndOneWithLettersRefused()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxRootType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpFaxSetting)(objView)
+        AssertTakenThenRefused(objView, "ctlFaxID", "0311112222", "03 ABC", _
+            Function(d) d.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxID.ID)
+    End Sub
+
+    <Fact>
+    Public Sub SleepLowPowerTimeIsTakenAndAnOutOfRangeOneRefused()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSleepSettingType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.PowerManage.MfpSleepSetting)(objView)
+        AssertTakenThenRefused(objView, "ctlLowPowerValue", "30", "999", _
+            Function(d) d.DeviceData.DeviceAdminSetting.PermanentSetting.Power.LowPower.Value)
+    End Sub
+
+    <Fact>
+    Public Sub RawPortNumberIsTakenAndAnOutOfRangeOneRefused()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminRawType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpRawSetting)(objView)
+        CType(objView.Controls.Find("ctlRawPort1", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        AssertTakenThenRefused(objView, "ctlRawPort1", "9200", "70000", _
+            Function(d) d.DeviceData.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex("1").PortNo)
+    End Sub
+
+    Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
+                                       ByVal strGood As String, ByVal strWrong As String, _
+                                       ByVal fncValue As Func(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice, String))
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, strEditor)
+        objText.Text = strGood
+        Application.DoEvents()
+        Assert.Equal(strGood, fncValue(AdminWindowFixture.DeviceOf(objView)))
+        Assert.Equal("", AdminWindowFixture.RowError(objView, strEditor))
+        Assert.DoesNotContain("Error", myFixture.SelectedNode.Text)
+
+        objText.Text = strWrong
+        Application.DoEvents()
+        Assert.NotEqual("", AdminWindowFixture.RowError(objView, strEditor))
+        Assert.Contains("Error", myFixture.SelectedNode.Text)
+        Assert.False(myFixture.WriteEnabled)
+        objText.Text = strGood
+        Application.DoEvents()
+    End Sub
+
+End Class

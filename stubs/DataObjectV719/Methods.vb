@@ -270,14 +270,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
     End Class
 
     Partial Public Class CRejection
+        ''' <summary>The IPv4 range of that number; one the device holds no setting for reads 0.0.0.0 - 0.0.0.0 (unset).</summary>
         Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
-            Return AddressRangeList.GetItemByIndex(index)
+            Dim item As Parameter.CAddressRange = AddressRangeList.GetItemByIndex(index)
+            If item.StartAddress = "" AndAlso item.EndAddress = "" Then
+                item.StartAddress = "0.0.0.0"
+                item.EndAddress = "0.0.0.0"
+            End If
+            Return item
         End Function
     End Class
 
     Partial Public Class CAdmission
+        ''' <summary>The IPv4 range of that number; one the device holds no setting for reads 0.0.0.0 - 0.0.0.0 (unset).</summary>
         Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
-            Return AddressRangeList.GetItemByIndex(index)
+            Dim item As Parameter.CAddressRange = AddressRangeList.GetItemByIndex(index)
+            If item.StartAddress = "" AndAlso item.EndAddress = "" Then
+                item.StartAddress = "0.0.0.0"
+                item.EndAddress = "0.0.0.0"
+            End If
+            Return item
         End Function
     End Class
 

@@ -104,3 +104,61 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         End Property
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+
+    ' A print / box limit as a number: the Integer form of Limit (0 for a blank text), as the
+    ' counter-limit dialog adds to it and the track editor compares it; setting the same number
+    ' keeps the text (a blank limit stays blank when a device file is read back).
+    Partial Public Class CTotalPrint
+        Public Property LimitValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Limit, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CColorPrint
+        Public Property LimitValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Limit, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CBwPrint
+        Public Property LimitValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Limit, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CBoxNumberLimit
+        Public Property LimitValue As Integer
+            Get
+                Dim v As Integer
+                Integer.TryParse(Limit, v)
+                Return v
+            End Get
+            Set(ByVal value As Integer)
+                If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+    End Class
+End Namespace

@@ -90,9 +90,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' A device never written: the data objects' defaults, with the slots a device always has
         ''' in each data set (numbered from 1): its raw print ports, LDAP servers (each with its one
         ''' authentication user), DPWS proxies, the panel's application groups and soft keys (not
-        ''' used), DNS servers and search domains, its SMB printer, the SNMP communities (read-only,
+        ''' used), DNS servers (address 0.0.0.0: unset) and search domains, its SMB printer, the SNMP communities (read-only,
         ''' read-write) and users (discovery, read-only, read-write), the IPP operations, the address
-        ''' book's empty entry, group and program key slots, its (one) registered application list
+        ''' book's empty entry, group and program key slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
         ''' and its working-day calendar (every day of this month and the next 12, each a working day).
         ''' </summary>
         Public Shared Function NewDevice() As CDevice
@@ -110,16 +110,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 data.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = i.ToString()})
             Next
             Dim apps As Device.AdminSetting.Permanent.COpenapiAppSetting = data.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting
-            apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp)
+            apps.OpenapiAppList.Add(New Device.AdminSetting.Permanent.COpenapiApp With {.AppListName = "Application"})
             For i As Integer = 1 To AppGroupCount
-                apps.OpenapiAppGroupList.Add(New Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = i.ToString()})
+                apps.OpenapiAppGroupList.Add(New Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = i.ToString(), .GroupName = "Group" & i.ToString()})
             Next
             For i As Integer = 1 To SoftKeyCount
                 data.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList.Add(New Device.AdminSetting.Permanent.Parameter.CSoftkey With {.Index = i.ToString(), .Key = "DoNotUse"})
             Next
             With data.DeviceAdminSetting.NetworkSetting
                 For i As Integer = 1 To DnsServerCount
-                    .TcpipGeneral.Dns.DNSServerList.Add(New Device.AdminSetting.Network.CDNSServer With {.Index = i.ToString(), .Priority = i.ToString()})
+                    .TcpipGeneral.Dns.DNSServerList.Add(New Device.AdminSetting.Network.CDNSServer With {.Index = i.ToString(), .Priority = i.ToString(), .IpAddress = "0.0.0.0"})
                 Next
                 For i As Integer = 1 To DnsSearchDomainCount
                     .TcpipGeneral.Dns.DnsSearchDomainList.Add(New Device.AdminSetting.Network.CDnsSearchDomain)
@@ -254,6 +254,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Else
                     ResetAll(w)
                     w.GetType().GetProperty("EditFlag").SetValue(w, RegisteredFlagOf(stored), Nothing)
+                    ' the device shows each slot by its number
+                    If TypeOf w Is Device.Address.CAbbr AndAlso CType(w, Device.Address.CAbbr).DispAbbrNo = "" Then CType(w, Device.Address.CAbbr).DispAbbrNo = no
+                    If TypeOf w Is Device.Address.CGroupAbbr AndAlso CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = "" Then CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = no
                     byNumber(no) = w
                 End If
             Next

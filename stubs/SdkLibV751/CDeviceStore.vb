@@ -89,7 +89,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 scan.SubjectSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
             Next
             For i As Integer = 1 To ContentCount
-                scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
+                scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.NoEntry})
             Next
             For i As Integer = 1 To PrefixSuffixCount
                 scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
@@ -274,11 +274,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 Dim p As PropertyInfo = deleted.GetType().GetProperty(n)
                 If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(slot, p.GetValue(deleted, Nothing), Nothing)
             Next
-            deleted.GetType().GetProperty("EditFlag").SetValue(slot, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty), Nothing)
+            deleted.GetType().GetProperty("EditFlag").SetValue(slot, If(TypeOf slot Is Device.AdminSetting.Permanent.Parameter.CContentSetting, CEnumDefine.EEditFlag.NoEntry, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty)), Nothing)
             Return slot
         End Function
 
-        ''' <summary>Scan titles and texts: their screens name a free slot UnDo.</summary>
+        ''' <summary>Scan titles and texts: the title screen names a free slot UnDo, the text screen NoEntry.</summary>
         Private Shared Function IsScanText(ByVal item As Object) As Boolean
             Return TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSubjectSetting OrElse TypeOf item Is Device.AdminSetting.Permanent.Parameter.CContentSetting
         End Function

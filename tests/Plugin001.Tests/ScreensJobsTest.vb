@@ -126,6 +126,26 @@ Public Class ScreensJobsTest
     End Sub
 
     <Fact>
+    Public Sub ATrackAddedOnTheTrackScreenNeedsANameAndCountsAsAnEntry()
+        ' As the Track Setting screen's Add: FEdit's OK runs CTrack.Validator, the screen counts with CTrack.DataCount.
+        Define.Validater.Init(AppDomain.CurrentDomain.BaseDirectory, "Japan", False, "127.0.0.1", OID)
+        Dim objAuth As New Dev.Device.CAuthentication
+        Dim objTrack As New Dev.Device.UserAuth.CTrackInfo With {.EditFlag = EEditFlag.AddEntry}
+        Assert.False(Utility.CTrack.Validator(objAuth.AuthSetting, New Dev.Device.AdminSetting.Permanent.CSecurity, objTrack, 0, objAuth.TrackCollection, ""))
+        objTrack.TrackSetting.TrackName = "Sales"
+        objTrack.EditFlag = EEditFlag.AddEntry
+        Assert.True(Utility.CTrack.Validator(objAuth.AuthSetting, New Dev.Device.AdminSetting.Permanent.CSecurity, objTrack, 0, objAuth.TrackCollection, ""))
+        objTrack.EditFlag = EEditFlag.Add
+        objAuth.TrackCollection.Add(objTrack)
+        Dim intMax, intEntry, intEmpty, intError As Integer
+        Utility.CTrack.DataCount(objAuth, intMax, intEntry, intEmpty, intError)
+        Assert.Equal(1, intEntry)
+        objTrack.EditFlag = EEditFlag.Delete
+        Utility.CTrack.DataCount(objAuth, intMax, intEntry, intEmpty, intError)
+        Assert.Equal(0, intEntry)
+    End Sub
+
+    <Fact>
     Public Sub ALocalFileThatCannotBeReadIsNotLoaded()
         InFolder("it6-nofile-", Sub(strFolder)
             Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.33", strFolder)

@@ -39,9 +39,7 @@ Public Class ScreensAuthAddressTest
 
     ''' <summary>
     ''' Every node of these groups opens on a user-and-track device without throwing; a node whose
-    ''' screen the first commit does not hold (box root) gives no screen. Print Easy Authentication
-    ''' is left out: the shipped resource text of its server ID box raises the box's DataChanged
-    ''' while the screen is built (reported; the resource is not this test's part).
+    ''' screen the first commit does not hold (box root) gives no screen.
     ''' </summary>
     <Fact>
     Public Sub EveryNodeOfTheGroupsOpens()
@@ -51,7 +49,7 @@ Public Class ScreensAuthAddressTest
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthRootType, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthAccountType,
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthUserType, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoType,
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthLdapServerSetting,
-            CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthModeServerType,
+            CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthModeServerType, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.PrintEasyAuthentication,
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthModeServerDetailType, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.ExtensionServerSetting,
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.TempAttestationSetting, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.ExtensionServerDown,
             CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthJobExecution, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthStrengthenAuthSetting,

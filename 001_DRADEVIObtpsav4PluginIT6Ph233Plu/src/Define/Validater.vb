@@ -144,6 +144,8 @@ Namespace Define
             Dim objRoot As Object = Nothing
             Dim strItemEnum As String = GetRoot(objData.GetType().Name, objRoot)
             If objRoot Is Nothing Then
+                ' Execute(parent setting, item): the item is what is checked (CTrack: auth setting, track setting)
+                If objOption IsNot Nothing AndAlso Not objOption.GetType().IsValueType Then Return Execute(objOption)
                 Return True
             End If
             CheckNode(objRoot, objData, "", -1, strItemEnum)

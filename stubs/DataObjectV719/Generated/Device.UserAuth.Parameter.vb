@@ -187,7 +187,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsLimitOn As Boolean
         Public Property Limit As String = ""
         Public Property LimitOn As String = ""
-        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CBwPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -198,7 +197,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
         Public Property LimitOn As String = ""
-        Public Property LimitValue As String = ""
         Public Property Print As String = ""
     End Class
     <Serializable()> Partial Public Class CCardInformationWriteSetting
@@ -225,7 +223,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsPrint As Boolean
         Public Property Limit As String = ""
         Public Property LimitOn As String = ""
-        Public Property LimitValue As String = ""
         Public Property Print As String = ""
     End Class
     <Serializable()> Partial Public Class CColorSend
@@ -976,7 +973,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property IsLimitOn As Boolean
         Public Property Limit As String = ""
         Public Property LimitOn As String = ""
-        Public Property LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CTotalSizeCounter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

@@ -138,11 +138,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     End Class
     <Serializable()> Partial Public Class CProgramPageNameList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
-        Default Public Property Item(ByVal index As Integer) As Object
+        Default Public Property Item(ByVal index As Integer) As CProgramPageName
             Get
-                Return CType(List(index), Object)
+                Return CType(List(index), CProgramPageName)
             End Get
-            Set(ByVal value As Object)
+            Set(ByVal value As CProgramPageName)
                 List(index) = value
             End Set
         End Property

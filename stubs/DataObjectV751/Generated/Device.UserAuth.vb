@@ -146,9 +146,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         Public Property ExecuteCounterClear As String = ""
         Public Property IsDeleted As Boolean
         Public Property IsDisplayValue As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>A track in the list is registered unless it is marked deleted or in error.</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return EditFlag <> Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Delete AndAlso Not EditFlag.ToString().StartsWith("Error")
+            End Get
+        End Property
         Public Property IsExecuteCounterClear As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry
+            End Get
+        End Property
         Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter()
         Public Property TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting()
         Public Function Copy() As CTrackInfo

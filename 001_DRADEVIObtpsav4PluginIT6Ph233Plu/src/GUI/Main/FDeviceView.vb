@@ -44,6 +44,7 @@ Namespace GUI.Main
         Friend WithEvents mnuAuthModeChange As ToolStripMenuItem
         Friend WithEvents mnuAuthRestore As ToolStripMenuItem
         Friend WithEvents mnuAuthCounterDivisionChange As ToolStripMenuItem
+        Friend WithEvents mnuClearCounterTrack As ToolStripMenuItem
         Friend WithEvents pnlTool As Panel
         Friend WithEvents btnLoad_AcsD As Button
         Friend WithEvents btnWrite_AcsD As Button
@@ -81,10 +82,11 @@ Namespace GUI.Main
             Me.mnuAuthModeChange = New ToolStripMenuItem("Change authentication mode...")
             Me.mnuAuthRestore = New ToolStripMenuItem("Restore authentication settings...")
             Me.mnuAuthCounterDivisionChange = New ToolStripMenuItem("Change counter area...")
+            Me.mnuClearCounterTrack = New ToolStripMenuItem("Clear track counters...")
             Me.mnuFile.DropDownItems.AddRange(New ToolStripItem() {mnuLoadFromDevice, mnuWriteToDevice, New ToolStripSeparator, mnuFileExportAll, mnuFileImport, New ToolStripSeparator, mnuClose})
             Me.mnuEdit.DropDownItems.AddRange(New ToolStripItem() {mnuEditAdd, mnuEditModify, mnuEditRemove, mnuEditCopy, mnuEditPaste, mnuEditSearch, mnuEditSetDefault})
             Me.mnuView.DropDownItems.Add(mnuListColumnSetting)
-            Me.mnuTool.DropDownItems.AddRange(New ToolStripItem() {mnuAuthModeChange, mnuAuthRestore, mnuAuthCounterDivisionChange})
+            Me.mnuTool.DropDownItems.AddRange(New ToolStripItem() {mnuAuthModeChange, mnuAuthRestore, mnuAuthCounterDivisionChange, mnuClearCounterTrack})
             Me.mnuMain.Items.AddRange(New ToolStripItem() {mnuFile, mnuEdit, mnuView, mnuTool})
 
             Me.pnlTool = New Panel
@@ -552,6 +554,11 @@ Namespace GUI.Main
         ''' The counter-area change wizard (ChangeCounterArea.CWizardControl) on the loaded device; it
         ''' writes the new share of users and tracks itself, so after it the device is loaded again.
         ''' </summary>
+        ''' <summary>The Track Setting screen's counter clear (its ClearCounterProcess, on the selected or all tracks).</summary>
+        Private Sub mnuClearCounterTrack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClearCounterTrack.Click
+            If TypeOf Me.ActiveMdiChild Is MdiChild.AuthSetting.MfpTrackSetting Then CType(Me.ActiveMdiChild, MdiChild.AuthSetting.MfpTrackSetting).ClearCounterProcess()
+        End Sub
+
         Private Sub mnuAuthCounterDivisionChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthCounterDivisionChange.Click
             Dim objWizard As New ChangeCounterArea.CWizardControl(m_TargetDeviceManagementInfo, m_TargetDevice, Me, m_LogFolderPath, m_Plugin.DataFolderPath, m_Plugin.CryptoKey, m_Plugin.MessageBoxTitle, m_Plugin.HelpFolderPath)
             If objWizard.Execute() Then

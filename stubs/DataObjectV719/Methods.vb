@@ -294,14 +294,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
     End Class
 
     Partial Public Class CIPv6Rejection
+        ''' <summary>The IPv6 range of that number; one the device holds no setting for reads :: - :: (unset).</summary>
         Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
-            Return AddressRangeList.GetItemByIndex(index)
+            Dim item As Parameter.CAddressRange = AddressRangeList.GetItemByIndex(index)
+            If item.StartAddress = "" AndAlso item.EndAddress = "" Then
+                item.StartAddress = "::"
+                item.EndAddress = "::"
+            End If
+            Return item
         End Function
     End Class
 
     Partial Public Class CIPv6Admission
+        ''' <summary>The IPv6 range of that number; one the device holds no setting for reads :: - :: (unset).</summary>
         Public Function GetItemByIndex(ByVal index As Object) As Parameter.CAddressRange
-            Return AddressRangeList.GetItemByIndex(index)
+            Dim item As Parameter.CAddressRange = AddressRangeList.GetItemByIndex(index)
+            If item.StartAddress = "" AndAlso item.EndAddress = "" Then
+                item.StartAddress = "::"
+                item.EndAddress = "::"
+            End If
+            Return item
         End Function
     End Class
 

@@ -202,3 +202,31 @@ Public Class ScreensAdminTest
     End Sub
 
 End Class
+
+''' <summary>
+''' A device never written, as the window loads it (defaults filled in): the admin checks of every
+''' node find nothing, so its settings can be changed and written.
+''' </summary>
+Public Class NewDeviceAdminTest
+
+    <Fact>
+    Public Sub NewDeviceValidatesClean()
+        Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
+        objDevice.SysObjectId = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"
+        ' the first read names a new device by its model (web service friendly name)
+        objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.WebService.FriendlyName = "MFP"
+        Define.Validater.Init(AppDomain.CurrentDomain.BaseDirectory, "Japan", False, "127.0.0.1")
+        Utility.CCommon.SettingDefaultCollection(objDevice, objDevice.IsA4Device)
+        Dim aryErrorCategory As New ArrayList
+        Utility.CAdmin.Validator(objDevice.DeviceDataB02.DeviceAdminSetting, aryErrorCategory, _
+                                 CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminAll, objDevice)
+        Dim lstError As New List(Of String)
+        For Each aryItems As ArrayList In aryErrorCategory
+            For Each objItem As Define.ErrorListItem In aryItems
+                lstError.Add(objItem.ErrorCatecory.ToString() & " " & objItem.ErrorStatus.ToString())
+            Next
+        Next
+        Assert.Empty(lstError)
+    End Sub
+
+End Class

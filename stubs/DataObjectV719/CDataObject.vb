@@ -139,7 +139,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
         Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE", "DELETEDATA"}
         Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE"}
-        Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA"}
+        Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA", "OFF", "E", "R", "D"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
 
         ''' <summary>
@@ -152,6 +152,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Shared ReadOnly GroupErrorFlags As String() = {"ERRORLOADDATA", "ERROREDIT", "ENTRYERROR"}
         Public Shared ReadOnly ProgramKeyEntryFlags As String() = {"NORMAL", "ADD", "EDIT", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
         Public Shared ReadOnly ProgramKeyErrorFlags As String() = {"ERR", "IMPORT"}
+
+        ''' <summary>The Integer a number kept as text stands for (0 for a blank or unreadable text).</summary>
+        Public Shared Function NumberOf(ByVal text As String) As Integer
+            Dim v As Integer
+            Integer.TryParse(text, v)
+            Return v
+        End Function
 
         Public Shared Function IsListEntry(ByVal item As Object) As Boolean
             Return Not HasFlag(item, DeletedFlags) AndAlso Not HasFlag(item, ErrorFlags)

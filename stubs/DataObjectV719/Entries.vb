@@ -84,9 +84,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
     Partial Public Class CCommonTimeAccessValue
         Public Property HourValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Hour, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Hour)
             End Get
             Set(ByVal value As Integer)
                 Hour = value.ToString()
@@ -94,9 +92,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         End Property
         Public Property MinuteValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Minute, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Minute)
             End Get
             Set(ByVal value As Integer)
                 Minute = value.ToString()
@@ -113,9 +109,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
     Partial Public Class CTotalPrint
         Public Property LimitValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Limit, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Limit)
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
@@ -126,9 +120,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
     Partial Public Class CColorPrint
         Public Property LimitValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Limit, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Limit)
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
@@ -139,9 +131,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
     Partial Public Class CBwPrint
         Public Property LimitValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Limit, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Limit)
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
@@ -152,13 +142,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
     Partial Public Class CBoxNumberLimit
         Public Property LimitValue As Integer
             Get
-                Dim v As Integer
-                Integer.TryParse(Limit, v)
-                Return v
+                Return CDataObjectUtil.NumberOf(Limit)
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
             End Set
+        End Property
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+
+    ' An authentication-server slot holds a server when registered (C), registered and changed (R) or
+    ' newly entered (E); X (free) and D (deleted) are empty.
+    Partial Public Class CAuthenticationServerInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.HasFlag(Me, {"C", "R", "E"})
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry
+            End Get
         End Property
     End Class
 End Namespace

@@ -502,6 +502,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         ''' <summary>The kind of authentication server the entry's ServerType text names.</summary>
         Public Function WhatIsMyServerType() As Device.Common.CEnumDefine.AuthServerType
             Dim ret As Device.Common.CEnumDefine.AuthServerType
+            ' the NTLM v1 server's editor stores the type as "Ntlm"
+            If String.Equals(ServerType, "Ntlm", StringComparison.OrdinalIgnoreCase) Then Return Device.Common.CEnumDefine.AuthServerType.NTLMv1
             If [Enum].TryParse(If(ServerType, "").Replace("_", ""), True, ret) Then Return ret
             Return Device.Common.CEnumDefine.AuthServerType.Ldap
         End Function

@@ -178,6 +178,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         End Sub
     End Class
     Partial Public Class CContentSettingCollection
+        Public Function Copy() As CContentSettingCollection
+            Return CType(DeepCopy(Me), CContentSettingCollection)
+        End Function
         ''' <summary>True when an edit flag here or below says the data was changed.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
@@ -208,6 +211,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         End Sub
     End Class
     Partial Public Class CPrefixSettingCollection
+        Public Function Copy() As CPrefixSettingCollection
+            Return CType(DeepCopy(Me), CPrefixSettingCollection)
+        End Function
         ''' <summary>True when an edit flag here or below says the data was changed.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
@@ -236,6 +242,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         End Sub
     End Class
     Partial Public Class CSubjectSettingCollection
+        Public Function Copy() As CSubjectSettingCollection
+            Return CType(DeepCopy(Me), CSubjectSettingCollection)
+        End Function
         ''' <summary>True when an edit flag here or below says the data was changed.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
@@ -256,6 +265,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
         End Sub
     End Class
     Partial Public Class CSuffixSettingCollection
+        Public Function Copy() As CSuffixSettingCollection
+            Return CType(DeepCopy(Me), CSuffixSettingCollection)
+        End Function
         ''' <summary>True when an edit flag here or below says the data was changed.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
@@ -313,10 +325,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         End Property
     End Class
     Partial Public Class CTrackInfoCollection
-        ''' <summary>True when an edit flag here or below says the data was changed.</summary>
+        ''' <summary>True when an edit flag here or below says the data was changed, or a counter clear is asked for.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
-                Return CDataObjectUtil.IsEditedBelow(Me)
+                Return CDataObjectUtil.IsEditedBelow(Me) OrElse List.Cast(Of CTrackInfo)().Any(Function(x) x IsNot Nothing AndAlso x.IsExecuteCounterClear)
             End Get
         End Property
         ''' <summary>True when an edit flag here or below marks an error.</summary>
@@ -343,10 +355,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
         End Property
     End Class
     Partial Public Class CUserInfoCollection
-        ''' <summary>True when an edit flag here or below says the data was changed.</summary>
+        ''' <summary>True when an edit flag here or below says the data was changed, or a counter clear is asked for.</summary>
         Public ReadOnly Property IsEdited() As Boolean
             Get
-                Return CDataObjectUtil.IsEditedBelow(Me)
+                Return CDataObjectUtil.IsEditedBelow(Me) OrElse List.Cast(Of CUserInfo)().Any(Function(x) x IsNot Nothing AndAlso x.IsExecuteCounterClear)
             End Get
         End Property
         ''' <summary>True when an edit flag here or below marks an error.</summary>

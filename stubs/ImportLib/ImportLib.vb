@@ -788,14 +788,20 @@ End Namespace
         Public Property Result As New Data.CResult
 
         Private m_ReadDevice As V719.CDevice
+        Private m_FileName As String = ""
 
         ''' <summary>
         ''' Asks for the file to import (Request.FileName when set) and reads it into importData;
-        ''' False when none was chosen. Execute then imports what was read.
+        ''' False when none was chosen. Execute then imports that file.
         ''' </summary>
         Public Function setImportFile(ByVal parentForm As Form, ByVal importData As Data.CImportData) As Boolean
             Request.CommonSetting.ParentForm = If(parentForm, Request.CommonSetting.ParentForm)
-            m_ReadDevice = ReadFile()
+            Try
+                m_ReadDevice = ReadFile()
+            Catch ex As Data.CImportFileException
+                ' A file was chosen; Execute tells why it can not be imported.
+                Return True
+            End Try
             If m_ReadDevice Is Nothing Then Return False
             If importData IsNot Nothing Then importData.DeviceData = m_Rows
             Return True
@@ -813,7 +819,8 @@ End Namespace
                 #If DEVICE_IMPORT Then
                 Dim device As V719.CDevice = If(m_ReadDevice, ReadDevice())
 #Else
-                Dim device As V719.CDevice = If(m_ReadDevice, ReadFile())
+                ' A file chosen by setImportFile is read again here, under the request the plugin has handed over since (kind, limits).
+                Dim device As V719.CDevice = ReadFile()
 #End If
                 If device Is Nothing Then
                     Result.Status = Constant.Fixed.EStatus.Cancel
@@ -834,7 +841,12 @@ End Namespace
                 Result.LimitListSelect = If(selectRow, Constant.Fixed.ELimitListSelect.Select, Constant.Fixed.ELimitListSelect.Head)
                 Result.Status = Constant.Fixed.EStatus.Success
             Catch ex As Data.CImportFileException
+#If OLD_DEVICE_IMPORT Then
+                ' This library tells only success, cancel and failure.
+                Result.Status = Constant.Fixed.EStatus.Failed
+#Else
                 Result.Status = ex.Status
+#End If
             Catch ex As IOException
                 Result.Status = Constant.Fixed.EStatus.Failed
             Catch ex As FormatException
@@ -853,13 +865,14 @@ End Namespace
 
         Private Function ReadFile() As V719.CDevice
             m_Rows = New Data.Info.Parameter.CDeviceData
-            Dim file As String = Request.FileName
+            Dim file As String = If(String.IsNullOrEmpty(Request.FileName), m_FileName, Request.FileName)
             If String.IsNullOrEmpty(file) Then
                 Using dlg As New OpenFileDialog With {.Filter = "List file (*.txt;*.csv)|*.txt;*.csv|All files (*.*)|*.*"}
                     If dlg.ShowDialog(Request.CommonSetting.ParentForm) <> DialogResult.OK Then Return Nothing
                     file = dlg.FileName
                 End Using
             End If
+            m_FileName = file
             Dim lines As String() = IO.File.ReadAllLines(file, System.Text.Encoding.UTF8).Where(Function(l) l.Trim() <> "").ToArray()
             If lines.Length = 0 Then Throw New Data.CImportFileException(Constant.Fixed.EStatus.FileEmpty)
             If lines.Length = 1 Then Throw New Data.CImportFileException(Constant.Fixed.EStatus.FileDataNothing)
@@ -870,6 +883,9 @@ End Namespace
             If Not (kind.Contains("abbr") OrElse kind.Contains("address") OrElse kind.Contains("user") OrElse kind.Contains("track")) Then
                 kind = If(header(0).StartsWith("AuthUserSetting"), "user", If(header(0).StartsWith("Track"), "track", "abbr"))
             End If
+            Dim keyType As Type = If(kind.Contains("user"), GetType(Constant.Fixed.EUserKey), If(kind.Contains("track"), GetType(Constant.Fixed.ETrackKey), GetType(Constant.Fixed.EAbbrKey)))
+            ' A file none of whose columns is an entry's column is not a list of such entries.
+            If Not header.Any(Function(h) [Enum].GetNames(keyType).Contains(Data.CImportCommon.ColumnKey(h), StringComparer.OrdinalIgnoreCase)) Then Throw New Data.CImportFileException(Constant.Fixed.EStatus.FileFormatError)
             Dim device As New V719.CDevice
             Dim limit As Integer = RowLimit()
             Dim n As Integer = 0
@@ -878,7 +894,6 @@ End Namespace
                 If n >= limit Then Exit For
                 Dim f As List(Of String) = If(tabText, Data.CImportCommon.TabTextRow(kind, line, header), Data.CImportCommon.SplitCsv(line))
                 Dim item As Object
-                Dim keyType As Type = If(kind.Contains("user"), GetType(Constant.Fixed.EUserKey), If(kind.Contains("track"), GetType(Constant.Fixed.ETrackKey), GetType(Constant.Fixed.EAbbrKey)))
                 Dim row As New Hashtable
                 For c As Integer = 0 To Math.Min(header.Count, f.Count) - 1
                     Dim name As String = Data.CImportCommon.ColumnKey(header(c))
@@ -919,7 +934,7 @@ End Namespace
         ''' <summary>
         ''' The entries of the requested kind (departments, users or address entries) the device at
         ''' Request.HostAddress holds, up to the request's limit; names in the request's KeyList
-        ''' (already on the target) are left out.
+        ''' (already on the target) and address entries of a send mode the request leaves out are left out.
         ''' </summary>
         Private Function ReadDevice() As V719.CDevice
             Dim host As String = Request.HostAddress
@@ -946,6 +961,9 @@ End Namespace
                 For Each a As V719.Device.Address.CAbbr In source.DeviceData.Address.AbbrCollection
                     If device.DeviceData.Address.AbbrCollection.Count >= limit Then Exit For
                     If a.Name = "" Then Continue For
+                    ' A send mode the target does not take (the request's send mode options) is left out.
+                    Dim modeOption As PropertyInfo = GetType(Data.CSendModeOptions).GetProperty(a.SendConfiguration.AddressInfo.SendMode, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
+                    If modeOption IsNot Nothing AndAlso Not CBool(modeOption.GetValue(Request.AbbrRequestItems.SendModeOptions, Nothing)) Then Continue For
                     device.DeviceData.Address.AbbrCollection.Add(a.Copy())
                 Next
             End If

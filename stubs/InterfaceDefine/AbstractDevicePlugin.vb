@@ -26,8 +26,6 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
         ''' <summary>What the host does with a file-import request of the plugin's window.</summary>
         Public Property FileImportHandler As Func(Of Object, Object)
 
-        Private Shared s_Clipboard As Transfer.CDragData
-
         Public Property TargetDeviceManagementInfo As CDeviceManagementInfo
             Get
                 Return m_TargetDeviceManagementInfo
@@ -87,13 +85,13 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
             RaiseEvent PluginClosed(Me, macAddress, hostAddress)
         End Sub
 
-        ''' <summary>The host's clipboard, shared by every plugin window of this process.</summary>
+        ''' <summary>The host's clipboard, shared by the plugin windows of every host run with this data folder (file Clipboard.bin there).</summary>
         Public Sub AddToClipboard(ByVal data As Transfer.CDragData)
-            s_Clipboard = data
+            data.SaveTo(IO.Path.Combine(DataFolderPath, "Clipboard.bin"))
         End Sub
 
         Public Function GetFromClipboard() As Transfer.CDragData
-            Return s_Clipboard
+            Return Transfer.CDragData.LoadFrom(IO.Path.Combine(DataFolderPath, "Clipboard.bin"))
         End Function
 
         Public Function FileImportExecute(ByVal objRequest As Object) As Object

@@ -75,6 +75,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Public Const GroupAbbrCount As Integer = 5
         Public Const ProgramKeyCount As Integer = 5
 
+        ''' <summary>Slots of the authentication servers and of the server groups (numbered from 1).</summary>
+        Private Const AuthServerCount As Integer = 5
+        Private Const ServerGroupCount As Integer = 5
+
         ''' <summary>Soft keys of the operation panel, DNS servers and DNS search domains: fixed slots.</summary>
         Private Const SoftKeyCount As Integer = 6
         Private Const DnsServerCount As Integer = 3
@@ -89,10 +93,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the slots a device always has
         ''' in each data set (numbered from 1): its raw print ports, LDAP servers (each with its one
-        ''' authentication user), DPWS proxies, the panel's application groups and soft keys (not
-        ''' used), DNS servers (address 0.0.0.0: unset) and search domains, its SMB printer, the SNMP communities (read-only,
+        ''' authentication user; anonymous), DPWS proxies, the panel's application groups and soft keys (not
+        ''' used), DNS servers (address 0.0.0.0: unset) and search domains, its SMB printer, its primary and
+        ''' secondary WINS servers (0.0.0.0: unset), the SNMP communities (read-only,
         ''' read-write) and users (discovery, read-only, read-write), the IPP operations, the address
-        ''' book's empty entry, group and program key slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
+        ''' book's empty entry, group and program key slots, empty authentication server and server group
+        ''' slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
         ''' and its working-day calendar (every day of this month and the next 12, each a working day).
         ''' </summary>
         Public Shared Function NewDevice() As CDevice
@@ -102,7 +108,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 data.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex(i.ToString())
             Next
             For i As Integer = 1 To LdapServerCount
-                Dim server As New Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = i.ToString()}
+                Dim server As New Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = i.ToString(), .AuthenticationMethod = "Anonymous"}
                 server.AuthenticationUserList.Add(New Device.AdminSetting.Network.CAuthenticationUser With {.Index = "1"})
                 data.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(server)
             Next
@@ -125,6 +131,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     .TcpipGeneral.Dns.DnsSearchDomainList.Add(New Device.AdminSetting.Network.CDnsSearchDomain)
                 Next
                 .WindowsNetwork.PrintFunction.SmbPrinterList.Add(New Device.AdminSetting.Network.CSmbPrinter With {.Index = "1"})
+                .WindowsNetwork.Wins.WinsServerList.Add(New Device.AdminSetting.Network.CWinsServer With {.Index = "1", .Priority = "Primary", .IpAddress = "0.0.0.0"})
+                .WindowsNetwork.Wins.WinsServerList.Add(New Device.AdminSetting.Network.CWinsServer With {.Index = "2", .Priority = "Secondary", .IpAddress = "0.0.0.0"})
                 Dim n As Integer = 1
                 For Each right As String In {"ReadOnly", "ReadWrite"}
                     .Snmp.CommunityList.Add(New Device.AdminSetting.Network.Parameter.CCommunity With {.Index = n.ToString(), .AccessRight = right})
@@ -141,6 +149,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     n += 1
                 Next
             End With
+            data.DeviceAdminSetting.PermanentSetting.WeeklyTimer.LearningSetting.AutoAdjustmentLevel = "3"
             Dim day As New DateTime(DateTime.Today.Year, DateTime.Today.Month, 1)
             Dim calendarEnd As DateTime = day.AddMonths(CalendarMonths)
             While day < calendarEnd
@@ -148,6 +157,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 day = day.AddDays(1)
             End While
             FillSlots(data)
+            FillSlots(data.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList, New Dictionary(Of String, Object))
+            FillSlots(data.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList, New Dictionary(Of String, Object))
             dev.DeviceData = data
             dev.DeviceDataB01 = data.Copy()
             dev.DeviceDataB02 = data.Copy()
@@ -157,47 +168,59 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Return dev
         End Function
 
-        ' ---- the address book's fixed slots ----
+        ' ---- the fixed slots of the address book and of the authentication servers ----
 
         ''' <summary>The flag an empty slot carries and the one a slot holding an entry carries, per list.</summary>
         Private Shared Function EmptyFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
             If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_Empty
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.None
+            If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.X
+            If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return CEnumDefine.EEditFlag.AddDelete
             Return CEnumDefine.EEditFlag.eEditFlagUnregistered
         End Function
 
         Private Shared Function RegisteredFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
             If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_NoChanged
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.Exist
+            If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.C
             Return CEnumDefine.EEditFlag.eEditFlagOther
         End Function
 
         Private Shared Function SlotCountOf(ByVal list As Object) As Integer
             If TypeOf list Is Device.Address.CAbbrCollection Then Return AbbrCount
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return GroupAbbrCount
+            If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return AuthServerCount
+            If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return ServerGroupCount
             Return ProgramKeyCount
         End Function
 
         Private Shared Function IsSlotList(ByVal list As Object) As Boolean
-            Return TypeOf list Is Device.Address.CAbbrCollection OrElse TypeOf list Is Device.Address.CGroupAbbrCollection OrElse TypeOf list Is Device.Address.CProgramKeyCollection
+            Return TypeOf list Is Device.Address.CAbbrCollection OrElse TypeOf list Is Device.Address.CGroupAbbrCollection OrElse TypeOf list Is Device.Address.CProgramKeyCollection _
+                OrElse TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList OrElse TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList
         End Function
 
         Private Shared Function NumberOf(ByVal item As Object) As String
             If TypeOf item Is Device.Address.CAbbr Then Return CType(item, Device.Address.CAbbr).AbbrNo
             If TypeOf item Is Device.Address.CGroupAbbr Then Return CType(item, Device.Address.CGroupAbbr).GroupAbbrNo
+            If TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo Then Return CType(item, Device.UserAuth.Parameter.CAuthenticationServerInfo).Index
+            If TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo Then Return CType(item, Device.UserAuth.Parameter.CServerGroupInfo).Index
             Return CType(item, Device.Address.CProgramKey).KeyNo
         End Function
 
-        ''' <summary>An empty slot of that list with that number (an empty address book entry sends by no mode, "None").</summary>
+        ''' <summary>An empty slot of that list with that number (an empty address book entry or program key sends by no mode, "None").</summary>
         Private Shared Function EmptySlot(ByVal list As Object, ByVal number As Integer) As Object
             Dim no As String = number.ToString()
             If TypeOf list Is Device.Address.CAbbrCollection Then
-                Dim abbr As New Device.Address.CAbbr With {.AbbrNo = no, .DispAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
+                Dim abbr As New Device.Address.CAbbr With {.AbbrNo = no, .EditFlag = EmptyFlagOf(list)}
                 abbr.SendConfiguration.AddressInfo.SendMode = "None"
                 Return abbr
             End If
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return New Device.Address.CGroupAbbr With {.GroupAbbrNo = no, .DispGroupAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
-            Return New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return New Device.UserAuth.Parameter.CServerGroupInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            Dim key As New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list)}
+            key.SendConfiguration.AddressInfo.SendMode = "None"
+            Return key
         End Function
 
         ''' <summary>Puts the slots of a list in number order, 1 to the list's slot count (or the highest number held); a number none holds gets an empty slot.</summary>
@@ -229,9 +252,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         End Sub
 
         ''' <summary>Flags of a slot the write leaves empty (besides those of a deleted item).</summary>
-        Private Shared ReadOnly EmptiedFlags As String() = {"EMPTY", "NONE", "CANCEL", "DEL_CNCL"}
+        Private Shared ReadOnly EmptiedFlags As String() = {"EMPTY", "NONE", "CANCEL", "DEL_CNCL", "D", "X", "ADDDELETE"}
         ''' <summary>Flags of a slot the write leaves as the device holds it.</summary>
-        Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE"}
+        Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE", "C"}
 
         ''' <summary>
         ''' A write to the address book's slots: a slot flagged deleted or emptied becomes an empty
@@ -255,7 +278,6 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     ResetAll(w)
                     w.GetType().GetProperty("EditFlag").SetValue(w, RegisteredFlagOf(stored), Nothing)
                     ' the device shows each slot by its number
-                    If TypeOf w Is Device.Address.CAbbr AndAlso CType(w, Device.Address.CAbbr).DispAbbrNo = "" Then CType(w, Device.Address.CAbbr).DispAbbrNo = no
                     If TypeOf w Is Device.Address.CGroupAbbr AndAlso CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = "" Then CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = no
                     byNumber(no) = w
                 End If
@@ -356,18 +378,25 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Return p.GetValue(item, Nothing).ToString().ToUpperInvariant()
         End Function
 
-        Private Shared Sub ResetFlag(ByVal item As Object)
+        ''' <summary>
+        ''' Resets an item's EditFlag and its other edit flags (an authentication setting's
+        ''' ServerEditFlag ...); with onlyEdited, only those of its other flags that say edited.
+        ''' </summary>
+        Private Shared Sub ResetFlag(ByVal item As Object, Optional ByVal onlyEdited As Boolean = False)
             If item Is Nothing Then Return
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
-            If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(item, [Enum].ToObject(p.PropertyType, 0), Nothing)
+            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                If Not p.Name.EndsWith("EditFlag") OrElse Not p.PropertyType.IsEnum OrElse Not p.CanWrite Then Continue For
+                If onlyEdited AndAlso (p.Name = "EditFlag" OrElse Array.IndexOf(CDataObjectUtil.EditedFlags, p.GetValue(item, Nothing).ToString().ToUpperInvariant()) < 0) Then Continue For
+                p.SetValue(item, [Enum].ToObject(p.PropertyType, 0), Nothing)
+            Next
         End Sub
 
         ''' <summary>
         ''' The device's data after a write: an item (object or collection entry) with an EditFlag
         ''' is taken from the written data when its flag says it was added or changed, removed when
-        ''' it says deleted, and kept as the device had it when it says unchanged; objects without an
-        ''' EditFlag are walked member by member, their plain values taken from the written data.
-        ''' Written items come back with their flag reset.
+        ''' it says deleted; objects without an EditFlag or with an unchanged one (004 edits some settings
+        ''' in place, or flags only a part or another *EditFlag of them) are walked member by member, their
+        ''' plain values taken from the written data. Written items come back with their flags reset.
         ''' </summary>
         Public Shared Function Merge(ByVal stored As Object, ByVal written As Object) As Object
             If written Is Nothing Then Return stored
@@ -376,8 +405,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Return written
             End If
             Dim flag As String = FlagOf(written)
-            If flag IsNot Nothing Then
-                If CDataObjectUtil.HasFlag(written, UnchangedFlags) Then Return stored
+            If flag IsNot Nothing AndAlso Not CDataObjectUtil.HasFlag(written, UnchangedFlags) Then
                 ResetAll(written)
                 Return written
             End If
@@ -390,6 +418,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
                 p.SetValue(stored, Merge(p.GetValue(stored, Nothing), p.GetValue(written, Nothing)), Nothing)
             Next
+            ResetFlag(stored, True)
             Return stored
         End Function
 
@@ -407,7 +436,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 ElseIf CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) Then
                     ' deleted: the entry leaves the device
                 ElseIf CDataObjectUtil.HasFlag(w, UnchangedFlags) AndAlso match IsNot Nothing Then
-                    merged.Add(match)
+                    merged.Add(Merge(match, w))
                 Else
                     ResetAll(w)
                     merged.Add(w)

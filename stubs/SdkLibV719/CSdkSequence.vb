@@ -217,13 +217,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
                 ElseIf SysOID_Collection IsNot Nothing AndAlso SysOID_Collection.Count > 0 Then
                     dev.SysObjectId = SysOID_Collection(0).SysObjectId
                 End If
-                ' and goes by its model's name on the network (web service friendly name)
-                Dim ws As DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService = dev.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.WebService
-                If ws.FriendlyName = "" AndAlso SysOID_Collection IsNot Nothing Then
-                    For Each k As CDeviceKey In SysOID_Collection
-                        If k.SysObjectId = dev.SysObjectId Then ws.FriendlyName = k.DeviceDisplayName
-                    Next
-                End If
+            End If
+            ' a device with no name of its own (never written but by a wizard) goes by its model's name
+            ' on the network (web service friendly name)
+            Dim ws As DataObjectV719.Device.AdminSetting.Network.Parameter.CWebService = dev.DeviceData.DeviceAdminSetting.NetworkSetting.WebService.WebService
+            If ws.FriendlyName = "" AndAlso SysOID_Collection IsNot Nothing Then
+                For Each k As CDeviceKey In SysOID_Collection
+                    If k.SysObjectId = dev.SysObjectId Then ws.FriendlyName = k.DeviceDisplayName
+                Next
             End If
             If SysOID_Collection IsNot Nothing AndAlso SysOID_Collection.Count > 0 AndAlso Not SysOID_Collection.Contains(dev.SysObjectId) Then
                 m_LastError = ESDKLIBERROR.ESDKNOTSUPPORTED

@@ -59,9 +59,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         Private Const ProgramPageCount As Integer = 10
         Private Const SubjectCount As Integer = 10
         Private Const ContentCount As Integer = 10
-        Private Const PrefixSuffixCount As Integer = 10
-        ''' <summary>Authentication server slots (free: NoEntry, of the type the screen offers first).</summary>
+        Private Const PrefixSuffixCount As Integer = 8
+        ''' <summary>Authentication server slots (free: NoEntry, no server type until one is chosen).</summary>
         Private Const AuthServerCount As Integer = 20
+        ''' <summary>Server group slots (free: NOTHING, the server group screen's name).</summary>
+        Private Const ServerGroupCount As Integer = 10
+        Private Const VlanGroupBase As Integer = 100
+        Private Const VlanKeyBase As Integer = 400
 
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the address-book slots a device
@@ -71,19 +75,30 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         Private Shared Function NewDevice() As CDevice
             Dim dev As New CDevice
             For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
-                For i As Integer = 1 To GroupCount
+                ' the VLAN address book is numbered from 101 (groups) and 401 (program keys)
+                Dim groupBase As Integer = If(data Is dev.DeviceDataVLAN, VlanGroupBase, 0)
+                Dim keyBase As Integer = If(data Is dev.DeviceDataVLAN, VlanKeyBase, 0)
+                For i As Integer = groupBase + 1 To groupBase + GroupCount
                     data.Address.GroupAbbrCollection.Add(New Device.Address.CGroupAbbr With {.GroupAbbrNo = i.ToString(), .DispGroupAbbrNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.Empty})
                 Next
-                For i As Integer = 1 To ProgramKeyCount
+                For i As Integer = keyBase + 1 To keyBase + ProgramKeyCount
                     data.Address.ProgramKeyCollection.Add(EmptyProgramKey(i.ToString()))
                 Next
                 For i As Integer = 1 To ProgramPageCount
                     data.Address.ProgramPageNameInf.ProgramPageNameList.Add(New Device.Address.Parameter.CProgramPageName With {.Index = i.ToString()})
                 Next
             Next
+            dev.DeviceData.Address.ProgramPageNameInf.ProgramKeyPerPage = (ProgramKeyCount \ ProgramPageCount).ToString()
+            dev.DeviceData.Address.ProgramKeyConfiguration.MaxValue = ProgramKeyCount.ToString()
+            SetVlanSlotFlags(dev.DeviceDataVLAN)
+            dev.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax = True
             For i As Integer = 1 To AuthServerCount
-                dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = i.ToString(), .ServerType = "ActiveDirectory", .EditFlag = CEnumDefine.EEditFlag.NoEntry})
+                dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Add(New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.NoEntry})
             Next
+            For i As Integer = 1 To ServerGroupCount
+                dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(New Device.UserAuth.Parameter.CServerGroupInfo With {.Index = i.ToString(), .ServerSelect1 = "0", .ServerSelect2 = "0", .EditFlag = CEnumDefine.EEditFlag.NOTHING})
+            Next
+            dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.DefaultServerGroup = "1"
             Dim scan As Device.AdminSetting.Permanent.CScan = dev.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
             For i As Integer = 1 To SubjectCount
                 scan.SubjectSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
@@ -92,9 +107,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.NoEntry})
             Next
             For i As Integer = 1 To PrefixSuffixCount
-                scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
+                scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.Index = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.eNoEntry})
                 scan.SuffixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
             Next
+            With dev.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender
+                .DefaultVal = "0" : .Default2 = "0" : .Default3 = "0" : .Default4 = "0"
+            End With
             Return dev
         End Function
 
@@ -165,7 +183,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ' The V751 edit flags (names in upper case) that leave an item as the device has it, and those
         ' that remove it from the device.
         Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
-            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "UNDO", "AT_NONE",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "ENTRY", "UNDO", "AT_NONE",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
         Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DELETED", "DELETEFLAG", "EDELETE", "FLGDEL", "REMOVE", "EDITEDANDDELETED",
             "DELETEEDIT", "EDITDELETE", "DELETE_ENTRY", "DELETE_EXIST", "DELETE_EDIT_ENTRY", "DELETE_EDIT_EXIST", "EMPTY_DELETED",
@@ -199,8 +217,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             End If
             Dim flag As String = FlagOf(written)
             If flag IsNot Nothing Then
-                ' an unchanged entry whose parts were edited (e.g. a server of the authentication settings) is merged part by part
-                If Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso Not CDataObjectUtil.IsEditedBelow(written) Then Return stored
+                ' an unchanged entry whose parts were edited (e.g. a server of the authentication settings), or
+                ' whose values differ from the device's (an address book imported from a backup file), is merged part by part
+                If Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso Not CDataObjectUtil.IsEditedBelow(written) AndAlso written.Equals(stored) Then Return stored
                 If Array.IndexOf(UnchangedFlags, flag) < 0 Then
                     ResetAll(written)
                     Return written
@@ -230,12 +249,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                     merged.Add(Merge(match, w))
                 ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 Then
                     ' deleted: the entry leaves the device; a numbered address-book slot stays, empty
-                    If SlotKey(w) IsNot Nothing Then merged.Add(EmptySlot(If(match, w)))
+                    If SlotKey(w) IsNot Nothing OrElse IsIndexSlot(w) Then merged.Add(EmptySlot(If(match, w)))
                 ElseIf Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso match IsNot Nothing Then
                     merged.Add(Merge(match, w))
                 Else
                     ResetAll(w)
                     If SlotKey(w) IsNot Nothing Then SetExist(w, True)
+                    SetServerFlag(w)
+                    SetIndexSlotState(w)
                     merged.Add(w)
                 End If
             Next
@@ -267,14 +288,85 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             If exist AndAlso TypeOf item Is Device.Address.CProgramKey Then CType(item, Device.Address.CProgramKey).EditFlag = CEnumDefine.EEditFlag.Entry
         End Sub
 
+        ''' <summary>An authentication server slot as the device reports it: a registered server Update (as a
+        ''' local file marks it; the server groups offer such servers), a free slot NoEntry; a server group
+        ''' NOCHANGE when registered, NOTHING when free (the server group screen's names).</summary>
+        Private Shared Sub SetServerFlag(ByVal item As Object)
+            Dim server As Device.UserAuth.Parameter.CAuthenticationServerInfo = TryCast(item, Device.UserAuth.Parameter.CAuthenticationServerInfo)
+            If server IsNot Nothing Then server.EditFlag = If(server.IsEntryInfo, CEnumDefine.EEditFlag.Update, CEnumDefine.EEditFlag.NoEntry)
+            Dim group As Device.UserAuth.Parameter.CServerGroupInfo = TryCast(item, Device.UserAuth.Parameter.CServerGroupInfo)
+            If group IsNot Nothing Then group.EditFlag = If(group.IsEntryInfo, CEnumDefine.EEditFlag.NOCHANGE, CEnumDefine.EEditFlag.NOTHING)
+        End Sub
+
+        ''' <summary>The VLAN address book's slot states as its screens name them: a program key NOCHANGE when
+        ''' registered, NOADD when free; a group NoEdit (registered or not, as IsExist says).</summary>
+        Public Shared Sub SetVlanSlotFlags(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            For Each key As Device.Address.CProgramKey In data.Address.ProgramKeyCollection
+                key.EditFlag = If(key.IsExist, CEnumDefine.EEditFlag.NOCHANGE, CEnumDefine.EEditFlag.NOADD)
+            Next
+            For Each group As Device.Address.CGroupAbbr In data.Address.GroupAbbrCollection
+                group.EditFlag = CEnumDefine.EEditFlag.NoEdit
+            Next
+        End Sub
+
+        ''' <summary>A track or user whose counter clear is asked for (IsExecuteCounterClear) has its counters set
+        ''' to 0 when the write is applied; the request is then done.</summary>
+        Public Shared Sub ClearRequestedCounters(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            For Each track As Device.UserAuth.CTrackInfo In data.Authentication.TrackCollection
+                If track.IsExecuteCounterClear Then ZeroCounters(track.TrackCounter) : track.IsExecuteCounterClear = False
+            Next
+            For Each user As Device.UserAuth.CUserInfo In data.Authentication.UserCollection
+                If user.IsExecuteCounterClear Then ZeroCounters(user.AuthCounter) : user.IsExecuteCounterClear = False
+            Next
+        End Sub
+
+        Private Shared Sub ZeroCounters(ByVal item As Object)
+            If TypeOf item Is Device.UserAuth.Parameter.CTypeCounter Then
+                CType(item, Device.UserAuth.Parameter.CTypeCounter).Count = "0"
+            ElseIf TypeOf item Is CDataCollection Then
+                For Each x As Object In CType(item, IList)
+                    ZeroCounters(x)
+                Next
+            ElseIf TypeOf item Is CDataObject Then
+                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If p.CanRead AndAlso p.GetIndexParameters().Length = 0 AndAlso (GetType(CDataObject).IsAssignableFrom(p.PropertyType) OrElse GetType(CDataCollection).IsAssignableFrom(p.PropertyType)) Then ZeroCounters(p.GetValue(item, Nothing))
+                Next
+            End If
+        End Sub
+
+        ''' <summary>Numbered by Index and kept in place (prefixes, suffixes, program page names, authentication
+        ''' servers and server groups; the screens find a row's entry by its position).</summary>
+        Private Shared Function IsIndexSlot(ByVal item As Object) As Boolean
+            Return TypeOf item Is Device.AdminSetting.Permanent.Parameter.CPrefixSetting OrElse TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSuffixSetting OrElse TypeOf item Is Device.Address.Parameter.CProgramPageName _
+                OrElse TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo OrElse TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo
+        End Function
+
+        ''' <summary>A written prefix/suffix is registered (eNone, the prefix/suffix screen's name); a page
+        ''' name is registered when it has a name.</summary>
+        Private Shared Sub SetIndexSlotState(ByVal item As Object)
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CPrefixSetting Then CType(item, Device.AdminSetting.Permanent.Parameter.CPrefixSetting).EditFlag = CEnumDefine.EEditFlag.eNone
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSuffixSetting Then CType(item, Device.AdminSetting.Permanent.Parameter.CSuffixSetting).EditFlag = CEnumDefine.EEditFlag.eNone
+            Dim page As Device.Address.Parameter.CProgramPageName = TryCast(item, Device.Address.Parameter.CProgramPageName)
+            If page IsNot Nothing Then
+                page.IsExist = page.Name <> ""
+                page.IsEntry = page.IsExist
+            End If
+        End Sub
+
         ''' <summary>The empty slot a deleted entry leaves: a new entry of its kind with the stored entry's numbers.</summary>
         Private Shared Function EmptySlot(ByVal deleted As Object) As Object
             Dim slot As Object = If(TypeOf deleted Is Device.Address.CProgramKey, EmptyProgramKey(""), Activator.CreateInstance(deleted.GetType()))
-            For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "DispGroupAbbrNo", "KeyNo", "DispKeyNo", "SubjectNo", "ContentNo"}
+            For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "DispGroupAbbrNo", "KeyNo", "DispKeyNo", "SubjectNo", "ContentNo", "Index"}
                 Dim p As PropertyInfo = deleted.GetType().GetProperty(n)
                 If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(slot, p.GetValue(deleted, Nothing), Nothing)
             Next
-            deleted.GetType().GetProperty("EditFlag").SetValue(slot, If(TypeOf slot Is Device.AdminSetting.Permanent.Parameter.CContentSetting, CEnumDefine.EEditFlag.NoEntry, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty)), Nothing)
+            Dim flag As CEnumDefine.EEditFlag = If(TypeOf slot Is Device.AdminSetting.Permanent.Parameter.CContentSetting, CEnumDefine.EEditFlag.NoEntry, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty))
+            If IsIndexSlot(slot) Then flag = If(TypeOf slot Is Device.Address.Parameter.CProgramPageName, CEnumDefine.EEditFlag.None, CEnumDefine.EEditFlag.eNoEntry)
+            If TypeOf slot Is Device.UserAuth.Parameter.CAuthenticationServerInfo Then flag = CEnumDefine.EEditFlag.NoEntry
+            If TypeOf slot Is Device.UserAuth.Parameter.CServerGroupInfo Then flag = CEnumDefine.EEditFlag.NOTHING
+            deleted.GetType().GetProperty("EditFlag").SetValue(slot, flag, Nothing)
             Return slot
         End Function
 

@@ -280,6 +280,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             stored.DeviceData = CType(CDeviceStore.Merge(stored.DeviceData, w.DeviceData), DataObjectV751.Device.CDeviceData)
             RaiseNextProgress(60)
             stored.DeviceDataVLAN = CType(CDeviceStore.Merge(stored.DeviceDataVLAN, w.DeviceDataVLAN), DataObjectV751.Device.CDeviceData)
+            CDeviceStore.ClearRequestedCounters(stored.DeviceData)
+            CDeviceStore.ClearRequestedCounters(stored.DeviceDataVLAN)
+            CDeviceStore.SetVlanSlotFlags(stored.DeviceDataVLAN)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = written.SysObjectId
             stored.IsMonoMachine = written.IsMonoMachine
             CDeviceStore.Save(Host(), stored)

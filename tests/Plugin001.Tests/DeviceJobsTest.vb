@@ -111,6 +111,27 @@ Public Class DeviceJobsTest
     End Sub
 
     <Fact>
+    Public Sub AnAddressBookTakenFromABackupIsWrittenThoughItsFlagsSayUnchanged()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-import-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Using objWindow As Main.FDeviceView = CType(NewPlugin("10.0.0.26", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                ' File > Import leaves the backup's title 01 in the edited data as the file holds it: registered, flag as read.
+                Dim objTitle As DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSetting = objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList(0)
+                objTitle.SubjectTitle = "Invoice"
+                objTitle.IsEntry = True
+                objTitle.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag.None
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Assert.Equal("Invoice", DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26").DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList(0).SubjectTitle)
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AuthRestoreWizardWritesTheBackupsUsersToTheDevice()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-restore-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)

@@ -29,6 +29,13 @@ Public Class ScreensJobsTest
         Return objPlugin
     End Function
 
+    ''' <summary>The plugin of NewPlugin with the authentication settings loaded too.</summary>
+    Private Shared Function NewAuthPlugin(ByVal strHost As String, ByVal strLogFolder As String) As CIT6Ph233Plugin
+        Dim objPlugin As CIT6Ph233Plugin = NewPlugin(strHost, strLogFolder)
+        objPlugin.TargetDeviceManagementInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.AUTHORIZE, True))
+        Return objPlugin
+    End Function
+
     Private Shared Function FindControl(Of T As Control)(ByVal objParent As Control, ByVal strName As String) As T
         Return CType(objParent.Controls.Find(strName, True)(0), T)
     End Function
@@ -143,6 +150,63 @@ Public Class ScreensJobsTest
         objTrack.EditFlag = EEditFlag.Delete
         Utility.CTrack.DataCount(objAuth, intMax, intEntry, intEmpty, intError)
         Assert.Equal(0, intEntry)
+    End Sub
+
+    <Fact>
+    Public Sub ServersOfEachKindOnFreeSlotsAreWrittenAndListedByKind()
+        InFolder("it6-servers-", Sub(strFolder)
+            Dim strKinds As String() = {"Ldap", "Ntlm", "Ntlmv2", "ActiveDirectory"}
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.34", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                Dim objServers As Dev.Device.UserAuth.Parameter.CAuthenticationServerInfoList = objWindow.TargetDevice.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList
+                For i As Integer = 0 To strKinds.Length - 1
+                    ' A free slot has no kind yet (its Edit asks for one); what the kind's dialog leaves on OK.
+                    Assert.Equal(EEditFlag.NoEntry, objServers(i).EditFlag)
+                    Assert.Equal("", objServers(i).ServerType)
+                    objServers(i).ServerType = strKinds(i)
+                    objServers(i).LdapServerInfo.ServerAddress = "ldap.example"
+                    objServers(i).NtlmInfo.NtlmDomain = "CORP"
+                    objServers(i).ActiveDirectoryInfo.ActiveDirectoryDomain = "corp.example"
+                    objServers(i).EditFlag = EEditFlag.Add
+                    objServers(i).IsEntryInfo = True
+                Next
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.34", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objList As ListView = FindControl(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AuthModeServerType), "lstTitle")
+                Dim strShown As String() = objList.Items.Cast(Of ListViewItem)().Take(5).Select(Function(r) r.SubItems(r.SubItems.Count - 1).Text).ToArray()
+                Assert.Equal(strKinds.Select(Function(k) objWindow.ParameterInfo.GetServerTypeName(New Dev.Device.UserAuth.Parameter.CAuthenticationServerInfo With {.ServerType = k, .IsEntryInfo = True})).Concat({""}), strShown)
+                Assert.DoesNotContain("", strShown.Take(4))
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ATrackCounterClearMakesTheWindowWritableAndClearsTheDevicesCounters()
+        InFolder("it6-clear-", Sub(strFolder)
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.35")
+            Dim objTrack As New Dev.Device.UserAuth.CTrackInfo
+            objTrack.TrackSetting.TrackID = "1"
+            objTrack.TrackSetting.TrackName = "Sales"
+            objTrack.TrackCounter.TotalCounterList.Add(New Dev.Device.UserAuth.Parameter.CTypeCounter With {.Count = "150"})
+            objDevice.DeviceData.Authentication.TrackCollection.Add(objTrack)
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.35", objDevice)
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.35", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                objWindow.ShowView(FunctionTreeNodeType.AuthAccountType)
+                Dim objWrite As Button = FindControl(Of Button)(objWindow, "btnWrite_AcsD")
+                Assert.False(objWrite.Enabled)
+                ' What the Counter Clear dialog's OK does for the selected track, then the screen's tree update.
+                Call New Setting.Authentication.CResultCounterLimitSetting().UpdateCounterClearSettingTrack(objWindow.TargetDevice.DeviceData.Authentication.TrackCollection(0))
+                objWindow.ParameterInfo.UpdateTree(objWindow.TargetDevice, False, False, False)
+                Assert.True(objWrite.Enabled)
+                Assert.True(objWindow.WriteDevice())
+                Assert.Equal("0", objWindow.TargetDevice.DeviceData.Authentication.TrackCollection(0).TrackCounter.TotalCounter(False))
+            End Using
+        End Sub)
     End Sub
 
     <Fact>

@@ -20,7 +20,7 @@ Public Class AdminWindowFixture
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
-        ' A device with the fixed slots a real one has (six raw ports, LDAP servers 1-5, DPWS proxies 1-3, the application list).
+        ' A device with the fixed slots a real one has (six raw ports, LDAP servers 1-5, DNS servers and search domains 1-3, DPWS proxies 1-3, the application list).
         Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
         objDevice.SysObjectId = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"
         For intPort As Integer = 1 To 6
@@ -30,6 +30,10 @@ Public Class AdminWindowFixture
             Dim objServer As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CLdapServer With {.Index = intServer.ToString()}
             objServer.AuthenticationUserList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CAuthenticationUser With {.Index = "1"})
             objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Ldap.ServerList.Add(objServer)
+        Next
+        For intDns As Integer = 1 To 3
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Dns.DNSServerList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDNSServer With {.Index = intDns.ToString(), .Priority = intDns.ToString(), .IpAddress = "0.0.0.0"})
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Dns.DnsSearchDomainList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CDnsSearchDomain)
         Next
         For intProxy As Integer = 1 To 3
             objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProxySetting With {.Index = intProxy.ToString()})
@@ -182,6 +186,20 @@ Public Class ScreensAdminTest
             Function(d) d.DeviceData.DeviceAdminSetting.NetworkSetting.RawPort.GetItemByIndex("1").PortNo)
     End Sub
 
+    <Fact>
+    Public Sub WrongDnsServerAddressIsShownOnItsOwnRow()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminDnsType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpDnsSetting)(objView)
+        ' passes the definition's pattern, fails the address format check (made without a definition item)
+        AssertTakenThenRefused(objView, "ctlDNSServerSetting2", "192.168.1.30", "192.168.1.300", _
+            Function(d) d.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Dns.DNSServerList(1).IpAddress)
+        AdminWindowFixture.EditorText(objView, "ctlDNSServerSetting2").Text = "192.168.1.300"
+        Application.DoEvents()
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlDNSServerSetting1"))
+        AdminWindowFixture.EditorText(objView, "ctlDNSServerSetting2").Text = "192.168.1.30"
+        Application.DoEvents()
+    End Sub
+
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
                                        ByVal strGood As String, ByVal strWrong As String, _
                                        ByVal fncValue As Func(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice, String))
@@ -199,6 +217,38 @@ Public Class ScreensAdminTest
         Assert.False(myFixture.WriteEnabled)
         objText.Text = strGood
         Application.DoEvents()
+    End Sub
+
+End Class
+
+''' <summary>
+''' Admin errors of a whole-device check land on the editor that shows them: a list slot's error on
+''' its slot's editor (secondary WINS server), an error without a definition item by the item's last
+''' word (the application list's name).
+''' </summary>
+Public Class AdminErrorPlacementTest
+
+    <Fact>
+    Public Sub ErrorsAreListedUnderTheirSlotsAndNamesEditor()
+        Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
+        objDevice.SysObjectId = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"
+        With objDevice.DeviceData.DeviceAdminSetting
+            .NetworkSetting.WebService.WebService.FriendlyName = "MFP"
+            .NetworkSetting.WindowsNetwork.Wins.WinsServerList.GetItemByPriority("Primary").IpAddress = "0.0.0.0"
+            .NetworkSetting.WindowsNetwork.Wins.WinsServerList.GetItemByPriority("Secondary").IpAddress = ""
+            .PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppList(0).AppListName = ""
+        End With
+        Define.Validater.Init(AppDomain.CurrentDomain.BaseDirectory, "Japan", False, "127.0.0.1")
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.4.10", .RegisterName = "Test"}
+        Dim objParameter As New GUI.CParameterInfo(objInfo, "Test", AppDomain.CurrentDomain.BaseDirectory, "", objDevice)
+        Utility.CAdmin.AllValidator(objDevice.DeviceData.DeviceAdminSetting, objParameter, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminAll, objDevice)
+
+        Dim strResource As String = ""
+        Dim strDetail As String = ""
+        Assert.True(objParameter.AdminErrorList.IsFoundError(CConst.TypeAdminSetting.ctlSecondaryWinsServerIpAddress, strResource, strDetail, -1))
+        Assert.False(objParameter.AdminErrorList.IsFoundError(CConst.TypeAdminSetting.ctlPrimaryWinsServerIpAddress, strResource, strDetail, -1))
+        Assert.True(objParameter.AdminErrorList.IsFoundError(CConst.TypeAdminSetting.ctlRegAppListName, strResource, strDetail, -1))
+        Assert.False(objParameter.AdminErrorList.IsFoundError(CConst.TypeAdminSetting.ctlRegAppListIcon, strResource, strDetail, -1))
     End Sub
 
 End Class

@@ -186,7 +186,7 @@ Public Class ScreensAuthAddressTest
             Assert.IsType(Of MdiChild.AddressSetting.MfpAbbrSetting)(objView)
             Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
             Assert.Equal(5, objList.Items.Count)
-            Assert.Equal("2", objList.Items(1).SubItems(1).Text)
+            Assert.Equal("0002", objList.Items(1).SubItems(1).Text)
             Assert.Equal("Alice", objList.Items(1).SubItems(2).Text)
             ' Registered entries over all slots.
             Assert.StartsWith("1 / 5", Find(Of Label)(objView, "lblDialItemCount").Text)
@@ -212,6 +212,189 @@ Public Class ScreensAuthAddressTest
             Assert.Equal("Scans", objList.Items(0).SubItems(2).Text)
             Assert.Equal("bob", objList.Items(0).SubItems(4).Text)
         End Using
+    End Sub
+
+End Class
+
+''' <summary>
+''' The device window of a stand-in device in user and department authentication with one address
+''' entry and one group, opened once as the host opens it; screens are opened from their tree nodes.
+''' </summary>
+Public Class AuthAddressWindowFixture
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "helios-auth-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Window As GUI.Main.FDeviceView
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
+        Dim objDevice As CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
+        For Each objData As Device.CDeviceData In {objDevice.DeviceData, objDevice.DeviceDataB02}
+            objData.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
+            objData.Authentication.AuthSetting.AuthMode.AuthType = "Device"
+            With objData.Address.AbbrCollection(0)
+                .Name = "Alice"
+                .EditFlag = Device.Common.CEnumDefine.EEditFlag.EF_NoChanged
+                .SendConfiguration.AddressInfo.SendMode = "Email"
+                .SendConfiguration.AddressInfo.EmailMode.ToInfo = "alice@example.org"
+            End With
+            With objData.Address.GroupAbbrCollection(0)
+                .Name = "Team"
+                .EditFlag = Device.Common.CEnumDefine.EEditFlag.Exist
+                .AbbrNoList.Add("1")
+            End With
+        Next
+        DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save("10.0.4.10", objDevice)
+
+        Dim objPlugin As New CHeliosRENNEVOPh21MRPlugin With {.MessageBoxTitle = "Test"}
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & IO.Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = Folder & IO.Path.DirectorySeparatorChar
+        objPlugin.HelpFolderPath = Folder & IO.Path.DirectorySeparatorChar
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.4.10", .RegisterName = "Test", .GroupName = "Group"}
+        objInfo.AdminInfo.Password = "admin"
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Window = CType(objPlugin.GetDeviceInfoForm(), GUI.Main.FDeviceView)
+        Dim objAction As DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction = Window
+        Dim objTarget As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+        objTarget.SetValue("Key", "10.0.4.10")
+        objTarget.SetValue("RegistrationName", "Test")
+        objAction.SetTargetDevice(objTarget)
+        Dim objContext As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+        objContext.SetValue("pluginid", "CHeliosRENNEVOPh21MRPlugin")
+        objAction.Init(objContext, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+        Window.Show()
+        objAction.Execute(Window)
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        Dim dtEnd As DateTime = DateTime.Now.AddSeconds(90)
+        While objTree.Nodes.Count = 0 AndAlso DateTime.Now < dtEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Selects the screen's node in the window's tree, as a click does; the screen shown and its node.</summary>
+    Public Function OpenNode(ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType, ByRef objNode As TreeNode) As MdiChild.AbstractMfpView
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        objNode = FindNode(objTree.Nodes, enmType)
+        Assert.NotNull(objNode)
+        objTree.SelectedNode = objNode
+        Application.DoEvents()
+        For Each objControl As Control In Window.Controls.Find("pnlView", True)(0).Controls
+            If TypeOf objControl Is MdiChild.AbstractMfpView AndAlso objControl.Visible Then Return CType(objControl, MdiChild.AbstractMfpView)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function FindNode(ByVal objNodes As TreeNodeCollection, ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As TreeNode
+        For Each objNode As TreeNode In objNodes
+            If objNode.Tag IsNot Nothing AndAlso Convert.ToInt32(objNode.Tag) = CInt(enmType) Then Return objNode
+            Dim objFound As TreeNode = FindNode(objNode.Nodes, enmType)
+            If objFound IsNot Nothing Then Return objFound
+        Next
+        Return Nothing
+    End Function
+
+    Public ReadOnly Property WriteEnabled As Boolean
+        Get
+            Return Window.Controls.Find("btnWrite_AcsD", True)(0).Enabled
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Window.Dispose()
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+        If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' Screens of groups 2 and 3 opened from their nodes in a loaded window: a change goes through the
+''' screen's own code into the device data and marks the node; a wrong value is an error on its row
+''' and keeps Write off.
+''' </summary>
+Public Class ScreensAuthAddressWindowTest
+    Implements IClassFixture(Of AuthAddressWindowFixture)
+
+    Private ReadOnly m_Fixture As AuthAddressWindowFixture
+
+    Public Sub New(ByVal objFixture As AuthAddressWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Strengthen Auth Setting: switched on, the setting is edited and Write is on; a time-out the
+    ''' definitions do not allow is shown on its row (the value as typed), the node is in error and
+    ''' Write is off; a right one takes its place.
+    ''' </summary>
+    <Fact>
+    Public Sub StrengthenAuthIsMarkedAndAnOutOfRangeTimeOutKeepsWriteOff()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthStrengthenAuthSetting, objNode)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstSetting")
+        Find(Of CheckBox)(Find(Of Control)(objView, "ctlEnable"), "chkData_Acs").Checked = True
+        Assert.True(AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.AuthSetting.StrengthenAuthSetting.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+
+        Dim objTimeOut As TextBox = AdminWindowFixture.EditorText(objView, "ctlTimeOut")
+        objTimeOut.Text = "99999"
+        Dim objRow As ListViewItem = objList.Items(objList.Items.Count - 1)
+        Assert.Equal(Library.CResource.GetResource("EditMode_Error", "", ""), objRow.SubItems(0).Text)
+        Assert.Equal("99999", objRow.SubItems(2).Text)
+        Assert.False(m_Fixture.WriteEnabled)
+
+        objTimeOut.Text = "30"
+        Assert.True(m_Fixture.WriteEnabled)
+        Assert.Equal("30", AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.AuthSetting.StrengthenAuthSetting.DomainSetting.TimeOut)
+    End Sub
+
+    ''' <summary>Prohibition Setting: a changed lock is taken and marks the operation level edited (Write on).</summary>
+    <Fact>
+    Public Sub ProhibitionChangeMarksTheOperationLevelEdited()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, objNode)
+        Dim objCombo As ComboBox = Find(Of ComboBox)(Find(Of Control)(objView, "ctlPriorityJobChangeLock"), "cmbData")
+        objCombo.SelectedIndex = 1
+        Assert.True(AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.IsPriorityJobChangeLock)
+        Assert.True(AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+    End Sub
+
+    ''' <summary>
+    ''' Group Setting > Edit on the registered group: its dialog shows the member entry selected, and
+    ''' OK gives the group its new name and a language text (the device lists no languages: empty,
+    ''' never Nothing, so the dialog opens again).
+    ''' </summary>
+    <Fact>
+    Public Sub GroupEditShowsItsMemberAndKeepsALanguageText()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupType, objNode)
+        Find(Of ListView)(objView, "lstGroup").Items(0).Selected = True
+        ' The row chosen as a click does (the screen follows the list's MouseUp).
+        objView.GetType().GetMethod("lstGroup_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objView, New Object() {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.True(Find(Of Button)(objView, "btnEdit_AcsD").Enabled)
+        Dim strMemberMark As String = Nothing
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Try
+                                                       strMemberMark = Find(Of ListView)(f, "lstAbbr").Items(0).SubItems(0).Text
+                                                       Find(Of Control)(f, "txtName").Text = "Team2"
+                                                   Catch ex As Exception
+                                                       strMemberMark = f.GetType().Name & ": " & ex.Message
+                                                   End Try
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Assert.Equal(Library.CResource.GetResource("EditMode_Select", "", ""), strMemberMark)
+        With AdminWindowFixture.DeviceOf(objView).DeviceData.Address.GroupAbbrCollection(0)
+            Assert.Equal("Team2", .Name)
+            Assert.NotNull(.Language)
+        End With
+        Assert.True(m_Fixture.WriteEnabled)
     End Sub
 
 End Class

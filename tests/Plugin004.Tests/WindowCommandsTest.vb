@@ -142,6 +142,12 @@ Public Class CCommandWindowFixture
         Next
     End Sub
 
+    ''' <summary>The users and departments as loaded again (other tests leave edits, and an edited list is not exported).</summary>
+    Public Sub Unedit()
+        Device().DeviceData.Authentication = Device().DeviceDataB02.Authentication.Copy()
+        SelectNode(NodeType.DeviceInfoRootType)
+    End Sub
+
     Public Function Tree() As TreeView
         Return CType(Window.Controls.Find("treFunc", True)(0), TreeView)
     End Function
@@ -314,6 +320,7 @@ Public Class WindowCommandsTest
 
     <Fact>
     Public Sub ExportedUsersImportBackAsNewUsersAndAnEmptyFileIsRefused()
+        m_Fixture.Unedit()
         m_Fixture.SelectNode(NodeType.AuthUserType)
         Dim strFile As String = TempFile("users.txt")
         Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Press("OK"))
@@ -346,6 +353,7 @@ Public Class WindowCommandsTest
 
     <Fact>
     Public Sub ExportAllThenImportAllRestoresTheAddressBookOnlyWithTheRightKey()
+        m_Fixture.Unedit()
         m_Fixture.SelectNode(NodeType.AddressRootType)
         Dim strFile As String = TempFile("all.bin")
         Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile),
@@ -402,11 +410,72 @@ Public Class WindowCommandsTest
         Assert.False(m_Fixture.MenuItem("mnuFileExportAddress").Enabled)
     End Sub
 
+    ''' <summary>The list view of that name on the screen shown.</summary>
+    Private Function ShownList(ByVal strName As String) As ListView
+        Return m_Fixture.Window.Controls.Find(strName, True).Cast(Of ListView)().First(Function(l) l.Visible)
+    End Function
+
+    ''' <summary>Selects that row alone, as a click on it does (the screen sets its buttons on the mouse up).</summary>
+    Private Shared Sub ClickRow(ByVal lst As ListView, ByVal intRow As Integer)
+        lst.SelectedItems.Clear()
+        lst.Items(intRow).Selected = True
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lst, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        CCommandWindowFixture.Pump(200)
+    End Sub
+
+    <Fact>
+    Public Sub CopiedAddressPastesIntoAFreeSlotButNotIntoTheUserList()
+        m_Fixture.SelectNode(NodeType.AddressSpeedDialType)
+        ClickRow(ShownList("lstDial"), 0)
+        m_Fixture.Click("mnuEditCopy")
+        ' Address entries on the clipboard: the user list offers no paste.
+        m_Fixture.SelectNode(NodeType.AuthUserType)
+        Assert.False(m_Fixture.MenuItem("mnuEditPaste").Enabled)
+
+        m_Fixture.SelectNode(NodeType.AddressSpeedDialType)
+        ClickRow(ShownList("lstDial"), 5)
+        Assert.True(m_Fixture.MenuItem("mnuEditPaste").Enabled)
+        m_Fixture.Click("mnuEditPaste")
+        Dim objSlot As V719.Device.Address.CAbbr = m_Fixture.Device().DeviceData.Address.AbbrCollection(5)
+        Assert.Equal("Dave Mail", objSlot.Name)
+        Assert.Equal("dave@example.com", objSlot.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+    End Sub
+
+    <Fact>
+    Public Sub SettingLimitAddsToEveryUsersLimitAndAnOutOfRangeValueIsRefused()
+        m_Fixture.SelectNode(NodeType.AuthUserType)
+        ShownList("lstUser").SelectedItems.Clear()
+        ' All users, added to the limit, total 500, limits that are off switched on; first a value
+        ' longer than the limit's seven digits, which the dialog refuses with a message.
+        Using answers As New CDialogAnswers(Sub(f As Form)
+                                                For Each strName As String In {"rdoAllLimit_Acs", "rdoAddToLimit_Acs", "chkLimitTotal_Acs", "chkForceUpdateSetting_Acs"}
+                                                    Dim objCheck As Object = f.Controls.Find(strName, True)(0)
+                                                    objCheck.Checked = True
+                                                Next
+                                                Dim cmb As Control = f.Controls.Find("cmbLimitTotal", True)(0)
+                                                cmb.Text = "99999999"
+                                                CDialogAnswers.Press("OK")(f)
+                                                cmb.Text = "500"
+                                                CDialogAnswers.Press("OK")(f)
+                                            End Sub, CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuSettingLimitUser")
+            Assert.Equal(0, answers.Left)
+            Assert.Single(answers.Messages)
+        End Using
+        For Each objUser As V719.Device.UserAuth.CUserInfo In m_Fixture.Device().DeviceData.Authentication.UserCollection
+            If Not objUser.AuthUserSetting.UserName.StartsWith("user") Then Continue For
+            Assert.True(objUser.AuthUserSetting.TotalPrint.IsLimitOn)
+            Assert.Equal("500", objUser.AuthUserSetting.TotalPrint.Limit)
+            ' Marked as changed, so the next write takes it.
+            Assert.True(objUser.IsEdited())
+        Next
+    End Sub
+
 End Class
 
 ''' <summary>
 ''' The rules the commands rest on: imported entries go only into free slots from the start row on,
-''' a user name already on the device is a duplicate (a deleted one is not), and the address list
+''' a user name already on the device is a duplicate (a deleted one is not), imported users count as edited and a removed one stays removed, and the address list
 ''' export keeps every send mode's value in its own column.
 ''' </summary>
 <Collection("window commands")>
@@ -467,6 +536,27 @@ Public Class WindowCommandsRulesTest
         objCandidate.AuthUserSetting.UserName = "kept"
         objAuth.AuthMode.AuthType = "Server"
         Assert.False(Utility.CUser.IsDuplicate(objCandidate, -1, objUsers, objAuth))
+    End Sub
+
+    <Fact>
+    Public Sub ImportedUsersCountAsEditedAndARemovedUserStaysRemovedThroughTheListCheck()
+        Dim objData As V719.Device.CDeviceData = m_Fixture.Device().DeviceData
+        Dim objImported As New V719.Device.UserAuth.CUserInfoCollection
+        objImported.Add(New V719.Device.UserAuth.CUserInfo)
+        objImported(0).AuthUserSetting.UserName = "imported"
+        Dim objList As New V719.Device.UserAuth.CUserInfoCollection
+        Utility.CUser.AuthUser(objImported, objList, False, m_Fixture.Device())
+        Assert.True(Utility.CUser.IsEdited(objList))
+
+        ' Remove flags the user Delete; the list check run right after keeps it deleted (it re-flags only the others).
+        Dim objOriginal As New V719.Device.UserAuth.CUserInfoCollection
+        objOriginal.Add(New V719.Device.UserAuth.CUserInfo With {.EditFlag = EEditFlag.Registered})
+        objOriginal(0).AuthUserSetting.UserName = "gone"
+        Dim objUsers As V719.Device.UserAuth.CUserInfoCollection = objOriginal.Copy()
+        objUsers(0).EditFlag = EEditFlag.Delete
+        Utility.CUser.AllValidator(objData.Authentication.AuthSetting, objData.DeviceAdminSetting.PermanentSetting.Security, objData.Authentication.TrackCollection, False,
+                                   objUsers, objOriginal, objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting, False)
+        Assert.True(objUsers(0).IsDeleted())
     End Sub
 
     <Fact>

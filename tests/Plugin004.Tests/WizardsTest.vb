@@ -143,6 +143,30 @@ Public Class WizardsTest
     End Sub
 
     <Fact>
+    Public Sub CounterAreaWizardWritesTheShareToANewLocalFile()
+        Dim strFolder As String = NewFolder("counterlocal")
+        Try
+            Dim objPlugin = NewPlugin("10.0.9.6", strFolder)
+            objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+            objPlugin.TargetDeviceManagementInfo.LocalFileName = "local.bin"
+            Assert.True(objPlugin.SaveLocalFile("", "", Path.Combine(strFolder, "local.bin"), objPlugin.CryptoKey))
+            Dim objDevice As CDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+            Dim objWizard As New ChangeCounterArea.CWizardControl(objPlugin.TargetDeviceManagementInfo, objDevice, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "")
+            ' The user's part: Next; 600 users on the share page, Next; Complete.
+            Assert.True(Drive(Of ChangeCounterArea.FWizardMain)(AddressOf objWizard.Execute,
+                Sub(objPage)
+                    If objPage.GetType().Name = "ChangeCounterAreaEditPanel" Then CType(objPage.Controls.Find("trbChangeArea", True)(0), TrackBar).Value = 600
+                End Sub))
+            ' The local file holds the new share; no device was written.
+            Dim objSaved As CDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+            Assert.Equal(600, objSaved.DeviceData.Authentication.GetUserMaxEntryCount())
+            Assert.False(CDeviceStore.Exists("10.0.9.6"))
+        Finally
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CounterAreaShareMustChangeBeforeNext()
         Dim strFolder As String = NewFolder("counter-rule")
         Try

@@ -2,12 +2,12 @@ Namespace MainControl
     Partial Public Class CLocalFileConctol
 
         ''' <summary>
-        ''' 新規のオブジェクト作成: the device data of a new local file for the managed device: the
-        ''' data objects' defaults for its model, with the default entries a load would add
-        ''' (CCommon.SettingDefaultCollection).
+        ''' 新規のオブジェクト作成: the device data of a new local file for the managed device: what a
+        ''' new device of its model holds (the fixed slots of its address book and admin lists), with
+        ''' the default entries a load would add (CCommon.SettingDefaultCollection).
         ''' </summary>
         Private Shared Function createNewDeviceData(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, ByVal helpFolderPath As String) As DataObjectV719.CDevice
-            Dim objDevice As New DataObjectV719.CDevice
+            Dim objDevice As DataObjectV719.CDevice = SdkLibV719.CDeviceStore.NewDevice()
             objDevice.SysObjectId = _DeviceManagementInfo.SysObjectId
             Utility.CCommon.SettingDefaultCollection(objDevice, objDevice.IsA4Device)
             objDevice.DeviceData = objDevice.DeviceDataB02.Copy()

@@ -8,7 +8,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         End Function
         Public Property AbbrNo As String = ""
         Public Property BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode
-        Public Property DispAbbrNo As String = ""
+        ' the device shows an entry's number in four digits ("7" as "0007"); a number set here is not kept
+        Public Property DispAbbrNo As String
+            Get
+                Return If(IsNumeric(AbbrNo), AbbrNo.PadLeft(4, "0"c), AbbrNo)
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
         Public Property DispGroupAbbrNo As String = ""
         Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode
         Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode

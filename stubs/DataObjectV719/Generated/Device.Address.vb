@@ -7,7 +7,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
             Return CType(DeepCopy(Me), CAbbr)
         End Function
         Public Property AbbrNo As String = ""
-        Public Property DispAbbrNo As String = ""
+        ' the device shows an entry's number in four digits ("7" as "0007"); a number set here is not kept
+        Public Property DispAbbrNo As String
+            Get
+                Return If(IsNumeric(AbbrNo), AbbrNo.PadLeft(4, "0"c), AbbrNo)
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property Furigana As String = ""

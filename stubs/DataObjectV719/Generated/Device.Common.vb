@@ -156,7 +156,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Cancel = 53
             DELETE_DOWNLOAD = 54
             DEL_CNCL = 55
-            DeleteData = 56
             DeleteMark = 57
             Delete_Modify = 58
             Deleted = 59
@@ -188,7 +187,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Individual = 91
             MODIFY_DELETED = 94
             Mask = 95
-            Minus = 96
             Modified = 97
             ModifiedChanged = 98
             MultiError = 99
@@ -207,7 +205,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             NothingChanged = 112
             [Off] = 113
             OnError = 114
-            Plus = 115
             [Public] = 116
             R = 117
             REQUEST_DELETED = 118
@@ -243,8 +240,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Different = 148
             ENTRY_MODIFY = 149
             ENTRY_REMOVE = 150
-            EditFlag_NoEdit = 151
-            EditFlag_UnKnown = 152
             Editing = 153
             Equality = 154
             ErrorObject = 155
@@ -257,6 +252,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             ReEntry = 162
             MATCHING = NoChange
             MISMATCHING = Edited
+            Minus = DELETE
+            DeleteData = DELETE
+            Plus = ADD
+            EditFlag_NoEdit = NoChange
+            EditFlag_UnKnown = Edited
             Modify = OnError
             None_ = NoChange
             EF_Added = Entry

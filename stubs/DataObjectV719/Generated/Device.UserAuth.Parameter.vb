@@ -142,9 +142,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
         Public Property LdapServerInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapServerInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CLdapServerInfo
         Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CNtlmInfo
         Public Property ServerName As String = ""

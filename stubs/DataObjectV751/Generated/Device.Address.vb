@@ -17,7 +17,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property SearchKey As String = ""
         Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
         Public Property WellUse As String = ""
-        Public Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+        ''' <summary>The send mode the entry names (SendConfiguration.AddressInfo.SendMode), None when it names none.</summary>
+        Public ReadOnly Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+            Get
+                Dim ret As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+                If [Enum].TryParse(If(SendConfiguration.AddressInfo.SendMode, ""), True, ret) Then Return ret
+                Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType.None
+            End Get
+        End Property
         Public Property WhatIsMyTargetModel As String = ""
         Public Function Copy() As CAbbr
             Return CType(DeepCopy(Me), CAbbr)
@@ -212,9 +219,30 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
         Public Property ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration()
         Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
-        Public Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
-        Public Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
-        Public Property WhatIsMyTargetModel As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType
+        ''' <summary>The send group the key names (SendConfiguration.SendGroup), Fax when it names none.</summary>
+        Public ReadOnly Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
+            Get
+                Dim ret As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
+                If [Enum].TryParse(If(SendConfiguration.SendGroup, ""), True, ret) Then Return ret
+                Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType.Fax
+            End Get
+        End Property
+        ''' <summary>The send mode the entry names (SendConfiguration.AddressInfo.SendMode), None when it names none.</summary>
+        Public ReadOnly Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+            Get
+                Dim ret As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
+                If [Enum].TryParse(If(SendConfiguration.AddressInfo.SendMode, ""), True, ret) Then Return ret
+                Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType.None
+            End Get
+        End Property
+        ''' <summary>The model kind the key was made for (FaxConfiguration.NetworkFaxMode.Model), Color when it names none.</summary>
+        Public ReadOnly Property WhatIsMyTargetModel As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType
+            Get
+                Dim ret As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType
+                If [Enum].TryParse(If(FaxConfiguration.NetworkFaxMode.Model, ""), True, ret) Then Return ret
+                Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType.Color
+            End Get
+        End Property
         Public Function Copy() As CProgramKey
             Return CType(DeepCopy(Me), CProgramKey)
         End Function

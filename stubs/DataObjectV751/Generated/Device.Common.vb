@@ -26,18 +26,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
         Public Enum EEditFlag
             [None] = 0
             [NoEdit] = 1
-            [ADDCHANGE] = 2
+            [ADDCHANGE] = [NewReserved] ' the VLAN program-key screen's names: a key set on a free slot
             [AT_NONE] = 3
             [Add] = 4
             [AddDelete] = 5
             [AddEntry] = 6
             [AddHold] = 7
             [AddNew] = 8
-            [Added] = 9
+            [Added] = [Add] ' the VLAN group screen's name of a group added here
             [Addition] = [Add] ' an empty slot filled (the list's status text reads Addition)
             [Aim] = 11
             [Already] = [None] ' a registered entry, unchanged
-            [CHANGE] = 13
+            [CHANGE] = [Edited] ' a VLAN program key changed
             [Camouflage] = 14
             [Clear] = 15
             [Copy] = 16
@@ -93,8 +93,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [NEW] = 66
             [NEWCOPY] = 67
             [NEWEDITED] = 68
-            [NOADD] = 69
-            [NOCHANGE] = 70
+            [NOADD] = [Empty] ' a free VLAN program key
+            [NOCHANGE] = [Entry] ' a registered VLAN program key (and server group), unchanged
             [NOTHING] = 71
             [NOT_VIEW] = 72
             [NeedDeletion] = [DELETED]
@@ -125,7 +125,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [SAME_VIEW] = 98
             [SCHEDULEAPPEND] = 99
             [SCHEDULECHANGE] = 100
-            [SCHEDULEDELETE] = 101
+            [SCHEDULEDELETE] = [DELETED] ' a VLAN program key to delete
             [Same] = 102
             [SendOnlyFlag] = 103
             [StringDuplication] = 104

@@ -86,14 +86,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>A server slot is registered when its entry is (IsEntryInfo: set by the edit, cleared by a delete).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property LdapServerInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapServerInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapServerInfo()
         Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CNtlmInfo()
         Public Property ServerName As String = ""
         Public Property ServerType As String = ""
-        Public Property WhatIsMyServerType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType
+        ''' <summary>The kind of server its ServerType names (Ntlm: NTLM v1/v2, Ntlmv2: NTLM v2 only).</summary>
+        Public ReadOnly Property WhatIsMyServerType As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType
+            Get
+                Select Case ServerType
+                    Case "Ldap" : Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType.LDAP
+                    Case "Ntlm" : Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType.NTLMv1v2Private
+                    Case "Ntlmv2" : Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType.NTLMvXPblic
+                    Case Else : Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.AuthServerType.ActiveDirectory
+                End Select
+            End Get
+        End Property
         Public Function Copy() As CAuthenticationServerInfo
             Return CType(DeepCopy(Me), CAuthenticationServerInfo)
         End Function
@@ -401,9 +420,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>A server group slot is registered when its entry is (IsEntryInfo: set by the edit).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""

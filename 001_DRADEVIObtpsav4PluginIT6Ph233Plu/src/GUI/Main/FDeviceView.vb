@@ -482,24 +482,47 @@ Namespace GUI.Main
             Return blnResult
         End Function
 
-        ''' <summary>Exports the device's data to a backup file (FileIO.CFileExportAll).</summary>
+        ''' <summary>Exports the device's data to a backup file (FileIO.CFileExportAll) and says how it went, as 004's window does.</summary>
         Private Sub mnuFileExportAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileExportAll.Click
             Dim objExport As New FileIO.CFileExportAll(Me)
-            objExport.Execute(m_TargetDevice, m_TargetDeviceManagementInfo, m_Plugin.HelpFolderPath, m_Plugin.MessageBoxTitle)
+            Dim objMessage As New Library.CMessageBox(m_Plugin.MessageBoxTitle)
+            If objExport.Execute(m_TargetDevice, m_TargetDeviceManagementInfo, m_Plugin.HelpFolderPath, m_Plugin.MessageBoxTitle) Then
+                objMessage.ShowConfirmMsg("CompleteExport", MessageBoxButtons.OK, "")
+            ElseIf Not objExport.UserCancel Then
+                objMessage.ShowErrorMsg("Error_FailedExport", "")
+            End If
         End Sub
 
         ''' <summary>
-        ''' Imports the address book of a backup file into the edited data (FileIO.CFileImport); the
-        ''' screens are then opened again on the imported data.
+        ''' Imports the address book of a backup file into the edited data (FileIO.CFileImport): the
+        ''' address sets and the scan lists are taken from the file, as 004's window does, the rest of
+        ''' the device stays as loaded; the screens are then opened again on the imported data.
         ''' </summary>
         Private Sub mnuFileImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileImport.Click
             Dim objImport As New FileIO.CFileImport(Me)
-            If objImport.ExecuteImportAddress(m_TargetDevice, m_TargetDeviceManagementInfo, m_Plugin.HelpFolderPath, DateTime.Now.ToString(), False) Then
+            Dim objLoaded As DataObjectV751.CDevice = Nothing
+            If objImport.ExecuteImportAddress(objLoaded, m_TargetDeviceManagementInfo, m_Plugin.HelpFolderPath, DateTime.Now.ToString(), False) Then
+                m_TargetDevice.DeviceDataB02.Address = objLoaded.DeviceDataB02.Address
+                m_TargetDevice.DeviceData.Address = objLoaded.DeviceData.Address
+                m_TargetDevice.DeviceDataB01.Address = objLoaded.DeviceDataB01.Address
+                m_TargetDevice.DeviceDataB02VLAN.Address = objLoaded.DeviceDataB02VLAN.Address
+                m_TargetDevice.DeviceDataVLAN.Address = objLoaded.DeviceDataVLAN.Address
+                m_TargetDevice.DeviceDataB01VLAN.Address = objLoaded.DeviceDataB01VLAN.Address
+                For Each objData As DataObjectV751.Device.CDeviceData In {m_TargetDevice.DeviceDataB02, m_TargetDevice.DeviceData, m_TargetDevice.DeviceDataB01}
+                    With objData.DeviceAdminSetting.PermanentSetting.Scan
+                        .SubjectSettingList = objLoaded.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Copy
+                        .ContentSettingList = objLoaded.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList.Copy
+                        .PrefixSettingList = objLoaded.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Copy
+                        .SuffixSettingList = objLoaded.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Copy
+                    End With
+                Next
                 CloseViews()
                 m_ParameterInfo.UpdateTree(m_TargetDevice, True, True, True)
                 If tvwFunction.SelectedNode IsNot Nothing Then
                     ShowView(CType(tvwFunction.SelectedNode.Tag, FunctionTreeNodeType))
                 End If
+                ' the imported entries keep the flags the file holds, so the tree sees no edit: the import itself is to be written
+                m_ParameterInfo.SetEnabledWriteButton(True)
             ElseIf Not objImport.UserCancel Then
                 Dim objMessage As New Library.CMessageBox(m_Plugin.MessageBoxTitle)
                 objMessage.ShowErrorMsg("Error_FailedImport", "")

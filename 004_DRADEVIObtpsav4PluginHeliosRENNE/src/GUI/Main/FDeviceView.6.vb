@@ -71,7 +71,7 @@ Partial Public Class FDeviceView
             Dim odata As V2.Plugin.InterfaceDefine.Transfer.CDragData = GetFromClipboard()
             ' Drag data of any other transfer type never reaches the version checks, and the
             ' caller gets an empty collection.
-            If odata Is Nothing OrElse odata.DataType <> V2.Plugin.InterfaceDefine.Transfer.CDragData.ETransferDataType.AddressControl Then Return cData
+            If odata Is Nothing OrElse odata.DataType <> V2.Plugin.InterfaceDefine.Transfer.CDragData.ETransferDataType.Abbreviation Then Return cData
             ' The current format is tested first because it needs no conversion. The checks below
             ' run in a fixed order and the first key found wins. If one payload carries several
             ' versions, moving a block changes which one is pasted. VersionKey is an instance

@@ -39,8 +39,8 @@ Partial Public Class FDeviceView
             End If
 
             'クリップボードにコピーしたデータが異なる場合処理を抜ける
-            If data.DataType <> DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Transfer.CDragData.ETransferDataType.General Then
-                ' A non-General transfer type returns here before any version key is looked at,
+            If data.DataType <> DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Transfer.CDragData.ETransferDataType.User Then
+                ' A transfer type other than User returns here before any version key is looked at,
                 ' even if one would match.
                 Return userInfoCol
             End If

@@ -40,8 +40,8 @@ Namespace GUI.Main
                 ' Null clipboard data is not an error. It returns the empty collection directly
                 ' and skips the monochrome step.
                 If dragData Is Nothing Then Return pasteInfo
-                ' Clipboard data of any type other than eSVGData is ignored the same way.
-                If dragData.DataType <> CDragData.ETransferDataType.eSVGData Then Return pasteInfo
+                ' Clipboard data of any type other than Track is ignored the same way.
+                If dragData.DataType <> CDragData.ETransferDataType.Track Then Return pasteInfo
 
                 ' Version keys are tried in a fixed sequence, and the first key found wins. If the
                 ' clipboard carries several formats, only the first match in this sequence is

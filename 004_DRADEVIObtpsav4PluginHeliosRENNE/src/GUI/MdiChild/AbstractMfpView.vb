@@ -274,7 +274,7 @@ Public Class AbstractMfpView
     End Sub
 
     Public Shared Sub SetDefaultItem(ByVal view As AbstractMfpView, ByVal objFunctionTreeNodeType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType)
-        ClickButton(view, "btnDefault_AcsD", "btnDefault_Acs", "btnSetDefault_AcsD", "btnDefault")
+        ClickButton(view, "btnDefault_AcsD", "btnDefault_Acs", "btnSetDefault_AcsD", "btnDefaultSetting_Acs", "btnDefault")
     End Sub
 
     Public Shared Sub CopyItem(ByVal view As AbstractMfpView, ByVal objFunctionTreeNodeType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType)

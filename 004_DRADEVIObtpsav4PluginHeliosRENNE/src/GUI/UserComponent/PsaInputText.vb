@@ -194,7 +194,7 @@ Namespace GUI.UserComponent
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse "-*#P ".IndexOf(c) >= 0
                 Case ControlType.AdminFaxID
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse "+ ".IndexOf(c) >= 0
-                Case ControlType.ValueArea, ControlType.DigitStringRange
+                Case ControlType.DigitStringRange
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "-"c
                 Case ControlType.IpAddress
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "."c

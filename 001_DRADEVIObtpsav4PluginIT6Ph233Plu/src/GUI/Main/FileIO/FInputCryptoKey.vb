@@ -115,8 +115,8 @@ Public Class FInputCryptoKey
                 showMsg.ShowErrorMsg( _
                       "GUI.Main.FileIO.FInputCryptoKey.PasswordError" _
                       , "")
-                ' btnOK carries DialogResult.OK, so the form would close on its own; None keeps it
-                ' open for another try.
+                ' btnOK carries no DialogResult of its own (under Mono a button's OK closed the dialog
+                ' even when the handler set None); None keeps it open for another try.
                 Me.DialogResult = Windows.Forms.DialogResult.None
                 Exit Sub
             Else

@@ -430,7 +430,7 @@ Partial Public Class MfpServerSetting
         ' Empty or deleted slots need a server type first, with ActiveDirectory offered as the
         ' default. Cancelling leaves the entry untouched.
         Select Case GetObject().EditFlag
-            Case CEnumDefine.EEditFlag.NoEdit, CEnumDefine.EEditFlag.Delete
+            Case CEnumDefine.EEditFlag.NoEdit, CEnumDefine.EEditFlag.NoEntry, CEnumDefine.EEditFlag.Delete
                 frmSelectMode.AuthServerType = "ActiveDirectory"
                 If frmSelectMode.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     GetObject().ServerType = frmSelectMode.AuthServerType

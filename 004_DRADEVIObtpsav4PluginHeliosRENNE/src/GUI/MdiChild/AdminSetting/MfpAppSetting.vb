@@ -98,7 +98,7 @@ Public Class MfpAppSetting
         InitForm()
 
         'リストビューサブアイテムレビュー
-        myControl.ReviewSubItem_Group(Me.myAppListData(mySelectIndex).AppId, m_DeviceInfo.DeviceData.DeviceAdminSetting)
+        If myAppListData.Count > 0 Then myControl.ReviewSubItem_Group(Me.myAppListData(mySelectIndex).AppId, m_DeviceInfo.DeviceData.DeviceAdminSetting)
 
         'ハンドラー追加
         AddHandlerProcess()

@@ -496,11 +496,11 @@ Partial Public Class MfpAuthProhibitionSetting
         ' is then compared with the DeviceDataB02 copy.
         GUIToObject(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel)
 
-        ' Any difference sets EditFlag to 0. When everything matches again, the DeviceDataB02 flag
+        ' Any difference marks EditFlag as added (edited). When everything matches again, the DeviceDataB02 flag
         ' is restored, so undoing an edit clears the flag.
         If SettingValueEquals() = False Then
             '編集フラグ修正
-            m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.EditFlag = 0
+            m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.EditFlag = CEnumDefine.EEditFlag.Add
         Else
             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.EditFlag = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel.EditFlag
         End If

@@ -573,8 +573,8 @@ Namespace GUI.MdiChild.AuthSetting
                 '内容が一緒ならば、マスターのEditFlagを継承する
                 m_DeviceInfo.DeviceData.Authentication.AuthSetting.StrengthenAuthSetting.EditFlag = m_DeviceInfo.DeviceDataB02.Authentication.AuthSetting.StrengthenAuthSetting.EditFlag
             Else
-                '異なったら不明
-                m_DeviceInfo.DeviceData.Authentication.AuthSetting.StrengthenAuthSetting.EditFlag = Nothing
+                '異なったら編集 (marked as added, as MfpAuthSetting marks its edits)
+                m_DeviceInfo.DeviceData.Authentication.AuthSetting.StrengthenAuthSetting.EditFlag = CEnumDefine.EEditFlag.Add
             End If
 
             '入力チェック

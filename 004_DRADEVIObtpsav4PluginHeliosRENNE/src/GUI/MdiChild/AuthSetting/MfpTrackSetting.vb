@@ -1459,6 +1459,11 @@ Public Class MfpTrackSetting
             End Select
         End If
 
+        ' The rows the dialog changed are flagged against the loaded data, as after Add/Edit/Remove.
+        CTrack.AllValidator(m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
+                            m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
+                            m_DeviceInfo.DeviceData.Authentication.TrackCollection, m_DeviceInfo.DeviceDataB02.Authentication.TrackCollection, m_DeviceInfo.IsMonoMachine)
+
         SetButtonsEnabled()
 
         dlgCounterClear.Dispose()
@@ -1536,6 +1541,11 @@ Public Class MfpTrackSetting
                     Next intLoop
             End Select
         End If
+
+        ' The rows the dialog changed are flagged against the loaded data, as after Add/Edit/Remove.
+        CTrack.AllValidator(m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
+                            m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
+                            m_DeviceInfo.DeviceData.Authentication.TrackCollection, m_DeviceInfo.DeviceDataB02.Authentication.TrackCollection, m_DeviceInfo.IsMonoMachine)
 
         SetButtonsEnabled()
 

@@ -1884,6 +1884,16 @@ Partial Public Class MfpUserSetting
 
         End If
 
+        ' The rows the dialog changed are flagged against the loaded data, as after Add/Edit/Remove.
+        CUser.AllValidator(m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
+                    m_DeviceInfo.DeviceData.Authentication.TrackCollection, _
+                    CUser.IsVisibleTrackSetting(m_DeviceInfo), _
+                    m_DeviceInfo.DeviceData.Authentication.UserCollection, _
+                    m_DeviceInfo.DeviceDataB02.Authentication.UserCollection, _
+                      m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting, _
+                    m_DeviceInfo.IsMonoMachine)
+
         SetButtonsEnabled()
         frmCounterClear.Dispose()
         frmCounterClear = Nothing
@@ -1946,6 +1956,16 @@ Partial Public Class MfpUserSetting
             End Select
 
         End If
+
+        ' The rows the dialog changed are flagged against the loaded data, as after Add/Edit/Remove.
+        CUser.AllValidator(m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
+                    m_DeviceInfo.DeviceData.Authentication.TrackCollection, _
+                    CUser.IsVisibleTrackSetting(m_DeviceInfo), _
+                    m_DeviceInfo.DeviceData.Authentication.UserCollection, _
+                    m_DeviceInfo.DeviceDataB02.Authentication.UserCollection, _
+                      m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting, _
+                    m_DeviceInfo.IsMonoMachine)
 
         SetButtonsEnabled()
         frmCounterLimit.Dispose()

@@ -75,11 +75,12 @@ Public Class UCtlText
         Return myOriginalValue
     End Function
 
-    ''' <summary>The value as the list shows it; a password shows as one "*" per character.</summary>
-    Public Function GetText(Optional ByVal blnPassword As Boolean = False) As String
-        Dim strValue As String = GetValue()
-        If blnPassword Then Return New String("*"c, strValue.Length)
-        Return strValue
+    ''' <summary>
+    ''' The value as the list shows it. The screens pass True for times, host and domain names
+    ''' (none of them secret), so the flag does not hide the value.
+    ''' </summary>
+    Public Function GetText(Optional ByVal blnFlag As Boolean = False) As String
+        Return GetValue()
     End Function
 
     Private Sub txtData_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtData.TextChanged

@@ -312,7 +312,7 @@ Public Class FSingleEdit
 
         objEditGroupAbbr.SearchKey = CType(cmbSearchKey.SelectedValue, String)
         objEditGroupAbbr.Furigana = txtFurigana.Text
-        objEditGroupAbbr.Language = CType(cmbLanguage.SelectedValue, String)
+        objEditGroupAbbr.Language = Convert.ToString(cmbLanguage.SelectedValue)
 
         '選択済みの場合
         objEditGroupAbbr.AbbrNoList = New DataObjectV719.Device.Address.CAbbrNoList

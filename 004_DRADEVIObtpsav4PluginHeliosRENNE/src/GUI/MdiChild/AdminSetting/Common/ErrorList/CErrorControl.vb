@@ -34,16 +34,17 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
         End Sub
 
         ''' <summary>
-        ''' The control type of an error, named from its category and its item (ErrorItem_&lt;CATEGORY&gt;,
+        ''' The control type of an error: the editor of its definition item (the one the check failed on,
+        ''' else the one its item path names; a list slot's editor by the error's slot); else named
+        ''' from its category and its item (ErrorItem_&lt;CATEGORY&gt;,
         ''' whose parts are joined by "_", e.g. ServerList_Server_PortNo): the first control named
         ''' "ctl" + category (or its first word) + the item, its last part or its first part
         ''' (NTP / Enable gives ctlNtpEnable, FTP_CLIENT / PortNo gives ctlFtpPortNo); else "ctl" +
         ''' the item or one of its parts; else the first control whose name holds the category's
-        ''' first word and the item's last part; else the first holding the category's first word.
+        ''' first word and the item's last part; else the first holding the category's first word and
+        ''' ending with the item's last word; else the first holding the category's first word.
         ''' </summary>
         Private Shared Function ToAdminType(ByVal objErrorListItem As Define.ErrorListItem) As CConst.TypeAdminSetting
-            Dim objEditor As Object = FindEditor(objErrorListItem.DefineItem)
-            If objEditor IsNot Nothing Then Return CType(objEditor, CConst.TypeAdminSetting)
             Dim strCategory As String = objErrorListItem.ErrorCatecory.ToString()
             Dim strArea As String = ToPascal(strCategory)
             Dim strAreaFirst As String = ToPascal(strCategory.Split("_"c)(0))
@@ -51,6 +52,11 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
             Dim objProperty As Reflection.PropertyInfo = GetType(Define.ErrorListItem).GetProperty("ErrorItem_" & strCategory)
             If objProperty IsNot Nothing Then
                 strItem = Convert.ToString(objProperty.GetValue(objErrorListItem, Nothing))
+            End If
+            Dim lstEditor As List(Of CConst.TypeAdminSetting) = FindEditor(If(objErrorListItem.DefineItem, FindDefineItem(strArea, strItem)))
+            If lstEditor IsNot Nothing Then
+                ' The slots of a list edited one editor each (ctlDNSServerSetting1..3, primary / secondary WINS) share one definition item: the error's slot picks the editor.
+                Return lstEditor(If(objErrorListItem.ErrorArrayPoint > 0 AndAlso objErrorListItem.ErrorArrayPoint < lstEditor.Count, objErrorListItem.ErrorArrayPoint, 0))
             End If
             Dim lstPart As New List(Of String)
             For Each strPart As String In strItem.Split("_"c)
@@ -75,6 +81,13 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
                     Return CType([Enum].Parse(GetType(CConst.TypeAdminSetting), strName), CConst.TypeAdminSetting)
                 End If
             Next
+            ' REGAPPLIST / ApplicationRegistrationName gives ctlRegAppListName: the area and the item's last word.
+            Dim strWord As String = Text.RegularExpressions.Regex.Match(strLast, "[A-Z][a-z0-9]*$").Value
+            For Each strName As String In aryName
+                If strName.IndexOf(strAreaFirst, StringComparison.OrdinalIgnoreCase) >= 0 AndAlso strName.EndsWith(strWord) Then
+                    Return CType([Enum].Parse(GetType(CConst.TypeAdminSetting), strName), CConst.TypeAdminSetting)
+                End If
+            Next
             For Each strName As String In aryName
                 If strName.IndexOf(strAreaFirst, StringComparison.OrdinalIgnoreCase) >= 0 Then
                     Return CType([Enum].Parse(GetType(CConst.TypeAdminSetting), strName), CConst.TypeAdminSetting)
@@ -83,17 +96,17 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
             Return CType(0, CConst.TypeAdminSetting)
         End Function
 
-        ''' <summary>Definition item -> the control type whose editor the process classes' GetDefineItem gives it (Nothing: none).</summary>
-        Private Shared myEditors As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Define.Objects.Defines.Parameter.CDefineItem, Object)
+        ''' <summary>Definition item -> the control types whose editors the process classes' GetDefineItem gives it, in the types' order (Nothing: none).</summary>
+        Private Shared myEditors As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Define.Objects.Defines.Parameter.CDefineItem, List(Of CConst.TypeAdminSetting))
 
         ''' <summary>
-        ''' The control type that edits the definition item a failed check names: the process classes
+        ''' The control types that edit the definition item a failed check names: the process classes
         ''' (Common.Process) hand each editor its item through GetDefineItem, which is asked for every
         ''' control type once the item is unknown (the definitions are loaded anew by Validater.Init).
         ''' </summary>
-        Private Shared Function FindEditor(ByVal objDefineItem As Define.Objects.Defines.Parameter.CDefineItem) As Object
+        Private Shared Function FindEditor(ByVal objDefineItem As Define.Objects.Defines.Parameter.CDefineItem) As List(Of CConst.TypeAdminSetting)
             If objDefineItem Is Nothing Then Return Nothing
-            Dim objFound As Object = Nothing
+            Dim objFound As List(Of CConst.TypeAdminSetting) = Nothing
             If myEditors.TryGetValue(objDefineItem, objFound) Then Return objFound
             Dim strNamespace As String = GetType(Process.CAdminSetting).Namespace
             For Each objType As Type In GetType(Process.CAdminSetting).Assembly.GetTypes()
@@ -112,13 +125,32 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
                             objItem = TryCast(objMethod.Invoke(Nothing, aryArgument), Define.Objects.Defines.Parameter.CDefineItem)
                         Catch ex As Reflection.TargetInvocationException
                         End Try
-                        Dim objKnown As Object = Nothing
-                        If objItem IsNot Nothing AndAlso Not myEditors.TryGetValue(objItem, objKnown) Then myEditors.Add(objItem, enmType)
+                        If objItem Is Nothing Then Continue For
+                        Dim lstType As List(Of CConst.TypeAdminSetting) = myEditors.GetValue(objItem, Function(k) New List(Of CConst.TypeAdminSetting))
+                        If Not lstType.Contains(enmType) Then lstType.Add(enmType)
                     Next
                 Next
             Next
             If Not myEditors.TryGetValue(objDefineItem, objFound) Then myEditors.Add(objDefineItem, Nothing)
             Return objFound
+        End Function
+
+        ''' <summary>
+        ''' The definition item of a check that hands over none (a format check made after the item's
+        ''' own check passed): the item's path (Dns_ServerList_Server_IpAddress) read from the
+        ''' validator's definition holder of the area (TcpipGeneral: DefDeviceInfoDetail_TcpipGeneral).
+        ''' </summary>
+        Private Shared Function FindDefineItem(ByVal strArea As String, ByVal strItem As String) As Define.Objects.Defines.Parameter.CDefineItem
+            For Each objField As Reflection.FieldInfo In GetType(Define.Validater).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
+                If Not objField.Name.EndsWith("_" & strArea, StringComparison.OrdinalIgnoreCase) Then Continue For
+                Dim objValue As Object = objField.GetValue(Nothing)
+                For Each strPart As String In strItem.Split("_"c)
+                    Dim objPart As Reflection.PropertyInfo = If(objValue Is Nothing, Nothing, objValue.GetType().GetProperty(strPart))
+                    objValue = If(objPart Is Nothing OrElse objPart.GetIndexParameters().Length > 0, Nothing, objPart.GetValue(objValue, Nothing))
+                Next
+                Return TryCast(objValue, Define.Objects.Defines.Parameter.CDefineItem)
+            Next
+            Return Nothing
         End Function
 
         ''' <summary>TCP_SOCKET gives TcpSocket.</summary>

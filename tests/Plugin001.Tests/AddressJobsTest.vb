@@ -1,0 +1,225 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
+Imports Xunit
+Imports Dev = DRADEVIO.bt.psa.v4.DataObjectV751
+Imports EEditFlag = DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+
+''' <summary>
+''' The address-book prefix/suffix and page-name screens and the fax sender names, as a user edits
+''' them: the screen's own Edit opens its dialog (answered here while it is shown), OK goes through
+''' the dialog's checks into the loaded device, Write, and a new start shows the entry again; the
+''' fax number typed twice must match; the prefix screen's flags follow what the device holds.
+''' </summary>
+<Collection("StandInDeviceFolder")>
+Public Class AddressJobsTest
+
+    Private Const OID As String = "1.3.6.1.4.1.18334.1.1.1.2.1.233.1"
+
+    Private Shared Function OpenWindow(ByVal strHost As String, ByVal strLogFolder As String) As Main.FDeviceView
+        Dim objPlugin As New CIT6Ph233Plugin
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = strLogFolder
+        objPlugin.CryptoKey = "address-key"
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = strHost, .SysObjectId = OID, .RegisterName = "Test"}
+        objInfo.AdminInfo.Password = "admin"
+        objInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.ADDRESS_BOOK, True))
+        objInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.ADMIN, True))
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Dim objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+        Assert.True(objWindow.LoadDevice(False))
+        objWindow.Show()
+        Return objWindow
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal objParent As Control, ByVal strName As String) As T
+        Return CType(objParent.Controls.Find(strName, True)(0), T)
+    End Function
+
+    Private Shared Sub InFolder(ByVal job As Action(Of String))
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-address-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            job(strFolder)
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs <paramref name="press"/> (which opens modal dialogs) and answers the dialogs as they
+    ''' come up, in order: each step acts on the newest shown modal form. A message box is closed
+    ''' and its text added to <paramref name="messages"/>; a dialog no step expects is cancelled and fails the test.
+    ''' </summary>
+    Private Shared Sub Answering(ByVal press As Action, ByVal messages As List(Of String), ByVal ParamArray steps As Action(Of Form)())
+        Dim queue As New Queue(Of Action(Of Form))(steps)
+        Dim objLast As Form = Nothing
+        Dim blnPending As Boolean = False
+        Dim strUnexpected As String = Nothing
+        Using objTimer As New Timer With {.Interval = 100}
+            ' The step runs from the message loop (not inside Tick), so a dialog it opens is answered by later ticks.
+            AddHandler objTimer.Tick, Sub()
+                                          Dim objTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+                                          If blnPending OrElse objTop Is Nothing OrElse objTop Is objLast Then Return
+                                          If queue.Count = 0 Then
+                                              ' A dialog no step expects: closed, so the test fails instead of waiting.
+                                              strUnexpected = objTop.Text
+                                              objTop.BeginInvoke(New MethodInvoker(Sub() objTop.DialogResult = DialogResult.Cancel))
+                                              objLast = objTop
+                                              Return
+                                          End If
+                                          Dim objStep As Action(Of Form) = queue.Dequeue()
+                                          objLast = objTop
+                                          blnPending = True
+                                          If objTop.GetType().Name.Contains("MessageBox") Then
+                                              Dim objField As Reflection.FieldInfo = objTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                              messages.Add(If(objField Is Nothing, objTop.Text, CStr(objField.GetValue(objTop))))
+                                          End If
+                                          objTop.BeginInvoke(New MethodInvoker(Sub()
+                                                                                   blnPending = False
+                                                                                   objStep(objTop)
+                                                                               End Sub))
+                                      End Sub
+            objTimer.Start()
+            press()
+            objTimer.Stop()
+        End Using
+        Assert.Empty(queue)
+        Assert.Null(strUnexpected)
+    End Sub
+
+    Private Shared Sub Enter(ByVal objForm As Form, ByVal strName As String, ByVal strText As String)
+        Find(Of Control)(objForm, strName).Text = strText
+    End Sub
+
+    Private Shared ReadOnly Ok As Action(Of Form) = Sub(f) Find(Of Button)(f, "btnOK").PerformClick()
+    Private Shared ReadOnly CloseBox As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+    Private Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+
+    <Fact>
+    Public Sub PrefixSuffixAndPageNameEditedInTheirDialogsAreWrittenAndLoadedAgain()
+        InFolder(Sub(strFolder)
+            Dim messages As New List(Of String)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.41", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressPrefixSuffixType)
+                ' OK with neither a prefix nor a suffix is refused; then both are given.
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Ok, CloseBox,
+                          Sub(f)
+                              Enter(f, "txtPrefix", "SCAN") : Enter(f, "txtSuffix", "END") : Ok(f)
+                          End Sub)
+                Assert.Equal({Library.CResource.GetResource("ValidateError_Neccesary", "", "ValidateError_Neccesary")}, messages)
+                Assert.Equal(EEditFlag.eAdd, objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList(0).EditFlag)
+
+                objView = objWindow.ShowView(FunctionTreeNodeType.AddressPageName)
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              Enter(f, "txtPageName", "Sales") : Ok(f)
+                          End Sub)
+                Assert.Equal("Sales", Find(Of ListView)(objView, "lstTitle").Items(0).SubItems(2).Text)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.41", strFolder)
+                Dim objRow As ListViewItem = Find(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AddressPrefixSuffixType), "lstData").Items(0)
+                Assert.Equal({"SCAN", "END"}, {objRow.SubItems(2).Text, objRow.SubItems(3).Text})
+                Assert.Equal("Sales", Find(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AddressPageName), "lstTitle").Items(0).SubItems(2).Text)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFaxSenderNameEditedInItsDialogIsWrittenAndLoadedAgain()
+        InFolder(Sub(strFolder)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.42", strFolder)
+                ' Fax Root > "Admin Fax Sender": the list of sender names and its Edit.
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AdminFaxRootType)
+                Dim objNames As Control = Find(Of Control)(objView, "ctlFaxIdNameList")
+                CType(objView.Controls.Find("lstSetting", True).First(Function(c) Not objNames.Contains(c)), ListView).Items(1).Selected = True
+                Find(Of ListView)(objNames, "lstSetting").Items(0).Selected = True
+                CObj(objNames).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objNames, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                          Sub(f)
+                              Enter(f, "txtName", "HeadOffice") : Ok(f)
+                          End Sub)
+                Assert.Equal("HeadOffice", objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.FaxSenderInfoList(0).Name)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.42", strFolder)
+                Dim objSender As Dev.Device.AdminSetting.Permanent.Parameter.CFaxSender = objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender
+                Assert.Equal("HeadOffice", objSender.FaxSenderInfoList(0).Name)
+                Assert.Equal("1", objSender.DefaultVal)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFaxNumberTypedTwiceMustMatchTheFirst()
+        InFolder(Sub(strFolder)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.43", strFolder)
+                Dim messages As New List(Of String)
+                Using objDialog As New Setting.Address.UserControl.FFaxNoInputTwice("0312345678", objWindow.ParameterInfo, "")
+                    Answering(Sub() objDialog.ShowDialog(), messages,
+                              Sub(f)
+                                  Enter(f, "txtNumber", "0399999999") : Ok(f)
+                              End Sub,
+                              CloseBox,
+                              Sub(f)
+                                  Assert.Equal(DialogResult.None, f.DialogResult)
+                                  Enter(f, "txtNumber", "0312345678") : Ok(f)
+                              End Sub)
+                    Assert.Equal(DialogResult.OK, objDialog.DialogResult)
+                End Using
+                Assert.Equal({Library.CResource.GetResource("Message_FFaxNoInputTwice", "", "Message_FFaxNoInputTwice")}, messages)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThePrefixScreenMarksEditsAndDeletesByWhatTheDeviceHolds()
+        InFolder(Sub(strFolder)
+            ' Slot 2 holds a prefix the device has (registered); slot 1 is free.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.44")
+            Dim objScan As Dev.Device.AdminSetting.Permanent.CScan = objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
+            objScan.PrefixSettingList(1).Prefix = "OLD"
+            objScan.PrefixSettingList(1).EditFlag = EEditFlag.eNone
+            objScan.SuffixSettingList(1).EditFlag = EEditFlag.eNone
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.44", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.44", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressPrefixSuffixType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstData")
+                Dim objPrefixes As Dev.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection = objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList
+                Dim Edit As Action(Of Integer, String) = Sub(intRow, strPrefix)
+                                                             objList.SelectedItems.Clear()
+                                                             objList.Items(intRow).Selected = True
+                                                             CObj(objView).SetButtonsEnabled()
+                                                             Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                                                                       Sub(f)
+                                                                           Enter(f, "txtPrefix", strPrefix) : Ok(f)
+                                                                       End Sub)
+                                                         End Sub
+                Dim Delete As Action(Of Integer) = Sub(intRow)
+                                                       objList.SelectedItems.Clear()
+                                                       objList.Items(intRow).Selected = True
+                                                       CObj(objView).SetButtonsEnabled()
+                                                       Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), New List(Of String), Yes)
+                                                   End Sub
+                ' A free slot filled is added; a registered one changed is edited.
+                Edit(0, "NEW")
+                Assert.Equal(EEditFlag.eAdd, objPrefixes(0).EditFlag)
+                Edit(1, "CHANGED")
+                Assert.Equal(EEditFlag.eEdit, objPrefixes(1).EditFlag)
+                ' Deleting: what the device holds is marked for deletion, what was only added here is free again.
+                Delete(1)
+                Assert.Equal(EEditFlag.eDelete, objPrefixes(1).EditFlag)
+                Delete(0)
+                Assert.Equal(EEditFlag.eNoEntry, objPrefixes(0).EditFlag)
+                Assert.Equal({"", ""}, {objPrefixes(0).Prefix, objPrefixes(1).Prefix})
+            End Using
+        End Sub)
+    End Sub
+
+End Class

@@ -167,4 +167,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             End Get
         End Property
     End Class
+
+    ' A server-group slot holds a group when registered (Normal), edited or entered (Edit, Apply, and
+    ' their default-group forms); AddDelete (free) and Delete are empty.
+    Partial Public Class CServerGroupInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return CDataObjectUtil.HasFlag(Me, {"NORMAL", "EDIT", "APPLY", "DEFAULTEDIT", "DEFAULTAPPLY"})
+            End Get
+        End Property
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry
+            End Get
+        End Property
+    End Class
 End Namespace

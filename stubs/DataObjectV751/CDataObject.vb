@@ -157,12 +157,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
                 Dim v As Object = p.GetValue(o, Nothing)
                 If v Is Nothing Then Continue For
                 If p.PropertyType.IsEnum AndAlso p.Name.EndsWith("EditFlag") Then
+                    Dim states As Device.Common.CEnumDefine.EEditFlag() = SlotStates(o.GetType())
+                    If states IsNot Nothing AndAlso Not IsErrorFlag(v.ToString().ToUpperInvariant()) Then v = If(Array.IndexOf(states, v) >= 0, "NONE", "EDIT")
                     result.Add(v.ToString().ToUpperInvariant())
                 ElseIf TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then
                     CollectFlags(v, result)
                 End If
             Next
         End Sub
+
+        ''' <summary>The two states of a slot whose screen names its states its own way: free, registered (the
+        ''' server groups and servers of the IC card and simple authentication, as their screens' edit and
+        ''' delete rules read them); any other flag on such a slot is an edit. Nothing for other types.</summary>
+        Public Shared Function SlotStates(ByVal t As Type) As Device.Common.CEnumDefine.EEditFlag()
+            If t Is GetType(Device.UserAuth.Parameter.CIccServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.Delete, Device.Common.CEnumDefine.EEditFlag.Edited}
+            If t Is GetType(Device.UserAuth.Parameter.CIccServerGroupServerInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.NoEntry, Device.Common.CEnumDefine.EEditFlag.None}
+            If t Is GetType(Device.UserAuth.Parameter.CSimpleServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.RECOVER_DELETE, Device.Common.CEnumDefine.EEditFlag.RECOVER_VIEW}
+            If t Is GetType(Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.DELETE_EDIT_EXIST, Device.Common.CEnumDefine.EEditFlag.EDIT_ENTRY}
+            Return Nothing
+        End Function
 
         Public Shared Function IsEditedBelow(ByVal o As Object) As Boolean
             Return FlagsBelow(o).Any(Function(f) Array.IndexOf(UnchangedFlags, f) < 0)

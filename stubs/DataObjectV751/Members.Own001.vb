@@ -1,7 +1,7 @@
 ' Stand-in for DRADEVIO.bt.psa.v4.DataObjectV751 (device data library), added by plugin 001's
 ' own-code owner: members that only 001's dialogs taken over from plugin 004 read or write
 ' (server reconnection of the server groups, the authentication custom patterns, the number of
-' a prefix entry). Plain values, copied and compared like the other data objects.
+' a prefix entry, the settings of the IC card / simple group servers). Plain values, copied and compared like the other data objects.
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 
@@ -22,6 +22,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 
     Partial Public Class CServerGroupInfo
         Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
+    End Class
+
+    ''' <summary>The settings of a server of the IC card / simple server groups that their edit dialogs
+    ''' (GUI.Setting.Authentication.AuthServer) show besides kind and address.</summary>
+    Partial Public Class CIccServerGroupServerInfo
+        Public Property TimeOut As String = ""
+        Public Property SearchBase As String = ""
+    End Class
+
+    Partial Public Class CSimpleServerGroupServerInfo
+        Public Property PortNo As String = ""
+        Public Property TimeOut As String = ""
+        Public Property SearchBase As String = ""
     End Class
 
     Partial Public Class CSimpleServerGroupInfo

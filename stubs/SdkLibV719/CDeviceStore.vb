@@ -150,6 +150,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Next
             End With
             data.DeviceAdminSetting.PermanentSetting.WeeklyTimer.LearningSetting.AutoAdjustmentLevel = "3"
+            data.DeviceAdminSetting.PermanentSetting.Scan.ScanFileNameSetting.AddString = "DeviceName"
             Dim day As New DateTime(DateTime.Today.Year, DateTime.Today.Month, 1)
             Dim calendarEnd As DateTime = day.AddMonths(CalendarMonths)
             While day < calendarEnd
@@ -159,6 +160,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             FillSlots(data)
             FillSlots(data.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList, New Dictionary(Of String, Object))
             FillSlots(data.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList, New Dictionary(Of String, Object))
+            ' no default server group yet ("0")
+            data.Authentication.AuthSetting.ServerGroupSetting.DefaultServerGroup = "0"
             dev.DeviceData = data
             dev.DeviceDataB01 = data.Copy()
             dev.DeviceDataB02 = data.Copy()
@@ -254,7 +257,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>Flags of a slot the write leaves empty (besides those of a deleted item).</summary>
         Private Shared ReadOnly EmptiedFlags As String() = {"EMPTY", "NONE", "CANCEL", "DEL_CNCL", "D", "X", "ADDDELETE"}
         ''' <summary>Flags of a slot the write leaves as the device holds it.</summary>
-        Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE", "C"}
+        Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE"}
 
         ''' <summary>
         ''' A write to the address book's slots: a slot flagged deleted or emptied becomes an empty
@@ -270,9 +273,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim no As String = NumberOf(w)
                 Dim n As Integer
                 If Not Integer.TryParse(no, n) Then Continue For
-                If CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse CDataObjectUtil.HasFlag(w, EmptiedFlags) Then
+                ' the list's own empty and registered flags first (a registered server, C, has the name None too)
+                Dim flag As Integer = CInt(w.GetType().GetProperty("EditFlag").GetValue(w, Nothing))
+                Dim registered As Boolean = (flag = CInt(RegisteredFlagOf(stored)))
+                If CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse flag = CInt(EmptyFlagOf(stored)) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered) Then
                     byNumber(no) = EmptySlot(stored, n)
-                ElseIf CDataObjectUtil.HasFlag(w, KeptSlotFlags) AndAlso byNumber.ContainsKey(no) Then
+                ElseIf (registered OrElse CDataObjectUtil.HasFlag(w, KeptSlotFlags)) AndAlso byNumber.ContainsKey(no) Then
                     ' unchanged: the device's entry stays
                 Else
                     ResetAll(w)

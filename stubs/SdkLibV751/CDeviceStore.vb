@@ -99,6 +99,18 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList.Add(New Device.UserAuth.Parameter.CServerGroupInfo With {.Index = i.ToString(), .ServerSelect1 = "0", .ServerSelect2 = "0", .EditFlag = CEnumDefine.EEditFlag.NOTHING})
             Next
             dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting.DefaultServerGroup = "1"
+            ' the server groups and servers of the IC card and simple authentication, each in its free state
+            With dev.DeviceData.Authentication.AuthSetting.ServerGroupSetting
+                For i As Integer = 1 To ServerGroupCount
+                    .IccServerGroupInfoList.Add(New Device.UserAuth.Parameter.CIccServerGroupInfo With {.Index = i.ToString(), .ServerSelect1 = "0", .ServerSelect2 = "0"})
+                    .SimpleServerGroupInfoList.Add(New Device.UserAuth.Parameter.CSimpleServerGroupInfo With {.Index = i.ToString(), .ServerSelect1 = "0", .ServerSelect2 = "0"})
+                Next
+                For i As Integer = 1 To AuthServerCount
+                    .IccServerGroupServerInfoList.Add(New Device.UserAuth.Parameter.CIccServerGroupServerInfo With {.Index = i.ToString()})
+                    .SimpleServerGroupServerInfoList.Add(New Device.UserAuth.Parameter.CSimpleServerGroupServerInfo With {.Index = i.ToString()})
+                Next
+            End With
+            SetServerGroupStates(dev.DeviceData)
             Dim scan As Device.AdminSetting.Permanent.CScan = dev.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
             For i As Integer = 1 To SubjectCount
                 scan.SubjectSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.UnDo})
@@ -310,6 +322,19 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Next
         End Sub
 
+        ''' <summary>The IC card and simple server groups and their servers as the device reports them: registered
+        ''' (IsEntryInfo) or free, each under the names its screen gives these states (CDataObjectUtil.SlotStates).</summary>
+        Public Shared Sub SetServerGroupStates(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            With data.Authentication.AuthSetting.ServerGroupSetting
+                For Each list As IList In New IList() {.IccServerGroupInfoList, .IccServerGroupServerInfoList, .SimpleServerGroupInfoList, .SimpleServerGroupServerInfoList}
+                    For Each item As Object In list
+                        item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntryInfo, 1, 0))
+                    Next
+                Next
+            End With
+        End Sub
+
         ''' <summary>A track or user whose counter clear is asked for (IsExecuteCounterClear) has its counters set
         ''' to 0 when the write is applied; the request is then done.</summary>
         Public Shared Sub ClearRequestedCounters(ByVal data As Device.CDeviceData)
@@ -337,10 +362,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Sub
 
         ''' <summary>Numbered by Index and kept in place (prefixes, suffixes, program page names, authentication
-        ''' servers and server groups; the screens find a row's entry by its position).</summary>
+        ''' servers and server groups, also those of the IC card and simple authentication; the screens find a row's entry by its position).</summary>
         Private Shared Function IsIndexSlot(ByVal item As Object) As Boolean
             Return TypeOf item Is Device.AdminSetting.Permanent.Parameter.CPrefixSetting OrElse TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSuffixSetting OrElse TypeOf item Is Device.Address.Parameter.CProgramPageName _
-                OrElse TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo OrElse TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo
+                OrElse TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo OrElse TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo _
+                OrElse CDataObjectUtil.SlotStates(item.GetType()) IsNot Nothing
         End Function
 
         ''' <summary>A written prefix/suffix is registered (eNone, the prefix/suffix screen's name); a page

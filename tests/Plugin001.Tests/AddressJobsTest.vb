@@ -55,7 +55,7 @@ Public Class AddressJobsTest
     ''' come up, in order: each step acts on the newest shown modal form. A message box is closed
     ''' and its text added to <paramref name="messages"/>; a dialog no step expects is cancelled and fails the test.
     ''' </summary>
-    Private Shared Sub Answering(ByVal press As Action, ByVal messages As List(Of String), ByVal ParamArray steps As Action(Of Form)())
+    Friend Shared Sub Answering(ByVal press As Action, ByVal messages As List(Of String), ByVal ParamArray steps As Action(Of Form)())
         Dim queue As New Queue(Of Action(Of Form))(steps)
         Dim objLast As Form = Nothing
         Dim blnPending As Boolean = False
@@ -92,13 +92,13 @@ Public Class AddressJobsTest
         Assert.Null(strUnexpected)
     End Sub
 
-    Private Shared Sub Enter(ByVal objForm As Form, ByVal strName As String, ByVal strText As String)
+    Friend Shared Sub Enter(ByVal objForm As Form, ByVal strName As String, ByVal strText As String)
         Find(Of Control)(objForm, strName).Text = strText
     End Sub
 
-    Private Shared ReadOnly Ok As Action(Of Form) = Sub(f) Find(Of Button)(f, "btnOK").PerformClick()
-    Private Shared ReadOnly CloseBox As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
-    Private Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+    Friend Shared ReadOnly Ok As Action(Of Form) = Sub(f) Find(Of Button)(f, "btnOK").PerformClick()
+    Friend Shared ReadOnly CloseBox As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+    Friend Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
 
     <Fact>
     Public Sub PrefixSuffixAndPageNameEditedInTheirDialogsAreWrittenAndLoadedAgain()

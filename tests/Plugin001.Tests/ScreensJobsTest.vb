@@ -223,4 +223,67 @@ Public Class ScreensJobsTest
         End Sub)
     End Sub
 
+    ''' <summary>A click on a server-group screen's first row, then its Edit button.</summary>
+    Private Shared Sub EditFirstRow(ByVal objView As MdiChild.AbstractMfpView)
+        FindControl(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+        CObj(objView).SetButtonsEnabled()
+        FindControl(Of Button)(objView, "btnEdit_Acs").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ICCardAndSimpleServersAndGroupsAddedOnFreeSlotsAreWrittenAndKept()
+        InFolder("it6-iccsimple-", Sub(strFolder)
+            Dim messages As New List(Of String)
+            Dim Server As Func(Of String, Action(Of Form)) = Function(strAddress) Sub(f)
+                                                                                     AddressJobsTest.Enter(f, "txtServerKind", "Other")
+                                                                                     AddressJobsTest.Enter(f, "txtServerAddress", strAddress)
+                                                                                     AddressJobsTest.Ok(f)
+                                                                                 End Sub
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.36", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                For Each eType As FunctionTreeNodeType In {FunctionTreeNodeType.AuthICCServerGroupServerInfoList, FunctionTreeNodeType.AuthSimpleServerGroupServerInfoList}
+                    Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(eType)
+                    ' A new device's free server slots; the screen's Edit fills the first one.
+                    Assert.Equal(20, FindControl(Of ListView)(objView, "lstTitle").Items.Count)
+                    AddressJobsTest.Answering(Sub() EditFirstRow(objView), messages, Server(eType.ToString() & ".example"))
+                Next
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.36", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objIcc As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AuthICCServerGroupInfoList)
+                AddressJobsTest.Answering(Sub() EditFirstRow(objIcc), messages,
+                    Sub(f)
+                        AddressJobsTest.Enter(f, "txtServerGroupName", "IccGroup")
+                        AddressJobsTest.Enter(f, "txtServerSelect1", "1")
+                        AddressJobsTest.Ok(f)
+                    End Sub)
+                ' The simple group's dialog offers the written server.
+                Dim objSimple As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AuthSimpleServerGroupInfoList)
+                Dim objOffered As Object = Nothing
+                AddressJobsTest.Answering(Sub() EditFirstRow(objSimple), messages,
+                    Sub(f)
+                        objOffered = FindControl(Of ComboBox)(f, "cmbServerSelect1").SelectedValue
+                        AddressJobsTest.Enter(f, "txtServerGroupName", "SimpleGroup")
+                        AddressJobsTest.Ok(f)
+                    End Sub)
+                Assert.Equal(1, objOffered)
+                Assert.Empty(messages)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = CType(NewAuthPlugin("10.0.0.36", strFolder).GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                For Each eType As FunctionTreeNodeType In {FunctionTreeNodeType.AuthICCServerGroupInfoList, FunctionTreeNodeType.AuthSimpleServerGroupInfoList, FunctionTreeNodeType.AuthICCServerGroupServerInfoList, FunctionTreeNodeType.AuthSimpleServerGroupServerInfoList}
+                    Dim objRow As ListViewItem = FindControl(Of ListView)(objWindow.ShowView(eType), "lstTitle").Items(0)
+                    Assert.Contains(objRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("Group") OrElse c.Text.EndsWith(".example"))
+                Next
+                ' Nothing was changed since the load: the tree marks no edit.
+                Assert.False(FindControl(Of Button)(objWindow, "btnWrite_AcsD").Enabled)
+            End Using
+        End Sub)
+    End Sub
+
 End Class

@@ -235,8 +235,8 @@ Public Class ImportsTest
     <Fact>
     Public Sub ICCardFileGivesAUserItsCardId()
         m_Fixture.SelectNode(NodeType.AuthUserType)
-        ' The import offers users flagged as the IC card code selects them.
-        m_Fixture.User("user1").EditFlag = EEditFlag.None
+        ' As loaded: the load's validator flags a user equal to the device's copy Nop (= NoChange).
+        m_Fixture.User("user1").EditFlag = EEditFlag.Nop
         Using answers As New CDialogAnswers(CDialogAnswers.FileName(TempFile("ic.csv", "user1,0a1b2c3d", "nobody,99")), CDialogAnswers.Press("OK"))
             m_Fixture.Click("mnuFileImportFromICCardFile")
         End Using
@@ -268,5 +268,24 @@ Public Class ImportsTest
         End Using
         Assert.Equal("AB12CD34", m_Fixture.User("user1").UserAuthData.AuthData)
         Assert.Equal("CardAuth", m_Fixture.User("user1").UserAuthData.DeviceAuthMethod)
+    End Sub
+
+    <Fact>
+    Public Sub H10301FileGivesALoadedUserItsCardDataAndAFileOfNoUserIsRefused()
+        m_Fixture.SelectNode(NodeType.AuthUserType)
+        m_Fixture.User("user1").EditFlag = EEditFlag.Nop
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(TempFile("h10301.csv", "UserName,FacilityCode,CardNumber", "user1,12,345")), CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuFileImportFromH10301File")
+            Assert.Equal("IC Card File Import Update Count", answers.Messages.Single())
+        End Using
+        ' Facility 12 and card 345 in 26 bits between an even and an odd parity bit.
+        Assert.Equal("01802B2", m_Fixture.User("user1").UserAuthData.AuthData)
+        Assert.Equal("CardAuth", m_Fixture.User("user1").UserAuthData.DeviceAuthMethod)
+
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(TempFile("h10301-none.csv", "UserName,FacilityCode,CardNumber", "nobody,1,2")), CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuFileImportFromH10301File")
+            Assert.Equal("IC Card File Import Not Match", answers.Messages.Single())
+        End Using
+        Assert.Equal("01802B2", m_Fixture.User("user1").UserAuthData.AuthData)
     End Sub
 End Class

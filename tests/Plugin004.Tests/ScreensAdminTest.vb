@@ -47,6 +47,7 @@ Public Class AdminWindowFixture
         ' As a device reports them: an SMTP authentication method, the web service's and the application list's names.
         objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailSend.Authentication.SmtpAuthSetting.AuthSystemSetting.IsPlain = True
         objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.WebService.WebService.FriendlyName = "MFP"
+        objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.ScanFileNameSetting.AddString = "DeviceName"
         objDevice.DeviceData = objDevice.DeviceDataB02.Copy()
         DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save("10.0.4.8", objDevice)
 
@@ -198,6 +199,26 @@ Public Class ScreensAdminTest
         Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlDNSServerSetting1"))
         AdminWindowFixture.EditorText(objView, "ctlDNSServerSetting2").Text = "192.168.1.30"
         Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub LdapScreenOpensUneditedAndMarksADefaultDisplayChange()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminLdapType)
+        Assert.DoesNotContain("Update", myFixture.SelectedNode.Text)
+        Dim objCheck As CheckBox = CType(objView.Controls.Find("ctlLdapDefaultDisplay", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox)
+        objCheck.Checked = Not objCheck.Checked
+        Application.DoEvents()
+        Assert.Contains("Update", myFixture.SelectedNode.Text)
+        objCheck.Checked = Not objCheck.Checked
+        Application.DoEvents()
+        Assert.DoesNotContain("Update", myFixture.SelectedNode.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ScanFileNameRowIsNotMarkedOnOpen()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminScanType)
+        Dim objRow As ListViewItem = CType(objView.Controls.Find("lstSetting", True)(0), ListView).Items.Cast(Of ListViewItem)().Single(Function(i) Convert.ToString(i.Tag) = "ctlScanFileNameSetting")
+        Assert.False(objRow.Font.Bold)
     End Sub
 
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _

@@ -205,6 +205,7 @@ Public Class CCommandWindowFixture
         Window.Dispose()
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        File.Delete(Path.Combine(Plugin.DataFolderPath, "Clipboard.bin"))  ' the host clipboard the copy test fills
     End Sub
 End Class
 

@@ -152,7 +152,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Adddeleted = 49
             Added = 50
             Apply = 51
-            C = 52
             Cancel = 53
             DELETE_DOWNLOAD = 54
             DEL_CNCL = 55
@@ -161,7 +160,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Deleted = 59
             Disabled = 60
             Duplicate_Error = 61
-            E = 62
             EDIT_FLAG_DELETE = 63
             EF_Imported = 67
             ERR = 71
@@ -199,14 +197,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             NewCreated = 106
             NewUpdated = 107
             NoEdited = 108
-            Nop = 109
             NotEdited = 110
             [Nothing] = 111
             NothingChanged = 112
             [Off] = 113
             OnError = 114
             [Public] = 116
-            R = 117
             REQUEST_DELETED = 118
             ReadInit = 119
             ReadNg = 120
@@ -254,6 +250,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             MISMATCHING = Edited
             Minus = DELETE
             DeleteData = DELETE
+            C = None
+            E = ADD
+            R = Update
+            Nop = NoChange
             Plus = ADD
             EditFlag_NoEdit = NoChange
             EditFlag_UnKnown = Edited

@@ -723,9 +723,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
         Public Property ServerReconnectSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerReconnectSetting

@@ -117,7 +117,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [RECOVER_VIEW] = 90
             [REGISTE] = 91
             [REMOVE] = 92
-            [REVERT] = 93
+            [REVERT] = [EDIT_ENTRY] ' the simple server groups offer their registered servers (EDIT_ENTRY on the server list)
             [RangeOverError] = [OnError]
             [Reference] = 95
             [Replace] = 96

@@ -241,9 +241,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>Registered when its entry is (IsEntryInfo: set by the edit, cleared by a delete).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
@@ -284,9 +293,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>Registered when its entry is (IsEntryInfo: set by the edit, cleared by a delete).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser()
         Public Property ServerAddress As String = ""
         Public Property ServerKind As String = ""
@@ -495,9 +513,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>Registered when its entry is (IsEntryInfo: set by the edit, cleared by a delete).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property ServerGroupConnectSetting As String = ""
         Public Property ServerGroupName As String = ""
         Public Property ServerSelect1 As String = ""
@@ -538,9 +565,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property Index As String = ""
         Public Property IsDeleted As Boolean
-        Public Property IsEntry As Boolean
+        ''' <summary>Registered when its entry is (IsEntryInfo: set by the edit, cleared by a delete).</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property IsEntryInfo As Boolean
-        Public Property IsExist As Boolean
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntryInfo
+            End Get
+        End Property
         Public Property LdapUser As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser()
         Public Property ServerAddress As String = ""
         Public Property ServerKind As String = ""

@@ -305,7 +305,7 @@ Partial Public Class FDeviceView
             ' Users with any other EditFlag, such as Deleted or Editing, are left out of both the
             ' existing-card list and the matching.
             If objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added _
-                OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None _
+                OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange _
                 OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified Then
                 objUserAuthInfo(objUser.AuthUserSetting.UserName) = objUser.UserAuthData.AuthData
             End If
@@ -353,7 +353,7 @@ Partial Public Class FDeviceView
         ' so UserCollection(dataIndex) below reaches the same user.
         For i = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
             If m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added _
-                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None _
+                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange _
                 OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(i).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified Then
                 Dim userName As String = _
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(i).AuthUserSetting.UserName
@@ -411,7 +411,7 @@ Partial Public Class FDeviceView
                 Dim userinfo As DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfo = m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex)
                 ' The validator runs only after AuthData, CardType and DeviceAuthMethod are all
                 ' written, so it checks the new values. A failing user becomes Editing. A passing
-                ' user stays Added if it was Added and otherwise becomes None.
+                ' user stays Added if it was Added and otherwise becomes NoChange.
                 If Not DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.Validator(userinfo, _
                                    m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
                                    m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
@@ -432,7 +432,7 @@ Partial Public Class FDeviceView
                     If Not m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex).EditFlag = _
                             DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added Then
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(dataIndex).EditFlag _
-                                        = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None
+                                        = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange
 
                     End If
                 End If

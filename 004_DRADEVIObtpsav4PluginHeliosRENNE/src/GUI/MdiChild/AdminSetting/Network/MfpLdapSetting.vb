@@ -14,7 +14,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
         Friend ToolTip1 As System.Windows.Forms.ToolTip
         Friend ctlLdapEnable As UserControl.UCtlAdminCheck
         Friend ctlLdapDefaultServer As UserControl.UCtlAdminCombo
-        Friend ctlLdapDefaultDisplay As UserControl.UCtlAdminCheck
+        Friend ctlLdapDefaultDisplay As UCtlLdapDefaultDisplay
 
         Private myControl As Common.CControl
         Private myTypeList() As Common.CConst.TypeAdminSetting
@@ -48,7 +48,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             Me.ctlLdapDefaultServer.Dock = System.Windows.Forms.DockStyle.Fill
             Me.ctlLdapDefaultServer.Visible = False
             Me.grpSetting.Controls.Add(Me.ctlLdapDefaultServer)
-            Me.ctlLdapDefaultDisplay = New UserControl.UCtlAdminCheck()
+            Me.ctlLdapDefaultDisplay = New UCtlLdapDefaultDisplay()
             Me.ctlLdapDefaultDisplay.Name = "ctlLdapDefaultDisplay"
             Me.ctlLdapDefaultDisplay.Dock = System.Windows.Forms.DockStyle.Fill
             Me.ctlLdapDefaultDisplay.Visible = False
@@ -76,6 +76,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ctlLdapEnable.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsEnable)
             ctlLdapDefaultServer.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.DefaultServer)
             ctlLdapDefaultDisplay.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsDefaultDispEmail)
+            ctlLdapDefaultDisplay.FaxIfax = ", " + m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsDefaultDispFax.ToString() + ", " + m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.IsDefaultDispIfax.ToString()
             AddHandler lstSetting.SelectedIndexChanged, AddressOf lstSetting_SelectedIndexChanged
             InitForm()
             myControl.ReviewSubItem(-1)
@@ -125,5 +126,15 @@ Namespace GUI.MdiChild.AdminSetting.Network
             Return myControl.ReviewSubItem(-1)
         End Function
 
+    End Class
+
+    ''' <summary>Default Display: the check box is the Email flag; Fax and Ifax stay as loaded. Its value is the
+    ''' three flags as CLdapSetting.GetDefaultData joins them (Email, Fax, Ifax).</summary>
+    Public Class UCtlLdapDefaultDisplay
+        Inherits UserControl.UCtlAdminCheck
+        Friend FaxIfax As String = ""
+        Public Shadows Function GetValue() As String
+            Return GetData().ToString() + FaxIfax
+        End Function
     End Class
 End Namespace

@@ -127,7 +127,6 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             Dim strValue As String = ""
             Dim strText As String = ""
             GetData(blnChecked, strValue, strText)
-            If Not blnChecked Then Return Convert.ToString(blnChecked)
             If strValue = myTextValue Then Return String.Join(GUI.Common.CConst.DATA_SEPARATER, New String() {Convert.ToString(blnChecked), strValue, strText})
             Return Convert.ToString(blnChecked) & GUI.Common.CConst.DATA_SEPARATER & strValue
         End Function

@@ -140,7 +140,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE", "DELETEDATA"}
         Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE", "ERR"}
         Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA", "OFF", "E", "R", "D", "APPLY", "DEFAULTAPPLY", "DEFAULTEDIT", "REENTRY"}
-        Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type"}
+        Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type", "SubjectNo", "ContentNo"}
 
         ''' <summary>
         ''' Flags of a fixed slot (address book entry, group, program key) that holds an entry, and
@@ -223,6 +223,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         End Function
 
         ''' <summary>True when the item or any data object or list under it has one of the flags.</summary>
+        ''' <summary>True when a fixed-slot list holds a slot flagged other than free or registered, in its screen's
+        ''' own names (a prefix's or suffix's flag is the flag's number as text).</summary>
+        Public Shared Function AnySlotEdited(ByVal list As IList, ByVal free As Device.Common.CEnumDefine.EEditFlag, ByVal registered As Device.Common.CEnumDefine.EEditFlag) As Boolean
+            For Each x As Object In list
+                Dim flag As Object = x.GetType().GetProperty("EditFlag").GetValue(x, Nothing)
+                Dim n As Integer = If(TypeOf flag Is String, CInt(Val(flag)), CInt(flag))
+                If n <> CInt(free) AndAlso n <> CInt(registered) Then Return True
+            Next
+            Return False
+        End Function
+
         Public Shared Function AnyFlag(ByVal item As Object, ByVal flags As String()) As Boolean
             If item Is Nothing Then Return False
             If HasFlag(item, flags) Then Return True
@@ -234,7 +245,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                 For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                     If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
                     Dim v As Object = p.GetValue(item, Nothing)
-                    If (TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection) AndAlso AnyFlag(v, flags) Then Return True
+                    ' a fixed-slot list with its screen's own flag names answers for itself
+                    If flags Is EditedFlags AndAlso TypeOf v Is CDataCollection Then
+                        If CType(v, CDataCollection).IsEdited() Then Return True
+                    ElseIf (TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection) AndAlso AnyFlag(v, flags) Then
+                        Return True
+                    End If
                 Next
             End If
             Return False

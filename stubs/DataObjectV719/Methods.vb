@@ -677,3 +677,41 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         End Function
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
+    ''' <summary>The page-name screen (MfpPageNameSetting) names a free slot DELETE and a registered one DELETE_DOWNLOAD.</summary>
+    Partial Public Class CProgramPageNameList
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.DELETE, EEditFlag.DELETE_DOWNLOAD)
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter
+    ''' <summary>The title screen (MfpTitleSetting) names a free slot ErrorDelete and a registered one Modified.</summary>
+    Partial Public Class CSubjectSettingCollection
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.ErrorDelete, EEditFlag.Modified)
+        End Function
+    End Class
+
+    ''' <summary>The text screen (MfpTextSetting) names a free slot NoEntry and a registered one Overwrite.</summary>
+    Partial Public Class CContentSettingCollection
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.NoEntry, EEditFlag.Overwrite)
+        End Function
+    End Class
+
+    ''' <summary>The prefix/suffix screen (MfpPrefixSuffixSetting) names a free slot ENTRY and a registered one HASDATA.</summary>
+    Partial Public Class CPrefixSettingCollection
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.ENTRY, EEditFlag.HASDATA)
+        End Function
+    End Class
+
+    Partial Public Class CSuffixSettingCollection
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.ENTRY, EEditFlag.HASDATA)
+        End Function
+    End Class
+End Namespace

@@ -79,6 +79,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Const AuthServerCount As Integer = 5
         Private Const ServerGroupCount As Integer = 5
 
+        ''' <summary>Slots of the scan titles, texts, prefix/suffix pairs and program page names (numbered from 1).</summary>
+        Private Const SubjectCount As Integer = 10
+        Private Const ContentCount As Integer = 10
+        Private Const PrefixSuffixCount As Integer = 8
+        Private Const ProgramPageCount As Integer = 5
+
         ''' <summary>Soft keys of the operation panel, DNS servers and DNS search domains: fixed slots.</summary>
         Private Const SoftKeyCount As Integer = 6
         Private Const DnsServerCount As Integer = 3
@@ -162,6 +168,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             FillSlots(data.Authentication.AuthSetting.ServerGroupSetting.ServerGroupInfoList, New Dictionary(Of String, Object))
             ' no default server group yet ("0")
             data.Authentication.AuthSetting.ServerGroupSetting.DefaultServerGroup = "0"
+            data.Address.ProgramPageNameInf.ProgramKeyPerPage = (ProgramKeyCount \ ProgramPageCount).ToString()
+            data.Address.ProgramKeyConfiguration.MaxValue = ProgramKeyCount.ToString()
             dev.DeviceData = data
             dev.DeviceDataB01 = data.Copy()
             dev.DeviceDataB02 = data.Copy()
@@ -179,6 +187,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.None
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.X
             If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return CEnumDefine.EEditFlag.AddDelete
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return CEnumDefine.EEditFlag.ErrorDelete
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return CEnumDefine.EEditFlag.NoEntry
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return CEnumDefine.EEditFlag.ENTRY
+            If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return CEnumDefine.EEditFlag.DELETE
             Return CEnumDefine.EEditFlag.eEditFlagUnregistered
         End Function
 
@@ -186,7 +198,23 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_NoChanged
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.Exist
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.C
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return CEnumDefine.EEditFlag.Modified
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return CEnumDefine.EEditFlag.Overwrite
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return CEnumDefine.EEditFlag.HASDATA
+            If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return CEnumDefine.EEditFlag.DELETE_DOWNLOAD
             Return CEnumDefine.EEditFlag.eEditFlagOther
+        End Function
+
+        ''' <summary>
+        ''' The deleted flag of the lists whose screens give the states names of their own (MfpTitleSetting,
+        ''' MfpTextSetting, MfpPrefixSuffixSetting, MfpPageNameSetting: the page-name screen's deleted is ADD,
+        ''' a title's or text's edited None); -1 for the lists that use the shared names.
+        ''' </summary>
+        Private Shared Function DeletedFlagOf(ByVal list As Object) As Integer
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return CEnumDefine.EEditFlag.Delete
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return CEnumDefine.EEditFlag.REMOVE
+            If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return CEnumDefine.EEditFlag.ADD
+            Return -1
         End Function
 
         Private Shared Function SlotCountOf(ByVal list As Object) As Integer
@@ -194,12 +222,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return GroupAbbrCount
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return AuthServerCount
             If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return ServerGroupCount
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return SubjectCount
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return ContentCount
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return PrefixSuffixCount
+            If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return ProgramPageCount
             Return ProgramKeyCount
         End Function
 
         Private Shared Function IsSlotList(ByVal list As Object) As Boolean
             Return TypeOf list Is Device.Address.CAbbrCollection OrElse TypeOf list Is Device.Address.CGroupAbbrCollection OrElse TypeOf list Is Device.Address.CProgramKeyCollection _
-                OrElse TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList OrElse TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList
+                OrElse TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList OrElse TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList OrElse DeletedFlagOf(list) >= 0
         End Function
 
         Private Shared Function NumberOf(ByVal item As Object) As String
@@ -207,6 +239,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf item Is Device.Address.CGroupAbbr Then Return CType(item, Device.Address.CGroupAbbr).GroupAbbrNo
             If TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo Then Return CType(item, Device.UserAuth.Parameter.CAuthenticationServerInfo).Index
             If TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo Then Return CType(item, Device.UserAuth.Parameter.CServerGroupInfo).Index
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSubjectSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CSubjectSetting).SubjectNo
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CContentSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CContentSetting).ContentNo
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CPrefixSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CPrefixSetting).Index
+            If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSuffixSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CSuffixSetting).Index
+            If TypeOf item Is Device.Address.Parameter.CProgramPageName Then Return CType(item, Device.Address.Parameter.CProgramPageName).Index
             Return CType(item, Device.Address.CProgramKey).KeyNo
         End Function
 
@@ -221,6 +258,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return New Device.Address.CGroupAbbr With {.GroupAbbrNo = no, .DispGroupAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
             If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return New Device.UserAuth.Parameter.CServerGroupInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = no, .EditFlag = EmptyFlagOf(list)}
+            ' a prefix's and a suffix's flag is the flag's number as text
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.Index = no, .EditFlag = CInt(EmptyFlagOf(list)).ToString()}
+            If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.Index = no, .EditFlag = CInt(EmptyFlagOf(list)).ToString()}
+            If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return New Device.Address.Parameter.CProgramPageName With {.Index = no, .EditFlag = EmptyFlagOf(list)}
             Dim key As New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list)}
             key.SendConfiguration.AddressInfo.SendMode = "None"
             Return key
@@ -245,7 +288,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>Gives a data set's address book all its slots (a device file from before they were kept).</summary>
         Private Shared Sub FillSlots(ByVal data As Device.CDeviceData)
             If data Is Nothing Then Return
-            For Each list As CDataCollection In New CDataCollection() {data.Address.AbbrCollection, data.Address.GroupAbbrCollection, data.Address.ProgramKeyCollection}
+            Dim scan As Device.AdminSetting.Permanent.CScan = data.DeviceAdminSetting.PermanentSetting.Scan
+            For Each list As CDataCollection In New CDataCollection() {data.Address.AbbrCollection, data.Address.GroupAbbrCollection, data.Address.ProgramKeyCollection,
+                                                                       scan.SubjectSettingList, scan.ContentSettingList, scan.PrefixSettingList, scan.SuffixSettingList, data.Address.ProgramPageNameInf.ProgramPageNameList}
                 Dim byNumber As New Dictionary(Of String, Object)
                 For Each item As Object In CType(list, IList)
                     byNumber(NumberOf(item)) = item
@@ -276,13 +321,21 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 ' the list's own empty and registered flags first (a registered server, C, has the name None too)
                 Dim flag As Integer = CInt(w.GetType().GetProperty("EditFlag").GetValue(w, Nothing))
                 Dim registered As Boolean = (flag = CInt(RegisteredFlagOf(stored)))
-                If CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse flag = CInt(EmptyFlagOf(stored)) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered) Then
+                ' a list with names of its own (titles, texts, prefixes/suffixes, page names) by its own flags only
+                Dim own As Boolean = DeletedFlagOf(stored) >= 0
+                If flag = DeletedFlagOf(stored) OrElse flag = CInt(EmptyFlagOf(stored)) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
                     byNumber(no) = EmptySlot(stored, n)
-                ElseIf (registered OrElse CDataObjectUtil.HasFlag(w, KeptSlotFlags)) AndAlso byNumber.ContainsKey(no) Then
+                ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) Then
                     ' unchanged: the device's entry stays
                 Else
                     ResetAll(w)
-                    w.GetType().GetProperty("EditFlag").SetValue(w, RegisteredFlagOf(stored), Nothing)
+                    Dim flagProperty As PropertyInfo = w.GetType().GetProperty("EditFlag")
+                    flagProperty.SetValue(w, If(flagProperty.PropertyType Is GetType(String), CObj(CInt(RegisteredFlagOf(stored)).ToString()), RegisteredFlagOf(stored)), Nothing)
+                    ' a registered title, text or page name is an entry the screens show and may delete
+                    For Each entry As String In {"IsEntry", "IsExist"}
+                        Dim p As PropertyInfo = w.GetType().GetProperty(entry)
+                        If p IsNot Nothing AndAlso p.CanWrite AndAlso own Then p.SetValue(w, True, Nothing)
+                    Next
                     ' the device shows each slot by its number
                     If TypeOf w Is Device.Address.CGroupAbbr AndAlso CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = "" Then CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = no
                     byNumber(no) = w

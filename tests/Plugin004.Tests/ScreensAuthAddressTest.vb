@@ -397,4 +397,40 @@ Public Class ScreensAuthAddressWindowTest
         Assert.True(m_Fixture.WriteEnabled)
     End Sub
 
+    ''' <summary>
+    ''' Title Setting on a new device: slot 01 is free (the title screen's ErrorDelete); Edit > a title >
+    ''' OK makes it an added one (Add, an entry) and the list edited; the stand-in's write keeps it as
+    ''' registered (the screen's Modified, still an entry) and empties a deleted slot again.
+    ''' </summary>
+    <Fact>
+    Public Sub TitleSlotEditIsAddedAndTheWriteKeepsItRegistered()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressTitleType, objNode)
+        Dim objList As Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.ErrorDelete, objList(0).EditFlag)
+        Find(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+        objView.GetType().GetMethod("lstTitle_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objView, New Object() {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of Control)(f, "txtMailInfo").Text = "Invoice"
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Assert.Equal("Invoice", objList(0).SubjectTitle)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objList(0).EditFlag)
+        Assert.True(objList.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+
+        Dim objWritten As Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = objList.Copy()
+        objWritten(1).SubjectTitle = "Gone"
+        objWritten(1).EditFlag = Device.Common.CEnumDefine.EEditFlag.Delete
+        Dim objStored As Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = CType(DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Merge(DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice().DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList, objWritten), Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection)
+        Assert.Equal("Invoice", objStored(0).SubjectTitle)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Modified, objStored(0).EditFlag)
+        Assert.True(objStored(0).IsEntry)
+        Assert.Equal({"2", "", "False"}, {objStored(1).SubjectNo, objStored(1).SubjectTitle, objStored(1).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.ErrorDelete, objStored(1).EditFlag)
+        Assert.False(objStored.IsEdited())
+    End Sub
+
 End Class

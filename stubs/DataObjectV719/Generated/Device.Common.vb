@@ -334,14 +334,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Width = 6
             X = 7
         End Enum
-        Public Enum PacketType
-            Allow = 0
-            Deny = 1
-            Disabled = 2
-            Enabled = 3
-            Receive = 4
-            Send = 5
-        End Enum
+        ''' <summary>The packet filter's attribute texts as the packet filter screen passes them (CParameterInfo.GetPacketAttribute).</summary>
+        Public Class PacketType
+            Public Const Allow As String = "Allow"
+            Public Const Deny As String = "Deny"
+            Public Const Disabled As String = "Disabled"
+            Public Const Enabled As String = "Enabled"
+            Public Const Receive As String = "Receive"
+            Public Const Send As String = "Send"
+        End Class
         Public Enum PageCopyBindName
             LeftBind = 0
             RightBind = 1

@@ -1,6 +1,6 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719: the common base of
 ' its data holders and collections. Copy is a deep copy of the whole object graph; Equals compares
-' the values of every public property (collections item by item); the edit and error questions
+' the values of every public property but the EditFlag (collections item by item); the edit and error questions
 ' the screens ask of an item or a list are answered from the items' EditFlags.
 Imports System.IO
 Imports System.Reflection
@@ -136,9 +136,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
     End Class
 
     Public NotInheritable Class CDataObjectUtil
-        Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED"}
+        Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOEDITED"}
         Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE", "DELETEDATA"}
-        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE", "ERR"}
+        Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE", "ERR", "MULTIERROR"}
         Public Shared ReadOnly EditedFlags As String() = {"ADD", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA", "OFF", "E", "R", "D", "APPLY", "DEFAULTAPPLY", "DEFAULTEDIT", "REENTRY"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type", "SubjectNo", "ContentNo"}
 
@@ -146,7 +146,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         ''' Flags of a fixed slot (address book entry, group, program key) that holds an entry, and
         ''' of one that holds an entry in error; each list's screens name them in their own words.
         ''' </summary>
-        Public Shared ReadOnly AbbrEntryFlags As String() = {"ENTRY", "EDITED", "REGISTERED"}
+        Public Shared ReadOnly AbbrEntryFlags As String() = {"ENTRY", "EDITED", "REGISTERED", "EXIST", "MODIFY"}
         Public Shared ReadOnly AbbrErrorFlags As String() = {"ENTRYERROR", "EF_IMPORTED"}
         Public Shared ReadOnly GroupEntryFlags As String() = {"EXIST", "ADD", "MODIFY", "EDIT", "UPDATE", "ENTRY", "EDITED", "REGISTERED"}
         Public Shared ReadOnly GroupErrorFlags As String() = {"ERRORLOADDATA", "ERROREDIT", "ENTRYERROR"}
@@ -383,8 +383,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                 If Not (TypeOf a Is CDataCollection) Then Return True
             End If
             If Not (TypeOf a Is CDataObject OrElse TypeOf a Is CDataCollection) Then Return a.Equals(b)
+            ' the EditFlag is not a value: the screens compare an edited item with the loaded one to set it
             For Each p As PropertyInfo In a.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
+                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse p.Name = "EditFlag" Then Continue For
                 If Not ValueEquals(p.GetValue(a, Nothing), p.GetValue(b, Nothing)) Then Return False
             Next
             Return True

@@ -358,9 +358,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
     End Class
 
     Partial Public Class CAddressRange
-        ''' <summary>The entry holds no address (neither start nor end).</summary>
+        ''' <summary>The packet filter entry holds no address of its AddressType (IPv4 start, IPv6 or MAC address).</summary>
         Public Function IsEmptyPacketFilterData() As Boolean
-            Return String.IsNullOrEmpty(StartAddress) AndAlso String.IsNullOrEmpty(EndAddress)
+            Select Case AddressType
+                Case "IPv4"
+                    Return String.IsNullOrEmpty(IPv4Address.StartAddress)
+                Case "IPv6"
+                    Return String.IsNullOrEmpty(IPv6Address)
+                Case "Mac"
+                    Return String.IsNullOrEmpty(MacAddress)
+            End Select
+            Return True
         End Function
     End Class
 
@@ -475,13 +483,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
             Return other IsNot Nothing AndAlso CDataObjectUtil.ValueEquals(ServerGroupSetting, other.ServerGroupSetting) AndAlso CDataObjectUtil.ValueEquals(AuthMode, other.AuthMode)
         End Function
 
+        ''' <summary>True when the job execution setting (what a job may do without balance) of both is the same.</summary>
         Public Function IsSameJobExecutionSetting(ByVal other As CAuthSetting) As Boolean
-            Return other IsNot Nothing AndAlso CDataObjectUtil.ValueEquals(AuthAndPrintSetting, other.AuthAndPrintSetting)
+            Return other IsNot Nothing AndAlso CDataObjectUtil.ValueEquals(AuthMode.NoBalanceJobExecution, other.AuthMode.NoBalanceJobExecution)
         End Function
     End Class
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+    Partial Public Class CAuthDataSearch
+        ''' <summary>The LDAP server screen (MfpAuthLdapServerSetting) marks a valid change UpdateEnable and one in error UpdateDisable Or ReadEnable.</summary>
+        Public Overrides Function IsEdited() As Boolean
+            Return EditFlag = EEditFlag.UpdateEnable OrElse MyBase.IsEdited()
+        End Function
+
+        Public Overrides Function IsError() As Boolean
+            Return EditFlag = (EEditFlag.UpdateDisable Or EEditFlag.ReadEnable) OrElse MyBase.IsError()
+        End Function
+    End Class
+
     Partial Public Class CServerGroupInfo
         ''' <summary>This is the default server group: its index is the default's index.</summary>
         Public Overloads Function IsDefault(ByVal defaultNo As String) As Boolean

@@ -53,6 +53,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataB01, dev.DeviceDataB02, dev.DeviceDataVLAN, dev.DeviceDataB01VLAN, dev.DeviceDataB02VLAN}
                     FillSlots(data)
                 Next
+                NumberVlanSlots(dev)
                 Return dev
             End Using
         End Function
@@ -90,6 +91,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Const DnsServerCount As Integer = 3
         Private Const DnsSearchDomainCount As Integer = 3
 
+        ''' <summary>Slots of each IPsec list: SAs, peers (PFS), protocol assignments and policies (numbered from 1).</summary>
+        Private Const IpsecSlotCount As Integer = 10
+
         ''' <summary>Months of the working-day calendar a device keeps, from the current one.</summary>
         Private Const CalendarMonths As Integer = 13
 
@@ -101,7 +105,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' in each data set (numbered from 1): its raw print ports, LDAP servers (each with its one
         ''' authentication user; anonymous), DPWS proxies, the panel's application groups and soft keys (not
         ''' used), DNS servers (address 0.0.0.0: unset) and search domains, its SMB printer, its primary and
-        ''' secondary WINS servers (0.0.0.0: unset), the SNMP communities (read-only,
+        ''' secondary WINS servers (0.0.0.0: unset), its empty IPsec SA, peer, protocol and policy slots, the SNMP communities (read-only,
         ''' read-write) and users (discovery, read-only, read-write), the IPP operations, the address
         ''' book's empty entry, group and program key slots, empty authentication server and server group
         ''' slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
@@ -154,6 +158,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     .Ipp.OperationList.Add(New Device.AdminSetting.Network.COperation With {.Index = n.ToString(), .Type = op, .Enable = Boolean.TrueString, .IsEnable = True})
                     n += 1
                 Next
+                ' IPsec is off; its policy passes by default and ICMP (v4, v6), no cookie, dead peer detection 15 s
+                With .TcpipGeneral.Ipsec.IpsecPolicy
+                    .DefaultAction = "On" : .Cookie = "Off" : .IpsecSettingPassedIcmp = "On" : .IpsecSettingPassedIcmpV6 = "On" : .DeadPeerDetection = "15"
+                End With
+                For i As Integer = 1 To IpsecSlotCount
+                    .TcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Add(New Device.AdminSetting.Network.Parameter.CIpsecSaInfo With {.Index = i.ToString()})
+                    .TcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Add(New Device.AdminSetting.Network.Parameter.CPfsInfo With {.Index = i.ToString()})
+                    .TcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Add(New Device.AdminSetting.Network.Parameter.CProtocolAssignInfo With {.Index = i.ToString()})
+                    .TcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList.Add(New Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = i.ToString()})
+                Next
             End With
             data.DeviceAdminSetting.PermanentSetting.WeeklyTimer.LearningSetting.AutoAdjustmentLevel = "3"
             data.DeviceAdminSetting.PermanentSetting.Scan.ScanFileNameSetting.AddString = "DeviceName"
@@ -176,6 +190,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             dev.DeviceDataVLAN = data.Copy()
             dev.DeviceDataB01VLAN = data.Copy()
             dev.DeviceDataB02VLAN = data.Copy()
+            NumberVlanSlots(dev)
             Return dev
         End Function
 
@@ -273,12 +288,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Shared Sub FillSlots(ByVal list As CDataCollection, ByVal byNumber As Dictionary(Of String, Object))
             Dim items As IList = CType(list, IList)
             items.Clear()
-            Dim count As Integer = SlotCountOf(list)
+            Dim first As Integer = FirstSlotOf(list, byNumber)
+            Dim count As Integer = first + SlotCountOf(list)
             For Each no As String In byNumber.Keys
                 Dim n As Integer
                 If Integer.TryParse(no, n) AndAlso n > count Then count = n
             Next
-            For n As Integer = 1 To count
+            For n As Integer = first + 1 To count
                 Dim item As Object = Nothing
                 If Not byNumber.TryGetValue(n.ToString(), item) Then item = EmptySlot(list, n)
                 items.Add(item)
@@ -428,7 +444,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         ' ---- applying a write item by item by EditFlag ----
 
-        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOTEDITED", "NOEDITED", "UNDEFINED"}
+        Private Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOEDITED", "UNDEFINED"}
 
         Private Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
@@ -536,7 +552,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Shared Sub ResetAll(ByVal item As Object)
             If item Is Nothing Then Return
             ResetFlag(item)
-            If TypeOf item Is CDataCollection Then
+            If IsSlotList(item) Then
+                ' a slot list taken whole: each slot empty or registered, as a write of it leaves it
+                Dim slots As IList = MergeSlots(CType(Activator.CreateInstance(item.GetType()), CDataCollection), CType(item, CDataCollection))
+                CType(item, IList).Clear()
+                For Each x As Object In slots
+                    CType(item, IList).Add(x)
+                Next
+            ElseIf TypeOf item Is CDataCollection Then
                 For Each x As Object In CType(item, IList)
                     ResetAll(x)
                 Next

@@ -207,6 +207,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             Dim data As CDeviceData = DataOf(target, m_VLAN)
             Dim auth As CAuthentication = DataOf(source, m_VLAN).Authentication.Copy()
             KeepCounters(data.Authentication, auth)
+            ' the device keeps its authentication server and server group slots (a template holds none)
+            If auth.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Count = 0 Then auth.AuthSetting.ServerGroupSetting = data.Authentication.AuthSetting.ServerGroupSetting
             data.Authentication = auth
             If BoxDeleteOption = 1 Then
                 Dim boxes As Box.CUserBoxList = data.DeviceBox.UserBoxList

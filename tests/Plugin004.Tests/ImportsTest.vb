@@ -61,8 +61,8 @@ Public Class CImportWindowFixture
             .Authentication.AuthSetting.TrackMode.TrackType = "Name"
             .Authentication.AuthSetting.AuthMode.AssignedAuthUser = "500"
             .Authentication.AuthCapability.MaxEntry = "1000"
-            .Authentication.AuthSetting.SimpleAuthenticateMode = CType(9, V719.Device.UserAuth.CAuthSetting.EAuthModeSimple)
-            .Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DeviceAuth
+            .Authentication.AuthSetting.SimpleAuthenticateMode = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuthAndTrack
+            .Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrack
             With .DeviceAdminSetting.PermanentSetting.AuthDeviceSetting
                 .IsCardAuth = True : .IsHid = True
                 .CardAuthSetting.CardType = "Hid"
@@ -276,7 +276,7 @@ Public Class ImportsTest
         m_Fixture.User("user1").EditFlag = EEditFlag.Nop
         Using answers As New CDialogAnswers(CDialogAnswers.FileName(TempFile("h10301.csv", "UserName,FacilityCode,CardNumber", "user1,12,345")), CDialogAnswers.Press("OK"))
             m_Fixture.Click("mnuFileImportFromH10301File")
-            Assert.Equal("IC Card File Import Update Count", answers.Messages.Single())
+            Assert.Equal("IC card data imported for 1 user(s).", answers.Messages.Single())
         End Using
         ' Facility 12 and card 345 in 26 bits between an even and an odd parity bit.
         Assert.Equal("01802B2", m_Fixture.User("user1").UserAuthData.AuthData)

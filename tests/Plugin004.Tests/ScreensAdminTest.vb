@@ -43,6 +43,25 @@ Public Class AdminWindowFixture
             .SupportFunction.IsSupportScan = True
             .SupportFunction.IsSupportFax = True
             .LoadingOption.IsSupportHddFunction = True
+            .SupportFunction.IsSupportFax2nd = True
+            .SupportFunction.IsSupportFax3rd = True
+            .SupportFunction.IsSupportFax4th = True
+        End With
+        ' Packet filtering on with two entries, as a configured device reports them.
+        With objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering
+            .IsPacketFilteringEnable = True
+            For intEntry As Integer = 1 To 2
+                .PacketFiltering.AddressRangeList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange With {.Index = intEntry.ToString(), .Enable = "On", .AddressInOut = "Input", .AddressPolicy = "Accept", .AddressType = "IPv4", .IsEntry = True, .IsExist = True, .IPv4Address = New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address With {.StartAddress = "192.168.1." & intEntry.ToString()}})
+            Next
+        End With
+        ' IPsec: one SA, PFS and protocol entry (a slot more each) and the policy values, as a device reports them.
+        With objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec
+            For intSlot As Integer = 1 To 2
+                .IpsecSa.IpsecSaInfoList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecSaInfo With {.Index = intSlot.ToString(), .Name = If(intSlot = 1, "SA1", ""), .IsEntry = (intSlot = 1)})
+                .CorrespondencePartAddress.PfsInfoList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfo With {.Index = intSlot.ToString(), .Name = If(intSlot = 1, "Peer1", ""), .IpAddress = If(intSlot = 1, "192.168.1.20", ""), .IsEntry = (intSlot = 1)})
+                .ProtocolAssign.ProtocolAssignList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CProtocolAssignInfo With {.Index = intSlot.ToString(), .Name = If(intSlot = 1, "All", ""), .IsEntry = (intSlot = 1)})
+            Next
+            .IpsecPolicy.DefaultAction = "On" : .IpsecPolicy.Cookie = "Off" : .IpsecPolicy.IpsecSettingPassedIcmp = "On" : .IpsecPolicy.IpsecSettingPassedIcmpV6 = "On" : .IpsecPolicy.DeadPeerDetection = "15"
         End With
         ' As a device reports them: an SMTP authentication method, the web service's and the application list's names.
         objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailSend.Authentication.SmtpAuthSetting.AuthSystemSetting.IsPlain = True
@@ -219,6 +238,96 @@ Public Class ScreensAdminTest
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminScanType)
         Dim objRow As ListViewItem = CType(objView.Controls.Find("lstSetting", True)(0), ListView).Items.Cast(Of ListViewItem)().Single(Function(i) Convert.ToString(i.Tag) = "ctlScanFileNameSetting")
         Assert.False(objRow.Font.Bold)
+    End Sub
+
+    <Fact>
+    Public Sub PacketFilterEntryMovedIsMarkedAndMovedBackIsNot()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminPacketFilteringSetting)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting)(objView)
+        Assert.DoesNotContain("Update", myFixture.SelectedNode.Text)
+        Dim objList As ListView = CType(objView.Controls.Find("lstPacketFilteringAddressRange", True)(0), ListView)
+        objList.SelectedIndices.Clear()
+        objList.Items(1).Selected = True
+        ' as the list's MouseUp does after a click on the row
+        CType(objView, GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting).SetButtonsEnabled()
+        CType(objView.Controls.Find("btnUp_Acs", True)(0), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Equal("192.168.1.2", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(0).IPv4Address.StartAddress)
+        Assert.Contains("Update", myFixture.SelectedNode.Text)
+        Assert.True(myFixture.WriteEnabled)
+        CType(objView.Controls.Find("btnDown_Acs", True)(0), Button).PerformClick()
+        Application.DoEvents()
+        Assert.DoesNotContain("Update", myFixture.SelectedNode.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FilteringModeChangeIsMarkedAndChangedBackIsNot()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpFilterMainRootType)
+        CType(objView.Controls.Find("rdoNoFiltering", True)(0), RadioButton).Checked = True
+        Application.DoEvents()
+        Assert.False(AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable)
+        Assert.Contains("Update", myFixture.SelectedNode.Text)
+        Assert.True(myFixture.WriteEnabled)
+        CType(objView.Controls.Find("rdoPacketFilteringEnable", True)(0), RadioButton).Checked = True
+        Application.DoEvents()
+        Assert.DoesNotContain("Update", myFixture.SelectedNode.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FaxLines2To4OpenFromTheirNodesAndTakeAFaxId()
+        Dim aryType() As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType = {CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxMultiLine2Type, _
+            CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxMultiLine3Type, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxMultiLine4Type}
+        For intLine As Integer = 2 To 4
+            Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(aryType(intLine - 2))
+            AdminWindowFixture.EditorText(objView, "ctlFaxIDMulti" & intLine.ToString()).Text = "031234567" & intLine.ToString()
+            Application.DoEvents()
+            Assert.Contains("Update", myFixture.SelectedNode.Text)
+        Next
+        With AdminWindowFixture.DeviceOf(myFixture.OpenNode(aryType(0))).DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting
+            Assert.Equal({"0312345672", "0312345673", "0312345674"}, {.MultiLinesFaxID, .MultiLinesFaxID3, .MultiLinesFaxID4})
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub MailReceiveSmtpOpensFromItsNodeAndTakesEnable()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpMailReseiveSmtpSetting)(objView)
+        CType(objView.Controls.Find("ctlMlRcvSmtpEnable", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        Application.DoEvents()
+        Assert.True(AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.MailReceiveSmtp.IsEnable)
+        Assert.Contains("Update", myFixture.SelectedNode.Text)
+    End Sub
+
+    <Fact>
+    Public Sub IpsecSettingTickedIsTakenWithThePolicy()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpIpSecSetting)(objView)
+        Dim objCheck As CheckBox = CType(objView.Controls.Find("ctlIpsecSetting", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox)
+        Assert.True(objCheck.Enabled)
+        objCheck.Checked = True
+        Application.DoEvents()
+        With AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec
+            Assert.True(.IsEnable)
+            Assert.Equal("15", .IpsecPolicy.DeadPeerDetection)
+        End With
+        Assert.Contains("Update", myFixture.SelectedNode.Text)
+        objCheck.Checked = False
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub ProtocolAssignDialogOpensOnASlotWithoutProtocol()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        Using objDialog As New GUI.MdiChild.AdminSetting.Network.Ipsec.FProtocolAssign(objParameter)
+            objDialog.TcpipGeneral = objTcpip
+            objDialog.EditProtocolAssignInfo = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList(1).Copy()
+            objDialog.Show()
+            Application.DoEvents()
+            Assert.False(objDialog.Controls.Find("txtSrcPort", True)(0).Enabled)
+            objDialog.Close()
+        End Using
     End Sub
 
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _

@@ -214,6 +214,35 @@ Public Class ScreensAuthAddressTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The rules that give the server-mode nodes (FDeviceView's tree): server setting for device +
+    ''' server, not for device + external server, which has the extension-server nodes instead (server
+    ''' down limit with counter management on); the LDAP server node only for a user mode on a card device.
+    ''' </summary>
+    <Fact>
+    Public Sub ServerAndExtensionServerNodesFollowTheAuthType()
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(New CDevice, objInfo)
+        Dim objAuth As New Device.UserAuth.CAuthSetting
+        objAuth.AuthMode.AuthType = "DeviceAndServer"
+        Assert.True(objParameter.DoAuthServerSetting(objAuth.AuthMode))
+        Assert.False(objParameter.DoAuthExtServerSetting(objAuth.AuthMode))
+
+        objAuth.AuthMode.AuthType = "DeviceAndExtServer"
+        objAuth.AuthMode.CounterManagement = "On"
+        Assert.False(objParameter.DoAuthServerSetting(objAuth.AuthMode))
+        Assert.True(objParameter.DoAuthExtServerSetting(objAuth.AuthMode))
+        Assert.False(objParameter.DoAuthMiddleServerSetting(objAuth.AuthMode))
+        Assert.True(objParameter.DoExServerDownSetting(objAuth.AuthMode))
+
+        Dim objCard As New Device.AdminSetting.Permanent.CAuthDeviceSetting With {.DeviceAuthMethod = "CardAuth"}
+        Assert.False(objParameter.DoAuthLdapServerSetting(objAuth, objCard))
+        objAuth.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.UserAuth
+        Assert.True(objParameter.DoAuthLdapServerSetting(objAuth, objCard))
+        objCard.DeviceAuthMethod = "None"
+        Assert.False(objParameter.DoAuthLdapServerSetting(objAuth, objCard))
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -227,12 +256,18 @@ Public Class AuthAddressWindowFixture
     Public ReadOnly Window As GUI.Main.FDeviceView
 
     Public Sub New()
+        Me.New("Device")
+    End Sub
+
+    ''' <summary>The same device in another authentication type (its cache function on).</summary>
+    Protected Sub New(ByVal strAuthType As String)
         IO.Directory.CreateDirectory(Folder)
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
         Dim objDevice As CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
         For Each objData As Device.CDeviceData In {objDevice.DeviceData, objDevice.DeviceDataB02}
             objData.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
-            objData.Authentication.AuthSetting.AuthMode.AuthType = "Device"
+            objData.Authentication.AuthSetting.AuthMode.AuthType = strAuthType
+            objData.Authentication.AuthSetting.AuthMode.AuthCasheFunction = "Enable"
             With objData.Address.AbbrCollection(0)
                 .Name = "Alice"
                 .EditFlag = Device.Common.CEnumDefine.EEditFlag.EF_NoChanged
@@ -433,4 +468,54 @@ Public Class ScreensAuthAddressWindowTest
         Assert.False(objStored.IsEdited())
     End Sub
 
+End Class
+
+''' <summary>The window of a device in device + external server authentication (the extension-server nodes).</summary>
+Public Class ExtServerWindowFixture
+    Inherits AuthAddressWindowFixture
+
+    Public Sub New()
+        MyBase.New("DeviceAndExtServer")
+    End Sub
+End Class
+
+Public Class ScreensExtServerWindowTest
+    Implements IClassFixture(Of ExtServerWindowFixture)
+
+    Private ReadOnly m_Fixture As ExtServerWindowFixture
+
+    Public Sub New(ByVal objFixture As ExtServerWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Authentication Cash (temporary save): switched on without a valid term and reconnect time,
+    ''' the rows are errors, the page's flags say error (MultiError, as the server-down page marks
+    ''' its own) and Write stays off; with both filled in the node is edited and Write is on.
+    ''' </summary>
+    <Fact>
+    Public Sub TempSaveErrorKeepsWriteOffAndAFilledInChangeIsEdited()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.TempAttestationSetting, objNode)
+        Dim objAuth As Device.UserAuth.CAuthSetting = AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.AuthSetting
+        Find(Of CheckBox)(Find(Of Control)(objView, "ctlTempSaveUse"), "chkData_Acs").Checked = True
+        Dim objList As ListView = Find(Of ListView)(objView, "lstSetting")
+        Assert.Equal(Library.CResource.GetResource("EditMode_Error", "", ""), objList.Items(1).SubItems(0).Text)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.MultiError, objAuth.ServerDetailEditFlag)
+        Assert.False(m_Fixture.WriteEnabled)
+
+        Dim objValid As Control = Find(Of Control)(objView, "ctlValidChk")
+        Find(Of CheckBox)(objValid, "chkData_Acs").Checked = True
+        Find(Of Control)(objValid, "txtItem").Controls.OfType(Of TextBox)().First().Text = "7"
+        Dim objReconnect As Control = Find(Of Control)(objView, "ctlAutheServerReconnect")
+        Find(Of RadioButton)(objReconnect, "rdoInterval").Checked = True
+        Find(Of Control)(objReconnect, "txtItem").Controls.OfType(Of TextBox)().First().Text = "5"
+        Assert.Equal("7", objAuth.AuthMode.CashExpirationDate)
+        Assert.True(objAuth.IsServerDetailEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+    End Sub
 End Class

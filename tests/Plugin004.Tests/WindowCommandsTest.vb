@@ -95,8 +95,8 @@ Public Class CCommandWindowFixture
                 .AuthSetting.TrackMode.TrackType = "Name"
                 .AuthSetting.AuthMode.AssignedAuthUser = "500"
                 .AuthCapability.MaxEntry = "1000"
-                .AuthSetting.SimpleAuthenticateMode = CType(9, V719.Device.UserAuth.CAuthSetting.EAuthModeSimple)
-                .AuthSetting.SimpleAuthenticateMode_ZusBK = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DeviceAuth
+                .AuthSetting.SimpleAuthenticateMode = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuthAndTrack
+                .AuthSetting.SimpleAuthenticateMode_ZusBK = V719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.UserAuthAndTrack
             End With
             objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.isMultiple = "False"
             For Each strName As String In {"user1", "user2"}

@@ -112,6 +112,31 @@ Public Class WizardsTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The mode page offers every mode of the device's group except the one it is in: a user-only device is
+    ''' offered department-only and none, a department-only and a user + department device user-only and none.
+    ''' </summary>
+    <Theory>
+    <InlineData(CAuthSetting.EAuthModeSimple_ZusBK.AccountMode, CAuthSetting.EAuthModeSimple_ZusBK.CardMode)>
+    <InlineData(CAuthSetting.EAuthModeSimple_ZusBK.CardMode, CAuthSetting.EAuthModeSimple_ZusBK.AccountMode)>
+    <InlineData(CAuthSetting.EAuthModeSimple_ZusBK.AccountHybridMode, CAuthSetting.EAuthModeSimple_ZusBK.AccountMode)>
+    Public Sub ChangeAuthModeOffersTheOtherModesButNotTheCurrentOne(ByVal enmCurrent As CAuthSetting.EAuthModeSimple_ZusBK, ByVal enmOther As CAuthSetting.EAuthModeSimple_ZusBK)
+        Dim objSetting As New ChangeAuthMode.CWizardSetting(New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate().AuthSettingTemplateList)
+        objSetting.Device = CDeviceStore.NewDevice()
+        objSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = enmCurrent
+        Dim objPage As New ChangeAuthMode.ChangeAuthModeSelectModePanel
+        CType(objPage, ChangeAuthMode.IWizardPanel).WizardSetting = objSetting
+        Using objForm As New Form
+            objForm.Controls.Add(objPage)
+            objForm.Show()
+            Application.DoEvents()
+            Dim offered As List(Of Integer) = CType(objPage.Controls.Find("lstAuthTemplate", True)(0), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Tag)).ToList()
+            Assert.DoesNotContain(CInt(enmCurrent), offered)
+            Assert.Contains(CInt(enmOther), offered)
+            Assert.Contains(CInt(CAuthSetting.EAuthModeSimple_ZusBK.OpenSecurity), offered)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CounterAreaWizardWritesTheUsersShareAndShowsTheOldOne()
         Dim strFolder As String = NewFolder("counter")

@@ -537,8 +537,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
             Return CType(DeepCopy(Me), CProgramKey)
         End Function
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property EnableCommunicationSetting As String = ""
-        Public Property EnableScanSetting As String = ""
+        ''' <summary>The text forms ("true"/"false") of IsEnableCommunicationSetting and IsEnableScanSetting (one value each; declared before them, so a stored flag is read last).</summary>
+        Public Property EnableCommunicationSetting As String
+            Get
+                Return IsEnableCommunicationSetting.ToString()
+            End Get
+            Set(ByVal value As String)
+                IsEnableCommunicationSetting = String.Equals(value, Boolean.TrueString, StringComparison.OrdinalIgnoreCase)
+            End Set
+        End Property
+        Public Property EnableScanSetting As String
+            Get
+                Return IsEnableScanSetting.ToString()
+            End Get
+            Set(ByVal value As String)
+                IsEnableScanSetting = String.Equals(value, Boolean.TrueString, StringComparison.OrdinalIgnoreCase)
+            End Set
+        End Property
         Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CFaxConfiguration
         Public Property IsEnableCommunicationSetting As Boolean
         Public Property IsEnableScanSetting As Boolean

@@ -25,12 +25,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Paramete
         Public Property AddressPolicy As String = ""
         Public Property AddressType As String = ""
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        ''' <summary>The flag form of Enable ("On"/"Off"), which the packet filter screen's Enable/Disable set; declared before Enable, so a stored Enable is read last.</summary>
+        Public Property IsEnable As Boolean
+            Get
+                Return Enable = "On"
+            End Get
+            Set(ByVal value As Boolean)
+                Enable = If(value, "On", "Off")
+            End Set
+        End Property
         Public Property Enable As String = ""
         Public Property EndAddress As String = ""
         Public Property IPv4Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address
         Public Property IPv6Address As String = ""
         Public Property Index As String = ""
-        Public Property IsEnable As Boolean
         Public Property IsEntry As Boolean
         Public Property IsExist As Boolean
         Public Property MacAddress As String = ""

@@ -163,7 +163,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             EDIT_FLAG_DELETE = 63
             EF_Imported = 67
             ERR = 71
-            EXIST = 72
             Empty = 73
             Entry = 74
             EntryError = 75
@@ -179,8 +178,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             FwAdd = 85
             FwDel = 86
             GetModeFlag = 87
-            INVALID_ADDRESS = 88
-            INVALID_MODIFY = 89
             Import = 90
             Individual = 91
             MODIFY_DELETED = 94
@@ -188,16 +185,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Modified = 97
             ModifiedChanged = 98
             MultiError = 99
-            NEW_ADDRESS = 100
             NEW_DELETED = 101
-            NONE_SETTING = 102
             NO_ACTION = 103
-            NeedAll = 104
             NeedDeleted = 105
             NewCreated = 106
             NewUpdated = 107
             NoEdited = 108
-            NotEdited = 110
             [Nothing] = 111
             NothingChanged = 112
             [Off] = 113
@@ -265,6 +258,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             EF_Incomplete = EntryError
             EF_NoChanged = Registered
             EF_Updated = Edited
+            EXIST = Registered
+            NotEdited = ADD
+            NeedAll = Unspecified
             eEditFlagOther = NORMAL
             eEditFlagNew = ADD
             eEditFlagModify = EDIT
@@ -272,6 +268,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             eEditFlagUnregistered = DEL_CNCL
             LoadData = EXIST
             Insert = ADD
+            NONE_SETTING = Empty
+            NEW_ADDRESS = Entry
+            INVALID_ADDRESS = EntryError
+            INVALID_MODIFY = EntryError
         End Enum
         Public Enum FaxMarketAreaType
             Japan = 0

@@ -303,6 +303,9 @@ Namespace GUI.Main
                 ' only with its parent.
                 objTreeChildNode = AddNode(objTreeNode_AdminInformation, 18, 7) '[AdminInformation]  - [Group Box Setting]
                 objTreeChildNode2 = AddNode(objTreeChildNode, 78, 82) '[AdminInformation]  - [Group6 Box Setting]
+                If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax2nd Then AddNode(objTreeChildNode, 19, 7) '[Fax] - [Line 2]
+                If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax3rd Then AddNode(objTreeChildNode, 87, 7) '[Fax] - [Line 3]
+                If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax4th Then AddNode(objTreeChildNode, 88, 7) '[Fax] - [Line 4]
             End If
             '[AdminInformation]  - [Secure Setting]
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled Then
@@ -350,6 +353,7 @@ Namespace GUI.Main
             End If
             objTreeChildNode2 = AddNode(objTreeChildNode, 45, 48)            '[AdminInformation]  - [Network Setting]  - [SSDP Setting]
             objTreeChildNode2 = AddNode(objTreeChildNode, 46, 49)            '[AdminInformation]  - [Network Setting]  - [LLTD Setting]
+            objTreeChildNode2 = AddNode(objTreeChildNode, 52, 49)            '[AdminInformation]  - [Network Setting]  - [Mail Receive SMTP]
             objTreeChildNode2 = AddNode(objTreeChildNode, 47, 17)            '[AdminInformation]  - [Network Setting]  - [Widows Domain]
             objTreeChildNode2 = AddNode(objTreeChildNode, 48, 5)             '[AdminInformation]  - [Network Setting]  - [Device Information Distribution Setting]
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.IsSupportHddFunction Then

@@ -530,11 +530,11 @@ Public Class MfpAutheInfoTemSaveSetting
                 End If
             Next
 
-            ' Any error on a row sets both edit flags to Update. Changed values without an error
-            ' clear the detail flag. No change restores the flags from DeviceDataB02.
+            ' Any error on a row sets both edit flags to MultiError (as the server-down page marks its
+            ' errors). Changed values without an error set them to Update. No change restores the flags from DeviceDataB02.
             If blnError Then
-                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update '基本設定　編集フラグ
-                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDetailEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update '詳細設定　編集フラグ
+                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MultiError '基本設定　編集フラグ
+                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDetailEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MultiError '詳細設定　編集フラグ
             ElseIf blnUpdate Then
                 ' The server-down check runs with its limit flag set only when
                 ' ServerDownLimitSetting equals "On".
@@ -542,24 +542,23 @@ Public Class MfpAutheInfoTemSaveSetting
                 Dim blnIsError As Boolean = Utility.CExServerDownSetting.Validator(m_DeviceInfo.DeviceData.Authentication.AuthSetting.AuthMode.ServerDownLimitSettingInfo, _
                                                                                    blnIsChanged, _
                                                                                    strErrorMessage) 'ValidAtion Check
-                ' ServerEditFlag is cleared only when the server-down values match the baseline or
-                ' CExServerDownSetting.Validator returned True. It is never cleared while
-                ' ServerDownEditFlag is Update.
+                ' ServerEditFlag is set to Update only when the server-down values match the baseline or
+                ' CExServerDownSetting.Validator returned True, and not while ServerDownEditFlag is Update.
                 If SettingValueEqualsAnother() Or blnIsError Then
                     If m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDownEditFlag <> DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update Then '編集されていない場合更新する。「Updated」と無関係
-                        m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None '基本設定　編集フラグ
+                        m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update '基本設定　編集フラグ
                     End If
                 End If
-                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDetailEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None '詳細設定　編集フラグ
+                m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDetailEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update '詳細設定　編集フラグ
             Else
                 m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDetailEditFlag = m_DeviceInfo.DeviceDataB02.Authentication.AuthSetting.ServerDetailEditFlag '詳細設定　編集フラグ
                 ' With nothing changed here, ServerEditFlag returns to its baseline only if the
-                ' server-down values also match. Otherwise it is set to None, unless
+                ' server-down values also match. Otherwise it is set to Update, unless
                 ' ServerDownEditFlag is Update.
                 If SettingValueEqualsAnother() Then
                     m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = m_DeviceInfo.DeviceDataB02.Authentication.AuthSetting.ServerEditFlag '基本設定　編集フラグ
                 ElseIf m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerDownEditFlag <> DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update Then '編集されていない場合更新する。「Updated」と無関係
-                    m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.None '基本設定　編集フラグ
+                    m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Update '基本設定　編集フラグ
                 End If
             End If
         End If

@@ -64,7 +64,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <returns>変更アイコンタイプ</returns>
         ''' <remarks></remarks>
         Public Function ReviewSubItem() As v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-            ' Returns NG when any item differs from DeviceDataB02, and also refreshes the bold
+            ' Returns the tree's Edited when any item differs from DeviceDataB02, and also refreshes the bold
             ' highlighting.
             ReviewSubItem = myReviewSubItem()
         End Function
@@ -91,12 +91,12 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' <remarks></remarks>
         Private Function myReviewSubItem() As v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
 
-            ' Returns NG when any shown item differs between DeviceData and DeviceDataB02, and
-            ' sets that item's font to bold; otherwise it returns OK. For example, if DeviceData
+            ' Returns the tree's Edited when any shown item differs between DeviceData and DeviceDataB02, and
+            ' sets that item's font to bold; otherwise it returns NoChange. For example, if DeviceData
             ' has packet filtering and the default policy on, and DeviceDataB02 has both filter
             ' flags off, the packet radio, the policy box and the no-filtering radio are all
-            ' bolded and NG is returned.
-            Dim IsChecked As v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.OK
+            ' bolded and Edited is returned.
+            Dim IsChecked As v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange
             Dim fontNormal As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular)
             Dim fontBold As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
 
@@ -111,7 +111,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             If (m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsIPAddressFilteringEnable <> _
                         m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IsIPAddressFilteringEnable) Then
                 rdoIPAddressFilteringEnable.Font = fontBold
-                IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NG
+                IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edited
             Else
                 rdoIPAddressFilteringEnable.Font = fontNormal
             End If
@@ -120,7 +120,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             If (m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable <> _
                 m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable) Then
                 rdoPacketFilteringEnable.Font = fontBold
-                IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NG
+                IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edited
             Else
                 rdoPacketFilteringEnable.Font = fontNormal
             End If
@@ -133,7 +133,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
                 If (m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.IsDefaultPolicyEnable <> _
                     m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.IsDefaultPolicyEnable) Then
                     chkDefaultPolicy.Font = fontBold
-                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NG
+                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edited
                 Else
                     Me.chkDefaultPolicy.Font = fontNormal
                 End If
@@ -148,7 +148,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
                 ' rather than with DeviceData.
                 If (rdoNoFiltering.Checked = False) Then
                     rdoNoFiltering.Font = fontBold
-                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NG
+                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edited
                 Else
                     rdoNoFiltering.Font = fontNormal
                 End If
@@ -156,7 +156,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             Else
                 If (rdoNoFiltering.Checked = True) Then
                     rdoNoFiltering.Font = fontBold
-                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NG
+                    IsChecked = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Edited
                 Else
                     rdoNoFiltering.Font = fontNormal
                 End If

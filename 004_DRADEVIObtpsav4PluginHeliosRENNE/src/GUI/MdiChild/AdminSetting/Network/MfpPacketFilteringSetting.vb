@@ -911,25 +911,25 @@ Public Class MfpPacketFilteringSetting
 
 #Region "Click Review"
     ''' <summary>
-    ''' Reports the list's edit state (Err, ReEntry or Original) to the caller.
+    ''' Reports the list's edit state to the tree as the tree's flags (OnError, Edited or NoChange).
     ''' </summary>
     Public Function ReviewSubItem() As CEnumDefine.EEditFlag
-        ' With packet filtering off the whole page is disabled and reports Original, whatever the
+        ' With packet filtering off the whole page is disabled and reports NoChange, whatever the
         ' list holds.
         If Not m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.IsPacketFilteringEnable Then
             Me.Enabled = False
-            Return CEnumDefine.EEditFlag.Original
+            Return CEnumDefine.EEditFlag.NoChange
         Else
             Me.Enabled = True
         End If
 
-        ' Err takes precedence over edited.
+        ' An error takes precedence over edited.
         If m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.IsError Then
-            Return CEnumDefine.EEditFlag.Err
+            Return CEnumDefine.EEditFlag.OnError
         ElseIf m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.IsEdited Then
-            Return CEnumDefine.EEditFlag.ReEntry
+            Return CEnumDefine.EEditFlag.Edited
         Else
-            Return CEnumDefine.EEditFlag.Original
+            Return CEnumDefine.EEditFlag.NoChange
         End If
     End Function
 

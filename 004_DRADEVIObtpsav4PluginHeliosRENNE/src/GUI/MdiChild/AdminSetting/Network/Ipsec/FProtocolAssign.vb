@@ -210,8 +210,8 @@ Public Class FProtocolAssign
     Private Sub cmbProtocolDiscrimination_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProtocolDiscrimination.SelectedIndexChanged
 
         ' The match is a case-sensitive string comparison of SelectedValue against "Tcp" and
-        ' "Udp". Any other value disables the port fields.
-        If cmbProtocolDiscrimination.SelectedValue.Equals("Tcp") OrElse cmbProtocolDiscrimination.SelectedValue.Equals("Udp") Then
+        ' "Udp". Any other value, or none (a slot that holds no protocol yet), disables the port fields.
+        If "Tcp".Equals(cmbProtocolDiscrimination.SelectedValue) OrElse "Udp".Equals(cmbProtocolDiscrimination.SelectedValue) Then
             myIsTcpUdp = True
         Else
             myIsTcpUdp = False

@@ -1,0 +1,213 @@
+Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.DataObjectV719
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin
+Imports DRADEVIO.bt.psa.v4.SdkLibV719
+Imports Xunit
+
+''' <summary>
+''' A stand-in device that reports VLAN on (CDevice.IsVLANEnable) with user authentication and an IC
+''' card reader on its VLAN side and one VLAN speed dial, opened once as the host opens it: the
+''' window builds the VLAN nodes, and their screens are opened from the tree.
+''' </summary>
+Public Class VlanWindowFixture
+    Implements IDisposable
+
+    Public Const Host As String = "10.0.4.12"
+    Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "helios-vlan-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Window As GUI.Main.FDeviceView
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
+        Dim objDevice As CDevice = CDeviceStore.NewDevice()
+        objDevice.IsVLANEnable = True
+        With objDevice.DeviceDataVLAN
+            .Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
+            .Authentication.AuthSetting.AuthMode.AuthType = "Device"
+            .Authentication.AuthSetting.AuthMode.AssignedAuthUser = "100"
+            .Authentication.AuthSetting.TrackMode.TrackType = "Name"
+            .DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            .DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.IsCardAuth = True
+            With .Address.AbbrCollection(0)
+                .Name = "VAlice"
+                .EditFlag = Device.Common.CEnumDefine.EEditFlag.EXIST
+                .SendConfiguration.AddressInfo.SendMode = "Email"
+                .SendConfiguration.AddressInfo.EmailMode.ToInfo = "valice@example.org"
+            End With
+        End With
+        CDeviceStore.Save(Host, objDevice)
+
+        Dim objPlugin As New CHeliosRENNEVOPh21MRPlugin With {.MessageBoxTitle = "Test"}
+        objPlugin.DataFolderPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & IO.Path.DirectorySeparatorChar
+        objPlugin.LogFolderPath = Folder & IO.Path.DirectorySeparatorChar
+        objPlugin.HelpFolderPath = Folder & IO.Path.DirectorySeparatorChar
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = Host, .RegisterName = "Test", .GroupName = "Group"}
+        objInfo.AdminInfo.Password = "admin"
+        objPlugin.TargetDeviceManagementInfo = objInfo
+        Window = CType(objPlugin.GetDeviceInfoForm(), GUI.Main.FDeviceView)
+        Dim objAction As DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction = Window
+        Dim objTarget As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+        objTarget.SetValue("Key", Host)
+        objTarget.SetValue("RegistrationName", "Test")
+        objAction.SetTargetDevice(objTarget)
+        Dim objContext As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+        objContext.SetValue("pluginid", "CHeliosRENNEVOPh21MRPlugin")
+        objAction.Init(objContext, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+        Window.Show()
+        objAction.Execute(Window)
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        Dim dtEnd As DateTime = DateTime.Now.AddSeconds(90)
+        While objTree.Nodes.Count = 0 AndAlso DateTime.Now < dtEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Selects the node in the window's tree, as a click does; the screen shown (Nothing when the tree has no such node).</summary>
+    Public Function OpenNode(ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As GUI.MdiChild.AbstractMfpView
+        Dim objTree As TreeView = CType(Window.Controls.Find("treFunc", True)(0), TreeView)
+        Dim objNode As TreeNode = FindNode(objTree.Nodes, enmType)
+        If objNode Is Nothing Then Return Nothing
+        objTree.SelectedNode = objNode
+        Application.DoEvents()
+        For Each objControl As Control In Window.Controls.Find("pnlView", True)(0).Controls
+            If TypeOf objControl Is GUI.MdiChild.AbstractMfpView AndAlso objControl.Visible Then Return CType(objControl, GUI.MdiChild.AbstractMfpView)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function FindNode(ByVal objNodes As TreeNodeCollection, ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As TreeNode
+        For Each objNode As TreeNode In objNodes
+            If objNode.Tag IsNot Nothing AndAlso Convert.ToInt32(objNode.Tag) = CInt(enmType) Then Return objNode
+            Dim objFound As TreeNode = FindNode(objNode.Nodes, enmType)
+            If objFound IsNot Nothing Then Return objFound
+        Next
+        Return Nothing
+    End Function
+
+    Public ReadOnly Property WriteEnabled As Boolean
+        Get
+            Return Window.Controls.Find("btnWrite_AcsD", True)(0).Enabled
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Window.Dispose()
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+        If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' The VLAN screens of groups 2 and 3 (authentication, users, authentication device; speed dials,
+''' groups, program keys) on a device that reports VLAN: opened from their nodes, a change goes
+''' through the screen's own code into DeviceDataVLAN and turns Write on; the stand-in device's write
+''' keeps it.
+''' </summary>
+Public Class ScreensVlanTest
+    Implements IClassFixture(Of VlanWindowFixture)
+
+    Private ReadOnly m_Fixture As VlanWindowFixture
+
+    Public Sub New(ByVal objFixture As VlanWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Every VLAN node is in the tree and opens its screen; the VLAN address book lists the device's
+    ''' slots by their VLAN numbers (speed dials from 2001, groups from 101, program keys from 401).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanNodesOpenOnTheVlanAddressBook()
+        For Each enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType In {
+                CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthRootTypeVLAN, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthUserTypeVLAN,
+                CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoTypeVLAN, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN,
+                CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN}
+            Assert.True(m_Fixture.OpenNode(enmType) IsNot Nothing, enmType.ToString())
+        Next
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        Assert.Equal({"2001", "VAlice"}, {Find(Of ListView)(objView, "lstDial").Items(0).SubItems(1).Text, Find(Of ListView)(objView, "lstDial").Items(0).SubItems(2).Text})
+        Assert.Equal(0, CInt(Find(Of ListView)(objView, "lstDial").Items(0).Tag))
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        Assert.Equal("101", Find(Of ListView)(objView, "lstGroup").Items(0).SubItems(1).Text)
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        Assert.Equal("401", Find(Of ListView)(objView, "lstProgramKey").Items(0).SubItems(1).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Address Setting VLAN > Edit on a free dial: Select Mode (e-mail) and Single Edit put a new dial
+    ''' in (NEW_ADDRESS, an entry, counted, Write on); the device's write registers it in its slot.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanDialEditAddsADialTheWriteRegisters()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
+        objList.Items(0).Selected = False
+        objList.Items(1).Selected = True
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("OK"),
+                                               Sub(f As Form)
+                                                   Find(Of Control)(f, "txtName").Text = "VBob"
+                                                   Find(Of Control)(Find(Of Control)(f, "ctlEmail"), "txtAddress").Text = "vbob@example.org"
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Dim objDials As Device.Address.CAbbrCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.AbbrCollection
+        Assert.Equal({"2002", "VBob", "vbob@example.org"}, {objDials(1).AbbrNo, objDials(1).Name, objDials(1).SendConfiguration.AddressInfo.EmailMode.ToInfo})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.NEW_ADDRESS, objDials(1).EditFlag)
+        Assert.True(objDials(1).IsEntry)
+        Assert.StartsWith("2 / 20", Find(Of Label)(objView, "lblDialItemCount").Text)
+        Assert.True(m_Fixture.WriteEnabled)
+
+        Dim objStored As Device.Address.CAbbrCollection = CType(CDeviceStore.Merge(CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.AbbrCollection, objDials.Copy()), Device.Address.CAbbrCollection)
+        Assert.Equal({"2001", "2002", "2020"}, {objStored(0).AbbrNo, objStored(1).AbbrNo, objStored(19).AbbrNo})
+        Assert.Equal("VBob", objStored(1).Name)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.EXIST, objStored(1).EditFlag)
+        Assert.False(objStored.IsEdited())
+    End Sub
+
+    ''' <summary>
+    ''' User Setting VLAN > Add: the template list (default) and the user dialog put a user into the
+    ''' VLAN user list (counted against the VLAN side's assigned users) and Write is on.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanUserAddPutsTheUserInTheVlanList()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthUserTypeVLAN)
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("OK"),
+                                               Sub(f As Form)
+                                                   Find(Of Control)(f, "txtUserName").Text = "vuser"
+                                                   Find(Of Control)(f, "txtPassword").Text = "pw1234"
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnAdd_AcsD").PerformClick()
+        End Using
+        Dim objUsers As Device.UserAuth.CUserInfoCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Authentication.UserCollection
+        Assert.Equal(1, objUsers.Count)
+        Assert.Equal("vuser", objUsers(0).AuthUserSetting.UserName)
+        Assert.True(objUsers.IsEdited())
+        Assert.Empty(AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.UserCollection)
+        Assert.StartsWith("1 / 100", Find(Of Label)(objView, "lblUserItemCount").Text)
+        Assert.True(m_Fixture.WriteEnabled)
+    End Sub
+
+    ''' <summary>
+    ''' Auth Information VLAN: the user method (enabled: the VLAN side authenticates by card) changed
+    ''' to device and server is taken into the VLAN authentication setting, which is edited (Write on).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanUserMethodChangeIsEdited()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthRootTypeVLAN)
+        Dim objCombo As ComboBox = Find(Of ComboBox)(Find(Of Control)(objView, "ctlUserMethod"), "cmbData")
+        Assert.True(Find(Of Control)(objView, "ctlUserMethod").Enabled)
+        objCombo.SelectedIndex = objCombo.Items.Count - 1
+        Dim objAuth As Device.UserAuth.CAuthSetting = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Authentication.AuthSetting
+        Assert.Equal("DeviceAndServer", objAuth.AuthMode.AuthType)
+        Assert.True(objAuth.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+    End Sub
+End Class

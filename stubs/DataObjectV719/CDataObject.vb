@@ -201,6 +201,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             Return False
         End Function
 
+        ''' <summary>True when any name of an enum flag is one of the given names (ToString gives only one of a value's
+        ''' names, and which one changes as aliases are added).</summary>
+        Public Shared Function IsNamed(ByVal flag As [Enum], ByVal flags As String()) As Boolean
+            For Each name As String In NamesOf(flag.GetType(), flag)
+                If Array.IndexOf(flags, name) >= 0 Then Return True
+            Next
+            Return False
+        End Function
+
         Private Shared ReadOnly FlagNames As New Dictionary(Of Type, Dictionary(Of Long, List(Of String)))
 
         ''' <summary>All names (upper case) an enum value goes by.</summary>

@@ -439,35 +439,35 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
 
     Partial Public Class CAuthSetting
         Public Function IsServerEdited() As Boolean
-            Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.EditedFlags) OrElse Array.IndexOf(CDataObjectUtil.EditedFlags, ServerEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.EditedFlags) OrElse CDataObjectUtil.IsNamed(ServerEditFlag, CDataObjectUtil.EditedFlags)
         End Function
 
         Public Function IsServerError() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(ServerEditFlag, CDataObjectUtil.ErrorFlags)
         End Function
 
         Public Function IsServerDetailEdited() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.EditedFlags, ServerDetailEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(ServerDetailEditFlag, CDataObjectUtil.EditedFlags)
         End Function
 
         Public Function IsServerDetailError() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerDetailEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(ServerDetailEditFlag, CDataObjectUtil.ErrorFlags)
         End Function
 
         Public Function IsServerDownEdited() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.EditedFlags, ServerDownEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(ServerDownEditFlag, CDataObjectUtil.EditedFlags)
         End Function
 
         Public Function IsServerDownError() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, ServerDownEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(ServerDownEditFlag, CDataObjectUtil.ErrorFlags)
         End Function
 
         Public Function IsJobExecutionEdited() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.EditedFlags, JobExecutionEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(JobExecutionEditFlag, CDataObjectUtil.EditedFlags)
         End Function
 
         Public Function IsJobExecutionError() As Boolean
-            Return Array.IndexOf(CDataObjectUtil.ErrorFlags, JobExecutionEditFlag.ToString().ToUpperInvariant()) >= 0
+            Return CDataObjectUtil.IsNamed(JobExecutionEditFlag, CDataObjectUtil.ErrorFlags)
         End Function
 
         Public Function IsExtensionServerEdited() As Boolean

@@ -461,7 +461,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If item Is Nothing Then Return
             For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 If Not p.Name.EndsWith("EditFlag") OrElse Not p.PropertyType.IsEnum OrElse Not p.CanWrite Then Continue For
-                If onlyEdited AndAlso (p.Name = "EditFlag" OrElse Array.IndexOf(CDataObjectUtil.EditedFlags, p.GetValue(item, Nothing).ToString().ToUpperInvariant()) < 0) Then Continue For
+                If onlyEdited AndAlso (p.Name = "EditFlag" OrElse Not CDataObjectUtil.IsNamed(CType(p.GetValue(item, Nothing), [Enum]), CDataObjectUtil.EditedFlags)) Then Continue For
                 p.SetValue(item, [Enum].ToObject(p.PropertyType, 0), Nothing)
             Next
         End Sub

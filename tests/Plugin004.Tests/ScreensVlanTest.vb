@@ -210,4 +210,33 @@ Public Class ScreensVlanTest
         Assert.True(objAuth.IsEdited())
         Assert.True(m_Fixture.WriteEnabled)
     End Sub
+
+    ''' <summary>
+    ''' Group Setting VLAN > Edit on the free group 101: a name and dial 2001 make it an added group
+    ''' (counted, Write on); the device's write registers it in its slot.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanGroupEditAddsAGroupTheWriteRegisters()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        Find(Of ListView)(objView, "lstGroup").Items(0).Selected = True
+        Find(Of Button)(objView, "btnEdit_AcsD").Enabled = True ' as the mouse-up on the row does
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of Control)(f, "txtName").Text = "VGroup"
+                                                   Find(Of ListView)(f, "lstAbbr").Items(0).Selected = True
+                                                   Find(Of Button)(f, "btnSelect_Acs").Enabled = True ' as the mouse-up on the row does
+                                                   Find(Of Button)(f, "btnSelect_Acs").PerformClick()
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Dim objGroups As Device.Address.CGroupAbbrCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.GroupAbbrCollection
+        Assert.Equal({"101", "VGroup", "2001"}, {objGroups(0).GroupAbbrNo, objGroups(0).Name, objGroups(0).AbbrNoList(0)})
+        Assert.StartsWith("1 / 5", Find(Of Label)(objView, "lblGroupItemCount").Text)
+        Assert.True(m_Fixture.WriteEnabled)
+
+        Dim objStored As Device.Address.CGroupAbbrCollection = CType(CDeviceStore.Merge(CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.GroupAbbrCollection, objGroups.Copy()), Device.Address.CGroupAbbrCollection)
+        Assert.Equal("VGroup", objStored(0).Name)
+        Assert.True(objStored(0).IsEntry)
+        Assert.False(objStored.IsEdited())
+    End Sub
 End Class

@@ -187,7 +187,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             MultiError = 99
             NEW_DELETED = 101
             NO_ACTION = 103
-            NeedDeleted = 105
             NewCreated = 106
             NewUpdated = 107
             NoEdited = 108
@@ -208,7 +207,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Unspecified = 127
             UpdateData = 128
             Update_Error = 129
-            Updated = 130
             ValidateError = 131
             Virtual = 132
             Warning = 133
@@ -261,6 +259,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             EXIST = Registered
             NotEdited = ADD
             NeedAll = Unspecified
+            NeedDeleted = None
+            Updated = ADD
             eEditFlagOther = NORMAL
             eEditFlagNew = ADD
             eEditFlagModify = EDIT

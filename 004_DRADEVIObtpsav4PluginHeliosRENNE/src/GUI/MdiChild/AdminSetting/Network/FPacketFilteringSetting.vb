@@ -24,7 +24,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
                 ClearEntries()
                 AddEntry(If(myIsSingleEdit, "PacketFiltering_SingleEdit", "PacketFiltering_MultiEdit"), Value)
                 ' the IPv4 range (start, end) is an object of its own: its own tab, for the one entry edited
-                If myIsSingleEdit AndAlso Value IsNot Nothing Then AddEntry("PacketFiltering_SingleEdit", Value.IPv4Address)
+                If myIsSingleEdit AndAlso Value IsNot Nothing Then AddEntry("PacketFiltering_IPv4Address", Value.IPv4Address)
             End Set
         End Property
     End Class

@@ -36,5 +36,10 @@ Namespace GUI.MdiChild.AdminSetting.Network.Ipsec
         ''' <summary>The network settings and the SA list the entry belongs to (as the list holds them).</summary>
         Public Property TcpipGeneral As DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral
         Public Property IpsecSaInfoList As DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList
+
+        Private Sub Me_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+            ' OK registers the slot, as the protocol assign dialog does (FProtocolAssign.GUIToObject).
+            If Me.DialogResult = DialogResult.OK AndAlso myEditIpsecSaInfo IsNot Nothing Then myEditIpsecSaInfo.IsEntry = True
+        End Sub
     End Class
 End Namespace

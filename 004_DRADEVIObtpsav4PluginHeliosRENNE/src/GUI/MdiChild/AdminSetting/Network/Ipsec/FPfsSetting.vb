@@ -25,5 +25,10 @@ Namespace GUI.MdiChild.AdminSetting.Network.Ipsec
 
         ''' <summary>The network settings the entry belongs to (as the list holds them).</summary>
         Public Property TcpipGeneral As DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral
+
+        Private Sub Me_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+            ' OK registers the slot, as the protocol assign dialog does (FProtocolAssign.GUIToObject).
+            If Me.DialogResult = DialogResult.OK AndAlso myEditIpsecPfsInfo IsNot Nothing Then myEditIpsecPfsInfo.IsEntry = True
+        End Sub
     End Class
 End Namespace

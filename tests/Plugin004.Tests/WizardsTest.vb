@@ -185,6 +185,7 @@ Public Class WizardsTest
             ' The local file holds the new share; no device was written.
             Dim objSaved As CDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
             Assert.Equal(600, objSaved.DeviceData.Authentication.GetUserMaxEntryCount())
+            Assert.Equal(600, objSaved.DeviceDataB02.Authentication.GetUserMaxEntryCount())
             Assert.False(CDeviceStore.Exists("10.0.9.6"))
         Finally
             DropFolder(strFolder)

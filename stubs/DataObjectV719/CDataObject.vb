@@ -195,10 +195,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             ' A flag known under several names (one value) has each of them.
             Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
             If Not p.PropertyType.IsEnum Then Return False
-            For Each name As String In NamesOf(p.PropertyType, p.GetValue(item, Nothing))
-                If Array.IndexOf(flags, name) >= 0 Then Return True
-            Next
-            Return False
+            Return IsNamed(CType(p.GetValue(item, Nothing), [Enum]), flags)
         End Function
 
         ''' <summary>True when any name of an enum flag is one of the given names (ToString gives only one of a value's

@@ -1,4 +1,5 @@
-' Host verbs for the LDAP import library (003): each job started the way a caller starts it.
+' Stand-in for the host program's part that hands the LDAP import verbs to the LDAP import library
+' (003): it starts each job the way a caller starts it (fills the request, Execute, prints the Result).
 '   Host LDAPImport servers                          LDAP directory list: add, edit, delete (kept in the registry)
 '   Host LDAPImport abbr [free-from-first] [free-from-selected]
 '                                                    import address-book entries (e-mail, fax or internet fax)

@@ -82,27 +82,32 @@ namespace LDAPImport.Tests
         }
 
         [Fact]
-        public void Abbr_EmailEntryWithCertificate()
+        public void Abbr_EmailEntriesSortedByName_EachKeepsItsOwnCertificate()
         {
             CLDAPImportController importer = Importer(mySlapd, EImportItem.ABBR, ELimit.LIST_SELECT);
             importer.Request.ImportLimitSetting.ListStartRowCount = 5;
             importer.Request.AbbrRequestItems.SendModeOptions.Email = true;
             importer.Request.AbbrRequestItems.SendModeOptions.Fax = true;
+            // Both lists are sorted by name, descending (two clicks), so Ann, the first entry the
+            // server returns and the only one with a certificate, is shown last.
+            Action<Form, int> sortDown = (f, column) => { ListView list = Ui.Get<ListView>(f, "lstData"); Ui.ClickColumn(list, column); Ui.ClickColumn(list, column); };
             new Ui()
                 .On("FImportLimitSetting", f => { Ui.Get<RadioButton>(f, "rdoEmail_Acs").Checked = true; Ui.Press(f, "btnNext_Acs"); })
-                .On("FSearchAbbrUser", f => { Ui.Get<TextBox>(f, "txtFilterValue01").Text = "Ann"; Ui.Press(f, "btnSearch_Acs"); Ui.Press(f, "btnNext_Acs"); })
-                .On("FLDAPImportSelectRecord", SelectAllAndImport)
+                .On("FSearchAbbrUser", f => { Ui.Press(f, "btnSearch_Acs"); sortDown(f, 0); Ui.Press(f, "btnNext_Acs"); })
+                .On("FLDAPImportSelectRecord", f => { sortDown(f, 1); SelectAllAndImport(f); })
                 .Run(importer.Execute);
 
             Assert.Equal(EStatus.OK, importer.Result.Status);
             Assert.Equal(ELimitListSelect.START_ROW, importer.Result.LimitListSelect);
-            Hashtable abbr = Assert.IsType<Hashtable>(Assert.Single(importer.Result.DeviceData.AbbrCollection));
-            Assert.Equal("Ann Lee", abbr[EAbbrKey.AbbrName]);
+            Hashtable[] abbrs = importer.Result.DeviceData.AbbrCollection.Cast<Hashtable>().ToArray();
+            Assert.Equal(new[] { "Carol Ito", "Bob Kim", "Ann Lee" }, abbrs.Select(a => (string)a[EAbbrKey.AbbrName]));
+            Hashtable abbr = abbrs[2];
             Assert.Equal("Email", abbr[EAbbrKey.SendMode]);
             Assert.Equal("ann@example.com", abbr[EAbbrKey.EmailToInfo]);
             Assert.Equal(Slapd.AnnCertificate, (byte[])abbr[EAbbrKey.CertData]);
             Assert.Equal(Slapd.AnnCertificate.Length.ToString(), abbr[EAbbrKey.CertSize]);
             Assert.Equal("Abc", abbr[EAbbrKey.SerchKey]);
+            Assert.All(abbrs.Take(2), a => Assert.False(a.ContainsKey(EAbbrKey.CertData)));
         }
 
         [Fact]

@@ -229,6 +229,13 @@ namespace LDAPImport.Tests
                 .Invoke(list, new object[] { new MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0) });
         }
 
+        /// <summary>Clicks the header of the list's column as a mouse click does.</summary>
+        public static void ClickColumn(ListView list, int column)
+        {
+            typeof(ListView).GetMethod("OnColumnClick", BindingFlags.Instance | BindingFlags.NonPublic)
+                .Invoke(list, new object[] { new ColumnClickEventArgs(column) });
+        }
+
         /// <summary>The control named name on form (searched through its children).</summary>
         public static T Get<T>(Form form, string name) where T : Control
         {

@@ -961,9 +961,9 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
             intCntData <= this.myLDAPImportData.SettingData.SearchAbbrUser.ImportArrayData.GetUpperBound(0); 
             intCntData++)
           {
-            // Rows are copied in their current display order, so any sort the user applied carries
-            // into the import data.
-            this.myLDAPImportData.SettingData.SearchAbbrUser.ImportArrayData[intCntData, intCnt]
+            // Each row goes back to its place in the search result (its Tag), the row number the
+            // certificate list is keyed by, whatever sort the user applied.
+            this.myLDAPImportData.SettingData.SearchAbbrUser.ImportArrayData[intCntData, (int)this.lstData.Items[intCnt].Tag]
               = this.lstData.Items[intCnt].SubItems[intCntData].Text;
           }
         }
@@ -1426,8 +1426,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
               objLvitem.SubItems.Add(this.mySearchArrayData[2, intCnt]);
               objLvitem.SubItems.Add(this.mySearchArrayData[3, intCnt]);
               // The key is the row index in the search data as text, for example "3" for the
-              // fourth entry, so it only matches while the rows keep the order the search
-              // returned.
+              // fourth entry; the row keeps that index in its Tag through any sort.
               if (HaveCertFile(intCnt.ToString()))
               {
                 objLvitem.SubItems.Add(myConstHaveSMime);

@@ -472,13 +472,12 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
                                 // from it at the time it is added.
                                 Array.Resize(ref sEmailColArray, iEmailCol + 2);
                                 // The certificate list is keyed by the result's column index as
-                                // text. The import below looks the certificate up by list row
-                                // index, which matches only while the list keeps its original
-                                // order.
+                                // text. The row keeps that index in its Tag, which the import
+                                // below looks the certificate up by, whatever the sort.
                                 sEmailColArray[iEmailCol + 1] = GetCertStatus(c.ToString());
                             }
 
-                            lstData.Items.Add(new ListViewItem(sEmailColArray));
+                            lstData.Items.Add(new ListViewItem(sEmailColArray)).Tag = c;
                         }
                         break;
 
@@ -703,11 +702,11 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
                                         htAbbrItems.Add(EAbbrKey.EmailToInfo, this.lstData.Items[i].SubItems[2].Text); // 送信先情報
                                         // 証明書
                                         if (null != myLDAPImportData.Request.X509List
-                                            && myLDAPImportData.Request.X509List.ContainsKey(i.ToString()))
+                                            && myLDAPImportData.Request.X509List.ContainsKey(this.lstData.Items[i].Tag.ToString()))
                                         {
-                                            htAbbrItems.Add(EAbbrKey.CertData, (Byte[])myLDAPImportData.Request.X509List[i.ToString()]); // Cert本体
+                                            htAbbrItems.Add(EAbbrKey.CertData, (Byte[])myLDAPImportData.Request.X509List[this.lstData.Items[i].Tag.ToString()]); // Cert本体
                                             htAbbrItems.Add(EAbbrKey.CertSize,
-                                                ((Byte[])myLDAPImportData.Request.X509List[i.ToString()]).Length.ToString()); // Cert Size
+                                                ((Byte[])myLDAPImportData.Request.X509List[this.lstData.Items[i].Tag.ToString()]).Length.ToString()); // Cert Size
                                             htAbbrItems.Add(EAbbrKey.CertAddressType, "Abbr"); // Cert AdressType
                                         }
                                         break;

@@ -2,6 +2,8 @@ Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AddressSetting
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.DeviceSetting
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AnalyzeLogSetting
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter

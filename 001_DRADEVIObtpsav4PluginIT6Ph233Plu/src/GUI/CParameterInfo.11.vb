@@ -6,6 +6,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.Backup
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.CPlugin
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter

@@ -3,6 +3,7 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template 'リスト用
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device
+Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
 Imports CAuthSetting = DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting
 
 Namespace GUI.Main.ChangeAuthMode

@@ -1,5 +1,5 @@
 #Region " Import Namespace "
-Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Check
+Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Valid.Check.CommonCheck
 #End Region
 
 Namespace Define.Valid.DeviceInfoDetail

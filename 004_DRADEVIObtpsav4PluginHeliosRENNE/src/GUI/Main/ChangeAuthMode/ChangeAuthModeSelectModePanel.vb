@@ -2,6 +2,7 @@ Imports DRADEVIO.bt.psa.v2.Library.GUI
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device
+Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
 Imports CAuthSetting = DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility

@@ -1,7 +1,10 @@
+Imports DRADEVIO.bt.psa.v4.GUI.PageObject
+Imports DRADEVIO.bt.psa.v4.GUI.Page.GUI.MdiChild.AuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.UserComponent
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth.Parameter.AuthSetting
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
+Imports PSLibrary
 Imports CLdapUser = DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CLdapUser
 Imports System.DirectoryServices.Protocols
 

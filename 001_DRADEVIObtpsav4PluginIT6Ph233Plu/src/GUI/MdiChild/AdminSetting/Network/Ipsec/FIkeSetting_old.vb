@@ -1,3 +1,4 @@
+Imports KM.Common
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Constant

@@ -4,6 +4,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Device
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
+Imports DRADEVIO.bt.psa.v4.Define.Objects.Defines
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Defines.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Validater
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.MdiChild.AdminSetting.Fax

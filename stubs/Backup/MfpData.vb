@@ -1,9 +1,9 @@
-' Stand-in for the maker's backup library DRADEVIO.bt.psa.v4.BackupV751 (namespaces MfpData and
-' MfpData.DeviceManagement): one saved device in a backup file, and the device management info the
-' file keeps with it.
-Imports DRADEVIO.bt.psa.v4.DataObjectV751
+' Stand-in for the maker's backup libraries DRADEVIO.bt.psa.v4.BackupV719 and BackupV751 (namespaces
+' MfpData and MfpData.DeviceManagement): one saved device in a backup file, and the device management
+' info the file keeps with it. This one source is compiled into each library, under the library's
+' namespace as root namespace; the project imports the data objects of its version (CDevice).
 
-Namespace DRADEVIO.bt.psa.v4.BackupV751.MfpData
+Namespace MfpData
 
     ''' <summary>The saved device; in the file its values are kept by member name
     ''' (CDataObjectUtil.ToValues), so a backup stays readable when the data objects change.</summary>
@@ -59,7 +59,7 @@ Namespace DRADEVIO.bt.psa.v4.BackupV751.MfpData
     End Class
 End Namespace
 
-Namespace DRADEVIO.bt.psa.v4.BackupV751.MfpData.DeviceManagement
+Namespace MfpData.DeviceManagement
 
     Public NotInheritable Class CEnumDefine
         ''' <summary>The host's function kinds, under the same names and values as the host's.</summary>

@@ -1,17 +1,15 @@
-' Stand-in for the maker's backup library DRADEVIO.bt.psa.v4.BackupV751: the container of a backup
-' file (a header and the saved devices with their management info) and the factory that makes one,
-' saves it encrypted with the caller's crypto key and reads it back.
-' File layout: "DRADEVIO-BackupV751" marker line, 16-byte salt, 16-byte IV, then the AES-256 (CBC)
-' ciphertext of the container written with BinaryFormatter; the key comes from the crypto key by
-' PBKDF2 (Rfc2898, 10000 rounds) over the salt. A wrong key or a damaged file reads as Nothing.
+' Stand-in for the maker's backup libraries DRADEVIO.bt.psa.v4.BackupV719 and BackupV751: the
+' container of a backup file (a header and the saved devices with their management info) and the
+' factory that makes one, saves it encrypted with the caller's crypto key and reads it back.
+' This one source is compiled into each library, under the library's namespace as root namespace;
+' the project imports the data objects of its version (CDevice) and BackupV751 defines BACKUP_V751.
+' File layout: "DRADEVIO-BackupV719" (or "DRADEVIO-BackupV751") marker line, 16-byte salt, 16-byte
+' IV, then the AES-256 (CBC) ciphertext of the container written with BinaryFormatter; the key comes
+' from the crypto key by PBKDF2 (Rfc2898, 10000 rounds) over the salt. A wrong key or a damaged file
+' (or a file of the other version) reads as Nothing.
 Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Runtime.Serialization.Formatters.Binary
-Imports DRADEVIO.bt.psa.v4.DataObjectV751
-Imports DRADEVIO.bt.psa.v4.BackupV751.MfpData
-Imports DRADEVIO.bt.psa.v4.BackupV751.MfpData.DeviceManagement
-
-Namespace DRADEVIO.bt.psa.v4.BackupV751
 
     Public NotInheritable Class CBackupConst
         ''' <summary>What a backup file was made for. The wizards' screens name the same kind under
@@ -48,30 +46,34 @@ Namespace DRADEVIO.bt.psa.v4.BackupV751
     <Serializable()>
     Public Class CCommonBackupContainer
         Public Property FileHeader As New CFileHeader
-        Public Property MfpDataList As New CMfpDataCollection
+        Public Property MfpDataList As New MfpData.CMfpDataCollection
     End Class
 
     Public NotInheritable Class CBackupDataFactory
 
+#If BACKUP_V751 Then
         Private Const Marker As String = "DRADEVIO-BackupV751"
+#Else
+        Private Const Marker As String = "DRADEVIO-BackupV719"
+#End If
 
         ''' <summary>A backup of one device: its data as the caller hands it over, and its
         ''' management info.</summary>
-        Public Shared Function CreateBackupContainer(ByVal info As CBackupDeviceManagementInfo, ByVal device As CDevice) As CCommonBackupContainer
+        Public Shared Function CreateBackupContainer(ByVal info As MfpData.DeviceManagement.CBackupDeviceManagementInfo, ByVal device As CDevice) As CCommonBackupContainer
             Return Create(info, device, CBackupConst.EFunctionType.Normal)
         End Function
 
         ''' <summary>The cache a wizard keeps of the device it wrote (its whole data).</summary>
-        Public Shared Function CreateCacheContainer(ByVal info As CBackupDeviceManagementInfo, ByVal device As CDevice) As CCommonBackupContainer
+        Public Shared Function CreateCacheContainer(ByVal info As MfpData.DeviceManagement.CBackupDeviceManagementInfo, ByVal device As CDevice) As CCommonBackupContainer
             Return Create(info, device, CBackupConst.EFunctionType.Cache)
         End Function
 
-        Private Shared Function Create(ByVal info As CBackupDeviceManagementInfo, ByVal device As CDevice, ByVal kind As CBackupConst.EFunctionType) As CCommonBackupContainer
+        Private Shared Function Create(ByVal info As MfpData.DeviceManagement.CBackupDeviceManagementInfo, ByVal device As CDevice, ByVal kind As CBackupConst.EFunctionType) As CCommonBackupContainer
             If device Is Nothing Then Return Nothing
             Dim c As New CCommonBackupContainer
             c.FileHeader.FunctionType = kind
-            Dim d As New CMfpData
-            d.DeviceManagementInfo = If(info, New CBackupDeviceManagementInfo)
+            Dim d As New MfpData.CMfpData
+            d.DeviceManagementInfo = If(info, New MfpData.DeviceManagement.CBackupDeviceManagementInfo)
             d.IntegratedMfpData.Device = device.Copy()
             c.MfpDataList.Add(d)
             Return c
@@ -166,4 +168,3 @@ Namespace DRADEVIO.bt.psa.v4.BackupV751
             Return b
         End Function
     End Class
-End Namespace

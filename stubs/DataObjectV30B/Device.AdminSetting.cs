@@ -23,7 +23,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting
     public partial class CSensor
     {
         public string ColorSpace = "";
-        public bool IsColor;
+        /// <summary>A colour device: one whose sensor reports the colour space "Color".</summary>
+        public bool IsColor { get { return string.Equals(ColorSpace, "Color", global::System.StringComparison.OrdinalIgnoreCase); } }
     }
     [global::System.Serializable]
     public partial class CWebDav

@@ -204,7 +204,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
         public object IsLogoutDisplaySetting;
         public object LogOutSetting;
         public object NoAuthPullScanOn;
-        public object LimitAction;
+        public string LimitAction = "";
         public string SelectLimitFunctionLogin = "";
     }
     [global::System.Serializable]

@@ -83,7 +83,8 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode;
+        // A new setting is the device's own (local) authentication, the mode a bulk write requires of its target.
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode = global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple.Local;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting TempSaveAuthDataSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting AuthServerReconnectSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting();
         public bool IsTrackWithAuthentication;
@@ -160,7 +161,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public object NoAuthPullScanOn;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings IPAddressRangeSettings = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CIPAddressRangeSettings();
         public bool IsNoAuthPrintOn;
-        public object LimitAction;
+        public string LimitAction = "";
         public string SelectLimitFunctionLogin = "";
         public string LogoutDisplaySetting = "";
     }

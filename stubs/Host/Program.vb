@@ -3,6 +3,12 @@
 Namespace Host
     Public Module Program
         Public Function Main(ByVal args As String()) As Integer
+            ' The host's installation provides its per-user data folders, where the libraries keep their files
+            ' (Sdk2Com stages package and attachment files in <maker>\PSDA\Systemdata\data, under both of the
+            ' maker's names that its code uses): made here at start.
+            For Each maker As String In {"DRADEVIO", "SYVOZA JALNEVO"}
+                IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), maker, "PSDA", "Systemdata", "data"))
+            Next
             If args.Length = 0 Then
                 Console.WriteLine("usage: Host <part> <verb> [arguments]   parts: " &
                     String.Join(", ", GetType(Program).Assembly.GetTypes().

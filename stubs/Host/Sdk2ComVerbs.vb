@@ -1,8 +1,9 @@
-' Host verbs for the device-access library Sdk2Com (002): each job started the way the host starts it
+' Stand-in for the host program's part that runs the jobs of the device-access library Sdk2Com (002):
+' the module that hands the Sdk2Com verbs to the library, each job started the way the host starts it
 ' (create the job, give it the device address and admin password, Execute, read Result and Fault).
-'   Host Sdk2Com samples [count]                          sample address-book entries and users for templates
+'   Host Sdk2Com samples [count]                          sample address-book entries, groups, program keys and users for templates
 '   Host Sdk2Com getaddress <address> [password]          read the address book and related settings
-'   Host Sdk2Com getauth <address> [password]             read users, auth settings and tracks
+'   Host Sdk2Com getauth <address> [password]             read users, auth settings, tracks and the card settings of the config file
 '   Host Sdk2Com vlan <address> [password]                VLAN capability probe
 '   Host Sdk2Com getdatetime <address> [password]         background date/time read
 '   Host Sdk2Com maintain <address> <password> add|update|delete:<no>:<name>:<email> ...   address-book maintenance
@@ -13,6 +14,9 @@
 '   Host Sdk2Com writesample <address> <password> <count>   write sample users, tracks and addresses (job 7's data) with the bulk-copy writer
 '   Host Sdk2Com bulkcopy <source> <target> [password]    bulk copy: load the source, confirm the target's destinations,
 '                                                         write the target, read the target back and look for the source's entries
+'     <source> is a device address, or <004|001>:<local file> for a plugin's local file (a name under the
+'     plugin's data folder, read with its crypto key; see Host plugin): the plugin's GetBulkCopySourceDeviceLoadTask
+'     loads it and the library converts it, as the host hands an older plugin's source to the bulk copy.
 ' The device is the OpenAPISDK stand-in: its data lives under DRADEVIO_DEVICE_FOLDER (default
 ' "devices" beside Host.exe). The admin password of a new device is 12345678.
 Imports System.ComponentModel
@@ -35,6 +39,9 @@ Namespace Host
                     Dim a = CMakeSampleAbbr.GetAbbr(i)
                     Dim u = CMakeSampleAuthentication.GetUserInfo(i)
                     Console.WriteLine("abbr {0} {1} {2}; user {3} {4}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo, u.AuthUserSetting.AuthNo, u.AuthUserSetting.UserName)
+                    Dim g = CMakeSampleAbbr.GetGroupAbbr(i)
+                    Dim k = CMakeSampleAbbr.GetProgramKey(i)
+                    Console.WriteLine("group {0} {1} {2} entries {3}; program key {4} {5} {6}", g.GroupAbbrNo, g.Name, g.SendGroup, String.Join(",", g.AbbrNoList.Cast(Of String)()), k.KeyNo, k.Name, k.SendConfiguration.AddressInfo.EmailMode.ToInfo)
                 Next
                 Return 0
             End If
@@ -76,8 +83,6 @@ Namespace Host
                         job.TargetDevice.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Add(cert)
                     Next
                 Case "writeconfig"
-                    ' The library stages the file in the program's data folder, which the installer makes.
-                    IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DRADEVIO", "PSDA", "Systemdata", "data"))
                     Dim cfg As New CWriteConfigFileSetting(New BackgroundWorker(), logFolder)
                     cfg.ConfigFile = IO.File.ReadAllBytes(args(3))
                     job = cfg
@@ -104,6 +109,10 @@ Namespace Host
                 Next
             End If
             If args(0) = "getauth" AndAlso job.Result Then PrintAuthentication(job.TargetDevice.DeviceDataB02)
+            If args(0) = "getauth" AndAlso job.Result Then
+                Dim card = job.TargetDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting
+                Console.WriteLine("config file: {0} bytes; card ID length {1}, area {2}, floor {3}", If(card.FelicaPrivate.BinarySize, "0"), card.HidIClass.IdLength, card.Ssfc.AreaNo, card.Ssfc.FloorNo)
+            End If
             If args(0) = "getrootcert" Then
                 For Each c As Device.AdminSetting.ExternalCertificateInfo.CExternalCertificateInfo In job.TargetDevice.DeviceDataB02.DeviceAdminSetting.ExternalCertificateInfoList
                     Console.WriteLine("certificate {0} {1} {2} valid {3}-{4}-{5} to {6}-{7}-{8}", c.CertId, c.CertType, c.Subject, c.ValidStart.Year, c.ValidStart.Month, c.ValidStart.Day, c.ValidEnd.Year, c.ValidEnd.Month, c.ValidEnd.Day)
@@ -141,7 +150,7 @@ Namespace Host
             Dim auth = data.Authentication
             Console.WriteLine("auth type {0}, track type {1}", auth.AuthSetting.AuthMode.AuthType, auth.AuthSetting.TrackMode.TrackType)
             For Each u As Device.UserAuth.CUserInfo In auth.UserCollection
-                Console.WriteLine("user {0} {1} {2}", u.AuthUserSetting.AuthNo, u.AuthUserSetting.UserName, u.AuthUserSetting.Address)
+                Console.WriteLine("user {0} {1} {2} colour print {3}", u.AuthUserSetting.AuthNo, u.AuthUserSetting.UserName, u.AuthUserSetting.Address, If(u.AuthUserSetting.ColorPrint.IsPrint, "on", "off"))
             Next
             For Each t As Device.UserAuth.CTrackInfo In auth.TrackCollection
                 Console.WriteLine("track {0} {1}", t.TrackSetting.TrackID, t.TrackSetting.TrackName)
@@ -194,11 +203,28 @@ Namespace Host
         End Function
 
         ''' <summary>Bulk copy from one device to another, then the target read back.</summary>
-        Private Function BulkCopy(logFolder As String, sourceAddress As String, targetAddress As String, password As String) As Integer
-            Dim load = Prepare(New CBulkCopyLoad(Nothing, logFolder, True, True, False, False), sourceAddress, password)
+        Private Function BulkCopy(logFolder As String, source As String, targetAddress As String, password As String) As Integer
+            ' A plugin's local file: the host loads it with that plugin's task, and the library converts what the task read.
+            Dim task As DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.IExecutableTask = Nothing
+            Dim sourceAddress As String = source
+            Dim p As Integer = source.IndexOf(":"c)
+            If p > 0 AndAlso (source.StartsWith("004:") OrElse source.StartsWith("001:")) Then
+                Dim plugin = PluginVerbs.CreatePlugin(source.Substring(0, p), New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"local", source.Substring(p + 1)}})
+                task = plugin.GetBulkCopySourceDeviceLoadTask("bulkcopy.log")
+                sourceAddress = plugin.TargetDeviceManagementInfo.HostAddress
+            End If
+            Dim load = Prepare(New CBulkCopyLoad(task, logFolder, True, True, False, False), sourceAddress, password)
             load.Execute()
+            If task IsNot Nothing AndAlso task.Device Is Nothing Then
+                Console.WriteLine("the plugin's task read no local file {0}", source)
+                Return 1
+            End If
+            If task IsNot Nothing Then Console.WriteLine("source: {0}, read by plugin {1}'s task and converted", source.Substring(p + 1), source.Substring(0, p))
             If Not Report("load", load) Then Return 1
             PrintAuthentication(load.TargetDevice.DeviceDataB02)
+            For Each a As Device.Address.CAbbr In load.TargetDevice.DeviceDataB02.Address.AbbrCollection
+                Console.WriteLine("source abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+            Next
             Dim userNames = load.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Select(Function(x) x.AuthUserSetting.UserName).ToList()
             Dim abbrNames = load.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Select(Function(x) x.Name).ToList()
             Dim confirm = Prepare(New CBulkCopyDestinationConfirm(logFolder, True, True, CDevice.VLANCase.BulkCopy, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo()), targetAddress, password)

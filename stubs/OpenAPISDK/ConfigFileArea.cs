@@ -1,6 +1,7 @@
-// Part of the OpenAPISDK stand-in device: the configuration file (AppReqSetConfigFile). The device
-// takes the attached file when its size is the FileSize the request names and keeps it as
-// "config.bin" in the device's folder.
+// Part of the OpenAPISDK stand-in device: the configuration file (AppReqSetConfigFile,
+// AppReqGetConfigFile). The device takes the attached file when its size is the FileSize the request
+// names and keeps it as "config.bin" in the device's folder; a read hands that file back as the
+// attachment (an empty one while none was stored).
 using System.IO;
 using System.Xml;
 
@@ -20,6 +21,14 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             File.Copy(attachFile, Path.Combine(Folder, "config.bin"), true);
             return Ack(operation, ns, "");
+        }
+
+        private string GetConfigFile(string ns, string operation, string attachFile)
+        {
+            string stored = Path.Combine(Folder, "config.bin");
+            byte[] data = File.Exists(stored) ? File.ReadAllBytes(stored) : new byte[0];
+            if (attachFile != null) File.WriteAllBytes(attachFile, data);
+            return Ack(operation, ns, "<FileSize>" + data.Length + "</FileSize>");
         }
     }
 }

@@ -1,6 +1,7 @@
 // Part of the OpenAPISDK stand-in device: the device information a model reports about itself
-// (AppReqGetDeviceInfo SupportFunction and Option), taken from the device's settings ("Support.<Function>",
-// "true"/"false"), which a device's settings file may change per model.
+// (AppReqGetDeviceInfo SupportFunction and Option, and the DeviceInfo package that OpenAPI 51.1 and
+// later read instead), taken from the device's settings ("Support.<Function>", "true"/"false"), which
+// a device's settings file may change per model.
 using System.Collections.Generic;
 using System.Text;
 
@@ -55,6 +56,41 @@ namespace DRADEVIO.OpenAPISDK.Device
                 sb.Append("<" + f + ">" + Escape(GetSetting("Support." + f)) + "</" + f + ">");
             }
             return sb.Append("</SupportFunction>").ToString();
+        }
+
+        /// <summary>
+        /// The DeviceInfo package (AppReqSyncGetPackageData): the "#DeviceInfo" section, a tab-separated
+        /// line of column names and one line of the device's values, from the same settings the
+        /// single-item replies give.
+        /// </summary>
+        private string DeviceInfoPackage()
+        {
+            string area = GetSetting("Info.MarketArea");
+            string[][] columns =
+            {
+                new[] { "ProductName", GetSetting("System.ProductName") },
+                new[] { "KeyMode", GetSetting("System.KeyMode") },
+                new[] { "SupportScan", GetSetting("Support.Scan") },
+                new[] { "SupportPrint", GetSetting("Support.Print") },
+                new[] { "SupportCopy", GetSetting("Support.Copy") },
+                new[] { "SupportFax", GetSetting("Support.Fax") },
+                new[] { "SupportFax2", GetSetting("Support.Fax2") },
+                new[] { "SupportSipAdapter", GetSetting("Support.SipAdapter") },
+                new[] { "SupportIfax", GetSetting("Support.Ifax") },
+                new[] { "SupportIpAddressFax", GetSetting("Support.IpAddressFax") },
+                new[] { "HddExist", GetSetting("Option.HddInstalled") },
+                new[] { "EnhancedSecurityMode", GetSetting("Security.SecurityLevel") == "High" ? "true" : "false" },
+                new[] { "PasswordRules", GetSetting("Security.PasswordAgreement") },
+                new[] { "Area", area == "NorthAmerica" ? "America" : area },
+            };
+            return OneRowSection("#DeviceInfo", columns);
+        }
+
+        /// <summary>A package section of one entry: the column names, then their values.</summary>
+        private static string OneRowSection(string name, string[][] columns)
+        {
+            return name + "\r\n" + string.Join("\t", System.Array.ConvertAll(columns, c => c[0])) + "\r\n"
+                + string.Join("\t", System.Array.ConvertAll(columns, c => c[1])) + "\r\n@End\r\n";
         }
 
         /// <summary>The options installed in the device (AppReqGetDeviceInfo Option).</summary>

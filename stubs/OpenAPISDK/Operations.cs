@@ -56,6 +56,8 @@ namespace DRADEVIO.OpenAPISDK.Device
                     return GetPackageData(req, ns, operation, attachFile);
                 case "AppReqSetConfigFile":
                     return SetConfigFile(req, ns, operation, attachFile);
+                case "AppReqGetConfigFile":
+                    return GetConfigFile(ns, operation, attachFile);
                 case "AppReqGetAbbrConfiguration":
                 case "AppReqGetProgramKeyConfiguration":
                     return AddressConfiguration(operation, ns);
@@ -233,7 +235,7 @@ namespace DRADEVIO.OpenAPISDK.Device
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }
 
-        /// <summary>Writes the stored package data of the request item to the attachment file; an item never written gives an empty list.</summary>
+        /// <summary>Writes the package data of the request item to the attachment file: the one the device builds, else the stored package (an item never written gives an empty list).</summary>
         private string GetPackageData(XmlDocument req, string ns, string operation, string attachFile)
         {
             string item = Text(req, "RequestItem");
@@ -244,7 +246,10 @@ namespace DRADEVIO.OpenAPISDK.Device
             string source = PackageFile(item);
             if (attachFile != null)
             {
-                if (File.Exists(source)) File.Copy(source, attachFile, true);
+                // The packages a device builds from its information, settings and lists (PackageReadArea); others as written.
+                string built = ReadPackage(item);
+                if (built != null) File.WriteAllText(attachFile, built, new System.Text.UTF8Encoding(false));
+                else if (File.Exists(source)) File.Copy(source, attachFile, true);
                 else File.WriteAllText(attachFile, "@End" + Environment.NewLine);
             }
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");

@@ -27,6 +27,23 @@ namespace Sdk2Com.Tests
             return job;
         }
 
+        /// <summary>A device whose settings file names these settings (the others are a new device's).</summary>
+        private static void MakeDevice(string folder, string address, string settings)
+        {
+            System.IO.Directory.CreateDirectory(System.IO.Path.Combine(folder, address));
+            System.IO.File.WriteAllText(System.IO.Path.Combine(folder, address, "device.xml"), "<Device>" + settings + "</Device>");
+        }
+
+        /// <summary>Changes one setting in a device's settings file.</summary>
+        private static void SetDeviceSetting(string folder, string address, string name, string value)
+        {
+            string file = System.IO.Path.Combine(folder, address, "device.xml");
+            var settings = new System.Xml.XmlDocument();
+            settings.Load(file);
+            settings.DocumentElement[name].InnerText = value;
+            settings.Save(file);
+        }
+
         /// <summary>Writes data to a device as the host does after a load: the target's current state confirmed, every entry marked for writing.</summary>
         private static void Write(string logFolder, string address, CDevice source)
         {
@@ -63,6 +80,8 @@ namespace Sdk2Com.Tests
         {
             using (var dev = new DeviceFolder())
             {
+                // A second bulk write to a device that holds the sample authentication setting (job 2).
+                WriteSamples(dev.Path_, "127.0.0.1", 1);
                 WriteSamples(dev.Path_, "127.0.0.1", 2);
 
                 var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance));
@@ -76,16 +95,15 @@ namespace Sdk2Com.Tests
         }
 
         [Theory]
-        [InlineData(true)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
-        [InlineData(false)]  // a target without one takes the entries one by one
-        public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd)
+        [InlineData(true, 9)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
+        [InlineData(false, 9)]  // a target without one takes the entries one by one
+        [InlineData(true, 0)]   // a target below OpenAPI 6.1 (job 1)
+        public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd, int targetMinor)
         {
             using (var dev = new DeviceFolder())
             {
                 WriteSamples(dev.Path_, "127.0.0.1", 2);
-                System.IO.Directory.CreateDirectory(System.IO.Path.Combine(dev.Path_, "127.0.0.2"));
-                System.IO.File.WriteAllText(System.IO.Path.Combine(dev.Path_, "127.0.0.2", "device.xml"),
-                    "<Device><Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled></Device>");
+                MakeDevice(dev.Path_, "127.0.0.2", "<Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled><Minor>" + targetMinor + "</Minor>");
 
                 var load = Prepare(new CBulkCopyLoad(null, dev.Path_, true, true, false, false));
                 load.Execute();
@@ -181,6 +199,91 @@ namespace Sdk2Com.Tests
                 with.Execute();
                 Assert.True(with.Result, with.LastErrorApi);
                 Assert.True(with.TargetDevice.IsVLANEnable);
+            }
+        }
+
+        [Fact]
+        public void AColourTargetKeepsAUsersColourPrintLimitAndAMonochromeTargetLiftsIt()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.3", "<Sensor.ColorSpace>Monochrome</Sensor.ColorSpace>");
+                foreach (var target in new[] { "127.0.0.1", "127.0.0.3" })
+                {
+                    var source = new CDevice();
+                    source.DeviceDataB02.Authentication.AuthSetting = CMakeSampleAuthentication.GetAuthSetting();
+                    var user = CMakeSampleAuthentication.GetUserInfo(0);
+                    user.AuthUserSetting.ColorPrint.IsPrint = false;
+                    source.DeviceDataB02.Authentication.UserCollection.Add(user);
+                    Write(dev.Path_, target, source);
+                    // What the writer sent: the colour device keeps "colour print off", the monochrome one has no colour to limit.
+                    Assert.Equal(target == "127.0.0.3", user.AuthUserSetting.ColorPrint.IsPrint);
+                }
+            }
+        }
+
+        [Fact]
+        public void AnOpenApi51_1DeviceIsReadFromThePackagesItBuildsFromItsData()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                WriteSamples(dev.Path_, "127.0.0.1", 2);
+                SetDeviceSetting(dev.Path_, "127.0.0.1", "Major", "51");
+                SetDeviceSetting(dev.Path_, "127.0.0.1", "Minor", "1");
+
+                var address = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None));
+                address.Execute();
+                var auth = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance));
+                auth.Execute();
+                Assert.True(address.Result && auth.Result, address.LastErrorApi + auth.LastErrorApi);
+                Assert.Equal(new[] { "1 Mail_0001", "2 Mail_0002" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.AbbrNo + " " + a.Name).ToArray());
+                Assert.Equal(new[] { "user_0001", "user_0002" }, auth.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName).ToArray());
+            }
+        }
+
+        [Fact]
+        public void TheConfigurationFileSentIsReadBackWithTheCardSettingsItHolds()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Auth.DeviceAuthMethod>CardAuth</Auth.DeviceAuthMethod>");
+                // A card reader's configuration file, made with the device's admin password: its text holds KEY=VALUE lines.
+                byte[] password = System.Text.Encoding.UTF8.GetBytes("12345678");
+                byte[] text = System.Text.Encoding.UTF8.GetBytes(new string('#', 90) + "\nIDLENGTH=26\nAREA=12\n");
+                byte[] file;
+                using (var sha = System.Security.Cryptography.SHA256.Create())
+                {
+                    file = System.Text.Encoding.ASCII.GetBytes("MFPCONF1").Concat(sha.ComputeHash(password)).Concat(text.Select((b, i) => (byte)(b ^ password[i % password.Length]))).ToArray();
+                }
+                var write = Prepare(new CWriteConfigFileSetting(new BackgroundWorker(), dev.Path_));
+                write.ConfigFile = file;
+                write.Execute();
+                Assert.True(write.Result, write.LastErrorApi);
+
+                var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance));
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                var card = read.TargetDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting;
+                Assert.Equal(new object[] { "26", "12" }, new[] { card.HidIClass.IdLength, card.Ssfc.AreaNo });
+            }
+        }
+            [Fact]
+        public void APluginsLocalFileIsLoadedByThePluginsTaskAndConvertedForTheBulkCopy()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                // A local file of plugin 004 (a V719 device), read by the task plugin 004's GetBulkCopySourceDeviceLoadTask gives the host.
+                var v719 = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice();
+                v719.DeviceDataB02.Authentication.AuthSetting.TrackMode.TrackType = "Department";
+                var file = DRADEVIO.bt.psa.v4.BackupV719.CBackupDataFactory.CreateBackupContainer(new DRADEVIO.bt.psa.v4.BackupV719.MfpData.DeviceManagement.CBackupDeviceManagementInfo(), v719);
+                Assert.True(DRADEVIO.bt.psa.v4.BackupV719.CBackupDataFactory.SaveWithCryptoTo(file, System.IO.Path.Combine(dev.Path_, "local.bin"), "key"));
+                var task = new DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask.CBulkCopySourceDeviceLoadTask(dev.Path_, "bulkcopy.log", dev.Path_ + System.IO.Path.DirectorySeparatorChar, "key");
+                task.DeviceManagementInfo = new CDeviceManagementInfo { IsLocalFileManagement = true, LocalFileName = "local.bin" };
+
+                var load = Prepare(new CBulkCopyLoad(task, dev.Path_, true, true, false, false));
+                load.Execute();
+                Assert.True(load.Result, load.LastErrorApi);
+                Assert.Equal("Department", load.TargetDevice.DeviceDataB02.Authentication.AuthSetting.TrackMode.TrackType);
             }
         }
     }

@@ -1,3 +1,4 @@
+using System.Linq;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com;
 using Xunit;
 
@@ -7,7 +8,7 @@ namespace Sdk2Com.Tests
     public class SampleDataTests
     {
         [Fact]
-        public void SampleAddressesAndUsersAreNumberedFromTheIndex()
+        public void SampleAddressesGroupsProgramKeysAndUsersAreNumberedFromTheIndex()
         {
             var abbr = CMakeSampleAbbr.GetAbbr(4);
             Assert.Equal("5", abbr.AbbrNo);
@@ -18,6 +19,11 @@ namespace Sdk2Com.Tests
             Assert.Equal("1", user.AuthUserSetting.AuthNo);
             Assert.Equal("user_0001", user.AuthUserSetting.UserName);
             Assert.Equal("Device", CMakeSampleAuthentication.GetAuthSetting().AuthMode.AuthType);
+
+            var group = CMakeSampleAbbr.GetGroupAbbr(2);
+            Assert.Equal("3 Mail_0003 1,2", group.GroupAbbrNo + " " + group.Name + " " + string.Join(",", group.AbbrNoList.Cast<string>()));
+            var key = CMakeSampleAbbr.GetProgramKey(0);
+            Assert.Equal("1 Mail_0001 To_0001@abc.com", key.KeyNo + " " + key.Name + " " + key.SendConfiguration.AddressInfo.EmailMode.ToInfo);
         }
     }
 }

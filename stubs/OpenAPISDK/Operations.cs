@@ -231,6 +231,7 @@ namespace DRADEVIO.OpenAPISDK.Device
             else
             {
                 File.Copy(attachFile, target, true);
+                if (item == "DateTimeSetting") TakeDatePackage(File.ReadAllLines(attachFile));
             }
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }

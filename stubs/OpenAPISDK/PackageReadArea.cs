@@ -1,9 +1,9 @@
 // Part of the OpenAPISDK stand-in device: the package data that OpenAPI 51.1 and later read
 // (AppReqSyncGetPackageData) in place of the single-item requests. Each package is one section
 // ("#<name>", a tab-separated line of column names, one line per entry, "@End") built from the same
-// stored data the single-item replies answer from: the device information and settings, the address
-// book and the numbered lists. A column is named after the value's element; an entry's first value
-// of a name is taken.
+// stored data the single-item replies answer from: the device information, clock and settings, the
+// address book and the numbered lists. A column is named after the value's element; an entry's first value
+// of a name is taken. A written date package ("#Date", the same columns) sets the clock.
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
@@ -33,6 +33,12 @@ namespace DRADEVIO.OpenAPISDK.Device
                         new[] { "GroupSupport", "true" }, new[] { "GroupMaxValue", GetSetting("GroupAbbrMax") }, new[] { "GroupUserEdit", "true" } });
                 case "ProgramKeyConfiguration":
                     return OneRowSection("#ProgramConfig", new[] { new[] { "ProgramSupport", "true" }, new[] { "ProgramMaxValue", GetSetting("ProgramKeyMax") }, new[] { "ProgramUserEdit", "true" } });
+                case "DateTimeSetting":
+                    XmlNode clock = Records(DateTimeGet()).First();
+                    XmlNode time = clock.SelectSingleNode("ComDateTime"), zone = time.SelectSingleNode("TimeZone2"), summer = clock.SelectSingleNode("SummerTime");
+                    return OneRowSection("#Date", new[] { "Year", "Month", "Day", "Hour", "Minute" }.Select(n => new[] { n, Child(time, n) })
+                        .Concat(new[] { "GmtDirection", "Hour", "Minute" }.Select(n => new[] { "TimeZone" + n, Child(zone, n) }))
+                        .Concat(new[] { "Enable", "Value" }.Select(n => new[] { "SummerTime" + n, Child(summer, n) })).ToArray());
                 case "Abbr": return Section("#Abbr", "AbbrNo", LoadAbbrBook().DocumentElement.ChildNodes.Cast<XmlNode>());
                 case "AbbrSmime": return Section("#AbbrSMIME", "AddressNo", new XmlNode[0]);
                 case "ProgramSmime": return Section("#ProgramSMIME", "AddressNo", new XmlNode[0]);
@@ -42,6 +48,21 @@ namespace DRADEVIO.OpenAPISDK.Device
                 case "Track": return ListSection("#Track", "TrackSetting");
                 default: return null;
             }
+        }
+
+        /// <summary>A written "#Date" package sets the clock, time zone and summer time as the single-item write does.</summary>
+        private void TakeDatePackage(string[] lines)
+        {
+            int head = System.Array.IndexOf(lines, "#Date") + 1;
+            if (head <= 0 || head + 1 >= lines.Length) return;
+            string[] names = lines[head].Split('\t'), values = lines[head + 1].Split('\t');
+            System.Func<string, string> v = n => System.Array.IndexOf(names, n) is int i && i >= 0 && i < values.Length ? Escape(values[i]) : "";
+            XmlDocument req = new XmlDocument();
+            req.LoadXml("<DateTime><ComDateTime><TimeZone2><GmtDirection>" + v("TimeZoneGmtDirection") + "</GmtDirection><Hour>" + v("TimeZoneHour")
+                + "</Hour><Minute>" + v("TimeZoneMinute") + "</Minute></TimeZone2><Year>" + v("Year") + "</Year><Month>" + v("Month") + "</Month><Day>" + v("Day")
+                + "</Day><Hour>" + v("Hour") + "</Hour><Minute>" + v("Minute") + "</Minute></ComDateTime><SummerTime><Enable>" + v("SummerTimeEnable")
+                + "</Enable><Value>" + v("SummerTimeValue") + "</Value></SummerTime></DateTime>");
+            DateTimeSet(req);
         }
 
         /// <summary>What the last Set of an area stored, or null.</summary>

@@ -122,11 +122,14 @@ namespace Sdk2Com.Tests
             }
         }
 
-        [Fact]
-        public void WrittenDateTimeAndTimeZoneAreReadBackFromTheDeviceClock()
+        [Theory]
+        [InlineData(6, 9)]
+        [InlineData(51, 1)]  // read and written as package data (job 4)
+        public void WrittenDateTimeAndTimeZoneAreReadBackFromTheDeviceClock(int major, int minor)
         {
             using (var dev = new DeviceFolder())
             {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>" + major + "</Major><Minor>" + minor + "</Minor>");
                 var op = new CDateTimeSettingOperation();
                 op.Operation = CDateTimeSettingOperation.DateTimeSettingOperationEnum.Manual;
                 op.DateTimeforManual = new DateTime(2031, 5, 6, 7, 8, 0);

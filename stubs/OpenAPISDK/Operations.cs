@@ -3,6 +3,7 @@
 // ResultInfo/Result "Success", a failure is a SOAP Fault with detail/m:Result.
 using System;
 using System.IO;
+using System.Linq;
 using System.Xml;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 
@@ -116,6 +117,7 @@ namespace DRADEVIO.OpenAPISDK.Device
                     sb.Append(n.OuterXml);
                 }
                 if (key == "DevicePermanentSetting-DateTime") DateTimeSet(req);
+                else if (key == "DevicePermanentSetting-Authentication") File.WriteAllText(file, KeepHeldValues(sb.ToString(), File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml()));
                 else File.WriteAllText(file, sb.ToString());
                 return Ack(operation, ns, "");
             }
@@ -139,6 +141,32 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
             return Ack(operation, ns, stored);
+        }
+
+        /// <summary>
+        /// The authentication setting a Set leaves the device with: the values it carries, and the
+        /// device's own value for each one it leaves out or empty (a device never holds an empty
+        /// function limit or authentication type, which its Get always answers).
+        /// </summary>
+        private static string KeepHeldValues(string sent, string held)
+        {
+            XmlDocument now = new XmlDocument(), before = new XmlDocument();
+            now.LoadXml("<Area>" + sent + "</Area>");
+            before.LoadXml("<Area>" + held + "</Area>");
+            foreach (XmlElement leaf in before.SelectNodes("//*[not(*)][normalize-space()!='']"))
+            {
+                XmlElement at = now.DocumentElement;
+                System.Collections.Generic.Stack<XmlElement> path = new System.Collections.Generic.Stack<XmlElement>();
+                for (XmlElement e = leaf; e != before.DocumentElement; e = (XmlElement)e.ParentNode) path.Push(e);
+                foreach (XmlElement e in path)
+                {
+                    int nth = e.ParentNode.ChildNodes.Cast<XmlNode>().Where(n => n.LocalName == e.LocalName).ToList().IndexOf(e);
+                    XmlElement[] same = at.ChildNodes.OfType<XmlElement>().Where(n => n.LocalName == e.LocalName).ToArray();
+                    at = nth < same.Length ? same[nth] : (XmlElement)at.AppendChild(now.CreateElement(e.LocalName));
+                }
+                if (!at.ChildNodes.OfType<XmlElement>().Any() && at.InnerText.Trim() == "") at.InnerText = leaf.InnerText;
+            }
+            return now.DocumentElement.InnerXml;
         }
 
         /// <summary>An Ack reply: the body element named after the request, with Result "Success".</summary>

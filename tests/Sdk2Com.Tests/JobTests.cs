@@ -97,11 +97,12 @@ namespace Sdk2Com.Tests
         [Theory]
         [InlineData(true, 9)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
         [InlineData(false, 9)]  // a target without one takes the entries one by one
-        [InlineData(true, 0)]   // a target below OpenAPI 6.1 (job 1)
+        [InlineData(true, 0)]   // a source and a target below OpenAPI 6.1 (job 1)
         public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd, int targetMinor)
         {
             using (var dev = new DeviceFolder())
             {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Minor>" + targetMinor + "</Minor>");
                 WriteSamples(dev.Path_, "127.0.0.1", 2);
                 MakeDevice(dev.Path_, "127.0.0.2", "<Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled><Minor>" + targetMinor + "</Minor>");
 
@@ -210,7 +211,9 @@ namespace Sdk2Com.Tests
         {
             using (var dev = new DeviceFolder())
             {
-                MakeDevice(dev.Path_, "127.0.0.3", "<Sensor.ColorSpace>Monochrome</Sensor.ColorSpace>");
+                // Devices below OpenAPI 5.0, whose user read takes the colour print flag from the device's answer.
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>4</Major><Minor>5</Minor>");
+                MakeDevice(dev.Path_, "127.0.0.3", "<Major>4</Major><Minor>5</Minor><Sensor.ColorSpace>Monochrome</Sensor.ColorSpace>");
                 foreach (var target in new[] { "127.0.0.1", "127.0.0.3" })
                 {
                     var source = new CDevice();
@@ -219,8 +222,11 @@ namespace Sdk2Com.Tests
                     user.AuthUserSetting.ColorPrint.IsPrint = false;
                     source.DeviceDataB02.Authentication.UserCollection.Add(user);
                     Write(dev.Path_, target, source);
-                    // What the writer sent: the colour device keeps "colour print off", the monochrome one has no colour to limit.
-                    Assert.Equal(target == "127.0.0.3", user.AuthUserSetting.ColorPrint.IsPrint);
+                    // The colour device keeps "colour print off", the monochrome one has no colour to limit.
+                    var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance), target);
+                    read.Execute();
+                    Assert.True(read.Result, read.LastErrorApi);
+                    Assert.Equal(target == "127.0.0.3", read.TargetDevice.DeviceDataB02.Authentication.UserCollection[0].AuthUserSetting.ColorPrint.IsPrint);
                 }
             }
         }

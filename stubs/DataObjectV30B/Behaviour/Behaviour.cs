@@ -317,6 +317,24 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
 
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
 {
+    public partial class CAlternativeServerSetting
+    {
+        [ThreadStatic] private static bool ourMakingDetail;
+
+        /// <summary>
+        /// A new alternative server holds its (empty) server setting, as the library's own code
+        /// expects of a new object (it sets the alternative's search range of a loaded source);
+        /// the server setting's own alternative holds none, so the nesting ends there.
+        /// </summary>
+        public CAlternativeServerSetting()
+        {
+            if (ourMakingDetail) return;
+            ourMakingDetail = true;
+            try { Detail = new CDetail { ServerSetting = new CServerSetting() }; }
+            finally { ourMakingDetail = false; }
+        }
+    }
+
     public partial class CForwarding
     {
         public bool IsLinkedToAbbr(object abbrNo) { return false; }

@@ -32,7 +32,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
         {
             New,
             ADD_OR_EDIT,
-            Append,
             Delete,
             Update,
             AddAuthenticationServer,
@@ -48,8 +47,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             none,
             add,
             change,
-            ADD,
-            Change,
             Del,
             NoUpdate,
             Insert,
@@ -58,7 +55,6 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             IsNotEdit,
             e_Set,
             NewAdd,
-            CHANGE,
             kNew,
             kKeepOrNone,
             AddUpdate,
@@ -90,6 +86,12 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             // ones and packages the NON ones, so the three are one value.
             NON = Update,
             NONE = Update,
+            // The maintenance job counts Append and Update entries, the OpenAPI 51.x writer selects New and Change
+            // ones and packages them as ADD and CHANGE: one value each.
+            Append = New,
+            ADD = New,
+            Change = Update,
+            CHANGE = Update,
         }
         public enum MarketAreaType
         {
@@ -97,21 +99,22 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common
             JAPAN,
             OTHER,
         }
+        // The send modes as WhatIsMySendMode answers them (an address's send mode), which the library also compares with literals ("IPFaxT38", "IPAddressFax").
         public static class SendModeType
         {
             public const string S_MIME = "S_MIME";
             public const string Internet_fax = "Internet_fax";
             public const string Lan_fax = "Lan_fax";
-            public const string FTP = "FTP";
-            public const string SMB = "SMB";
-            public const string E_MAIL = "E_MAIL";
-            public const string IFAX = "IFAX";
+            public const string FTP = "Ftp";
+            public const string SMB = "Smb";
+            public const string E_MAIL = "Email";
+            public const string IFAX = "Ifax";
             public const string PS = "PS";
             public const string STORE_PATH = "STORE_PATH";
-            public const string WEBDAV = "WEBDAV";
-            public const string FAX = "FAX";
-            public const string IPFax = "IPFax";
-            public const string IPFAX_T38 = "IPFAX_T38";
+            public const string WEBDAV = "WebDav";
+            public const string FAX = "Fax";
+            public const string IPFax = "IPAddressFax";
+            public const string IPFAX_T38 = "IPFaxT38";
             public const string SMime = "SMime";
             public const string IPFaxT38 = "IPFaxT38";
         }

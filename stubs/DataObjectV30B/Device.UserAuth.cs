@@ -83,8 +83,9 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting StrengthenAuthSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CStrengthenAuthSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
-        // A new setting is the device's own (local) authentication, the mode a bulk write requires of its target.
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode = global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple.Local;
+        // A new setting holds no simple authentication mode (Unauthorized): the mode an OpenAPI 51.x bulk write requires of
+        // its target, whose package read never sets it; a device below 51 answers its own mode (Local) in its setting.
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple SimpleAuthenticateMode = global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting.EAuthModeSimple.Unauthorized;
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting TempSaveAuthDataSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CTempSaveAuthDataSetting();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting AuthServerReconnectSetting = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthServerReconnectSetting();
         public bool IsTrackWithAuthentication;

@@ -44,10 +44,16 @@ namespace DRADEVIO.OpenAPISDK.Device
             {
                 case "AppReqLogout":
                     SetSetting("AuthKey", (" " + GetSetting("AuthKey") + " ").Replace(" " + authKey + " ", " ").Trim());
+                    // A lock lasts as long as the login that took it (the library leaves an OpenAPI 51.1+ maintenance lock to its logout).
+                    if (GetSetting("Locked") == "true" && GetSetting("LockOwner") == authKey)
+                    {
+                        SetSetting("Locked", "false");
+                        SetSetting("LockKey", "");
+                    }
                     Save();
                     return Ack(operation, ns, "");
                 case "AppReqEnterDeviceLock":
-                    return EnterLock(ns, operation);
+                    return EnterLock(ns, operation, authKey);
                 case "AppReqExitDeviceLock":
                     return ExitLock(req, ns, operation);
                 case "AppReqSetPackageData":
@@ -117,7 +123,7 @@ namespace DRADEVIO.OpenAPISDK.Device
                     sb.Append(n.OuterXml);
                 }
                 if (key == "DevicePermanentSetting-DateTime") DateTimeSet(req);
-                else if (key == "DevicePermanentSetting-Authentication") File.WriteAllText(file, KeepHeldValues(sb.ToString(), File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml()));
+                else if (key == "DevicePermanentSetting-Authentication") File.WriteAllText(file, OwnMode(KeepHeldValues(sb.ToString(), File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml())));
                 else File.WriteAllText(file, sb.ToString());
                 return Ack(operation, ns, "");
             }
@@ -169,6 +175,18 @@ namespace DRADEVIO.OpenAPISDK.Device
             return now.DocumentElement.InnerXml;
         }
 
+        /// <summary>
+        /// The device's simple authentication mode is its own (setting "Auth.SimpleAuthenticateMode"): a
+        /// write does not change it (the library refuses a target in another mode rather than switching it).
+        /// </summary>
+        private string OwnMode(string setting)
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.LoadXml("<Area>" + setting + "</Area>");
+            foreach (XmlNode mode in doc.SelectNodes("/Area/AuthSetting/SimpleAuthenticateMode")) mode.InnerText = GetSetting("Auth.SimpleAuthenticateMode");
+            return doc.DocumentElement.InnerXml;
+        }
+
         /// <summary>An Ack reply: the body element named after the request, with Result "Success".</summary>
         public static string Ack(string operation, string ns, string inner)
         {
@@ -200,7 +218,7 @@ namespace DRADEVIO.OpenAPISDK.Device
         }
 
         /// <summary>Locks the device for this login; a device locked by someone else refuses.</summary>
-        private string EnterLock(string ns, string operation)
+        private string EnterLock(string ns, string operation, string authKey)
         {
             if (GetSetting("Locked") == "true")
             {
@@ -209,6 +227,7 @@ namespace DRADEVIO.OpenAPISDK.Device
             string lockKey = Guid.NewGuid().ToString("N");
             SetSetting("Locked", "true");
             SetSetting("LockKey", lockKey);
+            SetSetting("LockOwner", authKey);
             Save();
             return Ack(operation, ns, "<LockKey>" + lockKey + "</LockKey>");
         }
@@ -231,8 +250,8 @@ namespace DRADEVIO.OpenAPISDK.Device
         }
 
         /// <summary>
-        /// Keeps the package data (the attached CSV) under its request item; a write needs the
-        /// device lock when the device is locked. The asynchronous form is taken into the device's
+        /// Keeps the package data (the attached CSV) under its request item and takes a list's entries
+        /// into the list; a write needs the device lock when the device is locked. The asynchronous form is taken into the device's
         /// lists at its start request and reports through the registered callbacks (PackageArea).
         /// </summary>
         private string SetPackageData(XmlDocument req, string ns, string operation, string attachFile)
@@ -261,6 +280,8 @@ namespace DRADEVIO.OpenAPISDK.Device
                 File.Copy(attachFile, target, true);
                 if (item == "DateTimeSetting") TakeDatePackage(File.ReadAllLines(attachFile));
             }
+            // A list's entries are taken at once (added, changed or, for Delete, removed).
+            TakePackage(item, op, File.ReadAllLines(attachFile));
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }
 

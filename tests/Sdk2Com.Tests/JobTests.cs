@@ -247,6 +247,15 @@ namespace Sdk2Com.Tests
                 Assert.True(address.Result && auth.Result, address.LastErrorApi + auth.LastErrorApi);
                 Assert.Equal(new[] { "1 Mail_0001", "2 Mail_0002" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.AbbrNo + " " + a.Name).ToArray());
                 Assert.Equal(new[] { "user_0001", "user_0002" }, auth.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName).ToArray());
+
+                // A bulk write finds the target in the mode it requires, and a maintenance's lock ends with its login.
+                WriteSamples(dev.Path_, "127.0.0.1", 1);
+                var maintain = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                maintain.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(3, "Gamma", "Append"));
+                maintain.Execute();
+                var again = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None));
+                again.Execute();
+                Assert.True(maintain.Result && again.Result, maintain.LastErrorApi + again.LastErrorApi);
             }
         }
 

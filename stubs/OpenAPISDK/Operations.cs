@@ -3,6 +3,7 @@
 // ResultInfo/Result "Success", a failure is a SOAP Fault with detail/m:Result.
 using System;
 using System.IO;
+using System.Linq;
 using System.Xml;
 using DRADEVIO.OpenAPISDK.BaseLayer.DataModels;
 
@@ -43,10 +44,16 @@ namespace DRADEVIO.OpenAPISDK.Device
             {
                 case "AppReqLogout":
                     SetSetting("AuthKey", (" " + GetSetting("AuthKey") + " ").Replace(" " + authKey + " ", " ").Trim());
+                    // A lock lasts as long as the login that took it (the library leaves an OpenAPI 51.1+ maintenance lock to its logout).
+                    if (GetSetting("Locked") == "true" && GetSetting("LockOwner") == authKey)
+                    {
+                        SetSetting("Locked", "false");
+                        SetSetting("LockKey", "");
+                    }
                     Save();
                     return Ack(operation, ns, "");
                 case "AppReqEnterDeviceLock":
-                    return EnterLock(ns, operation);
+                    return EnterLock(ns, operation, authKey);
                 case "AppReqExitDeviceLock":
                     return ExitLock(req, ns, operation);
                 case "AppReqSetPackageData":
@@ -116,6 +123,7 @@ namespace DRADEVIO.OpenAPISDK.Device
                     sb.Append(n.OuterXml);
                 }
                 if (key == "DevicePermanentSetting-DateTime") DateTimeSet(req);
+                else if (key == "DevicePermanentSetting-Authentication") File.WriteAllText(file, OwnMode(KeepHeldValues(sb.ToString(), File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml())));
                 else File.WriteAllText(file, sb.ToString());
                 return Ack(operation, ns, "");
             }
@@ -139,6 +147,44 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
             return Ack(operation, ns, stored);
+        }
+
+        /// <summary>
+        /// The authentication setting a Set leaves the device with: the values it carries, and the
+        /// device's own value for each one it leaves out or empty (a device never holds an empty
+        /// function limit or authentication type, which its Get always answers).
+        /// </summary>
+        private static string KeepHeldValues(string sent, string held)
+        {
+            XmlDocument now = new XmlDocument(), before = new XmlDocument();
+            now.LoadXml("<Area>" + sent + "</Area>");
+            before.LoadXml("<Area>" + held + "</Area>");
+            foreach (XmlElement leaf in before.SelectNodes("//*[not(*)][normalize-space()!='']"))
+            {
+                XmlElement at = now.DocumentElement;
+                System.Collections.Generic.Stack<XmlElement> path = new System.Collections.Generic.Stack<XmlElement>();
+                for (XmlElement e = leaf; e != before.DocumentElement; e = (XmlElement)e.ParentNode) path.Push(e);
+                foreach (XmlElement e in path)
+                {
+                    int nth = e.ParentNode.ChildNodes.Cast<XmlNode>().Where(n => n.LocalName == e.LocalName).ToList().IndexOf(e);
+                    XmlElement[] same = at.ChildNodes.OfType<XmlElement>().Where(n => n.LocalName == e.LocalName).ToArray();
+                    at = nth < same.Length ? same[nth] : (XmlElement)at.AppendChild(now.CreateElement(e.LocalName));
+                }
+                if (!at.ChildNodes.OfType<XmlElement>().Any() && at.InnerText.Trim() == "") at.InnerText = leaf.InnerText;
+            }
+            return now.DocumentElement.InnerXml;
+        }
+
+        /// <summary>
+        /// The device's simple authentication mode is its own (setting "Auth.SimpleAuthenticateMode"): a
+        /// write does not change it (the library refuses a target in another mode rather than switching it).
+        /// </summary>
+        private string OwnMode(string setting)
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.LoadXml("<Area>" + setting + "</Area>");
+            foreach (XmlNode mode in doc.SelectNodes("/Area/AuthSetting/SimpleAuthenticateMode")) mode.InnerText = GetSetting("Auth.SimpleAuthenticateMode");
+            return doc.DocumentElement.InnerXml;
         }
 
         /// <summary>An Ack reply: the body element named after the request, with Result "Success".</summary>
@@ -172,7 +218,7 @@ namespace DRADEVIO.OpenAPISDK.Device
         }
 
         /// <summary>Locks the device for this login; a device locked by someone else refuses.</summary>
-        private string EnterLock(string ns, string operation)
+        private string EnterLock(string ns, string operation, string authKey)
         {
             if (GetSetting("Locked") == "true")
             {
@@ -181,6 +227,7 @@ namespace DRADEVIO.OpenAPISDK.Device
             string lockKey = Guid.NewGuid().ToString("N");
             SetSetting("Locked", "true");
             SetSetting("LockKey", lockKey);
+            SetSetting("LockOwner", authKey);
             Save();
             return Ack(operation, ns, "<LockKey>" + lockKey + "</LockKey>");
         }
@@ -203,8 +250,8 @@ namespace DRADEVIO.OpenAPISDK.Device
         }
 
         /// <summary>
-        /// Keeps the package data (the attached CSV) under its request item; a write needs the
-        /// device lock when the device is locked. The asynchronous form is taken into the device's
+        /// Keeps the package data (the attached CSV) under its request item and takes a list's entries
+        /// into the list; a write needs the device lock when the device is locked. The asynchronous form is taken into the device's
         /// lists at its start request and reports through the registered callbacks (PackageArea).
         /// </summary>
         private string SetPackageData(XmlDocument req, string ns, string operation, string attachFile)
@@ -233,6 +280,8 @@ namespace DRADEVIO.OpenAPISDK.Device
                 File.Copy(attachFile, target, true);
                 if (item == "DateTimeSetting") TakeDatePackage(File.ReadAllLines(attachFile));
             }
+            // A list's entries are taken at once (added, changed or, for Delete, removed).
+            TakePackage(item, op, File.ReadAllLines(attachFile));
             return Ack(operation, ns, "<RequestItem>" + Escape(item) + "</RequestItem>");
         }
 

@@ -167,9 +167,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         End Sub
 
         ''' <summary>The two states of a slot whose screen names its states its own way: free, registered (the
-        ''' server groups and servers of the IC card and simple authentication, as their screens' edit and
-        ''' delete rules read them); any other flag on such a slot is an edit. Nothing for other types.</summary>
+        ''' server groups and servers of the IC card and simple authentication, the scan titles and texts, as
+        ''' their screens' edit and delete rules read them); any other flag on such a slot is an edit (the
+        ''' title screen's changed NoEdit, the text screen's changed NoChange). Nothing for other types.</summary>
         Public Shared Function SlotStates(ByVal t As Type) As Device.Common.CEnumDefine.EEditFlag()
+            If t Is GetType(Device.AdminSetting.Permanent.Parameter.CSubjectSetting) Then Return {Device.Common.CEnumDefine.EEditFlag.UnDo, Device.Common.CEnumDefine.EEditFlag.Modify}
+            If t Is GetType(Device.AdminSetting.Permanent.Parameter.CContentSetting) Then Return {Device.Common.CEnumDefine.EEditFlag.NoEntry, Device.Common.CEnumDefine.EEditFlag.Modified}
             If t Is GetType(Device.UserAuth.Parameter.CIccServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.Delete, Device.Common.CEnumDefine.EEditFlag.Edited}
             If t Is GetType(Device.UserAuth.Parameter.CIccServerGroupServerInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.NoEntry, Device.Common.CEnumDefine.EEditFlag.None}
             If t Is GetType(Device.UserAuth.Parameter.CSimpleServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.RECOVER_DELETE, Device.Common.CEnumDefine.EEditFlag.RECOVER_VIEW}

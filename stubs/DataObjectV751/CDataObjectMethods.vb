@@ -752,7 +752,8 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     ' How many users and departments the device can register: the device's total (AuthCapability.MaxEntry)
     ' is shared between them; the users' share is AuthMode.AssignedAuthUser (when it is a number from 1
-    ' to the total, else all but one entry), the departments get the rest.
+    ' to the total, else all but the departments registered, at least one), the departments get the rest.
+    ' A device never holds more departments than their share.
     Partial Public Class CAuthentication
         Public Function GetUserMaxEntryCount() As Integer
             Dim total As Integer = GetMaxEntryTotal()
@@ -760,7 +761,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
             If Integer.TryParse(AuthSetting.AuthMode.AssignedAuthUser, assigned) AndAlso assigned >= 1 AndAlso assigned <= total Then
                 Return assigned
             End If
-            Return Math.Max(total - 1, 0)
+            Return Math.Max(total - Math.Max(TrackCollection.GetEntryCount(), 1), 0)
         End Function
         Public Function GetTrackMaxEntryCount() As Integer
             Return GetMaxEntryTotal() - GetUserMaxEntryCount()

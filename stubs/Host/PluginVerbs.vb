@@ -70,6 +70,16 @@ Namespace Host
                     Return 0
                 Case "savelocalfile"
                     Need(rest, 4)
+                    ' A new local file ("-") is registered with its model (--model, else the plugin's first) and
+                    ' that model's name, as the host's management info gives them.
+                    If rest(0) = "-" Then
+                        Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
+                        Dim info As CDeviceManagementInfo = plugin.TargetDeviceManagementInfo
+                        If info.SysObjectId = "" Then info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
+                        For Each k As CDeviceKey In If(keys, New CDeviceKeyCollection())
+                            If k.SysObjectId = info.SysObjectId AndAlso info.ModelName = "" Then info.ModelName = k.DeviceDisplayName
+                        Next
+                    End If
                     Dim ok As Boolean = plugin.SaveLocalFile(If(rest(0) = "-", "", rest(0)), rest(1), rest(2), rest(3))
                     Console.WriteLine("SaveLocalFile: " & ok.ToString())
                     Return If(ok, 0, 1)

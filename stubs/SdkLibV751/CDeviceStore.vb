@@ -70,9 +70,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the address-book slots a device
         ''' always has (groups, program keys and their page names, also in the VLAN data; scan titles,
-        ''' texts, prefixes and suffixes; authentication servers), each unregistered.
+        ''' texts, prefixes and suffixes; authentication servers), each unregistered. A new local file
+        ''' starts from it too.
         ''' </summary>
-        Private Shared Function NewDevice() As CDevice
+        Public Shared Function NewDevice() As CDevice
             Dim dev As New CDevice
             For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
                 ' the VLAN address book is numbered from 101 (groups) and 401 (program keys)
@@ -118,6 +119,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             For i As Integer = 1 To ContentCount
                 scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.NoEntry})
             Next
+            SetScanTextStates(dev.DeviceData)
             For i As Integer = 1 To PrefixSuffixCount
                 scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.Index = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.eNoEntry})
                 scan.SuffixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
@@ -137,6 +139,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
 
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
             SetSimpleAuthMode(device)
+            KeepShares(device)
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
@@ -170,6 +173,24 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                     Case Else
                         If local >= 0 AndAlso local <= 4 Then a.SimpleAuthenticateMode_ZusBK = local
                 End Select
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' A device never holds more departments than their share: when the registered departments
+        ''' don't fit in what the users' share leaves of the total, the users' share is lowered to make
+        ''' room (as long as the registered users still fit).
+        ''' </summary>
+        Public Shared Sub KeepShares(ByVal dev As CDevice)
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
+                If data Is Nothing Then Continue For
+                Dim a As Device.CAuthentication = data.Authentication
+                Dim tracks As Integer = a.TrackCollection.GetEntryCount()
+                Dim users As Integer = a.GetUserMaxEntryCount()
+                Dim total As Integer = users + a.GetTrackMaxEntryCount()
+                If tracks > total - users AndAlso total - tracks >= Math.Max(a.UserCollection.GetEntryCount(), 1) Then
+                    a.AuthSetting.AuthMode.AssignedAuthUser = (total - tracks).ToString()
+                End If
             Next
         End Sub
 
@@ -330,6 +351,20 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 For Each list As IList In New IList() {.IccServerGroupInfoList, .IccServerGroupServerInfoList, .SimpleServerGroupInfoList, .SimpleServerGroupServerInfoList}
                     For Each item As Object In list
                         item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntryInfo, 1, 0))
+                    Next
+                Next
+            End With
+        End Sub
+
+        ''' <summary>The scan titles and texts as the device reports them: registered (IsEntry) or free, each under
+        ''' the names its screen gives these states (CDataObjectUtil.SlotStates: a title Modify / UnDo, a text
+        ''' Modified / NoEntry).</summary>
+        Public Shared Sub SetScanTextStates(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            With data.DeviceAdminSetting.PermanentSetting.Scan
+                For Each list As IList In New IList() {.SubjectSettingList, .ContentSettingList}
+                    For Each item As Object In list
+                        item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntry, 1, 0))
                     Next
                 Next
             End With

@@ -284,6 +284,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             CDeviceStore.ClearRequestedCounters(stored.DeviceDataVLAN)
             CDeviceStore.SetVlanSlotFlags(stored.DeviceDataVLAN)
             CDeviceStore.SetServerGroupStates(stored.DeviceData)
+            CDeviceStore.SetScanTextStates(stored.DeviceData)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = written.SysObjectId
             stored.IsMonoMachine = written.IsMonoMachine
             CDeviceStore.Save(Host(), stored)

@@ -28,9 +28,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             If m_Device Is Nothing Then Return False
             If m_Local Then
                 Dim dev As CDevice = m_Device.Copy()
+                ' the device in the file is the data as read (B02); the wizard's change is applied to it
+                If m_Device.DeviceDataB02 IsNot Nothing Then dev.DeviceData = m_Device.DeviceDataB02.Copy()
+                If m_Device.DeviceDataB02VLAN IsNot Nothing Then dev.DeviceDataVLAN = m_Device.DeviceDataB02VLAN.Copy()
                 RaiseNextProgress(50)
                 Apply(m_Device, dev)
                 CDeviceStore.SetSimpleAuthMode(dev)
+                CDeviceStore.KeepShares(dev)
                 ' B01 keeps the data from before the wizard (its last page shows before and after).
                 dev.DeviceDataB01 = If(m_Device.DeviceDataB02, m_Device.DeviceData).Copy()
                 dev.DeviceDataB02 = dev.DeviceData.Copy()
@@ -154,6 +158,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             Dim data As CDeviceData = DataOf(target, m_VLAN)
             Dim auth As CAuthentication = DataOf(source, m_VLAN).Authentication.Copy()
             KeepCounters(data.Authentication, auth)
+            ' the device keeps its authentication server and server group slots (a template holds none)
+            If auth.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Count = 0 Then auth.AuthSetting.ServerGroupSetting = data.Authentication.AuthSetting.ServerGroupSetting
+            ' and the users' share of its entries, unless the new settings give one
+            Dim share As Integer
+            If Not (Integer.TryParse(auth.AuthSetting.AuthMode.AssignedAuthUser, share) AndAlso share >= 1) Then auth.AuthSetting.AuthMode.AssignedAuthUser = data.Authentication.AuthSetting.AuthMode.AssignedAuthUser
             data.Authentication = auth
             If BoxDeleteOption = 1 Then
                 Dim boxes As Box.CUserBoxList = data.DeviceBox.UserBoxList

@@ -165,13 +165,37 @@ Public Class DeviceJobsTest
         End Try
     End Sub
 
-    <Fact>
-    Public Sub CounterAreaWizardWritesTheUsersShareToTheDevice()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub CounterAreaWizardWritesTheUsersShareToTheDeviceOrLocalFile(ByVal blnLocal As Boolean)
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-counter-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Dim strName As String = "it6-counter-" & Guid.NewGuid().ToString("N") & ".bin"
         Try
             Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.25", strFolder)
-            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
+            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice
+            If blnLocal Then
+                objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+                objPlugin.TargetDeviceManagementInfo.LocalFileName = strName
+                Assert.True(objPlugin.SaveLocalFile("", "", objPlugin.DataFolderPath & strName, objPlugin.CryptoKey))
+                objDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+            Else
+                objDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
+            End If
+            ' Two departments registered (the users' share was never set).
+            For Each strName2 As String In {"Sales", "Support"}
+                Dim objTrack As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfo
+                objTrack.TrackSetting.TrackName = strName2
+                objDevice.DeviceData.Authentication.TrackCollection.Add(objTrack)
+            Next
+            objDevice.DeviceDataB02.Authentication = objDevice.DeviceData.Authentication.Copy()
+            If Not blnLocal Then
+                DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.25", objDevice)
+                objDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
+                objDevice.DeviceDataB02 = objDevice.DeviceData.Copy()
+            End If
             Dim objWizard As New Main.ChangeCounterArea.CWizardControl(objPlugin.TargetDeviceManagementInfo, objDevice, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "")
             ' The user's part: Next on the start page, 600 users on the share page, Next; the write
             ' page moves on by itself; Next on the last page closes the wizard.
@@ -191,11 +215,20 @@ Public Class DeviceJobsTest
                 objTimer.Start()
                 Assert.True(objWizard.Execute())
             End Using
-            Dim objStored As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25")
-            Assert.Equal(600, objStored.DeviceData.Authentication.GetUserMaxEntryCount())
-            Assert.Equal(400, objStored.DeviceData.Authentication.GetTrackMaxEntryCount())
+            ' What the next start reads: the device, or the local file's read copy (no device written).
+            Dim objStored As DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication
+            If blnLocal Then
+                objStored = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey).DeviceDataB02.Authentication
+                Assert.False(DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Exists("10.0.0.25"))
+            Else
+                objStored = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.25").DeviceData.Authentication
+            End If
+            Assert.Equal(600, objStored.GetUserMaxEntryCount())
+            Assert.Equal(400, objStored.GetTrackMaxEntryCount())
+            Assert.Equal(2, objStored.TrackCollection.GetEntryCount())
         Finally
             Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName)) Then File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName))
             If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
         End Try
     End Sub
@@ -206,7 +239,17 @@ Public Class DeviceJobsTest
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
         Try
             Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.26", strFolder)
+            ' A device with an authentication server in its first slot and 989 of its entries for users.
             Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26")
+            With objDevice.DeviceData.Authentication.AuthSetting
+                .AuthMode.AssignedAuthUser = "989"
+                .ServerGroupSetting.AuthenticationServerInfoList(0).ServerName = "ldap1"
+                .ServerGroupSetting.AuthenticationServerInfoList(0).ServerType = "Ldap"
+                .ServerGroupSetting.AuthenticationServerInfoList(0).IsEntryInfo = True
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.26", objDevice)
+            objDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26")
+            objDevice.DeviceDataB02 = objDevice.DeviceData.Copy()
             Dim objWizard As New Main.ChangeAuthMode.CWizardControl(objPlugin.TargetDeviceManagementInfo, objDevice, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "", False)
             Dim lstTexts As New List(Of String)
             ' The user's part: on the select page the server mode, Next; Write Start; the progress
@@ -237,6 +280,10 @@ Public Class DeviceJobsTest
             Dim objStored As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.26")
             Assert.Equal("Server", objStored.DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
             Assert.Equal(CInt(DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExternalServerAuth_ZusBK), objStored.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK)
+            ' The device keeps its server slots (the server too) and the users' share.
+            Assert.Equal(20, objStored.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Count)
+            Assert.Equal("ldap1", objStored.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList(0).ServerName)
+            Assert.Equal(989, objStored.DeviceData.Authentication.GetUserMaxEntryCount())
         Finally
             Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
             If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)

@@ -234,12 +234,13 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
     End Sub
 
     Private Sub TaskEnd()
-        ' The executor's DeviceDataB02 result goes into DeviceData, where the edit page reads its
-        ' "after" counts. Address and admin settings are copied only when those functions were
-        ' loaded.
+        ' The executor's DeviceDataB02 authentication result goes into DeviceData, where the edit
+        ' page reads its "after" counts, and into DeviceDataB02, the read copy a local file is opened
+        ' with. Address and admin settings are copied only when those functions were loaded.
         m_WizardSetting.ManagementInfo = ComExecutable.DeviceManagementInfo.Copy()
         m_WizardSetting.Device.DeviceDataB01.Authentication = ComExecutable.Device.DeviceDataB01.Authentication.Copy()
         m_WizardSetting.Device.DeviceData.Authentication = ComExecutable.Device.DeviceDataB02.Authentication.Copy()
+        m_WizardSetting.Device.DeviceDataB02.Authentication = ComExecutable.Device.DeviceDataB02.Authentication.Copy()
         If m_WizardSetting.ManagementInfo.IsLoadFunction(CEnumDefine.EFunction.Address) Then
             m_WizardSetting.Device.DeviceDataB01.Address = ComExecutable.Device.DeviceDataB01.Address.Copy()
             m_WizardSetting.Device.DeviceData.Address = ComExecutable.Device.DeviceDataB02.Address.Copy()

@@ -158,7 +158,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
                 If v Is Nothing Then Continue For
                 If p.PropertyType.IsEnum AndAlso p.Name.EndsWith("EditFlag") Then
                     Dim states As Device.Common.CEnumDefine.EEditFlag() = SlotStates(o.GetType())
-                    If states IsNot Nothing AndAlso Not IsErrorFlag(v.ToString().ToUpperInvariant()) Then v = If(Array.IndexOf(states, v) >= 0, "NONE", "EDIT")
+                    If states IsNot Nothing AndAlso Not IsErrorFlag(v.ToString().ToUpperInvariant()) Then v = If(Array.IndexOf(states, v) >= 0 AndAlso Not IsDeletedSlot(o, states), "NONE", "EDIT")
                     result.Add(v.ToString().ToUpperInvariant())
                 ElseIf TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then
                     CollectFlags(v, result)
@@ -166,11 +166,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
             Next
         End Sub
 
-        ''' <summary>The two states of a slot whose screen names its states its own way: free, registered (the
-        ''' server groups and servers of the IC card and simple authentication, the scan titles and texts, as
-        ''' their screens' edit and delete rules read them); any other flag on such a slot is an edit (the
-        ''' title screen's changed NoEdit, the text screen's changed NoChange). Nothing for other types.</summary>
+        ''' <summary>The states of a slot whose screen names its states its own way: free, registered, then any
+        ''' other name its screen gives an unchanged slot (the authentication servers, the server groups and
+        ''' servers of the IC card and simple authentication, the scan titles and texts, as their screens' edit
+        ''' and delete rules read them); any other flag on such a slot is an edit (the title screen's changed
+        ''' NoEdit, the text screen's changed NoChange, the server screen's changed Edit). Nothing for other types.</summary>
         Public Shared Function SlotStates(ByVal t As Type) As Device.Common.CEnumDefine.EEditFlag()
+            If t Is GetType(Device.UserAuth.Parameter.CAuthenticationServerInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.NoEntry, Device.Common.CEnumDefine.EEditFlag.Delete, Device.Common.CEnumDefine.EEditFlag.NoEdit}
             If t Is GetType(Device.AdminSetting.Permanent.Parameter.CSubjectSetting) Then Return {Device.Common.CEnumDefine.EEditFlag.UnDo, Device.Common.CEnumDefine.EEditFlag.Modify}
             If t Is GetType(Device.AdminSetting.Permanent.Parameter.CContentSetting) Then Return {Device.Common.CEnumDefine.EEditFlag.NoEntry, Device.Common.CEnumDefine.EEditFlag.Modified}
             If t Is GetType(Device.UserAuth.Parameter.CIccServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.Delete, Device.Common.CEnumDefine.EEditFlag.Edited}
@@ -178,6 +180,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
             If t Is GetType(Device.UserAuth.Parameter.CSimpleServerGroupInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.RECOVER_DELETE, Device.Common.CEnumDefine.EEditFlag.RECOVER_VIEW}
             If t Is GetType(Device.UserAuth.Parameter.CSimpleServerGroupServerInfo) Then Return {Device.Common.CEnumDefine.EEditFlag.DELETE_EDIT_EXIST, Device.Common.CEnumDefine.EEditFlag.EDIT_ENTRY}
             Return Nothing
+        End Function
+
+        ''' <summary>A slot in its registered state that no longer holds an entry (IsEntryInfo False): the
+        ''' server screen deletes a registered server by clearing it and leaving its flag.</summary>
+        Public Shared Function IsDeletedSlot(ByVal o As Object, ByVal states As Device.Common.CEnumDefine.EEditFlag()) As Boolean
+            Dim entry As PropertyInfo = o.GetType().GetProperty("IsEntryInfo")
+            Dim flag As PropertyInfo = o.GetType().GetProperty("EditFlag")
+            Return entry IsNot Nothing AndAlso flag IsNot Nothing AndAlso states(1).Equals(flag.GetValue(o, Nothing)) AndAlso Not CBool(entry.GetValue(o, Nothing))
         End Function
 
         Public Shared Function IsEditedBelow(ByVal o As Object) As Boolean

@@ -76,9 +76,7 @@ Namespace Host
                         Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
                         Dim info As CDeviceManagementInfo = plugin.TargetDeviceManagementInfo
                         If info.SysObjectId = "" Then info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
-                        For Each k As CDeviceKey In If(keys, New CDeviceKeyCollection())
-                            If k.SysObjectId = info.SysObjectId AndAlso info.ModelName = "" Then info.ModelName = k.DeviceDisplayName
-                        Next
+                        SetModelName(info, keys)
                     End If
                     Dim ok As Boolean = plugin.SaveLocalFile(If(rest(0) = "-", "", rest(0)), rest(1), rest(2), rest(3))
                     Console.WriteLine("SaveLocalFile: " & ok.ToString())
@@ -240,6 +238,7 @@ Namespace Host
                 ' a device's model comes from the device at its load.
                 Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
                 info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
+                SetModelName(info, keys)
             End If
             ' The host keeps a device's super-restore state (a wizard's write that did not end)
             ' between runs, in SuperRestoreInfo_<address>.txt in the data folder: the backup file.
@@ -265,6 +264,14 @@ Namespace Host
                                                        End Sub
             Return plugin
         End Function
+
+        ''' <summary>The name of the management info's model (its display name in the plugin's model list).</summary>
+        Private Sub SetModelName(ByVal info As CDeviceManagementInfo, ByVal keys As CDeviceKeyCollection)
+            If keys Is Nothing OrElse info.ModelName <> "" Then Return
+            For Each k As CDeviceKey In keys
+                If k.SysObjectId = info.SysObjectId Then info.ModelName = k.DeviceDisplayName
+            Next
+        End Sub
 
         ''' <summary>The object's type and its plain top-level values.</summary>
         Private Function Describe(ByVal o As Object) As String

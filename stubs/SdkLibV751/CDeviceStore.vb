@@ -280,7 +280,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 Dim match As Object = FindMatch(storedItems, w, i)
                 If flag Is Nothing Then
                     merged.Add(Merge(match, w))
-                ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 Then
+                ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 AndAlso Not IsRegisteredSlot(w) Then
                     ' deleted: the entry leaves the device; a numbered address-book slot stays, empty
                     If SlotKey(w) IsNot Nothing OrElse IsIndexSlot(w) Then merged.Add(EmptySlot(If(match, w)))
                 ElseIf Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso match IsNot Nothing Then
@@ -321,12 +321,19 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             If exist AndAlso TypeOf item Is Device.Address.CProgramKey Then CType(item, Device.Address.CProgramKey).EditFlag = CEnumDefine.EEditFlag.Entry
         End Sub
 
-        ''' <summary>An authentication server slot as the device reports it: a registered server Update (as a
-        ''' local file marks it; the server groups offer such servers), a free slot NoEntry; a server group
+        ''' <summary>A slot whose screen names its registered state with a delete name (an authentication
+        ''' server: Delete, see CDataObjectUtil.SlotStates) and that still holds its entry: unchanged, not deleted.</summary>
+        Private Shared Function IsRegisteredSlot(ByVal item As Object) As Boolean
+            Dim states As CEnumDefine.EEditFlag() = CDataObjectUtil.SlotStates(item.GetType())
+            Return states IsNot Nothing AndAlso states(1).Equals(item.GetType().GetProperty("EditFlag").GetValue(item, Nothing)) AndAlso Not CDataObjectUtil.IsDeletedSlot(item, states)
+        End Function
+
+        ''' <summary>An authentication server slot as the device reports it: a registered server Delete (the
+        ''' server screen's registered state, its status "Registered"), a free slot NoEntry; a server group
         ''' NOCHANGE when registered, NOTHING when free (the server group screen's names).</summary>
         Private Shared Sub SetServerFlag(ByVal item As Object)
             Dim server As Device.UserAuth.Parameter.CAuthenticationServerInfo = TryCast(item, Device.UserAuth.Parameter.CAuthenticationServerInfo)
-            If server IsNot Nothing Then server.EditFlag = If(server.IsEntryInfo, CEnumDefine.EEditFlag.Update, CEnumDefine.EEditFlag.NoEntry)
+            If server IsNot Nothing Then server.EditFlag = If(server.IsEntryInfo, CEnumDefine.EEditFlag.Delete, CEnumDefine.EEditFlag.NoEntry)
             Dim group As Device.UserAuth.Parameter.CServerGroupInfo = TryCast(item, Device.UserAuth.Parameter.CServerGroupInfo)
             If group IsNot Nothing Then group.EditFlag = If(group.IsEntryInfo, CEnumDefine.EEditFlag.NOCHANGE, CEnumDefine.EEditFlag.NOTHING)
         End Sub
@@ -343,11 +350,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Next
         End Sub
 
-        ''' <summary>The IC card and simple server groups and their servers as the device reports them: registered
+        ''' <summary>The authentication servers (SetServerFlag), the IC card and simple server groups and their servers as the device reports them: registered
         ''' (IsEntryInfo) or free, each under the names its screen gives these states (CDataObjectUtil.SlotStates).</summary>
         Public Shared Sub SetServerGroupStates(ByVal data As Device.CDeviceData)
             If data Is Nothing Then Return
             With data.Authentication.AuthSetting.ServerGroupSetting
+                For Each server As Object In .AuthenticationServerInfoList
+                    SetServerFlag(server)
+                Next
                 For Each list As IList In New IList() {.IccServerGroupInfoList, .IccServerGroupServerInfoList, .SimpleServerGroupInfoList, .SimpleServerGroupServerInfoList}
                     For Each item As Object In list
                         item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntryInfo, 1, 0))

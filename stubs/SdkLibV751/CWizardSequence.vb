@@ -160,9 +160,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ComSequence
             KeepCounters(data.Authentication, auth)
             ' the device keeps its authentication server and server group slots (a template holds none)
             If auth.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList.Count = 0 Then auth.AuthSetting.ServerGroupSetting = data.Authentication.AuthSetting.ServerGroupSetting
-            ' and the users' share of its entries, unless the new settings give one
-            Dim share As Integer
-            If Not (Integer.TryParse(auth.AuthSetting.AuthMode.AssignedAuthUser, share) AndAlso share >= 1) Then auth.AuthSetting.AuthMode.AssignedAuthUser = data.Authentication.AuthSetting.AuthMode.AssignedAuthUser
+            ' and the users' share of its entries (the counter area, which the counter-area wizard changes),
+            ' unless the new mode splits the entries with an extension server by its allocation
+            If auth.AuthSetting.AuthMode.AuthType <> "DeviceAndExtServer" Then auth.AuthSetting.AuthMode.AssignedAuthUser = data.Authentication.AuthSetting.AuthMode.AssignedAuthUser
             data.Authentication = auth
             If BoxDeleteOption = 1 Then
                 Dim boxes As Box.CUserBoxList = data.DeviceBox.UserBoxList

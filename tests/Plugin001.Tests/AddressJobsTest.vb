@@ -222,4 +222,43 @@ Public Class AddressJobsTest
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ARegisteredTitleEditedOrDeletedOnItsScreenMakesTheWindowWritable()
+        InFolder(Sub(strFolder)
+            Dim Edit As Action(Of MdiChild.AbstractMfpView, String) = Sub(objView, strTitle)
+                                                                         Find(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+                                                                         CObj(objView).SetButtonsEnabled()
+                                                                         Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                                                                                   Sub(f)
+                                                                                       Enter(f, "txtMailInfo", strTitle) : Ok(f)
+                                                                                   End Sub)
+                                                                     End Sub
+            ' Title 01 set on its free slot and written: the device holds it.
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.45", strFolder)
+                Edit(objWindow.ShowView(FunctionTreeNodeType.AddressTitleType), "Invoice")
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.45", strFolder)
+                Dim objWrite As Button = Find(Of Button)(objWindow, "btnWrite_AcsD")
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressTitleType)
+                Assert.Equal("Invoice", objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList(0).SubjectTitle)
+                Assert.False(objWrite.Enabled)
+                ' The registered title changed on its screen is an edit; deleted, a deletion; both are written.
+                Edit(objView, "Receipt")
+                Assert.True(objWrite.Enabled)
+                Assert.True(objWindow.WriteDevice())
+                Assert.Equal("Receipt", DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.45").DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList(0).SubjectTitle)
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.45", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressTitleType)
+                Find(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), New List(Of String), Yes)
+                Assert.True(Find(Of Button)(objWindow, "btnWrite_AcsD").Enabled)
+                Assert.True(objWindow.WriteDevice())
+                Assert.Equal("", DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.45").DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList(0).SubjectTitle)
+            End Using
+        End Sub)
+    End Sub
+
 End Class

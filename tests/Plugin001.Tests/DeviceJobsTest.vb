@@ -72,8 +72,14 @@ Public Class DeviceJobsTest
             Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.22", strFolder)
             objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
             objPlugin.TargetDeviceManagementInfo.LocalFileName = strName
-            ' The host makes a new local file for the device (no file to load from), with the crypto key.
+            ' The host makes a new local file for the device (no file to load from), with the crypto key:
+            ' a new device of the management info's model, with its address-book and title slots.
+            objPlugin.TargetDeviceManagementInfo.ModelName = "IT6 Model"
             Assert.True(objPlugin.SaveLocalFile("", "", strFile, objPlugin.CryptoKey))
+            Dim objNew As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+            Assert.Equal("IT6 Model", objNew.ModelName)
+            Assert.Equal(100, objNew.DeviceDataB02.Address.GroupAbbrCollection.Count)
+            Assert.Equal(10, objNew.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Count)
 
             Assert.True(ChangeAndWrite(objPlugin))
             Assert.True(LoadedInputTwiceSend(objPlugin))

@@ -179,6 +179,21 @@ Public Class ScreensJobsTest
                 Dim strShown As String() = objList.Items.Cast(Of ListViewItem)().Take(5).Select(Function(r) r.SubItems(r.SubItems.Count - 1).Text).ToArray()
                 Assert.Equal(strKinds.Select(Function(k) objWindow.ParameterInfo.GetServerTypeName(New Dev.Device.UserAuth.Parameter.CAuthenticationServerInfo With {.ServerType = k, .IsEntryInfo = True})).Concat({""}), strShown)
                 Assert.DoesNotContain("", strShown.Take(4))
+                ' The registered LDAP server edited on the screen (its kind, then its dialog) is an edit.
+                Dim objWrite As Button = FindControl(Of Button)(objWindow, "btnWrite_AcsD")
+                Assert.False(objWrite.Enabled)
+                objList.Items(0).Selected = True
+                CObj(objList.FindForm()).SetButtonsEnabled()
+                AddressJobsTest.Answering(Sub() FindControl(Of Button)(objList.FindForm(), "btnEdit_AcsD").PerformClick(), New List(Of String),
+                    Sub(f)
+                        FindControl(Of RadioButton)(f, "rdoLdap").Checked = True : AddressJobsTest.Ok(f)
+                    End Sub,
+                    Sub(f)
+                        AddressJobsTest.Enter(f, "txtHost", "ldap2.example") : AddressJobsTest.Ok(f)
+                    End Sub)
+                Assert.True(objWrite.Enabled)
+                Assert.True(objWindow.WriteDevice())
+                Assert.Equal("ldap2.example", DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.34").DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList(0).LdapServerInfo.ServerAddress)
             End Using
         End Sub)
     End Sub

@@ -54,4 +54,25 @@ Public Class ValidaterTest
         Assert.Equal(Fixed.ERR_STATUS.MinValue, CType(Validater.ErrorLists(1), ErrorListItem).ErrorStatus)
     End Sub
 
+    <Fact>
+    Public Sub AProgramKeysPortAndADepartmentsCounterLimitAreCheckedInTheirShownRanges()
+        LoadedAbbr()
+        Dim objKey As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey With {.Name = "Scan"}
+        objKey.SendConfiguration.AddressInfo.FtpServerMode.PortNo = "70000"
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CProgramKey.Validator(objKey, "", "", False, "", False))
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, Validater.ErrorStatus)
+        Assert.Equal(Fixed.PROGRAM_KEY.SendConfiguration_AddressInfo_FtpServerMode_PortNo, CType(Validater.ErrorLists(0), ErrorListItem).ErrorItem)
+
+        Dim objTrack As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfo
+        objTrack.TrackSetting.TrackName = "Sales"
+        objTrack.TrackSetting.TotalPrint.Limit = "1000000000"
+        Dim objAuth As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting
+        Dim objSecurity As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CSecurity
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CTrack.Validator(objAuth, objSecurity, objTrack, 0, New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfoCollection, ""))
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, Validater.ErrorStatus)
+        Assert.Equal(Fixed.TRACK_SETTING.TotalPrint_Limit, Validater.ErrorItem_TRACK_SETTING)
+        objTrack.TrackSetting.TotalPrint.Limit = "999999999"
+        Assert.True(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CTrack.Validator(objAuth, objSecurity, objTrack, 0, New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfoCollection, ""))
+    End Sub
+
 End Class

@@ -70,9 +70,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>
         ''' A device never written: the data objects' defaults, with the address-book slots a device
         ''' always has (groups, program keys and their page names, also in the VLAN data; scan titles,
-        ''' texts, prefixes and suffixes; authentication servers), each unregistered.
+        ''' texts, prefixes and suffixes; authentication servers), each unregistered. A new local file
+        ''' starts from it too.
         ''' </summary>
-        Private Shared Function NewDevice() As CDevice
+        Public Shared Function NewDevice() As CDevice
             Dim dev As New CDevice
             For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
                 ' the VLAN address book is numbered from 101 (groups) and 401 (program keys)
@@ -118,6 +119,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             For i As Integer = 1 To ContentCount
                 scan.ContentSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CContentSetting With {.ContentNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.NoEntry})
             Next
+            SetScanTextStates(dev.DeviceData)
             For i As Integer = 1 To PrefixSuffixCount
                 scan.PrefixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.Index = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.eNoEntry})
                 scan.SuffixSettingList.Add(New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.EditFlag = CEnumDefine.EEditFlag.eNoEntry})
@@ -137,6 +139,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
 
         Public Shared Sub Save(ByVal hostAddress As String, ByVal device As CDevice)
             SetSimpleAuthMode(device)
+            KeepShares(device)
             Directory.CreateDirectory(DeviceFolder(hostAddress))
             Dim f As String = DataFile(hostAddress)
             Using fs As New FileStream(f & ".tmp", FileMode.Create, FileAccess.Write)
@@ -170,6 +173,24 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                     Case Else
                         If local >= 0 AndAlso local <= 4 Then a.SimpleAuthenticateMode_ZusBK = local
                 End Select
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' A device never holds more departments than their share: when the registered departments
+        ''' don't fit in what the users' share leaves of the total, the users' share is lowered to make
+        ''' room (as long as the registered users still fit).
+        ''' </summary>
+        Public Shared Sub KeepShares(ByVal dev As CDevice)
+            For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
+                If data Is Nothing Then Continue For
+                Dim a As Device.CAuthentication = data.Authentication
+                Dim tracks As Integer = a.TrackCollection.GetEntryCount()
+                Dim users As Integer = a.GetUserMaxEntryCount()
+                Dim total As Integer = users + a.GetTrackMaxEntryCount()
+                If tracks > total - users AndAlso total - tracks >= Math.Max(a.UserCollection.GetEntryCount(), 1) Then
+                    a.AuthSetting.AuthMode.AssignedAuthUser = (total - tracks).ToString()
+                End If
             Next
         End Sub
 
@@ -259,7 +280,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 Dim match As Object = FindMatch(storedItems, w, i)
                 If flag Is Nothing Then
                     merged.Add(Merge(match, w))
-                ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 Then
+                ElseIf Array.IndexOf(DeletedFlags, flag) >= 0 AndAlso Not IsRegisteredSlot(w) Then
                     ' deleted: the entry leaves the device; a numbered address-book slot stays, empty
                     If SlotKey(w) IsNot Nothing OrElse IsIndexSlot(w) Then merged.Add(EmptySlot(If(match, w)))
                 ElseIf Array.IndexOf(UnchangedFlags, flag) >= 0 AndAlso match IsNot Nothing Then
@@ -300,12 +321,19 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             If exist AndAlso TypeOf item Is Device.Address.CProgramKey Then CType(item, Device.Address.CProgramKey).EditFlag = CEnumDefine.EEditFlag.Entry
         End Sub
 
-        ''' <summary>An authentication server slot as the device reports it: a registered server Update (as a
-        ''' local file marks it; the server groups offer such servers), a free slot NoEntry; a server group
+        ''' <summary>A slot whose screen names its registered state with a delete name (an authentication
+        ''' server: Delete, see CDataObjectUtil.SlotStates) and that still holds its entry: unchanged, not deleted.</summary>
+        Private Shared Function IsRegisteredSlot(ByVal item As Object) As Boolean
+            Dim states As CEnumDefine.EEditFlag() = CDataObjectUtil.SlotStates(item.GetType())
+            Return states IsNot Nothing AndAlso states(1).Equals(item.GetType().GetProperty("EditFlag").GetValue(item, Nothing)) AndAlso Not CDataObjectUtil.IsDeletedSlot(item, states)
+        End Function
+
+        ''' <summary>An authentication server slot as the device reports it: a registered server Delete (the
+        ''' server screen's registered state, its status "Registered"), a free slot NoEntry; a server group
         ''' NOCHANGE when registered, NOTHING when free (the server group screen's names).</summary>
         Private Shared Sub SetServerFlag(ByVal item As Object)
             Dim server As Device.UserAuth.Parameter.CAuthenticationServerInfo = TryCast(item, Device.UserAuth.Parameter.CAuthenticationServerInfo)
-            If server IsNot Nothing Then server.EditFlag = If(server.IsEntryInfo, CEnumDefine.EEditFlag.Update, CEnumDefine.EEditFlag.NoEntry)
+            If server IsNot Nothing Then server.EditFlag = If(server.IsEntryInfo, CEnumDefine.EEditFlag.Delete, CEnumDefine.EEditFlag.NoEntry)
             Dim group As Device.UserAuth.Parameter.CServerGroupInfo = TryCast(item, Device.UserAuth.Parameter.CServerGroupInfo)
             If group IsNot Nothing Then group.EditFlag = If(group.IsEntryInfo, CEnumDefine.EEditFlag.NOCHANGE, CEnumDefine.EEditFlag.NOTHING)
         End Sub
@@ -322,14 +350,31 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
             Next
         End Sub
 
-        ''' <summary>The IC card and simple server groups and their servers as the device reports them: registered
+        ''' <summary>The authentication servers (SetServerFlag), the IC card and simple server groups and their servers as the device reports them: registered
         ''' (IsEntryInfo) or free, each under the names its screen gives these states (CDataObjectUtil.SlotStates).</summary>
         Public Shared Sub SetServerGroupStates(ByVal data As Device.CDeviceData)
             If data Is Nothing Then Return
             With data.Authentication.AuthSetting.ServerGroupSetting
+                For Each server As Object In .AuthenticationServerInfoList
+                    SetServerFlag(server)
+                Next
                 For Each list As IList In New IList() {.IccServerGroupInfoList, .IccServerGroupServerInfoList, .SimpleServerGroupInfoList, .SimpleServerGroupServerInfoList}
                     For Each item As Object In list
                         item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntryInfo, 1, 0))
+                    Next
+                Next
+            End With
+        End Sub
+
+        ''' <summary>The scan titles and texts as the device reports them: registered (IsEntry) or free, each under
+        ''' the names its screen gives these states (CDataObjectUtil.SlotStates: a title Modify / UnDo, a text
+        ''' Modified / NoEntry).</summary>
+        Public Shared Sub SetScanTextStates(ByVal data As Device.CDeviceData)
+            If data Is Nothing Then Return
+            With data.DeviceAdminSetting.PermanentSetting.Scan
+                For Each list As IList In New IList() {.SubjectSettingList, .ContentSettingList}
+                    For Each item As Object In list
+                        item.EditFlag = CDataObjectUtil.SlotStates(item.GetType())(If(item.IsEntry, 1, 0))
                     Next
                 Next
             End With

@@ -3,10 +3,15 @@
 ' (CProgramKey) are a device's fixed slots: IsEntry when the slot holds an entry, IsExist when it
 ' holds one, in error or not (the flags of each list in CDataObjectUtil; e.g. an address book slot
 ' holds an entry when flagged Entry = EF_Added, Edited = EF_Updated or Registered = EF_NoChanged, one
-' in error when EntryError = EF_Incomplete; Empty and Deleted slots hold none). Users and departments
+' in error when EntryError = EF_Incomplete; Empty and Deleted slots hold none). The VLAN address book's
+' groups (numbered from 101) and program keys (from 401) go by the flags their VLAN screens name
+' (MfpGroupSettingVLAN: free NeedDeleted, registered Deleted, changed None, added Updated, deleted
+' Virtual; MfpProgramKeySettingVLAN: free Add, registered Change, changed Nothing, added Insert,
+' deleted Delete), which the first book's screens use for other states. Users and departments
 ' (tracks) are entries of a list: each is there until flagged deleted, and is an entry while it is
 ' not in error. The time of day's number forms are its text (0 while it holds none).
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
+Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
 
@@ -24,8 +29,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
     End Class
 
     Partial Public Class CGroupAbbr
+        ''' <summary>The number before the VLAN address book's first group.</summary>
+        Public Const VlanBase As Integer = 100
+
         Public ReadOnly Property IsEntry As Boolean
             Get
+                If CDataObjectUtil.NumberOf(GroupAbbrNo) > VlanBase Then
+                    Select Case EditFlag
+                        Case EEditFlag.Deleted, EEditFlag.None, EEditFlag.Updated, EEditFlag.NewCreated, EEditFlag.NewUpdated
+                            Return True
+                    End Select
+                    Return False
+                End If
                 Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.GroupEntryFlags)
             End Get
         End Property
@@ -37,8 +52,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
     End Class
 
     Partial Public Class CProgramKey
+        ''' <summary>The number before the VLAN address book's first program key.</summary>
+        Public Const VlanBase As Integer = 400
+
         Public ReadOnly Property IsEntry As Boolean
             Get
+                If CDataObjectUtil.NumberOf(KeyNo) > VlanBase Then
+                    Select Case EditFlag
+                        Case EEditFlag.Change, EEditFlag.Nothing, EEditFlag.Insert, EEditFlag.TempCreate, EEditFlag.TempChange
+                            Return True
+                    End Select
+                    Return False
+                End If
                 Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.ProgramKeyEntryFlags)
             End Get
         End Property

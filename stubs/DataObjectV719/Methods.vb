@@ -735,3 +735,69 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         End Function
     End Class
 End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
+    ''' <summary>A VLAN group (numbered past CGroupAbbr.VlanBase) is edited when flagged other than free (NeedDeleted) or registered (Deleted), as MfpGroupSettingVLAN names them; a group of the first book by the shared names.</summary>
+    Partial Public Class CGroupAbbrCollection
+        Public Overrides Function IsEdited() As Boolean
+            For Each g As CGroupAbbr In List
+                If CDataObjectUtil.NumberOf(g.GroupAbbrNo) > CGroupAbbr.VlanBase Then
+                    If g.EditFlag <> EEditFlag.NeedDeleted AndAlso g.EditFlag <> EEditFlag.Deleted Then Return True
+                ElseIf CDataObjectUtil.AnyFlag(g, CDataObjectUtil.EditedFlags) Then
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
+    End Class
+
+    ''' <summary>A VLAN program key (numbered past CProgramKey.VlanBase) is edited when flagged other than free (Add) or registered (Change), as MfpProgramKeySettingVLAN names them; a key of the first book by the shared names.</summary>
+    Partial Public Class CProgramKeyCollection
+        Public Overrides Function IsEdited() As Boolean
+            For Each k As CProgramKey In List
+                If CDataObjectUtil.NumberOf(k.KeyNo) > CProgramKey.VlanBase Then
+                    If k.EditFlag <> EEditFlag.Add AndAlso k.EditFlag <> EEditFlag.Change Then Return True
+                ElseIf CDataObjectUtil.AnyFlag(k, CDataObjectUtil.EditedFlags) Then
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
+    End Class
+End Namespace
+
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
+    ''' <summary>The ICC server group screen (MfpICCServerGroupInfo) names a free slot 4 (DELETE) and a registered one 3 (CHANGE).</summary>
+    Partial Public Class CIccServerGroupInfoList
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.DELETE, EEditFlag.CHANGE)
+        End Function
+    End Class
+
+    ''' <summary>The ICC server-group server screen (MfpICCServerGroupServerInfo) names a free slot Adddeleted and a registered one NoEdited.</summary>
+    Partial Public Class CIccServerGroupServerInfoList
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.Adddeleted, EEditFlag.NoEdited)
+        End Function
+    End Class
+
+    ''' <summary>The simple server group screen (MfpSimpleServerGroupInfo) names a free slot ExistDataEditDeleted and a registered one EntryInfoComplate.</summary>
+    Partial Public Class CSimpleServerGroupInfoList
+        Public Overrides Function IsEdited() As Boolean
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.ExistDataEditDeleted, EEditFlag.EntryInfoComplate)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The simple server screen (MfpSimpleServerGroupServerInfo) names a free slot Delete and a registered
+    ''' one Deleted; a registered server it deletes keeps Deleted and no longer holds an entry.
+    ''' </summary>
+    Partial Public Class CSimpleServerGroupServerInfoList
+        Public Overrides Function IsEdited() As Boolean
+            For Each s As CSimpleServerGroupServerInfo In List
+                If s.EditFlag = EEditFlag.Deleted AndAlso Not s.IsEntry Then Return True
+            Next
+            Return CDataObjectUtil.AnySlotEdited(Me, EEditFlag.Delete, EEditFlag.Deleted)
+        End Function
+    End Class
+End Namespace

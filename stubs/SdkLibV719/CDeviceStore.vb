@@ -80,6 +80,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Const AuthServerCount As Integer = 5
         Private Const ServerGroupCount As Integer = 5
 
+        ''' <summary>Slots of the ICC server groups and their servers, and of the simple server groups and their servers (numbered from 1).</summary>
+        Private Const IccServerGroupCount As Integer = 5
+        Private Const IccServerCount As Integer = 5
+        Private Const SimpleServerGroupCount As Integer = 5
+        Private Const SimpleServerCount As Integer = 5
+
         ''' <summary>Slots of the scan titles, texts, prefix/suffix pairs and program page names (numbered from 1).</summary>
         Private Const SubjectCount As Integer = 10
         Private Const ContentCount As Integer = 10
@@ -108,7 +114,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' secondary WINS servers (0.0.0.0: unset), its empty IPsec SA, peer, protocol and policy slots, the SNMP communities (read-only,
         ''' read-write) and users (discovery, read-only, read-write), the IPP operations, the address
         ''' book's empty entry, group and program key slots, empty authentication server and server group
-        ''' slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
+        ''' slots, empty ICC and simple server group and server slots, its (one) registered application list ("Application"; groups "Group1".."Group6")
         ''' and its working-day calendar (every day of this month and the next 12, each a working day).
         ''' </summary>
         Public Shared Function NewDevice() As CDevice
@@ -196,8 +202,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         ' ---- the fixed slots of the address book and of the authentication servers ----
 
-        ''' <summary>The flag an empty slot carries and the one a slot holding an entry carries, per list.</summary>
-        Private Shared Function EmptyFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
+        ''' <summary>
+        ''' The flag an empty slot carries and the one a slot holding an entry carries, per list (and
+        ''' per book: number is the slot's number, which tells the VLAN book's groups and program keys).
+        ''' </summary>
+        Private Shared Function EmptyFlagOf(ByVal list As Object, Optional ByVal number As Integer = 0) As CEnumDefine.EEditFlag
+            If VlanFlagsOf(list, number) IsNot Nothing Then Return VlanFlagsOf(list, number)(0)
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupInfoList Then Return CEnumDefine.EEditFlag.DELETE
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.Adddeleted
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupInfoList Then Return CEnumDefine.EEditFlag.ExistDataEditDeleted
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.Delete
             If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_Empty
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.None
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.X
@@ -209,7 +223,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Return CEnumDefine.EEditFlag.eEditFlagUnregistered
         End Function
 
-        Private Shared Function RegisteredFlagOf(ByVal list As Object) As CEnumDefine.EEditFlag
+        Private Shared Function RegisteredFlagOf(ByVal list As Object, Optional ByVal number As Integer = 0) As CEnumDefine.EEditFlag
+            If VlanFlagsOf(list, number) IsNot Nothing Then Return VlanFlagsOf(list, number)(1)
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupInfoList Then Return CEnumDefine.EEditFlag.CHANGE
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.NoEdited
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupInfoList Then Return CEnumDefine.EEditFlag.EntryInfoComplate
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.Deleted
             If TypeOf list Is Device.Address.CAbbrCollection Then Return CEnumDefine.EEditFlag.EF_NoChanged
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return CEnumDefine.EEditFlag.Exist
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return CEnumDefine.EEditFlag.C
@@ -223,9 +242,17 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' <summary>
         ''' The deleted flag of the lists whose screens give the states names of their own (MfpTitleSetting,
         ''' MfpTextSetting, MfpPrefixSuffixSetting, MfpPageNameSetting: the page-name screen's deleted is ADD,
-        ''' a title's or text's edited None); -1 for the lists that use the shared names.
+        ''' a title's or text's edited None; the ICC and simple server group and server screens; the VLAN
+        ''' group and program key screens); -1 for the lists that use the shared names. The simple server
+        ''' screen names a deleted server as it names a registered one, Deleted (MergeSlots tells them apart
+        ''' by the entry the slot still holds).
         ''' </summary>
-        Private Shared Function DeletedFlagOf(ByVal list As Object) As Integer
+        Private Shared Function DeletedFlagOf(ByVal list As Object, Optional ByVal number As Integer = 0) As Integer
+            If VlanFlagsOf(list, number) IsNot Nothing Then Return VlanFlagsOf(list, number)(2)
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupInfoList Then Return CEnumDefine.EEditFlag.ADD
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.Deleted
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupInfoList Then Return CEnumDefine.EEditFlag.ExistDataDeleted
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfoList Then Return CEnumDefine.EEditFlag.Deleted
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return CEnumDefine.EEditFlag.Delete
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return CEnumDefine.EEditFlag.REMOVE
             If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return CEnumDefine.EEditFlag.ADD
@@ -237,6 +264,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return GroupAbbrCount
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return AuthServerCount
             If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return ServerGroupCount
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupInfoList Then Return IccServerGroupCount
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupServerInfoList Then Return IccServerCount
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupInfoList Then Return SimpleServerGroupCount
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfoList Then Return SimpleServerCount
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return SubjectCount
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CContentSettingCollection Then Return ContentCount
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection OrElse TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return PrefixSuffixCount
@@ -254,6 +285,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf item Is Device.Address.CGroupAbbr Then Return CType(item, Device.Address.CGroupAbbr).GroupAbbrNo
             If TypeOf item Is Device.UserAuth.Parameter.CAuthenticationServerInfo Then Return CType(item, Device.UserAuth.Parameter.CAuthenticationServerInfo).Index
             If TypeOf item Is Device.UserAuth.Parameter.CServerGroupInfo Then Return CType(item, Device.UserAuth.Parameter.CServerGroupInfo).Index
+            If TypeOf item Is Device.UserAuth.Parameter.CIccServerGroupInfo Then Return CType(item, Device.UserAuth.Parameter.CIccServerGroupInfo).Index
+            If TypeOf item Is Device.UserAuth.Parameter.CIccServerGroupServerInfo Then Return CType(item, Device.UserAuth.Parameter.CIccServerGroupServerInfo).Index
+            If TypeOf item Is Device.UserAuth.Parameter.CSimpleServerGroupInfo Then Return CType(item, Device.UserAuth.Parameter.CSimpleServerGroupInfo).Index
+            If TypeOf item Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfo Then Return CType(item, Device.UserAuth.Parameter.CSimpleServerGroupServerInfo).Index
             If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CSubjectSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CSubjectSetting).SubjectNo
             If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CContentSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CContentSetting).ContentNo
             If TypeOf item Is Device.AdminSetting.Permanent.Parameter.CPrefixSetting Then Return CType(item, Device.AdminSetting.Permanent.Parameter.CPrefixSetting).Index
@@ -270,7 +305,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 abbr.SendConfiguration.AddressInfo.SendMode = "None"
                 Return abbr
             End If
-            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return New Device.Address.CGroupAbbr With {.GroupAbbrNo = no, .DispGroupAbbrNo = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.Address.CGroupAbbrCollection Then Return New Device.Address.CGroupAbbr With {.GroupAbbrNo = no, .DispGroupAbbrNo = no, .EditFlag = EmptyFlagOf(list, number)}
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupInfoList Then Return New Device.UserAuth.Parameter.CIccServerGroupInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.UserAuth.Parameter.CIccServerGroupServerInfoList Then Return New Device.UserAuth.Parameter.CIccServerGroupServerInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupInfoList Then Return New Device.UserAuth.Parameter.CSimpleServerGroupInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
+            If TypeOf list Is Device.UserAuth.Parameter.CSimpleServerGroupServerInfoList Then Return New Device.UserAuth.Parameter.CSimpleServerGroupServerInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
             If TypeOf list Is Device.UserAuth.Parameter.CAuthenticationServerInfoList Then Return New Device.UserAuth.Parameter.CAuthenticationServerInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
             If TypeOf list Is Device.UserAuth.Parameter.CServerGroupInfoList Then Return New Device.UserAuth.Parameter.CServerGroupInfo With {.Index = no, .EditFlag = EmptyFlagOf(list)}
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CSubjectSetting With {.SubjectNo = no, .EditFlag = EmptyFlagOf(list)}
@@ -279,7 +318,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CPrefixSetting With {.Index = no, .EditFlag = CInt(EmptyFlagOf(list)).ToString()}
             If TypeOf list Is Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection Then Return New Device.AdminSetting.Permanent.Parameter.CSuffixSetting With {.Index = no, .EditFlag = CInt(EmptyFlagOf(list)).ToString()}
             If TypeOf list Is Device.Address.Parameter.CProgramPageNameList Then Return New Device.Address.Parameter.CProgramPageName With {.Index = no, .EditFlag = EmptyFlagOf(list)}
-            Dim key As New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list)}
+            Dim key As New Device.Address.CProgramKey With {.KeyNo = no, .EditFlag = EmptyFlagOf(list, number)}
             key.SendConfiguration.AddressInfo.SendMode = "None"
             Return key
         End Function
@@ -301,12 +340,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             Next
         End Sub
 
-        ''' <summary>Gives a data set's address book all its slots (a device file from before they were kept).</summary>
+        ''' <summary>Gives a data set's address book, scan names and ICC / simple server groups all their slots (a device file from before they were kept).</summary>
         Private Shared Sub FillSlots(ByVal data As Device.CDeviceData)
             If data Is Nothing Then Return
             Dim scan As Device.AdminSetting.Permanent.CScan = data.DeviceAdminSetting.PermanentSetting.Scan
+            Dim groups As Device.UserAuth.Parameter.CServerGroupSetting = data.Authentication.AuthSetting.ServerGroupSetting
             For Each list As CDataCollection In New CDataCollection() {data.Address.AbbrCollection, data.Address.GroupAbbrCollection, data.Address.ProgramKeyCollection,
-                                                                       scan.SubjectSettingList, scan.ContentSettingList, scan.PrefixSettingList, scan.SuffixSettingList, data.Address.ProgramPageNameInf.ProgramPageNameList}
+                                                                       scan.SubjectSettingList, scan.ContentSettingList, scan.PrefixSettingList, scan.SuffixSettingList, data.Address.ProgramPageNameInf.ProgramPageNameList,
+                                                                       groups.IccServerGroupInfoList, groups.IccServerGroupServerInfoList, groups.SimpleServerGroupInfoList, groups.SimpleServerGroupServerInfoList}
                 Dim byNumber As New Dictionary(Of String, Object)
                 For Each item As Object In CType(list, IList)
                     byNumber(NumberOf(item)) = item
@@ -336,18 +377,20 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 If Not Integer.TryParse(no, n) Then Continue For
                 ' the list's own empty and registered flags first (a registered server, C, has the name None too)
                 Dim flag As Integer = CInt(w.GetType().GetProperty("EditFlag").GetValue(w, Nothing))
-                Dim registered As Boolean = (flag = CInt(RegisteredFlagOf(stored)))
-                ' a list with names of its own (titles, texts, prefixes/suffixes, page names) by its own flags only
-                Dim own As Boolean = DeletedFlagOf(stored) >= 0
-                If flag = DeletedFlagOf(stored) OrElse flag = CInt(EmptyFlagOf(stored)) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
+                Dim registered As Boolean = (flag = CInt(RegisteredFlagOf(stored, n)))
+                ' a list with names of its own (titles, texts, prefixes/suffixes, page names, server groups, VLAN groups and keys) by its own flags only
+                Dim own As Boolean = DeletedFlagOf(stored, n) >= 0
+                ' a registered slot that holds no entry any more was deleted (the simple server screen's Deleted)
+                Dim deleted As Boolean = flag = DeletedFlagOf(stored, n) AndAlso Not (registered AndAlso CDataObjectUtil.TextOf(w, "IsEntry") = Boolean.TrueString)
+                If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
                     byNumber(no) = EmptySlot(stored, n)
                 ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) Then
                     ' unchanged: the device's entry stays
                 Else
                     ResetAll(w)
                     Dim flagProperty As PropertyInfo = w.GetType().GetProperty("EditFlag")
-                    flagProperty.SetValue(w, If(flagProperty.PropertyType Is GetType(String), CObj(CInt(RegisteredFlagOf(stored)).ToString()), RegisteredFlagOf(stored)), Nothing)
-                    ' a registered title, text or page name is an entry the screens show and may delete
+                    flagProperty.SetValue(w, If(flagProperty.PropertyType Is GetType(String), CObj(CInt(RegisteredFlagOf(stored, n)).ToString()), RegisteredFlagOf(stored, n)), Nothing)
+                    ' a registered title, text, page name or server group is an entry the screens show and may delete
                     For Each entry As String In {"IsEntry", "IsExist"}
                         Dim p As PropertyInfo = w.GetType().GetProperty(entry)
                         If p IsNot Nothing AndAlso p.CanWrite AndAlso own Then p.SetValue(w, True, Nothing)
@@ -375,12 +418,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 For Each list As CDataCollection In New CDataCollection() {New Device.Address.CAbbrCollection, New Device.Address.CGroupAbbrCollection, New Device.Address.CProgramKeyCollection}
                     Dim items As ArrayList = TryCast(address(list.GetType().Name), ArrayList)
                     If items Is Nothing Then Continue For
-                    Dim empty As CEnumDefine.EEditFlag = EmptyFlagOf(list)
                     For i As Integer = items.Count - 1 To 0 Step -1
                         Dim item As Hashtable = TryCast(items(i), Hashtable)
                         If item Is Nothing OrElse item("EditFlag") Is Nothing Then Continue For
+                        Dim number As Integer = CDataObjectUtil.NumberOf(Convert.ToString(If(item("KeyNo"), If(item("GroupAbbrNo"), item("AbbrNo")))))
                         Dim flag As CEnumDefine.EEditFlag
-                        If [Enum].TryParse(item("EditFlag").ToString(), True, flag) AndAlso flag = empty Then items.RemoveAt(i)
+                        If [Enum].TryParse(item("EditFlag").ToString(), True, flag) AndAlso flag = EmptyFlagOf(list, number) Then items.RemoveAt(i)
                     Next
                 Next
             Next
@@ -400,9 +443,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         End Sub
 
         ''' <summary>
-        ''' The simple authentication mode the device reports (SimpleAuthenticateMode_ZusBK), worked
-        ''' out from what it holds: the authentication type and the local mode the template gave
-        ''' (SimpleAuthenticateMode 0 none, 1 user, 2 user and track, 3 track, 4 track password).
+        ''' The authentication modes the device reports (SimpleAuthenticateMode_ZusBK and
+        ''' AuthenticateMode), worked out from what it holds: the authentication type and the local
+        ''' mode the template gave (SimpleAuthenticateMode 0 none, 1 user, 2 user and track or user
+        ''' barcode, 3 track, 4 track password). AuthenticateMode: Server is UserAuth with a track mode,
+        ''' else UserAuthOnly; DeviceAndServer and DeviceAndExtServer are DeviceAuth (DeviceAuth_UserBarcode
+        ''' with the user-barcode mode); MiddleServer is ICCSERVER; Device is LOCALDEVICE; no type NOAUTH.
         ''' </summary>
         Public Shared Sub SetSimpleAuthMode(ByVal dev As CDevice)
             For Each data As Device.CDeviceData In {dev.DeviceData, dev.DeviceDataVLAN}
@@ -410,6 +456,18 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim a As Device.UserAuth.CAuthSetting = data.Authentication.AuthSetting
                 Dim local As Integer = a.SimpleAuthenticateMode
                 Dim track As Boolean = local >= 2 AndAlso local <= 4
+                Dim barcode As Boolean = local = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
+                a.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.NOAUTH
+                Select Case a.AuthMode.AuthType
+                    Case "Server"
+                        a.AuthenticateMode = If(track, Device.UserAuth.CAuthSetting.EAuthMode.UserAuth, Device.UserAuth.CAuthSetting.EAuthMode.UserAuthOnly)
+                    Case "DeviceAndServer", "DeviceAndExtServer"
+                        a.AuthenticateMode = If(barcode, Device.UserAuth.CAuthSetting.EAuthMode.DeviceAuth_UserBarcode, Device.UserAuth.CAuthSetting.EAuthMode.DeviceAuth)
+                    Case "MiddleServer"
+                        a.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.ICCSERVER
+                    Case "Device"
+                        a.AuthenticateMode = Device.UserAuth.CAuthSetting.EAuthMode.LOCALDEVICE
+                End Select
                 Select Case a.AuthMode.AuthType
                     Case "Server"
                         a.SimpleAuthenticateMode_ZusBK = If(track, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.TrackAndServer, Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.Server)

@@ -237,6 +237,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Original = 160
             REMOVE = 161
             ReEntry = 162
+            Insert = 163
+            NeedDeleted = 164
             MATCHING = NoChange
             MISMATCHING = Edited
             Minus = DELETE
@@ -259,7 +261,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             EXIST = Registered
             NotEdited = ADD
             NeedAll = Unspecified
-            NeedDeleted = None
             Updated = ADD
             eEditFlagOther = NORMAL
             eEditFlagNew = ADD
@@ -267,7 +268,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             eEditFlagDelete = DEL
             eEditFlagUnregistered = DEL_CNCL
             LoadData = EXIST
-            Insert = ADD
             NONE_SETTING = Empty
             NEW_ADDRESS = Entry
             INVALID_ADDRESS = EntryError

@@ -92,6 +92,11 @@ Public Class VlanWindowFixture
         End Get
     End Property
 
+    ''' <summary>The device the window holds (after a write, the one it read back).</summary>
+    Public Function WindowDevice() As CDevice
+        Return CType(GetType(GUI.Main.FDeviceView).GetField("m_DeviceInfo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Window), CDevice)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Window.Dispose()
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
@@ -102,8 +107,7 @@ End Class
 ''' <summary>
 ''' The VLAN screens of groups 2 and 3 (authentication, users, authentication device; speed dials,
 ''' groups, program keys) on a device that reports VLAN: opened from their nodes, a change goes
-''' through the screen's own code into DeviceDataVLAN and turns Write on; the stand-in device's write
-''' keeps it.
+''' through the screen's own code into DeviceDataVLAN and turns Write on.
 ''' </summary>
 Public Class ScreensVlanTest
     Implements IClassFixture(Of VlanWindowFixture)
@@ -137,38 +141,6 @@ Public Class ScreensVlanTest
         Assert.Equal("101", Find(Of ListView)(objView, "lstGroup").Items(0).SubItems(1).Text)
         objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
         Assert.Equal("401", Find(Of ListView)(objView, "lstProgramKey").Items(0).SubItems(1).Text)
-    End Sub
-
-    ''' <summary>
-    ''' Address Setting VLAN > Edit on a free dial: Select Mode (e-mail) and Single Edit put a new dial
-    ''' in (NEW_ADDRESS, an entry, counted, Write on); the device's write registers it in its slot.
-    ''' </summary>
-    <Fact>
-    Public Sub VlanDialEditAddsADialTheWriteRegisters()
-        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
-        Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
-        objList.Items(0).Selected = False
-        objList.Items(1).Selected = True
-        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("OK"),
-                                               Sub(f As Form)
-                                                   Find(Of Control)(f, "txtName").Text = "VBob"
-                                                   Find(Of Control)(Find(Of Control)(f, "ctlEmail"), "txtAddress").Text = "vbob@example.org"
-                                                   CDialogAnswers.Press("OK")(f)
-                                               End Sub)
-            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
-        End Using
-        Dim objDials As Device.Address.CAbbrCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.AbbrCollection
-        Assert.Equal({"2002", "VBob", "vbob@example.org"}, {objDials(1).AbbrNo, objDials(1).Name, objDials(1).SendConfiguration.AddressInfo.EmailMode.ToInfo})
-        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.NEW_ADDRESS, objDials(1).EditFlag)
-        Assert.True(objDials(1).IsEntry)
-        Assert.StartsWith("2 / 20", Find(Of Label)(objView, "lblDialItemCount").Text)
-        Assert.True(m_Fixture.WriteEnabled)
-
-        Dim objStored As Device.Address.CAbbrCollection = CType(CDeviceStore.Merge(CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.AbbrCollection, objDials.Copy()), Device.Address.CAbbrCollection)
-        Assert.Equal({"2001", "2002", "2020"}, {objStored(0).AbbrNo, objStored(1).AbbrNo, objStored(19).AbbrNo})
-        Assert.Equal("VBob", objStored(1).Name)
-        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.EXIST, objStored(1).EditFlag)
-        Assert.False(objStored.IsEdited())
     End Sub
 
     ''' <summary>
@@ -210,33 +182,177 @@ Public Class ScreensVlanTest
         Assert.True(objAuth.IsEdited())
         Assert.True(m_Fixture.WriteEnabled)
     End Sub
+End Class
+
+''' <summary>
+''' The VLAN address book's screens on a device of their own (each test writes): a change goes through
+''' the screen's own code, marks the node and is written by the window's own Write.
+''' </summary>
+Public Class ScreensVlanWriteTest
+    Implements IClassFixture(Of VlanWindowFixture)
+
+    Private ReadOnly m_Fixture As VlanWindowFixture
+
+    Public Sub New(ByVal objFixture As VlanWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
 
     ''' <summary>
-    ''' Group Setting VLAN > Edit on the free group 101: a name and dial 2001 make it an added group
-    ''' (counted, Write on); the device's write registers it in its slot.
+    ''' Address Setting VLAN > Edit on a free dial: Select Mode (e-mail) and Single Edit put a new dial
+    ''' in (NEW_ADDRESS, an entry, counted, Write on); the window's write registers it in its slot.
     ''' </summary>
     <Fact>
-    Public Sub VlanGroupEditAddsAGroupTheWriteRegisters()
-        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
-        Find(Of ListView)(objView, "lstGroup").Items(0).Selected = True
-        Find(Of Button)(objView, "btnEdit_AcsD").Enabled = True ' as the mouse-up on the row does
-        Using objAnswers As New CDialogAnswers(Sub(f As Form)
-                                                   Find(Of Control)(f, "txtName").Text = "VGroup"
-                                                   Find(Of ListView)(f, "lstAbbr").Items(0).Selected = True
-                                                   Find(Of Button)(f, "btnSelect_Acs").Enabled = True ' as the mouse-up on the row does
-                                                   Find(Of Button)(f, "btnSelect_Acs").PerformClick()
+    Public Sub VlanDialEditAddsADialTheWriteRegisters()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
+        objList.Items(0).Selected = False
+        objList.Items(1).Selected = True
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("OK"),
+                                               Sub(f As Form)
+                                                   Find(Of Control)(f, "txtName").Text = "VBob"
+                                                   Find(Of Control)(Find(Of Control)(f, "ctlEmail"), "txtAddress").Text = "vbob@example.org"
                                                    CDialogAnswers.Press("OK")(f)
                                                End Sub)
             Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
         End Using
+        Dim objDials As Device.Address.CAbbrCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.AbbrCollection
+        Assert.Equal({"2002", "VBob", "vbob@example.org"}, {objDials(1).AbbrNo, objDials(1).Name, objDials(1).SendConfiguration.AddressInfo.EmailMode.ToInfo})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.NEW_ADDRESS, objDials(1).EditFlag)
+        Assert.True(objDials(1).IsEntry)
+        Assert.StartsWith("2 / 20", Find(Of Label)(objView, "lblDialItemCount").Text)
+        Assert.True(m_Fixture.WriteEnabled)
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objStored As Device.Address.CAbbrCollection = m_Fixture.WindowDevice().DeviceDataVLAN.Address.AbbrCollection
+        Assert.Equal({"2001", "2002", "2020"}, {objStored(0).AbbrNo, objStored(1).AbbrNo, objStored(19).AbbrNo})
+        Assert.Equal("VBob", objStored(1).Name)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.EXIST, objStored(1).EditFlag)
+        Assert.False(objStored.IsEdited())
+    End Sub
+
+    ''' <summary>
+    ''' Group Setting VLAN > Edit on the free group 101 (NeedDeleted): a name and dial 2001 make it an
+    ''' added group (Updated, counted, Write on); the window's write registers it (Deleted, as the VLAN
+    ''' screen names a registered group); an edit of it is a change (None) and Delete marks it (Virtual),
+    ''' each marking the list edited; the write frees the slot again.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanGroupAddedChangedAndDeletedAreMarkedAndWritten()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.NeedDeleted, AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.GroupAbbrCollection(0).EditFlag)
+        EditFirst(objView, "lstGroup", Sub(f As Form)
+                                           Find(Of Control)(f, "txtName").Text = "VGroup"
+                                           Find(Of ListView)(f, "lstAbbr").Items(0).Selected = True
+                                           Find(Of Button)(f, "btnSelect_Acs").Enabled = True ' as the mouse-up on the row does
+                                           Find(Of Button)(f, "btnSelect_Acs").PerformClick()
+                                           CDialogAnswers.Press("OK")(f)
+                                       End Sub)
         Dim objGroups As Device.Address.CGroupAbbrCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.GroupAbbrCollection
         Assert.Equal({"101", "VGroup", "2001"}, {objGroups(0).GroupAbbrNo, objGroups(0).Name, objGroups(0).AbbrNoList(0)})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Updated, objGroups(0).EditFlag)
         Assert.StartsWith("1 / 5", Find(Of Label)(objView, "lblGroupItemCount").Text)
         Assert.True(m_Fixture.WriteEnabled)
 
-        Dim objStored As Device.Address.CGroupAbbrCollection = CType(CDeviceStore.Merge(CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.GroupAbbrCollection, objGroups.Copy()), Device.Address.CGroupAbbrCollection)
-        Assert.Equal("VGroup", objStored(0).Name)
-        Assert.True(objStored(0).IsEntry)
-        Assert.False(objStored.IsEdited())
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objGroups = m_Fixture.WindowDevice().DeviceDataVLAN.Address.GroupAbbrCollection
+        Assert.Equal({"VGroup", "True"}, {objGroups(0).Name, objGroups(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Deleted, objGroups(0).EditFlag)
+        Assert.False(objGroups.IsEdited())
+
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        EditFirst(objView, "lstGroup", Sub(f As Form)
+                                           Find(Of Control)(f, "txtName").Text = "VGroupB"
+                                           CDialogAnswers.Press("OK")(f)
+                                       End Sub)
+        objGroups = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.GroupAbbrCollection
+        Assert.Equal("VGroupB", objGroups(0).Name)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.None, objGroups(0).EditFlag)
+        Assert.True(objGroups.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+        DeleteSelected(objView)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Virtual, objGroups(0).EditFlag)
+        Assert.True(objGroups.IsEdited())
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objGroups = m_Fixture.WindowDevice().DeviceDataVLAN.Address.GroupAbbrCollection
+        Assert.Equal({"101", "", "False"}, {objGroups(0).GroupAbbrNo, objGroups(0).Name, objGroups(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.NeedDeleted, objGroups(0).EditFlag)
+    End Sub
+
+    ''' <summary>
+    ''' Program Key Setting VLAN > Edit on the free key 401 (Add): Select Mode (e-mail) and Single Edit
+    ''' (header, address, scan setting on) make it an added key (Insert, an entry, list edited, Write on);
+    ''' the window's write registers it (Change); an edit of it is a change (Nothing), Delete marks it
+    ''' (Delete), and the write frees the slot (Add).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanProgramKeyAddedChangedAndDeletedAreMarkedAndWritten()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        Dim objKeys As Device.Address.CProgramKeyCollection = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.ProgramKeyCollection
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objKeys(0).EditFlag)
+        EditFirst(objView, "lstProgramKey", CDialogAnswers.Press("OK"),
+                  Sub(f As Form)
+                      Find(Of Control)(f, "txtName").Text = "VKey"
+                      Find(Of Control)(Find(Of Control)(f, "ctlEmail"), "txtAddress").Text = "vkey@example.org"
+                      Find(Of Button)(f, "btnScanSetting_AcsD").PerformClick()
+                      CDialogAnswers.Press("OK")(f)
+                  End Sub,
+                  Sub(f As Form)
+                      Find(Of RadioButton)(f, "rdoEntryOn_Acs").Checked = True
+                      CDialogAnswers.Press("OK")(f)
+                  End Sub)
+        Assert.Equal({"VKey", "True"}, {objKeys(0).Name, objKeys(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Insert, objKeys(0).EditFlag)
+        Assert.True(objKeys.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objKeys = m_Fixture.WindowDevice().DeviceDataVLAN.Address.ProgramKeyCollection
+        Assert.Equal({"VKey", "True"}, {objKeys(0).Name, objKeys(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Change, objKeys(0).EditFlag)
+        Assert.False(objKeys.IsEdited())
+
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        EditFirst(objView, "lstProgramKey", Sub(f As Form)
+                                                Find(Of Control)(f, "txtName").Text = "VKeyB"
+                                                CDialogAnswers.Press("OK")(f)
+                                            End Sub)
+        objKeys = AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.ProgramKeyCollection
+        Assert.Equal("VKeyB", objKeys(0).Name)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Nothing, objKeys(0).EditFlag)
+        Assert.True(objKeys.IsEdited())
+        DeleteSelected(objView)
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Delete, objKeys(0).EditFlag)
+        Assert.True(objKeys.IsEdited())
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objKeys = m_Fixture.WindowDevice().DeviceDataVLAN.Address.ProgramKeyCollection
+        Assert.Equal({"401", "", "False"}, {objKeys(0).KeyNo, objKeys(0).Name, objKeys(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objKeys(0).EditFlag)
+    End Sub
+
+    ''' <summary>Selects the list's first row and presses Edit, the dialogs answered by the given actions.</summary>
+    Private Shared Sub EditFirst(ByVal objView As Control, ByVal strList As String, ByVal ParamArray answers() As Action(Of Form))
+        Dim objList As ListView = Find(Of ListView)(objView, strList)
+        objList.SelectedItems.Clear()
+        objList.Items(0).Selected = True
+        Find(Of Button)(objView, "btnEdit_AcsD").Enabled = True ' as the mouse-up on the row does
+        Using objAnswers As New CDialogAnswers(answers)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+    End Sub
+
+    ''' <summary>Delete on the selected row, answered Yes.</summary>
+    Private Shared Sub DeleteSelected(ByVal objView As Control)
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+            Find(Of Button)(objView, "btnDelete_Acs").Enabled = True ' as the mouse-up on the row does
+            Find(Of Button)(objView, "btnDelete_Acs").PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
     End Sub
 End Class

@@ -16,9 +16,14 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
 
     Partial Public Class CAbbr
+        ''' <summary>
+        ''' Flagged as holding an entry and holding a send mode: an entry the address book's Clear
+        ''' (Utility.CAddressSetting.AllClear) reset to its defaults keeps its changed flag but holds
+        ''' none, and the lists show it as an empty slot.
+        ''' </summary>
         Public ReadOnly Property IsEntry As Boolean
             Get
-                Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.AbbrEntryFlags)
+                Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.AbbrEntryFlags) AndAlso SendConfiguration.AddressInfo.SendMode <> ""
             End Get
         End Property
         Public ReadOnly Property IsExist As Boolean

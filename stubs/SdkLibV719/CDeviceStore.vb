@@ -382,7 +382,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim own As Boolean = DeletedFlagOf(stored, n) >= 0
                 ' a registered slot that holds no entry any more was deleted (the simple server screen's Deleted)
                 Dim deleted As Boolean = flag = DeletedFlagOf(stored, n) AndAlso Not (registered AndAlso CDataObjectUtil.TextOf(w, "IsEntry") = Boolean.TrueString)
-                If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
+                ' an address book entry that holds nothing (cleared) leaves its slot empty
+                If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (TypeOf w Is Device.Address.CAbbr AndAlso Not CType(w, Device.Address.CAbbr).IsExist) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
                     byNumber(no) = EmptySlot(stored, n)
                 ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) Then
                     ' unchanged: the device's entry stays

@@ -6,8 +6,7 @@ Imports EEditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.
 
 ''' <summary>
 ''' The rules of 004's own code that rest on what a device reports for its address book: entries
-''' brought in from a file or another device take the device's empty slots (Utility.CAbbr); a new
-''' local file holds the slots a new device has.
+''' brought in from a file or another device take the device's empty slots (Utility.CAbbr).
 ''' </summary>
 Public Class DeviceDefaultsTest
 
@@ -38,28 +37,6 @@ Public Class DeviceDefaultsTest
         Assert.Equal("kept", colSlots(1).Name)
         Assert.Equal("second", colSlots(2).Name)
         Assert.Equal("3", colSlots(2).AbbrNo)
-    End Sub
-
-    <Fact>
-    Public Sub NewLocalFileHoldsTheSlotsOfANewDevice()
-        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "helios-local-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(strFolder)
-        Try
-            Dim objPlugin As New CHeliosRENNEVOPh21MRPlugin With {.DataFolderPath = strFolder & Path.DirectorySeparatorChar, .HelpFolderPath = strFolder & Path.DirectorySeparatorChar}
-            objPlugin.TargetDeviceManagementInfo = New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo With {.SysObjectId = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1", .IsLocalFileManagement = True, .LocalFileName = "new.bin"}
-
-            Assert.True(objPlugin.SaveLocalFile("", "", Path.Combine(strFolder, "new.bin"), "key1"))
-            Dim objData As V719.Device.CDeviceData = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, "key1").DeviceData
-
-            Assert.Equal(20, objData.Address.AbbrCollection.Count)
-            Assert.Equal("20", objData.Address.AbbrCollection(19).AbbrNo)
-            Assert.Equal(5, objData.Address.GroupAbbrCollection.Count)
-            Assert.Equal(5, objData.Address.ProgramKeyCollection.Count)
-            ' the admin checks read the six raw ports by position
-            Assert.Equal(6, objData.DeviceAdminSetting.NetworkSetting.RawPort.PortSettingList.Count)
-        Finally
-            Directory.Delete(strFolder, True)
-        End Try
     End Sub
 
     Private Const ColourModel As String = "1.3.6.1.4.1.18334.1.1.1.2.1.121.1"

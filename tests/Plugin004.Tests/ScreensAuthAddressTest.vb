@@ -268,6 +268,7 @@ Public Class AuthAddressWindowFixture
             objData.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
             objData.Authentication.AuthSetting.AuthMode.AuthType = strAuthType
             objData.Authentication.AuthSetting.AuthMode.AuthCasheFunction = "Enable"
+            objData.Authentication.AuthSetting.ServerGroupSetting.IsEnable = True   ' the device has server groups
             With objData.Address.AbbrCollection(0)
                 .Name = "Alice"
                 .EditFlag = Device.Common.CEnumDefine.EEditFlag.EF_NoChanged
@@ -335,6 +336,11 @@ Public Class AuthAddressWindowFixture
             Return Window.Controls.Find("btnWrite_AcsD", True)(0).Enabled
         End Get
     End Property
+
+    ''' <summary>The device the window holds (after a write, the one it read back).</summary>
+    Public Function WindowDevice() As CDevice
+        Return CType(GetType(GUI.Main.FDeviceView).GetField("m_DeviceInfo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Window), CDevice)
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Window.Dispose()
@@ -434,8 +440,8 @@ Public Class ScreensAuthAddressWindowTest
 
     ''' <summary>
     ''' Title Setting on a new device: slot 01 is free (the title screen's ErrorDelete); Edit > a title >
-    ''' OK makes it an added one (Add, an entry) and the list edited; the stand-in's write keeps it as
-    ''' registered (the screen's Modified, still an entry) and empties a deleted slot again.
+    ''' OK makes it an added one (Add, an entry) and the list edited; the window's write keeps it as
+    ''' registered (the screen's Modified, still an entry); Delete marks it and the write empties the slot again.
     ''' </summary>
     <Fact>
     Public Sub TitleSlotEditIsAddedAndTheWriteKeepsItRegistered()
@@ -456,16 +462,60 @@ Public Class ScreensAuthAddressWindowTest
         Assert.True(objList.IsEdited())
         Assert.True(m_Fixture.WriteEnabled)
 
-        Dim objWritten As Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = objList.Copy()
-        objWritten(1).SubjectTitle = "Gone"
-        objWritten(1).EditFlag = Device.Common.CEnumDefine.EEditFlag.Delete
-        Dim objStored As Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = CType(DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Merge(DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice().DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList, objWritten), Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection)
-        Assert.Equal("Invoice", objStored(0).SubjectTitle)
-        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Modified, objStored(0).EditFlag)
-        Assert.True(objStored(0).IsEntry)
-        Assert.Equal({"2", "", "False"}, {objStored(1).SubjectNo, objStored(1).SubjectTitle, objStored(1).IsEntry.ToString()})
-        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.ErrorDelete, objStored(1).EditFlag)
-        Assert.False(objStored.IsEdited())
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objList = m_Fixture.WindowDevice().DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList
+        Assert.Equal({"Invoice", "True"}, {objList(0).SubjectTitle, objList(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Modified, objList(0).EditFlag)
+        Assert.False(objList.IsEdited())
+
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressTitleType, objNode)
+        Find(Of ListView)(objView, "lstTitle").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+        objView.GetType().GetMethod("lstTitle_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objView, New Object() {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+            Find(Of Button)(objView, "btnDelete_Acs").PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Assert.True(AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.IsEdited())
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objList = m_Fixture.WindowDevice().DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList
+        Assert.Equal({"1", "", "False"}, {objList(0).SubjectNo, objList(0).SubjectTitle, objList(0).IsEntry.ToString()})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.ErrorDelete, objList(0).EditFlag)
+    End Sub
+
+    ''' <summary>
+    ''' ICC Server Group List on a device with server groups: its five slots are listed, free (4); Edit >
+    ''' a name > OK makes slot 01 a new group (1) and marks the list; the window's write registers it (3),
+    ''' listed by its name.
+    ''' </summary>
+    <Fact>
+    Public Sub IccServerGroupEditIsMarkedAndTheWriteRegistersIt()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupInfoList, objNode)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstTitle")
+        Assert.Equal(5, objList.Items.Count)
+        objList.SelectedItems.Clear()
+        objList.Items(0).Selected = True
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of Control)(f, "txtServerGroupName").Text = "IccG1"
+                                                   Find(Of Button)(f, "btnOK").PerformClick()
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_Acs").PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Dim objGroups As Device.UserAuth.Parameter.CIccServerGroupInfoList = AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.AuthSetting.ServerGroupSetting.IccServerGroupInfoList
+        Assert.Equal("IccG1", objGroups(0).ServerGroupName)
+        Assert.Equal(CType(1, Device.Common.CEnumDefine.EEditFlag), objGroups(0).EditFlag)
+        Assert.True(objGroups.IsEdited())
+        Assert.True(m_Fixture.WriteEnabled)
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        objGroups = m_Fixture.WindowDevice().DeviceData.Authentication.AuthSetting.ServerGroupSetting.IccServerGroupInfoList
+        Assert.Equal(CType(3, Device.Common.CEnumDefine.EEditFlag), objGroups(0).EditFlag)
+        Assert.True(objGroups(0).IsEntry)
+        Assert.False(objGroups.IsEdited())
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupInfoList, objNode)
+        Assert.Contains("IccG1", Find(Of ListView)(objView, "lstTitle").Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))
     End Sub
 
 End Class

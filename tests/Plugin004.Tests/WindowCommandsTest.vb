@@ -296,6 +296,26 @@ Public Class CDialogAnswers
         Return ret
     End Function
 
+    ''' <summary>
+    ''' The window's Write as a user does it: Write, Write Confirm > Write, "Write Complete" > OK; returns
+    ''' when the window has the device back (its Load button on again).
+    ''' </summary>
+    Public Shared Sub WriteFromWindow(ByVal objWindow As Form)
+        Using objAnswers As New CDialogAnswers(Press("Write"), Press("OK"))
+            CType(objWindow.Controls.Find("btnWrite_AcsD", True)(0), Button).PerformClick()
+            Dim dtEnd As DateTime = DateTime.Now.AddSeconds(120)
+            While (objAnswers.Left > 0 OrElse Not objWindow.Controls.Find("btnLoad_AcsD", True)(0).Enabled) AndAlso DateTime.Now < dtEnd
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Dim dtPump As DateTime = DateTime.Now.AddMilliseconds(500)
+            While DateTime.Now < dtPump
+                Application.DoEvents()
+            End While
+            Assert.True(objAnswers.Messages.Contains(Library.CResource.GetResource("Message_WriteComplete", "", "")), String.Join(" / ", objAnswers.Messages))
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         m_Timer.Stop()
         m_Timer.Dispose()
@@ -381,6 +401,8 @@ Public Class WindowCommandsTest
     <Fact>
     Public Sub ClearCounterMarksEveryUserForClearing()
         m_Fixture.SelectNode(NodeType.AuthUserType)
+        Dim colUsers As List(Of V719.Device.UserAuth.CUserInfo) = m_Fixture.Device().DeviceData.Authentication.UserCollection.Cast(Of V719.Device.UserAuth.CUserInfo)().Where(Function(u) u.AuthUserSetting.UserName.StartsWith("user")).ToList()
+        Assert.NotEmpty(colUsers)
         Using answers As New CDialogAnswers(Sub(f As Form)
                                                 For Each c As Control In CDialogAnswers.AllControls(f)
                                                     Dim rdo As RadioButton = TryCast(c, RadioButton)
@@ -391,9 +413,30 @@ Public Class WindowCommandsTest
             m_Fixture.Click("mnuClearCounterUser")
             Assert.Equal(0, answers.Left)
         End Using
-        For Each objUser As V719.Device.UserAuth.CUserInfo In m_Fixture.Device().DeviceData.Authentication.UserCollection
-            If objUser.AuthUserSetting.UserName.StartsWith("user") Then Assert.True(objUser.IsExecuteCounterClear)
-        Next
+        Assert.All(m_Fixture.Device().DeviceData.Authentication.UserCollection.Cast(Of V719.Device.UserAuth.CUserInfo)().Where(Function(u) u.AuthUserSetting.UserName.StartsWith("user")), Sub(u) Assert.True(u.IsExecuteCounterClear))
+    End Sub
+
+    ''' <summary>
+    ''' Edit > Address Setting Clear on the speed dials: the two entries are cleared and listed as empty
+    ''' slots with the others (all 20 rows, none an entry). The address book goes back as loaded after.
+    ''' </summary>
+    <Fact>
+    Public Sub AddressSettingClearListsTheClearedSlotsAsEmpty()
+        m_Fixture.SelectNode(NodeType.AddressSpeedDialType)
+        Try
+            Assert.Equal("Dave Mail", m_Fixture.Device().DeviceData.Address.AbbrCollection(0).Name)
+            Using answers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+                m_Fixture.Click("mnuAddressSettingClear")
+                Assert.Equal(0, answers.Left)
+            End Using
+            Dim objList As ListView = CType(m_Fixture.Window.Controls.Find("lstDial", True)(0), ListView)
+            Assert.Equal(20, objList.Items.Count)
+            Assert.DoesNotContain("Dave Mail", objList.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+            Assert.False(m_Fixture.Device().DeviceData.Address.AbbrCollection(0).IsEntry)
+        Finally
+            m_Fixture.Device().DeviceData.Address = m_Fixture.Device().DeviceDataB02.Address.Copy()
+            m_Fixture.SelectNode(NodeType.DeviceInfoRootType)
+        End Try
     End Sub
 
     <Fact>

@@ -113,6 +113,39 @@ Public Class WizardsTest
     End Sub
 
     ''' <summary>
+    ''' A device with a card reader put in server authentication by the Auth Mode Change wizard (Server):
+    ''' the device reports its authentication mode from the type the wizard wrote, so the window offers
+    ''' the Auth LDAP Server Setting for it.
+    ''' </summary>
+    <Fact>
+    Public Sub ServerModeFromTheWizardOffersTheLdapServerSetting()
+        Dim strFolder As String = NewFolder("server")
+        Try
+            Dim objDevice As CDevice = CDeviceStore.NewDevice()
+            objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            CDeviceStore.Save("10.0.9.7", objDevice)
+            Dim objPlugin = NewPlugin("10.0.9.7", strFolder)
+            Dim objBefore As CDevice = Loaded("10.0.9.7")
+            Dim objParameter As New GUI.CParameterInfo(objPlugin.TargetDeviceManagementInfo, "Test", AppDomain.CurrentDomain.BaseDirectory, "", objBefore)
+            Assert.False(objParameter.DoAuthLdapServerSetting(objBefore.DeviceData.Authentication.AuthSetting, objBefore.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting))
+            Dim objWizard As New ChangeAuthMode.CWizardControl(objPlugin.TargetDeviceManagementInfo, objBefore, New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate, Nothing, strFolder, objPlugin.DataFolderPath, objPlugin.CryptoKey, "Test", "", False)
+            Assert.True(Drive(Of ChangeAuthMode.FWizardMain)(AddressOf objWizard.Execute,
+                Sub(objPage)
+                    If objPage.GetType().Name = "ChangeAuthModeSelectModePanel" Then
+                        For Each objItem As ListViewItem In CType(objPage.Controls.Find("lstAuthTemplate", True)(0), ListView).Items
+                            objItem.Selected = (CInt(objItem.Tag) = CAuthSetting.EAuthModeSimple_ZusBK.ServerMode)
+                        Next
+                    End If
+                End Sub))
+            Dim objAfter As CDevice = Loaded("10.0.9.7")
+            Assert.Equal("Server", objAfter.DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
+            Assert.True(objParameter.DoAuthLdapServerSetting(objAfter.DeviceData.Authentication.AuthSetting, objAfter.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting))
+        Finally
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The mode page offers every mode of the device's group except the one it is in: a user-only device is
     ''' offered department-only and none, a department-only and a user + department device user-only and none.
     ''' </summary>

@@ -508,8 +508,25 @@ Public Class ScreensAuthAddressWindowTest
         Assert.Equal(CType(1, Device.Common.CEnumDefine.EEditFlag), objGroups(0).EditFlag)
         Assert.True(objGroups.IsEdited())
         Assert.True(m_Fixture.WriteEnabled)
+        ' A server needs the attribute users are searched by (the validator refuses it empty as "Format").
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupServerInfoList, objNode)
+        Find(Of ListView)(objView, "lstTitle").Items(0).Selected = True
+        For Each strAttribute As String In {"", "uid"}
+            Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                       Find(Of Control)(f, "txtServerAddress").Text = "10.0.0.9"
+                                                       Find(Of Control)(f, "txtPortNo").Text = "389"
+                                                       Find(Of Control)(f, "txtSearchAttribute").Text = strAttribute
+                                                       Find(Of Button)(f, "btnOK").PerformClick()
+                                                       If f.Visible Then f.Close()
+                                                   End Sub, CDialogAnswers.Press("OK"))
+                Find(Of Button)(objView, "btnEdit_Acs").PerformClick()
+                Assert.Equal(If(strAttribute = "", 0, 1), objAnswers.Left)
+            End Using
+        Next
 
         CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objServer As Device.UserAuth.Parameter.CIccServerGroupServerInfo = m_Fixture.WindowDevice().DeviceData.Authentication.AuthSetting.ServerGroupSetting.IccServerGroupServerInfoList(0)
+        Assert.Equal({"10.0.0.9", "389", "uid", "True"}, {objServer.ServerAddress, objServer.PortNo, objServer.SearchAttribute, objServer.IsEntry.ToString()})
         objGroups = m_Fixture.WindowDevice().DeviceData.Authentication.AuthSetting.ServerGroupSetting.IccServerGroupInfoList
         Assert.Equal(CType(3, Device.Common.CEnumDefine.EEditFlag), objGroups(0).EditFlag)
         Assert.True(objGroups(0).IsEntry)

@@ -1,7 +1,8 @@
 Namespace GUI.Setting.Authentication.AuthServer
     ''' <summary>
     ''' Edits one server of the simple-login authentication server groups: the kind of server (Windows
-    ''' server or other), its address and port, SSL, and the account and method used to log in to
+    ''' server or other), its address and port, the attribute a user is searched by
+    ''' (the validator requires one), SSL, and the account and method used to log in to
     ''' it (UCtlLdapAuthSetting). Checked with Define.Validater before OK closes.
     ''' </summary>
     Public Class FEditSimpleServerGroupServer
@@ -10,6 +11,7 @@ Namespace GUI.Setting.Authentication.AuthServer
         Friend rdoServerKind As RadioButton()
         Friend txtServerAddress As TextBox
         Friend txtPortNo As TextBox
+        Friend txtSearchAttribute As TextBox
         Friend chkSslOn As CheckBox
         Friend ctlLdapUser As GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting
         Private myEditInfo As DataObjectV719.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo
@@ -21,6 +23,7 @@ Namespace GUI.Setting.Authentication.AuthServer
             Me.rdoServerKind = AddChoice("ServerKind", "WinServer", "Other")
             Me.txtServerAddress = AddText("ServerAddress", objDefine.ServerAddress)
             Me.txtPortNo = AddText("PortNo", objDefine.PortNo)
+            Me.txtSearchAttribute = AddText("SearchAttribute", objDefine.SearchAttribute)
             Me.chkSslOn = AddCheck("SslOn")
             Me.ctlLdapUser = New GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting With {.Name = "ctlLdapUser"}
             AddRow(Me.ctlLdapUser)
@@ -38,6 +41,7 @@ Namespace GUI.Setting.Authentication.AuthServer
                 Me.rdoServerKind(0).Checked = Not Me.rdoServerKind(1).Checked
                 Me.txtServerAddress.Text = Value.ServerAddress
                 Me.txtPortNo.Text = Value.PortNo
+                Me.txtSearchAttribute.Text = Value.SearchAttribute
                 Me.chkSslOn.Checked = Value.IsSslOn
                 Me.ctlLdapUser.SetData(Value.LdapUser, Value.AuthenticationMethod)
             End Set
@@ -57,6 +61,7 @@ Namespace GUI.Setting.Authentication.AuthServer
             myEditInfo.ServerKind = If(Me.rdoServerKind(1).Checked, "Other", "WinServer")
             myEditInfo.ServerAddress = Me.txtServerAddress.Text
             myEditInfo.PortNo = Me.txtPortNo.Text
+            myEditInfo.SearchAttribute = Me.txtSearchAttribute.Text
             myEditInfo.IsSslOn = Me.chkSslOn.Checked
             Dim strMethod As String = myEditInfo.AuthenticationMethod
             Me.ctlLdapUser.GetData(myEditInfo.LdapUser, strMethod)

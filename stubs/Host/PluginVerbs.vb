@@ -72,12 +72,7 @@ Namespace Host
                     Need(rest, 4)
                     ' A new local file ("-") is registered with its model (--model, else the plugin's first) and
                     ' that model's name, as the host's management info gives them.
-                    If rest(0) = "-" Then
-                        Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
-                        Dim info As CDeviceManagementInfo = plugin.TargetDeviceManagementInfo
-                        If info.SysObjectId = "" Then info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
-                        SetModelName(info, keys)
-                    End If
+                    If rest(0) = "-" AndAlso plugin.TargetDeviceManagementInfo.SysObjectId = "" Then SetModel(plugin, plugin.TargetDeviceManagementInfo, options)
                     Dim ok As Boolean = plugin.SaveLocalFile(If(rest(0) = "-", "", rest(0)), rest(1), rest(2), rest(3))
                     Console.WriteLine("SaveLocalFile: " & ok.ToString())
                     Return If(ok, 0, 1)
@@ -236,9 +231,7 @@ Namespace Host
                 info.LocalFileName = localFile
                 ' A host registers a local file with its model (--model, else the plugin's first model);
                 ' a device's model comes from the device at its load.
-                Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
-                info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
-                SetModelName(info, keys)
+                SetModel(plugin, info, options)
             End If
             ' The host keeps a device's super-restore state (a wizard's write that did not end)
             ' between runs, in SuperRestoreInfo_<address>.txt in the data folder: the backup file.
@@ -265,8 +258,10 @@ Namespace Host
             Return plugin
         End Function
 
-        ''' <summary>The name of the management info's model (its display name in the plugin's model list).</summary>
-        Private Sub SetModelName(ByVal info As CDeviceManagementInfo, ByVal keys As CDeviceKeyCollection)
+        ''' <summary>The management info's model (--model, else the plugin's first) and its name (its display name in the plugin's model list).</summary>
+        Private Sub SetModel(ByVal plugin As AbstractDevicePlugin, ByVal info As CDeviceManagementInfo, ByVal options As Dictionary(Of String, String))
+            Dim keys As CDeviceKeyCollection = plugin.GetTargetKeyCollection()
+            info.SysObjectId = Setting(options, "model", "DRADEVIO_MODEL", If(keys IsNot Nothing AndAlso keys.Count > 0, keys(0).SysObjectId, ""))
             If keys Is Nothing OrElse info.ModelName <> "" Then Return
             For Each k As CDeviceKey In keys
                 If k.SysObjectId = info.SysObjectId Then info.ModelName = k.DeviceDisplayName

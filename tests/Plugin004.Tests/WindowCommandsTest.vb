@@ -253,14 +253,33 @@ Public Class CDialogAnswers
         Next
     End Sub
 
-    ''' <summary>A file dialog: the file name typed, then Save / Open.</summary>
+    ''' <summary>
+    ''' A file dialog: the file name typed, then Save / Open. Mono's file dialog can let a press go by
+    ''' while it still reads its folder: while it stays open and on top, the same is done again every
+    ''' two seconds, and after ten tries it is closed (the test then fails instead of waiting for ever).
+    ''' </summary>
     Public Shared Function FileName(ByVal strPath As String) As Action(Of Form)
+        Dim answer As Action(Of Form) = Sub(f As Form)
+                                            For Each c As Control In f.Controls
+                                                Dim cbo As ComboBox = TryCast(c, ComboBox)
+                                                If cbo IsNot Nothing AndAlso cbo.DropDownStyle = ComboBoxStyle.DropDown AndAlso cbo.GetType() Is GetType(ComboBox) Then cbo.Text = strPath : Exit For
+                                            Next
+                                            Press("Save", "Open")(f)
+                                        End Sub
         Return Sub(f As Form)
-                   For Each c As Control In f.Controls
-                       Dim cbo As ComboBox = TryCast(c, ComboBox)
-                       If cbo IsNot Nothing AndAlso cbo.DropDownStyle = ComboBoxStyle.DropDown AndAlso cbo.GetType() Is GetType(ComboBox) Then cbo.Text = strPath : Exit For
-                   Next
-                   Press("Save", "Open")(f)
+                   answer(f)
+                   Dim intTries As Integer = 1
+                   Dim objRetry As New Timer With {.Interval = 2000}
+                   AddHandler objRetry.Tick, Sub()
+                                                 If f.IsDisposed OrElse Not f.Visible Then
+                                                     objRetry.Stop()
+                                                     objRetry.Dispose()
+                                                 ElseIf Application.OpenForms.Cast(Of Form)().Last(Function(o) o.Visible) Is f Then
+                                                     intTries += 1
+                                                     If intTries > 10 Then f.Close() Else answer(f)
+                                                 End If
+                                             End Sub
+                   objRetry.Start()
                End Sub
     End Function
 

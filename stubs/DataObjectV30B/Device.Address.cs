@@ -103,6 +103,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection ProgramKeyCollection = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKeyCollection();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection AbbrCollectionVLAN = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrCollection();
     }
+    /// <summary>The address of an entry; its SMB and FTP modes, read while unset (the address-package writers clear them), are a new empty mode.</summary>
     [global::System.Serializable]
     public partial class CAddressInfo
     {
@@ -112,11 +113,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38 IPFaxT38 = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbr.CIPFaxT38();
         public string CertificationData = "";
         public string ImageType = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode SmbMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode();
+        private global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode mySmbMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode SmbMode { get { return mySmbMode ?? (mySmbMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSmbMode()); } set { mySmbMode = value; } }
         public string AbbrNo = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode BoxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CBoxMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode FaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxMode();
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode FtpServerMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode();
+        private global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode myFtpServerMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode FtpServerMode { get { return myFtpServerMode ?? (myFtpServerMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFtpServerMode()); } set { myFtpServerMode = value; } }
         public string GroupAbbrNo = "";
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode IfaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIfaxMode();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode IPAddressFaxMode = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CIPAddressFaxMode();

@@ -34,7 +34,11 @@ Namespace Host
             Dim logFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "sdk2com-log")
             IO.Directory.CreateDirectory(logFolder)
             If args(0) = "samples" Then
-                Dim count As Integer = If(args.Length > 1, CInt(args(1)), 2)
+                Dim count As Integer = 2
+                If args.Length > 1 AndAlso Not Integer.TryParse(args(1), count) Then
+                    Console.WriteLine("usage: Host Sdk2Com samples [count]   (count: a number of samples, default 2)")
+                    Return 2
+                End If
                 For i As Integer = 0 To count - 1
                     Dim a = CMakeSampleAbbr.GetAbbr(i)
                     Dim u = CMakeSampleAuthentication.GetUserInfo(i)

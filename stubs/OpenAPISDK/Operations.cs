@@ -123,7 +123,7 @@ namespace DRADEVIO.OpenAPISDK.Device
                     sb.Append(n.OuterXml);
                 }
                 if (key == "DevicePermanentSetting-DateTime") DateTimeSet(req);
-                else if (key == "DevicePermanentSetting-Authentication") File.WriteAllText(file, OwnMode(KeepHeldValues(sb.ToString(), File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml())));
+                else if (key == "DevicePermanentSetting-Authentication") StoreAuthSetting(sb.ToString());
                 else File.WriteAllText(file, sb.ToString());
                 return Ack(operation, ns, "");
             }
@@ -147,6 +147,13 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             string stored = File.Exists(file) ? File.ReadAllText(file) : "<" + (string.IsNullOrEmpty(item) ? subject : item) + "/>";
             return Ack(operation, ns, stored);
+        }
+
+        /// <summary>Stores a written authentication setting (a Set's or a package's) as KeepHeldValues and OwnMode leave it.</summary>
+        private void StoreAuthSetting(string sent)
+        {
+            string file = Path.Combine(Folder, "setting-DevicePermanentSetting-Authentication.xml");
+            File.WriteAllText(file, OwnMode(KeepHeldValues(sent, File.Exists(file) ? File.ReadAllText(file) : DefaultAuthSettingXml())));
         }
 
         /// <summary>

@@ -2,8 +2,9 @@
 // Each package (a CSV file: two header lines, the column line naming each value by its member path,
 // then one quoted record per entry) is kept until the request with StartFlag On; then the device
 // takes the entries of every kept package into its lists (address book, groups, program keys,
-// tracks, users), the same lists the AppReqGet... operations answer from, and reports each package
-// and the end through the DevRptSetPackageDataResult callback.
+// tracks, users), the same lists the AppReqGet... operations answer from, or its record into the
+// authentication setting, and reports each package and the end through the DevRptSetPackageDataResult
+// callback.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -73,6 +74,7 @@ namespace DRADEVIO.OpenAPISDK.Device
         /// <summary>The entries of one package added to (or, for a Delete package, removed from) their list.</summary>
         private void TakePackage(string item, string op, string[] lines)
         {
+            if (item == "AuthenticationSetting" && op != "Delete") TakeAuthPackage(lines);
             string[] list = PackageLists.FirstOrDefault(l => l[0] == item);
             if (list == null) return;
             CEntryList entries = list[1] == "Abbr"
@@ -118,6 +120,24 @@ namespace DRADEVIO.OpenAPISDK.Device
                 else doc.DocumentElement.AppendChild(entry);
             }
             doc.Save(file);
+        }
+
+        /// <summary>An authentication package ("#AuthSetting": the column line, one record) taken into the authentication setting as its single-item write is.</summary>
+        private void TakeAuthPackage(string[] lines)
+        {
+            int head = Array.IndexOf(lines, "#AuthSetting") + 1;
+            if (head <= 0 || head + 1 >= lines.Length) return;
+            string[] columns = SplitCsv(lines[head]), values = SplitCsv(lines[head + 1]);
+            XmlDocument doc = new XmlDocument();
+            XmlElement auth = doc.CreateElement("AuthSetting");
+            for (int c = 0; c < columns.Length && c < values.Length; c++)
+            {
+                if (values[c] == "" || columns[c].EndsWith("EditFlag")) continue;
+                XmlElement at = auth;
+                foreach (string part in columns[c].Split('.')) at = at[part] ?? (XmlElement)at.AppendChild(doc.CreateElement(part));
+                at.InnerText = values[c] == "True" || values[c] == "False" ? values[c].ToLowerInvariant() : values[c];
+            }
+            StoreAuthSetting(auth.OuterXml);
         }
 
         /// <summary>The values of one CSV line; quoted values may hold commas and doubled quotes.</summary>

@@ -95,16 +95,17 @@ namespace Sdk2Com.Tests
         }
 
         [Theory]
-        [InlineData(true, 9)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
-        [InlineData(false, 9)]  // a target without one takes the entries one by one
-        [InlineData(true, 0)]   // a source and a target below OpenAPI 6.1 (job 1)
-        public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd, int targetMinor)
+        [InlineData(true, 9, 6, 9)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
+        [InlineData(false, 9, 6, 9)]  // a target without one takes the entries one by one
+        [InlineData(true, 0, 6, 0)]   // a source and a target below OpenAPI 6.1 (job 1)
+        [InlineData(true, 9, 51, 1)]  // an OpenAPI 51.1 target takes the authentication setting and entries as packages
+        public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd, int sourceMinor, int targetMajor, int targetMinor)
         {
             using (var dev = new DeviceFolder())
             {
-                MakeDevice(dev.Path_, "127.0.0.1", "<Minor>" + targetMinor + "</Minor>");
+                MakeDevice(dev.Path_, "127.0.0.1", "<Minor>" + sourceMinor + "</Minor>");
                 WriteSamples(dev.Path_, "127.0.0.1", 2);
-                MakeDevice(dev.Path_, "127.0.0.2", "<Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled><Minor>" + targetMinor + "</Minor>");
+                MakeDevice(dev.Path_, "127.0.0.2", "<Option.HddInstalled>" + (targetHasHdd ? "true" : "false") + "</Option.HddInstalled><Major>" + targetMajor + "</Major><Minor>" + targetMinor + "</Minor>");
 
                 var load = Prepare(new CBulkCopyLoad(null, dev.Path_, true, true, false, false));
                 load.Execute();
@@ -117,9 +118,9 @@ namespace Sdk2Com.Tests
                 address.Execute();
                 Assert.True(auth.Result && address.Result, auth.LastErrorApi + address.LastErrorApi);
                 var target = auth.TargetDevice.DeviceDataB02.Authentication;
-                Assert.Equal(new[] { "user_0001", "user_0002" }, target.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName).ToArray());
+                Assert.Equal(new[] { "user_0001 To_0001@abc.com", "user_0002 To_0002@abc.com" }, target.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName + " " + u.AuthUserSetting.Address).ToArray());
                 Assert.Equal(new[] { "tr1_0001", "tr1_0002" }, target.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackName).ToArray());
-                Assert.Equal(new[] { "Mail_0001", "Mail_0002" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.Name).ToArray());
+                Assert.Equal(new[] { "Mail_0001 To_0001@abc.com", "Mail_0002 To_0002@abc.com" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.Name + " " + a.SendConfiguration.AddressInfo.EmailMode.ToInfo).ToArray());
             }
         }
 
@@ -156,11 +157,14 @@ namespace Sdk2Com.Tests
             return a;
         }
 
-        [Fact]
-        public void MaintenanceAddsUpdatesAndDeletesEntriesThatTheAddressReadFinds()
+        [Theory]
+        [InlineData(6, 9)]
+        [InlineData(51, 1)]  // the entries go as package data
+        public void MaintenanceAddsUpdatesAndDeletesEntriesThatTheAddressReadFinds(int major, int minor)
         {
             using (var dev = new DeviceFolder())
             {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>" + major + "</Major><Minor>" + minor + "</Minor>");
                 var add = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
                 add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(1, "Alpha", "Append"));
                 add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(2, "Beta", "Append"));
@@ -176,8 +180,8 @@ namespace Sdk2Com.Tests
                 var read = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None));
                 read.Execute();
                 Assert.True(read.Result, read.LastErrorApi);
-                var names = read.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.AbbrNo + " " + a.Name).ToArray();
-                Assert.Equal(new[] { "1 Alpha2" }, names);
+                var names = read.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.AbbrNo + " " + a.Name + " " + a.SendConfiguration.AddressInfo.EmailMode.ToInfo).ToArray();
+                Assert.Equal(new[] { "1 Alpha2 To_0001@abc.com" }, names);
             }
         }
 
@@ -265,13 +269,15 @@ namespace Sdk2Com.Tests
             using (var dev = new DeviceFolder())
             {
                 MakeDevice(dev.Path_, "127.0.0.1", "<Auth.DeviceAuthMethod>CardAuth</Auth.DeviceAuthMethod>");
-                // A card reader's configuration file, made with the device's admin password: its text holds KEY=VALUE lines.
+                // A card reader's configuration file, made with the device's admin password: a header naming the
+                // reader program, then one attribute block (mode 16, 15 bytes) for each KEY=VALUE card setting.
                 byte[] password = System.Text.Encoding.UTF8.GetBytes("12345678");
-                byte[] text = System.Text.Encoding.UTF8.GetBytes(new string('#', 90) + "\nIDLENGTH=26\nAREA=12\n");
+                byte[] data = new byte[19].Concat(new byte[] { 30 }).Concat(System.Text.Encoding.ASCII.GetBytes("CardReader")).Concat(new byte[8]).Concat(new byte[] { 2, 0, 0, 0 })
+                    .Concat(new[] { "IDLENGTH=26", "AREA=12" }.SelectMany(kv => new byte[] { 16 }.Concat(System.Text.Encoding.ASCII.GetBytes(kv.PadRight(15, '\0'))))).ToArray();
                 byte[] file;
                 using (var sha = System.Security.Cryptography.SHA256.Create())
                 {
-                    file = System.Text.Encoding.ASCII.GetBytes("MFPCONF1").Concat(sha.ComputeHash(password)).Concat(text.Select((b, i) => (byte)(b ^ password[i % password.Length]))).ToArray();
+                    file = System.Text.Encoding.ASCII.GetBytes("MFPCONF1").Concat(sha.ComputeHash(password)).Concat(data.Select((b, i) => (byte)(b ^ password[i % password.Length]))).ToArray();
                 }
                 var write = Prepare(new CWriteConfigFileSetting(new BackgroundWorker(), dev.Path_));
                 write.ConfigFile = file;

@@ -217,6 +217,11 @@ namespace DRADEVIO.OpenAPISDK.Device
                     row[column[0]] = value == null ? "" : value.InnerText.Replace('\t', ' ').Replace('\r', ' ').Replace('\n', ' ');
                     if (!columns.Contains(column[0])) columns.Add(column[0]);
                 }
+                // A group's entry numbers (kept as written: separated by spaces, or one element each) as the reader splits them.
+                if (name == "#Group" && columns.Contains("AbbrNoList"))
+                {
+                    row["AbbrNoList"] = string.Join(":", record.SelectNodes("AbbrNoList//text()").Cast<XmlNode>().SelectMany(t => t.Value.Split(new[] { ' ' }, System.StringSplitOptions.RemoveEmptyEntries)));
+                }
                 rows.Add(row);
             }
             StringBuilder sb = new StringBuilder(name + "\r\n" + string.Join("\t", columns) + "\r\n");

@@ -21,12 +21,11 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719.UnityToUnity.AllToMonochrom.UserAut
         Private Shared Sub ResetColour(ByVal o As Object)
             If o Is Nothing Then Return
             Dim fresh As Object = Activator.CreateInstance(o.GetType())
-            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
+            For Each p As MemberInfo In V719.CDataObjectUtil.ValueMembers(o.GetType())
                 If p.Name.IndexOf("Color", StringComparison.OrdinalIgnoreCase) >= 0 Then
-                    p.SetValue(o, p.GetValue(fresh, Nothing), Nothing)
-                ElseIf TypeOf p.GetValue(o, Nothing) Is V719.CDataObject Then
-                    ResetColour(p.GetValue(o, Nothing))
+                    V719.CDataObjectUtil.SetValueOf(p, o, V719.CDataObjectUtil.ValueOf(p, fresh))
+                ElseIf TypeOf V719.CDataObjectUtil.ValueOf(p, o) Is V719.CDataObject Then
+                    ResetColour(V719.CDataObjectUtil.ValueOf(p, o))
                 End If
             Next
         End Sub

@@ -1,10 +1,11 @@
 ' Stand-in for the maker's converters DRADEVIO.bt.psa.v4.DataConvertV751: the conversion they all
 ' share. A value of one data-object version becomes the other version's object of the same name:
-' every public property the target has and the source has under the same name is copied, objects
+' every value (public field or read/write property) the target has and the source has under the same name is copied, objects
 ' member by member, collections item by item (an item becomes the target version's type of the
 ' same name), enums by member name, plain values converted; what the target lacks is dropped and
 ' what the source lacks keeps the target's default.
 Imports System.Reflection
+Imports DRADEVIO.bt.psa.v4.DataObjectV751
 
 Namespace DRADEVIO.bt.psa.v4.DataConvertV751
     Public NotInheritable Class CSameNameCopy
@@ -39,12 +40,11 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV751
                 Next
             End If
             Dim sourceType As Type = source.GetType()
-            For Each p As PropertyInfo In target.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+            For Each p As MemberInfo In CDataObjectUtil.ValueMembers(target.GetType())
                 If p.DeclaringType Is GetType(CollectionBase) Then Continue For
-                Dim sp As PropertyInfo = sourceType.GetProperty(p.Name, BindingFlags.Public Or BindingFlags.Instance)
-                If sp Is Nothing OrElse Not sp.CanRead OrElse sp.GetIndexParameters().Length > 0 Then Continue For
-                p.SetValue(target, Convert(sp.GetValue(source, Nothing), p.PropertyType), Nothing)
+                Dim sp As MemberInfo = CDataObjectUtil.ValueMember(sourceType, p.Name)
+                If sp Is Nothing OrElse (TypeOf sp Is PropertyInfo AndAlso (Not CType(sp, PropertyInfo).CanRead OrElse CType(sp, PropertyInfo).GetIndexParameters().Length > 0)) Then Continue For
+                CDataObjectUtil.SetValueOf(p, target, Convert(CDataObjectUtil.ValueOf(sp, source), CDataObjectUtil.TypeOfValue(p)))
             Next
             Return target
         End Function

@@ -1,7 +1,8 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719: the common base of
 ' its data holders and collections. Copy is a deep copy of the whole object graph; Equals compares
-' the values of every public property but the EditFlag (collections item by item); the edit and error questions
-' the screens ask of an item or a list are answered from the items' EditFlags.
+' every value but the EditFlag (collections item by item); the edit and error questions
+' the screens ask of an item or a list are answered from the items' EditFlags. A data object's values are
+' its public fields and its read/write properties (ValueMembers).
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -114,7 +115,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             End Get
         End Property
 
-        ''' <summary>The first entry whose property of that name has that value (compared as text), or Nothing.</summary>
+        ''' <summary>The first entry whose member of that name has that value (compared as text), or Nothing.</summary>
         Protected Function FindBy(ByVal propertyName As String, ByVal value As Object) As Object
             For Each x As Object In List
                 If CDataObjectUtil.TextOf(x, propertyName).Equals(Convert.ToString(value), StringComparison.OrdinalIgnoreCase) Then Return x
@@ -127,8 +128,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             Dim x As Object = FindBy(propertyName, value)
             If x Is Nothing Then
                 x = Activator.CreateInstance(itemType)
-                Dim p As PropertyInfo = itemType.GetProperty(propertyName)
-                If p IsNot Nothing Then p.SetValue(x, Convert.ChangeType(value, p.PropertyType), Nothing)
+                Dim p As MemberInfo = CDataObjectUtil.ValueMember(itemType, propertyName)
+                If p IsNot Nothing Then CDataObjectUtil.SetValueOf(p, x, Convert.ChangeType(value, CDataObjectUtil.TypeOfValue(p)))
                 List.Add(x)
             End If
             Return x
@@ -174,18 +175,52 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             End Using
         End Function
 
+        ''' <summary>The values of a data object type: its public fields, then its read/write properties
+        ''' (the members with a body of their own, and the few the plugins call as "X()"); no indexers.</summary>
+        Public Shared Function ValueMembers(ByVal t As Type) As MemberInfo()
+            Dim ret As MemberInfo() = Nothing
+            SyncLock MembersOf
+                If Not MembersOf.TryGetValue(t, ret) Then
+                    Dim props As IEnumerable(Of MemberInfo) = t.GetProperties(BindingFlags.Public Or BindingFlags.Instance).Where(Function(p) p.CanRead AndAlso p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
+                    ret = t.GetFields(BindingFlags.Public Or BindingFlags.Instance).Cast(Of MemberInfo)().Concat(props).ToArray()
+                    MembersOf(t) = ret
+                End If
+            End SyncLock
+            Return ret
+        End Function
+
+        Private Shared ReadOnly MembersOf As New Dictionary(Of Type, MemberInfo())
+
+        ''' <summary>The public field of that name, else the property of that name (Nothing when neither is there).</summary>
+        Public Shared Function ValueMember(ByVal t As Type, ByVal name As String) As MemberInfo
+            Return If(CType(t.GetField(name), MemberInfo), t.GetProperty(name))
+        End Function
+
+        Public Shared Function ValueOf(ByVal m As MemberInfo, ByVal item As Object) As Object
+            If TypeOf m Is FieldInfo Then Return CType(m, FieldInfo).GetValue(item)
+            Return CType(m, PropertyInfo).GetValue(item, Nothing)
+        End Function
+
+        Public Shared Sub SetValueOf(ByVal m As MemberInfo, ByVal item As Object, ByVal value As Object)
+            If TypeOf m Is FieldInfo Then CType(m, FieldInfo).SetValue(item, value) Else CType(m, PropertyInfo).SetValue(item, value, Nothing)
+        End Sub
+
+        Public Shared Function TypeOfValue(ByVal m As MemberInfo) As Type
+            Return If(TypeOf m Is FieldInfo, CType(m, FieldInfo).FieldType, CType(m, PropertyInfo).PropertyType)
+        End Function
+
         Public Shared Function TextOf(ByVal item As Object, ByVal propertyName As String) As String
             If item Is Nothing Then Return ""
-            Dim p As PropertyInfo = item.GetType().GetProperty(propertyName)
-            If p Is Nothing OrElse p.GetIndexParameters().Length > 0 Then Return ""
-            Return Convert.ToString(p.GetValue(item, Nothing))
+            Dim p As MemberInfo = ValueMember(item.GetType(), propertyName)
+            If p Is Nothing OrElse (TypeOf p Is PropertyInfo AndAlso CType(p, PropertyInfo).GetIndexParameters().Length > 0) Then Return ""
+            Return Convert.ToString(ValueOf(p, item))
         End Function
 
         Public Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
+            Dim p As MemberInfo = ValueMember(item.GetType(), "EditFlag")
             If p Is Nothing Then Return Nothing
-            Return Convert.ToString(p.GetValue(item, Nothing)).ToUpperInvariant()
+            Return Convert.ToString(ValueOf(p, item)).ToUpperInvariant()
         End Function
 
         Public Shared Function HasFlag(ByVal item As Object, ByVal flags As String()) As Boolean
@@ -193,9 +228,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             If f Is Nothing Then Return False
             If Array.IndexOf(flags, f) >= 0 Then Return True
             ' A flag known under several names (one value) has each of them.
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
-            If Not p.PropertyType.IsEnum Then Return False
-            Return IsNamed(CType(p.GetValue(item, Nothing), [Enum]), flags)
+            Dim p As MemberInfo = ValueMember(item.GetType(), "EditFlag")
+            If Not TypeOfValue(p).IsEnum Then Return False
+            Return IsNamed(CType(ValueOf(p, item), [Enum]), flags)
         End Function
 
         ''' <summary>True when any name of an enum flag is one of the given names (ToString gives only one of a value's
@@ -233,7 +268,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         ''' own names (a prefix's or suffix's flag is the flag's number as text).</summary>
         Public Shared Function AnySlotEdited(ByVal list As IList, ByVal free As Device.Common.CEnumDefine.EEditFlag, ByVal registered As Device.Common.CEnumDefine.EEditFlag) As Boolean
             For Each x As Object In list
-                Dim flag As Object = x.GetType().GetProperty("EditFlag").GetValue(x, Nothing)
+                Dim flag As Object = ValueOf(ValueMember(x.GetType(), "EditFlag"), x)
                 Dim n As Integer = If(TypeOf flag Is String, CInt(Val(flag)), CInt(flag))
                 If n <> CInt(free) AndAlso n <> CInt(registered) Then Return True
             Next
@@ -248,9 +283,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                     If AnyFlag(x, flags) Then Return True
                 Next
             ElseIf TypeOf item Is CDataObject Then
-                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
-                    Dim v As Object = p.GetValue(item, Nothing)
+                For Each p As MemberInfo In ValueMembers(item.GetType())
+                    Dim v As Object = ValueOf(p, item)
                     ' a fixed-slot list with its screen's own flag names answers for itself
                     If flags Is EditedFlags AndAlso TypeOf v Is CDataCollection Then
                         If CType(v, CDataCollection).IsEdited() Then Return True
@@ -264,20 +298,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
 
         Public Shared Function IsEntryItem(ByVal item As Object) As Boolean
             If item Is Nothing Then Return False
-            Dim p As PropertyInfo = item.GetType().GetProperty("IsEntry")
-            If p IsNot Nothing AndAlso p.PropertyType Is GetType(Boolean) Then Return CBool(p.GetValue(item, Nothing))
+            Dim p As MemberInfo = ValueMember(item.GetType(), "IsEntry")
+            If p IsNot Nothing AndAlso TypeOfValue(p) Is GetType(Boolean) Then Return CBool(ValueOf(p, item))
             Return Not HasFlag(item, DeletedFlags)
         End Function
 
-        Private Shared Function IsKey(ByVal p As PropertyInfo) As Boolean
+        Private Shared Function IsKey(ByVal p As MemberInfo) As Boolean
             Return Array.IndexOf(KeyNames, p.Name) >= 0 OrElse p.Name = "EditFlag"
         End Function
 
         Public Shared Sub ResetToDefault(ByVal item As Object)
             Dim fresh As Object = Activator.CreateInstance(item.GetType())
-            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse IsKey(p) Then Continue For
-                p.SetValue(item, p.GetValue(fresh, Nothing), Nothing)
+            For Each p As MemberInfo In ValueMembers(item.GetType())
+                If IsKey(p) Then Continue For
+                SetValueOf(p, item, ValueOf(p, fresh))
             Next
         End Sub
 
@@ -291,9 +325,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                     CallOnAll(x, methodName)
                 Next
             ElseIf TypeOf item Is CDataObject Then
-                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite Then Continue For
-                    Dim v As Object = p.GetValue(item, Nothing)
+                For Each p As MemberInfo In ValueMembers(item.GetType())
+                    Dim v As Object = ValueOf(p, item)
                     If TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then CallOnAll(v, methodName)
                 Next
             End If
@@ -301,9 +334,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
 
         Public Shared Function IsDefaultValue(ByVal item As Object) As Boolean
             Dim fresh As Object = Activator.CreateInstance(item.GetType())
-            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse IsKey(p) Then Continue For
-                If Not ValueEquals(p.GetValue(item, Nothing), p.GetValue(fresh, Nothing)) Then Return False
+            For Each p As MemberInfo In ValueMembers(item.GetType())
+                If IsKey(p) Then Continue For
+                If Not ValueEquals(ValueOf(p, item), ValueOf(p, fresh)) Then Return False
             Next
             Return True
         End Function
@@ -325,9 +358,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             End If
             If Not (TypeOf o Is CDataObject) Then Return o
             Dim h As New Hashtable
-            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                h(p.Name) = ToValues(p.GetValue(o, Nothing))
+            For Each p As MemberInfo In ValueMembers(o.GetType())
+                h(p.Name) = ToValues(ValueOf(p, o))
             Next
             Return h
         End Function
@@ -350,9 +382,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
                 Dim o As Object = Activator.CreateInstance(t)
                 Dim h As Hashtable = TryCast(v, Hashtable)
                 If h Is Nothing Then Return o
-                For Each p As PropertyInfo In t.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 OrElse Not h.ContainsKey(p.Name) Then Continue For
-                    p.SetValue(o, FromValues(h(p.Name), p.PropertyType), Nothing)
+                For Each p As MemberInfo In ValueMembers(t)
+                    If Not h.ContainsKey(p.Name) Then Continue For
+                    SetValueOf(p, o, FromValues(h(p.Name), TypeOfValue(p)))
                 Next
                 Return o
             End If
@@ -390,9 +422,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             End If
             If Not (TypeOf a Is CDataObject OrElse TypeOf a Is CDataCollection) Then Return a.Equals(b)
             ' the EditFlag is not a value: the screens compare an edited item with the loaded one to set it
-            For Each p As PropertyInfo In a.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not p.CanWrite OrElse p.Name = "EditFlag" Then Continue For
-                If Not ValueEquals(p.GetValue(a, Nothing), p.GetValue(b, Nothing)) Then Return False
+            For Each p As MemberInfo In ValueMembers(a.GetType())
+                If p.Name = "EditFlag" Then Continue For
+                If Not ValueEquals(ValueOf(p, a), ValueOf(p, b)) Then Return False
             Next
             Return True
         End Function

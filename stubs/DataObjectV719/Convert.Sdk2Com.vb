@@ -3,29 +3,29 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent
 
     Partial Public Class CAuthDeviceSetting
-        Public Property IsPrinterJobStoreMode As Boolean
+        Public IsPrinterJobStoreMode As Boolean
     End Class
 
     Partial Public Class CBiometricAuthSetting
-        Public Property IsAlarmSound As Boolean
-        Public Property AlarmSound As String = ""
-        Public Property SecurityLevel As String = ""
+        Public IsAlarmSound As Boolean
+        Public AlarmSound As String = ""
+        Public SecurityLevel As String = ""
     End Class
 
     Partial Public Class CHidIClass
-        Public Property IdBlockNumber As String = ""
-        Public Property IdByteAddress As String = ""
+        Public IdBlockNumber As String = ""
+        Public IdByteAddress As String = ""
     End Class
 
     Partial Public Class CMiFareE
-        Public Property IdExtensionFlags As String = ""
+        Public IdExtensionFlags As String = ""
     End Class
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
 
     Partial Public Class CAbbr
-        Public Property Language As String = ""
+        Public Language As String = ""
     End Class
 
     Partial Public Class CGroupAbbr
@@ -38,23 +38,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
                 IsWellUse = String.Equals(value, "true", StringComparison.OrdinalIgnoreCase)
             End Set
         End Property
-        Public Property Furigana As String = ""
-        Public Property Language As String = ""
+        Public Furigana As String = ""
+        Public Language As String = ""
     End Class
 End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
 
     Partial Public Class CServerSetting
-        Public Property ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
+        Public ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
     End Class
 
     ''' <summary>One Active Directory domain of the server setting's domain list.</summary>
     <Serializable()> Public Class CActiveDirectoryDomainInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
-        Public Property ActiveDirectoryDomain As String = ""
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
+        Public ActiveDirectoryDomain As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
     End Class
 
     <Serializable()> Public Class CActiveDirectoryDomainInfoList

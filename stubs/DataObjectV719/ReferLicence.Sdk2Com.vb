@@ -4,8 +4,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
 
     ''' <summary>A reference-permission group as the V719 conversion reads it.</summary>
     <Serializable()> Public Class CReferLicenceGroup
-        Public Property ReferGroupNo As String = ""
-        Public Property ReferGroupName As String = ""
-        Public Property ReferPossibleLevel As String = ""
+        Public ReferGroupNo As String = ""
+        Public ReferGroupName As String = ""
+        Public ReferPossibleLevel As String = ""
     End Class
 End Namespace

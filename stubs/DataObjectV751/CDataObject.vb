@@ -1,7 +1,8 @@
 ' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV751: the common base of
 ' its data holders and collections. Copy is a deep copy of the whole object graph; Equals compares
-' the values of every public property (collections item by item); the edit flags below an object
-' tell whether it was changed or holds an error; ResetValues puts an entry back to its defaults.
+' every value (collections item by item); the edit flags below an object
+' tell whether it was changed or holds an error; ResetValues puts an entry back to its defaults. A data
+' object's values are its public fields and its read/write properties (ValueMembers).
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.Serialization.Formatters.Binary
@@ -30,11 +31,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         ''' flag: the plugin marks an entry (e.g. Delete) and then clears its values with SetDefault(False).</summary>
         Protected Sub ResetValues(ByVal keepEditFlag As Boolean)
             Dim fresh As Object = Activator.CreateInstance(Me.GetType())
-            For Each p As PropertyInfo In Me.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
+            For Each p As MemberInfo In CDataObjectUtil.ValueMembers(Me.GetType())
                 If Array.IndexOf(NumberNames, p.Name) >= 0 Then Continue For
                 If p.Name = "EditFlag" Then Continue For
-                p.SetValue(Me, p.GetValue(fresh, Nothing), Nothing)
+                CDataObjectUtil.SetValueOf(p, Me, CDataObjectUtil.ValueOf(p, fresh))
             Next
         End Sub
 
@@ -65,6 +65,40 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
     End Class
 
     Public NotInheritable Class CDataObjectUtil
+        ''' <summary>The values of a data object type: its public fields, then its read/write properties
+        ''' (the members with a body of their own, and the few the plugins call as "X()"); no indexers.</summary>
+        Public Shared Function ValueMembers(ByVal t As Type) As MemberInfo()
+            Dim ret As MemberInfo() = Nothing
+            SyncLock MembersOf
+                If Not MembersOf.TryGetValue(t, ret) Then
+                    Dim props As IEnumerable(Of MemberInfo) = t.GetProperties(BindingFlags.Public Or BindingFlags.Instance).Where(Function(p) p.CanRead AndAlso p.CanWrite AndAlso p.GetIndexParameters().Length = 0)
+                    ret = t.GetFields(BindingFlags.Public Or BindingFlags.Instance).Cast(Of MemberInfo)().Concat(props).ToArray()
+                    MembersOf(t) = ret
+                End If
+            End SyncLock
+            Return ret
+        End Function
+
+        Private Shared ReadOnly MembersOf As New Dictionary(Of Type, MemberInfo())
+
+        ''' <summary>The public field of that name, else the property of that name (Nothing when neither is there).</summary>
+        Public Shared Function ValueMember(ByVal t As Type, ByVal name As String) As MemberInfo
+            Return If(CType(t.GetField(name), MemberInfo), t.GetProperty(name))
+        End Function
+
+        Public Shared Function ValueOf(ByVal m As MemberInfo, ByVal item As Object) As Object
+            If TypeOf m Is FieldInfo Then Return CType(m, FieldInfo).GetValue(item)
+            Return CType(m, PropertyInfo).GetValue(item, Nothing)
+        End Function
+
+        Public Shared Sub SetValueOf(ByVal m As MemberInfo, ByVal item As Object, ByVal value As Object)
+            If TypeOf m Is FieldInfo Then CType(m, FieldInfo).SetValue(item, value) Else CType(m, PropertyInfo).SetValue(item, value, Nothing)
+        End Sub
+
+        Public Shared Function TypeOfValue(ByVal m As MemberInfo) As Type
+            Return If(TypeOf m Is FieldInfo, CType(m, FieldInfo).FieldType, CType(m, PropertyInfo).PropertyType)
+        End Function
+
         ''' <summary>
         ''' The values of a data object as a tree of framework types only (Hashtable of member name
         ''' to value, ArrayList for a collection, enum values by name), so that data kept in a file
@@ -82,9 +116,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
             End If
             If Not (TypeOf o Is CDataObject) Then Return o
             Dim h As New Hashtable
-            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                h(p.Name) = ToValues(p.GetValue(o, Nothing))
+            For Each p As MemberInfo In ValueMembers(o.GetType())
+                h(p.Name) = ToValues(ValueOf(p, o))
             Next
             Return h
         End Function
@@ -107,9 +140,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
                 Dim o As Object = Activator.CreateInstance(t)
                 Dim h As Hashtable = TryCast(v, Hashtable)
                 If h Is Nothing Then Return o
-                For Each p As PropertyInfo In t.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 OrElse Not h.ContainsKey(p.Name) Then Continue For
-                    p.SetValue(o, FromValues(h(p.Name), p.PropertyType), Nothing)
+                For Each p As MemberInfo In ValueMembers(t)
+                    If Not h.ContainsKey(p.Name) Then Continue For
+                    SetValueOf(p, o, FromValues(h(p.Name), TypeOfValue(p)))
                 Next
                 Return o
             End If
@@ -152,11 +185,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
                 Return
             End If
             If Not (TypeOf o Is CDataObject) Then Return
-            For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                Dim v As Object = p.GetValue(o, Nothing)
+            For Each p As MemberInfo In ValueMembers(o.GetType())
+                Dim v As Object = ValueOf(p, o)
                 If v Is Nothing Then Continue For
-                If p.PropertyType.IsEnum AndAlso p.Name.EndsWith("EditFlag") Then
+                If TypeOfValue(p).IsEnum AndAlso p.Name.EndsWith("EditFlag") Then
                     Dim states As Device.Common.CEnumDefine.EEditFlag() = SlotStates(o.GetType())
                     If states IsNot Nothing AndAlso Not IsErrorFlag(v.ToString().ToUpperInvariant()) Then v = If(Array.IndexOf(states, v) >= 0 AndAlso Not IsDeletedSlot(o, states), "NONE", "EDIT")
                     result.Add(v.ToString().ToUpperInvariant())
@@ -185,9 +217,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         ''' <summary>A slot in its registered state that no longer holds an entry (IsEntryInfo False): the
         ''' server screen deletes a registered server by clearing it and leaving its flag.</summary>
         Public Shared Function IsDeletedSlot(ByVal o As Object, ByVal states As Device.Common.CEnumDefine.EEditFlag()) As Boolean
-            Dim entry As PropertyInfo = o.GetType().GetProperty("IsEntryInfo")
-            Dim flag As PropertyInfo = o.GetType().GetProperty("EditFlag")
-            Return entry IsNot Nothing AndAlso flag IsNot Nothing AndAlso states(1).Equals(flag.GetValue(o, Nothing)) AndAlso Not CBool(entry.GetValue(o, Nothing))
+            Dim entry As MemberInfo = ValueMember(o.GetType(), "IsEntryInfo")
+            Dim flag As MemberInfo = ValueMember(o.GetType(), "EditFlag")
+            Return entry IsNot Nothing AndAlso flag IsNot Nothing AndAlso states(1).Equals(ValueOf(flag, o)) AndAlso Not CBool(ValueOf(entry, o))
         End Function
 
         Public Shared Function IsEditedBelow(ByVal o As Object) As Boolean
@@ -228,10 +260,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
                 If Not (TypeOf a Is CDataCollection) Then Return True
             End If
             If Not (TypeOf a Is CDataObject OrElse TypeOf a Is CDataCollection) Then Return a.Equals(b)
-            For Each p As PropertyInfo In a.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead Then Continue For
+            For Each p As MemberInfo In ValueMembers(a.GetType())
                 If p.DeclaringType Is GetType(CollectionBase) Then Continue For
-                If Not ValueEquals(p.GetValue(a, Nothing), p.GetValue(b, Nothing)) Then Return False
+                If Not ValueEquals(ValueOf(p, a), ValueOf(p, b)) Then Return False
             Next
             Return True
         End Function

@@ -548,26 +548,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter
     ' The device's counters of each kind, kept by counter type; a type the device never reported
     ' counts 0.
     Partial Public Class CTotalCounterInfoList
-        Public Property Counts As New Dictionary(Of Integer, Long)
+        Public Counts As New Dictionary(Of Integer, Long)
         Public Function GetByType(ByVal type As ETotalCounterType2) As Long
             Return CounterValue(Counts, type)
         End Function
     End Class
     Partial Public Class CCopyCounterInfoList
-        Public Property Counts As New Dictionary(Of Integer, Long)
+        Public Counts As New Dictionary(Of Integer, Long)
         Public Function GetByType(ByVal type As ETotalCopyCounterType) As Long
             Return CounterValue(Counts, type)
         End Function
     End Class
     Partial Public Class CScanFaxCounterInfoList
-        Public Property Counts As New Dictionary(Of Integer, Long)
+        Public Counts As New Dictionary(Of Integer, Long)
         Public Function GetByType(ByVal type As ETotalScanFaxCounterType) As Long
             Return CounterValue(Counts, type)
         End Function
     End Class
     Partial Public Class CPrintCounterInfoList
-        Public Property Counts As New Dictionary(Of Integer, Long)
-        Public Property CountsA4 As New Dictionary(Of Integer, Long)
+        Public Counts As New Dictionary(Of Integer, Long)
+        Public CountsA4 As New Dictionary(Of Integer, Long)
         Public Function GetByType(ByVal type As ETotalPrintCounterType) As Long
             Return CounterValue(Counts, type)
         End Function
@@ -576,8 +576,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter
         End Function
     End Class
     Partial Public Class CPaperSheetInfoList
-        Public Property Counts As New Dictionary(Of Integer, Long)
-        Public Property CountsA4 As New Dictionary(Of Integer, Long)
+        Public Counts As New Dictionary(Of Integer, Long)
+        Public CountsA4 As New Dictionary(Of Integer, Long)
         Public Function GetByType(ByVal type As EPaperSheetType) As Long
             Return CounterValue(Counts, type)
         End Function
@@ -709,7 +709,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
 
         <Serializable()> Private Class CFlagHolder
             Inherits CDataObject
-            Public Property EditFlag As Common.CEnumDefine.EEditFlag
+            Public EditFlag As Common.CEnumDefine.EEditFlag
         End Class
     End Class
 End Namespace

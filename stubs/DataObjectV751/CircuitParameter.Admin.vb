@@ -4,7 +4,7 @@
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
     Partial Public Class CCircuitParameter
-        Public Property IsVoIPSettingEnable As Boolean
-        Public Property VoIPSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CVoIPSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CVoIPSetting()
+        Public IsVoIPSettingEnable As Boolean
+        Public VoIPSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CVoIPSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CVoIPSetting()
     End Class
 End Namespace

@@ -3,91 +3,91 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
 
     Partial Public Class CAuthDeviceSetting
-        Public Property IsPrinterJobStoreMode As Boolean
+        Public IsPrinterJobStoreMode As Boolean
     End Class
 
     Partial Public Class CBiometricAuthSetting
-        Public Property IsAlarmSound As Boolean
-        Public Property AlarmSound As String = ""
-        Public Property SecurityLevel As String = ""
+        Public IsAlarmSound As Boolean
+        Public AlarmSound As String = ""
+        Public SecurityLevel As String = ""
     End Class
 
     Partial Public Class CCardAuthSetting
-        Public Property CardAuthAttributeSetting As CCardAuthAttributeSetting = New CCardAuthAttributeSetting()
+        Public CardAuthAttributeSetting As CCardAuthAttributeSetting = New CCardAuthAttributeSetting()
     End Class
 
     ''' <summary>The per-card-type attributes of card authentication.</summary>
     <Serializable()> Public Class CCardAuthAttributeSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property HidIClass As CHidIClass = New CHidIClass()
-        Public Property HidIClassE As CHidIClassE = New CHidIClassE()
-        Public Property HidiClassSeos As CHidIClassE = New CHidIClassE()
-        Public Property LegicPid As CLegicPid = New CLegicPid()
-        Public Property MiFareE As CMiFareE = New CMiFareE()
-        Public Property MifarePid As CMifarePid = New CMifarePid()
-        Public Property Ssfc As CSsfc = New CSsfc()
+        Public HidIClass As CHidIClass = New CHidIClass()
+        Public HidIClassE As CHidIClassE = New CHidIClassE()
+        Public HidiClassSeos As CHidIClassE = New CHidIClassE()
+        Public LegicPid As CLegicPid = New CLegicPid()
+        Public MiFareE As CMiFareE = New CMiFareE()
+        Public MifarePid As CMifarePid = New CMifarePid()
+        Public Ssfc As CSsfc = New CSsfc()
     End Class
 
     <Serializable()> Public Class CHidIClass
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IdBlockNumber As String = ""
-        Public Property IdByteAddress As String = ""
-        Public Property IdLength As String = ""
+        Public IdBlockNumber As String = ""
+        Public IdByteAddress As String = ""
+        Public IdLength As String = ""
     End Class
 
     ''' <summary>HID iCLASS (E / Seos) attributes: the slice of the PACS data holding the id.</summary>
     <Serializable()> Public Class CHidIClassE
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IdExtensionFlag As String = ""
-        Public Property IdFormat As String = ""
-        Public Property PacsLengthBit As String = ""
-        Public Property SliceLengthBit As String = ""
-        Public Property SliceOffsetBit As String = ""
+        Public IdExtensionFlag As String = ""
+        Public IdFormat As String = ""
+        Public PacsLengthBit As String = ""
+        Public SliceLengthBit As String = ""
+        Public SliceOffsetBit As String = ""
     End Class
 
     <Serializable()> Public Class CLegicPid
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IdStamp As String = ""
-        Public Property PidLength As String = ""
+        Public IdStamp As String = ""
+        Public PidLength As String = ""
     End Class
 
     <Serializable()> Public Class CMiFareE
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BlockNo As String = ""
-        Public Property IdExtensionFlags As String = ""
-        Public Property IdFormat As String = ""
-        Public Property KeyNo As String = ""
-        Public Property Length As String = ""
-        Public Property MifareKey As String = ""
-        Public Property MifareKey1 As String = ""
-        Public Property MifareKey2 As String = ""
-        Public Property Offset As String = ""
+        Public BlockNo As String = ""
+        Public IdExtensionFlags As String = ""
+        Public IdFormat As String = ""
+        Public KeyNo As String = ""
+        Public Length As String = ""
+        Public MifareKey As String = ""
+        Public MifareKey1 As String = ""
+        Public MifareKey2 As String = ""
+        Public Offset As String = ""
     End Class
 
     <Serializable()> Public Class CMifarePid
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BlockNo As String = ""
-        Public Property KeyNo As String = ""
-        Public Property MifareKey As String = ""
-        Public Property MifareKey1 As String = ""
-        Public Property MifareKey2 As String = ""
+        Public BlockNo As String = ""
+        Public KeyNo As String = ""
+        Public MifareKey As String = ""
+        Public MifareKey1 As String = ""
+        Public MifareKey2 As String = ""
     End Class
 
     <Serializable()> Public Class CSsfc
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AreaNo As String = ""
-        Public Property BuildingrNo As String = ""
-        Public Property CompanyCode As String = ""
-        Public Property CompanyCodeList As CCompanyCodeList = New CCompanyCodeList()
-        Public Property DiscriminationCodeList As CDiscriminationCodeList = New CDiscriminationCodeList()
-        Public Property FloorNo As String = ""
-        Public Property RoomNo As String = ""
-        Public Property SecurityLevel As String = ""
+        Public AreaNo As String = ""
+        Public BuildingrNo As String = ""
+        Public CompanyCode As String = ""
+        Public CompanyCodeList As CCompanyCodeList = New CCompanyCodeList()
+        Public DiscriminationCodeList As CDiscriminationCodeList = New CDiscriminationCodeList()
+        Public FloorNo As String = ""
+        Public RoomNo As String = ""
+        Public SecurityLevel As String = ""
     End Class
 
     <Serializable()> Public Class CCompanyCodeinf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CompanyCode As String = ""
+        Public CompanyCode As String = ""
     End Class
 
     <Serializable()> Public Class CCompanyCodeList
@@ -107,7 +107,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
 
     <Serializable()> Public Class CDiscriminationCodeinf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DiscriminationCode As String = ""
+        Public DiscriminationCode As String = ""
     End Class
 
     <Serializable()> Public Class CDiscriminationCodeList
@@ -129,7 +129,7 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
 
     Partial Public Class CReferLicenceGroup
-        Public Property ReferPossibleLevel As String = ""
+        Public ReferPossibleLevel As String = ""
     End Class
 End Namespace
 
@@ -166,14 +166,14 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
 
     Partial Public Class CIPAddressRangeSettings
-        Public Property IPAddressRangeList As CIPAddressRangeList = New CIPAddressRangeList()
+        Public IPAddressRangeList As CIPAddressRangeList = New CIPAddressRangeList()
     End Class
 
     ''' <summary>One permitted IP address range (start to end).</summary>
     <Serializable()> Public Class CIPAddressRange
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property StartAddress As String = ""
-        Public Property EndAddress As String = ""
+        Public StartAddress As String = ""
+        Public EndAddress As String = ""
     End Class
 
     <Serializable()> Public Class CIPAddressRangeList
@@ -195,15 +195,15 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 
     Partial Public Class CServerSetting
-        Public Property ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
+        Public ActiveDirectoryDomainInfoList As CActiveDirectoryDomainInfoList = New CActiveDirectoryDomainInfoList()
     End Class
 
     ''' <summary>One Active Directory domain of the server setting's domain list.</summary>
     <Serializable()> Public Class CActiveDirectoryDomainInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ActiveDirectoryDomain As String = ""
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
+        Public ActiveDirectoryDomain As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
     End Class
 
     <Serializable()> Public Class CActiveDirectoryDomainInfoList

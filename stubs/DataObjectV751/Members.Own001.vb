@@ -8,8 +8,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     ''' <summary>Reconnection to the authentication server: on/off and the interval (minutes).</summary>
     <Serializable()> Public Class CServerReconnectSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsServerReconnect As Boolean
-        Public Property IntervalTime As String = "60"
+        Public IsServerReconnect As Boolean
+        Public IntervalTime As String = "60"
     End Class
 
     ''' <summary>The limits while the authentication server is down (checked as a whole by 001's validator).</summary>
@@ -21,26 +21,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
 
     Partial Public Class CServerGroupInfo
-        Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
+        Public ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
     End Class
 
     ''' <summary>The settings of a server of the IC card / simple server groups that their edit dialogs
     ''' (GUI.Setting.Authentication.AuthServer) show besides kind and address.</summary>
     Partial Public Class CIccServerGroupServerInfo
-        Public Property TimeOut As String = ""
-        Public Property SearchBase As String = ""
+        Public TimeOut As String = ""
+        Public SearchBase As String = ""
     End Class
 
     Partial Public Class CSimpleServerGroupServerInfo
-        Public Property PortNo As String = ""
-        Public Property TimeOut As String = ""
-        Public Property SearchBase As String = ""
+        Public PortNo As String = ""
+        Public TimeOut As String = ""
+        Public SearchBase As String = ""
     End Class
 
     Partial Public Class CSimpleServerGroupInfo
-        Public Property ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
+        Public ServerReconnectSetting As CServerReconnectSetting = New CServerReconnectSetting()
         ''' <summary>Number of the server whose data the group's servers follow ("" for none).</summary>
-        Public Property SynchronizedServer As String = ""
+        Public SynchronizedServer As String = ""
     End Class
 
 End Namespace
@@ -50,23 +50,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
     ''' <summary>One custom function pattern of the device: whether it is offered and its name.</summary>
     <Serializable()> Public Class CCustomPatternItem
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As Boolean
-        Public Property Name As String = ""
+        Public IsEnable As Boolean
+        Public Name As String = ""
     End Class
 
     <Serializable()> Public Class CCustomPatternList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Custom1 As CCustomPatternItem = New CCustomPatternItem()
-        Public Property Custom2 As CCustomPatternItem = New CCustomPatternItem()
-        Public Property Custom3 As CCustomPatternItem = New CCustomPatternItem()
+        Public Custom1 As CCustomPatternItem = New CCustomPatternItem()
+        Public Custom2 As CCustomPatternItem = New CCustomPatternItem()
+        Public Custom3 As CCustomPatternItem = New CCustomPatternItem()
     End Class
 
     ''' <summary>The custom copy/scan patterns accounts can be given, and whether every user may have one.</summary>
     <Serializable()> Public Class CAuthCustomPatternSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEveryUserPatternEnable As Boolean
-        Public Property CopyCustomPattern As CCustomPatternList = New CCustomPatternList()
-        Public Property ScanCustomPattern As CCustomPatternList = New CCustomPatternList()
+        Public IsEveryUserPatternEnable As Boolean
+        Public CopyCustomPattern As CCustomPatternList = New CCustomPatternList()
+        Public ScanCustomPattern As CCustomPatternList = New CCustomPatternList()
     End Class
 
 End Namespace
@@ -74,7 +74,7 @@ End Namespace
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device
 
     Partial Public Class CAuthentication
-        Public Property AuthCustomPatternSetting As UserAuth.CAuthCustomPatternSetting = New UserAuth.CAuthCustomPatternSetting()
+        Public AuthCustomPatternSetting As UserAuth.CAuthCustomPatternSetting = New UserAuth.CAuthCustomPatternSetting()
     End Class
 
 End Namespace
@@ -83,7 +83,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
 
     Partial Public Class CPrefixSetting
         ''' <summary>Number of the prefix/suffix entry (1-based, as text).</summary>
-        Public Property Index As String = ""
+        Public Index As String = ""
     End Class
 
 End Namespace
@@ -92,8 +92,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
 
     Partial Public Class CWindowsNetwork
         ''' <summary>The device's SMB (NetBIOS) host name and workgroup.</summary>
-        Public Property Host As String = ""
-        Public Property WorkGroup As String = ""
+        Public Host As String = ""
+        Public WorkGroup As String = ""
     End Class
 
 End Namespace

@@ -268,10 +268,14 @@ Namespace Host
             Next
         End Sub
 
-        ''' <summary>The object's type and its plain top-level values.</summary>
+        ''' <summary>The object's type and its plain top-level values (public fields, then properties).</summary>
         Private Function Describe(ByVal o As Object) As String
             If o Is Nothing Then Return "Nothing"
             Dim parts As New List(Of String)
+            For Each f As FieldInfo In o.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
+                Dim t As Type = f.FieldType
+                If t.IsPrimitive OrElse t Is GetType(String) OrElse t.IsEnum Then parts.Add(f.Name & "=" & Convert.ToString(f.GetValue(o)))
+            Next
             For Each p As PropertyInfo In o.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead Then Continue For
                 Dim t As Type = p.PropertyType

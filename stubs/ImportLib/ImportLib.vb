@@ -578,20 +578,20 @@ Namespace Data
         ''' <summary>Copies the same-named readable values of source into target (objects member by member).</summary>
         Public Shared Sub CopySameNamed(ByVal source As Object, ByVal target As Object)
             If source Is Nothing OrElse target Is Nothing Then Return
-            For Each p As PropertyInfo In target.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.GetIndexParameters().Length > 0 Then Continue For
-                Dim sp As PropertyInfo = source.GetType().GetProperty(p.Name, BindingFlags.Public Or BindingFlags.Instance)
-                If sp Is Nothing OrElse Not sp.CanRead OrElse sp.GetIndexParameters().Length > 0 Then Continue For
-                Dim v As Object = sp.GetValue(source, Nothing)
+            For Each p As MemberInfo In V719.CDataObjectUtil.ValueMembers(target.GetType())
+                Dim sp As MemberInfo = V719.CDataObjectUtil.ValueMember(source.GetType(), p.Name)
+                If sp Is Nothing OrElse (TypeOf sp Is PropertyInfo AndAlso (Not CType(sp, PropertyInfo).CanRead OrElse CType(sp, PropertyInfo).GetIndexParameters().Length > 0)) Then Continue For
+                Dim v As Object = V719.CDataObjectUtil.ValueOf(sp, source)
                 If v Is Nothing Then Continue For
-                If p.PropertyType.IsAssignableFrom(v.GetType()) AndAlso p.CanWrite Then
-                    p.SetValue(target, v, Nothing)
-                ElseIf p.PropertyType.IsEnum AndAlso p.CanWrite Then
-                    Dim names As String() = [Enum].GetNames(p.PropertyType)
+                Dim t As Type = V719.CDataObjectUtil.TypeOfValue(p)
+                If t.IsAssignableFrom(v.GetType()) Then
+                    V719.CDataObjectUtil.SetValueOf(p, target, v)
+                ElseIf t.IsEnum Then
+                    Dim names As String() = [Enum].GetNames(t)
                     Dim n As String = v.ToString()
-                    If names.Contains(n, StringComparer.OrdinalIgnoreCase) Then p.SetValue(target, [Enum].Parse(p.PropertyType, n, True), Nothing)
-                ElseIf p.PropertyType.IsClass AndAlso p.PropertyType IsNot GetType(String) Then
-                    CopySameNamed(v, p.GetValue(target, Nothing))
+                    If names.Contains(n, StringComparer.OrdinalIgnoreCase) Then V719.CDataObjectUtil.SetValueOf(p, target, [Enum].Parse(t, n, True))
+                ElseIf t.IsClass AndAlso t IsNot GetType(String) Then
+                    CopySameNamed(v, V719.CDataObjectUtil.ValueOf(p, target))
                 End If
             Next
         End Sub
@@ -756,21 +756,22 @@ Namespace Data
             Dim parts As String() = path.Split("."c)
             Dim o As Object = item
             For i As Integer = 0 To parts.Length - 2
-                Dim p0 As PropertyInfo = o.GetType().GetProperty(parts(i))
+                Dim p0 As MemberInfo = V719.CDataObjectUtil.ValueMember(o.GetType(), parts(i))
                 If p0 Is Nothing Then Return
-                o = p0.GetValue(o, Nothing)
+                o = V719.CDataObjectUtil.ValueOf(p0, o)
                 If o Is Nothing Then Return
             Next
-            Dim p As PropertyInfo = o.GetType().GetProperty(parts(parts.Length - 1))
-            If p Is Nothing OrElse Not p.CanWrite Then Return
-            If p.PropertyType Is GetType(String) Then
-                p.SetValue(o, value, Nothing)
-            ElseIf p.PropertyType.IsEnum Then
-                p.SetValue(o, EnumValue(p.PropertyType, value), Nothing)
-            ElseIf p.PropertyType Is GetType(Boolean) Then
-                p.SetValue(o, value.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse value = "1" OrElse value.Equals("on", StringComparison.OrdinalIgnoreCase), Nothing)
+            Dim p As MemberInfo = V719.CDataObjectUtil.ValueMembers(o.GetType()).FirstOrDefault(Function(m) m.Name = parts(parts.Length - 1))
+            If p Is Nothing Then Return
+            Dim t As Type = V719.CDataObjectUtil.TypeOfValue(p)
+            If t Is GetType(String) Then
+                V719.CDataObjectUtil.SetValueOf(p, o, value)
+            ElseIf t.IsEnum Then
+                V719.CDataObjectUtil.SetValueOf(p, o, EnumValue(t, value))
+            ElseIf t Is GetType(Boolean) Then
+                V719.CDataObjectUtil.SetValueOf(p, o, value.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse value = "1" OrElse value.Equals("on", StringComparison.OrdinalIgnoreCase))
             ElseIf value <> "" Then
-                p.SetValue(o, Convert.ChangeType(value, p.PropertyType, Globalization.CultureInfo.InvariantCulture), Nothing)
+                V719.CDataObjectUtil.SetValueOf(p, o, Convert.ChangeType(value, t, Globalization.CultureInfo.InvariantCulture))
             End If
         End Sub
     End Class

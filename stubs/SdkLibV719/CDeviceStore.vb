@@ -376,7 +376,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim n As Integer
                 If Not Integer.TryParse(no, n) Then Continue For
                 ' the list's own empty and registered flags first (a registered server, C, has the name None too)
-                Dim flag As Integer = CInt(w.GetType().GetProperty("EditFlag").GetValue(w, Nothing))
+                Dim flag As Integer = CInt(CDataObjectUtil.ValueOf(CDataObjectUtil.ValueMember(w.GetType(), "EditFlag"), w))
                 Dim registered As Boolean = (flag = CInt(RegisteredFlagOf(stored, n)))
                 ' a list with names of its own (titles, texts, prefixes/suffixes, page names, server groups, VLAN groups and keys) by its own flags only
                 Dim own As Boolean = DeletedFlagOf(stored, n) >= 0
@@ -389,12 +389,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     ' unchanged: the device's entry stays
                 Else
                     ResetAll(w)
-                    Dim flagProperty As PropertyInfo = w.GetType().GetProperty("EditFlag")
-                    flagProperty.SetValue(w, If(flagProperty.PropertyType Is GetType(String), CObj(CInt(RegisteredFlagOf(stored, n)).ToString()), RegisteredFlagOf(stored, n)), Nothing)
+                    Dim flagMember As MemberInfo = CDataObjectUtil.ValueMember(w.GetType(), "EditFlag")
+                    CDataObjectUtil.SetValueOf(flagMember, w, If(CDataObjectUtil.TypeOfValue(flagMember) Is GetType(String), CObj(CInt(RegisteredFlagOf(stored, n)).ToString()), RegisteredFlagOf(stored, n)))
                     ' a registered title, text, page name or server group is an entry the screens show and may delete
                     For Each entry As String In {"IsEntry", "IsExist"}
-                        Dim p As PropertyInfo = w.GetType().GetProperty(entry)
-                        If p IsNot Nothing AndAlso p.CanWrite AndAlso own Then p.SetValue(w, True, Nothing)
+                        Dim p As MemberInfo = CDataObjectUtil.ValueMembers(w.GetType()).FirstOrDefault(Function(m) m.Name = entry)
+                        If p IsNot Nothing AndAlso own Then CDataObjectUtil.SetValueOf(p, w, True)
                     Next
                     ' the device shows each slot by its number
                     If TypeOf w Is Device.Address.CGroupAbbr AndAlso CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = "" Then CType(w, Device.Address.CGroupAbbr).DispGroupAbbrNo = no
@@ -507,9 +507,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         Private Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
+            Dim p As MemberInfo = CDataObjectUtil.ValueMember(item.GetType(), "EditFlag")
             If p Is Nothing Then Return Nothing
-            Return p.GetValue(item, Nothing).ToString().ToUpperInvariant()
+            Return CDataObjectUtil.ValueOf(p, item).ToString().ToUpperInvariant()
         End Function
 
         ''' <summary>
@@ -518,10 +518,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' </summary>
         Private Shared Sub ResetFlag(ByVal item As Object, Optional ByVal onlyEdited As Boolean = False)
             If item Is Nothing Then Return
-            For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.Name.EndsWith("EditFlag") OrElse Not p.PropertyType.IsEnum OrElse Not p.CanWrite Then Continue For
-                If onlyEdited AndAlso (p.Name = "EditFlag" OrElse Not CDataObjectUtil.IsNamed(CType(p.GetValue(item, Nothing), [Enum]), CDataObjectUtil.EditedFlags)) Then Continue For
-                p.SetValue(item, [Enum].ToObject(p.PropertyType, 0), Nothing)
+            For Each p As MemberInfo In CDataObjectUtil.ValueMembers(item.GetType())
+                If Not p.Name.EndsWith("EditFlag") OrElse Not CDataObjectUtil.TypeOfValue(p).IsEnum Then Continue For
+                If onlyEdited AndAlso (p.Name = "EditFlag" OrElse Not CDataObjectUtil.IsNamed(CType(CDataObjectUtil.ValueOf(p, item), [Enum]), CDataObjectUtil.EditedFlags)) Then Continue For
+                CDataObjectUtil.SetValueOf(p, item, [Enum].ToObject(CDataObjectUtil.TypeOfValue(p), 0))
             Next
         End Sub
 
@@ -548,9 +548,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Return MergeCollection(CType(stored, CDataCollection), CType(written, CDataCollection))
             End If
             If Not (TypeOf written Is CDataObject) Then Return written
-            For Each p As PropertyInfo In written.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                p.SetValue(stored, Merge(p.GetValue(stored, Nothing), p.GetValue(written, Nothing)), Nothing)
+            For Each p As MemberInfo In CDataObjectUtil.ValueMembers(written.GetType())
+                CDataObjectUtil.SetValueOf(p, stored, Merge(CDataObjectUtil.ValueOf(p, stored), CDataObjectUtil.ValueOf(p, written)))
             Next
             ResetFlag(stored, True)
             Return stored
@@ -588,9 +587,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Shared Function KeyOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
             For Each k As String In KeyNames
-                Dim p As PropertyInfo = item.GetType().GetProperty(k)
-                If p Is Nothing OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                Dim v As Object = p.GetValue(item, Nothing)
+                Dim p As MemberInfo = CDataObjectUtil.ValueMember(item.GetType(), k)
+                If p Is Nothing Then Continue For
+                Dim v As Object = CDataObjectUtil.ValueOf(p, item)
                 If v IsNot Nothing AndAlso v.ToString() <> "" Then Return k & "=" & v.ToString()
             Next
             Return Nothing
@@ -623,9 +622,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                     ResetAll(x)
                 Next
             ElseIf TypeOf item Is CDataObject Then
-                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If Not p.CanRead OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                    Dim v As Object = p.GetValue(item, Nothing)
+                For Each p As MemberInfo In CDataObjectUtil.ValueMembers(item.GetType())
+                    Dim v As Object = CDataObjectUtil.ValueOf(p, item)
                     If TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then ResetAll(v)
                 Next
             End If

@@ -224,15 +224,15 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
 
         Private Shared Function FlagOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
+            Dim p As MemberInfo = CDataObjectUtil.ValueMember(item.GetType(), "EditFlag")
             If p Is Nothing Then Return Nothing
-            Return p.GetValue(item, Nothing).ToString().ToUpperInvariant()
+            Return CDataObjectUtil.ValueOf(p, item).ToString().ToUpperInvariant()
         End Function
 
         Private Shared Sub ResetFlag(ByVal item As Object)
             If item Is Nothing Then Return
-            Dim p As PropertyInfo = item.GetType().GetProperty("EditFlag")
-            If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(item, [Enum].ToObject(p.PropertyType, 0), Nothing)
+            Dim p As MemberInfo = CDataObjectUtil.ValueMembers(item.GetType()).FirstOrDefault(Function(m) m.Name = "EditFlag")
+            If p IsNot Nothing Then CDataObjectUtil.SetValueOf(p, item, [Enum].ToObject(CDataObjectUtil.TypeOfValue(p), 0))
         End Sub
 
         ''' <summary>
@@ -262,9 +262,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 Return MergeCollection(CType(stored, CDataCollection), CType(written, CDataCollection))
             End If
             If Not (TypeOf written Is CDataObject) Then Return written
-            For Each p As PropertyInfo In written.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                p.SetValue(stored, Merge(p.GetValue(stored, Nothing), p.GetValue(written, Nothing)), Nothing)
+            For Each p As MemberInfo In CDataObjectUtil.ValueMembers(written.GetType())
+                CDataObjectUtil.SetValueOf(p, stored, Merge(CDataObjectUtil.ValueOf(p, stored), CDataObjectUtil.ValueOf(p, written)))
             Next
             Return stored
         End Function
@@ -303,10 +302,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>Keys of the numbered slots (speed dials, groups, program keys, scan titles and texts).</summary>
         Private Shared ReadOnly SlotKeyNames As String() = {"AbbrNo", "GroupAbbrNo", "KeyNo", "SubjectNo", "ContentNo"}
 
-        Private Shared Function SlotKey(ByVal item As Object) As PropertyInfo
+        Private Shared Function SlotKey(ByVal item As Object) As MemberInfo
             For Each k As String In SlotKeyNames
-                Dim p As PropertyInfo = item.GetType().GetProperty(k)
-                If p IsNot Nothing AndAlso p.PropertyType Is GetType(String) Then Return p
+                Dim p As MemberInfo = CDataObjectUtil.ValueMember(item.GetType(), k)
+                If p IsNot Nothing AndAlso CDataObjectUtil.TypeOfValue(p) Is GetType(String) Then Return p
             Next
             Return Nothing
         End Function
@@ -315,8 +314,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' Entry, which its screen calls NeedMatching) or not.</summary>
         Private Shared Sub SetExist(ByVal item As Object, ByVal exist As Boolean)
             For Each n As String In {"IsExist", "IsEntry"}
-                Dim p As PropertyInfo = item.GetType().GetProperty(n)
-                If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(item, exist, Nothing)
+                Dim p As MemberInfo = CDataObjectUtil.ValueMembers(item.GetType()).FirstOrDefault(Function(m) m.Name = n)
+                If p IsNot Nothing Then CDataObjectUtil.SetValueOf(p, item, exist)
             Next
             If exist AndAlso TypeOf item Is Device.Address.CProgramKey Then CType(item, Device.Address.CProgramKey).EditFlag = CEnumDefine.EEditFlag.Entry
         End Sub
@@ -325,7 +324,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' server: Delete, see CDataObjectUtil.SlotStates) and that still holds its entry: unchanged, not deleted.</summary>
         Private Shared Function IsRegisteredSlot(ByVal item As Object) As Boolean
             Dim states As CEnumDefine.EEditFlag() = CDataObjectUtil.SlotStates(item.GetType())
-            Return states IsNot Nothing AndAlso states(1).Equals(item.GetType().GetProperty("EditFlag").GetValue(item, Nothing)) AndAlso Not CDataObjectUtil.IsDeletedSlot(item, states)
+            Return states IsNot Nothing AndAlso states(1).Equals(CDataObjectUtil.ValueOf(CDataObjectUtil.ValueMember(item.GetType(), "EditFlag"), item)) AndAlso Not CDataObjectUtil.IsDeletedSlot(item, states)
         End Function
 
         ''' <summary>An authentication server slot as the device reports it: a registered server Delete (the
@@ -400,8 +399,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                     ZeroCounters(x)
                 Next
             ElseIf TypeOf item Is CDataObject Then
-                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If p.CanRead AndAlso p.GetIndexParameters().Length = 0 AndAlso (GetType(CDataObject).IsAssignableFrom(p.PropertyType) OrElse GetType(CDataCollection).IsAssignableFrom(p.PropertyType)) Then ZeroCounters(p.GetValue(item, Nothing))
+                For Each p As MemberInfo In CDataObjectUtil.ValueMembers(item.GetType())
+                    If GetType(CDataObject).IsAssignableFrom(CDataObjectUtil.TypeOfValue(p)) OrElse GetType(CDataCollection).IsAssignableFrom(CDataObjectUtil.TypeOfValue(p)) Then ZeroCounters(CDataObjectUtil.ValueOf(p, item))
                 Next
             End If
         End Sub
@@ -430,14 +429,14 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         Private Shared Function EmptySlot(ByVal deleted As Object) As Object
             Dim slot As Object = If(TypeOf deleted Is Device.Address.CProgramKey, EmptyProgramKey(""), Activator.CreateInstance(deleted.GetType()))
             For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "DispGroupAbbrNo", "KeyNo", "DispKeyNo", "SubjectNo", "ContentNo", "Index"}
-                Dim p As PropertyInfo = deleted.GetType().GetProperty(n)
-                If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(slot, p.GetValue(deleted, Nothing), Nothing)
+                Dim p As MemberInfo = CDataObjectUtil.ValueMembers(deleted.GetType()).FirstOrDefault(Function(m) m.Name = n)
+                If p IsNot Nothing Then CDataObjectUtil.SetValueOf(p, slot, CDataObjectUtil.ValueOf(p, deleted))
             Next
             Dim flag As CEnumDefine.EEditFlag = If(TypeOf slot Is Device.AdminSetting.Permanent.Parameter.CContentSetting, CEnumDefine.EEditFlag.NoEntry, If(IsScanText(slot), CEnumDefine.EEditFlag.UnDo, CEnumDefine.EEditFlag.Empty))
             If IsIndexSlot(slot) Then flag = If(TypeOf slot Is Device.Address.Parameter.CProgramPageName, CEnumDefine.EEditFlag.None, CEnumDefine.EEditFlag.eNoEntry)
             If TypeOf slot Is Device.UserAuth.Parameter.CAuthenticationServerInfo Then flag = CEnumDefine.EEditFlag.NoEntry
             If TypeOf slot Is Device.UserAuth.Parameter.CServerGroupInfo Then flag = CEnumDefine.EEditFlag.NOTHING
-            deleted.GetType().GetProperty("EditFlag").SetValue(slot, flag, Nothing)
+            CDataObjectUtil.SetValueOf(CDataObjectUtil.ValueMember(deleted.GetType(), "EditFlag"), slot, flag)
             Return slot
         End Function
 
@@ -451,9 +450,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         Private Shared Function KeyOf(ByVal item As Object) As String
             If item Is Nothing Then Return Nothing
             For Each k As String In KeyNames
-                Dim p As PropertyInfo = item.GetType().GetProperty(k)
-                If p Is Nothing OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                Dim v As Object = p.GetValue(item, Nothing)
+                Dim p As MemberInfo = CDataObjectUtil.ValueMember(item.GetType(), k)
+                If p Is Nothing Then Continue For
+                Dim v As Object = CDataObjectUtil.ValueOf(p, item)
                 If v IsNot Nothing AndAlso v.ToString() <> "" Then Return k & "=" & v.ToString()
             Next
             Return Nothing
@@ -479,9 +478,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                     ResetAll(x)
                 Next
             ElseIf TypeOf item Is CDataObject Then
-                For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If Not p.CanRead OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                    Dim v As Object = p.GetValue(item, Nothing)
+                For Each p As MemberInfo In CDataObjectUtil.ValueMembers(item.GetType())
+                    Dim v As Object = CDataObjectUtil.ValueOf(p, item)
                     If TypeOf v Is CDataObject OrElse TypeOf v Is CDataCollection Then ResetAll(v)
                 Next
             End If

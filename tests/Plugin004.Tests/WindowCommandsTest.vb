@@ -137,8 +137,8 @@ Public Class CCommandWindowFixture
     ''' <summary>Marks an item as a registered entry (what the device reports for it).</summary>
     Public Shared Sub SetEntry(ByVal objItem As Object)
         For Each strName As String In {"IsEntry", "IsExist"}
-            Dim p As PropertyInfo = objItem.GetType().GetProperty(strName)
-            If p IsNot Nothing AndAlso p.CanWrite Then p.SetValue(objItem, True, Nothing)
+            Dim p As MemberInfo = V719.CDataObjectUtil.ValueMembers(objItem.GetType()).FirstOrDefault(Function(m) m.Name = strName)
+            If p IsNot Nothing Then V719.CDataObjectUtil.SetValueOf(p, objItem, True)
         Next
     End Sub
 

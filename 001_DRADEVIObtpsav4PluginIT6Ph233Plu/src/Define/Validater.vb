@@ -250,11 +250,13 @@ Namespace Define
                     CheckItem(CType(objChildDefine, CDefineItem), CType(objData, ICollection).Count.ToString(), strChildPath, CType(objData, ICollection).Count, strItemEnum, True)
                     Continue For
                 End If
-                Dim objDataProperty As Reflection.PropertyInfo = objData.GetType().GetProperty(objDefineProperty.Name)
-                If objDataProperty Is Nothing OrElse objDataProperty.GetIndexParameters().Length > 0 Then
+                ' the data object's member of that name: a public field, or a property (one with a body of its own)
+                Dim objDataField As Reflection.FieldInfo = objData.GetType().GetField(objDefineProperty.Name)
+                Dim objDataProperty As Reflection.PropertyInfo = If(objDataField Is Nothing, objData.GetType().GetProperty(objDefineProperty.Name), Nothing)
+                If objDataField Is Nothing AndAlso (objDataProperty Is Nothing OrElse objDataProperty.GetIndexParameters().Length > 0) Then
                     Continue For
                 End If
-                Dim objValue As Object = objDataProperty.GetValue(objData, Nothing)
+                Dim objValue As Object = If(objDataField IsNot Nothing, objDataField.GetValue(objData), objDataProperty.GetValue(objData, Nothing))
                 If TypeOf objChildDefine Is CDefineItem Then
                     If objValue Is Nothing OrElse TypeOf objValue Is String OrElse objValue.GetType().IsPrimitive OrElse objValue.GetType().IsEnum Then
                         CheckItem(CType(objChildDefine, CDefineItem), If(objValue Is Nothing, "", Convert.ToString(objValue)), strChildPath, intArrayPoint, strItemEnum, False)

@@ -6,8 +6,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Function Copy() As CAddressInfo
             Return CType(DeepCopy(Me), CAddressInfo)
         End Function
-        Public Property AbbrNo As String = ""
-        Public Property BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode
+        Public AbbrNo As String = ""
+        Public BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CBoxMode
         ' the device shows an entry's number in four digits ("7" as "0007"); a number set here is not kept
         Public Property DispAbbrNo As String
             Get
@@ -16,42 +16,42 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
             Set(ByVal value As String)
             End Set
         End Property
-        Public Property DispGroupAbbrNo As String = ""
-        Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode
-        Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode
-        Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode
-        Public Property GroupAbbrNo As String = ""
-        Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode
-        Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38
-        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode
-        Public Property SendMode As String = ""
-        Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode
-        Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode
-        Public Property SmimeData As String = ""
-        Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting
-        Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode
+        Public DispGroupAbbrNo As String = ""
+        Public EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode
+        Public FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode
+        Public FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode
+        Public GroupAbbrNo As String = ""
+        Public IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPAddressFaxMode
+        Public IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIPFaxT38
+        Public IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CIfaxMode
+        Public SendMode As String = ""
+        Public SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipFaxMode
+        Public SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSmbMode
+        Public SmimeData As String = ""
+        Public SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSMimeSetting
+        Public WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CWebDavMode
     End Class
     <Serializable()> Partial Public Class CBoxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CBoxMode
             Return CType(DeepCopy(Me), CBoxMode)
         End Function
-        Public Property BoxID As String = ""
-        Public Property IsGenFormatAutoCnv As Boolean
-        Public Property IsSmbEncryption As Boolean
-        Public Property Name As String = ""
-        Public Property Password As String = ""
+        Public BoxID As String = ""
+        Public IsGenFormatAutoCnv As Boolean
+        Public IsSmbEncryption As Boolean
+        Public Name As String = ""
+        Public Password As String = ""
     End Class
     <Serializable()> Partial Public Class CCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCapability
             Return CType(DeepCopy(Me), CCapability)
         End Function
-        Public Property Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression
-        Public Property IfaxCapability As String = ""
-        Public Property IsIfaxCapability As Boolean
-        Public Property PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability
-        Public Property ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability
+        Public Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCompression
+        Public IfaxCapability As String = ""
+        Public IsIfaxCapability As Boolean
+        Public PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CPaperCapability
+        Public ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CResolutionCapability
     End Class
     <Serializable()> Partial Public Class CDeviceAdmin
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -64,96 +64,96 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Function Copy() As CDirectMethod
             Return CType(DeepCopy(Me), CDirectMethod)
         End Function
-        Public Property IPAddressURI As String = ""
-        Public Property PortNumber As String = ""
+        Public IPAddressURI As String = ""
+        Public PortNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CEmailMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CEmailMode
             Return CType(DeepCopy(Me), CEmailMode)
         End Function
-        Public Property ToInfo As String = ""
+        Public ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFaxCommonMode
             Return CType(DeepCopy(Me), CFaxCommonMode)
         End Function
-        Public Property Check As String = ""
-        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine
-        Public Property Ecm As String = ""
-        Public Property FaxCapability As String = ""
-        Public Property InOutSide As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide
-        Public Property IsCheck As Boolean
-        Public Property IsEcmOFF As Boolean
-        Public Property IsFaxCapability As Boolean
-        Public Property IsOverseas As Boolean
-        Public Property IsV34ModemOFF As Boolean
-        Public Property NumberOfOriginal As String = ""
-        Public Property Overseas As String = ""
-        Public Property V34Modem As String = ""
+        Public Check As String = ""
+        Public CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CCommLine
+        Public Ecm As String = ""
+        Public FaxCapability As String = ""
+        Public InOutSide As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CInOutSide
+        Public IsCheck As Boolean
+        Public IsEcmOFF As Boolean
+        Public IsFaxCapability As Boolean
+        Public IsOverseas As Boolean
+        Public IsV34ModemOFF As Boolean
+        Public NumberOfOriginal As String = ""
+        Public Overseas As String = ""
+        Public V34Modem As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFaxMode
             Return CType(DeepCopy(Me), CFaxMode)
         End Function
-        Public Property PhoneNumber As String = ""
+        Public PhoneNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CFtpServerMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFtpServerMode
             Return CType(DeepCopy(Me), CFtpServerMode)
         End Function
-        Public Property Address As String = ""
-        Public Property Anonymous As String = ""
-        Public Property Folder As String = ""
-        Public Property IsAnonymous As Boolean
-        Public Property IsPassive As Boolean
-        Public Property IsProxy As Boolean
-        Public Property Passive As String = ""
-        Public Property Password As String = ""
-        Public Property PortNo As String = ""
-        Public Property Proxy As String = ""
-        Public Property User As String = ""
+        Public Address As String = ""
+        Public Anonymous As String = ""
+        Public Folder As String = ""
+        Public IsAnonymous As Boolean
+        Public IsPassive As Boolean
+        Public IsProxy As Boolean
+        Public Passive As String = ""
+        Public Password As String = ""
+        Public PortNo As String = ""
+        Public Proxy As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CIPAddressFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CIPAddressFaxMode
             Return CType(DeepCopy(Me), CIPAddressFaxMode)
         End Function
-        Public Property Host As String = ""
-        Public Property PortNo As String = ""
+        Public Host As String = ""
+        Public PortNo As String = ""
     End Class
     <Serializable()> Partial Public Class CIPFaxT38
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CIPFaxT38
             Return CType(DeepCopy(Me), CIPFaxT38)
         End Function
-        Public Property ConnectionMode As String = ""
-        Public Property DirectMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod
-        Public Property LineSetting As String = ""
-        Public Property SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod
-        Public Property TransmissionMethod As String = ""
+        Public ConnectionMode As String = ""
+        Public DirectMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDirectMethod
+        Public LineSetting As String = ""
+        Public SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CSipServerMethod
+        Public TransmissionMethod As String = ""
     End Class
     <Serializable()> Partial Public Class CIfaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CIfaxMode
             Return CType(DeepCopy(Me), CIfaxMode)
         End Function
-        Public Property Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability
-        Public Property ToInfo As String = ""
+        Public Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CCapability
+        Public ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageName
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CProgramPageName
             Return CType(DeepCopy(Me), CProgramPageName)
         End Function
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
-        Public Property Name As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Index As String = ""
+        Public IsEntry As Boolean
+        Public IsExist As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageNameList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -189,48 +189,48 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Function Copy() As CSMimeSetting
             Return CType(DeepCopy(Me), CSMimeSetting)
         End Function
-        Public Property AddressNo As String = ""
-        Public Property AddressType As String = ""
-        Public Property CertData As Byte()
-        Public Property CertSize As String = ""
+        Public AddressNo As String = ""
+        Public AddressType As String = ""
+        Public CertData As Byte()
+        Public CertSize As String = ""
     End Class
     <Serializable()> Partial Public Class CSipFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSipFaxMode
             Return CType(DeepCopy(Me), CSipFaxMode)
         End Function
-        Public Property PhoneNumber As String = ""
+        Public PhoneNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CSipServerMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSipServerMethod
             Return CType(DeepCopy(Me), CSipServerMethod)
         End Function
-        Public Property SipUserName As String = ""
+        Public SipUserName As String = ""
     End Class
     <Serializable()> Partial Public Class CSmbMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSmbMode
             Return CType(DeepCopy(Me), CSmbMode)
         End Function
-        Public Property Folder As String = ""
-        Public Property Host As String = ""
-        Public Property Password As String = ""
-        Public Property User As String = ""
+        Public Folder As String = ""
+        Public Host As String = ""
+        Public Password As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CWebDavMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CWebDavMode
             Return CType(DeepCopy(Me), CWebDavMode)
         End Function
-        Public Property Address As String = ""
-        Public Property Folder As String = ""
-        Public Property IsProxy As Boolean
-        Public Property IsSsl As Boolean
-        Public Property Password As String = ""
-        Public Property PortNo As String = ""
-        Public Property Proxy As String = ""
-        Public Property Ssl As String = ""
-        Public Property User As String = ""
+        Public Address As String = ""
+        Public Folder As String = ""
+        Public IsProxy As Boolean
+        Public IsSsl As Boolean
+        Public Password As String = ""
+        Public PortNo As String = ""
+        Public Proxy As String = ""
+        Public Ssl As String = ""
+        Public User As String = ""
     End Class
 End Namespace

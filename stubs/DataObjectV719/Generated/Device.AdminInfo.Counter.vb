@@ -6,9 +6,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CBySizeCounterInfo
             Return CType(DeepCopy(Me), CBySizeCounterInfo)
         End Function
-        Public Property Count As String = ""
-        Public Property PaperType As String = ""
-        Public Property SizeCode As String = ""
+        Public Count As String = ""
+        Public PaperType As String = ""
+        Public SizeCode As String = ""
     End Class
     <Serializable()> Partial Public Class CBySizeCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -44,8 +44,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CCopyCounterInfo
             Return CType(DeepCopy(Me), CCopyCounterInfo)
         End Function
-        Public Property Count As Long
-        Public Property CounterType As String = ""
+        Public Count As Long
+        Public CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CCopyCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -157,8 +157,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CPrintCounterInfo
             Return CType(DeepCopy(Me), CPrintCounterInfo)
         End Function
-        Public Property Count As Long
-        Public Property CounterType As String = ""
+        Public Count As Long
+        Public CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CPrintCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -202,8 +202,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CScanFaxCounterInfo
             Return CType(DeepCopy(Me), CScanFaxCounterInfo)
         End Function
-        Public Property Count As Long
-        Public Property CounterType As String = ""
+        Public Count As Long
+        Public CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CScanFaxCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -243,8 +243,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Counter
         Public Function Copy() As CTotalCounterInfo
             Return CType(DeepCopy(Me), CTotalCounterInfo)
         End Function
-        Public Property Count As Long
-        Public Property CounterType As String = ""
+        Public Count As Long
+        Public CounterType As String = ""
     End Class
     <Serializable()> Partial Public Class CTotalCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

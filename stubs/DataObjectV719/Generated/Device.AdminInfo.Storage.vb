@@ -6,9 +6,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage
         Public Function Copy() As CHardDisk
             Return CType(DeepCopy(Me), CHardDisk)
         End Function
-        Public Property Name As String = ""
-        Public Property Size As Integer
-        Public Property Used As String = ""
+        Public Name As String = ""
+        Public Size As Integer
+        Public Used As String = ""
     End Class
     <Serializable()> Partial Public Class CHardDiskList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -44,7 +44,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminInfo.Storage
         Public Function Copy() As CRam
             Return CType(DeepCopy(Me), CRam)
         End Function
-        Public Property Size As Integer
+        Public Size As Integer
     End Class
     <Serializable()> Partial Public Class CRamList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -6,102 +6,102 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo
         Public Function Copy() As CAppOption
             Return CType(DeepCopy(Me), CAppOption)
         End Function
-        Public Property IsFileTypeNoLicence As Boolean
-        Public Property IsSupportBizhubRA As Boolean
-        Public Property IsSupportUbiquitousClient As Boolean
-        Public Property IsUserControlCnt As Boolean
+        Public IsFileTypeNoLicence As Boolean
+        Public IsSupportBizhubRA As Boolean
+        Public IsSupportUbiquitousClient As Boolean
+        Public IsUserControlCnt As Boolean
     End Class
     <Serializable()> Partial Public Class CDeviceGeneralInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceGeneralInfo
             Return CType(DeepCopy(Me), CDeviceGeneralInfo)
         End Function
-        Public Property ExternalIfMode As String = ""
-        Public Property GeneralContact As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact
-        Public Property MarketArea As String = ""
-        Public Property SerialNumber As String = ""
-        Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime
-        Public Property UserContanct As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct
-        Public Property VersionList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection
+        Public ExternalIfMode As String = ""
+        Public GeneralContact As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CGeneralContact
+        Public MarketArea As String = ""
+        Public SerialNumber As String = ""
+        Public Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTime
+        Public UserContanct As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CUserContanct
+        Public VersionList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CVersionCollection
     End Class
     <Serializable()> Partial Public Class CGeneralContact
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CGeneralContact
             Return CType(DeepCopy(Me), CGeneralContact)
         End Function
-        Public Property CorpUrl As String = ""
-        Public Property EmailAddress As String = ""
-        Public Property Info As String = ""
-        Public Property OnlineHelpUrl As String = ""
-        Public Property PhoneNumber As String = ""
-        Public Property ProductHelpUrl As String = ""
-        Public Property SiteName As String = ""
-        Public Property SupplyInfo As String = ""
-        Public Property UtilityLink As String = ""
+        Public CorpUrl As String = ""
+        Public EmailAddress As String = ""
+        Public Info As String = ""
+        Public OnlineHelpUrl As String = ""
+        Public PhoneNumber As String = ""
+        Public ProductHelpUrl As String = ""
+        Public SiteName As String = ""
+        Public SupplyInfo As String = ""
+        Public UtilityLink As String = ""
     End Class
     <Serializable()> Partial Public Class CLoadingOption
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLoadingOption
             Return CType(DeepCopy(Me), CLoadingOption)
         End Function
-        Public Property Adf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf
-        Public Property BiometricAuthDeviceType As String = ""
-        Public Property BiometricAuthenticationDevice As String = ""
-        Public Property Duplex As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex
-        Public Property EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType
-        Public Property Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd
-        Public Property InputUnit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit
-        Public Property IsSupportHddFunction As Boolean
+        Public Adf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAdf
+        Public BiometricAuthDeviceType As String = ""
+        Public BiometricAuthenticationDevice As String = ""
+        Public Duplex As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDuplex
+        Public EnableCardType As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CEnableCardType
+        Public Hdd As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CHdd
+        Public InputUnit As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInputUnit
+        Public IsSupportHddFunction As Boolean
     End Class
     <Serializable()> Partial Public Class CSupportFunction
         Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSupportFunctionSetting
         Public Shadows Function Copy() As CSupportFunction
             Return CType(DeepCopy(Me), CSupportFunction)
         End Function
-        Public Property Fax As String = ""
-        Public Property Fax2 As String = ""
-        Public Property IsSupportDsc As Boolean
-        Public Property IsSupportDsc2 As Boolean
+        Public Fax As String = ""
+        Public Fax2 As String = ""
+        Public IsSupportDsc As Boolean
+        Public IsSupportDsc2 As Boolean
     End Class
     <Serializable()> Partial Public Class CTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTime
             Return CType(DeepCopy(Me), CTime)
         End Function
-        Public Property Day As String = ""
-        Public Property Hour As String = ""
-        Public Property Minute As String = ""
-        Public Property Month As String = ""
-        Public Property Second As String = ""
-        Public Property TimeZone2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2
-        Public Property Year As String = ""
+        Public Day As String = ""
+        Public Hour As String = ""
+        Public Minute As String = ""
+        Public Month As String = ""
+        Public Second As String = ""
+        Public TimeZone2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CTimeZone2
+        Public Year As String = ""
     End Class
     <Serializable()> Partial Public Class CTimeZone2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTimeZone2
             Return CType(DeepCopy(Me), CTimeZone2)
         End Function
-        Public Property GmtDirection As String = ""
-        Public Property Hour As String = ""
-        Public Property Minute As String = ""
+        Public GmtDirection As String = ""
+        Public Hour As String = ""
+        Public Minute As String = ""
     End Class
     <Serializable()> Partial Public Class CUserContanct
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CUserContanct
             Return CType(DeepCopy(Me), CUserContanct)
         End Function
-        Public Property Contact As String = ""
-        Public Property InternalNumber As String = ""
-        Public Property Location As String = ""
-        Public Property Name As String = ""
+        Public Contact As String = ""
+        Public InternalNumber As String = ""
+        Public Location As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CVersion
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CVersion
             Return CType(DeepCopy(Me), CVersion)
         End Function
-        Public Property Code As String = ""
-        Public Property Name As String = ""
+        Public Code As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CVersionCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -6,6 +6,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting
         Public Function Copy() As CEthernet
             Return CType(DeepCopy(Me), CEthernet)
         End Function
-        Public Property [Type] As String = ""
+        Public [Type] As String = ""
     End Class
 End Namespace

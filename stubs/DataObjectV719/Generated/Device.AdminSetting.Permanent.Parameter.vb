@@ -6,26 +6,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CApplicationKey
             Return CType(DeepCopy(Me), CApplicationKey)
         End Function
-        Public Property ApplicationId1 As String = ""
-        Public Property ApplicationId2 As String = ""
-        Public Property ApplicationId3 As String = ""
-        Public Property ApplicationId4 As String = ""
-        Public Property Key1 As String = ""
-        Public Property Key2 As String = ""
-        Public Property Key3 As String = ""
-        Public Property Key4 As String = ""
+        Public ApplicationId1 As String = ""
+        Public ApplicationId2 As String = ""
+        Public ApplicationId3 As String = ""
+        Public ApplicationId4 As String = ""
+        Public Key1 As String = ""
+        Public Key2 As String = ""
+        Public Key3 As String = ""
+        Public Key4 As String = ""
     End Class
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CContentSetting
             Return CType(DeepCopy(Me), CContentSetting)
         End Function
-        Public Property Content As String = ""
-        Public Property ContentNo As String = ""
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property Entry As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
+        Public Content As String = ""
+        Public ContentNo As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Entry As String = ""
+        Public IsEntry As Boolean
+        Public IsExist As Boolean
     End Class
     <Serializable()> Partial Public Class CContentSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -61,19 +61,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CEnableCardType
             Return CType(DeepCopy(Me), CEnableCardType)
         End Function
-        Public Property CardType As String = ""
-        Public Property EnableAndroid As Boolean
-        Public Property EnableFcfCampus As Boolean
-        Public Property EnableFcfGeneral As Boolean
-        Public Property EnableFelica As Boolean
-        Public Property EnableFelicaPrivate As Boolean
-        Public Property EnableHid As Boolean
-        Public Property EnableHidiClass As Boolean
-        Public Property EnableLegicPid As Boolean
-        Public Property EnableMifare As Boolean
-        Public Property EnableMifarePid As Boolean
-        Public Property EnableMultiple As Boolean
-        Public Property EnableSsfc As Boolean
+        Public CardType As String = ""
+        Public EnableAndroid As Boolean
+        Public EnableFcfCampus As Boolean
+        Public EnableFcfGeneral As Boolean
+        Public EnableFelica As Boolean
+        Public EnableFelicaPrivate As Boolean
+        Public EnableHid As Boolean
+        Public EnableHidiClass As Boolean
+        Public EnableLegicPid As Boolean
+        Public EnableMifare As Boolean
+        Public EnableMifarePid As Boolean
+        Public EnableMultiple As Boolean
+        Public EnableSsfc As Boolean
     End Class
     <Serializable()> Partial Public Class CEnableCardTypeList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -109,21 +109,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CFaxSender
             Return CType(DeepCopy(Me), CFaxSender)
         End Function
-        Public Property Default2 As String = ""
-        Public Property Default3 As String = ""
-        Public Property Default4 As String = ""
-        Public Property DefaultVal As String = ""
-        Public Property FaxSenderInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList
+        Public Default2 As String = ""
+        Public Default3 As String = ""
+        Public Default4 As String = ""
+        Public DefaultVal As String = ""
+        Public FaxSenderInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CFaxSenderInfo
             Return CType(DeepCopy(Me), CFaxSenderInfo)
         End Function
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property Name As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
+        Public IsEntry As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -159,9 +159,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CGroupAffiliationApp
             Return CType(DeepCopy(Me), CGroupAffiliationApp)
         End Function
-        Public Property AppGroupIndex As String = ""
-        Public Property AppId As String = ""
-        Public Property AppName As String = ""
+        Public AppGroupIndex As String = ""
+        Public AppId As String = ""
+        Public AppName As String = ""
     End Class
     <Serializable()> Partial Public Class CHeaderFooterStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -204,18 +204,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CLine
             Return CType(DeepCopy(Me), CLine)
         End Function
-        Public Property CordingAbility As String = ""
-        Public Property ECM As String = ""
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsECM As Boolean
-        Public Property IsEntry As Boolean
-        Public Property IsV8V34Protocol As Boolean
-        Public Property IsV8V34ProtocolTx As Boolean
-        Public Property V17RxMaxSpeed As String = ""
-        Public Property V17TxMaxSpeed As String = ""
-        Public Property V8V34Protocol As String = ""
-        Public Property V8V34ProtocolTx As String = ""
+        Public CordingAbility As String = ""
+        Public ECM As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
+        Public IsECM As Boolean
+        Public IsEntry As Boolean
+        Public IsV8V34Protocol As Boolean
+        Public IsV8V34ProtocolTx As Boolean
+        Public V17RxMaxSpeed As String = ""
+        Public V17TxMaxSpeed As String = ""
+        Public V8V34Protocol As String = ""
+        Public V8V34ProtocolTx As String = ""
     End Class
     <Serializable()> Partial Public Class CLineList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -251,26 +251,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CLowPower
             Return CType(DeepCopy(Me), CLowPower)
         End Function
-        Public Property Value As String = ""
+        Public Value As String = ""
     End Class
     <Serializable()> Partial Public Class CLunchTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CLunchTime
             Return CType(DeepCopy(Me), CLunchTime)
         End Function
-        Public Property Enable As String = ""
-        Public Property IsEnable As Boolean
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Enable As String = ""
+        Public IsEnable As Boolean
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
     End Class
     <Serializable()> Partial Public Class CManualStapleSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CManualStapleSetting
             Return CType(DeepCopy(Me), CManualStapleSetting)
         End Function
-        Public Property IsManualStaplePriority As Boolean
-        Public Property ManualStaplePriority As String = ""
-        Public Property StapleStartTime As String = ""
+        Public IsManualStaplePriority As Boolean
+        Public ManualStaplePriority As String = ""
+        Public StapleStartTime As String = ""
     End Class
     <Serializable()> Partial Public Class CMultiLinesLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -278,57 +278,57 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
             Return CType(DeepCopy(Me), CMultiLinesLineSetting)
         End Function
         Public Property Line2Setting As String = ""
-        Public Property Line3Setting As String = ""
-        Public Property Line4Setting As String = ""
+        Public Line3Setting As String = ""
+        Public Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class COpenapiAppGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As COpenapiAppGroup
             Return CType(DeepCopy(Me), COpenapiAppGroup)
         End Function
-        Public Property GroupName As String = ""
-        Public Property IconData As String = ""
-        Public Property IconFormat As String = ""
-        Public Property Index As String = ""
-        Public Property IsEnable As Boolean
-        Public Property IsIconRegistration As Boolean
+        Public GroupName As String = ""
+        Public IconData As String = ""
+        Public IconFormat As String = ""
+        Public Index As String = ""
+        Public IsEnable As Boolean
+        Public IsIconRegistration As Boolean
     End Class
     <Serializable()> Partial Public Class COuterTelephone
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As COuterTelephone
             Return CType(DeepCopy(Me), COuterTelephone)
         End Function
-        Public Property CallTime As String = ""
-        Public Property IsSound As Boolean
-        Public Property Sound As String = ""
+        Public CallTime As String = ""
+        Public IsSound As Boolean
+        Public Sound As String = ""
     End Class
     <Serializable()> Partial Public Class COverTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As COverTime
             Return CType(DeepCopy(Me), COverTime)
         End Function
-        Public Property Enable As String = ""
-        Public Property IsEnable As Boolean
-        Public Property IsPasswordEnable As Boolean
-        Public Property Password As String = ""
+        Public Enable As String = ""
+        Public IsEnable As Boolean
+        Public IsPasswordEnable As Boolean
+        Public Password As String = ""
     End Class
     <Serializable()> Partial Public Class CPanelTopMenu
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPanelTopMenu
             Return CType(DeepCopy(Me), CPanelTopMenu)
         End Function
-        Public Property Index As String = ""
-        Public Property OpenapiAppGroupId As String = ""
-        Public Property SelectFunction As String = ""
+        Public Index As String = ""
+        Public OpenapiAppGroupId As String = ""
+        Public SelectFunction As String = ""
     End Class
     <Serializable()> Partial Public Class CPrefixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CPrefixSetting
             Return CType(DeepCopy(Me), CPrefixSetting)
         End Function
-        Public Property EditFlag As String = ""
-        Public Property Index As String = ""
-        Public Property Prefix As String = ""
+        Public EditFlag As String = ""
+        Public Index As String = ""
+        Public Prefix As String = ""
     End Class
     <Serializable()> Partial Public Class CPrefixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -364,9 +364,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CRegistFileStamp
             Return CType(DeepCopy(Me), CRegistFileStamp)
         End Function
-        Public Property DownloadFileID As String = ""
-        Public Property Entry As String = ""
-        Public Property Name As String = ""
+        Public DownloadFileID As String = ""
+        Public Entry As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CRegistFileStampList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -402,16 +402,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CSoftKeySetting
             Return CType(DeepCopy(Me), CSoftKeySetting)
         End Function
-        Public Property SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList
+        Public SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CSoftkeyList
     End Class
     <Serializable()> Partial Public Class CSoftkey
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSoftkey
             Return CType(DeepCopy(Me), CSoftkey)
         End Function
-        Public Property ApplicationId As String = ""
-        Public Property Index As String = ""
-        Public Property Key As String = ""
+        Public ApplicationId As String = ""
+        Public Index As String = ""
+        Public Key As String = ""
     End Class
     <Serializable()> Partial Public Class CSoftkeyList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -447,12 +447,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CSubjectSetting
             Return CType(DeepCopy(Me), CSubjectSetting)
         End Function
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property Entry As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
-        Public Property SubjectNo As String = ""
-        Public Property SubjectTitle As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public Entry As String = ""
+        Public IsEntry As Boolean
+        Public IsExist As Boolean
+        Public SubjectNo As String = ""
+        Public SubjectTitle As String = ""
     End Class
     <Serializable()> Partial Public Class CSubjectSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -488,9 +488,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CSuffixSetting
             Return CType(DeepCopy(Me), CSuffixSetting)
         End Function
-        Public Property EditFlag As String = ""
-        Public Property Index As String = ""
-        Public Property Suffix As String = ""
+        Public EditFlag As String = ""
+        Public Index As String = ""
+        Public Suffix As String = ""
     End Class
     <Serializable()> Partial Public Class CSuffixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -526,24 +526,24 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CTsi
             Return CType(DeepCopy(Me), CTsi)
         End Function
-        Public Property AbbrNo As String = ""
-        Public Property BoxNo As String = ""
-        Public Property Destination As String = ""
-        Public Property Enable As String = ""
-        Public Property GroupAbbrNo As String = ""
-        Public Property IsDestinationAbbr As Boolean
-        Public Property IsDestinationBox As Boolean
-        Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
-        Public Property TsiInfo As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+        Public AbbrNo As String = ""
+        Public BoxNo As String = ""
+        Public Destination As String = ""
+        Public Enable As String = ""
+        Public GroupAbbrNo As String = ""
+        Public IsDestinationAbbr As Boolean
+        Public IsDestinationBox As Boolean
+        Public TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiConfiguration2
+        Public TsiInfo As String = ""
+        Public TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
     End Class
     <Serializable()> Partial Public Class CTsiConfiguration2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTsiConfiguration2
             Return CType(DeepCopy(Me), CTsiConfiguration2)
         End Function
-        Public Property Enable As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
+        Public Enable As String = ""
+        Public TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CTsiList
     End Class
     <Serializable()> Partial Public Class CTsiList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -579,32 +579,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parame
         Public Function Copy() As CVoIPSetting
             Return CType(DeepCopy(Me), CVoIPSetting)
         End Function
-        Public Property DTS As String = ""
-        Public Property ErrorPageReDial As String = ""
-        Public Property IsDTS As Boolean
-        Public Property IsDTSFunctionAdminDips As Boolean
-        Public Property IsECMFunctionAdminDips As Boolean
-        Public Property IsLine1 As Boolean
-        Public Property IsLine2 As Boolean
-        Public Property IsLine3 As Boolean
-        Public Property IsLine4 As Boolean
-        Public Property Line1 As String = ""
-        Public Property Line2 As String = ""
-        Public Property Line3 As String = ""
-        Public Property Line4 As String = ""
-        Public Property LineList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList
+        Public DTS As String = ""
+        Public ErrorPageReDial As String = ""
+        Public IsDTS As Boolean
+        Public IsDTSFunctionAdminDips As Boolean
+        Public IsECMFunctionAdminDips As Boolean
+        Public IsLine1 As Boolean
+        Public IsLine2 As Boolean
+        Public IsLine3 As Boolean
+        Public IsLine4 As Boolean
+        Public Line1 As String = ""
+        Public Line2 As String = ""
+        Public Line3 As String = ""
+        Public Line4 As String = ""
+        Public LineList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CLineList
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CWeeklyTimerSetting
             Return CType(DeepCopy(Me), CWeeklyTimerSetting)
         End Function
-        Public Property Enable As String = ""
-        Public Property IsEditFlag As Boolean
-        Public Property IsEnable As Boolean
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
-        Public Property Week As String = ""
+        Public Enable As String = ""
+        Public IsEditFlag As Boolean
+        Public IsEnable As Boolean
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Week As String = ""
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

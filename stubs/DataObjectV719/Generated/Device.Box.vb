@@ -6,29 +6,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box
         Public Function Copy() As CBoxInfo
             Return CType(DeepCopy(Me), CBoxInfo)
         End Function
-        Public Property BoxID As String = ""
-        Public Property ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf
-        Public Property CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsGenFormatAutoCnv As Boolean
-        Public Property IsSmbEncryption As Boolean
-        Public Property ServerName As String = ""
-        Public Property TrackID As String = ""
+        Public BoxID As String = ""
+        Public ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CComInf
+        Public CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CCreateInf
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public IsGenFormatAutoCnv As Boolean
+        Public IsSmbEncryption As Boolean
+        Public ServerName As String = ""
+        Public TrackID As String = ""
     End Class
     <Serializable()> Partial Public Class CComInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CComInf
             Return CType(DeepCopy(Me), CComInf)
         End Function
-        Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute
-        Public Property BoxName As String = ""
+        Public BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CBoxAttribute
+        Public BoxName As String = ""
     End Class
     <Serializable()> Partial Public Class CCreateInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCreateInf
             Return CType(DeepCopy(Me), CCreateInf)
         End Function
-        Public Property UserName As String = ""
+        Public UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CUserBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -35,17 +35,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Function Copy() As CBoxAttribute
             Return CType(DeepCopy(Me), CBoxAttribute)
         End Function
-        Public Property Attribute As String = ""
-        Public Property Category As String = ""
-        Public Property [Type] As String = ""
+        Public Attribute As String = ""
+        Public Category As String = ""
+        Public [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class CCommonTimeAccessValue
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCommonTimeAccessValue
             Return CType(DeepCopy(Me), CCommonTimeAccessValue)
         End Function
-        Public Property Hour As String = "0"
-        Public Property Minute As String = "0"
+        Public Hour As String = "0"
+        Public Minute As String = "0"
     End Class
     <Serializable()> Partial Public Class CEnumDefine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -532,9 +532,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
         Public Function Copy() As CLearningTimer
             Return CType(DeepCopy(Me), CLearningTimer)
         End Function
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
-        Public Property Week As String = ""
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CCommonTimeAccessValue
+        Public Week As String = ""
     End Class
     <Serializable()> Partial Public Class CMarketAreaType
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject

@@ -6,37 +6,37 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Function Copy() As CAuthAndPrintSetting
             Return CType(DeepCopy(Me), CAuthAndPrintSetting)
         End Function
-        Public Property AuthAndPrintAction As String = ""
-        Public Property AuthDefaultAction As String = ""
-        Public Property IsAuthActionForceToBasicDisplay As Boolean
-        Public Property IsAuthAndPrintEnable As Boolean
-        Public Property PublicUserJob As String = ""
+        Public AuthAndPrintAction As String = ""
+        Public AuthDefaultAction As String = ""
+        Public IsAuthActionForceToBasicDisplay As Boolean
+        Public IsAuthAndPrintEnable As Boolean
+        Public PublicUserJob As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthSetting
             Return CType(DeepCopy(Me), CAuthSetting)
         End Function
-        Public Property AuthAndPrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting
-        Public Property AuthDataSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch
-        Public Property AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode
-        Public Property AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode.NOAUTH
-        Public Property BoxOperation As String = ""
-        Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsTrackWithAuthentication As Boolean
-        Public Property JobExecutionEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication
-        Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
-        Public Property ServerDetailEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property ServerDownEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting
-        Public Property SimpleAuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple
-        Public Property SimpleAuthenticateMode_ZusBK As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.OpenSecurity
-        Public Property StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting
-        Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode
-        Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack
+        Public AuthAndPrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthAndPrintSetting
+        Public AuthDataSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthDataSearch
+        Public AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode
+        Public AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthMode.NOAUTH
+        Public BoxOperation As String = ""
+        Public CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CCommonMode
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public IsTrackWithAuthentication As Boolean
+        Public JobExecutionEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CPrintEasyAuthentication
+        Public PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
+        Public ServerDetailEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public ServerDownEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CServerGroupSetting
+        Public SimpleAuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple
+        Public SimpleAuthenticateMode_ZusBK As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK = Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.OpenSecurity
+        Public StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CStrengthenAuthSetting
+        Public TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackMode
+        Public UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAndTrack
         Public Enum EAuthMode
             NOAUTH = 0
             COINVEND = 2
@@ -175,48 +175,48 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Function Copy() As CCommonMode
             Return CType(DeepCopy(Me), CCommonMode)
         End Function
-        Public Property IPAddressRangeSettings As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeSettings = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeSettings
-        Public Property IsLogoutDisplaySetting As Boolean
-        Public Property IsNoAuthPrintOn As Boolean
-        Public Property LimitAction As String = ""
-        Public Property LogoutDisplaySetting As String = ""
-        Public Property NoAuthPrintOn As String = ""
-        Public Property NoAuthPullScanOn As String = ""
-        Public Property SelectLimitFunctionLogin As String = ""
+        Public IPAddressRangeSettings As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeSettings = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CIPAddressRangeSettings
+        Public IsLogoutDisplaySetting As Boolean
+        Public IsNoAuthPrintOn As Boolean
+        Public LimitAction As String = ""
+        Public LogoutDisplaySetting As String = ""
+        Public NoAuthPrintOn As String = ""
+        Public NoAuthPullScanOn As String = ""
+        Public SelectLimitFunctionLogin As String = ""
     End Class
     <Serializable()> Partial Public Class CDomainSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDomainSetting
             Return CType(DeepCopy(Me), CDomainSetting)
         End Function
-        Public Property ActiveDirectoryAdminAccount As String = ""
-        Public Property ActiveDirectoryAdminPassword As String = ""
-        Public Property ActiveDirectoryDomainName As String = ""
-        Public Property HostName As String = ""
-        Public Property TimeOut As String = ""
+        Public ActiveDirectoryAdminAccount As String = ""
+        Public ActiveDirectoryAdminPassword As String = ""
+        Public ActiveDirectoryDomainName As String = ""
+        Public HostName As String = ""
+        Public TimeOut As String = ""
     End Class
     <Serializable()> Partial Public Class CStrengthenAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CStrengthenAuthSetting
             Return CType(DeepCopy(Me), CStrengthenAuthSetting)
         End Function
-        Public Property DomainSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CDomainSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CDomainSetting
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsEnable As Boolean
+        Public DomainSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CDomainSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CDomainSetting
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CTrackInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTrackInfo
             Return CType(DeepCopy(Me), CTrackInfo)
         End Function
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property ExecuteCounterClear As String = ""
-        Public Property IsDisplayValue As Boolean
-        Public Property IsExecuteCounterClear As Boolean
-        Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter
-        Public Property TrackName As String = ""
-        Public Property TrackPassword As String = ""
-        Public Property TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public ExecuteCounterClear As String = ""
+        Public IsDisplayValue As Boolean
+        Public IsExecuteCounterClear As Boolean
+        Public TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter
+        Public TrackName As String = ""
+        Public TrackPassword As String = ""
+        Public TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackSetting
     End Class
     <Serializable()> Partial Public Class CTrackInfoCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -252,22 +252,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
         Public Function Copy() As CTrackMode
             Return CType(DeepCopy(Me), CTrackMode)
         End Function
-        Public Property CanWithUserAuthentication As String = ""
-        Public Property IsWithUserAuthentication As Boolean
-        Public Property TrackType As String = ""
+        Public CanWithUserAuthentication As String = ""
+        Public IsWithUserAuthentication As Boolean
+        Public TrackType As String = ""
     End Class
     <Serializable()> Partial Public Class CUserInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CUserInfo
             Return CType(DeepCopy(Me), CUserInfo)
         End Function
-        Public Property AuthCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthCounter
-        Public Property AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-        Public Property ExecuteCounterClear As String = ""
-        Public Property IsDisplayValue As Boolean
-        Public Property IsExecuteCounterClear As Boolean
-        Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData
+        Public AuthCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthCounter
+        Public AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthUserSetting
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+        Public ExecuteCounterClear As String = ""
+        Public IsDisplayValue As Boolean
+        Public IsExecuteCounterClear As Boolean
+        Public UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserAuthData
     End Class
     <Serializable()> Partial Public Class CUserInfoCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -6,73 +6,73 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CAbbrConfiguration
             Return CType(DeepCopy(Me), CAbbrConfiguration)
         End Function
-        Public Property MaxValue As String = ""
+        Public MaxValue As String = ""
     End Class
     <Serializable()> Partial Public Class CAddress
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAddress
             Return CType(DeepCopy(Me), CAddress)
         End Function
-        Public Property AbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
-        Public Property AbbrConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration
-        Public Property AutoConfigList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection
-        Public Property Gateway As String = ""
-        Public Property GroupAbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection
-        Public Property IpAddress As String = ""
-        Public Property IpDefinitionMethod As String = ""
-        Public Property ProgramKeyCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection
-        Public Property ProgramKeyConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration
-        Public Property ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf
-        Public Property Subnetmask As String = ""
+        Public AbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbrCollection
+        Public AbbrConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAbbrConfiguration
+        Public AutoConfigList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfigListCollection
+        Public Gateway As String = ""
+        Public GroupAbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CGroupAbbrCollection
+        Public IpAddress As String = ""
+        Public IpDefinitionMethod As String = ""
+        Public ProgramKeyCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKeyCollection
+        Public ProgramKeyConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramKeyConfiguration
+        Public ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CProgramPageNameInf
+        Public Subnetmask As String = ""
     End Class
     <Serializable()> Partial Public Class CAdf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAdf
             Return CType(DeepCopy(Me), CAdf)
         End Function
-        Public Property Installed As String = ""
+        Public Installed As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthCapability
             Return CType(DeepCopy(Me), CAuthCapability)
         End Function
-        Public Property MaxEntry As String = "1000"
+        Public MaxEntry As String = "1000"
     End Class
     <Serializable()> Partial Public Class CAuthCustomPatternSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthCustomPatternSetting
             Return CType(DeepCopy(Me), CAuthCustomPatternSetting)
         End Function
-        Public Property CopyCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern
-        Public Property IsEveryUserPatternEnable As Boolean
-        Public Property ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
+        Public CopyCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCopyCustomPattern
+        Public IsEveryUserPatternEnable As Boolean
+        Public ScanCustomPattern As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CScanCustomPattern
     End Class
     <Serializable()> Partial Public Class CAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAuthentication
             Return CType(DeepCopy(Me), CAuthentication)
         End Function
-        Public Property AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability
-        Public Property AuthCustomPatternSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting
-        Public Property AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
-        Public Property PopBeforeSmtpSetting As String = ""
-        Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting
-        Public Property TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
-        Public Property TrackInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
-        Public Property [Type] As String = ""
-        Public Property UserCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
-        Public Property UserInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCapability
+        Public AuthCustomPatternSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthCustomPatternSetting
+        Public AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting
+        Public PopBeforeSmtpSetting As String = ""
+        Public SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSmtpAuthSetting
+        Public TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public TrackInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfoCollection
+        Public [Type] As String = ""
+        Public UserCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
+        Public UserInfoCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfoCollection
     End Class
     <Serializable()> Partial Public Class CAutoConfig
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CAutoConfig
             Return CType(DeepCopy(Me), CAutoConfig)
         End Function
-        Public Property Enable As String = ""
-        Public Property Index As String = ""
-        Public Property IsEnable As Boolean
-        Public Property Name As String = ""
+        Public Enable As String = ""
+        Public Index As String = ""
+        Public IsEnable As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CAutoConfigList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -114,9 +114,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CAutoPowerOff
             Return CType(DeepCopy(Me), CAutoPowerOff)
         End Function
-        Public Property Enable As String = ""
-        Public Property IsEnable As Boolean
-        Public Property Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue
+        Public Enable As String = ""
+        Public IsEnable As Boolean
+        Public Time As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTimeValue
     End Class
     <Serializable()> Partial Public Class CBulletinBoardBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -152,123 +152,123 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CCopyCustomPattern
             Return CType(DeepCopy(Me), CCopyCustomPattern)
         End Function
-        Public Property Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
-        Public Property Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
-        Public Property Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
-        Public Property CustomPattern As String = ""
-        Public Property IsEnable As Boolean
+        Public Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
+        Public Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
+        Public Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
+        Public CustomPattern As String = ""
+        Public IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CCustom1
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCustom1
             Return CType(DeepCopy(Me), CCustom1)
         End Function
-        Public Property IsEnable As Boolean
-        Public Property Name As String = ""
+        Public IsEnable As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CCustom2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCustom2
             Return CType(DeepCopy(Me), CCustom2)
         End Function
-        Public Property IsEnable As Boolean
-        Public Property Name As String = ""
+        Public IsEnable As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CCustom3
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CCustom3
             Return CType(DeepCopy(Me), CCustom3)
         End Function
-        Public Property IsEnable As Boolean
-        Public Property Name As String = ""
+        Public IsEnable As Boolean
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CDeviceAdminSetting
         Inherits Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CDeviceAdmin
         Public Shadows Function Copy() As CDeviceAdminSetting
             Return CType(DeepCopy(Me), CDeviceAdminSetting)
         End Function
-        Public Property DeviceDetailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo
-        Public Property InterfaceSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting
-        Public Property NetworkSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting
-        Public Property PermanentSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting
+        Public DeviceDetailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceDetailInfo
+        Public InterfaceSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CInterfaceSetting
+        Public NetworkSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDeviceNetworkSetting
+        Public PermanentSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CDevicePermanentSetting
     End Class
     <Serializable()> Partial Public Class CDeviceBox
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceBox
             Return CType(DeepCopy(Me), CDeviceBox)
         End Function
-        Public Property BulletinBoardBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList
-        Public Property RelayBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList
-        Public Property UserBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList
+        Public BulletinBoardBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CBulletinBoardBoxList
+        Public RelayBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CRelayBoxList
+        Public UserBoxList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Box.CUserBoxList
     End Class
     <Serializable()> Partial Public Class CDeviceData
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceData
             Return CType(DeepCopy(Me), CDeviceData)
         End Function
-        Public Property Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress
-        Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication
+        Public Address As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress
+        Public Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAuthentication
         Public Property DeviceAdminSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceAdminSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceAdminSetting
-        Public Property DeviceBox As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox
-        Public Property WhatIsMyUnitType As String = ""
+        Public DeviceBox As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceBox
+        Public WhatIsMyUnitType As String = ""
     End Class
     <Serializable()> Partial Public Class CDeviceDetailInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDeviceDetailInfo
             Return CType(DeepCopy(Me), CDeviceDetailInfo)
         End Function
-        Public Property DeviceGeneralInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo
-        Public Property ExtensionFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction
-        Public Property LoadingOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption
-        Public Property SupportFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction
-        Public Property SystemConnection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection
+        Public DeviceGeneralInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CDeviceGeneralInfo
+        Public ExtensionFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CExtensionFunction
+        Public LoadingOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CLoadingOption
+        Public SupportFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CSupportFunction
+        Public SystemConnection As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CSystemConnection
     End Class
     <Serializable()> Partial Public Class CDuplex
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CDuplex
             Return CType(DeepCopy(Me), CDuplex)
         End Function
-        Public Property Installed As String = ""
+        Public Installed As String = ""
     End Class
     <Serializable()> Partial Public Class CExtensionFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CExtensionFunction
             Return CType(DeepCopy(Me), CExtensionFunction)
         End Function
-        Public Property IsCompactXps As Boolean
-        Public Property IsVoiceData As Boolean
+        Public IsCompactXps As Boolean
+        Public IsVoiceData As Boolean
     End Class
     <Serializable()> Partial Public Class CHdd
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CHdd
             Return CType(DeepCopy(Me), CHdd)
         End Function
-        Public Property Installed As String = ""
-        Public Property IsExist As Boolean
-        Public Property IsInstalled As Boolean
+        Public Installed As String = ""
+        Public IsExist As Boolean
+        Public IsInstalled As Boolean
     End Class
     <Serializable()> Partial Public Class CInputUnit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CInputUnit
             Return CType(DeepCopy(Me), CInputUnit)
         End Function
-        Public Property TrayList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList
+        Public TrayList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CTrayList
     End Class
     <Serializable()> Partial Public Class CInterfaceSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CInterfaceSetting
             Return CType(DeepCopy(Me), CInterfaceSetting)
         End Function
-        Public Property Ethernet As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet
+        Public Ethernet As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.InterfaceSetting.CEthernet
     End Class
     <Serializable()> Partial Public Class CMailFromSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CMailFromSetting
             Return CType(DeepCopy(Me), CMailFromSetting)
         End Function
-        Public Property FromAddressChange As String = ""
-        Public Property MailFromAddress As String = ""
-        Public Property [Type] As String = ""
+        Public FromAddressChange As String = ""
+        Public MailFromAddress As String = ""
+        Public [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class CNetworkFax
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
@@ -281,15 +281,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CProgramKeyConfiguration
             Return CType(DeepCopy(Me), CProgramKeyConfiguration)
         End Function
-        Public Property MaxValue As String = ""
+        Public MaxValue As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageNameInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CProgramPageNameInf
             Return CType(DeepCopy(Me), CProgramPageNameInf)
         End Function
-        Public Property ProgramKeyPerPage As String = ""
-        Public Property ProgramPageNameList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList
+        Public ProgramKeyPerPage As String = ""
+        Public ProgramPageNameList As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CProgramPageNameList
     End Class
     <Serializable()> Partial Public Class CRelayBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection
@@ -325,78 +325,78 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device
         Public Function Copy() As CScanCustomPattern
             Return CType(DeepCopy(Me), CScanCustomPattern)
         End Function
-        Public Property Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
-        Public Property Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
-        Public Property Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
-        Public Property CustomPattern As String = ""
-        Public Property IsEnable As Boolean
+        Public Custom1 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom1
+        Public Custom2 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom2
+        Public Custom3 As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3 = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CCustom3
+        Public CustomPattern As String = ""
+        Public IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CSleepMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSleepMode
             Return CType(DeepCopy(Me), CSleepMode)
         End Function
-        Public Property DispValue As String = ""
-        Public Property Enable As String = ""
-        Public Property IsEnable As Boolean
-        Public Property Value As String = ""
+        Public DispValue As String = ""
+        Public Enable As String = ""
+        Public IsEnable As Boolean
+        Public Value As String = ""
     End Class
     <Serializable()> Partial Public Class CSmtpAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSmtpAuthSetting
             Return CType(DeepCopy(Me), CSmtpAuthSetting)
         End Function
-        Public Property AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting
-        Public Property IsPasswordEnable As Boolean
-        Public Property MailFromSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting
-        Public Property Password As String = ""
-        Public Property Realm As String = ""
-        Public Property UseUserAuthentication As String = ""
-        Public Property User As String = ""
+        Public AuthSystemSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAuthSystemSetting
+        Public IsPasswordEnable As Boolean
+        Public MailFromSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.CMailFromSetting
+        Public Password As String = ""
+        Public Realm As String = ""
+        Public UseUserAuthentication As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CSupportFunctionSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSupportFunctionSetting
             Return CType(DeepCopy(Me), CSupportFunctionSetting)
         End Function
-        Public Property AppOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption
-        Public Property IsAllowIPFilterSetting As Boolean
-        Public Property IsLocalInterfaceKit As Boolean
-        Public Property IsManualStapleFunction As Boolean
-        Public Property IsSlidePanel As Boolean
-        Public Property IsSupportCustomDocumentMode As Boolean
-        Public Property IsSupportFax As Boolean
-        Public Property IsSupportFax2nd As Boolean
-        Public Property IsSupportFax3rd As Boolean
-        Public Property IsSupportFax4th As Boolean
-        Public Property IsSupportIfax As Boolean
-        Public Property IsSupportScan As Boolean
-        Public Property IsSupportSipAdapter As Boolean
-        Public Property MfpEquipModel As String = ""
-        Public Property PanelSizeInDouble As Double = 10.1
-        Public Property TouchPanel As String = ""
+        Public AppOption As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.DetailInfo.CAppOption
+        Public IsAllowIPFilterSetting As Boolean
+        Public IsLocalInterfaceKit As Boolean
+        Public IsManualStapleFunction As Boolean
+        Public IsSlidePanel As Boolean
+        Public IsSupportCustomDocumentMode As Boolean
+        Public IsSupportFax As Boolean
+        Public IsSupportFax2nd As Boolean
+        Public IsSupportFax3rd As Boolean
+        Public IsSupportFax4th As Boolean
+        Public IsSupportIfax As Boolean
+        Public IsSupportScan As Boolean
+        Public IsSupportSipAdapter As Boolean
+        Public MfpEquipModel As String = ""
+        Public PanelSizeInDouble As Double = 10.1
+        Public TouchPanel As String = ""
     End Class
     <Serializable()> Partial Public Class CSystemConnection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CSystemConnection
             Return CType(DeepCopy(Me), CSystemConnection)
         End Function
-        Public Property IsPrefixSuffix As Boolean
+        Public IsPrefixSuffix As Boolean
     End Class
     <Serializable()> Partial Public Class CTimeValue
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTimeValue
             Return CType(DeepCopy(Me), CTimeValue)
         End Function
-        Public Property Hour As String = ""
-        Public Property Minute As String = ""
+        Public Hour As String = ""
+        Public Minute As String = ""
     End Class
     <Serializable()> Partial Public Class CTray
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataObject
         Public Function Copy() As CTray
             Return CType(DeepCopy(Me), CTray)
         End Function
-        Public Property Name As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CTrayList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV719.CDataCollection

@@ -2,6 +2,6 @@
 ' the FTP print password that plugin 004's FTP admin screen (MfpFtpSetting) edits.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting
     Partial Public Class CFtpd
-        Public Property PrintPassword As String = ""
+        Public PrintPassword As String = ""
     End Class
 End Namespace

@@ -29,112 +29,112 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     End Class
     <Serializable()> Partial Public Class CAddressInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AbbrNo As String = ""
-        Public Property BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode()
-        Public Property DispAbbrNo As String = ""
-        Public Property DispGroupAbbrNo As String = ""
-        Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode()
-        Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode()
-        Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode()
-        Public Property GroupAbbrNo As String = ""
-        Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode()
-        Public Property IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38()
-        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
-        Public Property SendMode As String = ""
-        Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode()
-        Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode()
-        Public Property SmimeData As String = ""
-        Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting()
-        Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode()
+        Public AbbrNo As String = ""
+        Public BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode()
+        Public DispAbbrNo As String = ""
+        Public DispGroupAbbrNo As String = ""
+        Public EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode()
+        Public FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode()
+        Public FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFtpServerMode()
+        Public GroupAbbrNo As String = ""
+        Public IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPAddressFaxMode()
+        Public IPFaxT38 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIPFaxT38()
+        Public IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
+        Public SendMode As String = ""
+        Public SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipFaxMode()
+        Public SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSmbMode()
+        Public SmimeData As String = ""
+        Public SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSMimeSetting()
+        Public WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CWebDavMode()
     End Class
     <Serializable()> Partial Public Class CBoxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BoxID As String = ""
-        Public Property IsGenFormatAutoCnv As Boolean
-        Public Property IsSmbEncryption As Boolean
-        Public Property Name As String = ""
-        Public Property Password As String = ""
+        Public BoxID As String = ""
+        Public IsGenFormatAutoCnv As Boolean
+        Public IsSmbEncryption As Boolean
+        Public Name As String = ""
+        Public Password As String = ""
     End Class
     <Serializable()> Partial Public Class CCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCompression()
-        Public Property IsIfaxCapability As Boolean
-        Public Property PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CPaperCapability()
-        Public Property ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CResolutionCapability()
+        Public Compression As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCompression = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCompression()
+        Public IsIfaxCapability As Boolean
+        Public PaperCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CPaperCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CPaperCapability()
+        Public ResolutionCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CResolutionCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CResolutionCapability()
     End Class
     <Serializable()> Partial Public Class CCompression
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsJpegColor As Boolean
-        Public Property IsJpegGray As Boolean
-        Public Property IsMh As Boolean
-        Public Property IsMmr As Boolean
-        Public Property IsMr As Boolean
+        Public IsJpegColor As Boolean
+        Public IsJpegGray As Boolean
+        Public IsMh As Boolean
+        Public IsMmr As Boolean
+        Public IsMr As Boolean
     End Class
     <Serializable()> Partial Public Class CDirectMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IPAddressURI As String = ""
-        Public Property PortNumber As String = ""
+        Public IPAddressURI As String = ""
+        Public PortNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CEmailMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ToInfo As String = ""
+        Public ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
-        Public Property IsCheck As Boolean
-        Public Property IsEcmOFF As Boolean
-        Public Property IsFaxCapability As Boolean
-        Public Property IsOverseas As Boolean
-        Public Property IsV34ModemOFF As Boolean
-        Public Property Overseas As String = ""
+        Public CommLine As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CCommLine()
+        Public IsCheck As Boolean
+        Public IsEcmOFF As Boolean
+        Public IsFaxCapability As Boolean
+        Public IsOverseas As Boolean
+        Public IsV34ModemOFF As Boolean
+        Public Overseas As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PhoneNumber As String = ""
+        Public PhoneNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CFtpServerMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Address As String = ""
-        Public Property Folder As String = ""
-        Public Property IsAnonymous As Boolean
-        Public Property IsPassive As Boolean
-        Public Property IsProxy As Boolean
-        Public Property Password As String = ""
-        Public Property PortNo As String = ""
-        Public Property User As String = ""
+        Public Address As String = ""
+        Public Folder As String = ""
+        Public IsAnonymous As Boolean
+        Public IsPassive As Boolean
+        Public IsProxy As Boolean
+        Public Password As String = ""
+        Public PortNo As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CIPAddressFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Host As String = ""
-        Public Property PortNo As String = ""
+        Public Host As String = ""
+        Public PortNo As String = ""
     End Class
     <Serializable()> Partial Public Class CIPFaxT38
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ConnectionMode As String = ""
-        Public Property DirectMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CDirectMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CDirectMethod()
-        Public Property LineSetting As String = ""
-        Public Property SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipServerMethod()
-        Public Property TransmissionMethod As String = ""
+        Public ConnectionMode As String = ""
+        Public DirectMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CDirectMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CDirectMethod()
+        Public LineSetting As String = ""
+        Public SipServerMethod As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipServerMethod = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CSipServerMethod()
+        Public TransmissionMethod As String = ""
     End Class
     <Serializable()> Partial Public Class CIfaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCapability()
-        Public Property ToInfo As String = ""
+        Public Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CCapability()
+        Public ToInfo As String = ""
     End Class
     <Serializable()> Partial Public Class CPaperCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsFaxOriginalWidth1 As Boolean
-        Public Property IsFaxOriginalWidth2 As Boolean
-        Public Property IsFaxOriginalWidth3 As Boolean
+        Public IsFaxOriginalWidth1 As Boolean
+        Public IsFaxOriginalWidth2 As Boolean
+        Public IsFaxOriginalWidth3 As Boolean
     End Class
     <Serializable()> Partial Public Class CProgramPageName
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Index As String = ""
+        Public IsEntry As Boolean
         Public Property IsExist As Boolean
-        Public Property Name As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CProgramPageNameList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -167,65 +167,65 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
     End Class
     <Serializable()> Partial Public Class CReferGroupSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnableReferGroup As Boolean
-        Public Property ReferGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection()
+        Public IsEnableReferGroup As Boolean
+        Public ReferGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserReferGroupCollection()
     End Class
     <Serializable()> Partial Public Class CReferLevelSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnableReferLevel As Boolean
-        Public Property ReferLevel As String = ""
+        Public IsEnableReferLevel As Boolean
+        Public ReferLevel As String = ""
     End Class
     <Serializable()> Partial Public Class CReferLicence
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ReferGroupNo As String = ""
-        Public Property ReferGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting()
-        Public Property ReferLevelSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting()
-        Public Property ReferPossibleLevel As String = ""
-        Public Property UseReferLicence As String = ""
+        Public ReferGroupNo As String = ""
+        Public ReferGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferGroupSetting()
+        Public ReferLevelSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLevelSetting()
+        Public ReferPossibleLevel As String = ""
+        Public UseReferLicence As String = ""
         Public Function Copy() As CReferLicence
             Return CType(DeepCopy(Me), CReferLicence)
         End Function
     End Class
     <Serializable()> Partial Public Class CResolutionCapability
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsResol200_100 As Boolean
-        Public Property IsResol200_200 As Boolean
-        Public Property IsResol300_300 As Boolean
-        Public Property IsResol400_400 As Boolean
-        Public Property IsResol600_600 As Boolean
+        Public IsResol200_100 As Boolean
+        Public IsResol200_200 As Boolean
+        Public IsResol300_300 As Boolean
+        Public IsResol400_400 As Boolean
+        Public IsResol600_600 As Boolean
     End Class
     <Serializable()> Partial Public Class CSMimeSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AddressNo As String = ""
-        Public Property AddressType As String = ""
-        Public Property CertData As Byte()
+        Public AddressNo As String = ""
+        Public AddressType As String = ""
+        Public CertData As Byte()
         Public Function Copy() As CSMimeSetting
             Return CType(DeepCopy(Me), CSMimeSetting)
         End Function
     End Class
     <Serializable()> Partial Public Class CSipFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PhoneNumber As String = ""
+        Public PhoneNumber As String = ""
     End Class
     <Serializable()> Partial Public Class CSipServerMethod
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property SipUserName As String = ""
+        Public SipUserName As String = ""
     End Class
     <Serializable()> Partial Public Class CSmbMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Folder As String = ""
-        Public Property Host As String = ""
-        Public Property Password As String = ""
-        Public Property User As String = ""
+        Public Folder As String = ""
+        Public Host As String = ""
+        Public Password As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CWebDavMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Address As String = ""
-        Public Property Folder As String = ""
-        Public Property IsProxy As Boolean
-        Public Property IsSsl As Boolean
-        Public Property Password As String = ""
-        Public Property PortNo As String = ""
-        Public Property User As String = ""
+        Public Address As String = ""
+        Public Folder As String = ""
+        Public IsProxy As Boolean
+        Public IsSsl As Boolean
+        Public Password As String = ""
+        Public PortNo As String = ""
+        Public User As String = ""
     End Class
 End Namespace

@@ -3,20 +3,20 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class CAbbr
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AbbrNo As String = ""
-        Public Property DispAbbrNo As String = ""
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
-        Public Property Furigana As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
-        Public Property IsSendModeTypeBox As Boolean
-        Public Property Language As String = ""
-        Public Property Name As String = ""
-        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
-        Public Property SearchKey As String = ""
-        Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
-        Public Property WellUse As String = ""
+        Public AbbrNo As String = ""
+        Public DispAbbrNo As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
+        Public Furigana As String = ""
+        Public IsEntry As Boolean
+        Public IsExist As Boolean
+        Public IsSendModeTypeBox As Boolean
+        Public Language As String = ""
+        Public Name As String = ""
+        Public ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public SearchKey As String = ""
+        Public SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
+        Public WellUse As String = ""
         ''' <summary>The send mode the entry names (SendConfiguration.AddressInfo.SendMode), None when it names none.</summary>
         Public ReadOnly Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
             Get
@@ -25,7 +25,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
                 Return Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType.None
             End Get
         End Property
-        Public Property WhatIsMyTargetModel As String = ""
+        Public WhatIsMyTargetModel As String = ""
         Public Function Copy() As CAbbr
             Return CType(DeepCopy(Me), CAbbr)
         End Function
@@ -61,53 +61,53 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CBind
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As String = ""
+        Public Value As String = ""
     End Class
     <Serializable()> Partial Public Class CColorInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsAutoInfo As Boolean
-        Public Property Mode As String = ""
+        Public IsAutoInfo As Boolean
+        Public Mode As String = ""
         Public Function Copy() As CColorInfo
             Return CType(DeepCopy(Me), CColorInfo)
         End Function
     End Class
     <Serializable()> Partial Public Class CCommLine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CommLine As String = ""
-        Public Property IsAutoInfo As Boolean
-        Public Property Line As String = ""
+        Public CommLine As String = ""
+        Public IsAutoInfo As Boolean
+        Public Line As String = ""
     End Class
     <Serializable()> Partial Public Class CDateStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+        Public PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
     End Class
     <Serializable()> Partial Public Class CDimension
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property X As String = ""
-        Public Property Y As String = ""
+        Public X As String = ""
+        Public Y As String = ""
     End Class
     <Serializable()> Partial Public Class CFaxConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode()
-        Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
-        Public Property NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode()
+        Public FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxCommonMode()
+        Public IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CIfaxMode()
+        Public NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CNetworkFaxMode()
     End Class
     <Serializable()> Partial Public Class CGroupAbbr
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AbbrNoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList()
-        Public Property DispGroupAbbrNo As String = ""
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property Furigana As String = ""
-        Public Property GroupAbbrNo As String = ""
-        Public Property IsEntry As Boolean
+        Public AbbrNoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList()
+        Public DispGroupAbbrNo As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Furigana As String = ""
+        Public GroupAbbrNo As String = ""
+        Public IsEntry As Boolean
         Public Property IsExist As Boolean
-        Public Property IsWellUse As Boolean
-        Public Property Language As String = ""
-        Public Property Model As String = ""
-        Public Property Name As String = ""
-        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
-        Public Property SearchKey As String = ""
-        Public Property SendGroup As String = ""
+        Public IsWellUse As Boolean
+        Public Language As String = ""
+        Public Model As String = ""
+        Public Name As String = ""
+        Public ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public SearchKey As String = ""
+        Public SendGroup As String = ""
         Public Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
         Public Function Copy() As CGroupAbbr
             Return CType(DeepCopy(Me), CGroupAbbr)
@@ -144,54 +144,54 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CHorizontal
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As String = ""
+        Public Value As String = ""
     End Class
     <Serializable()> Partial Public Class CJobCommonConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ColorInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo()
+        Public ColorInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CColorInfo()
     End Class
     <Serializable()> Partial Public Class CNetworkFaxMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Model As String = ""
+        Public Model As String = ""
     End Class
     <Serializable()> Partial Public Class COriginalErase
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Bottom As String = ""
-        Public Property Center As String = ""
-        Public Property IsFrameErase As Boolean
-        Public Property Left As String = ""
-        Public Property Right As String = ""
-        Public Property Top As String = ""
+        Public Bottom As String = ""
+        Public Center As String = ""
+        Public IsFrameErase As Boolean
+        Public Left As String = ""
+        Public Right As String = ""
+        Public Top As String = ""
     End Class
     <Serializable()> Partial Public Class COriginalImage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property [Type] As String = ""
+        Public [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class COriginalSize
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Dimension As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension()
-        Public Property SizeCode As String = ""
+        Public Dimension As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDimension()
+        Public SizeCode As String = ""
     End Class
     <Serializable()> Partial Public Class CPageStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+        Public PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
     End Class
     <Serializable()> Partial Public Class CPositionAdjust
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal()
-        Public Property Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical()
+        Public Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CHorizontal()
+        Public Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CVertical()
     End Class
     <Serializable()> Partial Public Class CPrintConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property TextPrintInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo()
+        Public TextPrintInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CTextPrintInfo()
     End Class
     <Serializable()> Partial Public Class CProgramKey
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DispKeyNo As String = ""
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property EnableCommunicationSetting As String = ""
-        Public Property EnableScanSetting As String = ""
-        Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
+        Public DispKeyNo As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public EnableCommunicationSetting As String = ""
+        Public EnableScanSetting As String = ""
+        Public FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
         ' IsEnableCommunicationSetting is EnableCommunicationSetting ("True"/"False", empty when never set) as a Boolean.
         Public Property IsEnableCommunicationSetting As Boolean
             Get
@@ -211,14 +211,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
             End Set
         End Property
         Public Property IsEntry As Boolean
-        Public Property IsExist As Boolean
-        Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()
-        Public Property KeyNo As String = ""
-        Public Property Name As String = ""
-        Public Property PrintConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration()
-        Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
-        Public Property ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration()
-        Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
+        Public IsExist As Boolean
+        Public JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()
+        Public KeyNo As String = ""
+        Public Name As String = ""
+        Public PrintConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPrintConfiguration()
+        Public ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
+        Public ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CScanConfiguration()
+        Public SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
         ''' <summary>The send group the key names (SendConfiguration.SendGroup), Fax when it names none.</summary>
         Public ReadOnly Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendGroupType
             Get
@@ -275,47 +275,47 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CResolution
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property [Type] As String = ""
+        Public [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class CScanConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Bind As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind()
-        Public Property FileFormat As String = ""
-        Public Property OriginalErase As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase()
-        Public Property OriginalImage As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage()
-        Public Property OriginalSize As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize()
-        Public Property Resolution As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution()
-        Public Property Zoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom()
+        Public Bind As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CBind()
+        Public FileFormat As String = ""
+        Public OriginalErase As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalErase()
+        Public OriginalImage As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalImage()
+        Public OriginalSize As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.COriginalSize()
+        Public Resolution As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CResolution()
+        Public Zoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CZoom()
         Public Function Copy() As CScanConfiguration
             Return CType(DeepCopy(Me), CScanConfiguration)
         End Function
     End Class
     <Serializable()> Partial Public Class CSendConfiguration
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AddressInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo()
-        Public Property SendGroup As String = ""
+        Public AddressInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAddressInfo()
+        Public SendGroup As String = ""
     End Class
     <Serializable()> Partial Public Class CStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
+        Public PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPositionAdjust()
     End Class
     <Serializable()> Partial Public Class CTextPrintInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DateStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp()
-        Public Property PageStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp()
-        Public Property Stamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp()
+        Public DateStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CDateStamp()
+        Public PageStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CPageStamp()
+        Public Stamp As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CStamp()
     End Class
     <Serializable()> Partial Public Class CVertical
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Value As String = ""
+        Public Value As String = ""
     End Class
     <Serializable()> Partial Public Class CXYZoom
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property X As String = ""
-        Public Property Y As String = ""
+        Public X As String = ""
+        Public Y As String = ""
     End Class
     <Serializable()> Partial Public Class CZoom
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property XYZoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom()
+        Public XYZoom As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CXYZoom()
     End Class
 End Namespace

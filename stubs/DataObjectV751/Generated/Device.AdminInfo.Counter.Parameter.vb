@@ -3,9 +3,9 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Counter.Parameter
     <Serializable()> Partial Public Class CBySizeCounterInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Count As String = ""
-        Public Property PaperType As String = ""
-        Public Property SizeCode As String = ""
+        Public Count As String = ""
+        Public PaperType As String = ""
+        Public SizeCode As String = ""
     End Class
     <Serializable()> Partial Public Class CBySizeCounterInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection

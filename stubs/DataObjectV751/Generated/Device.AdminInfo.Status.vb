@@ -3,8 +3,8 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status
     <Serializable()> Partial Public Class CPrinterStatus
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property GetStatusDisplayString As String = ""
-        Public Property StatusByEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
+        Public GetStatusDisplayString As String = ""
+        Public StatusByEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
         Public Enum EDevicePrinterStatus
             [BUSY] = 0
             [BUSY_ERROR] = 1
@@ -18,8 +18,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status
     End Class
     <Serializable()> Partial Public Class CScannerStatus
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property GetStatusDisplayString As String = ""
-        Public Property StatusByEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
+        Public GetStatusDisplayString As String = ""
+        Public StatusByEnum As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
         Public Enum EDeviceScannerStatus
             [BUSY] = 0
             [BUSY_ERROR] = 1

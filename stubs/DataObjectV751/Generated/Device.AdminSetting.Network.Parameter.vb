@@ -3,7 +3,7 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter
     <Serializable()> Partial Public Class CAddressRange
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Property IsEntry As Boolean
     End Class
     <Serializable()> Partial Public Class CAddressRangeCollection
@@ -34,31 +34,31 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CAhAuthAlgorithmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AesGmac As String = ""
-        Public Property AesGmacKey As String = ""
-        Public Property AesXcbc As String = ""
-        Public Property AhAuthAlgorithm As String = ""
-        Public Property Md5 As String = ""
-        Public Property Sha1 As String = ""
-        Public Property Sha2 As String = ""
-        Public Property Sha2Key As String = ""
-        Public Property Sha2ManualKey As String = ""
+        Public AesGmac As String = ""
+        Public AesGmacKey As String = ""
+        Public AesXcbc As String = ""
+        Public AhAuthAlgorithm As String = ""
+        Public Md5 As String = ""
+        Public Sha1 As String = ""
+        Public Sha2 As String = ""
+        Public Sha2Key As String = ""
+        Public Sha2ManualKey As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthSystemSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsCram_Md5 As Boolean
-        Public Property IsDigest_Md5 As Boolean
-        Public Property IsKerberos As Boolean
-        Public Property IsLogin As Boolean
-        Public Property IsNtlm_v1 As Boolean
-        Public Property IsPlain As Boolean
+        Public IsCram_Md5 As Boolean
+        Public IsDigest_Md5 As Boolean
+        Public IsKerberos As Boolean
+        Public IsLogin As Boolean
+        Public IsNtlm_v1 As Boolean
+        Public IsPlain As Boolean
     End Class
     <Serializable()> Partial Public Class CAuthenticationUser
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DomainName As String = ""
-        Public Property IsPasswordEnable As Boolean
-        Public Property Password As String = ""
-        Public Property User As String = ""
+        Public DomainName As String = ""
+        Public IsPasswordEnable As Boolean
+        Public Password As String = ""
+        Public User As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthenticationUserCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -88,7 +88,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CDiffieHellman2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList()
+        Public DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList()
     End Class
     <Serializable()> Partial Public Class CDomainInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -118,25 +118,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CEspEncryptionAlgorithmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AesCbc As String = ""
-        Public Property AesCbcKey As String = ""
-        Public Property AesCtr As String = ""
-        Public Property AesCtrKey As String = ""
-        Public Property AesGcm As String = ""
-        Public Property AesGcm64 As String = ""
-        Public Property AesGcm64Key As String = ""
-        Public Property AesGcmKey As String = ""
-        Public Property AesGmac As String = ""
-        Public Property AesGmacKey As String = ""
-        Public Property AesNull As String = ""
-        Public Property Des3Cbc As String = ""
-        Public Property DesCbc As String = ""
+        Public AesCbc As String = ""
+        Public AesCbcKey As String = ""
+        Public AesCtr As String = ""
+        Public AesCtrKey As String = ""
+        Public AesGcm As String = ""
+        Public AesGcm64 As String = ""
+        Public AesGcm64Key As String = ""
+        Public AesGcmKey As String = ""
+        Public AesGmac As String = ""
+        Public AesGmacKey As String = ""
+        Public AesNull As String = ""
+        Public Des3Cbc As String = ""
+        Public DesCbc As String = ""
     End Class
     <Serializable()> Partial Public Class CIkeInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AuthenticationAlgorithm As String = ""
-        Public Property EncryptionAlgorithm As String = ""
-        Public Property IsEntry As Boolean
+        Public AuthenticationAlgorithm As String = ""
+        Public EncryptionAlgorithm As String = ""
+        Public IsEntry As Boolean
     End Class
     <Serializable()> Partial Public Class CIkeInfoList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -166,47 +166,47 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CIppAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AuthenticationType As String = ""
-        Public Property ExpirationDate As String = ""
-        Public Property IsEnable As Boolean
-        Public Property IsPasswordEnable As Boolean
-        Public Property IsUserAuthSyncEnable As Boolean
-        Public Property Password As String = ""
-        Public Property Realm As String = ""
-        Public Property UserAuthLogin As String = ""
-        Public Property UserName As String = ""
+        Public AuthenticationType As String = ""
+        Public ExpirationDate As String = ""
+        Public IsEnable As Boolean
+        Public IsPasswordEnable As Boolean
+        Public IsUserAuthSyncEnable As Boolean
+        Public Password As String = ""
+        Public Realm As String = ""
+        Public UserAuthLogin As String = ""
+        Public UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CIpsec
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CorrespondencePartAddress As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CCorrespondencePartAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CCorrespondencePartAddress()
-        Public Property Ike As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke()
-        Public Property Ike1 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke1()
-        Public Property Ike2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke2()
-        Public Property IpsecPolicy As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecPolicy = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecPolicy()
-        Public Property IpsecSa As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecSa = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecSa()
+        Public CorrespondencePartAddress As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CCorrespondencePartAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CCorrespondencePartAddress()
+        Public Ike As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke()
+        Public Ike1 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke1 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke1()
+        Public Ike2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIke2()
+        Public IpsecPolicy As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecPolicy = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecPolicy()
+        Public IpsecSa As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecSa = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CIpsecSa()
         Public Property IsEnable As Boolean
-        Public Property ProtocolAssign As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CProtocolAssign = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CProtocolAssign()
+        Public ProtocolAssign As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CProtocolAssign = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CProtocolAssign()
     End Class
     <Serializable()> Partial Public Class CIpsecManual
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo()
-        Public Property EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
-        Public Property ManualRcvAuthKey As String = ""
-        Public Property ManualRcvEncKey As String = ""
-        Public Property ManualSendAuthKey As String = ""
-        Public Property ManualSendEncKey As String = ""
-        Public Property SaManualRcvSaIndex As String = ""
-        Public Property SaManualSendSaIndex As String = ""
+        Public AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo()
+        Public EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
+        Public ManualRcvAuthKey As String = ""
+        Public ManualRcvEncKey As String = ""
+        Public ManualSendAuthKey As String = ""
+        Public ManualSendEncKey As String = ""
+        Public SaManualRcvSaIndex As String = ""
+        Public SaManualSendSaIndex As String = ""
     End Class
     <Serializable()> Partial Public Class CIpsecPolicyInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Action As String = ""
-        Public Property CorrespondencePartAddressNo As String = ""
-        Public Property Index As String = ""
-        Public Property IpsecSaNo As String = ""
-        Public Property IsEntry As Boolean
-        Public Property Name As String = ""
-        Public Property ProtocolAssignNo As String = ""
+        Public Action As String = ""
+        Public CorrespondencePartAddressNo As String = ""
+        Public Index As String = ""
+        Public IpsecSaNo As String = ""
+        Public IsEntry As Boolean
+        Public Name As String = ""
+        Public ProtocolAssignNo As String = ""
         Public Function Copy() As CIpsecPolicyInfo
             Return CType(DeepCopy(Me), CIpsecPolicyInfo)
         End Function
@@ -239,31 +239,31 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CIpsecSaInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AhAuthAlgorithm As String = ""
-        Public Property AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo()
-        Public Property AhAuthenticationAlg As String = ""
-        Public Property CapsuleMode As String = ""
-        Public Property DiffieHellman1 As String = ""
-        Public Property DiffieHellman2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDiffieHellman2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDiffieHellman2()
-        Public Property EncryptionAlg As String = ""
-        Public Property Esn As String = ""
-        Public Property EspAuthAlgorithm As String = ""
-        Public Property EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
-        Public Property EspAuthenticationAlg As String = ""
-        Public Property EspEncryptionAlgorithm As String = ""
-        Public Property EspEncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CEspEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CEspEncryptionAlgorithmInfo()
-        Public Property Index As String = ""
-        Public Property IpsecManual As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecManual = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecManual()
-        Public Property IsEntry As Boolean
-        Public Property KeyExchange As String = ""
-        Public Property KeyExchangeAuth As String = ""
-        Public Property KeyExchangeAuthPeer As String = ""
-        Public Property Name As String = ""
-        Public Property PerfectForwardSecrecy As String = ""
-        Public Property ReplayDetection As String = ""
-        Public Property ScrapTime As String = ""
-        Public Property SecurityProtocol As String = ""
-        Public Property TunnelEndPoint As String = ""
+        Public AhAuthAlgorithm As String = ""
+        Public AhAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAhAuthAlgorithmInfo()
+        Public AhAuthenticationAlg As String = ""
+        Public CapsuleMode As String = ""
+        Public DiffieHellman1 As String = ""
+        Public DiffieHellman2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDiffieHellman2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDiffieHellman2()
+        Public EncryptionAlg As String = ""
+        Public Esn As String = ""
+        Public EspAuthAlgorithm As String = ""
+        Public EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
+        Public EspAuthenticationAlg As String = ""
+        Public EspEncryptionAlgorithm As String = ""
+        Public EspEncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CEspEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CEspEncryptionAlgorithmInfo()
+        Public Index As String = ""
+        Public IpsecManual As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecManual = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecManual()
+        Public IsEntry As Boolean
+        Public KeyExchange As String = ""
+        Public KeyExchangeAuth As String = ""
+        Public KeyExchangeAuthPeer As String = ""
+        Public Name As String = ""
+        Public PerfectForwardSecrecy As String = ""
+        Public ReplayDetection As String = ""
+        Public ScrapTime As String = ""
+        Public SecurityProtocol As String = ""
+        Public TunnelEndPoint As String = ""
         Public Function Copy() As CIpsecSaInfo
             Return CType(DeepCopy(Me), CIpsecSaInfo)
         End Function
@@ -299,8 +299,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CLdapServer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AuthenticationMethod As String = ""
-        Public Property AuthenticationUserList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection()
+        Public AuthenticationMethod As String = ""
+        Public AuthenticationUserList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CAuthenticationUserCollection()
     End Class
     <Serializable()> Partial Public Class CLdapServerCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -330,53 +330,53 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsPasswordEnable As Boolean
-        Public Property Password As String = ""
-        Public Property PasswordEnable As String = ""
-        Public Property User As String = ""
+        Public Index As String = ""
+        Public IsEntry As Boolean
+        Public IsPasswordEnable As Boolean
+        Public Password As String = ""
+        Public PasswordEnable As String = ""
+        Public User As String = ""
         Public Function Copy() As CMailReceiveSmtpAuthSetting
             Return CType(DeepCopy(Me), CMailReceiveSmtpAuthSetting)
         End Function
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpDomain
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDomainInfoList()
-        Public Property IsEnable As Boolean
+        Public DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CDomainInfoList()
+        Public IsEnable As Boolean
         Public Function Copy() As CMailReceiveSmtpDomain
             Return CType(DeepCopy(Me), CMailReceiveSmtpDomain)
         End Function
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpDomainInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Domain As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
+        Public Domain As String = ""
+        Public Index As String = ""
+        Public IsEntry As Boolean
         Public Function Copy() As CMailReceiveSmtpDomainInfo
             Return CType(DeepCopy(Me), CMailReceiveSmtpDomainInfo)
         End Function
     End Class
     <Serializable()> Partial Public Class CMailSendAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property OauthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting()
-        Public Property PopBeforeSmtpSetting As String = ""
-        Public Property SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting()
-        Public Property [Type] As String = ""
+        Public OauthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.COauthSetting()
+        Public PopBeforeSmtpSetting As String = ""
+        Public SmtpAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmtpAuthSetting()
+        Public [Type] As String = ""
     End Class
     <Serializable()> Partial Public Class CPfsInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Index As String = ""
-        Public Property IpAddress As String = ""
-        Public Property IpAddressRange As String = ""
-        Public Property IpsecAddrType As String = ""
-        Public Property IsEntry As Boolean
-        Public Property IsPreSharedKeyEnable As Boolean
-        Public Property KeyId As String = ""
-        Public Property Name As String = ""
-        Public Property PreSharedKey As String = ""
-        Public Property PreSharedKeyHex As String = ""
-        Public Property PreSharedKeyString As String = ""
+        Public Index As String = ""
+        Public IpAddress As String = ""
+        Public IpAddressRange As String = ""
+        Public IpsecAddrType As String = ""
+        Public IsEntry As Boolean
+        Public IsPreSharedKeyEnable As Boolean
+        Public KeyId As String = ""
+        Public Name As String = ""
+        Public PreSharedKey As String = ""
+        Public PreSharedKeyHex As String = ""
+        Public PreSharedKeyString As String = ""
         Public Function Copy() As CPfsInfo
             Return CType(DeepCopy(Me), CPfsInfo)
         End Function
@@ -412,8 +412,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CPrintLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Address As String = ""
-        Public Property Index As String = ""
+        Public Address As String = ""
+        Public Index As String = ""
         Public Function Copy() As CPrintLimit
             Return CType(DeepCopy(Me), CPrintLimit)
         End Function
@@ -449,15 +449,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CProtocolAssignInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DstPortFrom As String = ""
-        Public Property DstPortTo As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property Name As String = ""
-        Public Property PortAssign As String = ""
-        Public Property ProtocolDiscrimination As String = ""
-        Public Property SrcPortFrom As String = ""
-        Public Property SrcPortTo As String = ""
+        Public DstPortFrom As String = ""
+        Public DstPortTo As String = ""
+        Public Index As String = ""
+        Public IsEntry As Boolean
+        Public Name As String = ""
+        Public PortAssign As String = ""
+        Public ProtocolDiscrimination As String = ""
+        Public SrcPortFrom As String = ""
+        Public SrcPortTo As String = ""
         Public Function Copy() As CProtocolAssignInfo
             Return CType(DeepCopy(Me), CProtocolAssignInfo)
         End Function
@@ -519,10 +519,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Paramete
     End Class
     <Serializable()> Partial Public Class CVerificationStrength
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsCN As Boolean
-        Public Property IsChain As Boolean
-        Public Property IsExpirationDate As Boolean
-        Public Property IsKeyDirections As Boolean
-        Public Property IsLapseConfirmation As Boolean
+        Public IsCN As Boolean
+        Public IsChain As Boolean
+        Public IsExpirationDate As Boolean
+        Public IsKeyDirections As Boolean
+        Public IsLapseConfirmation As Boolean
     End Class
 End Namespace

@@ -3,12 +3,12 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
     <Serializable()> Partial Public Class CCorrespondencePartAddress
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PfsInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CPfsInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CPfsInfoList()
+        Public PfsInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CPfsInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CPfsInfoList()
     End Class
     <Serializable()> Partial Public Class CDiffieHellman
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DiffieHellmanGroup As String = ""
-        Public Property DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList()
+        Public DiffieHellmanGroup As String = ""
+        Public DiffieHellmanList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellmanList()
     End Class
     <Serializable()> Partial Public Class CDiffieHellmanList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -38,132 +38,132 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CDomainFilter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AdmissionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain()
-        Public Property RejectionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain()
+        Public AdmissionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain()
+        Public RejectionDomain As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain()
     End Class
     <Serializable()> Partial Public Class CEncryptionAlgorithmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AesCbc As String = ""
-        Public Property AesCbcKey As String = ""
-        Public Property AesManualKey As String = ""
-        Public Property Des3Cbc As String = ""
-        Public Property DesCbc As String = ""
-        Public Property EspEncryptionAlgorithm As String = ""
-        Public Property IsAesCbc As Boolean
-        Public Property IsDes3Cbc As Boolean
-        Public Property IsDesCbc As Boolean
+        Public AesCbc As String = ""
+        Public AesCbcKey As String = ""
+        Public AesManualKey As String = ""
+        Public Des3Cbc As String = ""
+        Public DesCbc As String = ""
+        Public EspEncryptionAlgorithm As String = ""
+        Public IsAesCbc As Boolean
+        Public IsDes3Cbc As Boolean
+        Public IsDesCbc As Boolean
     End Class
     <Serializable()> Partial Public Class CEspAuthAlgorithmInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EspAuthAlgorithmXcbc As String = ""
-        Public Property IsAesXcbc As Boolean
-        Public Property IsMd5 As Boolean
-        Public Property IsSha1 As Boolean
-        Public Property IsSha2 As Boolean
-        Public Property Md5 As String = ""
-        Public Property Sha1 As String = ""
-        Public Property Sha2 As String = ""
-        Public Property Sha2Key As String = ""
+        Public EspAuthAlgorithmXcbc As String = ""
+        Public IsAesXcbc As Boolean
+        Public IsMd5 As Boolean
+        Public IsSha1 As Boolean
+        Public IsSha2 As Boolean
+        Public Md5 As String = ""
+        Public Sha1 As String = ""
+        Public Sha2 As String = ""
+        Public Sha2Key As String = ""
     End Class
     <Serializable()> Partial Public Class CIPFiltering
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Admission As String = ""
-        Public Property IPv6Admission As String = ""
-        Public Property IPv6Rejection As String = ""
-        Public Property IsIPAddressFilteringEnable As Boolean
-        Public Property IsPacketFilteringEnable As Boolean
-        Public Property PacketFiltering As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering()
-        Public Property Rejection As String = ""
+        Public Admission As String = ""
+        Public IPv6Admission As String = ""
+        Public IPv6Rejection As String = ""
+        Public IsIPAddressFilteringEnable As Boolean
+        Public IsPacketFilteringEnable As Boolean
+        Public PacketFiltering As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CPacketFiltering()
+        Public Rejection As String = ""
     End Class
     <Serializable()> Partial Public Class CIke
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IkeInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIkeInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIkeInfoList()
+        Public IkeInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIkeInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIkeInfoList()
     End Class
     <Serializable()> Partial Public Class CIke1
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DiffieHellmanGroup As String = ""
-        Public Property EffectiveTime As String = ""
-        Public Property EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
-        Public Property EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
-        Public Property IsEntry As Boolean
-        Public Property NegotiationMode As String = ""
+        Public DiffieHellmanGroup As String = ""
+        Public EffectiveTime As String = ""
+        Public EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
+        Public EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
+        Public IsEntry As Boolean
+        Public NegotiationMode As String = ""
         Public Function Copy() As CIke1
             Return CType(DeepCopy(Me), CIke1)
         End Function
     End Class
     <Serializable()> Partial Public Class CIke2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DiffieHellman As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellman = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellman()
-        Public Property EffectiveTime As String = ""
-        Public Property EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
-        Public Property EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
-        Public Property IsEntry As Boolean
+        Public DiffieHellman As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellman = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDiffieHellman()
+        Public EffectiveTime As String = ""
+        Public EncryptionAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEncryptionAlgorithmInfo()
+        Public EspAuthAlgorithmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CEspAuthAlgorithmInfo()
+        Public IsEntry As Boolean
         Public Function Copy() As CIke2
             Return CType(DeepCopy(Me), CIke2)
         End Function
     End Class
     <Serializable()> Partial Public Class CIpsecPolicy
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Cookie As String = ""
-        Public Property DeadPeerDetection As String = ""
-        Public Property DefaultAction As String = ""
-        Public Property IpsecPolicyList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecPolicyList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecPolicyList()
-        Public Property IpsecSettingPassedIcmp As String = ""
-        Public Property IpsecSettingPassedIcmpV6 As String = ""
+        Public Cookie As String = ""
+        Public DeadPeerDetection As String = ""
+        Public DefaultAction As String = ""
+        Public IpsecPolicyList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecPolicyList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecPolicyList()
+        Public IpsecSettingPassedIcmp As String = ""
+        Public IpsecSettingPassedIcmpV6 As String = ""
     End Class
     <Serializable()> Partial Public Class CIpsecSa
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IpsecSaInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList()
+        Public IpsecSaInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList()
     End Class
     <Serializable()> Partial Public Class CLdap
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DefaultServer As String = ""
-        Public Property IsEnable As Boolean
-        Public Property ServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection()
+        Public DefaultServer As String = ""
+        Public IsEnable As Boolean
+        Public ServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServerCollection()
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DomainFilter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDomainFilter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDomainFilter()
-        Public Property MailReceiveSmtpAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication()
+        Public DomainFilter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDomainFilter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CDomainFilter()
+        Public MailReceiveSmtpAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CMailReceiveSmtpAuthentication()
         Public Function Copy() As CMailReceiveSmtp
             Return CType(DeepCopy(Me), CMailReceiveSmtp)
         End Function
     End Class
     <Serializable()> Partial Public Class CMailReceiveSmtpAuthentication
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property SmtpAuthSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CSmtpAuthSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CSmtpAuthSettingList()
+        Public SmtpAuthSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CSmtpAuthSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CSmtpAuthSettingList()
     End Class
     <Serializable()> Partial Public Class CMailSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication()
-        Public Property BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision()
-        Public Property EnableEncryption As Boolean
-        Public Property EncryptionSetting As String = ""
-        Public Property From As String = ""
-        Public Property IsEnable As Boolean
-        Public Property IsScanSending As Boolean
-        Public Property IsStatusNotify As Boolean
-        Public Property IsTotalCounterNotify As Boolean
-        Public Property PortNo As String = ""
-        Public Property SMTPServerLoadReductionSetting As String = ""
-        Public Property ServerAddress As String = ""
-        Public Property ServerLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CServerLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CServerLimit()
-        Public Property SslTslPortNo As String = ""
-        Public Property TimeOut As String = ""
-        Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+        Public Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CAuthentication()
+        Public BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CBinaryDivision()
+        Public EnableEncryption As Boolean
+        Public EncryptionSetting As String = ""
+        Public From As String = ""
+        Public IsEnable As Boolean
+        Public IsScanSending As Boolean
+        Public IsStatusNotify As Boolean
+        Public IsTotalCounterNotify As Boolean
+        Public PortNo As String = ""
+        Public SMTPServerLoadReductionSetting As String = ""
+        Public ServerAddress As String = ""
+        Public ServerLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CServerLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CServerLimit()
+        Public SslTslPortNo As String = ""
+        Public TimeOut As String = ""
+        Public VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CVerificationStrength()
     End Class
     <Serializable()> Partial Public Class CPrintFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Enable As String = ""
-        Public Property IsEnable As Boolean
-        Public Property SmbPrinterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList()
+        Public Enable As String = ""
+        Public IsEnable As Boolean
+        Public SmbPrinterList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CSmbPrinterList()
         Public Function Copy() As CPrintFunction
             Return CType(DeepCopy(Me), CPrintFunction)
         End Function
     End Class
     <Serializable()> Partial Public Class CProtocolAssign
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ProtocolAssignList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList()
+        Public ProtocolAssignList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CProtocolAssignList()
     End Class
     <Serializable()> Partial Public Class CSmbPrinter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -196,15 +196,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
     End Class
     <Serializable()> Partial Public Class CTcpipGeneral
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Dns As String = ""
-        Public Property Ipsec As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsec = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsec()
+        Public Dns As String = ""
+        Public Ipsec As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsec = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CIpsec()
         Public Function Copy() As CTcpipGeneral
             Return CType(DeepCopy(Me), CTcpipGeneral)
         End Function
     End Class
     <Serializable()> Partial Public Class CWindowsNetwork
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PrintFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction()
-        Public Property SmbServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting()
+        Public PrintFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.CPrintFunction()
+        Public SmbServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSmbServerSetting()
     End Class
 End Namespace

@@ -3,10 +3,10 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter
     <Serializable()> Partial Public Class CContentSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Content As String = ""
-        Public Property ContentNo As String = ""
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsEntry As Boolean
+        Public Content As String = ""
+        Public ContentNo As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public IsEntry As Boolean
         Public Property IsExist As Boolean
     End Class
     <Serializable()> Partial Public Class CContentSettingCollection
@@ -37,19 +37,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CEnableCardType
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CardType As String = ""
-        Public Property EnableAndroid As Boolean
-        Public Property EnableFcfCampus As Boolean
-        Public Property EnableFcfGeneral As Boolean
-        Public Property EnableFelica As Boolean
-        Public Property EnableFelicaPrivate As Boolean
-        Public Property EnableHid As Boolean
-        Public Property EnableHidiClass As Boolean
-        Public Property EnableLegicPid As Boolean
-        Public Property EnableMifare As Boolean
-        Public Property EnableMifarePid As Boolean
-        Public Property EnableMultiple As Boolean
-        Public Property EnableSsfc As Boolean
+        Public CardType As String = ""
+        Public EnableAndroid As Boolean
+        Public EnableFcfCampus As Boolean
+        Public EnableFcfGeneral As Boolean
+        Public EnableFelica As Boolean
+        Public EnableFelicaPrivate As Boolean
+        Public EnableHid As Boolean
+        Public EnableHidiClass As Boolean
+        Public EnableLegicPid As Boolean
+        Public EnableMifare As Boolean
+        Public EnableMifarePid As Boolean
+        Public EnableMultiple As Boolean
+        Public EnableSsfc As Boolean
     End Class
     <Serializable()> Partial Public Class CEnableCardTypeList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -79,21 +79,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CFaxSender
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Default2 As String = ""
-        Public Property Default3 As String = ""
-        Public Property Default4 As String = ""
-        Public Property DefaultVal As String = ""
-        Public Property FaxSenderInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList()
+        Public Default2 As String = ""
+        Public Default3 As String = ""
+        Public Default4 As String = ""
+        Public DefaultVal As String = ""
+        Public FaxSenderInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfoList()
         Public Function Copy() As CFaxSender
             Return CType(DeepCopy(Me), CFaxSender)
         End Function
     End Class
     <Serializable()> Partial Public Class CFaxSenderInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsEntry As Boolean
-        Public Property Name As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
+        Public IsEntry As Boolean
+        Public Name As String = ""
         Public Function Copy() As CFaxSenderInfo
             Return CType(DeepCopy(Me), CFaxSenderInfo)
         End Function
@@ -126,37 +126,37 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CForwarding
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Condition As String = ""
-        Public Property Kind As String = ""
-        Public Property TargetNo As String = ""
+        Public Condition As String = ""
+        Public Kind As String = ""
+        Public TargetNo As String = ""
     End Class
     <Serializable()> Partial Public Class CGroupAffiliationApp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AppGroupIndex As String
-        Public Property AppId As String = ""
+        Public AppGroupIndex As String
+        Public AppId As String = ""
     End Class
     <Serializable()> Partial Public Class CLearningTimer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
         Public Function Copy() As CLearningTimer
             Return CType(DeepCopy(Me), CLearningTimer)
         End Function
     End Class
     <Serializable()> Partial Public Class CLine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CordingAbility As String = ""
-        Public Property ECM As String = ""
-        Public Property Entry As String = ""
-        Public Property Index As String = ""
-        Public Property IsECM As Boolean
-        Public Property IsEntry As Boolean
-        Public Property IsV8V34Protocol As Boolean
-        Public Property IsV8V34ProtocolTx As Boolean
-        Public Property V17RxMaxSpeed As String = ""
-        Public Property V17TxMaxSpeed As String = ""
-        Public Property V8V34Protocol As String = ""
-        Public Property V8V34ProtocolTx As String = ""
+        Public CordingAbility As String = ""
+        Public ECM As String = ""
+        Public Entry As String = ""
+        Public Index As String = ""
+        Public IsECM As Boolean
+        Public IsEntry As Boolean
+        Public IsV8V34Protocol As Boolean
+        Public IsV8V34ProtocolTx As Boolean
+        Public V17RxMaxSpeed As String = ""
+        Public V17TxMaxSpeed As String = ""
+        Public V8V34Protocol As String = ""
+        Public V8V34ProtocolTx As String = ""
         Public Function Copy() As CLine
             Return CType(DeepCopy(Me), CLine)
         End Function
@@ -189,15 +189,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CLunchTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As Boolean
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
+        Public IsEnable As Boolean
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
     End Class
     <Serializable()> Partial Public Class CMultiLinesLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Line2Setting As String = ""
-        Public Property Line3Setting As String = ""
-        Public Property Line4Setting As String = ""
+        Public Line2Setting As String = ""
+        Public Line3Setting As String = ""
+        Public Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class COffTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTimeAccessValue
@@ -207,18 +207,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class COpenapiAppGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property GroupName As String = ""
-        Public Property Index As String = ""
+        Public GroupName As String = ""
+        Public Index As String = ""
     End Class
     <Serializable()> Partial Public Class COuterTelephone
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CallTime As String = ""
-        Public Property IsSound As Boolean
+        Public CallTime As String = ""
+        Public IsSound As Boolean
     End Class
     <Serializable()> Partial Public Class CPrefixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property Prefix As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Prefix As String = ""
     End Class
     <Serializable()> Partial Public Class CPrefixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -248,8 +248,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CReferLicenceGroup
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ReferGroupName As String = ""
-        Public Property ReferGroupNo As String = ""
+        Public ReferGroupName As String = ""
+        Public ReferGroupNo As String = ""
     End Class
     <Serializable()> Partial Public Class CReferLicenceGroupList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -279,7 +279,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CSearchablePdfLanguage
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Language As String = ""
+        Public Language As String = ""
     End Class
     <Serializable()> Partial Public Class CSearchablePdfLanguageCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -309,13 +309,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CSoftKeySetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection()
+        Public SoftkeyList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSoftkeyCollection()
     End Class
     <Serializable()> Partial Public Class CSoftkey
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ApplicationId As String = ""
-        Public Property Index As String = ""
-        Public Property Key As String = ""
+        Public ApplicationId As String = ""
+        Public Index As String = ""
+        Public Key As String = ""
     End Class
     <Serializable()> Partial Public Class CSoftkeyCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -345,12 +345,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CSubjectSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property Entry As String = ""
-        Public Property IsEntry As Boolean
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Entry As String = ""
+        Public IsEntry As Boolean
         Public Property IsExist As Boolean
-        Public Property SubjectNo As String = ""
-        Public Property SubjectTitle As String = ""
+        Public SubjectNo As String = ""
+        Public SubjectTitle As String = ""
     End Class
     <Serializable()> Partial Public Class CSubjectSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -380,8 +380,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CSuffixSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property Suffix As String = ""
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public Suffix As String = ""
     End Class
     <Serializable()> Partial Public Class CSuffixSettingCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -411,37 +411,37 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parame
     End Class
     <Serializable()> Partial Public Class CTsiSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AbbrNo As String = ""
-        Public Property BoxNo As String = ""
-        Public Property IsDestinationAbbr As Boolean
-        Public Property IsDestinationBox As Boolean
+        Public AbbrNo As String = ""
+        Public BoxNo As String = ""
+        Public IsDestinationAbbr As Boolean
+        Public IsDestinationBox As Boolean
     End Class
     <Serializable()> Partial Public Class CVoIPSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DTS As String = ""
-        Public Property ErrorPageReDial As String = ""
-        Public Property IsDTS As Boolean
-        Public Property IsDTSFunctionAdminDips As Boolean
-        Public Property IsECMFunctionAdminDips As Boolean
-        Public Property IsLine1 As Boolean
-        Public Property IsLine2 As Boolean
-        Public Property IsLine3 As Boolean
-        Public Property IsLine4 As Boolean
-        Public Property Line1 As String = ""
-        Public Property Line2 As String = ""
-        Public Property Line3 As String = ""
-        Public Property Line4 As String = ""
-        Public Property LineList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CLineList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CLineList()
+        Public DTS As String = ""
+        Public ErrorPageReDial As String = ""
+        Public IsDTS As Boolean
+        Public IsDTSFunctionAdminDips As Boolean
+        Public IsECMFunctionAdminDips As Boolean
+        Public IsLine1 As Boolean
+        Public IsLine2 As Boolean
+        Public IsLine3 As Boolean
+        Public IsLine4 As Boolean
+        Public Line1 As String = ""
+        Public Line2 As String = ""
+        Public Line3 As String = ""
+        Public Line4 As String = ""
+        Public LineList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CLineList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CLineList()
         Public Function Copy() As CVoIPSetting
             Return CType(DeepCopy(Me), CVoIPSetting)
         End Function
     End Class
     <Serializable()> Partial Public Class CWeeklyTimerSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEditFlag As Boolean
-        Public Property IsEnable As Boolean
-        Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
-        Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
+        Public IsEditFlag As Boolean
+        Public IsEnable As Boolean
+        Public OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COffTime()
+        Public OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.COnTime()
         Public Function Copy() As CWeeklyTimerSetting
             Return CType(DeepCopy(Me), CWeeklyTimerSetting)
         End Function

@@ -3,56 +3,56 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     <Serializable()> Partial Public Class CAuthDeviceSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BiometricAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CBiometricAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CBiometricAuthSetting()
-        Public Property CardAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CCardAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CCardAuthSetting()
-        Public Property DeviceAuthMethod As String = ""
-        Public Property IsBiometric As Boolean
-        Public Property IsCard As Boolean
-        Public Property IsCardAuth As Boolean
-        Public Property PrinterJobStoreMode As String = ""
+        Public BiometricAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CBiometricAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CBiometricAuthSetting()
+        Public CardAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CCardAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CCardAuthSetting()
+        Public DeviceAuthMethod As String = ""
+        Public IsBiometric As Boolean
+        Public IsCard As Boolean
+        Public IsCardAuth As Boolean
+        Public PrinterJobStoreMode As String = ""
         Public Function Copy() As CAuthDeviceSetting
             Return CType(DeepCopy(Me), CAuthDeviceSetting)
         End Function
     End Class
     <Serializable()> Partial Public Class CBiometricAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BioActionSetting As String = ""
-        Public Property BiometricAuthDeviceType As String = ""
-        Public Property PinCodeDigit As String = ""
+        Public BioActionSetting As String = ""
+        Public BiometricAuthDeviceType As String = ""
+        Public PinCodeDigit As String = ""
     End Class
     <Serializable()> Partial Public Class CBoxSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property UsbList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CUsbList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CUsbList()
+        Public UsbList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CUsbList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CUsbList()
     End Class
     <Serializable()> Partial Public Class CCardAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CardActionSetting As String = ""
-        Public Property CardType As String = ""
-        Public Property CardType2 As String = ""
-        Public Property EnableCardTypeList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList()
-        Public Property IsMultiCardTypeSelectEnable As Boolean
-        Public Property PinCodeDigit As String = ""
+        Public CardActionSetting As String = ""
+        Public CardType As String = ""
+        Public CardType2 As String = ""
+        Public EnableCardTypeList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CEnableCardTypeList()
+        Public IsMultiCardTypeSelectEnable As Boolean
+        Public PinCodeDigit As String = ""
     End Class
     <Serializable()> Partial Public Class CDateTimeSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ComDateTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTime()
+        Public ComDateTime As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CCommonTime()
     End Class
     <Serializable()> Partial Public Class CEmail
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ContentNo As String = ""
-        Public Property SubjectNo As String = ""
+        Public ContentNo As String = ""
+        Public SubjectNo As String = ""
     End Class
     <Serializable()> Partial Public Class CFileListStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property RegistFileStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection()
+        Public RegistFileStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRegistFileStampCollection()
     End Class
     <Serializable()> Partial Public Class CHeaderFooterInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property HeaderFooterStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection()
+        Public HeaderFooterStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CHeaderFooterStampCollection()
     End Class
     <Serializable()> Partial Public Class CHeaderFooterStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Enable As String = ""
+        Public Enable As String = ""
     End Class
     <Serializable()> Partial Public Class CHeaderFooterStampCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -82,49 +82,49 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     End Class
     <Serializable()> Partial Public Class CLineSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Line2Setting As String = ""
-        Public Property Line3Setting As String = ""
-        Public Property Line4Setting As String = ""
+        Public Line2Setting As String = ""
+        Public Line3Setting As String = ""
+        Public Line4Setting As String = ""
     End Class
     <Serializable()> Partial Public Class CMultiLinesSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter()
-        Public Property LineSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CLineSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CLineSetting()
-        Public Property MultiLinesFaxID As String = ""
+        Public CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter()
+        Public LineSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CLineSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CLineSetting()
+        Public MultiLinesFaxID As String = ""
     End Class
     <Serializable()> Partial Public Class COperationLevel
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property FromAddressLock2 As String = ""
+        Public FromAddressLock2 As String = ""
     End Class
     <Serializable()> Partial Public Class CPermanentFax
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter()
-        Public Property EnableSenderInfoApportion As Boolean
-        Public Property FaxID As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFaxID = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFaxID()
-        Public Property FaxSendCircuitSetting As String = ""
-        Public Property FaxSender As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSender = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSender()
-        Public Property Forwarding As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CForwarding = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CForwarding()
-        Public Property FunctionInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFunctionInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFunctionInfo()
-        Public Property Information As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CInformation = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CInformation()
-        Public Property MultiLinesSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CMultiLinesSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CMultiLinesSetting()
-        Public Property SendReceiveMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendReceiveMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendReceiveMode()
+        Public CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CCircuitParameter()
+        Public EnableSenderInfoApportion As Boolean
+        Public FaxID As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFaxID = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFaxID()
+        Public FaxSendCircuitSetting As String = ""
+        Public FaxSender As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSender = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CFaxSender()
+        Public Forwarding As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CForwarding = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CForwarding()
+        Public FunctionInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFunctionInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CFunctionInfo()
+        Public Information As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CInformation = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CInformation()
+        Public MultiLinesSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CMultiLinesSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CMultiLinesSetting()
+        Public SendReceiveMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendReceiveMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.CSendReceiveMode()
     End Class
     <Serializable()> Partial Public Class CRealTwainDefault
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property PanelLockTimeOut As String = ""
+        Public PanelLockTimeOut As String = ""
     End Class
     <Serializable()> Partial Public Class CReferLicenceSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ReferLicenceGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
+        Public ReferLicenceGroupList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
         Public Function Copy() As CReferLicenceSetting
             Return CType(DeepCopy(Me), CReferLicenceSetting)
         End Function
     End Class
     <Serializable()> Partial Public Class CRegistFileStamp
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property DownloadFileID As String = ""
-        Public Property Entry As String = ""
-        Public Property Name As String = ""
+        Public DownloadFileID As String = ""
+        Public Entry As String = ""
+        Public Name As String = ""
     End Class
     <Serializable()> Partial Public Class CRegistFileStampCollection
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -154,66 +154,66 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     End Class
     <Serializable()> Partial Public Class CScan
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ADFSkewSetting As String = ""
-        Public Property CompactPDFOperationSetting As String = ""
-        Public Property CompactPdfQuality As String = ""
-        Public Property CompressJpeg As String = ""
-        Public Property CompressMono As String = ""
-        Public Property ContentSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection()
-        Public Property PrefixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection()
-        Public Property PrefixSuffixDefaultNo As String = ""
-        Public Property ScanDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanDefault()
-        Public Property ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanFunction()
-        Public Property ScanToUsb As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanToUsb = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanToUsb()
-        Public Property SubjectSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection()
-        Public Property SuffixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection()
+        Public ADFSkewSetting As String = ""
+        Public CompactPDFOperationSetting As String = ""
+        Public CompactPdfQuality As String = ""
+        Public CompressJpeg As String = ""
+        Public CompressMono As String = ""
+        Public ContentSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection()
+        Public PrefixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection()
+        Public PrefixSuffixDefaultNo As String = ""
+        Public ScanDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanDefault()
+        Public ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanFunction()
+        Public ScanToUsb As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanToUsb = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CScanToUsb()
+        Public SubjectSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection()
+        Public SuffixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection()
         Public Function Copy() As CScan
             Return CType(DeepCopy(Me), CScan)
         End Function
     End Class
     <Serializable()> Partial Public Class CScanDefault
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property SendDetailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CSendDetailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CSendDetailMode()
+        Public SendDetailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CSendDetailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CSendDetailMode()
     End Class
     <Serializable()> Partial Public Class CScanFunction
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property RealTwainDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRealTwainDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRealTwainDefault()
+        Public RealTwainDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRealTwainDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CRealTwainDefault()
     End Class
     <Serializable()> Partial Public Class CScanToUsb
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsEnable As Boolean
+        Public IsEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CSecurity
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsFipsModeEnable As Boolean
+        Public IsFipsModeEnable As Boolean
         Public Property IsPasswordAgreement As Boolean
-        Public Property IsPkiMode As Boolean
+        Public IsPkiMode As Boolean
         Public Property IsSerurityLevelHigh As Boolean
-        Public Property MinPasswordLength As String = ""
-        Public Property PasswordAgreement As String = ""
-        Public Property SecurityLevel As String = ""
+        Public MinPasswordLength As String = ""
+        Public PasswordAgreement As String = ""
+        Public SecurityLevel As String = ""
     End Class
     <Serializable()> Partial Public Class CSendDetailMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Email As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CEmail = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CEmail()
+        Public Email As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CEmail = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CEmail()
     End Class
     <Serializable()> Partial Public Class CTsi
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AbbrNo As String = ""
-        Public Property BoxNo As String = ""
-        Public Property Destination As String = ""
-        Public Property Enable As String = ""
-        Public Property GroupAbbrNo As String = ""
-        Public Property IsDestinationAbbr As Boolean
-        Public Property IsDestinationBox As Boolean
-        Public Property TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiConfiguration2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiConfiguration2()
-        Public Property TsiInfo As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList()
+        Public AbbrNo As String = ""
+        Public BoxNo As String = ""
+        Public Destination As String = ""
+        Public Enable As String = ""
+        Public GroupAbbrNo As String = ""
+        Public IsDestinationAbbr As Boolean
+        Public IsDestinationBox As Boolean
+        Public TsiConfiguration2 As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiConfiguration2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiConfiguration2()
+        Public TsiInfo As String = ""
+        Public TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList()
     End Class
     <Serializable()> Partial Public Class CTsiConfiguration2
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Enable As String = ""
-        Public Property TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList()
+        Public Enable As String = ""
+        Public TsiList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent.CTsiList()
     End Class
     <Serializable()> Partial Public Class CTsiList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
@@ -243,6 +243,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Permanent
     End Class
     <Serializable()> Partial Public Class CWeeklyTimer
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property LearningSetting As String = ""
+        Public LearningSetting As String = ""
     End Class
 End Namespace

@@ -3,27 +3,27 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box
     <Serializable()> Partial Public Class CBoxAttribute
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Attribute As String = ""
+        Public Attribute As String = ""
     End Class
     <Serializable()> Partial Public Class CBoxInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BoxID As String = ""
-        Public Property ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CComInf()
-        Public Property CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CCreateInf()
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsGenFormatAutoCnv As Boolean
-        Public Property IsSmbEncryption As Boolean
-        Public Property ServerName As String = ""
-        Public Property TrackID As String = ""
+        Public BoxID As String = ""
+        Public ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CComInf()
+        Public CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CCreateInf()
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public IsGenFormatAutoCnv As Boolean
+        Public IsSmbEncryption As Boolean
+        Public ServerName As String = ""
+        Public TrackID As String = ""
     End Class
     <Serializable()> Partial Public Class CComInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxAttribute()
-        Public Property BoxName As String = ""
+        Public BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxAttribute()
+        Public BoxName As String = ""
     End Class
     <Serializable()> Partial Public Class CCreateInf
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property UserName As String = ""
+        Public UserName As String = ""
     End Class
     <Serializable()> Partial Public Class CUserBoxList
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection

@@ -3,15 +3,15 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
     <Serializable()> Partial Public Class CCommonTime
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property Day As String = ""
-        Public Property Month As String = ""
-        Public Property Year As String = ""
+        Public Day As String = ""
+        Public Month As String = ""
+        Public Year As String = ""
     End Class
     ' A time of day (hour and minute); the timer settings' on and off times are of this kind.
     <Serializable()> Partial Public Class CCommonTimeAccessValue
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property HourValue As String = ""
-        Public Property MinuteValue As String = ""
+        Public HourValue As String = ""
+        Public MinuteValue As String = ""
     End Class
     <Serializable()> Partial Public Class CEnumDefine
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject

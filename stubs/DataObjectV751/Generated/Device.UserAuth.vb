@@ -3,31 +3,31 @@
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
     <Serializable()> Partial Public Class CActiveDirectoryTicket
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property ReusableTimeV2 As String = ""
+        Public ReusableTimeV2 As String = ""
     End Class
     <Serializable()> Partial Public Class CAuthAndPrintSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IsAuthAndPrintEnable As Boolean
+        Public IsAuthAndPrintEnable As Boolean
     End Class
     <Serializable()> Partial Public Class CAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AuthAndPrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthAndPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthAndPrintSetting()
-        Public Property AuthDataSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthDataSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthDataSearch()
-        Public Property AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode()
-        Public Property AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthMode
-        Public Property BoxOperation As String = ""
-        Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode()
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property IsTrackWithAuthentication As Boolean
-        Public Property PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication()
-        Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting()
-        Public Property ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting()
-        Public Property SimpleAuthenticateMode As Integer
-        Public Property SimpleAuthenticateMode_ZusBK As Integer
-        Public Property StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting()
-        Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode()
-        Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack()
+        Public AuthAndPrintSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthAndPrintSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthAndPrintSetting()
+        Public AuthDataSearch As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthDataSearch = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthDataSearch()
+        Public AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthMode()
+        Public AuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CAuthSetting.EAuthMode
+        Public BoxOperation As String = ""
+        Public CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CCommonMode()
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public IsTrackWithAuthentication As Boolean
+        Public PrintEasyAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CPrintEasyAuthentication()
+        Public PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CPublicUserSetting()
+        Public ServerEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public ServerGroupSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CServerGroupSetting()
+        Public SimpleAuthenticateMode As Integer
+        Public SimpleAuthenticateMode_ZusBK As Integer
+        Public StrengthenAuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CStrengthenAuthSetting()
+        Public TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackMode()
+        Public UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAndTrack()
         Public Function Copy() As CAuthSetting
             Return CType(DeepCopy(Me), CAuthSetting)
         End Function
@@ -130,36 +130,36 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
     End Class
     <Serializable()> Partial Public Class CIPAddressRangeSettings
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property IPFilterAllow As String = ""
-        Public Property IsIPFilterAllow As Boolean
+        Public IPFilterAllow As String = ""
+        Public IsIPFilterAllow As Boolean
     End Class
     <Serializable()> Partial Public Class CPublicUserSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property BoxNumberLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CBoxNumberLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CBoxNumberLimit()
+        Public BoxNumberLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CBoxNumberLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CBoxNumberLimit()
     End Class
     <Serializable()> Partial Public Class CStrengthenAuthSetting
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
     End Class
     <Serializable()> Partial Public Class CTrackInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property ExecuteCounterClear As String = ""
-        Public Property IsDeleted As Boolean
-        Public Property IsDisplayValue As Boolean
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public ExecuteCounterClear As String = ""
+        Public IsDeleted As Boolean
+        Public IsDisplayValue As Boolean
         ''' <summary>A track in the list is registered unless it is marked deleted or in error.</summary>
         Public ReadOnly Property IsEntry As Boolean
             Get
                 Return EditFlag <> Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Delete AndAlso Not EditFlag.ToString().StartsWith("Error")
             End Get
         End Property
-        Public Property IsExecuteCounterClear As Boolean
+        Public IsExecuteCounterClear As Boolean
         Public ReadOnly Property IsExist As Boolean
             Get
                 Return IsEntry
             End Get
         End Property
-        Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter()
-        Public Property TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting()
+        Public TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackCounter()
+        Public TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CTrackSetting()
         Public Function Copy() As CTrackInfo
             Return CType(DeepCopy(Me), CTrackInfo)
         End Function
@@ -195,20 +195,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth
     End Class
     <Serializable()> Partial Public Class CTrackMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property CanWithUserAuthentication As String = ""
-        Public Property IsWithUserAuthentication As Boolean
-        Public Property TrackType As String = ""
+        Public CanWithUserAuthentication As String = ""
+        Public IsWithUserAuthentication As Boolean
+        Public TrackType As String = ""
     End Class
     <Serializable()> Partial Public Class CUserInfo
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public Property AuthCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthCounter()
-        Public Property AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthUserSetting()
-        Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
-        Public Property ExecuteCounterClear As String = ""
+        Public AuthCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthCounter()
+        Public AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CAuthUserSetting()
+        Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
+        Public ExecuteCounterClear As String = ""
         Public Property IsDeleted As Boolean
         Public Property IsEntry As Boolean
-        Public Property IsExecuteCounterClear As Boolean
-        Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData()
+        Public IsExecuteCounterClear As Boolean
+        Public UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter.CUserAuthData()
         Public Function Copy() As CUserInfo
             Return CType(DeepCopy(Me), CUserInfo)
         End Function

@@ -94,9 +94,11 @@ Namespace DisableCombination
             Dim objCurrent As Object = objTarget
             For Each strMember As String In If(strPath, "").Split("."c)
                 If objCurrent Is Nothing OrElse strMember = "" Then Return False
-                Dim objProperty As Reflection.PropertyInfo = objCurrent.GetType().GetProperty(strMember)
-                If objProperty Is Nothing Then Return False
-                objCurrent = objProperty.GetValue(objCurrent, Nothing)
+                ' a public field of the data object, or a property (one with a body of its own)
+                Dim objField As Reflection.FieldInfo = objCurrent.GetType().GetField(strMember)
+                Dim objProperty As Reflection.PropertyInfo = If(objField Is Nothing, objCurrent.GetType().GetProperty(strMember), Nothing)
+                If objField Is Nothing AndAlso objProperty Is Nothing Then Return False
+                objCurrent = If(objField IsNot Nothing, objField.GetValue(objCurrent), objProperty.GetValue(objCurrent, Nothing))
             Next
             Return String.Equals(Convert.ToString(objCurrent), If(strValue, ""), StringComparison.OrdinalIgnoreCase)
         End Function

@@ -3535,7 +3535,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             CAuthSetting retAuthSetting = new CAuthSetting();
             // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
             object inout = retAuthSetting;
-            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.FieldToField);
 
             // IPアドレスフィルター対応
             if(IsAllowIPFilter){
@@ -3588,7 +3588,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retAuthenticationServerInfo = new CAuthenticationServerInfo();
 
                 inner = retAuthenticationServerInfo;
-                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkAuthenticationServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
@@ -3604,7 +3604,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
 
                 inner = retServerGroupInfo;
-                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
@@ -3620,7 +3620,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
 
                 inner = retIccServerGroupServerInfo;
-                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkIccServerGroupServerInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
@@ -3636,7 +3636,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
 
                 inner = retIccServerGroupInfo;
-                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkIccServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
@@ -3653,7 +3653,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
 
                 inner = retSimpleServerGroupInfo;
-                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkSimpleServerGroupInfo.EditFlag == DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD)
@@ -4546,7 +4546,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             CAuthSetting retAuthSetting = new CAuthSetting();
             // 一括にプロパティのバリューを変換（ネストのリストも変換されるが型が違うので外で再度変換）
             object inout = retAuthSetting;
-            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.PropToField);
+            CTransferByReflection.Transfer(source, ref inout, CTransferByReflection.CopyMethod.FieldToField);
 
             // IPアドレスフィルター対応
             if(IsAllowIPFilter){
@@ -4599,7 +4599,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retAuthenticationServerInfo = new CAuthenticationServerInfo();
 
                 inner = retAuthenticationServerInfo;
-                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkAuthenticationServerInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkAuthenticationServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
@@ -4615,7 +4615,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CServerGroupInfo();
 
                 inner = retServerGroupInfo;
-                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
@@ -4631,7 +4631,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retIccServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupServerInfo();
 
                 inner = retIccServerGroupServerInfo;
-                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkIccServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkIccServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
@@ -4647,7 +4647,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retIccServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CIccServerGroupInfo();
 
                 inner = retIccServerGroupInfo;
-                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkIccServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkIccServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
@@ -4663,7 +4663,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retSimpleServerGroupServerInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupServerInfo();
 
                 inner = retSimpleServerGroupServerInfo;
-                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkSimpleServerGroupServerInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkSimpleServerGroupServerInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)
@@ -4679,7 +4679,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 retSimpleServerGroupInfo = new DataObjectV30B.Device.UserAuth.Parameter.CSimpleServerGroupInfo();
 
                 inner = retSimpleServerGroupInfo;
-                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.PropToField);
+                CTransferByReflection.Transfer(wkSimpleServerGroupInfo, ref inner, CTransferByReflection.CopyMethod.FieldToField);
 
                 // 2009/05/27項番901バーション管理制御
                 if (wkSimpleServerGroupInfo.EditFlag == DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Add)

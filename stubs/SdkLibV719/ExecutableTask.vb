@@ -1,7 +1,8 @@
 ' Stand-in for DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask (maker's device SDK): the task the host
 ' runs without a window to read the source device of a bulk copy. It reads the device (the stand-in
 ' device, or the local backup file in local-file mode) and hands it over in the v2 format and in the
-' formats it has (V719 and v2), its address entries, groups and program keys flagged as entries to add.
+' formats it has (V719 and v2), its address entries, groups, program keys, users and tracks flagged as
+' entries to add (ADD, the items the library's V719 conversion takes).
 Imports System.IO
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
@@ -77,7 +78,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask
             End If
             m_Device = CType(DataConvertV719.UnityToUnity.V719toV20.CConvertDevice.DeviceToV20(m_V719Device), DRADEVIO.bt.psa.v2.DataObject.CDevice)
             m_Device.DeviceDataB02 = CType(DataConvertV719.UnityToUnity.V719toV20.CConvertDevice.DataDataToV20(m_V719Device.DeviceDataB02), DRADEVIO.bt.psa.v2.DataObject.Device.CDeviceData)
-            ' The source's address entries, groups and program keys go to the bulk copy as entries to add (ADD).
+            ' The source's address entries, groups, program keys, users and tracks go to the bulk copy as entries to add (ADD).
             Dim address As DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAddress = m_V719Device.DeviceDataB02.Address
             For Each a As DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CAbbr In address.AbbrCollection
                 If a.IsEntry Then a.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD
@@ -87,6 +88,12 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask
             Next
             For Each k As DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKey In address.ProgramKeyCollection
                 If k.IsEntry Then k.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD
+            Next
+            For Each u As DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfo In m_V719Device.DeviceDataB02.Authentication.UserCollection
+                If u.IsEntry Then u.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD
+            Next
+            For Each t As DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfo In m_V719Device.DeviceDataB02.Authentication.TrackCollection
+                If t.IsEntry Then t.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD
             Next
             m_DeviceDataList = New DRADEVIO.bt.psa.v2.DataObject.IDevice() {m_V719Device}
             RaiseEvent NextProgress(100)

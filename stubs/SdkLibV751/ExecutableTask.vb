@@ -11,8 +11,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
 
     ''' <summary>
     ''' Loads the source device of a bulk copy (login with the management info's admin password,
-    ''' then a read) and keeps what it read as the bulk-copy source under the data folder
+    ''' then a read; in local-file mode the local file under the data folder, read with the crypto key)
+    ''' and keeps what it read as the bulk-copy source under the data folder
     ''' (BulkCopySource\&lt;address&gt;.dat, its values by member name), where the copy to the other devices takes it from.
+    ''' The address entries, groups and program keys it holds, its users and its tracks go to the copy flagged
+    ''' Overwrite (the items the library's V751 conversion takes).
     ''' </summary>
     Public Class CBulkCopySourceDeviceLoadTask
         Implements IExecutableTask
@@ -20,10 +23,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
         Public Event NextProgress(ByVal percent As Double) Implements IExecutableTask.NextProgress
 
         Private ReadOnly m_DataFolderPath As String
+        Private ReadOnly m_CryptoKey As String
         Private WithEvents m_Sequence As CDetailInfoLoadSequence
+        Private m_Device As CDevice
 
         Public Sub New(ByVal _LogFolderPath As String, ByVal _LogFileName As String, ByVal _DataFolderPath As String, ByVal _CryptoKey As String)
             m_DataFolderPath = _DataFolderPath
+            m_CryptoKey = _CryptoKey
             m_Sequence = New CDetailInfoLoadSequence(_LogFolderPath, _DataFolderPath, _CryptoKey, False, False, False)
             m_Sequence.LogFileNameGiven = _LogFileName
         End Sub
@@ -39,16 +45,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
 
         Public ReadOnly Property ExecuteResult As Boolean
             Get
-                Return m_Sequence.ExecuteResult
+                Return m_Device IsNot Nothing
             End Get
         End Property
 
         ''' <summary>The loaded device in the v2 format (its data converted by same-named members).</summary>
         Public ReadOnly Property Device As DRADEVIO.bt.psa.v2.DataObject.CDevice Implements IExecutableTask.Device
             Get
-                If m_Sequence.Device Is Nothing Then Return Nothing
-                Dim v20 As DRADEVIO.bt.psa.v2.DataObject.CDevice = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DeviceToV20(m_Sequence.Device)
-                v20.DeviceDataB02 = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DataDataToV20(m_Sequence.Device.DeviceDataB02, Nothing)
+                If m_Device Is Nothing Then Return Nothing
+                Dim v20 As DRADEVIO.bt.psa.v2.DataObject.CDevice = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DeviceToV20(m_Device)
+                v20.DeviceDataB02 = DataConvertV751.UnityToUnity.V751toV20.CConvertDevice.DataDataToV20(m_Device.DeviceDataB02, Nothing)
                 Return v20
             End Get
         End Property
@@ -56,8 +62,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
         ''' <summary>The loaded device in the formats a copy takes it from: the V751 device itself.</summary>
         Public ReadOnly Property DeviceDataList As DRADEVIO.bt.psa.v2.DataObject.IDevice() Implements IExecutableTask.DeviceDataList
             Get
-                If m_Sequence.Device Is Nothing Then Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {}
-                Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {m_Sequence.Device}
+                If m_Device Is Nothing Then Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {}
+                Return New DRADEVIO.bt.psa.v2.DataObject.IDevice() {m_Device}
             End Get
         End Property
 
@@ -76,13 +82,38 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask
         End Property
 
         Public Sub Execute() Implements IExecutableTask.Execute
-            m_Sequence.Execute()
-            If m_Sequence.ExecuteResult Then
-                Directory.CreateDirectory(Path.GetDirectoryName(SourceFileName))
-                Using fs As New FileStream(SourceFileName, FileMode.Create, FileAccess.Write)
-                    Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(m_Sequence.Device))
-                End Using
+            m_Device = Nothing
+            If DeviceManagementInfo IsNot Nothing AndAlso DeviceManagementInfo.IsLocalFileManagement Then
+                Dim container As BackupV751.CCommonBackupContainer = BackupV751.CBackupDataFactory.LoadFromFileWithCrypto(Path.Combine(If(m_DataFolderPath, ""), DeviceManagementInfo.LocalFileName), m_CryptoKey)
+                If container Is Nothing OrElse container.MfpDataList Is Nothing OrElse container.MfpDataList.Count = 0 Then Return
+                m_Device = container.MfpDataList(0).IntegratedMfpData.Device
+            Else
+                m_Sequence.Execute()
+                If Not m_Sequence.ExecuteResult Then Return
+                m_Device = m_Sequence.Device
             End If
+            Dim overwrite As DataObjectV751.Device.Common.CEnumDefine.EEditFlag = DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Overwrite
+            With m_Device.DeviceDataB02
+                For Each a As DataObjectV751.Device.Address.CAbbr In .Address.AbbrCollection
+                    If a.IsEntry Then a.EditFlag = overwrite
+                Next
+                For Each g As DataObjectV751.Device.Address.CGroupAbbr In .Address.GroupAbbrCollection
+                    If g.IsEntry Then g.EditFlag = overwrite
+                Next
+                For Each k As DataObjectV751.Device.Address.CProgramKey In .Address.ProgramKeyCollection
+                    If k.IsEntry Then k.EditFlag = overwrite
+                Next
+                For Each u As DataObjectV751.Device.UserAuth.CUserInfo In .Authentication.UserCollection
+                    If Not u.IsDeleted Then u.EditFlag = overwrite
+                Next
+                For Each t As DataObjectV751.Device.UserAuth.CTrackInfo In .Authentication.TrackCollection
+                    If t.IsEntry Then t.EditFlag = overwrite
+                Next
+            End With
+            Directory.CreateDirectory(Path.GetDirectoryName(SourceFileName))
+            Using fs As New FileStream(SourceFileName, FileMode.Create, FileAccess.Write)
+                Call New BinaryFormatter().Serialize(fs, CDataObjectUtil.ToValues(m_Device))
+            End Using
         End Sub
 
         Private Sub OnNextProgress(ByVal percent As Double) Handles m_Sequence.NextProgress

@@ -290,19 +290,78 @@ namespace Sdk2Com.Tests
         {
             using (var dev = new DeviceFolder())
             {
-                // A local file of plugin 004 (a V719 device), read by the task plugin 004's GetBulkCopySourceDeviceLoadTask gives the host.
+                // A local file of plugin 004 (a V719 device): two e-mail and two fax entries, three users, two departments.
                 var v719 = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice();
-                v719.DeviceDataB02.Authentication.AuthSetting.TrackMode.TrackType = "Department";
+                var data = v719.DeviceDataB02;
+                data.Authentication.AuthSetting.TrackMode.TrackType = "Department";
+                for (int i = 0; i < 4; i++)
+                {
+                    var a = data.Address.AbbrCollection[i];
+                    a.Name = Names[i];
+                    a.EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.EF_NoChanged;
+                    a.SendConfiguration.AddressInfo.SendMode = i < 2 ? "Email" : "Fax";
+                    a.SendConfiguration.AddressInfo.EmailMode.ToInfo = i < 2 ? Addresses[i] : "";
+                    a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber = i < 2 ? "" : Addresses[i];
+                }
+                foreach (string n in Users) data.Authentication.UserCollection.Add(new DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CUserInfo { AuthUserSetting = { UserName = n } });
+                foreach (string n in Tracks) data.Authentication.TrackCollection.Add(new DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CTrackInfo { TrackSetting = { TrackName = n } });
                 var file = DRADEVIO.bt.psa.v4.BackupV719.CBackupDataFactory.CreateBackupContainer(new DRADEVIO.bt.psa.v4.BackupV719.MfpData.DeviceManagement.CBackupDeviceManagementInfo(), v719);
                 Assert.True(DRADEVIO.bt.psa.v4.BackupV719.CBackupDataFactory.SaveWithCryptoTo(file, System.IO.Path.Combine(dev.Path_, "local.bin"), "key"));
-                var task = new DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask.CBulkCopySourceDeviceLoadTask(dev.Path_, "bulkcopy.log", dev.Path_ + System.IO.Path.DirectorySeparatorChar, "key");
-                task.DeviceManagementInfo = new CDeviceManagementInfo { IsLocalFileManagement = true, LocalFileName = "local.bin" };
 
-                var load = Prepare(new CBulkCopyLoad(task, dev.Path_, true, true, false, false));
-                load.Execute();
-                Assert.True(load.Result, load.LastErrorApi);
-                Assert.Equal("Department", load.TargetDevice.DeviceDataB02.Authentication.AuthSetting.TrackMode.TrackType);
+                // read by the task plugin 004's GetBulkCopySourceDeviceLoadTask gives the host
+                AssertConvertedSource(dev, new DRADEVIO.bt.psa.v4.SdkLibV719.ExecutableTask.CBulkCopySourceDeviceLoadTask(dev.Path_, "bulkcopy.log", dev.Path_ + System.IO.Path.DirectorySeparatorChar, "key"), 4);
             }
+        }
+
+        [Fact]
+        public void APlugin001LocalFileIsLoadedByThePluginsTaskAndConvertedForTheBulkCopy()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                // A local file of plugin 001 (a V751 device): two e-mail entries and a fax entry, three users, two departments.
+                var v751 = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.NewDevice();
+                v751.DeviceDataB02 = v751.DeviceData;
+                var data = v751.DeviceDataB02;
+                data.Authentication.AuthSetting.TrackMode.TrackType = "Department";
+                foreach (int i in new[] { 0, 1, 2 })
+                {
+                    var a = new DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CAbbr { AbbrNo = (i + 1).ToString(), Name = Names[i], IsEntry = true, IsExist = true };
+                    a.SendConfiguration.AddressInfo.SendMode = i < 2 ? "Email" : "Fax";
+                    a.SendConfiguration.AddressInfo.EmailMode.ToInfo = i < 2 ? Addresses[i] : "";
+                    a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber = i < 2 ? "" : Addresses[i];
+                    data.Address.AbbrCollection.Add(a);
+                }
+                foreach (string n in Users) data.Authentication.UserCollection.Add(new DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfo { AuthUserSetting = { UserName = n } });
+                foreach (string n in Tracks) data.Authentication.TrackCollection.Add(new DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfo { TrackSetting = { TrackName = n } });
+                var file = DRADEVIO.bt.psa.v4.BackupV751.CBackupDataFactory.CreateBackupContainer(new DRADEVIO.bt.psa.v4.BackupV751.MfpData.DeviceManagement.CBackupDeviceManagementInfo(), v751);
+                Assert.True(DRADEVIO.bt.psa.v4.BackupV751.CBackupDataFactory.SaveWithCryptoTo(file, System.IO.Path.Combine(dev.Path_, "local.bin"), "key"));
+
+                // read by the task plugin 001's GetBulkCopySourceDeviceLoadTask gives the host
+                AssertConvertedSource(dev, new DRADEVIO.bt.psa.v4.SdkLibV751.ExecutableTask.CBulkCopySourceDeviceLoadTask(dev.Path_, "bulkcopy.log", dev.Path_ + System.IO.Path.DirectorySeparatorChar, "key"), 3);
+            }
+        }
+
+        private static readonly string[] Names = { "Alice", "Bob", "Carol", "Dave" };
+        private static readonly string[] Addresses = { "alice@example.com", "bob@example.com", "0311112222", "0633334444" };
+        private static readonly string[] Users = { "user1", "user2", "user3" };
+        private static readonly string[] Tracks = { "Sales", "Support" };
+
+        /// <summary>The bulk copy loads the local file "local.bin" through the plugin's task: the file's entries (the first count of
+        /// Names, their send modes and addresses), users, departments and department mode arrive in the converted source.</summary>
+        private static void AssertConvertedSource(DeviceFolder dev, DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.IExecutableTask task, int count)
+        {
+            task.DeviceManagementInfo = new CDeviceManagementInfo { IsLocalFileManagement = true, LocalFileName = "local.bin" };
+            var load = Prepare(new CBulkCopyLoad(task, dev.Path_, true, true, false, false));
+            load.Execute();
+            Assert.True(load.Result, load.LastErrorApi);
+            var got = load.TargetDevice.DeviceDataB02;
+            var abbrs = got.Address.AbbrCollection.Cast<CAbbr>().ToList();
+            Assert.Equal(Names.Take(count), abbrs.Select(a => a.Name));
+            Assert.Equal(Names.Take(count).Select((n, i) => i < 2 ? "Email" : "Fax"), abbrs.Select(a => a.SendConfiguration.AddressInfo.SendMode));
+            Assert.Equal(Addresses.Take(count), abbrs.Select(a => a.SendConfiguration.AddressInfo.EmailMode.ToInfo + a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber));
+            Assert.Equal(Users, got.Authentication.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName));
+            Assert.Equal(Tracks, got.Authentication.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackName));
+            Assert.Equal("Department", got.Authentication.AuthSetting.TrackMode.TrackType);
         }
     }
 }

@@ -105,7 +105,7 @@ Namespace Host
             End If
             If args(0) = "getaddress" Then
                 For Each a As Device.Address.CAbbr In job.TargetDevice.DeviceDataB02.Address.AbbrCollection
-                    Console.WriteLine("abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+                    Console.WriteLine("abbr {0} {1} {2}{3}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo, a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber)
                 Next
             End If
             If args(0) = "getauth" AndAlso job.Result Then PrintAuthentication(job.TargetDevice.DeviceDataB02)
@@ -223,7 +223,7 @@ Namespace Host
             If Not Report("load", load) Then Return 1
             PrintAuthentication(load.TargetDevice.DeviceDataB02)
             For Each a As Device.Address.CAbbr In load.TargetDevice.DeviceDataB02.Address.AbbrCollection
-                Console.WriteLine("source abbr {0} {1} {2}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo)
+                Console.WriteLine("source abbr {0} {1} {2}{3}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo, a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber)
             Next
             Dim userNames = load.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Select(Function(x) x.AuthUserSetting.UserName).ToList()
             Dim abbrNames = load.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Select(Function(x) x.Name).ToList()
@@ -237,15 +237,16 @@ Namespace Host
             readAddress.Execute()
             If Not Report("read back users", readAuth) Or Not Report("read back addresses", readAddress) Then Return 1
             PrintAuthentication(readAuth.TargetDevice.DeviceDataB02)
+            ' an entry or user that arrives without its name is missing too (empty names would match each other)
             Dim missing As Integer = 0
             For Each n As String In userNames
-                If Not readAuth.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Any(Function(x) x.AuthUserSetting.UserName = n) Then missing += 1
+                If n = "" OrElse Not readAuth.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Any(Function(x) x.AuthUserSetting.UserName = n) Then missing += 1
             Next
             For Each a As Device.Address.CAbbr In readAddress.TargetDevice.DeviceDataB02.Address.AbbrCollection
                 Console.WriteLine("abbr {0} {1}", a.AbbrNo, a.Name)
             Next
             For Each n As String In abbrNames
-                If Not readAddress.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Any(Function(x) x.Name = n) Then missing += 1
+                If n = "" OrElse Not readAddress.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Any(Function(x) x.Name = n) Then missing += 1
             Next
             Console.WriteLine("source entries missing on the target: {0}", missing)
             Return If(missing = 0, 0, 1)

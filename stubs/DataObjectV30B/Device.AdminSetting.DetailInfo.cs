@@ -44,6 +44,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex Duplex = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CDuplex();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf Adf = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo.CAdf();
     }
+    /// <summary>The device's functions as its device info names them; IsSupportFax, IsSupportFax2nd and IsSupportIfax follow the Fax, Fax2 and Ifax answers ("true").</summary>
     [global::System.Serializable]
     public partial class CSupportFunction
     {
@@ -63,11 +64,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.DetailInfo
         public string AllowIPFilterSetting = "";
         public bool IsMultiLanSupport;
         public string MultiLanSupport = "";
-        public bool IsSupportFax2nd;
+        public bool IsSupportFax2nd { get { return string.Equals(Fax2, "true", global::System.StringComparison.OrdinalIgnoreCase); } }
         public bool IsSupportIpAddressFax;
         public bool IsSupportSipAdapter;
-        public bool IsSupportIfax;
-        public bool IsSupportFax;
+        public bool IsSupportIfax { get { return string.Equals(Ifax, "true", global::System.StringComparison.OrdinalIgnoreCase); } }
+        public bool IsSupportFax { get { return string.Equals(Fax, "true", global::System.StringComparison.OrdinalIgnoreCase); } }
         public string UsbHostBoard = "";
     }
 }

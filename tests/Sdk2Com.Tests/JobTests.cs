@@ -353,7 +353,8 @@ namespace Sdk2Com.Tests
         private static readonly string[] Tracks = { "Sales", "Support" };
 
         /// <summary>The bulk copy loads the local file "local.bin" through the plugin's task: the file's entries (the first count of
-        /// Names, their send modes and addresses), users, departments and department mode arrive in the converted source.</summary>
+        /// Names, their send modes and addresses), users, departments and department mode arrive in the converted source, and its entries
+        /// are read back from the device it is written to.</summary>
         private static void AssertConvertedSource(DeviceFolder dev, DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.IExecutableTask task, int count)
         {
             task.DeviceManagementInfo = new CDeviceManagementInfo { IsLocalFileManagement = true, LocalFileName = "local.bin" };
@@ -368,6 +369,12 @@ namespace Sdk2Com.Tests
             Assert.Equal(Users, got.Authentication.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName));
             Assert.Equal(Tracks, got.Authentication.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackName));
             Assert.Equal("Department", got.Authentication.AuthSetting.TrackMode.TrackType);
+
+            // written to a device, the entries are read back from it, fax numbers included
+            Write(dev.Path_, "127.0.0.2", load.TargetDevice);
+            var address = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None), "127.0.0.2");
+            address.Execute();
+            Assert.Equal(Addresses.Take(count), address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.SendConfiguration.AddressInfo.EmailMode.ToInfo + a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber));
         }
     }
 }

@@ -161,7 +161,10 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
         Public Property OpenApiInfo As New COpenApiInfo
         Public Property AccessPermissionList As New CAccessPermissionCollection
 
-        ''' <summary>A new device loads device info, address, admin and auth settings.</summary>
+        ''' <summary>
+        ''' A new device loads device info, address, admin and auth settings; the host also keeps a config,
+        ''' not loaded, for each other function kind its plugins ask about.
+        ''' </summary>
         Private Shared Function DefaultLoadConfigList() As CLoadConfigCollection
             Dim ret As New CLoadConfigCollection
             ret.Add(New CLoadConfig(EFunction.DeviceInfo, True))
@@ -171,6 +174,11 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
             ret.Add(New CLoadConfig(EFunction.Rate1, False))
             ret.Add(New CLoadConfig(EFunction.Rate2, False))
             ret.Add(New CLoadConfig(EFunction.PageControl, False))
+            ret.Add(New CLoadConfig(EFunction.BookMark, False))
+            ret.Add(New CLoadConfig(EFunction.DevicePermission, False))
+            ret.Add(New CLoadConfig(EFunction.WindowsNetwork, False))
+            ret.Add(New CLoadConfig(EFunction.ESecurity, False))
+            ret.Add(New CLoadConfig(EFunction.Setting, False))
             Return ret
         End Function
 

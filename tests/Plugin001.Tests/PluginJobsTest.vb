@@ -7,7 +7,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The plugin class called the way the host calls it: model list, colour table, market areas,
-''' function checks, admin confirmation and loading a device's data (stand-in device in a temp folder).
+''' function checks, admin confirmation, the last-access notice and loading a device's data (stand-in device in a temp folder).
 ''' </summary>
 <Collection("StandInDeviceFolder")>
 Public Class PluginJobsTest
@@ -40,6 +40,19 @@ Public Class PluginJobsTest
         Dim objPlugin = NewPlugin("127.0.0.1")
         Assert.True(objPlugin.CanOperateFunctionEx(CEnumDefine.EFunction.MarketArea, COLOR_OID))
         Assert.False(objPlugin.CanOperateFunctionEx(CEnumDefine.EFunction.BookMark, COLOR_OID))
+    End Sub
+
+    <Fact>
+    Public Sub LastAccessIsStampedOnTheHostsLoadConfigs()
+        Dim objPlugin = NewPlugin("127.0.0.1")
+        Dim objDevice As CDeviceManagementInfo = objPlugin.TargetDeviceManagementInfo
+        Dim objLocal As New CDeviceManagementInfo With {.IsLocalFileManagement = True, .LocalFileName = "it6.bin"}
+        objPlugin.NotifyLastAccessDate(objDevice)
+        objPlugin.NotifyLastAccessDate(objLocal)
+        Assert.NotEqual(DateTime.MinValue, objDevice.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.DevicePermission).LastAccessDate)
+        Assert.NotEqual(DateTime.MinValue, objDevice.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.AddressBook).LastAccessDate)
+        Assert.Equal(DateTime.MinValue, objLocal.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.DevicePermission).LastAccessDate)
+        Assert.NotEqual(DateTime.MinValue, objLocal.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.AddressBook).LastAccessDate)
     End Sub
 
     <Fact>

@@ -212,4 +212,47 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             End Get
         End Property
     End Class
+
+    ' The ICC server group screen (MfpICCServerGroupInfo) names its states by number: a group slot holds a
+    ' group when registered (3, CHANGE), edited (0, NORMAL) or entered (1, OK); free (4) and deleted (2) are empty.
+    Partial Public Class CIccServerGroupInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return EditFlag = EEditFlag.CHANGE OrElse EditFlag = EEditFlag.NORMAL OrElse EditFlag = EEditFlag.OK
+            End Get
+        End Property
+    End Class
+
+    ' An ICC server slot (MfpICCServerGroupServerInfo) holds a server when registered (NoEdited), edited
+    ' (Modified) or entered (Added); Adddeleted (free) and Deleted are empty.
+    Partial Public Class CIccServerGroupServerInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return EditFlag = EEditFlag.NoEdited OrElse EditFlag = EEditFlag.Modified OrElse EditFlag = EEditFlag.Added
+            End Get
+        End Property
+    End Class
+
+    ' A simple server group slot (MfpSimpleServerGroupInfo) holds a group when registered
+    ' (EntryInfoComplate), edited (NoEntryOrExist) or entered (ExistDataEdited); ExistDataEditDeleted
+    ' (free) and ExistDataDeleted are empty.
+    Partial Public Class CSimpleServerGroupInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return EditFlag = EEditFlag.EntryInfoComplate OrElse EditFlag = EEditFlag.NoEntryOrExist OrElse EditFlag = EEditFlag.ExistDataEdited
+            End Get
+        End Property
+    End Class
+
+    ' A simple server slot (MfpSimpleServerGroupServerInfo) holds a server when entered (Entry) or edited
+    ' (Edit); Delete (free) and NoEntry are empty. The screen names a registered server Deleted and keeps
+    ' that flag when it deletes one, clearing its values: a Deleted slot holds a server while it still has
+    ' the entry info the screen gave it (IsEntryInfo).
+    Partial Public Class CSimpleServerGroupServerInfo
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Return EditFlag = EEditFlag.Entry OrElse EditFlag = EEditFlag.Edit OrElse (EditFlag = EEditFlag.Deleted AndAlso IsEntryInfo)
+            End Get
+        End Property
+    End Class
 End Namespace

@@ -259,14 +259,15 @@ Public Class AuthAddressWindowFixture
         Me.New("Device")
     End Sub
 
-    ''' <summary>The same device in another authentication type (its cache function on).</summary>
-    Protected Sub New(ByVal strAuthType As String)
+    ''' <summary>The same device in another authentication type (its cache function on), with that authentication device method.</summary>
+    Protected Sub New(ByVal strAuthType As String, Optional ByVal strAuthMethod As String = "")
         IO.Directory.CreateDirectory(Folder)
         Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Folder)
         Dim objDevice As CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
         For Each objData As Device.CDeviceData In {objDevice.DeviceData, objDevice.DeviceDataB02}
             objData.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserBarcodeAuth
             objData.Authentication.AuthSetting.AuthMode.AuthType = strAuthType
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = strAuthMethod
             objData.Authentication.AuthSetting.AuthMode.AuthCasheFunction = "Enable"
             objData.Authentication.AuthSetting.ServerGroupSetting.IsEnable = True   ' the device has server groups
             With objData.Address.AbbrCollection(0)
@@ -584,5 +585,45 @@ Public Class ScreensExtServerWindowTest
         Assert.Equal("7", objAuth.AuthMode.CashExpirationDate)
         Assert.True(objAuth.IsServerDetailEdited())
         Assert.True(m_Fixture.WriteEnabled)
+    End Sub
+End Class
+
+''' <summary>The same device in server authentication with an IC card reader (the Auth Ldap Server Setting node).</summary>
+Public Class ServerCardWindowFixture
+    Inherits AuthAddressWindowFixture
+
+    Public Sub New()
+        MyBase.New("Server", "CardAuth")
+    End Sub
+End Class
+
+Public Class ScreensServerCardWindowTest
+    Implements IClassFixture(Of ServerCardWindowFixture)
+
+    Private ReadOnly m_Fixture As ServerCardWindowFixture
+
+    Public Sub New(ByVal objFixture As ServerCardWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    ''' <summary>
+    ''' Auth Ldap Server Setting switched on, Use Name Attribute chosen: an attribute name typed into its
+    ''' box key by key ("cn") is taken and goes into the device data.
+    ''' </summary>
+    <Fact>
+    Public Sub LdapServerUserNameAttributeTakesAnAttributeName()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthLdapServerSetting, objNode)
+        CType(objView.Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        CType(objView.Controls.Find("lstSetting", True)(0), ListView).Items.Cast(Of ListViewItem)().First(Function(x) CInt(x.Tag) = MdiChild.AuthSetting.MfpAuthLdapServerSetting.TypeSetting.ctlGetUserName).Selected = True
+        Dim objName As Control = objView.Controls.Find("ctlGetUserName", True)(0)
+        CType(objName.Controls.Find("rdoWith", True)(0), RadioButton).Checked = True
+        Dim objBox As TextBox = objName.Controls.Find("txtItem", True)(0).Controls.OfType(Of TextBox)().First()
+        ' each key as the box gets it from the keyboard (WM_CHAR)
+        For Each c As Char In "cn"
+            GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objBox, New Object() {Message.Create(objBox.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        Assert.Equal("cn", objBox.Text)
+        Assert.Equal("cn", AdminWindowFixture.DeviceOf(objView).DeviceData.Authentication.AuthSetting.AuthDataSearch.ServerSetting.UserNameAttribute)
     End Sub
 End Class

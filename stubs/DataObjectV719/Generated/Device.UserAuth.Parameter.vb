@@ -385,7 +385,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
@@ -434,7 +433,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property Entry As String = ""
         Public Property GetUserName As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property IsSslOn As Boolean
@@ -826,7 +824,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property ServerGroupConnectSetting As String = ""
@@ -874,7 +871,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Property Entry As String = ""
         Public Property Index As String = ""
-        Public Property IsEntry As Boolean
         Public Property IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public Property IsSslOn As Boolean

@@ -195,7 +195,8 @@ Namespace GUI.UserComponent
                 Case ControlType.AdminFaxID
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse "+ ".IndexOf(c) >= 0
                 Case ControlType.DigitStringRange
-                    Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "-"c
+                    ' an attribute name (the LDAP server screen's user-name attribute): letters, digits and "-"
+                    Return (c >= "0"c AndAlso c <= "9"c) OrElse (c >= "A"c AndAlso c <= "Z"c) OrElse (c >= "a"c AndAlso c <= "z"c) OrElse c = "-"c
                 Case ControlType.IpAddress
                     Return (c >= "0"c AndAlso c <= "9"c) OrElse c = "."c
                 Case ControlType.AlphabetAndNumeric, ControlType.Password, ControlType.AdminSnmpPassword, ControlType.AlphabetAndNumericWithSupplement

@@ -385,7 +385,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Entry As String = ""
         Public Index As String = ""
-        Public Property IsEntry As Boolean
         Public IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public ServerGroupConnectSetting As String = ""
@@ -434,7 +433,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Entry As String = ""
         Public GetUserName As String = ""
         Public Index As String = ""
-        Public Property IsEntry As Boolean
         Public IsEntryInfo As Boolean
         Public IsExist As Boolean
         Public IsSslOn As Boolean
@@ -826,7 +824,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Entry As String = ""
         Public Index As String = ""
-        Public Property IsEntry As Boolean
         Public IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public ServerGroupConnectSetting As String = ""
@@ -874,7 +871,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Public Entry As String = ""
         Public Index As String = ""
-        Public Property IsEntry As Boolean
         Public IsEntryInfo As Boolean
         Public Property IsExist As Boolean
         Public IsSslOn As Boolean

@@ -243,7 +243,7 @@ Namespace Define
             For Each objDefineProperty As Reflection.PropertyInfo In objDefine.GetType().GetProperties()
                 Dim objChildDefine As Object = objDefineProperty.GetValue(objDefine, Nothing)
                 Dim strChildPath As String = If(strPath = "", objDefineProperty.Name, strPath & "_" & objDefineProperty.Name)
-                If objChildDefine Is Nothing Then
+                If objChildDefine Is Nothing OrElse Not ServerTypeHolds(objData, objDefineProperty.Name) Then
                     Continue For
                 End If
                 If objDefineProperty.Name = "ArraySize" AndAlso TypeOf objData Is ICollection AndAlso TypeOf objChildDefine Is CDefineItem Then
@@ -280,6 +280,20 @@ Namespace Define
                 End If
             Next
         End Sub
+
+        ''' <summary>A server entry's settings of another kind than its ServerType are not checked (as 004's AuthenticationServerInfo.Valid).</summary>
+        Private Shared Function ServerTypeHolds(ByVal objData As Object, ByVal strMember As String) As Boolean
+            Dim objServer As DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfo = TryCast(objData, DataObjectV751.Device.UserAuth.Parameter.CAuthenticationServerInfo)
+            If objServer Is Nothing Then
+                Return True
+            End If
+            Select Case strMember
+                Case "ActiveDirectoryInfo" : Return objServer.ServerType = "ActiveDirectory"
+                Case "NtlmInfo" : Return objServer.ServerType = "Ntlm" OrElse objServer.ServerType = "Ntlmv2"
+                Case "LdapServerInfo" : Return objServer.ServerType = "Ldap"
+            End Select
+            Return True
+        End Function
 
         ''' <summary>
         ''' The rules of one item, in order: necessary, length, numeric range, enumeration, format.

@@ -257,8 +257,11 @@ Public Class CDialogAnswers
     ''' A file dialog: the file name typed, then Save / Open. Mono's file dialog can let a press go by
     ''' while it still reads its folder: while it stays open and on top, the same is done again every
     ''' two seconds, and after ten tries it is closed (the test then fails instead of waiting for ever).
+    ''' Where its last folder is gone (a fixture's removed temp folder) it opens on the Desktop and
+    ''' refuses every name while the user's desktop folder does not exist, as on a new machine.
     ''' </summary>
     Public Shared Function FileName(ByVal strPath As String) As Action(Of Form)
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Dim answer As Action(Of Form) = Sub(f As Form)
                                             For Each c As Control In f.Controls
                                                 Dim cbo As ComboBox = TryCast(c, ComboBox)

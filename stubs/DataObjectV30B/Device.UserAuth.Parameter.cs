@@ -1,5 +1,8 @@
 // Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30B data objects (device data model, V30B): namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter.
 // Plain data holders: the values the callers read and write; Copy() is a deep copy.
+// The print / send limits' flags (IsLimitOn, IsPrint, IsSend) are their texts LimitOn, Print and Send, the
+// values the messages and package data carry: True where the text is "true" in any letter case; setting a
+// flag writes "true" / "false" into its text when that changes what the text says.
 
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
 {
@@ -143,18 +146,21 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     [global::System.Serializable]
     public partial class CBoxNumberLimit
     {
-        public object Limit;
-        public object LimitOn;
-        public bool IsLimitOn;
+        public string Limit = "";
+        public string LimitOn = "";
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsLimitOn { get { return string.Equals(global::System.Convert.ToString(LimitOn), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsLimitOn) LimitOn = value ? "true" : "false"; } }
     }
     [global::System.Serializable]
     public partial class CBwPrint
     {
-        public bool IsPrint;
-        public object Limit;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsPrint { get { return string.Equals(global::System.Convert.ToString(Print), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsPrint) Print = value ? "true" : "false"; } }
+        public string Limit = "";
         public string Print = "";
-        public object LimitOn;
-        public bool IsLimitOn;
+        public string LimitOn = "";
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsLimitOn { get { return string.Equals(global::System.Convert.ToString(LimitOn), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsLimitOn) LimitOn = value ? "true" : "false"; } }
     }
     [global::System.Serializable]
     public partial class CCardInformationWriteSetting
@@ -172,17 +178,20 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     [global::System.Serializable]
     public partial class CColorPrint
     {
-        public bool IsPrint;
-        public object Limit;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsPrint { get { return string.Equals(global::System.Convert.ToString(Print), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsPrint) Print = value ? "true" : "false"; } }
+        public string Limit = "";
         public string Print = "";
-        public object LimitOn;
-        public bool IsLimitOn;
+        public string LimitOn = "";
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsLimitOn { get { return string.Equals(global::System.Convert.ToString(LimitOn), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsLimitOn) LimitOn = value ? "true" : "false"; } }
     }
     [global::System.Serializable]
     public partial class CColorSend
     {
-        public bool IsSend;
-        public object Send;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsSend { get { return string.Equals(global::System.Convert.ToString(Send), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsSend) Send = value ? "true" : "false"; } }
+        public string Send = "";
     }
     [global::System.Serializable]
     public partial class CComDateTime
@@ -385,9 +394,10 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter
     [global::System.Serializable]
     public partial class CTotalPrint
     {
-        public bool IsLimitOn;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsLimitOn { get { return string.Equals(global::System.Convert.ToString(LimitOn), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsLimitOn) LimitOn = value ? "true" : "false"; } }
         public string Limit = "";
-        public object LimitOn;
+        public string LimitOn = "";
     }
     [global::System.Serializable]
     public partial class CUserAuthData

@@ -161,6 +161,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
             Return v
         End Function
 
+        ''' <summary>True when a flag kept as text reads "true" (in any letter case).</summary>
+        Public Shared Function IsTrue(ByVal text As String) As Boolean
+            Return String.Equals(text, "true", StringComparison.OrdinalIgnoreCase)
+        End Function
+
         Public Shared Function IsListEntry(ByVal item As Object) As Boolean
             Return Not HasFlag(item, DeletedFlags) AndAlso Not HasFlag(item, ErrorFlags)
         End Function

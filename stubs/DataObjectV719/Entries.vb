@@ -135,7 +135,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
 
     ' A print / box limit as a number: the Integer form of Limit (0 for a blank text), as the
     ' counter-limit dialog adds to it and the track editor compares it; setting the same number
-    ' keeps the text (a blank limit stays blank when a device file is read back).
+    ' keeps the text (a blank limit stays blank when a device file is read back). The flags IsLimitOn,
+    ' IsPrint and IsSend are their texts LimitOn, Print and Send (True where the text is "true" in any
+    ' letter case); setting one writes "true" / "false" into its text when that changes what it says.
     Partial Public Class CTotalPrint
         Public Property LimitValue As Integer
             Get
@@ -143,6 +145,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
             End Set
         End Property
     End Class
@@ -156,6 +166,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
                 If value <> LimitValue Then Limit = value.ToString()
             End Set
         End Property
+        Public Property IsPrint As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Print)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsPrint Then Print = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
     End Class
 
     Partial Public Class CBwPrint
@@ -167,6 +193,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
                 If value <> LimitValue Then Limit = value.ToString()
             End Set
         End Property
+        Public Property IsPrint As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Print)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsPrint Then Print = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
     End Class
 
     Partial Public Class CBoxNumberLimit
@@ -176,6 +218,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
             End Get
             Set(ByVal value As Integer)
                 If value <> LimitValue Then Limit = value.ToString()
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CColorSend
+        Public Property IsSend As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Send)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsSend Then Send = If(value, "true", "false")
             End Set
         End Property
     End Class

@@ -81,6 +81,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
 
         Private Shared ReadOnly MembersOf As New Dictionary(Of Type, MemberInfo())
 
+        ''' <summary>True when a flag kept as text reads "true" (in any letter case).</summary>
+        Public Shared Function IsTrue(ByVal text As String) As Boolean
+            Return String.Equals(text, "true", StringComparison.OrdinalIgnoreCase)
+        End Function
+
         ''' <summary>The public field of that name, else the property of that name (Nothing when neither is there).</summary>
         Public Shared Function ValueMember(ByVal t As Type, ByVal name As String) As MemberInfo
             Return If(CType(t.GetField(name), MemberInfo), t.GetProperty(name))

@@ -135,6 +135,87 @@ End Namespace
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 
+    ' The print / send limits' flags are their texts (LimitOn, Print, Send), which the conversions copy
+    ' by name: a flag is True where its text is "true" in any letter case; setting it writes "true" /
+    ' "false" into the text when that changes what the text says.
+    Partial Public Class CBoxNumberLimit
+        Public LimitOn As String = ""
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CBwPrint
+        Public Print As String = ""
+        Public LimitOn As String = ""
+        Public Property IsPrint As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Print)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsPrint Then Print = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CColorPrint
+        Public Print As String = ""
+        Public LimitOn As String = ""
+        Public Property IsPrint As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Print)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsPrint Then Print = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CColorSend
+        Public Send As String = ""
+        Public Property IsSend As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Send)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsSend Then Send = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CTotalPrint
+        Public LimitOn As String = ""
+        Public Property IsLimitOn As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(LimitOn)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsLimitOn Then LimitOn = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
     Partial Public Class CUserReferLicenceGroup
         ''' <summary>IsEnable in the text form the older data objects carry ("true"/"false").</summary>
         Public Property Enable As String

@@ -182,7 +182,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CBoxNumberLimit
             Return CType(DeepCopy(Me), CBoxNumberLimit)
         End Function
-        Public IsLimitOn As Boolean
         Public Limit As String = ""
         Public LimitOn As String = ""
     End Class
@@ -191,8 +190,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CBwPrint
             Return CType(DeepCopy(Me), CBwPrint)
         End Function
-        Public IsLimitOn As Boolean
-        Public IsPrint As Boolean
         Public Limit As String = ""
         Public LimitOn As String = ""
         Public Print As String = ""
@@ -217,8 +214,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CColorPrint
             Return CType(DeepCopy(Me), CColorPrint)
         End Function
-        Public IsLimitOn As Boolean
-        Public IsPrint As Boolean
         Public Limit As String = ""
         Public LimitOn As String = ""
         Public Print As String = ""
@@ -228,7 +223,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CColorSend
             Return CType(DeepCopy(Me), CColorSend)
         End Function
-        Public IsSend As Boolean
         Public Send As String = ""
     End Class
     <Serializable()> Partial Public Class CCopyCounter
@@ -962,7 +956,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
         Public Function Copy() As CTotalPrint
             Return CType(DeepCopy(Me), CTotalPrint)
         End Function
-        Public IsLimitOn As Boolean
         Public Limit As String = ""
         Public LimitOn As String = ""
     End Class

@@ -145,14 +145,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CBoxNumberLimit
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public IsLimitOn As Boolean
         Public Limit As String = ""
         Public LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CBwPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public IsLimitOn As Boolean
-        Public IsPrint As Boolean
         Public Limit As String = ""
         Public LimitValue As String = ""
     End Class
@@ -161,14 +158,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CColorPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public IsLimitOn As Boolean
-        Public IsPrint As Boolean
         Public Limit As String = ""
         Public LimitValue As String = ""
     End Class
     <Serializable()> Partial Public Class CColorSend
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public IsSend As Boolean
     End Class
     <Serializable()> Partial Public Class CCommonMode
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
@@ -638,7 +632,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
     End Class
     <Serializable()> Partial Public Class CTotalPrint
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public IsLimitOn As Boolean
         Public Limit As String = ""
         Public LimitValue As String = ""
     End Class

@@ -263,6 +263,56 @@ namespace Sdk2Com.Tests
             }
         }
 
+        /// <summary>Users written with the bulk-copy writer, each changed as given, on a device then switched to OpenAPI 51.1.</summary>
+        private static void MakeOpenApi51_1DeviceWithUsers(string folder, params Action<CUserInfo>[] users)
+        {
+            var source = new CDevice();
+            source.DeviceDataB02.Authentication.AuthSetting = CMakeSampleAuthentication.GetAuthSetting();
+            for (int i = 0; i < users.Length; i++)
+            {
+                var user = CMakeSampleAuthentication.GetUserInfo(i);
+                users[i](user);
+                source.DeviceDataB02.Authentication.UserCollection.Add(user);
+            }
+            Write(folder, "127.0.0.1", source);
+            SetDeviceSetting(folder, "127.0.0.1", "Major", "51");
+            SetDeviceSetting(folder, "127.0.0.1", "Minor", "1");
+        }
+
+        [Fact]
+        public void AnOpenApi51_1DevicesUsersAreReadWithTheColourPrintTheDeviceHolds()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeOpenApi51_1DeviceWithUsers(dev.Path_, u => u.AuthUserSetting.ColorPrint.IsPrint = true, u => u.AuthUserSetting.ColorPrint.IsPrint = false);
+
+                var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance));
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                Assert.Equal(new[] { true, false }, read.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.ColorPrint.IsPrint));
+            }
+        }
+
+        [Fact]
+        public void AUsersColourLimitOnAnOpenApi51_1DeviceReachesA6_9TargetOfABulkCopy()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeOpenApi51_1DeviceWithUsers(dev.Path_, u => { u.AuthUserSetting.ColorPrint.IsLimitOn = true; u.AuthUserSetting.ColorPrint.Limit = "250"; });
+
+                var load = Prepare(new CBulkCopyLoad(null, dev.Path_, true, true, false, false));
+                load.Execute();
+                Assert.True(load.Result, load.LastErrorApi);
+                Write(dev.Path_, "127.0.0.2", load.TargetDevice);
+
+                var read = Prepare(new CGetAuthentication(dev.Path_, CDevice.VLANCase.BulkMaintenance), "127.0.0.2");
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                var colour = read.TargetDevice.DeviceDataB02.Authentication.UserCollection[0].AuthUserSetting.ColorPrint;
+                Assert.Equal("True 250", colour.IsLimitOn + " " + colour.Limit);
+            }
+        }
+
         [Fact]
         public void TheConfigurationFileSentIsReadBackWithTheCardSettingsItHolds()
         {

@@ -179,6 +179,57 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub SpeedDialKeysPickTheirEMailAndFaxEntriesThroughBrowse()
+        InFolder(Sub(strFolder)
+            ' The device holds an e-mail entry (1) and a fax entry (2).
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.46")
+            For Each strEntry As String() In {New String() {"1", "Alice", "Email"}, New String() {"2", "Bob", "Fax"}}
+                Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = strEntry(0), .DispAbbrNo = strEntry(0).PadLeft(4, "0"c), .Name = strEntry(1), .IsEntry = True, .IsExist = True}
+                objAbbr.SendConfiguration.AddressInfo.SendMode = strEntry(2)
+                objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
+            Next
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.46", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.46", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+                ' Free key 1 points at the e-mail entry, free key 2 at the fax entry: Select Mode "Speed Dial", a name, Browse.
+                For intKey As Integer = 0 To 1
+                    Dim intRow As Integer = intKey
+                    Dim intListed As Integer = 0
+                    objList.SelectedItems.Clear()
+                    objList.Items(intRow).Selected = True
+                    CObj(objView).SetButtonsEnabled()
+                    Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                              Sub(f)
+                                  Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True : Ok(f)
+                              End Sub,
+                              Sub(f)
+                                  Enter(f, "txtName", "Key" & (intRow + 1)) : Find(Of Button)(f, "btnBrowse_AcsD").PerformClick()
+                              End Sub,
+                              Sub(f)
+                                  ' The speed-dial list: both entries (an empty list is cancelled, so the test fails instead of waiting).
+                                  Dim objRecords As ListView = Find(Of ListView)(f, "lstRecord")
+                                  intListed = objRecords.Items.Count
+                                  If intListed = 2 Then
+                                      objRecords.Items(intRow).Selected = True : Ok(f)
+                                  Else
+                                      f.DialogResult = DialogResult.Cancel
+                                  End If
+                              End Sub,
+                              Ok)
+                    Assert.Equal(2, intListed)
+                Next
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.46", strFolder)
+                Dim objList As ListView = Find(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AddressProgramType), "lstProgramKey")
+                Assert.Equal({"Key1", "0001:Alice"}, {objList.Items(0).SubItems(2).Text, objList.Items(0).SubItems(4).Text})
+                Assert.Equal({"Key2", "0002:Bob"}, {objList.Items(1).SubItems(2).Text, objList.Items(1).SubItems(4).Text})
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePrefixScreenMarksEditsAndDeletesByWhatTheDeviceHolds()
         InFolder(Sub(strFolder)
             ' Slot 2 holds a prefix the device has (registered); slot 1 is free.

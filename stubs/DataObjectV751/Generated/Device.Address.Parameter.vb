@@ -31,7 +31,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public AbbrNo As String = ""
         Public BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CBoxMode()
-        Public DispAbbrNo As String = ""
+        ' the device shows a destination's speed-dial number in four digits ("7" as "0007"); a number set here is not kept
+        Public Property DispAbbrNo As String
+            Get
+                Return If(IsNumeric(AbbrNo), AbbrNo.PadLeft(4, "0"c), AbbrNo)
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
         Public DispGroupAbbrNo As String = ""
         Public EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CEmailMode()
         Public FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CFaxMode()

@@ -195,6 +195,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Scan] = 2
             [Scanner] = 3
         End Enum
+        ' Names that share a send mode's value stand where Mono's ToString still gives the send mode's own
+        ' name (the plugin stores SendModeType.SipFax.ToString() as an entry's send mode).
         Public Enum SendModeType
             [None] = 0
             [Abbr] = 1
@@ -202,11 +204,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Box] = 3
             [BoxFAX] = 4
             [EMail] = 5
+            [Scan_Email_to] = [EMail] ' the speed-dial list's name of an entry's send mode
             [Fax] = 6
-            [FaxIP_to] = 7
+            [FaxIP_to] = [IPADDRESSFAX] ' the speed-dial list's name of an entry's send mode
             [Fax_Server_to] = 8
             [Fax_Server_to_with_Relay] = 9
-            [Fax_to] = 10
+            [Fax_to] = [Fax] ' the speed-dial list's name of an entry's send mode
             [File] = 11
             [Folder] = 12
             [Ftp] = 13
@@ -225,7 +228,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [Program] = 26
             [ProgramIPAddressFax] = 27
             [ProgramSipFax] = 28
-            [SIP_to] = 29
             [SPEEDDIAL] = 30
             [ST_Box] = 31
             [ST_Email] = 32
@@ -238,10 +240,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [ST_SipFax] = 39
             [ST_WebDav] = 40
             [Scan] = 41
-            [Scan_Email_to] = 42
-            [Scan_Ftp_to] = 43
-            [Scan_Smb_to] = 44
-            [Scan_Webdav_to] = 45
+            [Scan_Ftp_to] = [Ftp] ' the speed-dial list's name of an entry's send mode
+            [Scan_Smb_to] = [Smb] ' the speed-dial list's name of an entry's send mode
+            [Scan_Webdav_to] = [WebDAV] ' the speed-dial list's name of an entry's send mode
+            [SIP_to] = [SipFax] ' the speed-dial list's name of an entry's send mode
             [SipFax] = 46
             [Sip_Fax] = 47
             [Smb] = 48

@@ -536,6 +536,104 @@ Public Class ScreensAuthAddressWindowTest
         Assert.Contains("IccG1", Find(Of ListView)(objView, "lstTitle").Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))
     End Sub
 
+
+    ''' <summary>
+    ''' ICC Server Group List > Edit after two ICC servers: the dialog offers them as the first and the
+    ''' second server; the group written with both holds them on the device, and its dialog opened again
+    ''' after the read-back shows both chosen.
+    ''' </summary>
+    <Fact>
+    Public Sub IccServerGroupTakesTwoServersThroughItsDialog()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupServerInfoList, objNode)
+        For intServer As Integer = 3 To 4
+            Find(Of ListView)(objView, "lstTitle").SelectedItems.Clear()
+            Find(Of ListView)(objView, "lstTitle").Items(intServer - 1).Selected = True
+            Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                       Find(Of Control)(f, "txtServerAddress").Text = "10.0.0." & intServer.ToString()
+                                                       Find(Of Control)(f, "txtPortNo").Text = "389"
+                                                       Find(Of Control)(f, "txtSearchAttribute").Text = "uid"
+                                                       Find(Of Button)(f, "btnOK").PerformClick()
+                                                   End Sub)
+                Find(Of Button)(objView, "btnEdit_Acs").PerformClick()
+                Assert.Equal(0, objAnswers.Left)
+            End Using
+        Next
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupInfoList, objNode)
+        Find(Of ListView)(objView, "lstTitle").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstTitle").Items(2).Selected = True
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of Control)(f, "txtServerGroupName").Text = "IccG3"
+                                                   For Each c As ComboBox In f.Controls.Find("cmbServerSelect1", True).Concat(f.Controls.Find("cmbServerSelect2", True))
+                                                       c.SelectedValue = If(c.Name.EndsWith("1"), 3, 4)
+                                                   Next
+                                                   Find(Of Button)(f, "btnOK").PerformClick()
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_Acs").PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objGroup As Device.UserAuth.Parameter.CIccServerGroupInfo = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load("10.0.4.10").DeviceData.Authentication.AuthSetting.ServerGroupSetting.IccServerGroupInfoList(2)
+        Assert.Equal({"IccG3", "3", "4"}, {objGroup.ServerGroupName, objGroup.ServerSelect1, objGroup.ServerSelect2})
+
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthICCServerGroupInfoList, objNode)
+        Find(Of ListView)(objView, "lstTitle").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstTitle").Items(2).Selected = True
+        Dim strShown As String = ""
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   strShown = String.Join(",", f.Controls.Find("cmbServerSelect1", True).Concat(f.Controls.Find("cmbServerSelect2", True)).Select(Function(c) c.Text))
+                                                   CDialogAnswers.Press("Cancel")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_Acs").PerformClick()
+        End Using
+        Assert.Equal("3,4", strShown)
+    End Sub
+
+    ''' <summary>
+    ''' Program Key Setting > a free key > Speed Dial > Browse lists the registered e-mail entry; the key
+    ''' made with it is written and read back pointing at that entry.
+    ''' </summary>
+    <Fact>
+    Public Sub ProgramKeySpeedDialIsMadeThroughBrowse()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramType, objNode)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+        objList.SelectedItems.Clear()
+        objList.Items(0).Selected = True
+        Find(Of Button)(objView, "btnEdit_AcsD").Enabled = True ' as the mouse-up on the row does
+        Dim strListed As String = ""
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Find(Of Control)(f, "txtName").Text = "DialKey"
+                                                   Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").PerformClick()
+                                                   Find(Of Button)(f, "btnScanSetting_AcsD").PerformClick()
+                                                   CDialogAnswers.Press("OK")(f)
+                                                   If f.Visible Then f.Close()
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Dim objRecords As ListView = Find(Of ListView)(f, "lstRecord")
+                                                   strListed = String.Join(";", objRecords.Items.Cast(Of ListViewItem)().Select(Function(x) x.SubItems(2).Text))
+                                                   If objRecords.Items.Count > 0 Then objRecords.Items(0).Selected = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                                   If f.Visible Then f.Close()
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Find(Of RadioButton)(f, "rdoEntryOn_Acs").Checked = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Assert.Equal("Alice", strListed)
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objKey As Device.Address.CProgramKey = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load("10.0.4.10").DeviceData.Address.ProgramKeyCollection(0)
+        Assert.Equal({"DialKey", "Abbr", "1"}, {objKey.Name, objKey.SendConfiguration.AddressInfo.SendMode, CInt(objKey.SendConfiguration.AddressInfo.AbbrNo).ToString()})
+    End Sub
+
 End Class
 
 ''' <summary>The window of a device in device + external server authentication (the extension-server nodes).</summary>

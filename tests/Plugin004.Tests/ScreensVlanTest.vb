@@ -335,6 +335,48 @@ Public Class ScreensVlanWriteTest
         Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objKeys(0).EditFlag)
     End Sub
 
+    ''' <summary>
+    ''' Program Key Setting VLAN > key 402 > Speed Dial > Browse lists the VLAN book's registered e-mail
+    ''' entry; the key made with it is written and read back pointing at that entry.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanProgramKeySpeedDialIsMadeThroughBrowse()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+        objList.SelectedItems.Clear()
+        objList.Items(1).Selected = True
+        Find(Of Button)(objView, "btnEdit_AcsD").Enabled = True ' as the mouse-up on the row does
+        Dim strListed As String = ""
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Find(Of Control)(f, "txtName").Text = "VDialKey"
+                                                   Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").PerformClick()
+                                                   Find(Of Button)(f, "btnScanSetting_AcsD").PerformClick()
+                                                   CDialogAnswers.Press("OK")(f)
+                                                   If f.Visible Then f.Close()
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Dim objRecords As ListView = Find(Of ListView)(f, "lstRecord")
+                                                   strListed = String.Join(";", objRecords.Items.Cast(Of ListViewItem)().Select(Function(x) x.SubItems(2).Text))
+                                                   If objRecords.Items.Count > 0 Then objRecords.Items(0).Selected = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                                   If f.Visible Then f.Close()
+                                               End Sub,
+                                               Sub(f As Form)
+                                                   Find(Of RadioButton)(f, "rdoEntryOn_Acs").Checked = True
+                                                   CDialogAnswers.Press("OK")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Assert.Equal("VAlice", strListed)
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objKey As Device.Address.CProgramKey = CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.ProgramKeyCollection(1)
+        Assert.Equal({"402", "VDialKey", "Abbr", "2001"}, {objKey.KeyNo, objKey.Name, objKey.SendConfiguration.AddressInfo.SendMode, CInt(objKey.SendConfiguration.AddressInfo.AbbrNo).ToString()})
+    End Sub
+
     ''' <summary>Selects the list's first row and presses Edit, the dialogs answered by the given actions.</summary>
     Private Shared Sub EditFirst(ByVal objView As Control, ByVal strList As String, ByVal ParamArray answers() As Action(Of Form))
         Dim objList As ListView = Find(Of ListView)(objView, strList)

@@ -137,7 +137,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             ReadEnable = 34
             PreviouslyError = 35
             Overwrite = 36
-            NoEdit = 37
+            ' the ICC server group's server lists (CAuthICCServerGroupInfo) take a registered server as NoEdit, the ICC server screen names it NoEdited
+            NoEdit = NoEdited
             NewEntryEditDeleted = 38
             NewEntryDeleted = 39
             Invalidity = 40
@@ -404,6 +405,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Public Const WebDav As String = "WebDav"
             Public Const [None] As String = "None"
         End Class
+        ' The speed-dial list's "..._Abbr_Transmission" names share the value of the send mode they name
+        ' (CAbbr.WhatIsMySendMode: the member an entry's SendMode text parses to).
         Public Enum SendModeType
             ABBR = 0
             BoxFolder = 1
@@ -427,25 +430,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             DPF = 19
             FAX_CentralManagement = 20
             FTP = 21
-            FTP_Abbr_Transmission = 22
-            Fax_G3_Image_Abbr_Transmission = 23
+            FTP_Abbr_Transmission = FTP
+            Fax_G3_Image_Abbr_Transmission = FAX
             Fax_G3_PC_Fax_RX_Abbr_Transmission = 24
-            Fax_IP_FAX_Direct_Image_Abbr_Transmission = 25
-            Fax_SIP_FAX_Direct_Image_Abbr_Transmission = 26
+            Fax_IP_FAX_Direct_Image_Abbr_Transmission = IPAddressFax
+            Fax_SIP_FAX_Direct_Image_Abbr_Transmission = SipFax
             GroupFax = 27
             IFaxDirectSmtpNo = 28
             IFaxSmtp = 29
             IPAddressFax = 30
             IPFaxT38 = 31
             I_FAX = 32
-            I_FAX_Abbr_Transmission = 33
+            I_FAX_Abbr_Transmission = Ifax
             I_FAX_MANUAL = 34
             Ifax = 35
             Image_Abbr_Transmission = 36
             Live = 37
-            Mail_Abbr_Transmission = 38
+            Mail_Abbr_Transmission = EMAIL
             SMB = 39
-            SMB_Abbr_Transmission = 40
+            SMB_Abbr_Transmission = SMB
             SendMode_Box = 41
             SendMode_IPAddressFax = 42
             SendMode_IPFax = 43
@@ -456,7 +459,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             SipFax = 48
             SipIpFax = 49
             WSD_Abbr_Transmission = 50
-            WebDAV_Abbr_Transmission = 51
+            WebDAV_Abbr_Transmission = WebDav
             WebDav = 52
             SEP_FAX = 53
             BoxFAX = 54

@@ -53,6 +53,17 @@ Namespace GUI.Setting.Authentication.AuthServer
             Return txt
         End Function
 
+        ''' <summary>A caption and a drop-down list on the next row.</summary>
+        Protected Function AddCombo(ByVal strName As String) As ComboBox
+            Dim lbl As New Label With {.Name = "lbl" & strName & "_Acs", .Text = ResourceText("lbl" & strName & "_Acs")}
+            Dim cmb As New ComboBox With {.Name = "cmb" & strName, .DropDownStyle = ComboBoxStyle.DropDownList}
+            lbl.SetBounds(12, myNextTop + 2, 164, 20)
+            cmb.SetBounds(180, myNextTop, 120, 20)
+            Me.Controls.AddRange(New Control() {lbl, cmb})
+            myNextTop += 28
+            Return cmb
+        End Function
+
         ''' <summary>Two choices on the next row; the first one starts chosen.</summary>
         Protected Function AddChoice(ByVal strName As String, ByVal strFirst As String, ByVal strSecond As String) As RadioButton()
             Dim grp As New GroupBox With {.Name = "grp" & strName, .Text = ResourceText("grp" & strName)}

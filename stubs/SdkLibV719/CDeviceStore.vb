@@ -363,8 +363,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
 
         ''' <summary>
         ''' A write to the address book's slots: a slot flagged deleted or emptied becomes an empty
-        ''' slot, one flagged unchanged keeps what the device holds, any other takes the written
-        ''' entry, which the device then holds as registered.
+        ''' slot, one flagged unchanged keeps what the device holds (unless a file import prepared it,
+        ''' s_Imported), any other takes the written entry, which the device then holds as registered.
         ''' </summary>
         Private Shared Function MergeSlots(ByVal stored As CDataCollection, ByVal written As CDataCollection) As CDataCollection
             Dim byNumber As New Dictionary(Of String, Object)
@@ -385,7 +385,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 ' an address book entry that holds nothing (cleared) leaves its slot empty
                 If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (TypeOf w Is Device.Address.CAbbr AndAlso Not CType(w, Device.Address.CAbbr).IsExist) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
                     byNumber(no) = EmptySlot(stored, n)
-                ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) Then
+                ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) AndAlso Not (s_Imported IsNot Nothing AndAlso s_Imported.Exists(Function(x) x Is w)) Then
                     ' unchanged: the device's entry stays
                 Else
                     ResetAll(w)
@@ -532,6 +532,36 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         ''' in place, or flags only a part or another *EditFlag of them) are walked member by member, their
         ''' plain values taken from the written data. Written items come back with their flags reset.
         ''' </summary>
+        ''' <summary>
+        ''' The written address book entries (speed dials, groups, program keys, page names) whose slot a
+        ''' file import prepared for writing: the plugin's File Import From File All leaves the slot of
+        ''' the before-image (DeviceDataB02, B02VLAN) a blank placeholder flagged ADD. Set while one
+        ''' write is merged.
+        ''' </summary>
+        <ThreadStatic()> Private Shared s_Imported As List(Of Object)
+
+        ''' <summary>Merge of a written data set whose before-image is before (see s_Imported).</summary>
+        Public Shared Function Merge(ByVal stored As Device.CDeviceData, ByVal written As Device.CDeviceData, ByVal before As Device.CDeviceData) As Device.CDeviceData
+            s_Imported = New List(Of Object)
+            If before IsNot Nothing Then
+                Dim writtenLists As CDataCollection() = {written.Address.AbbrCollection, written.Address.GroupAbbrCollection, written.Address.ProgramKeyCollection, written.Address.ProgramPageNameInf.ProgramPageNameList}
+                Dim beforeLists As CDataCollection() = {before.Address.AbbrCollection, before.Address.GroupAbbrCollection, before.Address.ProgramKeyCollection, before.Address.ProgramPageNameInf.ProgramPageNameList}
+                For i As Integer = 0 To writtenLists.Length - 1
+                    Dim w As IList = CType(writtenLists(i), IList)
+                    Dim b As IList = CType(beforeLists(i), IList)
+                    For n As Integer = 0 To Math.Min(w.Count, b.Count) - 1
+                        Dim flag As Integer = Convert.ToInt32(CDataObjectUtil.ValueOf(CDataObjectUtil.ValueMember(b(n).GetType(), "EditFlag"), b(n)))
+                        If flag = CEnumDefine.EEditFlag.ADD AndAlso b(n).Equals(Activator.CreateInstance(b(n).GetType())) Then s_Imported.Add(w(n))
+                    Next
+                Next
+            End If
+            Try
+                Return CType(Merge(CObj(stored), CObj(written)), Device.CDeviceData)
+            Finally
+                s_Imported = Nothing
+            End Try
+        End Function
+
         Public Shared Function Merge(ByVal stored As Object, ByVal written As Object) As Object
             If written Is Nothing Then Return stored
             If stored Is Nothing OrElse stored.GetType() IsNot written.GetType() Then

@@ -267,9 +267,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719.ComSequence
             Dim stored As CDevice = CDeviceStore.Load(Host())
             RaiseNextProgress(30)
             Dim w As CDevice = written.Copy()
-            stored.DeviceData = CType(CDeviceStore.Merge(stored.DeviceData, w.DeviceData), DataObjectV719.Device.CDeviceData)
+            stored.DeviceData = CDeviceStore.Merge(stored.DeviceData, w.DeviceData, w.DeviceDataB02)
             RaiseNextProgress(60)
-            stored.DeviceDataVLAN = CType(CDeviceStore.Merge(stored.DeviceDataVLAN, w.DeviceDataVLAN), DataObjectV719.Device.CDeviceData)
+            stored.DeviceDataVLAN = CDeviceStore.Merge(stored.DeviceDataVLAN, w.DeviceDataVLAN, w.DeviceDataB02VLAN)
             If String.IsNullOrEmpty(stored.SysObjectId) Then stored.SysObjectId = written.SysObjectId
             stored.IsMonoMachine = written.IsMonoMachine
             CDeviceStore.Save(Host(), stored)

@@ -420,6 +420,41 @@ Public Class WindowCommandsTest
         Assert.Equal("Dave Mail", m_Fixture.Device().DeviceData.Address.AbbrCollection(0).Name)
     End Sub
 
+    ''' <summary>
+    ''' File Export All; the device then loses one entry and another one changes, and the window loads
+    ''' it again; File Import From File All of that export and Write: the device holds the exported
+    ''' entries again.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportAllThenWriteRestoresTheDevicesAddressBook()
+        m_Fixture.Unedit()
+        m_Fixture.SelectNode(NodeType.AddressRootType)
+        Dim strFile As String = TempFile("restore.bin")
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", "key2", "txtPasswordConfirm", "key2"), CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuFileExportAll")
+        End Using
+        Dim objStored As V719.CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress)
+        objStored.DeviceData.Address.AbbrCollection(0).Name = "Dave Changed"
+        objStored.DeviceData.Address.AbbrCollection(1) = New V719.Device.Address.CAbbr With {.AbbrNo = "2", .EditFlag = EEditFlag.Empty}
+        objStored.DeviceData.Address.AbbrCollection(1).SendConfiguration.AddressInfo.SendMode = "None"
+        DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save(CCommandWindowFixture.HostAddress, objStored)
+        Using answers As New CDialogAnswers(Sub(f As Form) CType(f.Controls.Find("btnLoad_Acs", True)(0), Button).PerformClick())
+            CType(m_Fixture.Window.Controls.Find("btnLoad_AcsD", True)(0), Button).PerformClick()
+            Dim dtEnd As DateTime = DateTime.Now.AddSeconds(120)
+            Do
+                CCommandWindowFixture.Pump(100)
+            Loop While Not m_Fixture.Window.Controls.Find("btnLoad_AcsD", True)(0).Enabled AndAlso DateTime.Now < dtEnd
+        End Using
+        Assert.Equal("Dave Changed", m_Fixture.Device().DeviceDataB02.Address.AbbrCollection(0).Name)
+
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", "key2"), CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuFileImportFromFileAll")
+        End Using
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objBook As V719.Device.Address.CAbbrCollection = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress).DeviceData.Address.AbbrCollection
+        Assert.Equal({"Dave Mail", "Erin Fax", "0399998888", "True"}, {objBook(0).Name, objBook(1).Name, objBook(1).SendConfiguration.AddressInfo.FaxMode.PhoneNumber, objBook(1).IsEntry.ToString()})
+    End Sub
+
     <Fact>
     Public Sub ClearCounterMarksEveryUserForClearing()
         m_Fixture.SelectNode(NodeType.AuthUserType)

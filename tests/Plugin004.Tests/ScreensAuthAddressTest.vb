@@ -618,9 +618,7 @@ Public Class ScreensAuthAddressWindowTest
                                                Sub(f As Form)
                                                    Dim objRecords As ListView = Find(Of ListView)(f, "lstRecord")
                                                    strListed = String.Join(";", objRecords.Items.Cast(Of ListViewItem)().Select(Function(x) x.SubItems(2).Text))
-                                                   If objRecords.Items.Count > 0 Then objRecords.Items(0).Selected = True
-                                                   CDialogAnswers.Press("OK")(f)
-                                                   If f.Visible Then f.Close()
+                                                   If objRecords.Items.Count > 0 Then objRecords.Items(0).Selected = True : CDialogAnswers.Press("OK")(f) Else f.Close()
                                                End Sub,
                                                Sub(f As Form)
                                                    Find(Of RadioButton)(f, "rdoEntryOn_Acs").Checked = True

@@ -24,8 +24,8 @@ Namespace GUI.Setting.Authentication.AuthServer
             myDeviceInfo = objDeviceInfo
             myMessageBox = New Library.CMessageBox(objParameterInfo.MessageBoxTitle)
             Me.pnlButtons = New Panel With {.Name = "pnlButtons", .Dock = DockStyle.Bottom, .Height = 40}
-            Me.btnOK = New Button With {.Name = "btnOK"}
-            Me.btnCancel = New Button With {.Name = "btnCancel", .DialogResult = DialogResult.Cancel}
+            Me.btnOK = New Button With {.Name = "btnOK", .Text = "OK"}
+            Me.btnCancel = New Button With {.Name = "btnCancel", .Text = "Cancel", .DialogResult = DialogResult.Cancel}
             Me.btnOK.SetBounds(376, 8, 100, 26)
             Me.btnCancel.SetBounds(484, 8, 100, 26)
             Me.ToolTip1 = New ToolTip

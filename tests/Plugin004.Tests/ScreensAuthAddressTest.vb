@@ -611,6 +611,7 @@ Public Class ScreensAuthAddressWindowTest
                                                Sub(f As Form)
                                                    Find(Of Control)(f, "txtName").Text = "DialKey"
                                                    Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").PerformClick()
+                                                   If strListed = "" Then CDialogAnswers.Press("Cancel")(f) : Return ' an empty list: the test fails instead of waiting
                                                    Find(Of Button)(f, "btnScanSetting_AcsD").PerformClick()
                                                    CDialogAnswers.Press("OK")(f)
                                                    If f.Visible Then f.Close()

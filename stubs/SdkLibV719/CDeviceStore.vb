@@ -526,13 +526,6 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         End Sub
 
         ''' <summary>
-        ''' The device's data after a write: an item (object or collection entry) with an EditFlag
-        ''' is taken from the written data when its flag says it was added or changed, removed when
-        ''' it says deleted; objects without an EditFlag or with an unchanged one (004 edits some settings
-        ''' in place, or flags only a part or another *EditFlag of them) are walked member by member, their
-        ''' plain values taken from the written data. Written items come back with their flags reset.
-        ''' </summary>
-        ''' <summary>
         ''' The written address book entries (speed dials, groups, program keys, page names) whose slot a
         ''' file import prepared for writing: the plugin's File Import From File All leaves the slot of
         ''' the before-image (DeviceDataB02, B02VLAN) a blank placeholder flagged ADD. Set while one
@@ -562,6 +555,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
             End Try
         End Function
 
+        ''' <summary>
+        ''' The device's data after a write: an item (object or collection entry) with an EditFlag
+        ''' is taken from the written data when its flag says it was added or changed, removed when
+        ''' it says deleted; objects without an EditFlag or with an unchanged one (004 edits some settings
+        ''' in place, or flags only a part or another *EditFlag of them) are walked member by member, their
+        ''' plain values taken from the written data. Written items come back with their flags reset.
+        ''' </summary>
         Public Shared Function Merge(ByVal stored As Object, ByVal written As Object) As Object
             If written Is Nothing Then Return stored
             If stored Is Nothing OrElse stored.GetType() IsNot written.GetType() Then

@@ -181,10 +181,10 @@ Public Class AddressJobsTest
     <Fact>
     Public Sub SpeedDialKeysPickTheirEMailAndFaxEntriesThroughBrowse()
         InFolder(Sub(strFolder)
-            ' The device holds an e-mail entry (1) and a fax entry (2).
+            ' The device holds an e-mail entry (1) and a fax entry (2), numbered as a seed writes them ("1", not "0001").
             Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.46")
             For Each strEntry As String() In {New String() {"1", "Alice", "Email"}, New String() {"2", "Bob", "Fax"}}
-                Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = strEntry(0), .DispAbbrNo = strEntry(0).PadLeft(4, "0"c), .Name = strEntry(1), .IsEntry = True, .IsExist = True}
+                Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = strEntry(0), .DispAbbrNo = strEntry(0), .Name = strEntry(1), .IsEntry = True, .IsExist = True}
                 objAbbr.SendConfiguration.AddressInfo.SendMode = strEntry(2)
                 objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
             Next

@@ -4,7 +4,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class CAbbr
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public AbbrNo As String = ""
-        Public DispAbbrNo As String = ""
+        ' the device shows an entry's number in four digits ("7" as "0007"), as a destination's; a number set here is not kept
+        Public Property DispAbbrNo As String
+            Get
+                Return If(IsNumeric(AbbrNo), AbbrNo.PadLeft(4, "0"c), AbbrNo)
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CFaxConfiguration()
         Public Furigana As String = ""

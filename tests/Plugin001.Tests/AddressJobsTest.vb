@@ -230,6 +230,35 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub ASpeedDialKeyWithNoEntryPickedIsRefusedAsNecessary()
+        InFolder(Sub(strFolder)
+            Dim messages As New List(Of String)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.0.109", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Dim blnBrowseFocused As Boolean = False
+                ' Key 1 as a speed dial, named, nothing picked: OK is refused and Browse gets the focus.
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True : Ok(f)
+                          End Sub,
+                          Sub(f)
+                              Enter(f, "txtName", "Key1") : Find(Of Control)(f, "txtName").Focus() : Ok(f)
+                          End Sub,
+                          CloseBox,
+                          Sub(f)
+                              blnBrowseFocused = Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").Focused
+                              f.DialogResult = DialogResult.Cancel
+                          End Sub)
+                Assert.Equal({Library.CResource.GetResource("ValidateError_Neccesary", "", "ValidateError_Neccesary")}, messages)
+                Assert.True(blnBrowseFocused)
+                Assert.Equal("", objWindow.TargetDevice.DeviceData.Address.ProgramKeyCollection(0).Name)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePrefixScreenMarksEditsAndDeletesByWhatTheDeviceHolds()
         InFolder(Sub(strFolder)
             ' Slot 2 holds a prefix the device has (registered); slot 1 is free.

@@ -243,7 +243,7 @@ Namespace Define
             For Each objDefineProperty As Reflection.PropertyInfo In objDefine.GetType().GetProperties()
                 Dim objChildDefine As Object = objDefineProperty.GetValue(objDefine, Nothing)
                 Dim strChildPath As String = If(strPath = "", objDefineProperty.Name, strPath & "_" & objDefineProperty.Name)
-                If objChildDefine Is Nothing OrElse Not ServerTypeHolds(objData, objDefineProperty.Name) Then
+                If objChildDefine Is Nothing OrElse Not ServerTypeHolds(objData, objDefineProperty.Name) OrElse Not SendModeHolds(objData, objDefineProperty.Name) Then
                     Continue For
                 End If
                 If objDefineProperty.Name = "ArraySize" AndAlso TypeOf objData Is ICollection AndAlso TypeOf objChildDefine Is CDefineItem Then
@@ -291,6 +291,19 @@ Namespace Define
                 Case "ActiveDirectoryInfo" : Return objServer.ServerType = "ActiveDirectory"
                 Case "NtlmInfo" : Return objServer.ServerType = "Ntlm" OrElse objServer.ServerType = "Ntlmv2"
                 Case "LdapServerInfo" : Return objServer.ServerType = "Ldap"
+            End Select
+            Return True
+        End Function
+
+        ''' <summary>A destination's speed-dial number is checked only when it sends to a speed dial, its group number only when it sends to a group (as 004's ProgramKey.Valid).</summary>
+        Private Shared Function SendModeHolds(ByVal objData As Object, ByVal strMember As String) As Boolean
+            Dim objAddressInfo As DataObjectV751.Device.Address.Parameter.CAddressInfo = TryCast(objData, DataObjectV751.Device.Address.Parameter.CAddressInfo)
+            If objAddressInfo Is Nothing Then
+                Return True
+            End If
+            Select Case strMember
+                Case "AbbrNo" : Return objAddressInfo.SendMode = "Abbr"
+                Case "GroupAbbrNo" : Return objAddressInfo.SendMode = "GroupAbbr"
             End Select
             Return True
         End Function

@@ -259,6 +259,56 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub AGroupKeyWrittenShowsItsGroupAndIsAcceptedAfterANewLoad()
+        InFolder(Sub(strFolder)
+            ' The device holds an e-mail entry (1) and group 3 "Sales" holding it.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.47")
+            Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = "1", .Name = "Alice", .IsEntry = True, .IsExist = True}
+            objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
+            objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
+            With objDevice.DeviceData.Address.GroupAbbrCollection(2)
+                .Name = "Sales" : .IsEntry = True : .IsExist = True : .AbbrNoList.Add("1")
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.47", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.47", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                ' Free key 1 sends to the group: Select Mode "Group", a name, Browse, the group.
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                          Sub(f)
+                              Find(Of RadioButton)(f, "rdoGroup_Acs").Checked = True : Ok(f)
+                          End Sub,
+                          Sub(f)
+                              Enter(f, "txtName", "Key1") : Find(Of Button)(Find(Of Control)(f, "ctlGroup"), "btnBrowse_AcsD").PerformClick()
+                          End Sub,
+                          Sub(f)
+                              Find(Of ListView)(f, "lstRecord").Items(0).Selected = True : Ok(f)
+                          End Sub,
+                          Ok)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.47", strFolder)
+                Dim messages As New List(Of String)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+                Assert.Equal("3:Sales", objList.Items(0).SubItems(4).Text)
+                ' Its editor shows the group, and OK on it unchanged is accepted.
+                objList.Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Dim strShown As String() = Nothing
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              strShown = {Find(Of Control)(f, "lblGroupNo").Text, Find(Of Control)(f, "lblGroupName").Text}
+                              Ok(f)
+                          End Sub)
+                Assert.Equal({"3", "Sales"}, strShown)
+                Assert.Empty(messages)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePrefixScreenMarksEditsAndDeletesByWhatTheDeviceHolds()
         InFolder(Sub(strFolder)
             ' Slot 2 holds a prefix the device has (registered); slot 1 is free.

@@ -181,10 +181,10 @@ Public Class AddressJobsTest
     <Fact>
     Public Sub SpeedDialKeysPickTheirEMailAndFaxEntriesThroughBrowse()
         InFolder(Sub(strFolder)
-            ' The device holds an e-mail entry (1) and a fax entry (2).
+            ' The device holds an e-mail entry (1) and a fax entry (2), numbered as a seed writes them ("1", not "0001").
             Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.46")
             For Each strEntry As String() In {New String() {"1", "Alice", "Email"}, New String() {"2", "Bob", "Fax"}}
-                Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = strEntry(0), .DispAbbrNo = strEntry(0).PadLeft(4, "0"c), .Name = strEntry(1), .IsEntry = True, .IsExist = True}
+                Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = strEntry(0), .DispAbbrNo = strEntry(0), .Name = strEntry(1), .IsEntry = True, .IsExist = True}
                 objAbbr.SendConfiguration.AddressInfo.SendMode = strEntry(2)
                 objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
             Next
@@ -225,6 +225,85 @@ Public Class AddressJobsTest
                 Dim objList As ListView = Find(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AddressProgramType), "lstProgramKey")
                 Assert.Equal({"Key1", "0001:Alice"}, {objList.Items(0).SubItems(2).Text, objList.Items(0).SubItems(4).Text})
                 Assert.Equal({"Key2", "0002:Bob"}, {objList.Items(1).SubItems(2).Text, objList.Items(1).SubItems(4).Text})
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASpeedDialKeyWithNoEntryPickedIsRefusedAsNecessary()
+        InFolder(Sub(strFolder)
+            Dim messages As New List(Of String)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.0.109", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Dim blnBrowseFocused As Boolean = False
+                ' Key 1 as a speed dial, named, nothing picked: OK is refused and Browse gets the focus.
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True : Ok(f)
+                          End Sub,
+                          Sub(f)
+                              Enter(f, "txtName", "Key1") : Find(Of Control)(f, "txtName").Focus() : Ok(f)
+                          End Sub,
+                          CloseBox,
+                          Sub(f)
+                              blnBrowseFocused = Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").Focused
+                              f.DialogResult = DialogResult.Cancel
+                          End Sub)
+                Assert.Equal({Library.CResource.GetResource("ValidateError_Neccesary", "", "ValidateError_Neccesary")}, messages)
+                Assert.True(blnBrowseFocused)
+                Assert.Equal("", objWindow.TargetDevice.DeviceData.Address.ProgramKeyCollection(0).Name)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AGroupKeyWrittenShowsItsGroupAndIsAcceptedAfterANewLoad()
+        InFolder(Sub(strFolder)
+            ' The device holds an e-mail entry (1) and group 3 "Sales" holding it.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.47")
+            Dim objAbbr As New Dev.Device.Address.CAbbr With {.AbbrNo = "1", .Name = "Alice", .IsEntry = True, .IsExist = True}
+            objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
+            objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
+            With objDevice.DeviceData.Address.GroupAbbrCollection(2)
+                .Name = "Sales" : .IsEntry = True : .IsExist = True : .AbbrNoList.Add("1")
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.47", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.47", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                ' Free key 1 sends to the group: Select Mode "Group", a name, Browse, the group.
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                          Sub(f)
+                              Find(Of RadioButton)(f, "rdoGroup_Acs").Checked = True : Ok(f)
+                          End Sub,
+                          Sub(f)
+                              Enter(f, "txtName", "Key1") : Find(Of Button)(Find(Of Control)(f, "ctlGroup"), "btnBrowse_AcsD").PerformClick()
+                          End Sub,
+                          Sub(f)
+                              Find(Of ListView)(f, "lstRecord").Items(0).Selected = True : Ok(f)
+                          End Sub,
+                          Ok)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.47", strFolder)
+                Dim messages As New List(Of String)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+                Assert.Equal("3:Sales", objList.Items(0).SubItems(4).Text)
+                ' Its editor shows the group, and OK on it unchanged is accepted.
+                objList.Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Dim strShown As String() = Nothing
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              strShown = {Find(Of Control)(f, "lblGroupNo").Text, Find(Of Control)(f, "lblGroupName").Text}
+                              Ok(f)
+                          End Sub)
+                Assert.Equal({"3", "Sales"}, strShown)
+                Assert.Empty(messages)
             End Using
         End Sub)
     End Sub

@@ -362,8 +362,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
         Private Shared ReadOnly KeptSlotFlags As String() = {"REGISTERED", "EXIST", "NORMAL", "NOCHANGE"}
 
         ''' <summary>
-        ''' A write to the address book's slots: a slot flagged deleted or emptied becomes an empty
-        ''' slot, one flagged unchanged keeps what the device holds (unless a file import prepared it,
+        ''' A write to the address book's slots: a slot flagged deleted or emptied, or a page name without a
+        ''' name, becomes an empty slot, one flagged unchanged keeps what the device holds (unless a file import prepared it,
         ''' s_Imported), any other takes the written entry, which the device then holds as registered.
         ''' </summary>
         Private Shared Function MergeSlots(ByVal stored As CDataCollection, ByVal written As CDataCollection) As CDataCollection
@@ -382,8 +382,9 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV719
                 Dim own As Boolean = DeletedFlagOf(stored, n) >= 0
                 ' a registered slot that holds no entry any more was deleted (the simple server screen's Deleted)
                 Dim deleted As Boolean = flag = DeletedFlagOf(stored, n) AndAlso Not (registered AndAlso CDataObjectUtil.TextOf(w, "IsEntry") = Boolean.TrueString)
-                ' an address book entry that holds nothing (cleared) leaves its slot empty
-                If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (TypeOf w Is Device.Address.CAbbr AndAlso Not CType(w, Device.Address.CAbbr).IsExist) OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
+                ' an address book entry that holds nothing (cleared) leaves its slot empty, and so does a page name
+                ' without a name (a page name is registered only with a name; File Import From File All hands free ones on flagged NORMAL)
+                If deleted OrElse flag = CInt(EmptyFlagOf(stored, n)) OrElse (TypeOf w Is Device.Address.CAbbr AndAlso Not CType(w, Device.Address.CAbbr).IsExist) OrElse (TypeOf w Is Device.Address.Parameter.CProgramPageName AndAlso CType(w, Device.Address.Parameter.CProgramPageName).Name = "") OrElse (Not own AndAlso (CDataObjectUtil.HasFlag(w, CDataObjectUtil.DeletedFlags) OrElse (CDataObjectUtil.HasFlag(w, EmptiedFlags) AndAlso Not registered))) Then
                     byNumber(no) = EmptySlot(stored, n)
                 ElseIf (registered OrElse (Not own AndAlso CDataObjectUtil.HasFlag(w, KeptSlotFlags))) AndAlso byNumber.ContainsKey(no) AndAlso Not (s_Imported IsNot Nothing AndAlso s_Imported.Exists(Function(x) x Is w)) Then
                     ' unchanged: the device's entry stays

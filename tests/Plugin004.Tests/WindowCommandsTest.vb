@@ -433,8 +433,20 @@ Public Class WindowCommandsTest
         Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", "key2", "txtPasswordConfirm", "key2"), CDialogAnswers.Press("OK"))
             m_Fixture.Click("mnuFileExportAll")
         End Using
+        ChangeTheDeviceAndLoad("Dave Changed")
+
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", "key2"), CDialogAnswers.Press("OK"))
+            m_Fixture.Click("mnuFileImportFromFileAll")
+        End Using
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objBook As V719.Device.Address.CAbbrCollection = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress).DeviceData.Address.AbbrCollection
+        Assert.Equal({"Dave Mail", "Erin Fax", "0399998888", "True"}, {objBook(0).Name, objBook(1).Name, objBook(1).SendConfiguration.AddressInfo.FaxMode.PhoneNumber, objBook(1).IsEntry.ToString()})
+    End Sub
+
+    ''' <summary>The device loses its second entry and its first one is renamed; the window loads it again.</summary>
+    Private Sub ChangeTheDeviceAndLoad(ByVal strName As String)
         Dim objStored As V719.CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress)
-        objStored.DeviceData.Address.AbbrCollection(0).Name = "Dave Changed"
+        objStored.DeviceData.Address.AbbrCollection(0).Name = strName
         objStored.DeviceData.Address.AbbrCollection(1) = New V719.Device.Address.CAbbr With {.AbbrNo = "2", .EditFlag = EEditFlag.Empty}
         objStored.DeviceData.Address.AbbrCollection(1).SendConfiguration.AddressInfo.SendMode = "None"
         DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save(CCommandWindowFixture.HostAddress, objStored)
@@ -445,14 +457,33 @@ Public Class WindowCommandsTest
                 CCommandWindowFixture.Pump(100)
             Loop While Not m_Fixture.Window.Controls.Find("btnLoad_AcsD", True)(0).Enabled AndAlso DateTime.Now < dtEnd
         End Using
-        Assert.Equal("Dave Changed", m_Fixture.Device().DeviceDataB02.Address.AbbrCollection(0).Name)
+        Assert.Equal(strName, m_Fixture.Device().DeviceDataB02.Address.AbbrCollection(0).Name)
+    End Sub
 
-        Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", "key2"), CDialogAnswers.Press("OK"))
-            m_Fixture.Click("mnuFileImportFromFileAll")
-        End Using
-        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
-        Dim objBook As V719.Device.Address.CAbbrCollection = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress).DeviceData.Address.AbbrCollection
-        Assert.Equal({"Dave Mail", "Erin Fax", "0399998888", "True"}, {objBook(0).Name, objBook(1).Name, objBook(1).SendConfiguration.AddressInfo.FaxMode.PhoneNumber, objBook(1).IsEntry.ToString()})
+    ''' <summary>
+    ''' Two restores in a row on one device (issue 39): each round File Export All, the device changes
+    ''' and the window loads it again, File Import From File All of that round's export turns Write on,
+    ''' and Write leaves the device holding the exported entries, its blank page names free slots.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportAllThenWriteRestoresTheSameDeviceTwice()
+        m_Fixture.Unedit()
+        m_Fixture.SelectNode(NodeType.AddressRootType)
+        For Each strRound As String In {"round1", "round2"}
+            Dim strFile As String = TempFile(strRound & ".bin")
+            Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", strRound, "txtPasswordConfirm", strRound), CDialogAnswers.Press("OK"))
+                m_Fixture.Click("mnuFileExportAll")
+            End Using
+            ChangeTheDeviceAndLoad("Dave " & strRound)
+            Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Fill("txtPassword", strRound), CDialogAnswers.Press("OK"))
+                m_Fixture.Click("mnuFileImportFromFileAll")
+            End Using
+            Assert.True(m_Fixture.Window.Controls.Find("btnWrite_AcsD", True)(0).Enabled, strRound)
+            CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+            Dim objAddress As V719.Device.CAddress = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load(CCommandWindowFixture.HostAddress).DeviceData.Address
+            Assert.Equal({"Dave Mail", "Erin Fax"}, {objAddress.AbbrCollection(0).Name, objAddress.AbbrCollection(1).Name})
+            Assert.All(objAddress.ProgramPageNameInf.ProgramPageNameList.Cast(Of V719.Device.Address.Parameter.CProgramPageName)(), Sub(p) Assert.True(p.EditFlag = EEditFlag.DELETE AndAlso Not p.IsEntry, "page " & p.Index))
+        Next
     End Sub
 
     <Fact>

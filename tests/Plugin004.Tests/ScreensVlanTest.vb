@@ -7,8 +7,9 @@ Imports Xunit
 
 ''' <summary>
 ''' A stand-in device that reports VLAN on (CDevice.IsVLANEnable) with user authentication and an IC
-''' card reader on its VLAN side and one VLAN speed dial, opened once as the host opens it: the
-''' window builds the VLAN nodes, and their screens are opened from the tree.
+''' card reader on its VLAN side, one VLAN speed dial and a program key (405) written to that dial,
+''' opened once as the host opens it: the window builds the VLAN nodes, and their screens are opened
+''' from the tree.
 ''' </summary>
 Public Class VlanWindowFixture
     Implements IDisposable
@@ -34,6 +35,12 @@ Public Class VlanWindowFixture
                 .EditFlag = Device.Common.CEnumDefine.EEditFlag.EXIST
                 .SendConfiguration.AddressInfo.SendMode = "Email"
                 .SendConfiguration.AddressInfo.EmailMode.ToInfo = "valice@example.org"
+            End With
+            With .Address.ProgramKeyCollection(4)
+                .Name = "VDial"
+                .EditFlag = Device.Common.CEnumDefine.EEditFlag.Change
+                .SendConfiguration.AddressInfo.SendMode = "Abbr"
+                .SendConfiguration.AddressInfo.AbbrNo = "2001"
             End With
         End With
         CDeviceStore.Save(Host, objDevice)
@@ -141,6 +148,21 @@ Public Class ScreensVlanTest
         Assert.Equal("101", Find(Of ListView)(objView, "lstGroup").Items(0).SubItems(1).Text)
         objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
         Assert.Equal("401", Find(Of ListView)(objView, "lstProgramKey").Items(0).SubItems(1).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Program Key Setting VLAN > the written key 405 to VLAN speed dial 2001: selecting it turns Edit on
+    ''' (the dial is looked up by its VLAN number).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanSpeedDialKeyCanBeEdited()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+        objList.SelectedItems.Clear()
+        objList.Items(4).Selected = True
+        CType(objView, GUI.MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN).SetButtonsEnabled() ' as the mouse-up on the row does
+        Assert.Equal({"405", "VDial"}, {objList.Items(4).SubItems(1).Text, objList.Items(4).SubItems(2).Text})
+        Assert.True(Find(Of Button)(objView, "btnEdit_AcsD").Enabled)
     End Sub
 
     ''' <summary>

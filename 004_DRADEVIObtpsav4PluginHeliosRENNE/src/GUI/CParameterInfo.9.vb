@@ -387,7 +387,7 @@ Partial Public Class CParameterInfo
             strAbbrNo = objProgramKey.SendConfiguration.AddressInfo.AbbrNo
             ' Only the abbreviation lookup uses DeviceDataVLAN. Inside IsEnableSendModeVLAN, every
             ' mode except Abbr and GroupAbbr is still checked against DeviceData.
-            If IsEnableSendModeVLAN("", objDeviceInfo.DeviceDataVLAN.Address.AbbrCollection(Convert.ToInt32(strAbbrNo) - 1).SendConfiguration.AddressInfo.SendMode, objDeviceInfo, Nothing) Then
+            If IsEnableSendModeVLAN("", objDeviceInfo.DeviceDataVLAN.Address.AbbrCollection(Convert.ToInt32(strAbbrNo) - 2001).SendConfiguration.AddressInfo.SendMode, objDeviceInfo, Nothing) Then
                 Return True
             Else
                 Return False
@@ -408,10 +408,10 @@ Partial Public Class CParameterInfo
         Try
             strGroupAbbrNo = objProgramKey.SendConfiguration.AddressInfo.GroupAbbrNo
             ' As in IsSupportGroup, but both the group and its members are looked up in
-            ' DeviceDataVLAN; the group number is 1-based.
-            objAbbrCollection = objDeviceInfo.DeviceDataVLAN.Address.GroupAbbrCollection(Convert.ToInt32(strGroupAbbrNo) - 1).AbbrNoList
+            ' DeviceDataVLAN, where groups are numbered from 101 and speed dials from 2001.
+            objAbbrCollection = objDeviceInfo.DeviceDataVLAN.Address.GroupAbbrCollection(Convert.ToInt32(strGroupAbbrNo) - 101).AbbrNoList
             For Each strAbbrNo In objAbbrCollection
-                If IsEnableSendModeVLAN("", objDeviceInfo.DeviceDataVLAN.Address.AbbrCollection(Convert.ToInt32(strAbbrNo) - 1).SendConfiguration.AddressInfo.SendMode, objDeviceInfo, Nothing) Then
+                If IsEnableSendModeVLAN("", objDeviceInfo.DeviceDataVLAN.Address.AbbrCollection(Convert.ToInt32(strAbbrNo) - 2001).SendConfiguration.AddressInfo.SendMode, objDeviceInfo, Nothing) Then
                     Return True
                 End If
             Next

@@ -25,7 +25,12 @@ Namespace GUI.Setting.Authentication.AuthServer
             Me.txtPortNo = AddText("PortNo", objDefine.PortNo)
             Me.txtSearchAttribute = AddText("SearchAttribute", objDefine.SearchAttribute)
             Me.chkSslOn = AddCheck("SslOn")
-            Me.ctlLdapUser = New GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting With {.Name = "ctlLdapUser"}
+            ' The login rows' captions, as the Print Easy screen names them.
+            Dim strLdapUser As String = "GUI.MdiChild.AuthSetting.MfpPrintEasyAuthentication.pnlDetail.grpSetting.ctlLdapUser."
+            Me.ctlLdapUser = New GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting With {.Name = "ctlLdapUser",
+                .TitleAuthMode = CResource.GetResource(strLdapUser & "lblAuthType_Acs"), .TitleUserName = CResource.GetResource(strLdapUser & "lblUserName_Acs"),
+                .TitleEnablePassword = CResource.GetResource(strLdapUser & "chkEnablePassword_Acs"), .TitlePassword = CResource.GetResource(strLdapUser & "lblPassword_Acs"),
+                .TitleDomainName = CResource.GetResource(strLdapUser & "lblDomainName_Acs")}
             AddRow(Me.ctlLdapUser)
             Me.ctlLdapUser.InitControl(objDefine, Utility.CAuthLdapServerSetting.GetAuthenticationMethodItemList(objDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security.IsFipsModeEnable), Me.ToolTip1, objParameterInfo)
         End Sub

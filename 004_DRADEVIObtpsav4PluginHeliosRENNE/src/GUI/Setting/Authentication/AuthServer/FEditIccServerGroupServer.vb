@@ -25,12 +25,15 @@ Namespace GUI.Setting.Authentication.AuthServer
             Me.txtPortNo = AddText("PortNo", objDefine.PortNo)
             Me.txtSearchAttribute = AddText("SearchAttribute", objDefine.SearchAttribute)
             Me.chkSslOn = AddCheck("SslOn")
-            ' The login rows' captions, as the LDAP server screen names them.
+            ' The login rows' captions and the texts beside their boxes, as the LDAP server screen names them.
             Dim strLdapUser As String = "GUI.MdiChild.AuthSetting.MfpAuthLdapServerSetting.pnlDetail.grpSetting.ctlLdapUser."
             Me.ctlLdapUser = New GUI.MdiChild.AuthSetting.UserControl.UCtlLdapAuthSetting With {.Name = "ctlLdapUser",
                 .TitleAuthMode = CResource.GetResource(strLdapUser & "lblAuthType_Acs"), .TitleUserName = CResource.GetResource(strLdapUser & "lblUserName_Acs"),
                 .TitleEnablePassword = CResource.GetResource(strLdapUser & "chkEnablePassword_Acs"), .TitlePassword = CResource.GetResource(strLdapUser & "lblPassword_Acs"),
                 .TitleDomainName = CResource.GetResource(strLdapUser & "lblDomainName_Acs")}
+            Me.ctlLdapUser.txtUserName.SupplementText = CResource.GetResource(strLdapUser & "txtUserName.lblSupplement")
+            Me.ctlLdapUser.txtPassword.SupplementText = CResource.GetResource(strLdapUser & "txtPassword.lblSupplement")
+            Me.ctlLdapUser.txtDomainName.SupplementText = CResource.GetResource(strLdapUser & "txtDomainName.lblSupplement")
             AddRow(Me.ctlLdapUser)
             Me.ctlLdapUser.InitControl(objDefine, Utility.CAuthLdapServerSetting.GetAuthenticationMethodItemList(objDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security.IsFipsModeEnable), Me.ToolTip1, objParameterInfo)
         End Sub

@@ -142,6 +142,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
                 Case "email", "mail" : Return SendModeType.EMAIL
                 Case "smb" : Return SendModeType.Samba
                 Case "ftp" : Return SendModeType.File
+                Case "groupabbr" : Return SendModeType.Group ' a program key to a group (the key editor reads it as Group)
                 Case Else : Return SendModeType.FAX
             End Select
         End Function

@@ -16,7 +16,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
             Set(ByVal value As String)
             End Set
         End Property
-        Public DispGroupAbbrNo As String = ""
+        ' the device shows a key's group by the number the group list shows ("101"); a number set here is not kept
+        Public Property DispGroupAbbrNo As String
+            Get
+                Return GroupAbbrNo
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
         Public EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CEmailMode
         Public FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFaxMode
         Public FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CFtpServerMode

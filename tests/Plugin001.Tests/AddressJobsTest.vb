@@ -248,7 +248,8 @@ Public Class AddressJobsTest
                           End Sub,
                           CloseBox,
                           Sub(f)
-                              blnBrowseFocused = Find(Of Button)(Find(Of Control)(f, "ctlAbbr"), "btnBrowse_AcsD").Focused
+                              Dim ctlAbbr As ContainerControl = CType(Find(Of Control)(f, "ctlAbbr"), ContainerControl)
+                              blnBrowseFocused = CType(f, Form).ActiveControl Is ctlAbbr AndAlso ctlAbbr.ActiveControl Is Find(Of Button)(ctlAbbr, "btnBrowse_AcsD")
                               f.DialogResult = DialogResult.Cancel
                           End Sub)
                 Assert.Equal({Library.CResource.GetResource("ValidateError_Neccesary", "", "ValidateError_Neccesary")}, messages)

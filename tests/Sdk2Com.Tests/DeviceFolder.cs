@@ -1,5 +1,10 @@
 using System;
 using System.IO;
+using Xunit;
+
+// A device folder is named to the library through a process-wide environment variable, so the tests
+// of this assembly do not run side by side.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
 
 namespace Sdk2Com.Tests
 {

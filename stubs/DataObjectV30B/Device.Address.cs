@@ -470,22 +470,26 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CPrintConfiguration)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo TextPrintInfo = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CTextPrintInfo();
     }
+    /// <summary>A program key; its scan, print and job settings, read while unset (the bulk-copy writer's model adaptation clears them), are a new empty setting.</summary>
     [global::System.Serializable]
     public partial class CProgramKey
     {
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration SendConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CSendConfiguration();
         public string KeyNo = "";
         public string Name = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration PrintConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration();
+        private global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration myPrintConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration PrintConfiguration { get { return myPrintConfiguration ?? (myPrintConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CPrintConfiguration()); } set { myPrintConfiguration = value; } }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration FaxConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CFaxConfiguration();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence ReferLicence = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CReferLicence();
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration ScanConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration();
+        private global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration myScanConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration ScanConfiguration { get { return myScanConfiguration ?? (myScanConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CScanConfiguration()); } set { myScanConfiguration = value; } }
         public bool IsEnableCommunicationSetting;
         public string EnableScanSetting = "";
         public bool IsEnableScanSetting;
         public string EnableCommunicationSetting = "";
-        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration JobCommonConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration();
+        private global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration myJobCommonConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration();
+        public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration JobCommonConfiguration { get { return myJobCommonConfiguration ?? (myJobCommonConfiguration = new global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CProgramKey.CJobCommonConfiguration()); } set { myJobCommonConfiguration = value; } }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag EditFlag;
         [global::System.Serializable]
         public partial class CAddressInfo

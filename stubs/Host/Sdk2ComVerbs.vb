@@ -14,6 +14,7 @@
 '   Host Sdk2Com writesample <address> <password> <count>   write sample users, tracks and addresses (job 7's data) with the bulk-copy writer
 '   Host Sdk2Com bulkcopy <source> <target> [password]    bulk copy: load the source, confirm the target's destinations,
 '                                                         write the target, read the target back and look for the source's entries
+'                                                         (prints the loaded source's users, entries, groups and program keys)
 '     <source> is a device address, or <004|001>:<local file> for a plugin's local file (a name under the
 '     plugin's data folder, read with its crypto key; see Host plugin): the plugin's GetBulkCopySourceDeviceLoadTask
 '     loads it and the library converts it, as the host hands an older plugin's source to the bulk copy.
@@ -228,6 +229,13 @@ Namespace Host
             PrintAuthentication(load.TargetDevice.DeviceDataB02)
             For Each a As Device.Address.CAbbr In load.TargetDevice.DeviceDataB02.Address.AbbrCollection
                 Console.WriteLine("source abbr {0} {1} {2}{3}", a.AbbrNo, a.Name, a.SendConfiguration.AddressInfo.EmailMode.ToInfo, a.SendConfiguration.AddressInfo.FaxMode.PhoneNumber)
+            Next
+            For Each g As Device.Address.CGroupAbbr In load.TargetDevice.DeviceDataB02.Address.GroupAbbrCollection
+                Console.WriteLine("source group {0} {1} {2} entries {3}", g.GroupAbbrNo, g.Name, g.SendGroup, String.Join(",", g.AbbrNoList.Cast(Of Object)()))
+            Next
+            For Each k As Device.Address.CProgramKey In load.TargetDevice.DeviceDataB02.Address.ProgramKeyCollection
+                Dim dest = k.SendConfiguration.AddressInfo
+                Console.WriteLine("source program key {0} {1} {2} {3}", k.KeyNo, k.Name, dest.SendMode, If(dest.SendMode = "Abbr", dest.AbbrNo, If(dest.SendMode = "GroupAbbr", dest.GroupAbbrNo, dest.EmailMode.ToInfo & dest.FaxMode.PhoneNumber)))
             Next
             Dim userNames = load.TargetDevice.DeviceDataB02.Authentication.UserCollection.Cast(Of Device.UserAuth.CUserInfo)().Select(Function(x) x.AuthUserSetting.UserName).ToList()
             Dim abbrNames = load.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast(Of Device.Address.CAbbr)().Select(Function(x) x.Name).ToList()

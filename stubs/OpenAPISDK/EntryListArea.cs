@@ -2,7 +2,8 @@
 // book: group addresses, program keys, users and tracks. Each list is kept as the entries the Set
 // requests carry, in "<list>.xml" of the device's folder, one entry per number; a Get answers the
 // entries in number order within the requested offset range (and of the requested send group, where
-// the list has groups), a Delete removes the numbered entry or, without a number, every entry.
+// the list has groups: a group written as "Send" is answered under the one its entries make it), a
+// Delete removes the numbered entry or, without a number, every entry.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -63,6 +64,38 @@ namespace DRADEVIO.OpenAPISDK.Device
             return list.Group == null ? null : Child(node, list.Group);
         }
 
+        /// <summary>
+        /// A group as a read answers it: a group written as "Send" (OpenAPI 3.x to 50.x) under the send group its
+        /// entries make it, "Fax" when one is a fax entry, else "Scan" (the library's rule for 51.x); its entry
+        /// numbers (kept as written: separated by spaces, or one element each) one element each, as the
+        /// library's XML read of a group takes them.
+        /// </summary>
+        private XmlNode AnsweredGroup(XmlNode stored)
+        {
+            XmlElement group = (XmlElement)stored.CloneNode(true);
+            XmlElement list = (XmlElement)group.SelectSingleNode("*[local-name()='AbbrNoList']");
+            string[] numbers = list == null ? new string[0] : list.SelectNodes(".//text()").Cast<XmlNode>().SelectMany(t => t.Value.Split(new[] { ' ' }, StringSplitOptions.RemoveEmptyEntries)).ToArray();
+            if (list != null)
+            {
+                list.RemoveAll();
+                list.SetAttribute("xmlns:xsd", "http://www.w3.org/2001/XMLSchema");
+                foreach (string number in numbers)
+                {
+                    XmlElement item = (XmlElement)list.AppendChild(group.OwnerDocument.CreateElement("anyType"));
+                    item.SetAttribute("type", "http://www.w3.org/2001/XMLSchema-instance", "xsd:string");
+                    item.InnerText = number;
+                }
+            }
+            if (Child(group, "SendGroup") == "Send")
+            {
+                string[] fax = { "Fax", "Ifax", "SipFax", "IPAddressFax" };
+                bool hasFax = LoadAbbrBook().DocumentElement.ChildNodes.Cast<XmlNode>().Any(a => numbers.Any(n => Num(n) == AbbrNoOf(a))
+                    && a.SelectSingleNode("*[local-name()='SendConfiguration']/*[local-name()='AddressInfo']/*[local-name()='SendMode'][" + string.Join(" or ", fax.Select(f => ".='" + f + "'")) + "]") != null);
+                group.SelectSingleNode("*[local-name()='SendGroup']").InnerText = hasFax ? "Fax" : "Scan";
+            }
+            return group;
+        }
+
         private string EntryListOperation(CEntryList list, string verb, XmlDocument req, string ns, string operation)
         {
             if (verb != "Get" && GetSetting("Locked") == "true" && Text(req, "LockKey") != GetSetting("LockKey"))
@@ -75,6 +108,7 @@ namespace DRADEVIO.OpenAPISDK.Device
             if (verb == "Get")
             {
                 string group = list.Group == null ? null : Text(req, list.Group);
+                if (list.Name == "GroupAbbr") all = all.Select(AnsweredGroup).ToList();
                 List<XmlNode> matching = all.Where(n => string.IsNullOrEmpty(group) || string.IsNullOrEmpty(Group(n, list)) || Group(n, list) == group).OrderBy(no).ToList();
                 int start = Math.Max(1, Num(Text(req, "Start")));
                 int length = Text(req, "Length") == null ? matching.Count : Num(Text(req, "Length"));

@@ -57,6 +57,8 @@ namespace Sdk2Com.Tests
             foreach (CUserInfo u in source.DeviceDataB02.Authentication.UserCollection) u.EditFlag = CEnumDefine.EEditFlag.Update;
             foreach (CTrackInfo t in source.DeviceDataB02.Authentication.TrackCollection) t.EditFlag = CEnumDefine.EEditFlag.Update;
             foreach (CAbbr a in source.DeviceDataB02.Address.AbbrCollection) a.EditFlag = CEnumDefine.EEditFlag.Update;
+            foreach (CGroupAbbr g in source.DeviceDataB02.Address.GroupAbbrCollection) g.EditFlag = CEnumDefine.EEditFlag.Update;
+            foreach (CProgramKey k in source.DeviceDataB02.Address.ProgramKeyCollection) k.EditFlag = CEnumDefine.EEditFlag.Update;
             write.Execute();
             Assert.True(write.Result, write.LastErrorApi);
         }
@@ -121,6 +123,60 @@ namespace Sdk2Com.Tests
                 Assert.Equal(new[] { "user_0001 To_0001@abc.com", "user_0002 To_0002@abc.com" }, target.UserCollection.Cast<CUserInfo>().Select(u => u.AuthUserSetting.UserName + " " + u.AuthUserSetting.Address).ToArray());
                 Assert.Equal(new[] { "tr1_0001", "tr1_0002" }, target.TrackCollection.Cast<CTrackInfo>().Select(t => t.TrackSetting.TrackName).ToArray());
                 Assert.Equal(new[] { "Mail_0001 To_0001@abc.com", "Mail_0002 To_0002@abc.com" }, address.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.Name + " " + a.SendConfiguration.AddressInfo.EmailMode.ToInfo).ToArray());
+            }
+        }
+
+        /// <summary>Bulk copy from the first device to the second, and what a bulk-copy load of the second reads.</summary>
+        private static DRADEVIO.bt.psa.v3.DataObjectV30B.Device.CDeviceData BulkCopy(string folder)
+        {
+            var load = Prepare(new CBulkCopyLoad(null, folder, true, true, false, false));
+            load.Execute();
+            Assert.True(load.Result, load.LastErrorApi);
+            Write(folder, "127.0.0.2", load.TargetDevice);
+            var read = Prepare(new CBulkCopyLoad(null, folder, true, true, false, false), "127.0.0.2");
+            read.Execute();
+            Assert.True(read.Result, read.LastErrorApi);
+            return read.TargetDevice.DeviceDataB02;
+        }
+
+        [Fact]
+        public void AProgramKeyFromAnOpenApi51_1SourceReachesA6_9Target()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>51</Major><Minor>1</Minor>");
+                var source = new CDevice();
+                source.DeviceDataB02.Address.ProgramKeyCollection.Add(CMakeSampleAbbr.GetProgramKey(0));
+                Write(dev.Path_, "127.0.0.1", source);
+
+                var key = BulkCopy(dev.Path_).Address.ProgramKeyCollection.Cast<CProgramKey>().Single();
+                Assert.Equal("1 Mail_0001 To_0001@abc.com", key.KeyNo + " " + key.Name + " " + key.SendConfiguration.AddressInfo.EmailMode.ToInfo);
+            }
+        }
+
+        [Fact]
+        public void GroupsWrittenToA6_9DeviceAreLoadedFromItWithTheirEntries()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                // entry 3 a fax entry; group 2 holds it, group 4 only e-mail entries
+                var source = new CDevice();
+                for (int i = 0; i < 3; i++) source.DeviceDataB02.Address.AbbrCollection.Add(CMakeSampleAbbr.GetAbbr(i));
+                source.DeviceDataB02.Address.AbbrCollection[2].SendConfiguration.AddressInfo.SendMode = "Fax";
+                source.DeviceDataB02.Address.AbbrCollection[2].SendConfiguration.AddressInfo.FaxMode.PhoneNumber = "0311112222";
+                foreach (var no in new[] { "2 1 3", "4 1 2" }.Select(t => t.Split(' ')))
+                {
+                    var g = CMakeSampleAbbr.GetGroupAbbr(0);
+                    g.GroupAbbrNo = no[0];
+                    g.AbbrNoList.Clear();
+                    g.AbbrNoList.Add(no[1]);
+                    g.AbbrNoList.Add(no[2]);
+                    source.DeviceDataB02.Address.GroupAbbrCollection.Add(g);
+                }
+                Write(dev.Path_, "127.0.0.1", source);
+
+                var groups = BulkCopy(dev.Path_).Address.GroupAbbrCollection.Cast<CGroupAbbr>();
+                Assert.Equal(new[] { "2 Fax 1,3", "4 Scan 1,2" }, groups.Select(g => g.GroupAbbrNo + " " + g.SendGroup + " " + string.Join(",", g.AbbrNoList.Cast<object>())).OrderBy(t => t));
             }
         }
 

@@ -167,7 +167,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751
         ' Edit flags that say an item was left as the device has it (UPDATE: how a local file marks every
         ' item it holds, so that all of it is written again; not an edit of the user's).
         Private Shared ReadOnly UnchangedFlags As String() = {"UPDATE", "NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
-            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "UNDO", "NULL", "AT_NONE",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "ENTRY", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "UNDO", "NULL", "AT_NONE", "AIM",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
 
         Private Shared Function IsErrorFlag(ByVal name As String) As Boolean

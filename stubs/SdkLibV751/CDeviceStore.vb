@@ -47,11 +47,38 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>The device's stored data, or a new device of the data objects' defaults.</summary>
         Public Shared Function Load(ByVal hostAddress As String) As CDevice
             Dim f As String = DataFile(hostAddress)
-            If Not File.Exists(f) Then Return NewDevice()
-            Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
-                Return CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
-            End Using
+            Dim dev As CDevice = NewDevice()
+            If File.Exists(f) Then
+                Using fs As New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.Read)
+                    dev = CType(CDataObjectUtil.FromValues(New BinaryFormatter().Deserialize(fs), GetType(CDevice)), CDevice)
+                End Using
+            End If
+            SetSpeedDialSlots(dev.DeviceData)
+            Return dev
         End Function
+
+        ''' <summary>Speed-dial slots a device always has (numbered from 1).</summary>
+        Private Const SpeedDialCount As Integer = 100
+
+        ''' <summary>
+        ''' The speed dials as the device reports them: its slots in number order, each entry it holds
+        ''' (IsExist) in the slot of its number, registered (flag Already); the other slots free
+        ''' (AT_NONE, the flag the speed-dial screen and its number-change dialog read as free).
+        ''' </summary>
+        Public Shared Sub SetSpeedDialSlots(ByVal data As Device.CDeviceData)
+            Dim held As New Dictionary(Of Integer, Device.Address.CAbbr)
+            Dim n As Integer
+            For Each a As Device.Address.CAbbr In data.Address.AbbrCollection
+                If a.IsExist AndAlso Integer.TryParse(a.AbbrNo, n) AndAlso n > 0 Then held(n) = a
+            Next
+            data.Address.AbbrCollection.Clear()
+            For n = 1 To Math.Max(SpeedDialCount, If(held.Count = 0, 0, held.Keys.Max()))
+                Dim a As Device.Address.CAbbr = Nothing
+                If Not held.TryGetValue(n, a) Then a = New Device.Address.CAbbr With {.AbbrNo = n.ToString()}
+                a.EditFlag = If(a.IsExist, CEnumDefine.EEditFlag.Already, CEnumDefine.EEditFlag.AT_NONE)
+                data.Address.AbbrCollection.Add(a)
+            Next
+        End Sub
 
         ''' <summary>Slots of the address-book lists a device always has (numbered from 1).</summary>
         Private Const GroupCount As Integer = 100
@@ -216,7 +243,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ' The V751 edit flags (names in upper case) that leave an item as the device has it, and those
         ' that remove it from the device.
         Private Shared ReadOnly UnchangedFlags As String() = {"NONE", "NOEDIT", "NO_EDIT", "NOCHANGE", "NOTHING", "NOENTRY", "ENONE", "ENOENTRY",
-            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "ENTRY", "UNDO", "AT_NONE",
+            "EQUALITY", "SAME", "SAME_VIEW", "SAME_NOTVIEW", "NOEDITDEFAULT", "EXIST", "EMPTY", "NEEDINITIALIZE", "NEEDMATCHING", "ENTRY", "UNDO", "AT_NONE", "AIM",
             "NOT_VIEW", "ALREADY", "NOEXIST", "REFERENCE", "NOADD"}
         Private Shared ReadOnly DeletedFlags As String() = {"DELETE", "DELETED", "DELETEFLAG", "EDELETE", "FLGDEL", "REMOVE", "EDITEDANDDELETED",
             "DELETEEDIT", "EDITDELETE", "DELETE_ENTRY", "DELETE_EXIST", "DELETE_EDIT_ENTRY", "DELETE_EDIT_EXIST", "EMPTY_DELETED",

@@ -9,6 +9,7 @@ Namespace MainControl
         ''' </summary>
         Private Shared Function createNewDeviceData(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, ByVal helpFolderPath As String) As DataObjectV751.CDevice
             Dim objDevice As DataObjectV751.CDevice = SdkLibV751.CDeviceStore.NewDevice()
+            SdkLibV751.CDeviceStore.SetSpeedDialSlots(objDevice.DeviceData)
             objDevice.SysObjectId = _DeviceManagementInfo.SysObjectId
             objDevice.ModelName = _DeviceManagementInfo.ModelName
             objDevice.DeviceDataB02 = objDevice.DeviceData.Copy()

@@ -23,7 +23,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CReferLicence()
         Public SearchKey As String = ""
         Public SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CSendConfiguration()
-        Public WellUse As String = ""
+        Public WellUse As String = "false" ' a new entry is not a well-used one (the entry editor reads it as a Boolean)
         ''' <summary>The send mode the entry names (SendConfiguration.AddressInfo.SendMode), None when it names none.</summary>
         Public ReadOnly Property WhatIsMySendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.SendModeType
             Get

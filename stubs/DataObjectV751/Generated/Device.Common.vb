@@ -35,7 +35,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common
             [AddNew] = 8
             [Added] = [Add] ' the VLAN group screen's name of a group added here
             [Addition] = [Add] ' an empty slot filled (the list's status text reads Addition)
-            [Aim] = 11
+            [Aim] = [AT_NONE] ' a free speed-dial slot (the number-change dialog lists AT_NONE, the paste of an import fills Aim)
             [Already] = [None] ' a registered entry, unchanged
             [CHANGE] = [Edited] ' a VLAN program key changed
             [Camouflage] = 14

@@ -232,6 +232,7 @@ Namespace GUI.Main
             AddNode(objServerGroup, FunctionTreeNodeType.AuthSimpleServerGroupInfoList)
             AddNode(objServerGroup, FunctionTreeNodeType.AuthSimpleServerGroupServerInfoList)
             Dim objAddress As TreeNode = AddNode(Nothing, FunctionTreeNodeType.AddressRootType)
+            AddNode(objAddress, FunctionTreeNodeType.AddressSpeedDialType)
             AddNode(objAddress, FunctionTreeNodeType.AddressGroupType)
             AddNode(objAddress, FunctionTreeNodeType.AddressProgramType)
             AddNode(objAddress, FunctionTreeNodeType.AddressTitleType)
@@ -324,6 +325,8 @@ Namespace GUI.Main
                     Return New MdiChild.AuthSetting.MfpSimpleServerGroupInfo(objInfo, objDevice, m_ParameterInfo)
                 Case FunctionTreeNodeType.AuthSimpleServerGroupServerInfoList
                     Return New MdiChild.AuthSetting.MfpSimpleServerGroupServerInfo(objInfo, objDevice, m_ParameterInfo)
+                Case FunctionTreeNodeType.AddressSpeedDialType
+                    Return New MdiChild.AddressSetting.MfpAbbrSetting(objInfo, objDevice, m_ParameterInfo)
                 Case FunctionTreeNodeType.AddressGroupType
                     Return New MdiChild.AddressSetting.MfpGroupSetting(objInfo, objDevice, m_ParameterInfo)
                 Case FunctionTreeNodeType.AddressProgramType

@@ -392,4 +392,45 @@ Public Class AddressJobsTest
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ASpeedDialEntryIsAddedFromItsNodeAndALinkedOneDeletedClearsItsKey()
+        InFolder(Sub(strFolder)
+            ' The device holds fax entry 3 "Carol", and program key 1 sends to it.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.49")
+            With objDevice.DeviceData.Address.AbbrCollection(2)
+                .Name = "Carol" : .IsEntry = True : .IsExist = True : .SendConfiguration.AddressInfo.SendMode = "Fax"
+            End With
+            With objDevice.DeviceData.Address.ProgramKeyCollection(0)
+                .Name = "Key" : .IsEntry = True : .IsExist = True : .EditFlag = EEditFlag.Entry
+                .SendConfiguration.AddressInfo.SendMode = "Abbr" : .SendConfiguration.AddressInfo.AbbrNo = "3"
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.49", objDevice)
+            Dim messages As New List(Of String)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.49", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressSpeedDialType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
+                ' Free slot 1: Edit asks the send mode (fax), then the entry editor takes a name and a number.
+                objList.Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), messages, Ok,
+                          Sub(f)
+                              Enter(f, "txtName", "Eve")
+                              Find(Of Control)(Find(Of Control)(f, "ctlFax"), "txtNumber").Text = "0612345678"
+                              Ok(f)
+                          End Sub)
+                ' Entry 3 deleted: the delete question, then the link message naming the program keys.
+                objList.SelectedItems.Clear()
+                objList.Items(2).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), messages, Yes, Yes)
+                Assert.Contains(Library.CResource.GetResource("TreeItem_ProgramKeySetting", "", ""), messages(1))
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Dim objAddress As Dev.Device.CAddress = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.49").DeviceData.Address
+            Assert.Equal("Eve 0612345678", objAddress.AbbrCollection(0).Name & " " & objAddress.AbbrCollection(0).SendConfiguration.AddressInfo.FaxMode.PhoneNumber)
+            Assert.False(objAddress.AbbrCollection(2).IsExist)
+            Assert.Equal("", objAddress.ProgramKeyCollection(0).Name & objAddress.ProgramKeyCollection(0).SendConfiguration.AddressInfo.AbbrNo)
+        End Sub)
+    End Sub
+
 End Class

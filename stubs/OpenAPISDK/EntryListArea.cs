@@ -133,7 +133,20 @@ namespace DRADEVIO.OpenAPISDK.Device
             }
             int max = Num(GetSetting(list.MaxSetting));
             System.Text.StringBuilder numbers = new System.Text.StringBuilder();
-            foreach (XmlNode entry in req.SelectNodes("//*[local-name()='" + list.Entry + "']"))
+            List<XmlNode> written = req.SelectNodes("//*[local-name()='" + list.Entry + "']").Cast<XmlNode>().ToList();
+            // A single group write (AppReqSetGroupAbbr) carries the group's own elements beside the request's,
+            // with no GroupAbbr element around them.
+            XmlNode field = written.Count == 0 ? req.SelectSingleNode("//*[local-name()='" + operation + "']/*[local-name()='" + list.Key + "']") : null;
+            if (field != null)
+            {
+                XmlElement entry = req.CreateElement(list.Entry);
+                foreach (XmlNode f in field.ParentNode.ChildNodes)
+                {
+                    if (!new[] { "OperatorInfo", "CreateCondition", "LockKey", "ActiveJobCheck" }.Contains(f.LocalName)) entry.AppendChild(f.CloneNode(true));
+                }
+                written.Add(entry);
+            }
+            foreach (XmlNode entry in written)
             {
                 XmlElement copy = (XmlElement)doc.ImportNode(entry, true);
                 XmlNode keyNode = copy.SelectSingleNode("*[local-name()='" + list.Key + "']");

@@ -154,11 +154,14 @@ namespace Sdk2Com.Tests
             }
         }
 
-        [Fact]
-        public void GroupsWrittenToA6_9DeviceAreLoadedFromItWithTheirEntries()
+        [Theory]
+        [InlineData(true)]
+        [InlineData(false)]  // written one group at a time
+        public void GroupsWrittenToA6_9DeviceAreLoadedFromItWithTheirEntries(bool hasHdd)
         {
             using (var dev = new DeviceFolder())
             {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Option.HddInstalled>" + (hasHdd ? "true" : "false") + "</Option.HddInstalled>");
                 // entry 3 a fax entry; group 2 holds it, group 4 only e-mail entries
                 var source = new CDevice();
                 for (int i = 0; i < 3; i++) source.DeviceDataB02.Address.AbbrCollection.Add(CMakeSampleAbbr.GetAbbr(i));

@@ -419,3 +419,35 @@ Public Class ScreensVlanWriteTest
         End Using
     End Sub
 End Class
+
+''' <summary>
+''' Address Setting VLAN > Delete on dial 2001, which program key 405 sends to (a device of its own): the
+''' link message names Program Key Setting, and after Yes the window's write leaves key 405 free on the device.
+''' </summary>
+Public Class VlanLinkedDeleteTest
+    Implements IClassFixture(Of VlanWindowFixture)
+
+    Private ReadOnly m_Fixture As VlanWindowFixture
+
+    Public Sub New(ByVal objFixture As VlanWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    <Fact>
+    Public Sub DeletingADialAKeySendsToClearsTheKeyOnTheDevice()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        CType(objView.Controls.Find("lstDial", True)(0), ListView).Items(0).Selected = True
+        Dim btnDelete As Button = CType(objView.Controls.Find("btnDelete_Acs", True)(0), Button)
+        btnDelete.Enabled = True ' as the mouse-up on the row does
+        Dim strMessages As String
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"), CDialogAnswers.Press("Yes"))
+            btnDelete.PerformClick()
+            strMessages = String.Join(" / ", objAnswers.Messages)
+        End Using
+        Assert.Contains(Library.CResource.GetResource("TreeItem_ProgramKeySetting", "", ""), strMessages)
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objKey As Device.Address.CProgramKey = CDeviceStore.Load(VlanWindowFixture.Host).DeviceDataVLAN.Address.ProgramKeyCollection(4)
+        Assert.Equal({"405", "", ""}, {objKey.KeyNo, objKey.Name, objKey.SendConfiguration.AddressInfo.AbbrNo})
+        Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objKey.EditFlag) ' a free VLAN key
+    End Sub
+End Class

@@ -145,7 +145,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             ExistDataDeleted = 41
             ErrorSetting = 42
             Edited = 43
-            Del = 44
+            ' a deleted program key: the key utilities (CProgramKey.RemoveAbbrData) name it DEL, the VLAN key screen Delete
+            Del = DELETE
             Created = 45
             Common_Delete = 46
             AddData = 47
@@ -405,8 +406,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Public Const WebDav As String = "WebDav"
             Public Const [None] As String = "None"
         End Class
-        ' The speed-dial list's "..._Abbr_Transmission" names share the value of the send mode they name
-        ' (CAbbr.WhatIsMySendMode: the member an entry's SendMode text parses to).
+        ' The speed-dial list's "..._Abbr_Transmission" names and the program-key checks' "SendMode_..." names
+        ' (and eSendModeFax) share the value of the send mode they name (WhatIsMySendMode: the member an entry's
+        ' or key's SendMode text parses to, as the key editor reads it).
         Public Enum SendModeType
             ABBR = 0
             BoxFolder = 1
@@ -418,12 +420,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             NetworkFax = 7
             SENDMODE_TYP_FAX = 8
             Samba = 9
-            SendMode_Abbr = 10
-            SendMode_Email = 11
-            SendMode_Fax = 12
-            SendMode_GroupAbbr = 13
+            SendMode_Abbr = ABBR
+            SendMode_Email = EMAIL
+            SendMode_Fax = FAX
+            SendMode_GroupAbbr = Group
             TYPE_FAX = 14
-            eSendModeFax = 15
+            eSendModeFax = FAX
             AbbrFax = 16
             AbbrIPFax = 17
             BOX = 18
@@ -449,14 +451,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Mail_Abbr_Transmission = EMAIL
             SMB = 39
             SMB_Abbr_Transmission = SMB
-            SendMode_Box = 41
-            SendMode_IPAddressFax = 42
-            SendMode_IPFax = 43
-            SendMode_Ifax = 44
+            SendMode_Box = BOX
+            SendMode_IPAddressFax = IPAddressFax
+            SendMode_IPFax = IPFaxT38
+            SendMode_Ifax = Ifax
             SendMode_None = 45
-            SendMode_SipFax = 46
-            SendMode_WebDav = 47
+            SendMode_WebDav = WebDav
             SipFax = 48
+            ' declared here, SipFax's text stays SipFax (ToString: the SendMode text CAbbr.ConvertSendMode writes)
+            SendMode_SipFax = SipFax
             SipIpFax = 49
             WSD_Abbr_Transmission = 50
             WebDAV_Abbr_Transmission = WebDav

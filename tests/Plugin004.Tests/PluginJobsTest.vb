@@ -103,4 +103,44 @@ Public Class PluginJobsTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Started twice on a new, empty data folder (the first start's device load makes the folder's
+    ''' definition folder, with no definitions in it): the second start still has the limits shipped
+    ''' beside the plugin, so a 40-character speed-dial name is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub ASecondStartOnANewDataFolderKeepsTheLimits()
+        Dim strFolder As String = NewFolder("data")
+        Try
+            Dim objPlugin = NewPlugin("10.0.4.4", strFolder)
+            objPlugin.DataFolderPath = strFolder & Path.DirectorySeparatorChar
+            For intStart As Integer = 1 To 2
+                Using objWindow As Form = objPlugin.GetDeviceInfoForm()
+                    Dim objAction As DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction = CType(objWindow, GUI.Main.FDeviceView)
+                    Dim objTarget As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+                    objTarget.SetValue("Key", "10.0.4.4")
+                    objAction.SetTargetDevice(objTarget)
+                    Dim objContext As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+                    objContext.SetValue("pluginid", "CHeliosRENNEVOPh21MRPlugin")
+                    objAction.Init(objContext, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+                    objWindow.Show()
+                    Assert.True(objAction.Execute(objWindow))
+                    Dim objTree As TreeView = CType(objWindow.Controls.Find("treFunc", True)(0), TreeView)
+                    Dim dtEnd As DateTime = DateTime.Now.AddSeconds(90)
+                    While objTree.Nodes.Count = 0 AndAlso DateTime.Now < dtEnd
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    End While
+                End Using
+            Next
+            Assert.True(Directory.Exists(Path.Combine(strFolder, "Define", "HeliosRENNEVOPh21MRPlugin", "WSDL")))
+            Define.Validater.InitAddress_Abbr(False)
+            Assert.False(Define.Validater.chkDefineItem(New String("x"c, 40), Define.Validater.DefAddress_Abbr.Name))
+        Finally
+            ' Back to the definitions shipped beside the plugin.
+            Define.Validater.Init(Path.GetDirectoryName(New Uri(GetType(Define.Validater).Assembly.CodeBase).LocalPath), "", True, "")
+            DropFolder(strFolder)
+        End Try
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@ Namespace Define.Utilitys
     ''' <summary>
     ''' Where the validator's definition files are: DefineFolderPath is the plugin's folder under
     ''' the data folder (Define\HeliosRENNEVOPh21MRPlugin, beside the plugin assembly until
-    ''' Validater.Init names the data folder), WSDLFolderPath its WSDL folder, or the device's own
+    ''' Validater.Init names a data folder that holds them), WSDLFolderPath its WSDL folder, or the device's own
     ''' WSDL\&lt;host&gt; folder once SetWSDLFile names a host that has one.
     ''' </summary>
     Public Class DefineFileController
@@ -31,11 +31,11 @@ Namespace Define.Utilitys
             End Get
         End Property
 
-        ''' <summary>Takes the definition folder under the given data folder, when it is there.</summary>
+        ''' <summary>Takes the definition folder under the given data folder, when it holds the definitions (a folder without them is not taken).</summary>
         Public Shared Sub SetDataFolder(ByVal strDataFolderPath As String)
             If String.IsNullOrEmpty(strDataFolderPath) Then Exit Sub
             Dim strPath As String = IO.Path.Combine(strDataFolderPath, DEFINE_FOLDER)
-            If IO.Directory.Exists(strPath) Then
+            If IO.File.Exists(IO.Path.Combine(strPath, WSDL_FOLDER, Schema.Constant.Parameter.SDKWSDLFileName.DefineItems)) Then
                 m_DefineFolderPath = strPath
             End If
         End Sub

@@ -58,7 +58,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Function
 
         ''' <summary>Speed-dial slots a device always has (numbered from 1).</summary>
-        Private Const SpeedDialCount As Integer = 100
+        Private Const SpeedDialCount As Integer = 20
 
         ''' <summary>
         ''' The speed dials as the device reports them: its slots in number order, each entry it holds

@@ -395,15 +395,20 @@ Public Class AddressJobsTest
     <Fact>
     Public Sub ASpeedDialEntryIsAddedFromItsNodeAndALinkedOneDeletedClearsItsKey()
         InFolder(Sub(strFolder)
-            ' The device holds fax entry 3 "Carol", and program key 1 sends to it.
+            ' The device holds fax entries 3 "Carol" and 4 "Erin"; program key 1 sends to 3, key 2 to 4 in the four
+            ' digits a key picked through Browse holds.
             Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.49")
-            With objDevice.DeviceData.Address.AbbrCollection(2)
-                .Name = "Carol" : .IsEntry = True : .IsExist = True : .SendConfiguration.AddressInfo.SendMode = "Fax"
-            End With
-            With objDevice.DeviceData.Address.ProgramKeyCollection(0)
-                .Name = "Key" : .IsEntry = True : .IsExist = True : .EditFlag = EEditFlag.Entry
-                .SendConfiguration.AddressInfo.SendMode = "Abbr" : .SendConfiguration.AddressInfo.AbbrNo = "3"
-            End With
+            For Each strEntry As String() In {New String() {"3", "Carol"}, New String() {"4", "Erin"}}
+                With objDevice.DeviceData.Address.AbbrCollection(CInt(strEntry(0)) - 1)
+                    .Name = strEntry(1) : .IsEntry = True : .IsExist = True : .SendConfiguration.AddressInfo.SendMode = "Fax"
+                End With
+            Next
+            For Each strKey As String() In {New String() {"1", "3"}, New String() {"2", "0004"}}
+                With objDevice.DeviceData.Address.ProgramKeyCollection(CInt(strKey(0)) - 1)
+                    .Name = "Key" & strKey(0) : .IsEntry = True : .IsExist = True : .EditFlag = EEditFlag.Entry
+                    .SendConfiguration.AddressInfo.SendMode = "Abbr" : .SendConfiguration.AddressInfo.AbbrNo = strKey(1)
+                End With
+            Next
             DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.49", objDevice)
             Dim messages As New List(Of String)
             Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.49", strFolder)
@@ -424,9 +429,18 @@ Public Class AddressJobsTest
                 CObj(objView).SetButtonsEnabled()
                 Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), messages, Yes, Yes)
                 Assert.Contains(Library.CResource.GetResource("TreeItem_ProgramKeySetting", "", ""), messages(1))
+                ' Entry 4 moved to 10 with Change No: the free number picked, then the link message; key 2 follows it.
+                objList.SelectedItems.Clear()
+                objList.Items(3).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnChangeNo_AcsD").PerformClick(), messages,
+                          Sub(f)
+                              Find(Of ListView)(f, "lstAbbrNo").Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 9).Selected = True : Ok(f)
+                          End Sub, Yes)
                 Assert.True(objWindow.WriteDevice())
             End Using
             Dim objAddress As Dev.Device.CAddress = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.49").DeviceData.Address
+            Assert.Equal("Erin 10 Key2", objAddress.AbbrCollection(9).Name & " " & objAddress.ProgramKeyCollection(1).SendConfiguration.AddressInfo.AbbrNo & " " & objAddress.ProgramKeyCollection(1).Name)
             Assert.Equal("Eve 0612345678", objAddress.AbbrCollection(0).Name & " " & objAddress.AbbrCollection(0).SendConfiguration.AddressInfo.FaxMode.PhoneNumber)
             Assert.False(objAddress.AbbrCollection(2).IsExist)
             Assert.Equal("", objAddress.ProgramKeyCollection(0).Name & objAddress.ProgramKeyCollection(0).SendConfiguration.AddressInfo.AbbrNo)

@@ -259,7 +259,7 @@ Public Class MfpAbbrSetting
             End If
         Next
         For Each objKey As CProgramKey In m_DeviceInfo.DeviceData.Address.ProgramKeyCollection
-            If objKey.WhatIsMySendMode = CEnumDefine.SendModeType.Abbr AndAlso objKey.SendConfiguration.AddressInfo.AbbrNo = objAbbr.AbbrNo Then
+            If objKey.WhatIsMySendMode = CEnumDefine.SendModeType.Abbr AndAlso Convert.ToInt32(objKey.SendConfiguration.AddressInfo.AbbrNo) = Convert.ToInt32(objAbbr.AbbrNo) Then
                 objKey.SendConfiguration.AddressInfo.AbbrNo = strNewNo
                 objKey.EditFlag = CEnumDefine.EEditFlag.NeedModification
             End If

@@ -281,6 +281,7 @@ Public Class AuthAddressWindowFixture
                 .EditFlag = Device.Common.CEnumDefine.EEditFlag.Exist
                 .AbbrNoList.Add("1")
             End With
+            Seed(objData)
         Next
         DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Save("10.0.4.10", objDevice)
 
@@ -308,6 +309,10 @@ Public Class AuthAddressWindowFixture
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
+    End Sub
+
+    ''' <summary>More of the device's address book (a derived fixture's), given to the loaded and the read copy alike.</summary>
+    Protected Overridable Sub Seed(ByVal objData As Device.CDeviceData)
     End Sub
 
     ''' <summary>Selects the screen's node in the window's tree, as a click does; the screen shown and its node.</summary>
@@ -633,6 +638,71 @@ Public Class ScreensAuthAddressWindowTest
         Assert.Equal({"DialKey", "Abbr", "1"}, {objKey.Name, objKey.SendConfiguration.AddressInfo.SendMode, CInt(objKey.SendConfiguration.AddressInfo.AbbrNo).ToString()})
     End Sub
 
+End Class
+
+''' <summary>The same device with a second entry, Bob, in its group Team and in a second group, Pair.</summary>
+Public Class GroupMemberWindowFixture
+    Inherits AuthAddressWindowFixture
+
+    Protected Overrides Sub Seed(ByVal objData As Device.CDeviceData)
+        With objData.Address.AbbrCollection(1)
+            .Name = "Bob"
+            .EditFlag = Device.Common.CEnumDefine.EEditFlag.EF_NoChanged
+            .SendConfiguration.AddressInfo.SendMode = "Email"
+            .SendConfiguration.AddressInfo.EmailMode.ToInfo = "bob@example.org"
+        End With
+        objData.Address.GroupAbbrCollection(0).AbbrNoList.Add("2")
+        With objData.Address.GroupAbbrCollection(1)
+            .Name = "Pair"
+            .EditFlag = Device.Common.CEnumDefine.EEditFlag.Exist
+            .AbbrNoList.Add("1")
+            .AbbrNoList.Add("2")
+        End With
+    End Sub
+End Class
+
+''' <summary>
+''' Address Setting > Delete on Bob: both groups lose him (the group rules mark them edited). Group
+''' Setting > Delete on Team then frees it: the window's write leaves group 1 free on the device, and
+''' Pair, which only lost a member, keeps Alice.
+''' </summary>
+Public Class GroupMemberDeleteTest
+    Implements IClassFixture(Of GroupMemberWindowFixture)
+
+    Private ReadOnly m_Fixture As GroupMemberWindowFixture
+
+    Public Sub New(ByVal objFixture As GroupMemberWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub AGroupDeletedAfterLosingAMemberIsFreedAndOneThatOnlyLostAMemberKeepsTheOthers()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialType, objNode)
+        Find(Of ListView)(objView, "lstDial").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstDial").Items(1).Selected = True
+        Find(Of Button)(objView, "btnDelete_Acs").Enabled = True ' as the mouse-up on the row does
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"), CDialogAnswers.Press("Yes"))
+            Find(Of Button)(objView, "btnDelete_Acs").PerformClick()
+        End Using
+        Assert.Equal({"1"}, m_Fixture.WindowDevice().DeviceData.Address.GroupAbbrCollection(0).AbbrNoList.Cast(Of String)().ToArray())
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupType, objNode)
+        Find(Of ListView)(objView, "lstGroup").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstGroup").Items(0).Selected = True
+        Find(Of Button)(objView, "btnDelete_Acs").Enabled = True
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"), CDialogAnswers.Press("Yes"))
+            Find(Of Button)(objView, "btnDelete_Acs").PerformClick()
+        End Using
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objGroups As Device.Address.CGroupAbbrCollection = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load("10.0.4.10").DeviceData.Address.GroupAbbrCollection
+        Assert.False(objGroups(0).IsEntry, "group 1 is still registered: " & objGroups(0).EditFlag.ToString())
+        Assert.True(objGroups(1).IsEntry)
+        Assert.Equal({"Pair", "1"}, {objGroups(1).Name, String.Join(",", objGroups(1).AbbrNoList.Cast(Of String)())})
+    End Sub
 End Class
 
 ''' <summary>The window of a device in device + external server authentication (the extension-server nodes).</summary>

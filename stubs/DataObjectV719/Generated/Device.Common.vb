@@ -158,7 +158,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             DELETE_DOWNLOAD = 54
             DEL_CNCL = 55
             DeleteMark = 57
-            Delete_Modify = 58
+            ' a group that lost a member (CGroupAbbr.RemoveAbbrData's Edit): the group screen's delete frees it as Delete_Modify
+            Delete_Modify = EDIT
             Deleted = 59
             Disabled = 60
             Duplicate_Error = 61
@@ -239,7 +240,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             Original = 160
             REMOVE = 161
             ReEntry = 162
-            Insert = 163
+            ' a group the speed-dial screen marked Entry (CAbbr's send-mode change): the group screen's delete frees it as Insert
+            Insert = Entry
             NeedDeleted = 164
             MATCHING = NoChange
             MISMATCHING = Edited

@@ -59,9 +59,14 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV719
             If t.IsGenericType Then t = Nullable.GetUnderlyingType(t)
             Try
                 If t.IsEnum Then
-                    Dim name As String = source.ToString()
-                    For Each n As String In [Enum].GetNames(t)
-                        If String.Equals(n, name, StringComparison.OrdinalIgnoreCase) Then Return [Enum].Parse(t, n)
+                    ' a value the source enum knows under several names (ToString gives one of them, which one
+                    ' shifts as names are added) goes by the first of them the target knows, ToString's first
+                    Dim names As New List(Of String) From {source.ToString()}
+                    If source.GetType().IsEnum Then names.AddRange([Enum].GetNames(source.GetType()).Where(Function(x) [Enum].Parse(source.GetType(), x).Equals(source)))
+                    For Each name As String In names
+                        For Each n As String In [Enum].GetNames(t)
+                            If String.Equals(n, name, StringComparison.OrdinalIgnoreCase) Then Return [Enum].Parse(t, n)
+                        Next
                     Next
                     If source.GetType().IsEnum OrElse TypeOf source Is String Then Return Activator.CreateInstance(t)
                     Return [Enum].ToObject(t, source)

@@ -1,5 +1,8 @@
 // Stand-in for DRADEVIO.bt.psa.v3.DataObjectV30B data objects (device data model, V30B): namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.
 // Plain data holders: the values the callers read and write; Copy() is a deep copy.
+// An FTP or WebDAV address's flags (IsAnonymous, IsPassive, IsProxy, IsSsl) are their texts Anonymous, Passive,
+// Proxy and Ssl, the values the messages and package data carry: True where the text is "true" in any letter
+// case; setting a flag writes "true" / "false" into its text when that changes what the text says.
 
 namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
 {
@@ -273,11 +276,14 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public string Folder = "";
         public string Address = "";
         public string PortNo = "";
-        public bool IsProxy;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsProxy { get { return string.Equals(global::System.Convert.ToString(Proxy), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsProxy) Proxy = value ? "true" : "false"; } }
         public string Proxy = "";
-        public bool IsAnonymous;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsAnonymous { get { return string.Equals(global::System.Convert.ToString(Anonymous), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsAnonymous) Anonymous = value ? "true" : "false"; } }
         public string Anonymous = "";
-        public bool IsPassive;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsPassive { get { return string.Equals(global::System.Convert.ToString(Passive), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsPassive) Passive = value ? "true" : "false"; } }
         public string Passive = "";
         public bool IsChangePassFlg;
         public bool IsLatinFolderPath;
@@ -768,9 +774,11 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
         public string Folder = "";
         public string Address = "";
         public string PortNo = "";
-        public bool IsProxy;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsProxy { get { return string.Equals(global::System.Convert.ToString(Proxy), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsProxy) Proxy = value ? "true" : "false"; } }
         public string Proxy = "";
-        public bool IsSsl;
+        [global::System.Xml.Serialization.XmlIgnore]
+        public bool IsSsl { get { return string.Equals(global::System.Convert.ToString(Ssl), "true", global::System.StringComparison.OrdinalIgnoreCase); } set { if (value != IsSsl) Ssl = value ? "true" : "false"; } }
         public string Ssl = "";
         public bool IsLatinFolderPath;
         public bool IsLatinUserId;

@@ -80,6 +80,58 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
     End Class
 End Namespace
 
+Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
+
+    ' An FTP or WebDAV address's flags IsAnonymous, IsPassive, IsProxy and IsSsl are their texts
+    ' Anonymous, Passive, Proxy and Ssl (True where the text is "true" in any letter case), as the print
+    ' limits' flags are; setting one writes "true" / "false" into its text when that changes what it says.
+    Partial Public Class CFtpServerMode
+        Public Property IsAnonymous As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Anonymous)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsAnonymous Then Anonymous = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsPassive As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Passive)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsPassive Then Passive = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsProxy As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Proxy)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsProxy Then Proxy = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+
+    Partial Public Class CWebDavMode
+        Public Property IsProxy As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Proxy)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsProxy Then Proxy = If(value, "true", "false")
+            End Set
+        End Property
+        Public Property IsSsl As Boolean
+            Get
+                Return CDataObjectUtil.IsTrue(Ssl)
+            End Get
+            Set(ByVal value As Boolean)
+                If value <> IsSsl Then Ssl = If(value, "true", "false")
+            End Set
+        End Property
+    End Class
+End Namespace
+
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth
 
     Partial Public Class CUserInfo

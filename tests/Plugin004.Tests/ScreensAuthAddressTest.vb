@@ -635,6 +635,82 @@ Public Class ScreensAuthAddressWindowTest
 
 End Class
 
+''' <summary>The FTP address of a speed dial on a window of its own (its entry would be listed by the other screens' tests).</summary>
+Public Class ScreensAddressFtpWindowTest
+    Implements IClassFixture(Of AuthAddressWindowFixture)
+
+    Private ReadOnly m_Fixture As AuthAddressWindowFixture
+
+    Public Sub New(ByVal objFixture As AuthAddressWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal objView As Control, ByVal strName As String) As T
+        Return CType(objView.Controls.Find(strName, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Speed Dial > a free slot > FTP with no password: without Anonymous OK refuses it ("Necessary" on
+    ''' the password); with Anonymous (and Passive) ticked it is taken, written, and after the read-back
+    ''' the device holds it anonymous and its editor shows Anonymous and Passive ticked, Proxy not.
+    ''' </summary>
+    <Fact>
+    Public Sub AnonymousFtpSpeedDialIsTakenWithoutAPassword()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialType, objNode)
+        For Each blnAnonymous As Boolean In {False, True}
+            Dim objList As ListView = Find(Of ListView)(objView, "lstDial")
+            objList.SelectedItems.Clear()
+            objList.Items(9).Selected = True
+            Define.Validater.ErrorStatus = Define.Constant.Fixed.ERR_STATUS.System
+            Define.Validater.ErrorItem_ABBR = Define.Constant.Fixed.ABBR.AbbrNo
+            Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                       Find(Of RadioButton)(f, "rdoFtp_Acs").Checked = True
+                                                       CDialogAnswers.Press("OK")(f)
+                                                   End Sub,
+                                                   Sub(f As Form)
+                                                       Find(Of Control)(f, "txtName").Text = "FtpDrop"
+                                                       Dim objFtp As Control = Find(Of Control)(f, "ctlFtp")
+                                                       Find(Of Control)(objFtp, "txtHost").Text = "ftp.example.org"
+                                                       Find(Of Control)(objFtp, "txtFilePath").Text = "scans"
+                                                       Find(Of CheckBox)(objFtp, "chkAnonymous_Acs").Checked = blnAnonymous
+                                                       Find(Of CheckBox)(objFtp, "chkPassive_Acs").Checked = True
+                                                       Find(Of Control)(objFtp, "txtPassword").Text = ""
+                                                       Find(Of Button)(f, "btnOK").PerformClick()
+                                                       If f.Visible Then f.Close()
+                                                   End Sub)
+                Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+                Assert.Equal(0, objAnswers.Left)
+            End Using
+            Dim objAbbr As Device.Address.CAbbr = AdminWindowFixture.DeviceOf(objView).DeviceData.Address.AbbrCollection(9)
+            If blnAnonymous Then
+                Assert.Equal({"FtpDrop", "Ftp"}, {objAbbr.Name, objAbbr.SendConfiguration.AddressInfo.SendMode})
+            Else
+                Assert.Equal(Define.Constant.Fixed.ERR_STATUS.Necessary, Define.Validater.ErrorStatus)
+                Assert.Equal(Define.Constant.Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_Password, Define.Validater.ErrorItem_ABBR)
+                Assert.NotEqual("FtpDrop", objAbbr.Name)
+            End If
+        Next
+
+        CDialogAnswers.WriteFromWindow(m_Fixture.Window)
+        Dim objFtpMode As Device.Address.Parameter.CFtpServerMode = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.Load("10.0.4.10").DeviceData.Address.AbbrCollection(9).SendConfiguration.AddressInfo.FtpServerMode
+        Assert.Equal({"ftp.example.org", "", "True", "True", "False"}, {objFtpMode.Address, objFtpMode.Password, objFtpMode.IsAnonymous.ToString(), objFtpMode.IsPassive.ToString(), objFtpMode.IsProxy.ToString()})
+        objView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialType, objNode)
+        Find(Of ListView)(objView, "lstDial").SelectedItems.Clear()
+        Find(Of ListView)(objView, "lstDial").Items(9).Selected = True
+        Dim strShown As String = ""
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Dim objFtp As Control = Find(Of Control)(f, "ctlFtp")
+                                                   strShown = String.Join(",", {"chkAnonymous_Acs", "chkPassive_Acs", "chkProxy_Acs"}.Select(Function(s) Find(Of CheckBox)(objFtp, s).Checked.ToString()))
+                                                   CDialogAnswers.Press("Cancel")(f)
+                                               End Sub)
+            Find(Of Button)(objView, "btnEdit_AcsD").PerformClick()
+        End Using
+        Assert.Equal("True,True,False", strShown)
+    End Sub
+
+End Class
+
 ''' <summary>The window of a device in device + external server authentication (the extension-server nodes).</summary>
 Public Class ExtServerWindowFixture
     Inherits AuthAddressWindowFixture

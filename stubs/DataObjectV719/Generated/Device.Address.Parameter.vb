@@ -115,9 +115,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         Public Address As String = ""
         Public Anonymous As String = ""
         Public Folder As String = ""
-        Public IsAnonymous As Boolean
-        Public IsPassive As Boolean
-        Public IsProxy As Boolean
         Public Passive As String = ""
         Public Password As String = ""
         Public PortNo As String = ""
@@ -232,8 +229,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
         End Function
         Public Address As String = ""
         Public Folder As String = ""
-        Public IsProxy As Boolean
-        Public IsSsl As Boolean
         Public Password As String = ""
         Public PortNo As String = ""
         Public Proxy As String = ""

@@ -2,6 +2,11 @@ Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Constant
 Imports Xunit
 
+' The validator keeps its definitions and its last result in shared state, which the window tests'
+' screens use as well, and the window tests drive WinForms on the test's thread, so the tests of
+' this assembly do not run side by side.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The validator with the limits of the plugin's item define file: each rule of an item, the
 ''' item it names, and the first error of several.

@@ -140,7 +140,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Shared ReadOnly UnchangedFlags As String() = {"NORMAL", "OK", "NONE", "NONE_", "NOCHANGE", "NOEDIT", "NO_TYPE", "MATCHING", "READONLY", "NOEDITED"}
         Public Shared ReadOnly DeletedFlags As String() = {"DELETE", "DEL", "EEDITFLAGDELETE", "COMMON_DELETE", "EXISTDATADELETED", "NEWENTRYDELETED", "NEWENTRYEDITDELETED", "EXISTDATAEDITDELETED", "DELETED", "REMOVE", "DELETEDATA"}
         Public Shared ReadOnly ErrorFlags As String() = {"ERROR", "NG", "VALIDATIONERROR", "ERRORSETTING", "PREVIOUSLYERROR", "INVALIDITY", "ENTRYERROR", "ERROROBJECT", "ERRORDATA", "ERRORDATAWITHBOXOVER", "ERROR_ILLEGAL_CARTYPE", "ERR", "MULTIERROR"}
-        Public Shared ReadOnly EditedFlags As String() = {"ADD", "INSERT", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGNEW", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA", "OFF", "E", "R", "D", "APPLY", "DEFAULTAPPLY", "DEFAULTEDIT", "REENTRY"}
+        Public Shared ReadOnly EditedFlags As String() = {"ADD", "INSERT", "CHANGE", "DELETE", "EDIT", "BASE", "MODIFY", "UPDATE", "EEDITFLAGDELETE", "EEDITFLAGMODIFY", "EDITED", "DEL", "CREATED", "COMMON_DELETE", "DELETE_ADD", "EDITWITHLIMIT", "EDITWITHCOUNTER", "EDITWITHLIMITANDCOUNTER", "EXISTDATAEDITED", "EXISTDATADELETED", "EXISTDATAEDITDELETED", "OVERWRITE", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY", "ENTRY", "DELETED", "ADDDATA", "UPDATEDATA", "DELETEDATA", "OFF", "E", "R", "D", "APPLY", "DEFAULTAPPLY", "DEFAULTEDIT", "REENTRY"}
         Private Shared ReadOnly KeyNames As String() = {"Index", "No", "AbbrNo", "GroupAbbrNo", "KeyNo", "Number", "ID", "Id", "BoxID", "AuthNo", "TrackID", "PageNo", "Week", "Priority", "AccessType", "Type", "SubjectNo", "ContentNo"}
 
         ''' <summary>
@@ -151,7 +151,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719
         Public Shared ReadOnly AbbrErrorFlags As String() = {"ENTRYERROR", "EF_IMPORTED"}
         Public Shared ReadOnly GroupEntryFlags As String() = {"EXIST", "ADD", "INSERT", "MODIFY", "EDIT", "UPDATE", "ENTRY", "EDITED", "REGISTERED"}
         Public Shared ReadOnly GroupErrorFlags As String() = {"ERRORLOADDATA", "ERROREDIT", "ENTRYERROR"}
-        Public Shared ReadOnly ProgramKeyEntryFlags As String() = {"NORMAL", "ADD", "EDIT", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
+        Public Shared ReadOnly ProgramKeyEntryFlags As String() = {"NORMAL", "OK", "ADD", "EDIT", "EEDITFLAGOVERWRITE_NEW", "EEDITFLAGOVERWRITE_MODIFY"}
         Public Shared ReadOnly ProgramKeyErrorFlags As String() = {"ERR", "IMPORT"}
 
         ''' <summary>The Integer a number kept as text stands for (0 for a blank or unreadable text).</summary>

@@ -752,13 +752,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
         End Function
     End Class
 
-    ''' <summary>A VLAN program key (numbered past CProgramKey.VlanBase) is edited when flagged other than free (Add) or registered (Change), as MfpProgramKeySettingVLAN names them; a key of the first book by the shared names.</summary>
+    ''' <summary>A VLAN program key (numbered past CProgramKey.VlanBase) is edited when flagged other than free (Add) or registered (Change), as MfpProgramKeySettingVLAN names them; a key of the first book by the shared names, or when flagged eEditFlagNew (OK), the key screen's new key.</summary>
     Partial Public Class CProgramKeyCollection
         Public Overrides Function IsEdited() As Boolean
             For Each k As CProgramKey In List
                 If CDataObjectUtil.NumberOf(k.KeyNo) > CProgramKey.VlanBase Then
                     If k.EditFlag <> EEditFlag.Add AndAlso k.EditFlag <> EEditFlag.Change Then Return True
-                ElseIf CDataObjectUtil.AnyFlag(k, CDataObjectUtil.EditedFlags) Then
+                ElseIf k.EditFlag = EEditFlag.eEditFlagNew OrElse CDataObjectUtil.AnyFlag(k, CDataObjectUtil.EditedFlags) Then
                     Return True
                 End If
             Next

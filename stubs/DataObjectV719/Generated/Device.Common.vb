@@ -267,7 +267,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
             NeedAll = Unspecified
             Updated = ADD
             eEditFlagOther = NORMAL
-            eEditFlagNew = ADD
+            ' a program key the key screen (MfpProgramKeySetting) puts in a free slot: the local-file write keeps it as a registered key, OK
+            eEditFlagNew = OK
             eEditFlagModify = EDIT
             eEditFlagDelete = DEL
             eEditFlagUnregistered = DEL_CNCL

@@ -75,6 +75,21 @@ Public Class PluginJobsTest
             Dim strSecond As String = Path.Combine(strFolder, "second.bin")
             ' No file to load from: a new local file with the model's defaults, under the key given.
             Assert.True(objPlugin.SaveLocalFile("", "", strFirst, "key-1"))
+            ' A key Program Key Setting puts into a free slot of the local file (flagged eEditFlagNew) is kept by
+            ' the local-file Write and read back with its target when the file is opened again.
+            Dim objInfo As CDeviceManagementInfo = objPlugin.TargetDeviceManagementInfo
+            objInfo.IsLocalFileManagement = True
+            objInfo.LocalFileName = "first.bin"
+            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = MainControl.CLocalFileConctol.GetDeviceData(strFirst, "key-1")
+            With objDevice.DeviceData.Address.ProgramKeyCollection(0)
+                .Name = "MailKey"
+                .SendConfiguration.AddressInfo.SendMode = "Email"
+                .SendConfiguration.AddressInfo.EmailMode.ToInfo = "carol@example.org"
+                .EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.eEditFlagNew
+            End With
+            Assert.True(MainControl.CLocalFileConctol.WriteToLocalFile(objDevice, objInfo, strFolder & Path.DirectorySeparatorChar, "key-1", False, False))
+            Dim objKey As DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKey = MainControl.CLocalFileConctol.LoadLocalFile(strFolder & Path.DirectorySeparatorChar, objInfo, "key-1").DeviceData.Address.ProgramKeyCollection(0)
+            Assert.Equal({"MailKey", "Email", "carol@example.org"}, {objKey.Name, objKey.SendConfiguration.AddressInfo.SendMode, objKey.SendConfiguration.AddressInfo.EmailMode.ToInfo})
             ' Re-saved under a new key; a wrong key for the source is refused and writes nothing.
             Assert.False(objPlugin.SaveLocalFile(strFirst, "wrong", strSecond, "key-2"))
             Assert.False(File.Exists(strSecond))

@@ -9,7 +9,9 @@
 ' Virtual; MfpProgramKeySettingVLAN: free Add, registered Change, changed Nothing, added Insert,
 ' deleted Delete), which the first book's screens use for other states. Users and departments
 ' (tracks) are entries of a list: each is there until flagged deleted, and is an entry while it is
-' not in error. The time of day's number forms are its text (0 while it holds none).
+' not in error. The time of day's number forms are its text (0 while it holds none). A key of the first
+' book flagged CHANGE (as the local-file write marks a registered key) holds a key while it holds a send
+' mode: the key screen's Delete keeps its flag and sets its send mode None, which frees the slot.
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine
 
@@ -69,6 +71,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address
                     End Select
                     Return False
                 End If
+                If EditFlag = EEditFlag.CHANGE Then Return SendConfiguration.AddressInfo.SendMode <> "" AndAlso SendConfiguration.AddressInfo.SendMode <> "None"
                 Return CDataObjectUtil.HasFlag(Me, CDataObjectUtil.ProgramKeyEntryFlags)
             End Get
         End Property

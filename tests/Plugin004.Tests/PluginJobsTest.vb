@@ -88,8 +88,45 @@ Public Class PluginJobsTest
                 .EditFlag = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.eEditFlagNew
             End With
             Assert.True(MainControl.CLocalFileConctol.WriteToLocalFile(objDevice, objInfo, strFolder & Path.DirectorySeparatorChar, "key-1", False, False))
-            Dim objKey As DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKey = MainControl.CLocalFileConctol.LoadLocalFile(strFolder & Path.DirectorySeparatorChar, objInfo, "key-1").DeviceData.Address.ProgramKeyCollection(0)
+            objDevice = MainControl.CLocalFileConctol.LoadLocalFile(strFolder & Path.DirectorySeparatorChar, objInfo, "key-1")
+            Dim objKey As DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.CProgramKey = objDevice.DeviceData.Address.ProgramKeyCollection(0)
             Assert.Equal({"MailKey", "Email", "carol@example.org"}, {objKey.Name, objKey.SendConfiguration.AddressInfo.SendMode, objKey.SendConfiguration.AddressInfo.EmailMode.ToInfo})
+            ' Read back (flagged CHANGE) it is taken as a key; in the window on the file, Program Key Setting's Delete frees its slot.
+            Assert.True(objKey.IsEntry)
+            objPlugin.DataFolderPath = strFolder & Path.DirectorySeparatorChar
+            objPlugin.CryptoKey = "key-1"
+            Using objWindow As Form = objPlugin.GetDeviceInfoForm()
+                Dim objAction As DRADEVIO.bt.psda.Core.PluginAppInterface.pluginInterface.IAction = CType(objWindow, GUI.Main.FDeviceView)
+                Dim objTarget As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+                objTarget.SetValue("Key", "10.0.4.2")
+                objAction.SetTargetDevice(objTarget)
+                Dim objContext As New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
+                objContext.SetValue("pluginid", "CHeliosRENNEVOPh21MRPlugin")
+                objAction.Init(objContext, New DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+                objWindow.Show()
+                Assert.True(objAction.Execute(objWindow))
+                Dim objTree As TreeView = CType(objWindow.Controls.Find("treFunc", True)(0), TreeView)
+                Dim dtEnd As DateTime = DateTime.Now.AddSeconds(90)
+                While objTree.Nodes.Count = 0 AndAlso DateTime.Now < dtEnd
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                End While
+                Dim objNodes As New List(Of TreeNode)(objTree.Nodes.Cast(Of TreeNode)())
+                For intNode As Integer = 0 To Integer.MaxValue
+                    If Convert.ToInt32(objNodes(intNode).Tag) = CInt(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramType) Then objTree.SelectedNode = objNodes(intNode) : Exit For
+                    objNodes.AddRange(objNodes(intNode).Nodes.Cast(Of TreeNode)())
+                Next
+                Application.DoEvents()
+                Dim objView As GUI.MdiChild.AbstractMfpView = objWindow.Controls.Find("pnlView", True)(0).Controls.OfType(Of GUI.MdiChild.AbstractMfpView)().First(Function(v) v.Visible)
+                objKey = AdminWindowFixture.DeviceOf(objView).DeviceData.Address.ProgramKeyCollection(0)
+                Assert.True(objKey.IsExist)
+                CType(objView.Controls.Find("lstProgramKey", True)(0), ListView).Items(0).Selected = True
+                objView.Controls.Find("btnDelete_Acs", True)(0).Enabled = True ' as the mouse-up on the row does
+                Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+                    CType(objView.Controls.Find("btnDelete_Acs", True)(0), Button).PerformClick()
+                End Using
+            End Using
+            Assert.False(objKey.IsExist, "key 1 still holds a key: " & objKey.SendConfiguration.AddressInfo.SendMode)
             ' Re-saved under a new key; a wrong key for the source is refused and writes nothing.
             Assert.False(objPlugin.SaveLocalFile(strFirst, "wrong", strSecond, "key-2"))
             Assert.False(File.Exists(strSecond))

@@ -121,7 +121,8 @@ Public Class PluginJobsTest
                 objKey = AdminWindowFixture.DeviceOf(objView).DeviceData.Address.ProgramKeyCollection(0)
                 Assert.True(objKey.IsExist)
                 CType(objView.Controls.Find("lstProgramKey", True)(0), ListView).Items(0).Selected = True
-                objView.Controls.Find("btnDelete_Acs", True)(0).Enabled = True ' as the mouse-up on the row does
+                CObj(objView).SetButtonsEnabled() ' as the mouse-up on the row does
+                Assert.True(objView.Controls.Find("btnDelete_Acs", True)(0).Enabled)
                 Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
                     CType(objView.Controls.Find("btnDelete_Acs", True)(0), Button).PerformClick()
                 End Using

@@ -107,7 +107,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
                 Dim groupBase As Integer = If(data Is dev.DeviceDataVLAN, VlanGroupBase, 0)
                 Dim keyBase As Integer = If(data Is dev.DeviceDataVLAN, VlanKeyBase, 0)
                 For i As Integer = groupBase + 1 To groupBase + GroupCount
-                    data.Address.GroupAbbrCollection.Add(New Device.Address.CGroupAbbr With {.GroupAbbrNo = i.ToString(), .DispGroupAbbrNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.Empty})
+                    data.Address.GroupAbbrCollection.Add(New Device.Address.CGroupAbbr With {.GroupAbbrNo = i.ToString(), .EditFlag = CEnumDefine.EEditFlag.Empty})
                 Next
                 For i As Integer = keyBase + 1 To keyBase + ProgramKeyCount
                     data.Address.ProgramKeyCollection.Add(EmptyProgramKey(i.ToString()))
@@ -159,7 +159,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
 
         ''' <summary>A free program key: number, no destination (send mode None).</summary>
         Private Shared Function EmptyProgramKey(ByVal keyNo As String) As Device.Address.CProgramKey
-            Dim key As New Device.Address.CProgramKey With {.KeyNo = keyNo, .DispKeyNo = keyNo, .EditFlag = CEnumDefine.EEditFlag.Empty}
+            Dim key As New Device.Address.CProgramKey With {.KeyNo = keyNo, .EditFlag = CEnumDefine.EEditFlag.Empty}
             key.SendConfiguration.AddressInfo.SendMode = "None"
             Return key
         End Function
@@ -338,7 +338,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Function
 
         ''' <summary>A slot as the device reports it: registered (IsExist, IsEntry; a program key's flag
-        ''' Entry, which its screen calls NeedMatching) or not.</summary>
+        ''' Entry, which its screen calls NeedMatching, a group's None, what its IsEntry and IsExist follow) or not.</summary>
         Private Shared Sub SetExist(ByVal item As Object, ByVal exist As Boolean)
             For Each n As String In {"IsExist", "IsEntry"}
                 Dim p As MemberInfo = CDataObjectUtil.ValueMembers(item.GetType()).FirstOrDefault(Function(m) m.Name = n)
@@ -365,7 +365,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Sub
 
         ''' <summary>The VLAN address book's slot states as its screens name them: a program key NOCHANGE when
-        ''' registered, NOADD when free; a group NoEdit (registered or not, as IsExist says).</summary>
+        ''' registered, NOADD when free; a group NoEdit (registered or not, as its name says).</summary>
         Public Shared Sub SetVlanSlotFlags(ByVal data As Device.CDeviceData)
             If data Is Nothing Then Return
             For Each key As Device.Address.CProgramKey In data.Address.ProgramKeyCollection
@@ -455,7 +455,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         ''' <summary>The empty slot a deleted entry leaves: a new entry of its kind with the stored entry's numbers.</summary>
         Private Shared Function EmptySlot(ByVal deleted As Object) As Object
             Dim slot As Object = If(TypeOf deleted Is Device.Address.CProgramKey, EmptyProgramKey(""), Activator.CreateInstance(deleted.GetType()))
-            For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "DispGroupAbbrNo", "KeyNo", "DispKeyNo", "SubjectNo", "ContentNo", "Index"}
+            For Each n As String In {"AbbrNo", "DispAbbrNo", "GroupAbbrNo", "KeyNo", "SubjectNo", "ContentNo", "Index"}
                 Dim p As MemberInfo = CDataObjectUtil.ValueMembers(deleted.GetType()).FirstOrDefault(Function(m) m.Name = n)
                 If p IsNot Nothing Then CDataObjectUtil.SetValueOf(p, slot, CDataObjectUtil.ValueOf(p, deleted))
             Next

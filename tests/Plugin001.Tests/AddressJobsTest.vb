@@ -268,7 +268,7 @@ Public Class AddressJobsTest
             objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
             objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
             With objDevice.DeviceData.Address.GroupAbbrCollection(2)
-                .Name = "Sales" : .IsEntry = True : .IsExist = True : .AbbrNoList.Add("1")
+                .Name = "Sales" : .EditFlag = EEditFlag.Already : .AbbrNoList.Add("1")
             End With
             DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.47", objDevice)
             Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.47", strFolder)
@@ -405,7 +405,7 @@ Public Class AddressJobsTest
             Next
             For Each strKey As String() In {New String() {"1", "3"}, New String() {"2", "0004"}}
                 With objDevice.DeviceData.Address.ProgramKeyCollection(CInt(strKey(0)) - 1)
-                    .Name = "Key" & strKey(0) : .IsEntry = True : .IsExist = True : .EditFlag = EEditFlag.Entry
+                    .Name = "Key" & strKey(0) : .EditFlag = EEditFlag.Entry
                     .SendConfiguration.AddressInfo.SendMode = "Abbr" : .SendConfiguration.AddressInfo.AbbrNo = strKey(1)
                 End With
             Next

@@ -4,6 +4,7 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
 Imports Xunit
+Imports EEditFlag = DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
 
 ''' <summary>
 ''' The device window's jobs as a user runs them: a change on a screen written to the stand-in device
@@ -80,6 +81,41 @@ Public Class DeviceJobsTest
             Assert.Equal("IT6 Model", objNew.ModelName)
             Assert.Equal(100, objNew.DeviceDataB02.Address.GroupAbbrCollection.Count)
             Assert.Equal(10, objNew.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Count)
+
+            ' A key put into free slot 1 (NewReserved, as Program Key Setting leaves it), a group just added (Add, as
+            ' Group Setting leaves it) and a registered key in slot 2 (NeedMatching, as a file made from a device holds
+            ' it) are entries before Write: Delete offered, no Paste over them; so are the keys read back from the file
+            ' after the Write (which turns the registered key into Update).
+            objPlugin.TargetDeviceManagementInfo.LoadConfigList.Add(New CLoadConfig(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.ADDRESS_BOOK, True))
+            For Each blnReadBack As Boolean In {False, True}
+                Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+                    Assert.True(objWindow.LoadDevice(False))
+                    objWindow.Show()
+                    With objWindow.TargetDevice.DeviceData.Address
+                        If Not blnReadBack Then
+                            .GroupAbbrCollection(0).Name = "Team" : .GroupAbbrCollection(0).EditFlag = EEditFlag.Add
+                            For Each objKey As DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey In {.ProgramKeyCollection(0), .ProgramKeyCollection(1)}
+                                objKey.Name = "Key" & objKey.KeyNo : objKey.SendConfiguration.AddressInfo.SendMode = "Email"
+                                objKey.SendConfiguration.AddressInfo.EmailMode.ToInfo = "key@example.com"
+                            Next
+                            .ProgramKeyCollection(0).EditFlag = EEditFlag.NewReserved : .ProgramKeyCollection(1).EditFlag = EEditFlag.NeedMatching
+                        End If
+                        Assert.Equal(If(blnReadBack, EEditFlag.Update, EEditFlag.NeedMatching), .ProgramKeyCollection(1).EditFlag)
+                    End With
+                    For Each objScreen As KeyValuePair(Of FunctionTreeNodeType, String) In {New KeyValuePair(Of FunctionTreeNodeType, String)(FunctionTreeNodeType.AddressGroupType, "lstGroup"), New KeyValuePair(Of FunctionTreeNodeType, String)(FunctionTreeNodeType.AddressProgramType, "lstProgramKey")}
+                        Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(objScreen.Key)
+                        For Each intRow As Integer In If(objScreen.Key = FunctionTreeNodeType.AddressGroupType, {0}, {0, 1})
+                            Dim objList As ListView = CType(objView.Controls.Find(objScreen.Value, True)(0), ListView)
+                            objList.SelectedItems.Clear()
+                            objList.Items(intRow).Selected = True
+                            CObj(objView).SetButtonsEnabled()
+                            Assert.True(objView.Controls.Find("btnDelete_Acs", True)(0).Enabled, objScreen.Value & " " & intRow)
+                            Assert.False(objView.Controls.Find("btnPaste_Acs", True)(0).Enabled)
+                        Next
+                    Next
+                    If Not blnReadBack Then Assert.True(objWindow.WriteDevice())
+                End Using
+            Next
 
             Assert.True(ChangeAndWrite(objPlugin))
             Assert.True(LoadedInputTwiceSend(objPlugin))

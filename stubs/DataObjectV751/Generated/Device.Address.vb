@@ -102,12 +102,47 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     <Serializable()> Partial Public Class CGroupAbbr
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
         Public AbbrNoList As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter.CAbbrNoList()
-        Public DispGroupAbbrNo As String = ""
+        ''' <summary>The group's own number (GroupAbbrNo).</summary>
+        Public ReadOnly Property DispGroupAbbrNo As String
+            Get
+                Return GroupAbbrNo
+            End Get
+        End Property
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Furigana As String = ""
         Public GroupAbbrNo As String = ""
-        Public IsEntry As Boolean
-        Public Property IsExist As Boolean
+        ''' <summary>The slot holds a group, by its flag as the group screen and Utility.CGroupAbbr name it:
+        ''' registered (Already), changed (Modify), added (Add), pasted (New_), imported (Import), or, with a
+        ''' name, Update (a local file's registered group; the screen's Delete clears it and leaves the flag).
+        ''' The VLAN book's groups (numbered from 101) go by its screen's names: Added, Edited, Imported,
+        ''' ImportedAndEdited, or NoEdit (its name of a free slot too) with a name. Free and deleted slots hold none.</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Dim intNo As Integer
+                If Integer.TryParse(GroupAbbrNo, intNo) AndAlso intNo > 100 Then
+                    Select Case EditFlag
+                        Case Common.CEnumDefine.EEditFlag.Added, Common.CEnumDefine.EEditFlag.Edited, Common.CEnumDefine.EEditFlag.Imported, Common.CEnumDefine.EEditFlag.ImportedAndEdited
+                            Return True
+                        Case Common.CEnumDefine.EEditFlag.NoEdit
+                            Return Name <> ""
+                    End Select
+                    Return False
+                End If
+                Select Case EditFlag
+                    Case Common.CEnumDefine.EEditFlag.Already, Common.CEnumDefine.EEditFlag.Modify, Common.CEnumDefine.EEditFlag.Add, Common.CEnumDefine.EEditFlag.New_, Common.CEnumDefine.EEditFlag.Import
+                        Return True
+                    Case Common.CEnumDefine.EEditFlag.Update
+                        Return Name <> ""
+                End Select
+                Return False
+            End Get
+        End Property
+        ''' <summary>The slot holds a group, in error or not.</summary>
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry OrElse IsError
+            End Get
+        End Property
         Public IsWellUse As Boolean
         Public Language As String = ""
         Public Model As String = ""
@@ -194,7 +229,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
     End Class
     <Serializable()> Partial Public Class CProgramKey
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataObject
-        Public DispKeyNo As String = ""
+        ''' <summary>The key's own number (KeyNo).</summary>
+        Public ReadOnly Property DispKeyNo As String
+            Get
+                Return KeyNo
+            End Get
+        End Property
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public EnableCommunicationSetting As String = ""
         Public EnableScanSetting As String = ""
@@ -217,8 +257,29 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
                 EnableScanSetting = value.ToString()
             End Set
         End Property
-        Public Property IsEntry As Boolean
-        Public IsExist As Boolean
+        ''' <summary>The slot holds a key, by its flag as the key screens and Utility.CProgramKey name it: registered
+        ''' (NeedMatching, the VLAN screen's NOCHANGE), changed (NeedModification, CHANGE), set on a free slot
+        ''' (NewReserved, ADDCHANGE, and then changed entry_edited, the VLAN screen's SCHEDULEAPPEND / SCHEDULECHANGE),
+        ''' pasted or imported (NoNeedDeletion, NewReservedNoNeedDeletion), or, holding a send mode, Update (a local
+        ''' file's registered key; the screen's Delete clears it and leaves the flag). Free and deleted slots hold none.</summary>
+        Public ReadOnly Property IsEntry As Boolean
+            Get
+                Select Case EditFlag
+                    Case Common.CEnumDefine.EEditFlag.NeedMatching, Common.CEnumDefine.EEditFlag.NeedModification, Common.CEnumDefine.EEditFlag.NewReserved, Common.CEnumDefine.EEditFlag.entry_edited,
+                         Common.CEnumDefine.EEditFlag.SCHEDULEAPPEND, Common.CEnumDefine.EEditFlag.SCHEDULECHANGE, Common.CEnumDefine.EEditFlag.NoNeedDeletion, Common.CEnumDefine.EEditFlag.NewReservedNoNeedDeletion
+                        Return True
+                    Case Common.CEnumDefine.EEditFlag.Update
+                        Return WhatIsMySendMode <> Common.CEnumDefine.SendModeType.None
+                End Select
+                Return False
+            End Get
+        End Property
+        ''' <summary>The slot holds a key, in error (error_) or not.</summary>
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return IsEntry OrElse IsError
+            End Get
+        End Property
         Public JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CJobCommonConfiguration()
         Public KeyNo As String = ""
         Public Name As String = ""

@@ -338,7 +338,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         End Function
 
         ''' <summary>A slot as the device reports it: registered (IsExist, IsEntry; a program key's flag
-        ''' Entry, which its screen calls NeedMatching, a group's None, what its IsEntry and IsExist follow) or not.</summary>
+        ''' Entry, which its screen calls NeedMatching; a key's and a group's IsEntry and IsExist follow their flag) or not.</summary>
         Private Shared Sub SetExist(ByVal item As Object, ByVal exist As Boolean)
             For Each n As String In {"IsExist", "IsEntry"}
                 Dim p As MemberInfo = CDataObjectUtil.ValueMembers(item.GetType()).FirstOrDefault(Function(m) m.Name = n)

@@ -111,11 +111,7 @@ Public Class PluginJobsTest
                     Application.DoEvents()
                     Threading.Thread.Sleep(20)
                 End While
-                Dim objNodes As New List(Of TreeNode)(objTree.Nodes.Cast(Of TreeNode)())
-                For intNode As Integer = 0 To Integer.MaxValue
-                    If Convert.ToInt32(objNodes(intNode).Tag) = CInt(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramType) Then objTree.SelectedNode = objNodes(intNode) : Exit For
-                    objNodes.AddRange(objNodes(intNode).Nodes.Cast(Of TreeNode)())
-                Next
+                objTree.SelectedNode = AdminWindowFixture.FindNode(objTree.Nodes, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramType)
                 Application.DoEvents()
                 Dim objView As GUI.MdiChild.AbstractMfpView = objWindow.Controls.Find("pnlView", True)(0).Controls.OfType(Of GUI.MdiChild.AbstractMfpView)().First(Function(v) v.Visible)
                 objKey = AdminWindowFixture.DeviceOf(objView).DeviceData.Address.ProgramKeyCollection(0)

@@ -111,7 +111,7 @@ Public Class AdminWindowFixture
         Return Nothing
     End Function
 
-    Private Shared Function FindNode(ByVal objNodes As TreeNodeCollection, ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As TreeNode
+    Public Shared Function FindNode(ByVal objNodes As TreeNodeCollection, ByVal enmType As CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType) As TreeNode
         For Each objNode As TreeNode In objNodes
             If objNode.Tag IsNot Nothing AndAlso Convert.ToInt32(objNode.Tag) = CInt(enmType) Then Return objNode
             Dim objFound As TreeNode = FindNode(objNode.Nodes, enmType)

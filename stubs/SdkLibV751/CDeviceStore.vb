@@ -91,7 +91,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV751
         Private Const AuthServerCount As Integer = 20
         ''' <summary>Server group slots (free: NOTHING, the server group screen's name).</summary>
         Private Const ServerGroupCount As Integer = 10
-        Private Const VlanGroupBase As Integer = 100
+        Private Const VlanGroupBase As Integer = Device.Address.CGroupAbbr.VlanBase
         Private Const VlanKeyBase As Integer = 400
 
         ''' <summary>

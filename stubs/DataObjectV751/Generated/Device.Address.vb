@@ -111,6 +111,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.EEditFlag
         Public Furigana As String = ""
         Public GroupAbbrNo As String = ""
+        ''' <summary>The number before the VLAN address book's first group.</summary>
+        Public Const VlanBase As Integer = 100
         ''' <summary>The slot holds a group, by its flag as the group screen and Utility.CGroupAbbr name it:
         ''' registered (Already), changed (Modify), added (Add), pasted (New_), imported (Import), or, with a
         ''' name, Update (a local file's registered group; the screen's Delete clears it and leaves the flag).
@@ -119,7 +121,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address
         Public ReadOnly Property IsEntry As Boolean
             Get
                 Dim intNo As Integer
-                If Integer.TryParse(GroupAbbrNo, intNo) AndAlso intNo > 100 Then
+                If Integer.TryParse(GroupAbbrNo, intNo) AndAlso intNo > VlanBase Then
                     Select Case EditFlag
                         Case Common.CEnumDefine.EEditFlag.Added, Common.CEnumDefine.EEditFlag.Edited, Common.CEnumDefine.EEditFlag.Imported, Common.CEnumDefine.EEditFlag.ImportedAndEdited
                             Return True

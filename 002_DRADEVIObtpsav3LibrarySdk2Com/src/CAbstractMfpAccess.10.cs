@@ -211,10 +211,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             // When the device already has the same password for this TrackID, the
                             // password is cleared to null before the message is built, so the
                             // request carries no password. This changes the local entry itself,
-                            // and the cleared value stays after the call. It throws if the device
-                            // copy has a null password; that exception is caught below and the
-                            // method returns false.
-                            if (getTrackInfo.TrackSetting.TrackPassword.Equals(trackInfo.TrackSetting.TrackPassword))
+                            // and the cleared value stays after the call. A null password on
+                            // either side is compared without throwing.
+                            if (string.Equals(getTrackInfo.TrackSetting.TrackPassword, trackInfo.TrackSetting.TrackPassword))
                             {
                                 trackInfo.TrackSetting.TrackPassword = null;
                             }
@@ -854,6 +853,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     }
                     else
                     {
+                        m_Fault = null;
                         try {
                             //--- レスポンス受信時のエラーチェックの退避
                             m_Fault = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.GetFault(sResponse, m_MessageNamespace);

@@ -122,7 +122,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 System.Threading.Thread.Sleep(700);
                             }
                             //メールアドレスが入っている場合
-                            if (addrInfo.WhatIsMySendMode().Equals("IPAddressFax") & IsOverVersionCommon(7, 4))
+                            if (addrInfo.WhatIsMySendMode().ToString().Equals("IPAddressFax") & IsOverVersionCommon(7, 4))
                             {
                                 // From version 7.4, an IP address fax host that holds an "@" is
                                 // converted to host form before it is sent. Hosts without "@" are

@@ -518,6 +518,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 // The attachment file name joins CertId with a random number, so
                                 // writing the same CertId twice does not reuse a file.
                                 sFilePath = string.Format(sDirectory + "\\Systemdata\\data\\Excerttemp_{0}{1}.bin", oExCert.CertId, m_rnd.Next());
+                                try
+                                {
                                 DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.MakeAttachDataFile(sFilePath, bufCertRawData, ref nSize);
                                 RequestData = string.Format("<AppReqSetExternalCertificate><OperatorInfo><AuthKey>{0}</AuthKey></OperatorInfo><LockKey>{1}</LockKey><CertType>{2}</CertType><CertSize>{3}</CertSize></AppReqSetExternalCertificate>", m_AuthKey, m_LockKey, oExCert.CertType, nSize);
                                 // 添付ファイルのパスを設定
@@ -528,7 +530,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 m_Response = sResponse;
                                 myLogger.XmlLog("SetExternalCertificate_Out", sResponse);
                                 myLogger.log((String)sFilePath, "SetExternalCertificate_AttachmentFile", "");
-
+                                }
+                                finally
+                                {
                                 //ここでファイルを削除
                                 try
                                 {
@@ -539,6 +543,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                     }
                                 }
                                 catch (Exception e) { }
+                                }
 
                                 if (DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.IsAck(sResponse, m_MessageNamespace))
                                 {

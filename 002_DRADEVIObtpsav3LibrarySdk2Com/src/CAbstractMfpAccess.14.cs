@@ -384,7 +384,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         retCode = CMessageUtility.SetUserAuthData_CSV_Card(Responce, ref resfile, m_Device.DeviceDataB02.Authentication.UserCollection, m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType);
                         if (retCode < 0)
                         {
-                            return true;
+                            myLogger.UserLog(GetMessageResource("GetUserAuthData"), "E");
+                            return false;
                         }
                         // A short page ends paging, as in the other paged readers.
                         if (retCode < _IllLength)
@@ -404,6 +405,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             catch (Exception)
             {
                 myLogger.UserLog(GetMessageResource("GetUserAuthData"), "E");
+                return false;
             }
 
             finally

@@ -238,8 +238,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 // 送信、および結果取得
                 if (GetDataByPackage(strReqMsg, ERequest_Itmes.AuthDevieSetting, ref strResMsg, ref attachFile))
                 {
-                    // Both outcomes here are logged as "I". When the request fails, only an error
-                    // is logged and the method still returns true.
+                    // Both outcomes here are logged as "I". When the request fails, an error is
+                    // logged and the method returns false.
                     if (CMessageUtility.SetAuthDevice_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting) == false)
                     {
                         this.myLogger.UserLog(GetMessageResource("GetAuthDeviceSetting"), "I");
@@ -253,9 +253,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 else
                 {
                     this.myLogger.UserLog(GetMessageResource("GetAuthDeviceSetting"), "E");
+                    return false;
                 }
-                // There is no finally block here. If an exception is thrown, the temporary file is
-                // left on disk.
+                // The finally block below also removes the temporary file if an exception is
+                // thrown.
                 if (File.Exists(attachFile))
                 {
                     File.Delete(attachFile);
@@ -265,6 +266,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             {
                 this.myLogger.UserLog(GetMessageResource("GetAuthDeviceSetting"), "E");
                 return false;
+            }
+            finally
+            {
+                if (File.Exists(attachFile))
+                {
+                    File.Delete(attachFile);
+                }
             }
             return true;
         }
@@ -296,12 +304,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 // 送信、および結果取得
                 if (GetDataByPackage(strReqMsg, ERequest_Itmes.ScanSetting, ref strResMsg, ref attachFile))
                 {
-                    // The checks are joined with &&, so this fails only when all three parses
-                    // fail. Because of short-circuiting, the later parses run only after the
-                    // earlier ones have failed.
+                    // The checks are joined with the non-short-circuit &, so all three parses
+                    // run; this fails only when all three parses fail.
                     if (CMessageUtility.SetScanData_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan) == false
-                        && CMessageUtility.SetEmailTitle_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan) == false
-                        && CMessageUtility.SetEmailContent_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan) == false)
+                        & CMessageUtility.SetEmailTitle_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan) == false
+                        & CMessageUtility.SetEmailContent_CSV(strResMsg, ref attachFile, ref this.m_Device.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan) == false)
                     {
                         return false;
                     }
@@ -357,9 +364,19 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                                 m_AuthKey, m_LockKey, (i - 1) * countInterval + 1, countInterval);
 
                 // 送信、および結果取得
-                if (!GetDataByPackage(strReqMsg, ERequest_Itmes.ExternalCertificateDetails, ref strResMsg, ref attachFile))
+                try
                 {
-                    return false;
+                    if (!GetDataByPackage(strReqMsg, ERequest_Itmes.ExternalCertificateDetails, ref strResMsg, ref attachFile))
+                    {
+                        return false;
+                    }
+                }
+                finally
+                {
+                    if (File.Exists(attachFile))
+                    {
+                        File.Delete(attachFile);
+                    }
                 }
 
                 if (File.Exists(attachFile))
@@ -397,9 +414,19 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                                 m_AuthKey, m_LockKey, (i - 1) * countInterval + 1, countInterval);
 
                 // 送信、および結果取得
-                if (!GetDataByPackage(strReqMsg, ERequest_Itmes.ExternalCertificate, ref strResMsg, ref attachFile))
+                try
                 {
-                    return false;
+                    if (!GetDataByPackage(strReqMsg, ERequest_Itmes.ExternalCertificate, ref strResMsg, ref attachFile))
+                    {
+                        return false;
+                    }
+                }
+                finally
+                {
+                    if (File.Exists(attachFile))
+                    {
+                        File.Delete(attachFile);
+                    }
                 }
                 if (File.Exists(attachFile))
                 {
@@ -436,9 +463,19 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                                 m_AuthKey, m_LockKey, (i - 1) * countInterval + 1, countInterval);
 
                 // 送信、および結果取得
-                if (!GetDataByPackage(strReqMsg, ERequest_Itmes.All, ref strResMsg, ref attachFile))
+                try
                 {
-                    return false;
+                    if (!GetDataByPackage(strReqMsg, ERequest_Itmes.All, ref strResMsg, ref attachFile))
+                    {
+                        return false;
+                    }
+                }
+                finally
+                {
+                    if (File.Exists(attachFile))
+                    {
+                        File.Delete(attachFile);
+                    }
                 }
                 if (File.Exists(attachFile))
                 {

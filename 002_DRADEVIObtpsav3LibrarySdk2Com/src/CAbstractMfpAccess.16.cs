@@ -148,6 +148,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					{
 						// A failed batch is still counted and cleared so later batches are sent;
 						// the overall result becomes false but the loop does not stop.
+						executedCount = 0;
 						if (!Fnc_UpDataUserAuthSetting_byPackage(ref executedCount, cUserInfoCollection, IsAll))
 						{
 							num = 0;
@@ -167,6 +168,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				// nothing and returns true with executedCount set to zero.
 				if (cUserInfoCollection.Count > 0)
 				{
+					executedCount = 0;
 					if (!Fnc_UpDataUserAuthSetting_byPackage(ref executedCount, cUserInfoCollection, IsAll))
 					{
 						num2 += executedCount;
@@ -301,6 +303,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					if (num >= 10)
 					{
+						executedCount = 0;
 						if (!Fnc_DeleteTrack_byPackage(ref executedCount, cTrackInfoCollection, IsAll))
 						{
 							num = 0;
@@ -316,6 +319,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				}
 				if (cTrackInfoCollection.Count > 0)
 				{
+					executedCount = 0;
 					if (!Fnc_DeleteTrack_byPackage(ref executedCount, cTrackInfoCollection, IsAll))
 					{
 						num2 += executedCount;

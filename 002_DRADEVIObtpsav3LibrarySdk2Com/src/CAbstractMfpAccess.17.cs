@@ -650,9 +650,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
         /// </summary>
         public bool Fnc_DeleteProgramKey_byPackage(CProgramKeyCollection pgList, ref int nExcuteCount)
         {
-            // Program-key deletion is gated on the abbreviation capability, and an unsupported
+            // Program-key deletion is gated on the program-key capability, and an unsupported
             // device reports success with nExcuteCount unchanged.
-            if (!isSupportAbbr())
+            if (!isSupportProgramKey())
             {
                 return true;
             }

@@ -156,7 +156,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     // continues with the next users.
                     if (icount >= PACKAGEDATA_COUNT)
                     {
-                        if (!Fnc_RegistUserCardAuthDataByPackage_Citrine(_localUsers, ref excute_count))
+                        if (!Fnc_UpdataUserCardAuthDataByPackage_Citrine(_localUsers, ref excute_count))
                         {
                             icount = 0;
                             _localUsers.Clear();
@@ -171,7 +171,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 }
                 if (_localUsers.Count > 0)
                 {
-                    if (!Fnc_RegistUserCardAuthDataByPackage_Citrine(_localUsers, ref excute_count))
+                    if (!Fnc_UpdataUserCardAuthDataByPackage_Citrine(_localUsers, ref excute_count))
                     {
                         ret = false;
                     }
@@ -852,7 +852,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 req.ReportInfo.Enable = CReportInfo.EnableEnum.On;
                 req.ReportInfo.Address = m_MyAddress;
                 req.ReportInfo.PortNo = m_CurrentCallbackPort;
-                req.Operation = CAppReqSetPackageData.OperationEnum.Add;
+                req.Operation = CAppReqSetPackageData.OperationEnum.Change;
 
                 req.FileFormat = CAppReqSetPackageData.FileFormatEnum.Csv;
                 req.StartFlag = CAppReqSetPackageData.StartFlagEnum.Off;

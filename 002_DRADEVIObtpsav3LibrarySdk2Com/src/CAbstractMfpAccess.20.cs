@@ -57,6 +57,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 							// carried into the next one.
 							if (Fnc_WriteProgramSmime_byPackage(oWork) == false)
 							{
+								ret = false;
 								oCount = 0;
 								oWork.Clear();
 							}
@@ -72,10 +73,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				//残りを書き込み
 				if (oWork.Count > 0)
 				{
-					// The outcome of this final partial batch is not checked, and a failed batch
-					// never changes ret. The method returns false only when an exception escapes
-					// the loop.
-					Fnc_WriteProgramSmime_byPackage(oWork);
+					// A failed batch, including this final partial one, sets ret to false. The
+					// method also returns false when an exception escapes the loop.
+					if (Fnc_WriteProgramSmime_byPackage(oWork) == false)
+						ret = false;
 				}
 			}
 			catch (Exception)

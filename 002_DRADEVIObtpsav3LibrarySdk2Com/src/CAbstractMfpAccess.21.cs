@@ -243,13 +243,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			string szResponse = null;
 			// パネルパターン操作設定取得デスパッチ
 			string reqxml = string.Format(
-				"<AppResGetPanelPatternInfo>" +
+				"<AppReqGetPanelPatternInfo>" +
 				"<OperatorInfo>" +
 				"<AuthKey>{0}</AuthKey>" +
 				"</OperatorInfo>" +
 				"<Function>{1}</Function>" +
 				"<CustomPattern>{2}</CustomPattern>" +
-				"</AppResGetPanelPatternInfo>",
+				"</AppReqGetPanelPatternInfo>",
 				this.m_AuthKey, functionTypeName, sPattarnType);
 
 			int nRet = 0;
@@ -451,6 +451,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
+			}
+			finally
+			{
+				// 一時ファイルを消す
+				if (System.IO.File.Exists(AttachFile))
+				{
+					System.IO.File.Delete(AttachFile);
+				}
 			}
 
 			// This is reached only when the request itself throws.

@@ -176,6 +176,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					else
 					{
+						m_Fault = CMessageUtility.GetFault(aXml, m_MessageNamespace);
 						myLogger.UserLog(GetMessageResource("Get_GroupAbbr"), "E");
 						return false;
 					}
@@ -281,6 +282,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					else
 					{
+						m_Fault = CMessageUtility.GetFault(aXml, m_MessageNamespace);
 						myLogger.UserLog(GetMessageResource("Get_ProgramKey"), "E");
 						return false;
 					}

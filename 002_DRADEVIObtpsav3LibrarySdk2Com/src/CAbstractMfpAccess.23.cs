@@ -226,13 +226,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         else
                         {
                             // A fault that cannot be parsed is ignored so the failure can still be
-                            // logged; m_Fault then keeps whatever value it held before.
+                            // logged; m_Fault is then cleared and no reason is shown.
                             try
                             {
                                 m_Fault = CMessageUtility.GetFault(request, m_MessageNamespace);
                             }
                             catch
                             {
+                                m_Fault = null;
                             }
 
                             string strErrInfo = "";

@@ -209,14 +209,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                             try
                             {
-                                // Fault parsing errors are swallowed. m_Fault then keeps whatever
-                                // an earlier call left, so the logged detail may belong to a
-                                // previous failure.
+                                // Fault parsing errors are swallowed. m_Fault is then cleared,
+                                // so no detail from an earlier call is logged.
                                 m_Fault = CMessageUtility.GetFault(sResponse, m_MessageNamespace);
                             }
                             catch (Exception)
                             {
-
+                                m_Fault = null;
                             }
                             
                             string errorDetails = "";
@@ -399,6 +398,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             }
             catch (Exception)
             {
+                try
+                {
+                    if (attachFilePath != null && System.IO.File.Exists(attachFilePath))
+                    {
+                        System.IO.File.Delete(attachFilePath);
+                    }
+                }
+                catch (Exception)
+                {
+                }
                 return false;
             }
             finally

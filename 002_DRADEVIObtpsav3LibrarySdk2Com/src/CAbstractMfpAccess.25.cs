@@ -287,6 +287,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 // executedCount is set here so that it holds the number of accepted users even
                 // when the loop ends through an exception or an early false.
                 executedCount = A;
+                try {
+                    if (TmpFile != null && File.Exists(TmpFile)) {
+                        File.Delete(TmpFile);
+                    }
+                } catch (Exception) { }
             }
 
         }
@@ -436,7 +441,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 return (false);
                             }
                         } catch (Exception) {
-                            // 無いもしない
+                            // A failed page ends the read with false.
+                            return (false);
                         }
                     }
                 } //10回繰り返し続き
@@ -520,6 +526,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 return (false);
                             }
                         } catch (Exception) {
+                            return (false);
                         } finally {
                             // 添付ファイルを削除する
                             if (File.Exists(TmpFile)) {
@@ -629,7 +636,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 return (false);
                             }
                         } catch (Exception) {
-                            // 何もしない
+                            // A failed page ends the read with false.
+                            return (false);
                         }
                     }
                 }

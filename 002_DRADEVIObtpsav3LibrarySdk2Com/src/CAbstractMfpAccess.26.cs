@@ -243,7 +243,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
               foreach (CUserInfo userInfo in m_Device.DeviceData.Authentication.UserCollection)
               {
                   intAuthNo = 0;
-                  // Any numeric AuthNo above 29999 has 30000 subtracted, e.g. "30005" becomes "5",
+                  // A numeric AuthNo from 30000 to 31000 has 30000 subtracted, e.g. "30005" becomes "5",
                   // when the device version is below 6.0 or at least 51.0. Non-numeric AuthNo
                   // values are left unchanged.
                   if (!IsOverVersionCommon(6, 0) | IsOverVersionCommon(51, 0))
@@ -251,7 +251,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                       if (Int32.TryParse(userInfo.AuthUserSetting.AuthNo, out intAuthNo))
                       {
                           // 数値型の場合はオフセットの30000に該当しているか調べる
-                          if (intAuthNo > 29999 || intAuthNo > 31001)
+                          if (intAuthNo > 29999 && intAuthNo < 31001)
                           {
                               userInfo.AuthUserSetting.AuthNo = Convert.ToString(intAuthNo - 30000);
                           }

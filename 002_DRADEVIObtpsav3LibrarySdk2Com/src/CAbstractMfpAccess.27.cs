@@ -751,12 +751,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception)
                         {
+							myLogger.UserLog(string.Format(GetMessageResource("GetAbbrSmime") + "({0})", _abbr.AbbrNo), LogLevel.ERROR);
 							// ダミー証明書セット
 							string strPath = Application.StartupPath + "\\DER.cer";
 
 							if (File.Exists(strPath))
 							{
-								_abbr.SendConfiguration.AddressInfo.CertificationData = CMessageUtility.GetDummySmime(strPath);
+								this.m_Device.DeviceDataB02.Address.AbbrCollectionVLAN[i].SendConfiguration.AddressInfo.CertificationData = CMessageUtility.GetDummySmime(strPath);
 							}
                         }
                         finally

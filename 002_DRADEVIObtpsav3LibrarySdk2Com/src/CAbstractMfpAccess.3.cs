@@ -62,6 +62,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
         public bool bNW1AuthCorrect = true;
         public bool bNW2AuthCorrect = true;
+        private static readonly object s_VlanListLock = new object();
+        private static bool s_VlanListAdded = false;
         public List<string> VLANEnabledDeviceList = new List<string>();
         private string[] mySysOidTblIsCitrineS = { "1.3.6.1.4.1.18334.1.1.1.1.1.31.1.*" }; //S Citrine
         private string[] mySysOidTblIsCitrineSGeneric = { "1.3.6.1.4.1.18334.1.2.1.1.1.31.1.*" }; 
@@ -301,7 +303,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             m_OapVersion.Minor = 0;
             myLogger = new CNullLogger();
             m_Device = new CDevice();
-            AddVLANSysOID_to_List();
+            lock (s_VlanListLock)
+            {
+                if (!s_VlanListAdded)
+                {
+                    AddVLANSysOID_to_List();
+                    s_VlanListAdded = true;
+                }
+            }
         }
         #endregion
 
@@ -617,7 +626,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
             // The session timeout sent to the device is 60, the same value EnterDeviceLock uses
             // for its lock.
-            string msg = string.Format(msgFormat, m_AdminPassword, 60);
+            string msg = string.Format(msgFormat, System.Security.SecurityElement.Escape(m_AdminPassword), 60);
 
             int id = 0;
             int offset = 0;
@@ -839,7 +848,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                 if (m_LockKey == null || "".Equals(m_LockKey))
                 {
-                    myLogger.UserLog(string.Format(GetMessageResource("EnterDeviceLock") + "({0})", m_Fault.detail.Result.ErrorDetails), "E");
+                    myLogger.UserLog(GetMessageResource("EnterDeviceLock"), "E");
                     return false;
                 }
 

@@ -556,6 +556,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            return false;
                         }
                     }
                 }
@@ -679,6 +680,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            return false;
                         }
                     }
                 }
@@ -799,6 +801,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            return false;
                         }
                     }
                 }
@@ -957,6 +960,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            return false;
                         }
                         finally
                         {
@@ -989,8 +993,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             {
                 return true;
             }
-            // This read happens before the loop. A null value from getCardType2 would make the
-            // Length test inside the loop throw, and the outer catch would then return false.
+            // This read happens before the loop. A null or empty value from getCardType2 means
+            // there is nothing to read for card users.
             string strCardType2 = getCardType2();
             //    送信要求電文
             String sRequestPacket = null;
@@ -1032,7 +1036,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     // Only card users are fetched here, and only when a second card type is
                     // configured. Biometric users are skipped even though the method is worked out
                     // for them.
-                    if (strAuthDeviceMethod.Equals("CardAuth") && strCardType2.Length > 0)
+                    if (strAuthDeviceMethod.Equals("CardAuth") && !string.IsNullOrEmpty(strCardType2))
                     {
                         try
                         {
@@ -1070,6 +1074,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            return false;
                         }
                         finally
                         {

@@ -172,6 +172,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                     }
                                     catch(Exception)
                                     {
+                                        m_Fault = null;
                                     };
                                     string errorDatails = "";
                                     if(m_Fault != null)

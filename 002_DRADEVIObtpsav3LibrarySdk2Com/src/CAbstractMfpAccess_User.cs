@@ -211,15 +211,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         else
                         {
-                            // When fault parsing throws, the fault stays at whatever it held
-                            // before, and the error log then shows that detail or an empty string.
+                            // When fault parsing throws, the fault is cleared, and the error log
+                            // then shows an empty string.
                             try
                             {
                                 m_Fault = CMessageUtility.GetFault(response, m_MessageNamespace);
                             }
                             catch (Exception)
                             {
-                                //何もしない  m_Faultはnullのまま
+                                //m_Faultをnullにする
+                                m_Fault = null;
                             }
 
                             string errorDetail = "";

@@ -53,6 +53,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			MethodInfo objMethodInfo;
 			object returnobj;
 			double progressIncrement;
+			bool blnVLANBothFailed = false;
 
 			try
 			{
@@ -140,9 +141,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 							returnobj = null;
 
 							// This spreads the remaining range up to 98 across the queued
-							// requests, plus 5 per step. For example, starting at 0 with 10
-							// requests, each step adds 9.8 + 5 = 14.8.
-							progressIncrement = (98d - m_ProgressValue) / m_AppNameList.Count + 5d;
+							// requests. For example, starting at 0 with 10
+							// requests, each step adds 9.8.
+							progressIncrement = (98d - m_ProgressValue) / m_AppNameList.Count;
 							for (int i = 0, loopTo = m_AppNameList.Count - 1; i <= loopTo; i++)
 							{
 								m_ProgressValue += progressIncrement;
@@ -177,6 +178,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			
 											case CDevice.VLANCase.VLANBoth:
 												m_LastErrorApi = m_CurrentApiName;
+												blnVLANBothFailed = true;
 												// For VLANBoth, break leaves only the switch, so the
 												// remaining requests still run. The error name is
 												// kept, and m_Result stays false, which skips the
@@ -187,6 +189,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 								}
 							}
 						}
+
+						if (blnVLANBothFailed)
+							m_Result = false;
 
 						if (m_Result)
 						{
@@ -241,8 +246,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					}
 					catch (Exception ex)
 					{
-						// Exceptions end the run with m_Result as last set. The cause is not
-						// logged here, and m_LastErrorApi may still be empty.
+						// Exceptions end the run as a failure. The cause is not
+						// logged here; m_LastErrorApi names the current request if not already set.
+						m_Result = false;
+						m_ResultVLAN = false;
+						if (string.IsNullOrEmpty(m_LastErrorApi))
+							m_LastErrorApi = m_CurrentApiName ?? nameof(Execute);
 						return;
 					}
 					finally
@@ -256,11 +265,17 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				}
 				catch (Exception ex)
 				{
+					m_Result = false;
+					if (string.IsNullOrEmpty(m_LastErrorApi))
+						m_LastErrorApi = nameof(Login);
 					return;
 				}
 			}
 			catch (Exception ex)
 			{
+				m_Result = false;
+				if (string.IsNullOrEmpty(m_LastErrorApi))
+					m_LastErrorApi = nameof(Execute);
 				return;
 			}
 			finally

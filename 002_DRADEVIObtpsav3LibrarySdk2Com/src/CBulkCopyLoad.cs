@@ -120,6 +120,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         catch (Exception ex)
                         {
+                            throw;
                         }
                         finally
                         {

@@ -838,7 +838,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
                     // ユーザー認証設定書込
-                    if (!this.WriteUserByPackage(ref this.m_nTrackExecutedCount, ProgressTimes))
+                    if (!this.WriteUserByPackage(ref this.m_nUserExecutedCount, ProgressTimes))
                     {
                         this.m_LastErrorApi = "WriteUserByPackage";
                         return false;
@@ -920,6 +920,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             }
             catch (Exception e)
             {
+                this.m_LastErrorApi = "WritePackage";
+                this.myLogger.UserLog(e.Message, "E");
             }
             finally
             {

@@ -684,7 +684,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				}
 				if (Int32.TryParse(m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTimeV2 , out tmp)) {
 					if (tmp == 0) {
-						m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime = "1";
+						m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTimeV2 = "1";
 					}
 				}
 			} else {

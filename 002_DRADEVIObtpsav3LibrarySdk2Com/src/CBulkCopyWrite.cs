@@ -498,6 +498,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             }
                             catch (Exception)
                             {
+                                blRes = false;
                             }
                             finally
                             {
@@ -506,6 +507,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 if (m_DeviceLocked)
                                 {
                                     ExitDeviceLock();
+                                    m_DeviceLocked = false;
                                 }
                             }
                             // Progress is raised to at least 96 here. It never moves backwards if
@@ -524,8 +526,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         finally
                         {
-                            // Logout runs after the inner finally has released the device lock, so
+                            // Logout runs after any held device lock has been released, so
                             // the lock is released while the session is still valid.
+                            if (m_DeviceLocked)
+                            {
+                                ExitDeviceLock();
+                                m_DeviceLocked = false;
+                            }
                             Logout();
                         }
                     }

@@ -29,15 +29,18 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 			try
 			{
+				m_CurrentApiName = nameof(CFileLogger);
 				myLogger = new CFileLogger(m_LogFolder, m_LogFileName, m_Device.HostAddress);
 				myLogger.LogHeader(CAbstractMfpAccess.GetMessageResource("BulkCopy"), m_Device.HostAddress, m_RegisteredMfpName);
 
+				m_CurrentApiName = nameof(GetOpenApiVersionByHttp);
 				if (!this.GetOpenApiVersionByHttp())
 				{
 					m_LastErrorApi = nameof(GetOpenApiVersionByHttp);
 					return;
 				}
 
+				m_CurrentApiName = nameof(InitAppReq);
 				if (!this.InitAppReq())
 				{
 					m_LastErrorApi = nameof(InitAppReq);
@@ -92,6 +95,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     }
 					catch (Exception ex)
 					{
+						m_LastErrorApi = this.m_CurrentApiName;
 						return;
 					}
 					finally
@@ -110,6 +114,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			catch (Exception ex)
 			{
+				m_LastErrorApi = this.m_CurrentApiName;
 				return;
 			}
 			finally

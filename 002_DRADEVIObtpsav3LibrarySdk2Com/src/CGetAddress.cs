@@ -122,10 +122,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         Type type = GetType();
                         MethodInfo methodInfo = null;
                         object objResult = null;
-                        // Progress step per listed method. Example: starting at 0 with 10 names,
-                        // each step adds 98 / 10 + 2 = 11.8. Case3 uses the same step for the VLAN
-                        // list.
-                        double w = (98 - m_ProgressValue) / m_AppNameList.Count + 2;
+                        // Progress step per listed method, shared by the main list and the Case3
+                        // VLAN list. Example: starting at 0 with 10 names in total, each step adds
+                        // 98 / 10 = 9.8.
+                        double w = (98 - m_ProgressValue) / (m_AppNameList.Count + m_VLANRequestsList.Count);
                         for (int i = 0; i <= m_AppNameList.Count - 1; i++)
                         {
                             m_ProgressValue += w; RaiseProgressEvent(m_ProgressValue);
@@ -222,6 +222,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     }
                     catch (Exception)
                     {
+                        m_Result = false;
+                        m_ResultVLAN = false;
+                        m_LastErrorApi = m_CurrentApiName;
                     }
                     finally
                     {

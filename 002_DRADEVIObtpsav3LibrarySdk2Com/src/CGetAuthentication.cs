@@ -455,7 +455,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                         catch (Exception)
                         {
-
+                            m_LastErrorApi = m_CurrentApiName;
+                            m_Result = false;
+                            m_ResultVLAN = false;
                         }
                         finally
                         {
@@ -755,7 +757,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             item.UserAuthData.MultipleEditFlag = DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.EditData;
                         }
 
-                        item.UserAuthData.CardType = "HidIClass";
+                        item.UserAuthData.CardType = "Multiple";
                         item.UserAuthData.DeviceAuthMethod = "CardAuth";
                         break;
                     case CAuthDeviceSetting.AuthDataTypeEnum.MifarePid:

@@ -100,12 +100,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             case CEnumDefine.EEditFlag.Update: ++nTargetUpdateCount; break;
                         }
                         // Only Update and Delete of the certificate are counted. An Append
-                        // certificate on an existing entry falls to the default branch and has its
-                        // certificate data cleared.
+                        // certificate keeps its certificate data.
                         switch (abbr.SendConfiguration.AddressInfo.CertEditFlag)
                         {
                             case CEnumDefine.EEditFlag.Update: ++nTargetSmimeUpdateCount; break;
                             case CEnumDefine.EEditFlag.Delete: ++nTargetSmimeDeleteCount; break;
+                            case CEnumDefine.EEditFlag.Append: break;
                             default:
                                 if (abbr.EditFlag != CEnumDefine.EEditFlag.Append)
                                 {
@@ -136,6 +136,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             {
                                 case CEnumDefine.EEditFlag.Update: ++nTargetSmimeUpdateCount; break;
                                 case CEnumDefine.EEditFlag.Delete: ++nTargetSmimeDeleteCount; break;
+                                case CEnumDefine.EEditFlag.Append: break;
                                 default:
                                     if (abbrVlan.EditFlag != CEnumDefine.EEditFlag.Append)
                                     {
@@ -162,6 +163,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             {
                                 case CEnumDefine.EEditFlag.Update: ++nTargetSmimeUpdateCount; break;
                                 case CEnumDefine.EEditFlag.Delete: ++nTargetSmimeDeleteCount; break;
+                                case CEnumDefine.EEditFlag.Append: break;
                                 default:
                                     if (abbrVlan.EditFlag != CEnumDefine.EEditFlag.Append)
                                     {
@@ -197,6 +199,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     try
                     {
                         bool bBoxFiery = false;
+                        bool bCitrinLock = false;
 
                         #region MiniConManager の Login APi を実行する。
                         // Login is paired with the Logout in the finally block below, so every
@@ -211,8 +214,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             #region 対象機器から取得したバージョンにより、対象機器から機器情報を取得する。
                             StringCollection DataApiList = new StringCollection();
                             // On version 51.1 or later the device is locked before the reads. The
-                            // write path does not lock again, and the final unlock in the later
-                            // finally block depends only on the 6.9 check and bBoxFiery.
+                            // write path does not lock again, and this lock is released in the
+                            // finally block that logs out.
                             if (IsOverVersionCommon(51, 1))
                             {
                                 if (EnterDeviceLock() == false)
@@ -220,6 +223,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                     m_LastErrorApi = "DeviceLock";
                                     return;
                                 }
+                                bCitrinLock = true;
 
                                 DataApiList.Add("GetDataByPackage_DeviceInfo");                 // GetDataByPackage （機器情報）
                                 DataApiList.Add("GetDataByPackage_LogStatus");                  // GetDataByPackage （ログ取得状態）
@@ -466,7 +470,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             }
                             catch (Exception)
                             {
-                                /* no proccesss */
+                                return;
                             }
                             finally
                             {
@@ -486,8 +490,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             }
 
                             // Progress 99 and success are reached only when no step above threw.
-                            // Steps that fail only set m_LastErrorApi and return normally, so they
-                            // also reach this point.
+                            // Steps that fail only set m_LastErrorApi and return normally, so that
+                            // name is checked here.
+                            if (!string.IsNullOrEmpty(m_LastErrorApi))
+                            {
+                                return;
+                            }
                             RaiseProgressEvent(99);
                             m_Result = true;
                         }
@@ -496,6 +504,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         }
                         finally
                         {
+                            if (bCitrinLock)
+                            {
+                                ExitDeviceLock();
+                            }
                             Logout();
                         }
                         #endregion
@@ -563,10 +575,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     }
                 }
 
-                // This runs after the finally block on every path, including the early returns, so
-                // m_Result always ends true and progress always ends at 90.
-                RaiseProgressEvent(90);
-                m_Result = true;
+                // This runs only when the try block completes without returning. m_Result keeps
+                // the value the run set.
+                if (m_Result == false)
+                {
+                    RaiseProgressEvent(90);
+                }
             }
 
             /// <summary>
@@ -986,7 +1000,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         {
                             for (int j = 1; j <= 2000; j++)
                             {
-                                if (!HashAbbrID.Contains(j) && !HashAbbrID.ContainsValue(Convert.ToString(j)))
+                                if (!HashAbbrID.ContainsValue(Convert.ToString(j)))
                                 {
                                     // 登録する短縮Noの編集
                                     m_Device.DeviceData.Address.AbbrCollection[i].AbbrNo = Convert.ToString(j);

@@ -420,8 +420,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 return m_PackageWriteResult;
                 #endregion  ステップ2
             }
-            catch (Exception)
+            catch (Exception ex)
             {
+                m_LastErrorApi = "WritePackageVLAN";
+                myLogger.UserLog(ex.Message, "E");
             }
             finally
             {
@@ -452,8 +454,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 m_DevReqManager = null;
             }
 
-            // Reached only when the try block threw and the empty catch swallowed it.
-            // m_LastErrorApi may then still hold an older value.
+            // Reached only when the try block threw and the catch logged it.
+            // m_LastErrorApi then names this method.
             return false;
         }
 

@@ -162,7 +162,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             retAuthSetting.PublicUserSetting.TargetTrackType = source.PublicUserSetting.TargetTrackType;
             retAuthSetting.PublicUserSetting.TrackID = source.PublicUserSetting.TrackID;
             retAuthSetting.PublicUserSetting.TrackName = source.PublicUserSetting.TrackName;
-            retAuthSetting.PublicUserSetting.FunctionLimit.EnablePrint = source.PublicUserSetting.FunctionLimit.EnablePrintSend;
+            retAuthSetting.PublicUserSetting.FunctionLimit.EnablePrint = source.PublicUserSetting.FunctionLimit.EnablePrint;
             retAuthSetting.PublicUserSetting.FunctionLimit.EnableScan = source.PublicUserSetting.FunctionLimit.EnableScan;
             retAuthSetting.PublicUserSetting.FunctionLimit.EnablePrintSend = source.PublicUserSetting.FunctionLimit.EnablePrintSend;
             retAuthSetting.PublicUserSetting.FunctionLimit.EnableCopy = source.PublicUserSetting.FunctionLimit.EnableCopy;

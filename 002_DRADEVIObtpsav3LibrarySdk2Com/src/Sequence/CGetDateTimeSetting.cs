@@ -29,6 +29,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             myLogger.LogHeader(GetMessageResource("MultiDateSetting"), m_Device.HostAddress, m_RegisteredMfpName);
 
             bool bFlagDeviceLock = false;
+            bool bCompletedRaised = false;
 
             // Stays false until every read on the chosen branch succeeds; the finally block picks
             // the log footer and the completion result from it.
@@ -73,6 +74,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.EnterDeviceLock() == false)
                     {
                         this.m_LastErrorApi = "DeviceLock";
+                        this.Logout();
                         return;
                     }
                     // Set only once the lock is held, so the finally block exits the lock and logs
@@ -95,6 +97,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.GetDevicePermanentSetting_DateTime() == false)
                     {
                         this.m_LastErrorApi = "GetDevicePermanentSetting_DateTime";
+                        this.Logout();
                         return;
                     }
                     m_ProgressValue = 40;
@@ -103,6 +106,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.GetDeviceInfoDetail_Ntp() == false)
                     {
                         this.m_LastErrorApi = "GetDeviceInfoDetail_Ntp";
+                        this.Logout();
                         return;
                     }
                     m_ProgressValue = 90;
@@ -137,6 +141,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             catch (Exception e)
             {
                 RaiseCompletedEvent(false, "", e, false);
+                bCompletedRaised = true;
                 return;
             }
             finally
@@ -162,7 +167,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     this.ExitDeviceLock();
                     this.Logout();
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                if (!bCompletedRaised)
+                {
+                    RaiseCompletedEvent(m_Result, "", null, false);
+                }
             }
         }
         #endregion

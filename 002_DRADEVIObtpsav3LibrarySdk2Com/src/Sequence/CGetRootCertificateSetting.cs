@@ -33,23 +33,22 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             m_ProgressValue = 1;
             RaiseProgressEvent(m_ProgressValue);
-            // These two checks run before the try, so a failure here skips the finally block: no
-            // footer is written, the logger is never closed, and only this single failed
-            // completion is raised.
-            if (this.GetOpenApiVersionByHttp() == false)
-            {
-                this.m_LastErrorApi = "GetOpenApiVersionByHttp";
-                RaiseCompletedEvent(false, "", null, false);
-                return;
-            }
-            if (this.InitAppReq() == false)
-            {
-                this.m_LastErrorApi = "InitAppReq";
-                RaiseCompletedEvent(false, "", null, false);
-                return;
-            }
+            bool loggedIn = false;
+            Exception error = null;
             try
             {
+                // These two checks run inside the try, so a failure here writes the failure
+                // footer, closes the logger and raises one completion from the finally block.
+                if (this.GetOpenApiVersionByHttp() == false)
+                {
+                    this.m_LastErrorApi = "GetOpenApiVersionByHttp";
+                    return;
+                }
+                if (this.InitAppReq() == false)
+                {
+                    this.m_LastErrorApi = "InitAppReq";
+                    return;
+                }
                 // Login happens inside the try, so every later early return writes the failure
                 // footer and raises one completion from the finally block.
                 if (this.Login() == false)
@@ -57,6 +56,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     this.m_LastErrorApi = "Login";
                     return;
                 }
+                loggedIn = true;
 
                 m_ProgressValue = 10;
                 RaiseProgressEvent(m_ProgressValue);
@@ -178,19 +178,24 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                 m_ProgressValue = 95;
                 RaiseProgressEvent(m_ProgressValue);
 
-                // This job takes no device lock, so it logs out on success only; an early return
-                // after Login leaves the logout to nothing in the finally block.
+                // This job takes no device lock; an early return after Login is logged out in the
+                // finally block.
+                loggedIn = false;
                 this.Logout();
                 m_Result = true;
                 return;
             }
             catch (Exception e)
             {
-                RaiseCompletedEvent(false, "", e, false);
+                error = e;
                 return;
             }
             finally
             {
+                if (loggedIn)
+                {
+                    try { this.Logout(); } catch (Exception) { }
+                }
                 if (myLogger != null)
                 {
                     try
@@ -207,7 +212,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     }
                     catch (Exception) { }
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                RaiseCompletedEvent(m_Result, "", error, false);
             }
         }
         #endregion

@@ -32,20 +32,23 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             m_ProgressValue = 1;
             RaiseProgressEvent(m_ProgressValue);
-            // A failure here happens before the try, so the logger is never closed and no footer
+            // A failure here happens before the try, so the logger is closed here and no footer
             // is written.
             if (this.GetOpenApiVersionByHttp() == false)
             {
                 this.m_LastErrorApi = "GetOpenApiVersionByHttp";
+                myLogger.Close();
                 RaiseCompletedEvent(false, "", null, false);
                 return;
             }
             if (this.InitAppReq() == false)
             {
                 this.m_LastErrorApi = "InitAppReq";
+                myLogger.Close();
                 RaiseCompletedEvent(false, "", null, false);
                 return;
             }
+            Exception caughtException = null;
             try
             {
 
@@ -89,7 +92,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             }
             catch (Exception e)
             {
-                RaiseCompletedEvent(false, "", e, false);
+                caughtException = e;
                 return;
             }
             finally
@@ -113,7 +116,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     }
                     catch (Exception) { }
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                RaiseCompletedEvent(m_Result, "", caughtException, false);
             }
         }
         #endregion

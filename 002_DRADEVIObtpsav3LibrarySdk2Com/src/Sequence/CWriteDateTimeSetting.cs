@@ -33,7 +33,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
         public override void Execute()
         {
             // Unlike the read jobs, the version and InitAppReq checks sit inside the try here, so
-            // a failure there still runs the finally block and raises a second completion.
+            // a failure there still runs the finally block, which raises the completion.
             m_LogFileName = CLogUtility.GetLogfileName(this.HostAddress, "Write");
             myLogger = new CFileLogger(m_LogFolder, m_LogFileName, m_Device.HostAddress);
             myLogger.LogHeader(GetMessageResource("MultiDateSetting"), m_Device.HostAddress, m_RegisteredMfpName);
@@ -41,18 +41,17 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             m_ProgressValue = 1;
             RaiseProgressEvent(m_ProgressValue);
+            Exception completedError = null;
             try
             {
                 if (this.GetOpenApiVersionByHttp() == false)
                 {
                     this.m_LastErrorApi = "GetOpenApiVersionByHttp";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
                 if (this.InitAppReq() == false)
                 {
                     this.m_LastErrorApi = "InitAppReq";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
 
@@ -276,7 +275,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             }
             catch (Exception e)
             {
-                RaiseCompletedEvent(false, "", e, false);
+                completedError = e;
                 return;
             }
             finally
@@ -301,7 +300,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     }
                     catch (Exception) { }
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                RaiseCompletedEvent(m_Result, "", completedError, false);
             }
         }
         #endregion

@@ -33,19 +33,24 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             m_ProgressValue = 1;
             RaiseProgressEvent(m_ProgressValue);
-            // A failure here skips the try, so no footer is written and the logger stays open.
+            // A failure here skips the try, so the footer is written and the logger closed here.
             if (this.GetOpenApiVersionByHttp() == false)
             {
                 this.m_LastErrorApi = "GetOpenApiVersionByHttp";
+                myLogger.LogFooter(m_FailureMessage);
+                myLogger.Close();
                 RaiseCompletedEvent(false, "", null, false);
                 return;
             }
             if (this.InitAppReq() == false)
             {
                 this.m_LastErrorApi = "InitAppReq";
+                myLogger.LogFooter(m_FailureMessage);
+                myLogger.Close();
                 RaiseCompletedEvent(false, "", null, false);
                 return;
             }
+            Exception error = null;
             try
             {
                 if (this.Login() == false)
@@ -107,7 +112,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             }
             catch (Exception e)
             {
-                RaiseCompletedEvent(false, "", e, false);
+                error = e;
                 return;
             }
             finally
@@ -132,7 +137,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     }
                     catch (Exception) { }
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                RaiseCompletedEvent(m_Result, "", error, false);
             }
         }
         #endregion

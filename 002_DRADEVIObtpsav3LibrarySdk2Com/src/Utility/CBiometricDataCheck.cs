@@ -261,6 +261,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             {
                 _resultValue = System.Convert.ToString(RegKey.GetValue(AU101_KEY_NAME));
             }
+            RegKey.Close();
             return _resultValue;
 
         }
@@ -269,7 +270,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
         public void Dispose()
         {
-            ((IDisposable)this.myBiometricLib).Dispose();
+            if (this.myBiometricLib != null)
+            {
+                ((IDisposable)this.myBiometricLib).Dispose();
+            }
         }
 
         #endregion

@@ -27,7 +27,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
          ***************************************************************/
         public static Int32 SetAbbrData_CSV(string xmlMessage, ref string fileName, CAbbrCollection abbrInfoList)
         {
-            // Holds the number of rows added so far, and is returned even when a later row throws.
+            // Holds the number of rows added so far. If a later row throws, -1 is returned instead.
             string strWorkSectionText = "";
             int iRet = 0;
 
@@ -48,9 +48,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             // 変換後アドレスDO作成
             CAbbr newData = null;
 
-            // Any exception in parsing ends the loop and is swallowed. Rows added before the
-            // failure stay in the list, and their count is returned. Example: if the third data
-            // row is short, two entries are kept and 2 is returned.
+            // Any exception in parsing ends the loop. Rows added before the failure stay in the
+            // list, and -1 is returned. Example: if the third data row is short, two entries are
+            // kept and -1 is returned.
             try
             {
                 // Only the text of the "#Abbr" section is parsed. A missing or empty section
@@ -707,6 +707,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                iRet = -1;
             }
 
             return iRet;
@@ -725,7 +726,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
          ***************************************************************/
         public static Int32 SetGroupData_CSV(string xmlMessage, ref string fileName, CGroupAbbrCollection grpInfoList)
         {
-            // Holds the number of groups added so far. The catch below returns it even after a
+            // Holds the number of groups added so far. The catch below returns -1 instead after a
             // failure part way through.
             string strWorkSectionText = "";
             int iRet = 0;
@@ -746,7 +747,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             // 変換後アドレスDO作成
             CGroupAbbr newData = null;
 
-            // An exception stops parsing. Groups added before it remain, and their count is
+            // An exception stops parsing. Groups added before it remain, and -1 is
             // returned.
             try
             {
@@ -869,6 +870,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                iRet = -1;
             }
 
             return (iRet);

@@ -320,7 +320,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         {
 
             // Reads the "#Scan" section into oScanSetting, creating it if null. It returns false
-            // only when the file is missing or the section is empty.
+            // when the file is missing, the section is empty or parsing throws.
             string sFileData = "";
             int sCount = -1;
             if (File.Exists(fileName) == false) return false;
@@ -414,6 +414,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception ex)
             {
+                return false;
             }
             return true;
 
@@ -497,6 +498,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception ex)
             {
+                return false;
             }
             return true;
 
@@ -576,6 +578,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception ex)
             {
+                return false;
             }
             return true;
 

@@ -100,6 +100,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                 // Terminator line; it is reached only when every record was written, since any
                 // exception jumps past it.
                 oStreamWriter.WriteLine("@End");
+                oStreamWriter.Flush();
                 return true;
             }
             catch (System.Exception e)
@@ -172,21 +173,22 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                             break;
                     }
 
+                    //日本以外の海域の場合には、日本フリガナによる検索キーを無くす
+                    if (MarketArea != COM.CEnumDefine.MarketAreaType.JPN && IsContainJapanAreaSearchKey(tmpCollection.SearchKey))
+                    {
+                        // This runs before the record is written, so the file gets the replaced
+                        // key. The caller's CAbbr object is changed as well, and only keys from the
+                        // list in IsContainJapanAreaSearchKey are replaced.
+                        tmpCollection.SearchKey = "Other";
+                    }
+
                     if((tmpCollection.EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.NEW) || (tmpCollection.EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.NON))
                     {
                         oStreamWriter.WriteLine(normalizedForPackageData(tmpCollection.GetPackageDataRecord(true)));
                     }
-
-                    //日本以外の海域の場合には、日本フリガナによる検索キーを無くす
-                    if (MarketArea != COM.CEnumDefine.MarketAreaType.JPN && IsContainJapanAreaSearchKey(tmpCollection.SearchKey))
-                    {
-                        // This runs after the record is written, so the file keeps the original
-                        // key. Only the caller's CAbbr object is changed, and only keys from the
-                        // list in IsContainJapanAreaSearchKey are replaced.
-                        tmpCollection.SearchKey = "Other";
-                    }
                 }
                 oStreamWriter.WriteLine("@End");
+                oStreamWriter.Flush();
                 return true;
             }
             catch (System.Exception e)
@@ -242,6 +244,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                 }
 
                 oStreamWriter.WriteLine("@End");
+                oStreamWriter.Flush();
                 return true;
             }
             catch (System.Exception e)
@@ -299,13 +302,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         {
                             tmpCollection.ScanConfiguration.SpecialOriginModeType = "None";
                         }
+                        // As in the other writers, only NEW and NON keys are written. The
+                        // MixedOrigin change above is made on the
+                        // caller's object, so it persists after the call.
+                        oStreamWriter.WriteLine(normalizedForPackageData(tmpCollection.GetPackageDataRecord(true)));
                     }
-                    // Unlike the other writers, every key is written whatever its EditFlag; the
-                    // flag only gates the MixedOrigin change above. That change is made on the
-                    // caller's object, so it persists after the call.
-                    oStreamWriter.WriteLine(normalizedForPackageData(tmpCollection.GetPackageDataRecord(true)));
                 }
                 oStreamWriter.WriteLine("@End");
+                oStreamWriter.Flush();
                 return true;
             }
             catch (System.Exception e)

@@ -42,7 +42,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         /// <summary>
         /// Adds one copied CUserInfo to UserInfoCollection for each AuthUserSetting element and
         /// returns how many elements were found. If an exception occurs partway, the method returns
-        /// 0, but users added before the failure stay in the collection. The XML is parsed before
+        /// 0 and adds no users to the collection. The XML is parsed before
         /// the null check and outside the try, so malformed XML throws even when the collection is
         /// null.
         /// </summary>
@@ -61,6 +61,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
 
             DataObjectV30B.Device.UserAuth.CUserInfo userInfo = null;
+            System.Collections.Generic.List<DataObjectV30B.Device.UserAuth.CUserInfo> readUsers = new System.Collections.Generic.List<DataObjectV30B.Device.UserAuth.CUserInfo>();
             try
             {
                 UsersNodeList = xmlDoc.SelectNodes("//" + "AuthUserSetting");
@@ -107,9 +108,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         }
                     }
 
-                    // A copy is added, so the collection does not share the object that the next
+                    // A copy is kept, so the collection does not share the object that the next
                     // loop pass replaces.
-                    UserInfoCollection.Add(userInfo.Copy());
+                    readUsers.Add(userInfo.Copy());
+                }
+                foreach (DataObjectV30B.Device.UserAuth.CUserInfo readUser in readUsers)
+                {
+                    UserInfoCollection.Add(readUser);
                 }
                 return UsersNodeList.Count;
             }

@@ -600,7 +600,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         }
                         if (abbr.FaxConfiguration != null && abbr.FaxConfiguration.FaxCommonMode != null)
                         {
-                            target.FaxConfiguration.FaxCommonMode = abbr.FaxConfiguration.FaxCommonMode;
+                            target.FaxConfiguration.FaxCommonMode = abbr.FaxConfiguration.FaxCommonMode.Copy();
                         }
                         break;
 

@@ -391,7 +391,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                     // The | operator does not short-circuit, so Equals("-1") is evaluated even
                     // when IsNullOrEmpty is also evaluated. A select of "-1", "" or null all end
                     // up as null, so the element is left out.
-                    if (oAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.Detail.AlternativeServerSelect.Equals("-1")
+                    if ("-1".Equals(oAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.Detail.AlternativeServerSelect)
                         | string.IsNullOrEmpty(oAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.Detail.AlternativeServerSelect))
                     {
                         oAuthSetting.AuthMode.ServerSetting.AlternativeServerSetting.Detail.AlternativeServerSelect = null;
@@ -758,7 +758,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                 entryAlternativeServer = null;
                 foreach (CAuthenticationServerInfo info in (serverSetting.AuthenticationServerInfoList))
                 {
-                    if (info.IsEntryInfo && (info.Index.Equals(entrydefaultserver) == false))
+                    if (info.IsEntryInfo && (info.Index.Equals(serverSetting.DefaultServer) == false))
                     {
                         entryAlternativeServer = info.Index;
                         break;

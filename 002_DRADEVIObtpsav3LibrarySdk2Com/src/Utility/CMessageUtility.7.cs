@@ -5,6 +5,7 @@ using System.Xml;
 using System.Xml.Serialization;
 using System.Text;
 using System.Text.RegularExpressions;
+using System.Globalization;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting;
@@ -466,6 +467,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         ExternalCertificateInfo.ValidEnd.Second = "0";
                     }
                     ConvertGMTDateTime(ref ExternalCertificateInfo.ValidEnd, DateTimeSetting);
+                    return true;
                 }
             }
             catch (Exception)
@@ -538,8 +540,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                     strGap = string.Format("-{0}.{1}",
                                                 DateTimeSetting.ComDateTime.TimeZone2.Hour,
                                                 strMinute);
-                    dt = dt.AddHours(Convert.ToDouble(strGap));
-                    dt = dt.AddHours(Convert.ToDouble(strGmt.Replace(":", ".")));
+                    dt = dt.AddHours(Convert.ToDouble(strGap, CultureInfo.InvariantCulture));
+                    dt = dt.AddHours(Convert.ToDouble(strGmt.Replace(":", "."), CultureInfo.InvariantCulture));
                 }
                 else if (DateTimeSetting.ComDateTime.TimeZone2.GmtDirection.ToUpper() == "WEST")
                 {
@@ -549,8 +551,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                     strGap = string.Format("{0}.{1}",
                                                 DateTimeSetting.ComDateTime.TimeZone2.Hour,
                                                 strMinute);
-                    dt = dt.AddHours(Convert.ToDouble(strGap));
-                    dt = dt.AddHours(Convert.ToDouble(strGmt.Replace(":", ".")));
+                    dt = dt.AddHours(Convert.ToDouble(strGap, CultureInfo.InvariantCulture));
+                    dt = dt.AddHours(Convert.ToDouble(strGmt.Replace(":", "."), CultureInfo.InvariantCulture));
                 }
                 else
                 {

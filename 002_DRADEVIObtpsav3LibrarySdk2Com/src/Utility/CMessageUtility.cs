@@ -132,13 +132,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
 			try
 			{
-				// The Fault must be in the SOAP envelope namespace; an unqualified Fault element
-				// is not seen here.
+				// The SOAP-qualified Fault is tried first, then a Fault element in no namespace.
 				l_xNode = (XmlNode)l_xDoc.SelectSingleNode("//env:Fault", l_Ns);
 
 				if (l_xNode == null)
 				{
-					l_xNode = (XmlNode)l_xDoc.SelectSingleNode("//env:Fault", l_Ns);
+					l_xNode = (XmlNode)l_xDoc.SelectSingleNode("//Fault");
 				}
 
 				if (l_xNode == null)
@@ -446,8 +445,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 				}
 
 				int index1 = 0;
-                // Every SetErrorCode anywhere in the reply is collected, whatever its parent.
-                ErrorNodeList = xDoc.SelectNodes("//SetErrorCode");
+                // Every SetErrorInfo entry anywhere in the reply is collected, whatever its parent.
+                ErrorNodeList = xDoc.SelectNodes("//SetErrorInfo");
                 foreach (XmlNode node in ErrorNodeList)
                 {
                     ErrorInfo = new CSetErrorInfo();
@@ -470,7 +469,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         }
                     }
                 }
-                // A Fault with no SetErrorCode nodes gives 0 == 0 and returns true.
+                // A Fault with no SetErrorInfo entries gives 0 == 0 and returns true.
                 if (ErrorNodeList.Count == errorItemCount)
                 {
                     return true;
@@ -550,8 +549,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
         /// <summary>
         /// Replaces ErrorInfo with a CSetErrorInfo deserialized from the whole fragment. Nothing
-        /// here catches errors: malformed XML, or a root the serializer does not map to
-        /// CSetErrorInfo, throws to the caller.
+        /// here catches errors: malformed XML, or a root other than a SetErrorInfo element,
+        /// throws to the caller.
         /// </summary>
         public static bool SetErrorInfo(string xmlMessage, string MessageNamespace, ref CSetErrorInfo ErrorInfo)
         {
@@ -564,7 +563,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             object obj;
             XmlNodeReader xnr = new XmlNodeReader(dom.DocumentElement);
             XmlSerializer xs;
-            xs = new XmlSerializer(typeof(CSetErrorInfo));
+            xs = new XmlSerializer(typeof(CSetErrorInfo), new XmlRootAttribute("SetErrorInfo"));
             obj = xs.Deserialize(xnr);
 
             if (obj != null)
@@ -686,7 +685,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         }
                         else
                         {
-                            return false;
+                            continue;
                         }
 					}
 				}

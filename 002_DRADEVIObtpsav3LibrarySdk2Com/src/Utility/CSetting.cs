@@ -22,7 +22,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             string strPort = System.Convert.ToString(oReg.GetValue("DevReqBulkCopyPort"));
             // Convert.ToString(null) gives an empty string, so a missing value falls back to the
             // default. The default is then written back to the registry.
-            if ("".Equals(strPort) || (!IsNumeric(strPort)))
+            int nPort;
+            if ("".Equals(strPort) || (!int.TryParse(strPort, out nPort)))
             {
                 strPort = DEF_CALLBACK_PORT.ToString();
                 oReg.SetValue("DevReqBulkCopyPort", strPort);
@@ -40,7 +41,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             string strPortSSL = System.Convert.ToString(oReg.GetValue("DevReqBulkCopyPortSSL"));
             // A stored SSL port equal to the plain default 51987 is replaced by 51988, so the two
             // defaults never collide. The plain port actually configured is not checked.
-            if ("".Equals(strPortSSL) || (!IsNumeric(strPortSSL)) || DEF_CALLBACK_PORT.ToString().Equals(strPortSSL))
+            int nPortSSL;
+            if ("".Equals(strPortSSL) || (!int.TryParse(strPortSSL, out nPortSSL)) || DEF_CALLBACK_PORT.ToString().Equals(strPortSSL))
             {
                 strPortSSL = DEF_CALLBACK_PORT_SSL.ToString();
                 oReg.SetValue("DevReqBulkCopyPortSSL", strPortSSL);

@@ -67,7 +67,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
             StringBuilder buf = new StringBuilder();
             // Each field is quoted but inner quotes are not escaped, so a quote in the text breaks
             // the CSV column.
-            buf.Append("\"" + DateTime.Now.ToString());
+            buf.Append("\"" + DateTime.Now.ToString() + "\"");
             buf.Append(",\"" + logLevel + "\"");
             buf.Append(",\"" + sClassName + "\"");
             buf.Append(",\"" + sMethodName + "\"");

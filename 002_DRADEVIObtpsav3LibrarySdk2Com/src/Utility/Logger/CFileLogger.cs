@@ -106,14 +106,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         {
             try
             {
-                RegistryKey keyServices =
-                    Registry.LocalMachine.OpenSubKey(PATH_REG_KEY, false);
-                if (keyServices == null)
+                using (RegistryKey keyServices =
+                    Registry.LocalMachine.OpenSubKey(PATH_REG_KEY, false))
                 {
-                    return "";
-                }
+                    if (keyServices == null)
+                    {
+                        return "";
+                    }
 
-                return System.Convert.ToString(keyServices.GetValue(KEY_NAME));
+                    return System.Convert.ToString(keyServices.GetValue(KEY_NAME));
+                }
             }
             catch (Exception)
             {
@@ -122,7 +124,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         }
 
         /// <summary>
-        /// Takes the largest leading 5-digit number among file names, e.g. "00012..." gives 12.
+        /// Takes the largest leading number (up to 5 digits) among file names, e.g. "00012..." gives 12.
         /// </summary>
         private static Int32 getStartSeqNumber(string _path)
         {
@@ -138,10 +140,18 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
                 Int32 arrCount = arrTmpFolder.Length - 1;
                 for (Int32 i = 0; i <= arrCount; i++)
                 {
-                    // A file whose name does not start with five digits throws, and the whole scan
-                    // then returns 0.
-                    ext = System.Convert.ToInt32(new FileInfo(arrTmpFolder[i])
-                        .Name.Substring(0, 5));
+                    // A file whose name does not start with digits is skipped; up to five leading
+                    // digits are read.
+                    string name = new FileInfo(arrTmpFolder[i]).Name;
+                    Int32 len = 0;
+                    while (len < name.Length && len < 5 && char.IsDigit(name[len]))
+                    {
+                        len++;
+                    }
+                    if (len == 0 || !Int32.TryParse(name.Substring(0, len), out ext))
+                    {
+                        continue;
+                    }
                     if (ext > startNum)
                     {
                         startNum = ext;
@@ -329,6 +339,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         /// <param name="sResponse"></param>
         public void XmlLog(string sServiceName, string sRequest, string sResponse)
         {
+            if (!myIsLogWrite)
+            {
+                return;
+            }
             try
             {
                 //出力先ファイル
@@ -347,8 +361,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
                 // folder.
                 String path = SequenceNumber.ToString().PadLeft(4, '0') + "AppReq" + sServiceName + ".xml";
                 sw = new StreamWriter(xmlLogDir + Path.DirectorySeparatorChar + path);
-                sw.WriteLine(sRequest);
-                sw.Close();
+                try
+                {
+                    sw.WriteLine(sRequest);
+                }
+                finally
+                {
+                    sw.Close();
+                }
 
                 if (sResponse == null)
                 {
@@ -357,8 +377,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
                 path = SequenceNumber.ToString().PadLeft(4, '0') + "AppRes" + sServiceName + ".xml";
 
                 sw = new StreamWriter(xmlLogDir + Path.DirectorySeparatorChar + path);
-                sw.WriteLine(sResponse);
-                sw.Close();
+                try
+                {
+                    sw.WriteLine(sResponse);
+                }
+                finally
+                {
+                    sw.Close();
+                }
             }
             catch (Exception)
             {
@@ -446,9 +472,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
             }
             finally
             {
-                // Runs even when the file could not be opened, and would then throw past the
-                // catch.
-                @out.Flush();
+                // Runs even when the file could not be opened; nothing is flushed then.
+                if (@out != null)
+                {
+                    @out.Flush();
+                }
             }
         }
 

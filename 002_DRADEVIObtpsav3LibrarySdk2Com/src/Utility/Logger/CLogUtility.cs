@@ -76,7 +76,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
                     // 3桁まで0埋め
                     tmpaddress[i] = tmpaddress[i].PadLeft(3, '0');
                 }
-                return string.Join("_", tmpaddress);
+                return string.Join("_", tmpaddress).Replace(":", "_");
             }
             else if (hostAddress.IndexOf(':') > -1)
             {

@@ -46,8 +46,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
             string _Result;
             if (!(myDefault))
             {
-                // GetResourceTran ignores the culture it is given and always uses the resource
-                // manager's current culture.
+                // GetResourceTran looks up the message in the culture it is given.
                 _Result = GetResourceTran(myCultureInfo, strResourceCode);
                 if (string.IsNullOrEmpty(_Result))
                 {
@@ -73,7 +72,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Logger
         {
             try
             {
-                return DRADEVIO.bt.psa.v3.Library.Sdk2Com.My.Resources.Resources.ResourceManager.GetString(getNormalizedNamespace(strResourceCode));
+                return DRADEVIO.bt.psa.v3.Library.Sdk2Com.My.Resources.Resources.ResourceManager.GetString(getNormalizedNamespace(strResourceCode), objCultureInfo);
             }
             catch (Exception)
             {

@@ -57,12 +57,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.NetworkUtil
             // SortedList orders adapters by Index, so "first" below means the lowest adapter
             // Index, not the first one WMI returned.
             SortedList listNic = new SortedList();
+            ManagementObjectSearcher searcher = null;
+            ManagementObjectCollection objectCollection = null;
             try
             {
                 //ManagementObjectSearcher でローカルのネットワークの情報を検索
-                ManagementObjectSearcher searcher =
+                searcher =
                     new ManagementObjectSearcher("SELECT * FROM Win32_NetworkAdapterConfiguration WHERE MACAddress is not null");
-                ManagementObjectCollection objectCollection = searcher.Get();
+                objectCollection = searcher.Get();
 
                 //検索結果を格納するオブジェクト
                 CNicInfo nic = null;
@@ -87,6 +89,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.NetworkUtil
                     // carry over to the next.
                     strDefaultGateway = "";
                     strDefaultSubnet = "";
+                    localIP = "";
                     index = (Int32)Convert.ToInt32(o["Index"]);
                     macAddress = Convert.ToString(o["MacAddress"]);
                     // Adapters without IP enabled are skipped entirely and never reach the list.
@@ -108,8 +111,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.NetworkUtil
                         }
                         //同期でローカルIPを取得
                         localIPAddress = (string[])o["IPAddress"];
-                        // localIP is not reset per adapter, so an adapter with no address keeps
-                        // the previous adapter's IP.
+                        // localIP is reset per adapter, so an adapter with no address gets an
+                        // empty IP.
                         if (localIPAddress != null && localIPAddress.Length >= 1)
                         {
                             localIP = localIPAddress[0];
@@ -144,6 +147,17 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.NetworkUtil
                //Method:GetDefaultGateway
                //condition:Many error types for search
                //process:Return "".
+            }
+            finally
+            {
+                if (objectCollection != null)
+                {
+                    objectCollection.Dispose();
+                }
+                if (searcher != null)
+                {
+                    searcher.Dispose();
+                }
             }
             // Reached only after an exception; the fields are left untouched.
             return "";

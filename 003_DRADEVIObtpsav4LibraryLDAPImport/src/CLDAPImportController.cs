@@ -95,6 +95,11 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
 
                 this.myResult = myLDAPImportData.Result.Copy();
 
+                foreach (Form objDoneForm in this.myLDAPImportData.Forms)
+                {
+                    objDoneForm.Dispose();
+                }
+
                 // Only a finished import passes device data back. Any other status clears it, so
                 // the caller gets no partial selection.
                 if (myLDAPImportData.Result.Status == EStatus.OK)
@@ -160,6 +165,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                 //戻るボタン
                 case DialogResult.No:
                     //不要になったFormを解放し削除
+                    ((Form)this.myLDAPImportData.Forms[this.myLDAPImportData.Forms.Count-1]).Dispose();
                     this.myLDAPImportData.Forms[this.myLDAPImportData.Forms.Count-1] = null;
                     // Going back pops two screens: the current one and the one before it.
                     // nextFormControl then rebuilds the previous screen from the form now on top.
@@ -167,8 +173,12 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                     // [Limit], and nextFormControl pushes a fresh Search. When only one or two
                     // forms are on the stack, the pops empty it and the first screen is rebuilt.
                     this.myLDAPImportData.Forms.RemoveAt(this.myLDAPImportData.Forms.Count - 1);
-                    this.myLDAPImportData.Forms[this.myLDAPImportData.Forms.Count - 1] = null;
-                    this.myLDAPImportData.Forms.RemoveAt(this.myLDAPImportData.Forms.Count - 1); 
+                    if (this.myLDAPImportData.Forms.Count > 0)
+                    {
+                        ((Form)this.myLDAPImportData.Forms[this.myLDAPImportData.Forms.Count - 1]).Dispose();
+                        this.myLDAPImportData.Forms[this.myLDAPImportData.Forms.Count - 1] = null;
+                        this.myLDAPImportData.Forms.RemoveAt(this.myLDAPImportData.Forms.Count - 1);
+                    }
 
                     // When the stack is now empty, this recreates the first screen of the flow.
                     nextFormControl();

@@ -99,6 +99,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                 // Shown modally over the parent. Exceptions are swallowed, so a failure here is
                 // silent to the caller.
                 frmServerList.ShowDialog(this.myParentForm);
+                frmServerList.Dispose();
 
 
             }

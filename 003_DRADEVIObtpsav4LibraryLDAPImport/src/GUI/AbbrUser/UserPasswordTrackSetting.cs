@@ -37,8 +37,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
         }
     }
     /// <summary>
-    /// Reverses the ascending order by inverting the comparison result; equal texts yield 1 rather
-    /// than 0, so ties are never reported as equal.
+    /// Reverses the ascending order by inverting the comparison result; equal texts yield 0.
     /// </summary>
     class ListViewItemComparerDescending : System.Collections.IComparer
     {
@@ -53,16 +52,20 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
         }
         int System.Collections.IComparer.Compare(object x, object y)
         {
-            // Only a result of exactly 1 counts as greater; with string.Compare that is the case
-            // for any x after y, so x sorts first.
-            if (string.Compare(((ListViewItem)(x)).SubItems[col].Text,
-                ((ListViewItem)(y)).SubItems[col].Text) == 1)
+            // Any positive result means x comes after y, so x sorts first.
+            int result = string.Compare(((ListViewItem)(x)).SubItems[col].Text,
+                ((ListViewItem)(y)).SubItems[col].Text);
+            if (result > 0)
             {
                 return -1;
             }
-            else
+            else if (result < 0)
             {
                 return 1;
+            }
+            else
+            {
+                return 0;
             }
         }
     }

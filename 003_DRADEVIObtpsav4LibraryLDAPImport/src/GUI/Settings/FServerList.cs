@@ -178,6 +178,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings
 				this.lstDirectory.EnsureVisible(this.lstDirectory.Items.Count - 1);
 				setEditEnabled();
 			}
+			f.Dispose();
 
 			this.lstDirectory.Focus();
 		}
@@ -211,6 +212,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings
 				this.lstDirectory.Items[index].SubItems[1].Text = myProviderDataController.ProviderDataCollection[index].ServerAddress;
 				setEditEnabled();
 			}
+			f.Dispose();
 
 			this.lstDirectory.Focus();
 		}

@@ -312,6 +312,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
 		private CLDAPImportData myLDAPImportData;
 		private CProviderDataController myProviderDataController;
 		private bool myActivate;
+		private bool myCloseConfirmed;
         #endregion
 
         #region Constructor
@@ -374,9 +375,16 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
 				//クラスからコントロールに
 				if (cmbDirectories.Items.Count > 0)
 				{
-					// SelectedIndex throws if the saved index is not below the item count, for
-					// example after servers were removed in the settings dialog.
-					cmbDirectories.SelectedIndex = myLDAPImportData.SettingData.SearchTrack.Directories;
+					// A saved index that is not below the item count, for example after servers
+					// were removed in the settings dialog, falls back to the first server.
+					if (myLDAPImportData.SettingData.SearchTrack.Directories < cmbDirectories.Items.Count)
+					{
+						cmbDirectories.SelectedIndex = myLDAPImportData.SettingData.SearchTrack.Directories;
+					}
+					else
+					{
+						cmbDirectories.SelectedIndex = 0;
+					}
 				}
 				
 				//追跡の対象
@@ -854,8 +862,9 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
 		private void FSearchTrack_Closing(object sender, System.ComponentModel.CancelEventArgs e)
 		{
 			// Yes (search done) and No (back) close without asking. Any other result, including
-			// Cancel from the Cancel button, asks for confirmation first.
-			if (!((this.DialogResult == DialogResult.Yes) | (this.DialogResult == DialogResult.No)))
+			// Cancel from the Cancel button, asks for confirmation first unless Alt+F4 was
+			// already confirmed.
+			if (!myCloseConfirmed && !((this.DialogResult == DialogResult.Yes) | (this.DialogResult == DialogResult.No)))
 			{
 				if (MessageUtl.Question(this, myGetResource(1)) == DialogResult.Yes)
 				{
@@ -879,12 +888,13 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Track
 		/// <param name="e">イベント引数</param>
 		private void FSearchTrack_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
 		{
-			// Alt+F4 is confirmed here and again in Closing. Answering Yes sets Cancel, which
-			// Closing does not exempt from its prompt, so the question can be asked twice.
+			// Alt+F4 is confirmed here. Answering Yes sets Cancel and marks the close as
+			// confirmed, so Closing does not ask again.
 			if (e.Alt && e.KeyCode == System.Windows.Forms.Keys.F4)
 			{
 				if (MessageUtl.Question(this, myGetResource(1)) == DialogResult.Yes)
 				{
+					myCloseConfirmed = true;
 					this.DialogResult = DialogResult.Cancel;
 				}
 				else

@@ -125,7 +125,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility
             }
 
             // 数値チェック
-            if (!Regex.IsMatch(strCheckValue, @"^\d+$"))
+            if (!Regex.IsMatch(strCheckValue, @"^[0-9]+$"))
             {
                 enmErrorCode = EChkErrorCode.NUMERIC;
                 return false;

@@ -27,7 +27,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility
                         strText += "*:";
                     }
                 }
-                else
+                else if (strText.LastIndexOf(':') != (strText.Length - 1))
                 {
                     // "Name" becomes "Name:".
                     strText += ":";

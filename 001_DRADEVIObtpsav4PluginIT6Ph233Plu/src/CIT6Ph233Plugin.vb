@@ -426,6 +426,9 @@ Public Class CIT6Ph233Plugin
   ''' </summary>
   Public Function IsMyDeviceColorType(ByVal strSysobjectID As String) As Boolean
     Dim targetSysObjectIdList As Hashtable = Me.GetTargetDeviceColorEnable()
+    If targetSysObjectIdList Is Nothing Then
+      Return False
+    End If
 
     If targetSysObjectIdList.ContainsKey(strSysobjectID) = False Then
       Dim bFindKey As Boolean = False

@@ -332,10 +332,11 @@ Namespace GUI
             '2009.06.22 ADD E N D pre-check用
 
             '年月日時分セット
-            myRunSettingDispYear = DateTime.Today.Year
+            Dim runSettingToday As DateTime = DateTime.Today
+            myRunSettingDispYear = runSettingToday.Year
             ' Year and month come from DateTime.Today, the local date at construction with the
-            ' time of day dropped. Each is read from its own call to DateTime.Today.
-            myRunSettingDispMonth = DateTime.Today.Month
+            ' time of day dropped. Both are read from a single call to DateTime.Today.
+            myRunSettingDispMonth = runSettingToday.Month
 
             'E-mail受信対応 START
             '2012/12/13 認証サーバタイプ追加 ------------------------------------ START

@@ -299,6 +299,8 @@ Namespace GUI
       ' Nothing, ends the loop silently. Images added before the failure stay in the list, and
       ' later indices get no icon.
       Try
+        ' イメージリストのハンドルを作成し、追加したイメージをリスト側に複製させる
+        Dim hImageList As IntPtr = IconImageLst.Handle
         ' Icons are looked up only for node type values 1 through AdminLearningTimer, so index 0
         ' and every value above AdminLearningTimer never get an icon from this loop. Each image is
         ' stored under its index as a string key, so the key for a node's icon is its numeric enum
@@ -319,10 +321,16 @@ Namespace GUI
             ' イメージリストにイメージの追加
             '取得したイメージをイメージリストに設定
             IconImageLst.Images.Add(intIndex.ToString, pct.Image)
+            pct.Image.Dispose()
+            pct.Image = Nothing
           End If
         Next
       Catch
       Finally
+        If pct.Image IsNot Nothing Then
+          pct.Image.Dispose()
+        End If
+        pct.Dispose()
         pct = Nothing
       End Try
     End Sub

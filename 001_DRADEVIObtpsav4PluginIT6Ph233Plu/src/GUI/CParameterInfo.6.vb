@@ -143,10 +143,10 @@ Namespace GUI
             ' 書込ボタンの状態設定
             '**************************************************
             ' [2020/09/18 AdminSettingツリーの表示変更 ST] 
-            If IsAuthSettingError() OrElse IsAddressSettingError() OrElse myAdminSettingOnError Then
+            If IsAuthSettingError() OrElse IsAddressSettingError() OrElse myAdminSettingOnError OrElse IsAuthSettingVLANError() OrElse IsAddressSettingVLANError() Then
                 '  1つでも設定エラーがある場合は書込ボタンを使用不能
                 SetEnabledWriteButton(False)
-            ElseIf IsAuthSettingEdited() OrElse IsAddressSettingEdited() OrElse myAdminSettingEdited Then
+            ElseIf IsAuthSettingEdited() OrElse IsAddressSettingEdited() OrElse myAdminSettingEdited OrElse IsAuthSettingVLANEdited() OrElse IsAddressSettingVLANEdited() Then
                 '  1つでも設定値の変更がある場合は書込ボタンを使用可能
                 SetEnabledWriteButton(True)
             Else

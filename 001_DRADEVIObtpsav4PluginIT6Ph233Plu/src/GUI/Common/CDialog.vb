@@ -2,6 +2,7 @@ Option Explicit On
 Option Strict On
 
 Imports System.Runtime.InteropServices
+Imports System.Text
 
 Namespace GUI.Common
 
@@ -92,6 +93,7 @@ Namespace GUI.Common
             ' trimmed.
             Dim udtBrowseInfo As BROWSE_INFO
             Dim lngitemIDList As Integer
+            Dim lngRootIDList As Integer
             Dim strBuffer As String
             Dim strDisplayName As String
             Dim strPath As String
@@ -109,7 +111,8 @@ Namespace GUI.Common
                 udtBrowseInfo.hwndOwner = lnghWnd                          '呼び出し元コントロールのｳｨﾝﾄﾞｳﾊﾝﾄﾞﾙ
 
                 '「フォルダの参照」ができます。
-                udtBrowseInfo.pidlRoot = CSIDL_NETWORK                        'これはネットワークです。
+                SHGetSpecialFolderLocation(lnghWnd, CSIDL_NETWORK, lngRootIDList)
+                udtBrowseInfo.pidlRoot = lngRootIDList                        'これはネットワークです。
 
                 'ディスプレイ名を初期化
                 udtBrowseInfo.pszDisplayName = New String(" "c, 255)
@@ -131,6 +134,7 @@ Namespace GUI.Common
 
                 'ネットワーク選択
                 lngitemIDList = SHBrowseForFolder(udtBrowseInfo)
+                CoTaskMemFree(lngRootIDList)
 
                 '未選択
                 If lngitemIDList = 0 Then
@@ -138,10 +142,11 @@ Namespace GUI.Common
                     Return blnRet
                 End If
 
-                ' A fresh space-filled buffer is passed for the path. The call's return value is
-                ' not checked; an empty path is detected by the first-character test below.
-                strDisplayName = New String(" "c, 255)
-                SHGetPathFromIDList(lngitemIDList, strDisplayName)
+                ' A fresh buffer is passed for the path. The call's return value is
+                ' not checked; an empty path is detected by the test below.
+                Dim sbPath As New StringBuilder(260)
+                SHGetPathFromIDList(lngitemIDList, sbPath)
+                strDisplayName = sbPath.ToString()
                 'CoTaskMemFreeを使って CoTaskMemAllocによって割り当てられたメモリを解放する
                 CoTaskMemFree(lngitemIDList)
 
@@ -151,7 +156,7 @@ Namespace GUI.Common
                 Else
                     strBuffer = udtBrowseInfo.pszDisplayName
                 End If
-                If strDisplayName(0) = Chr(0) Then
+                If strDisplayName = "" OrElse strDisplayName(0) = Chr(0) Then
                     strPath = ""
                 Else
                     strPath = strDisplayName
@@ -185,6 +190,12 @@ Namespace GUI.Common
         ''' <returns></returns>
         ''' <remarks></remarks>
         <DllImport("shell32.dll", EntryPoint:="SHGetPathFromIDListA")> Private Shared Function SHGetPathFromIDList(ByVal pIDL As Integer, ByVal pszPath As String) As Integer
+        End Function
+
+        <DllImport("shell32.dll", EntryPoint:="SHGetPathFromIDListA", CharSet:=CharSet.Ansi)> Private Shared Function SHGetPathFromIDList(ByVal pIDL As Integer, ByVal pszPath As StringBuilder) As Integer
+        End Function
+
+        <DllImport("shell32.dll", EntryPoint:="SHGetSpecialFolderLocation")> Private Shared Function SHGetSpecialFolderLocation(ByVal hwndOwner As Integer, ByVal nFolder As Integer, ByRef ppidl As Integer) As Integer
         End Function
 
         ''' <summary>

@@ -196,9 +196,9 @@ Namespace GUI.Common
         ''' 変数名を変更
         ''' </History>
         Public Sub SetFilterItem(ByVal objEventArgs As System.Windows.Forms.ItemCheckEventArgs)
-            ' This assumes the selected row is the row being ticked, and that row positions match
-            ' mySendModeList. If nothing is selected the index is -1 and the array access throws.
-            Dim index As Integer = myFilterList.SelectedIndex           'クリックされたフィルタ項目のインデックス
+            ' The index comes from the event, so it is the row being ticked. This assumes row
+            ' positions match mySendModeList.
+            Dim index As Integer = objEventArgs.Index                   'クリックされたフィルタ項目のインデックス
             Dim strSendMode As String                                   'クリックされたフィルタ項目の書誌単位
             Dim blnCheckOnOff As Boolean                                'クリックしたフィルタのチェック状態
 

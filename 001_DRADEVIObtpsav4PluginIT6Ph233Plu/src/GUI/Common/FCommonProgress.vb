@@ -78,9 +78,9 @@ Public Class FCommonProgress
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         If ProgressBar1.Value < ProgressBar1.Maximum Then
-            ' The bar advances 10 per 10 ms tick, so the default 1000 needs at least 100 ticks. A
-            ' Maximum that is not a multiple of 10 pushes Value past Maximum, which throws.
-            ProgressBar1.Value += 10
+            ' The bar advances 10 per 10 ms tick, so the default 1000 needs at least 100 ticks. The
+            ' last step is capped at Maximum when Maximum is not a multiple of 10.
+            ProgressBar1.Value = Math.Min(ProgressBar1.Value + 10, ProgressBar1.Maximum)
         Else
             ' With no delegate, the form closes as soon as the bar is full.
             If myThread Is Nothing OrElse myThread.IsAlive() = False Then

@@ -33,7 +33,7 @@ Namespace GUI.Main.AuthRestore
         End Sub
 
         Public Function Execute() As Boolean
-            Dim wizard As New AuthRestoreWizard(m_HelpFolderPath)
+            Using wizard As New AuthRestoreWizard(m_HelpFolderPath)
             wizard.IsVendorKM = m_IsVendorKM
             wizard.AuthRestoreSetting = m_AuthRestoreSetting
             wizard.StartPosition = FormStartPosition.CenterParent
@@ -45,6 +45,7 @@ Namespace GUI.Main.AuthRestore
             Else
                 Return True
             End If
+            End Using
         End Function
 
         ''' <summary>

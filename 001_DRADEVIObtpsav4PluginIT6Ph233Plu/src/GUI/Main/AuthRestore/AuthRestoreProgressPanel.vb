@@ -23,6 +23,7 @@ Public Class AuthRestoreProgressPanel
 
     Private myThread As Thread
     Private myTaskEnd As Boolean
+    Private m_CompletionRaised As Integer
     Private m_ProgressTimer As System.Threading.Timer
     Private m_StartTimer As System.Threading.Timer
     Private m_NextProgressValue As Integer
@@ -61,6 +62,7 @@ Public Class AuthRestoreProgressPanel
     Private Sub AuthRestoreProgressPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'タスク終了
         myTaskEnd = False
+        m_CompletionRaised = 0
 
         Dim currentCulture As CultureInfo = New CultureInfo(CultureInfo.CurrentUICulture.Name)
         Try
@@ -210,6 +212,7 @@ Public Class AuthRestoreProgressPanel
         If myThread Is Nothing OrElse Not myThread.IsAlive Then
             'スレッド処理が完了した直後
             If myTaskEnd Then
+                If Interlocked.Exchange(m_CompletionRaised, 1) = 1 Then Exit Sub
 
                 Try
                     If m_ProgressTimer IsNot Nothing Then
@@ -249,6 +252,7 @@ Public Class AuthRestoreProgressPanel
 
         '処理中
         If myTaskEnd Then
+            If Interlocked.Exchange(m_CompletionRaised, 1) = 1 Then Exit Sub
             'スレッド処理が完了した場合
             Try
                 ' The task ended while the thread is still alive: stop the timer and abort the

@@ -32,7 +32,7 @@ Namespace GUI.Main.ChangeAuthMode
         End Sub
 
         Public Function Execute() As Boolean
-            Dim mainFrom As FWizardMain = New FWizardMain(m_HelpFolderPath)
+            Using mainFrom As FWizardMain = New FWizardMain(m_HelpFolderPath)
             mainFrom.WizardSetting = m_WizardSetting
             mainFrom.StartPosition = FormStartPosition.CenterParent
             ' Only Cancel yields False. Closing the dialog from the title bar also returns Cancel,
@@ -42,6 +42,7 @@ Namespace GUI.Main.ChangeAuthMode
             Else
                 Return True
             End If
+            End Using
         End Function
 
         ''' <summary>

@@ -112,11 +112,11 @@ Public Class ChangeAuthModeSelectModePanel
                  CAuthSetting.EAuthModeSimple_ZusBK.LocalAuthAndTrack_ZusBK, _
                  CAuthSetting.EAuthModeSimple_ZusBK.NormalAuthentication_ZusBK, _
                  CAuthSetting.EAuthModeSimple_ZusBK.NormalAdminAuthentication_ZusBK
-                ' Local targets are hidden when AuthType is "Device" or "DeviceAndServer". Note
-                ' that this check reads the VLAN data while the rest of UpdateList reads
+                ' Local targets are hidden when AuthType is "Device" or "DeviceAndServer". Like
+                ' the rest of UpdateList, this check reads
                 ' DeviceDataB02.
-                If Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") _
-                    AndAlso Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
+                If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") _
+                    AndAlso Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
                     If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK.Equals(CAuthSetting.EAuthModeSimple_ZusBK.LocalAuth_ZusBK) Then
                         strDisplay = CWizardResource.GetAuthModeDisplayExpression_ZusBK(CAuthSetting.EAuthModeSimple_ZusBK.LocalAuth_ZusBK)
                         ' Items.Add returns the new ListViewItem, so Tag is set on the row just

@@ -147,7 +147,7 @@ Public Class ChangeAuthModeWriteStartPanel
         ' Fallback counts depend on the mode being left. AUTO gives 500/300, or 50/30 when
         ' IsUserControlCnt is false. Every other mode gives 1000/300, or 100/30. They are used
         ' only when MaxEntry or ExtServerAllocation is non-numeric or below 1.
-        Select Case Me.m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK
+        Select Case Me.m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK
             Case DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.AUTO
                 If Me.m_WizardSetting.Device.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.AppOption.IsUserControlCnt Then
                     DefaultGeneralUserCnt = 500

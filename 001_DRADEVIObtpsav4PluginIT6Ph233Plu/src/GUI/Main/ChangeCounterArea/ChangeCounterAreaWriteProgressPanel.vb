@@ -23,6 +23,9 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
 
     Private myTaskEnd As Boolean
 
+    ' 0 until one timer callback has taken a finishing branch, then 1.
+    Private m_FinishState As Integer
+
     Private m_ProgressTimer As System.Threading.Timer
     Private m_StartTimer As System.Threading.Timer
 
@@ -128,6 +131,7 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
 
 
         myTaskEnd = False
+        m_FinishState = 0
         If m_WizardSetting.ManagementInfo.IsLocalFileManagement Then
             ComExecutable = New SdkLibV751.ComSequence.CChangeCounterWriteLocal(m_WizardSetting.Device, m_WizardSetting.LogFolderPath, m_WizardSetting.DataFolderPath, m_WizardSetting.CryptoKey)
         Else
@@ -158,6 +162,7 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
         ' Finished state: stop the timer, run the bar toward the end, then raise OnNextEvent on
         ' the UI thread.
         If (Me.myThread Is Nothing) OrElse (Not Me.myThread.IsAlive AndAlso myTaskEnd) Then
+            If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
 
             Try
                 If m_ProgressTimer IsNot Nothing Then
@@ -191,6 +196,7 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
             Me.Invoke(OnNextDelegate)
 
         ElseIf myTaskEnd Then
+            If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
             Try
                 If m_ProgressTimer IsNot Nothing Then
                     m_ProgressTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)

@@ -47,10 +47,12 @@ Namespace GUI.Main.FileIO
             frm = New FInputCryptoKey(_HelpFolderPath, FInputCryptoKey.OpenMode.DoBackUp)
             frm.EnableConfirm = True
             If frm.ShowDialog(m_ParentForm) <> DialogResult.OK Then
+                frm.Dispose()
                 Me.UserCancel = True
                 Return False
             End If
             CryptoKey = frm.Key
+            frm.Dispose()
 
             ' Nothing is written before this point, so cancelling any earlier dialog leaves an
             ' existing file untouched.

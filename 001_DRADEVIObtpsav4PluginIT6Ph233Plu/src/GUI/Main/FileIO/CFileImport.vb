@@ -50,9 +50,9 @@ Namespace GUI.Main.FileIO
         Public bAuthType As Boolean
 
         ''' <summary>
-        ''' Starts True and becomes False when either side's DeviceAuthMethod is "None". No code in
-        ''' this class sets it back to True, and ExecuteImportAuthSetting does not reset it with the
-        ''' other flags.
+        ''' Starts True and becomes False when either side's DeviceAuthMethod is "None".
+        ''' ExecuteImportAuthSetting sets it back to True with the other flags at the start of each
+        ''' call.
         ''' </summary>
         Public CanUseAuthDevice As Boolean = True
 
@@ -129,6 +129,8 @@ Namespace GUI.Main.FileIO
 
                 UserCancel = True
 
+                FInputKey.Dispose()
+
                 Return False
 
             End If
@@ -136,6 +138,8 @@ Namespace GUI.Main.FileIO
             '取得した暗号化キーを処理
 
             importkey = FInputKey.Key
+
+            FInputKey.Dispose()
 
             Dim ImportedDev As CDevice = CLocalFileConctol.ImportLocalFile(importFileName, importkey)
 
@@ -321,13 +325,14 @@ Namespace GUI.Main.FileIO
                                                  ByVal _VLANAuthSelected As Boolean
                                                  ) As Boolean
 
-            ' These flags are cleared on every call so results from an earlier import are not
+            ' These flags are reset on every call so results from an earlier import are not
             ' reported again.
             UserCancel = False
             OnSecurity = False
             bAuthType = False
             bDeviceConflict = False
             bOptionConflict = False
+            CanUseAuthDevice = True
 
 
             Dim importFileName As String
@@ -360,11 +365,13 @@ Namespace GUI.Main.FileIO
             If Not FInputKey.ShowDialog(Me.m_ParentForm) = Windows.Forms.DialogResult.OK Then
                 UserCancel = True
 
+                FInputKey.Dispose()
                 Return False
             End If
 
             '取得した暗号化キーを処理
             importkey = FInputKey.Key
+            FInputKey.Dispose()
 
             Dim ImportedDev As CDevice = CLocalFileConctol.ImportLocalFile(importFileName, importkey)
 

@@ -160,6 +160,7 @@ Namespace GUI.Main.SuperRestore
                 Dim ctrlPanel As IWizardPanel = pnlClient_No.Controls.Item(0)
                 RemoveHandler ctrlPanel.OnNextEvent, AddressOf panel_onNext
                 pnlClient_No.Controls.RemoveAt(0)
+                DirectCast(ctrlPanel, Control).Dispose()
             End If
             pnlClient_No.Controls.Add(panel)
 

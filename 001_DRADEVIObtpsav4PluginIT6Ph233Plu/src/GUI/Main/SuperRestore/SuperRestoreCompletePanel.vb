@@ -52,7 +52,7 @@ Public Class SuperRestoreCompletePanel
         lblMfpAddress.Text = m_SuperRestoreSetting.ManagementInfo.HostAddress
         ' For any other function type, lblFunctionName keeps its previous text, which the designer
         ' leaves empty.
-        If m_SuperRestoreSetting.CommonBackupContainer.FileHeader.FunctionType = CBackupConst.EFunctionType.Method Then
+        If m_SuperRestoreSetting.CommonBackupContainer.FileHeader.FunctionType = CBackupConst.EFunctionType.ChangeCounter Then
             lblFunctionName.Text = CSuperRestoreResource.Function_ChangeCounter
         ElseIf m_SuperRestoreSetting.CommonBackupContainer.FileHeader.FunctionType = CBackupConst.EFunctionType.ChangeMode Then
             lblFunctionName.Text = CSuperRestoreResource.Function_ChangeMode

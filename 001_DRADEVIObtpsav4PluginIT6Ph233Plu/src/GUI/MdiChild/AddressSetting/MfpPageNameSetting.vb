@@ -524,8 +524,8 @@ Public Class MfpPageNameSetting
     ''' </summary>
     Private Function isEnableDeleteButton() As Boolean
         For i As Integer = 0 To lstTitle.SelectedItems.Count - 1
+            intObjectIndex = GetObjectIndex(lstTitle.SelectedItems(i))
             If GetObject.IsEntry Then
-                intObjectIndex = lstTitle.SelectedItems(i).Index
                 Return True
             End If
         Next

@@ -78,7 +78,7 @@ Partial Class MfpPrefixSuffixSetting
         '
         'EditContextMenu
         '
-        Me.EditContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ctmEdit, Me.ctmLine1, Me.ctmDelete, Me.ctmLine1, Me.ctmDefaultSetting, Me.ctmLine1, Me.ctmRemoveDefaultSetting})
+        Me.EditContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ctmEdit, Me.ctmLine1, Me.ctmDelete, Me.ctmDefaultSetting, Me.ctmRemoveDefaultSetting})
         '
         'ctmEdit
         '

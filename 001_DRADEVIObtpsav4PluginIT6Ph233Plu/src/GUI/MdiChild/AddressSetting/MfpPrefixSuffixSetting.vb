@@ -497,10 +497,11 @@ Public Class MfpPrefixSuffixSetting
                 'データクリア
                 PrefixData = ""
                 SuffixData = ""
-                ' The default is cleared whenever any selected row is cleared, even if that row
-                ' was not the default.
-                m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSuffixDefaultNo = ConvertIntToPrefSufSettNo(-1)
-                myDefaultPrefixSuffixDefaultNo = ConvertIntToPrefSufSettNo(-1)
+                ' The default is cleared only when the cleared row is the default.
+                If ConvertPrefSufSettNoToInt() = intIndex Then
+                    m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSuffixDefaultNo = ConvertIntToPrefSufSettNo(-1)
+                    myDefaultPrefixSuffixDefaultNo = ConvertIntToPrefSufSettNo(-1)
+                End If
                 '表示を更新
                 Me.DispListViewItem(lstData.SelectedItems(i))
             Next
@@ -568,10 +569,10 @@ Public Class MfpPrefixSuffixSetting
         Dim PrefixSuffixOriginalEditFlag As Device.Common.CEnumDefine.EEditFlag
         For i As Integer = 0 To lstData.Items.Count - 1
             intIndex = i
-            ' The loop stops at the first row that was empty when read and is now eAdd. That row
-            ' and every later row keep their current flags.
+            ' The loop skips any row that was empty when read and is now eAdd. That row keeps its
+            ' current flag.
             If OriginalEditFlagData = Device.Common.CEnumDefine.EEditFlag.eNoEntry AndAlso EditFlagData = Device.Common.CEnumDefine.EEditFlag.eAdd Then
-                Exit For
+                Continue For
             End If
             '基のフラグを一度取り寄せる
             PrefixSuffixOriginalEditFlag = OriginalEditFlagData
@@ -588,7 +589,7 @@ Public Class MfpPrefixSuffixSetting
             ElseIf OriginalDataEqualsCurretnData(i) Then
                 '元のPrefix/SuffixがカレントのPrefixSuffixと一致すればBackGroungエディットフラグを戻す
                 EditFlagData = PrefixSuffixOriginalEditFlag
-            ElseIf i = 4 Then
+            ElseIf i = 4 AndAlso PrefixSuffixOriginalEditFlag = Device.Common.CEnumDefine.EEditFlag.eNoEntry Then
                 EditFlagData = Device.Common.CEnumDefine.EEditFlag.eAdd
             ElseIf Not haveData(i) Then
                 '何も入力されていなければ削除

@@ -617,6 +617,8 @@ Namespace GUI.MdiChild.AddressSetting
                 Finally
                     objSelecRefer.Dispose()
                     objSelecRefer = Nothing
+                    objEdit.Dispose()
+                    objEdit = Nothing
                 End Try
 
                 Me.lstProgramKey.Focus()
@@ -846,7 +848,7 @@ Namespace GUI.MdiChild.AddressSetting
 
             For intListIndex = intFirstListIndex To lstProgramKey.Items.Count - 1
                 intObjectIndex = GetObjectIndex(lstProgramKey.Items(intListIndex))
-                If Not GetObject.IsEntry Then
+                If Not GetObject.IsEntry AndAlso GetObject.EditFlag <> CEnumDefine.EEditFlag.NeedDeletion Then
                     intPasteIndex = intListIndex
                     Exit For
                 End If

@@ -533,10 +533,10 @@ Public Class MfpTextSetting
         ' holds only while DispListView fills rows in list order with sorting off.
         For intIndex = 0 To lstTitle.Items.Count - 1
             intObjectIndex = intIndex
-            ' Stops the whole loop, not just this row. Later rows keep their flags and are not
+            ' Skips only this row, which keeps its flag. Later rows are still recomputed and
             ' redrawn.
             If GetOriginalInfo(intIndex).EditFlag = EEditFlag.NoEntry AndAlso GetObject.EditFlag = EEditFlag.ModifyFromNoEntry Then
-                Exit For
+                Continue For
             End If
             Dim edit As EEditFlag = GetOriginalInfo(intIndex).EditFlag
 

@@ -344,7 +344,7 @@ Public Class MfpTitleSetting
         Dim indexCount As Integer = 0
 
         indexCount = 0
-        While indexCount < lstTitle.Items.Count - 1
+        While indexCount < lstTitle.Items.Count
             intObjectIndex = indexCount
             Dim tempOriginalFlag = GetOriginalInfo(indexCount).EditFlag
 

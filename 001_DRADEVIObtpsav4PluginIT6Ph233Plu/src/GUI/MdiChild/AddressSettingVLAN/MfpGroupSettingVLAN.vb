@@ -847,7 +847,7 @@ Partial Public Class MfpGroupSettingVLAN
             ' the number of rows selected.
             If objGroupAbbr.IsEntry Then
                 'エントリならコピー
-                Me.myGroupAbbrCopyCollection.Add(Me.SelectedObject(i).Copy)
+                Me.myGroupAbbrCopyCollection.Add(objGroupAbbr)
             End If
 
         Next

@@ -661,6 +661,7 @@ Public Class MfpProgramKeySettingVLAN
             lstProgramKey.Focus()
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
         End If
+        If objEditForm IsNot Nothing Then objEditForm.Dispose()
     End Sub
 
     ''' <summary>

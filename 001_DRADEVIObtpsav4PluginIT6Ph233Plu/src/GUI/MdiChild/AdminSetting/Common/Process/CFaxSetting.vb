@@ -639,8 +639,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                     If objDevice IsNot Nothing Then
                         Dim marketArea As CEnumDefine.FaxMarketAreaType = objDevice.WhatIsMyFaxMarketArea
                         ' Taiwan lowers the maximum ring count to 2 and Indonesia to 3. Every
-                        ' other region leaves the item's Max untouched, so it keeps whatever value
-                        ' it already holds.
+                        ' other region sets the item's Max back to 15.
                         Select Case marketArea
                             Case CEnumDefine.FaxMarketAreaType.Taiwan
                                 ' Max is written on the definition item before that item is
@@ -648,6 +647,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                                 Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
                             Case CEnumDefine.FaxMarketAreaType.Indonesia
                                 Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+                            Case Else
+                                Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
 
                         End Select
                     End If
@@ -659,13 +660,15 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                     If objDevice IsNot Nothing Then
                         Dim marketArea As CEnumDefine.FaxMarketAreaType = objDevice.WhatIsMyFaxMarketArea
                         ' China, Taiwan and Indonesia cap redials at 2, and Vietnam, Europe,
-                        ' Singapore and Malaysia cap them at 1. Any other region leaves the item's
-                        ' Max untouched.
+                        ' Singapore and Malaysia cap them at 1. Any other region sets the item's
+                        ' Max back to 7.
                         Select Case marketArea
                             Case CEnumDefine.FaxMarketAreaType.China, CEnumDefine.FaxMarketAreaType.Taiwan, CEnumDefine.FaxMarketAreaType.Indonesia
                                 Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_2
                             Case CEnumDefine.FaxMarketAreaType.Vietnam, CEnumDefine.FaxMarketAreaType.Europe, CEnumDefine.FaxMarketAreaType.Singapore, CEnumDefine.FaxMarketAreaType.Malaysia
                                 Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_1
+                            Case Else
+                                Define.Validater.DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_7
 
                         End Select
                     End If

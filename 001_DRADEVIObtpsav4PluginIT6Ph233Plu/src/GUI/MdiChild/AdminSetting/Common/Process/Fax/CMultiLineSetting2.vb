@@ -358,16 +358,18 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
                 Case CConst.TypeAdminSetting.ctlDialType2nd
                     Return DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.DialType
                 Case CConst.TypeAdminSetting.ctlNumberOfReceive2nd
-                    ' The Max limit is written on the definition item only for Norway (2) and
-                    ' Singapore (3), and only when a device is passed. For any other area, or with
-                    ' no device, Max is not touched and keeps whatever value that item holds at
-                    ' the moment of the call.
+                    ' The Max limit is written on the definition item only when a device is
+                    ' passed: Norway (2), Singapore (3) and any other area (15). With no device,
+                    ' Max is not touched and keeps whatever value that item holds at the moment
+                    ' of the call.
                     If (objDevice IsNot Nothing) Then
                         Select Case (objDevice.WhatIsMyFaxMarketArea())
                             Case CEnumDefine.FaxMarketAreaType.Norway
                                 DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
                             Case CEnumDefine.FaxMarketAreaType.Singapore
                                 DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+                            Case Else
+                                DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
                         End Select
                     End If
                     Return DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive

@@ -272,8 +272,8 @@ Public Class FIpsecPolicy
 
         Dim iNumber As Integer = 0
 
-        ' Every combination check below runs only when IpsecSaNo parses as an integer, including
-        ' the ICMP and Reject checks that don't involve the SA. CorrespondencePartAddressNo and
+        ' The SA combination checks below run only when IpsecSaNo parses as an integer; the ICMP
+        ' and Reject checks that don't involve the SA run in any case. CorrespondencePartAddressNo and
         ' ProtocolAssignNo go through Convert.ToInt32 and are used 1-based, so each must hold a
         ' number from 1 up to its list size.
         If Integer.TryParse(myEditIpsecPolicyInfo.IpsecSaNo, iNumber) Then
@@ -357,6 +357,8 @@ Public Class FIpsecPolicy
                 End If
             End If
 
+        End If
+
             ' When ICMP is set to pass without IPsec, an ICMP policy cannot use Protect. The
             ' ICMPv6 block below applies the same rule.
             If myTcpipGeneral.Ipsec.IpsecPolicy.IpsecSettingPassedIcmp.Equals("On") Then
@@ -402,7 +404,6 @@ Public Class FIpsecPolicy
                     Return False
                 End If
             End If
-        End If
 
         Return True
     End Function

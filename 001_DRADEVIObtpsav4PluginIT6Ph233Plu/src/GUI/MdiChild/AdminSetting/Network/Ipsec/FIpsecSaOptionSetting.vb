@@ -136,7 +136,7 @@ Public Class FIpsecSaOptionSetting
         If rdoIke2_Acs.Checked = True Then
             KeyExchange = "Ikev2"
         End If
-        If Not myIsSparrowDevice AndAlso rdoManual_Acs.Checked = True Then
+        If (myIsSparrowDevice OrElse myIsSparrowBKDevice) AndAlso rdoManual_Acs.Checked = True Then
             KeyExchange = "Manual"
         End If
     End Sub

@@ -94,10 +94,15 @@ Public Class FIpsecSaSettingRdo
 #Region "イベント処理"
 
     ''' <summary>
-    ''' Values are copied into the entry before validation, so a rejected entry still carries the
-    ''' edited values while the dialog stays open.
+    ''' Values are copied into the entry before validation and restored if it is rejected, so the
+    ''' entry changes only when the dialog returns OK.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim strOldSecurityProtocol As String = myEditIpsecSaInfo.SecurityProtocol
+        Dim strOldEspEncryptionAlgorithm As String = myEditIpsecSaInfo.EspEncryptionAlgorithm
+        Dim strOldEspAuthAlgorithm As String = myEditIpsecSaInfo.EspAuthAlgorithm
+        Dim strOldAhAuthAlgorithm As String = myEditIpsecSaInfo.AhAuthAlgorithm
+        Dim blnOldIsEntry As Boolean = myEditIpsecSaInfo.IsEntry
         '裏オブジェクトへ変換
         GUIToObject()
         'エラーメッセージ用 
@@ -108,6 +113,11 @@ Public Class FIpsecSaSettingRdo
 
             '入力エラーのあったコントロールにフォーカスを当てる
             SetFocusErrorControl(strErrMsgList)
+            myEditIpsecSaInfo.SecurityProtocol = strOldSecurityProtocol
+            myEditIpsecSaInfo.EspEncryptionAlgorithm = strOldEspEncryptionAlgorithm
+            myEditIpsecSaInfo.EspAuthAlgorithm = strOldEspAuthAlgorithm
+            myEditIpsecSaInfo.AhAuthAlgorithm = strOldAhAuthAlgorithm
+            myEditIpsecSaInfo.IsEntry = blnOldIsEntry
             ' DialogResult stays unset, so the modal dialog remains open for correction.
             Exit Sub
         End If

@@ -269,7 +269,7 @@ Public Class FProtocolAssign
         ' network setting with this entry applied. Index is 1-based: "3" updates list element 2.
         ' TcpipGeneral and EditProtocolAssignInfo must be set before OK is pressed.
         myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(Convert.ToInt32(myEditProtocolAssignInfo.Index) - 1).IsEntry = True
-        myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(Convert.ToInt32(myEditProtocolAssignInfo.Index) - 1).Name = txtName.Text
+        myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(Convert.ToInt32(myEditProtocolAssignInfo.Index) - 1).Name = txtName.txtData.Text
         myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(Convert.ToInt32(myEditProtocolAssignInfo.Index) - 1).ProtocolDiscrimination = cmbProtocolDiscrimination.SelectedValue.ToString
         ' Both ports are written here whatever the protocol. GUIToObject copies them only for Tcp
         ' or Udp.

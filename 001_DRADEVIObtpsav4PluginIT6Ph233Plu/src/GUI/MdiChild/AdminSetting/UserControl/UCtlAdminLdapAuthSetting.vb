@@ -75,6 +75,9 @@ Public Class UCtlAdminLdapAuthSetting
     ''' also raises DataChanged.
     ''' </summary>
     Public Sub SetData(ByVal _LdapServer As Global.DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network.Parameter.CLdapServer)
+        myReUserName = ""
+        myRePassword = ""
+        myReDomainName = ""
         cmbAuthenticationType.SelectedValue = _LdapServer.AuthenticationMethod
         txtUserName.Text = _LdapServer.AuthenticationUserList(0).User
         chkEnablePassword_Acs.Checked = _LdapServer.AuthenticationUserList(0).IsPasswordEnable

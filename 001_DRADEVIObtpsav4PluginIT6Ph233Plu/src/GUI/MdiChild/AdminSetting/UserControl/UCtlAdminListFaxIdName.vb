@@ -136,6 +136,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                     SetEnabledDefaultButton(False)
                 Case 1
                     SetEnabledEditButton(True)
+                    SetEnabledDefaultButton(True)
                     SetEnabledDeleteButton(IsExist_Entry())
                 Case Else
                     SetEnabledEditButton(False)

@@ -629,6 +629,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 			' unchanged.
 			If myMessageBox.ShowYesNoMsg("Message_ClearItem") = System.Windows.Forms.DialogResult.Yes Then
 				If lstSetting.SelectedItems.Count > 0 Then
+					Dim strOldKeyExchange As String = myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).KeyExchange
 					myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).IsEntry = False
 					myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).Name = ""
 					myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).SecurityProtocol = "Off"
@@ -649,7 +650,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 						myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).DiffieHellman1 = "Group2"
 					End If
 
-					If myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).KeyExchange = "Ikev2" Then
+					If strOldKeyExchange = "Ikev2" Then
 						If myIsFipsMode Then
 							myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(lstSetting.SelectedItems(0).Index).DiffieHellman2.DiffieHellmanList(0).DiffieHellmanGroup = "Group14" 
 						Else
@@ -675,7 +676,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 
 		Private Sub btnEdit_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
 			Dim myOptionForm As New FIpsecSaOptionSetting(myParameterInfo, IsSparrowBKDevice, IsSparrowDevice)
-			Dim myEditForm As FIpsecSaSetting
+			Dim myEditForm As FIpsecSaSetting = Nothing
 
 			' This needs a selected row. The Edit button and menu item are enabled only when
 			' exactly one row is selected.
@@ -732,6 +733,11 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 
 			Catch ex As Exception
 
+			Finally
+				myOptionForm.Dispose()
+				If Not myEditForm Is Nothing Then
+					myEditForm.Dispose()
+				End If
 			End Try
 		End Sub
 

@@ -533,6 +533,9 @@ Public Class UCtlAdminListIpsecPolicy
         Dim intCount As Integer
         ' Returns the Setting text as soon as one entered policy is found. An empty list, or one
         ' with no entered policies, gives the NoSetting text.
+        If Me.myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList Is Nothing Then
+            Return Library.CResource.GetResource("Ipsec_Item_NoSetting", "", "")
+        End If
         For intCount = 0 To Me.myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList.Count - 1
             If Me.myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList.Item(intCount).IsEntry Then
                 Return Library.CResource.GetResource("Ipsec_Item_Setting", "", "")

@@ -412,6 +412,10 @@ Public Class UCtlAdminListPfs
     Public Function GetText() As String
         Dim i As Integer
 
+        If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList Is Nothing Then
+            Return CResource.GetResource("Ipsec_Item_NoSetting", "", "")
+        End If
+
         For i = 0 To myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count - 1
             If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList(i).IsEntry Then
                 Return CResource.GetResource("Ipsec_Item_Setting", "", "")

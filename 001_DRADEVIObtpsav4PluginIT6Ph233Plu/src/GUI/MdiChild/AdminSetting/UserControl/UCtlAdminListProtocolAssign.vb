@@ -186,10 +186,10 @@ Partial Public Class UCtlAdminListProtocolAssign
     '------------------------------------------------------------------------------
     Private Sub DispCounter()
 
-        If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList Is Nothing Then
+        If myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then
             myDataCount = 0
         Else
-            myDataCount = myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count
+            myDataCount = myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count
         End If
 
     End Sub

@@ -79,9 +79,11 @@ Public Class UCtlAdminMailPlintCompulsionBox
         ' This can fire chkCompulsionBox_Ace_CheckedChanged, which reads mySelectBoxID and raises
         ' DataChanged before the rest of SetData runs.
         Me.chkCompulsionBox_Ace.Checked = _Checked
-        ' When unchecked, the box ID set by InitControl or an earlier call is kept.
+        ' When unchecked, no box ID is held.
         If _Checked Then
             Me.mySelectBoxID = _Value
+        Else
+            Me.mySelectBoxID = ""
         End If
         Me.txtPassword.Text = _Password
 

@@ -361,7 +361,6 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
             objPermissionAddressEdit.Dispose()
             objPermissionAddressEdit = Nothing
         End Try
-        RaiseEvent DataChanged(Me, e)
     End Sub
     ''' <summary>
     ''' クリアボタン
@@ -402,6 +401,7 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
         ' list. A given entry whose Index is outside that range is dropped. If two share an Index,
         ' the later one's address is taken.
         For intI As Integer = 0 To 9
+            objPrintLimit = New CPrintLimit()
             objPrintLimit.Index = (intI + 1).ToString()
             For Each _PrintLimit As CPrintLimit In _PrintLimitList
                 If _PrintLimit.Index = objPrintLimit.Index Then

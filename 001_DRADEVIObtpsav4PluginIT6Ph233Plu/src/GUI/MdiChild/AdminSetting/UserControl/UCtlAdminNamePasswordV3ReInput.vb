@@ -499,7 +499,11 @@ Public Class UCtlAdminNamePasswordV3ReInput
                     Return CreateValueList(Convert.ToString(cmbSecurityLevel.SelectedValue), Me.txtUserName.Text, Me.chkEnableAuthPassword_Acs.Checked, Me.txtAuthPassword.Text, Me.chkEnablePrivatePassword_Acs.Checked, myInitPrivPassword)
                 End If
             Else
-                Return CreateValueList(Convert.ToString(cmbSecurityLevel.SelectedValue), Me.txtUserName.Text, Me.chkEnableAuthPassword_Acs.Checked, myInitAuthPassword, Me.chkEnablePrivatePassword_Acs.Checked, myInitPrivPassword)
+                If Me.chkEnablePrivatePassword_Acs.Checked = True Then
+                    Return CreateValueList(Convert.ToString(cmbSecurityLevel.SelectedValue), Me.txtUserName.Text, Me.chkEnableAuthPassword_Acs.Checked, myInitAuthPassword, Me.chkEnablePrivatePassword_Acs.Checked, Me.txtPrivPassword.Text)
+                Else
+                    Return CreateValueList(Convert.ToString(cmbSecurityLevel.SelectedValue), Me.txtUserName.Text, Me.chkEnableAuthPassword_Acs.Checked, myInitAuthPassword, Me.chkEnablePrivatePassword_Acs.Checked, myInitPrivPassword)
+                End If
             End If
         Else
             ' Disabled: the list is built entirely from the snapshot taken by SetData.

@@ -746,6 +746,7 @@ Public Class UCtlAdminSmtpAuthSetting
             _MailSendAuthentication.OauthSetting.AccessScope = GetDispAccessScope()
         Else
             _MailSendAuthentication.Type = Me.myInitAuthenticationType
+            _MailSendAuthentication.SmtpAuthSetting.UseUserAuthentication = Me.myInitUseUserAuthentication
             _MailSendAuthentication.PopBeforeSmtpSetting = Me.myInitSmtpTime
             _MailSendAuthentication.SmtpAuthSetting.User = Me.myInitUserName
             _MailSendAuthentication.SmtpAuthSetting.IsPasswordEnable = Me.myInitIsPasswordEnable

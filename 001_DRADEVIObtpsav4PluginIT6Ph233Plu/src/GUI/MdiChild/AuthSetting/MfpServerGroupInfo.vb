@@ -416,7 +416,8 @@ Public Class MfpServerGroupInfo
             ' valid default row, and a default is reassigned.
             Dim D As Integer = Convert.ToInt32(myDefaultServerGroup) - 1
             Index = If(D < 0, 0, D)
-            ' GetObject still points at the edited row, set by DialogToObject.
+            ' GetObject is pointed at the default row before it is checked.
+            intObjectIndex = Index
             If GetObject.IsEntry = False Or D < 0 Then
                 ChangeDefault()
             End If

@@ -435,6 +435,7 @@ Partial Public Class MfpServerSetting
                 If frmSelectMode.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     GetObject().ServerType = frmSelectMode.AuthServerType
                 Else
+                    frmSelectMode.Dispose()
                     Exit Sub
                 End If
         End Select

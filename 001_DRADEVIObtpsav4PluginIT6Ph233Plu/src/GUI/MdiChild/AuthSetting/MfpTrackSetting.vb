@@ -426,6 +426,9 @@ Partial Public Class MfpTrackSetting
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
         End If
 
+        formTrackEdit.Dispose()
+        formTrackEdit = Nothing
+
     End Sub
 
     Private Sub SetList(ByVal objEdit As DataObjectV751.Device.UserAuth.CTrackInfo, ByVal objEditState As Setting.Authentication.Parameter.CTrackEditState)
@@ -1514,7 +1517,7 @@ Partial Public Class MfpTrackSetting
                             ' not catch the exception, so it leaves this method.
                             objUserInfo = m_DeviceInfo.DeviceDataB02.Authentication.UserCollection.ItemByAuthNo(System.Convert.ToInt32(.UserCollection(i).AuthUserSetting.AuthNo)).Copy()
                             If .UserCollection(i).EditFlag = DataObjectV751.Device.Common.CEnumDefine.EEditFlag.NoEdit Then
-                                If Not objUserInfo Is Nothing AndAlso .UserCollection(i).Equals(objUserInfo) Then
+                                If Not objUserInfo Is Nothing AndAlso Not .UserCollection(i).Equals(objUserInfo) Then
                                     .UserCollection(i).EditFlag = DataObjectV751.Device.Common.CEnumDefine.EEditFlag.Edit
                                 End If
 

@@ -263,7 +263,7 @@ Public Class UCtlAuthServerSelect
             ' The list view is rebuilt on every click, so it always reflects the current
             ' myAuthServerList.
             SetAuthModeServer()
-            Dim objServerList As New FSelectList(ParentForm, myParameterInfo, myDeviceInfo, myAuthServerListV, "ListAuthServer", FSelectList.DataType.AuthModeServer)
+            Using objServerList As New FSelectList(ParentForm, myParameterInfo, myDeviceInfo, myAuthServerListV, "ListAuthServer", FSelectList.DataType.AuthModeServer)
             objServerList.SelectedID = CType(mySelectedValue, String)
             ' On cancel the selection stays as it was. On OK, DataChanged fires only if the new ID
             ' differs from the text already shown.
@@ -271,8 +271,10 @@ Public Class UCtlAuthServerSelect
                 mySelectedValue = objServerList.SelectedID
                 txtID.Text = mySelectedValue
             End If
+            End Using
             ChangeEditStats()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, myTitleText, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -70,8 +70,8 @@ Public Class UCtlCheck
         Enabled = _Enabled
         ' Changing Checked raises CheckedChanged and so DataChanged, but only when the value
         ' actually differs.
-        chkData_Acs.Checked = _Checked
         myOriginalCheck = _Checked
+        chkData_Acs.Checked = _Checked
     End Sub
 
     ''' <summary>

@@ -578,15 +578,6 @@ Public Class MfpCounterInfo
             End If
         End If
 
-        ' Runs only under local-file management when the by-size list is empty. The single entry
-        ' added here then goes through the same lookups and filter as device data.
-        If m_DeviceManagementInfo.IsLocalFileManagement AndAlso objBySizeInfo.Count = 0 Then
-            objBySizeInfo.Add(New Device.AdminInfo.Counter.Parameter.CBySizeCounterInfo)
-            objBySizeInfo(0).PaperType = "PlainPaper"
-            objBySizeInfo(0).SizeCode = "Sra3"
-            objBySizeInfo(0).Count = "50"
-        End If
-
         '------------------------------------------------------------------------------------------
         ' 「サイズ別カウンタ」
         '------------------------------------------------------------------------------------------

@@ -352,7 +352,7 @@ Public Class FSingleEdit
 
         '記載マップIDが設定されている宛先で、グループ宛先が同じであれば宛先間連動の確認メッセージを出さない
         'ProgramKey等の状態を保持するListViewItemから最新のDeviceデータとグループ宛先に設定したい宛先を取得
-        For i = 0 To (lstAbbr.Items.Count - 2)
+        For i = 0 To (lstAbbr.Items.Count - 1)
             If lstAbbr.Items(i).SubItems(0).Text = SELECTED_TEXT_SELECT Then
                 Abbr = CType(lstAbbr.Items(i).Tag, DataObjectV751.Device.Address.CAbbr)
                 AbbrList.Add(Abbr)

@@ -658,12 +658,13 @@ Public Class FSingleEdit
                 Else
                     strNumber = myEditProgramKey.SendConfiguration.AddressInfo.FaxMode.PhoneNumber
                 End If
-                Dim f As New FFaxNoInputTwice(strNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two ")
+                Using f As New FFaxNoInputTwice(strNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two ")
 
                 ' Cancelling the confirmation leaves this dialog open.
                 If f.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Exit Sub
                 End If
+                End Using
             End If
         End If
 

@@ -595,7 +595,7 @@ Public Class FSingleEdit
     End Sub
 
     Private Sub GUIToObject_AddressInfo(ByVal objEditAbbr As DataObjectV751.Device.Address.CAbbr)
-        Select Case Me.myEditAbbr.SendConfiguration.AddressInfo.SendMode
+        Select Case objEditAbbr.SendConfiguration.AddressInfo.SendMode
             Case "Fax"
                 'INSERT_START 2020.09.15 China market adaptation
                 'INSERT_START for 790mk2 / 522mk2
@@ -1063,13 +1063,14 @@ Public Class FSingleEdit
             Else
                 strPhoneNumber = Me.myEditAbbr.SendConfiguration.AddressInfo.FaxMode.PhoneNumber
             End If
-            Dim fFaxNoInputTwice As New GUI.Setting.Address.UserControl.FFaxNoInputTwice(strPhoneNumber, Me.myParameterInfo, _
+            Using fFaxNoInputTwice As New GUI.Setting.Address.UserControl.FFaxNoInputTwice(strPhoneNumber, Me.myParameterInfo, _
                                       "/data/ABU2_addressEdit.html#Two")
             ' Only Cancel keeps the edit dialog open. Any other result goes on to close it with
             ' OK.
             If fFaxNoInputTwice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
+            End Using
         End If
         'INSERT_END
 

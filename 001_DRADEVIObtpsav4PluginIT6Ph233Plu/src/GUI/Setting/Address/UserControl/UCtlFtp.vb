@@ -190,9 +190,9 @@ Public Class UCtlFtp
                                   objLabelNecessary, objToolTip)
 
         ' The captions are taken from the designer label text before txtPassword.InitControl,
-        ' which is passed that label. For a label reading "X", the results are "X:" and "X*:".
-        Me.mylblPasswordText = Me.lblPassword_Acs.Text() & ":"
-        Me.mylblPasswordNesText = Me.lblPassword_Acs.Text() & "*:"
+        ' which is passed that label. For a label reading "X" or "X:", the results are "X:" and "X*:".
+        Me.mylblPasswordText = Me.lblPassword_Acs.Text().TrimEnd(":"c) & ":"
+        Me.mylblPasswordNesText = Me.lblPassword_Acs.Text().TrimEnd(":"c) & "*:"
         Me.txtPassword.InitControl(objDefine.Password, _
                           PsaInputText.ControlType.AlphabetAndNumeric, _
                            Me.lblPassword_Acs, _

@@ -163,7 +163,7 @@ Public Class UCtlIconListAddress
                     Case DataObjectV751.Device.Common.CEnumDefine.SendModeType.ProgramIPAddressFax
                         nIndex = 19
                     Case DataObjectV751.Device.Common.CEnumDefine.SendModeType.IPAddressFax
-                        nIndex = 13
+                        nIndex = 15
                     Case Else
                         nIndex = 0
                 End Select

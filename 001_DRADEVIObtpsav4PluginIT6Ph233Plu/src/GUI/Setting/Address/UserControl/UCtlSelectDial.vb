@@ -72,8 +72,9 @@ Namespace GUI.Setting.Address.UserControl
 #Region " 変換 "
         ''' <summary>
         ''' The parameter and device fields must be set before CreateListView and DispData, because
-        ''' IsView and the row text read them. The selection is kept in display-number form,
-        ''' matching DispAbbrNo.
+        ''' IsView and the row text read them. The selection is kept in stored-number form,
+        ''' matching AbbrNo; a key that holds the display number (as keys picked through Browse
+        ''' used to) keeps it, and it matches DispAbbrNo.
         ''' </summary>
         Public Sub ObjectToGUI(ByVal objAddressInfo As CAddressInfo, _
                                 ByVal objParameterInfo As CParameterInfo, _
@@ -82,7 +83,7 @@ Namespace GUI.Setting.Address.UserControl
                                 ByVal enmTargetModelType As DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.CEnumDefine.TargetModelType, _
                                 Optional ByVal _IsVLANCall As Boolean = False)
             ' アドレス情報
-            mySelectAbbrNo = objAddressInfo.DispAbbrNo
+            mySelectAbbrNo = objAddressInfo.AbbrNo
 
             ' パラメータ情報
             myParameterInfo = objParameterInfo
@@ -238,14 +239,14 @@ Namespace GUI.Setting.Address.UserControl
 
             ' 短縮NoからAbbrを取得し、データ表示
             For Each objAbbr As CAbbr In myAbbrCollection
-                If objAbbr.DispAbbrNo = mySelectAbbrNo Then
+                If objAbbr.AbbrNo = mySelectAbbrNo OrElse objAbbr.DispAbbrNo = mySelectAbbrNo Then
                     lblAbbrNo.Text = objAbbr.DispAbbrNo
                     lblAbbrName.Text = objAbbr.Name
                     lblSendMode.Text = myParameterInfo.GetSendModeNameSpeedDial(objAbbr.SendConfiguration.AddressInfo.SendMode)
                     lblAddress.Text = myParameterInfo.GetAddressPhone(objAbbr.SendConfiguration.AddressInfo, Nothing, Nothing)
 
                     lblSendModeImage.ImageIndex = UCtlIconListAddress.GetImageIndex(objAbbr)
-                    ' If display numbers repeat, the first matching entry is shown.
+                    ' If numbers repeat, the first matching entry is shown.
                     Exit For
                 End If
             Next
@@ -257,8 +258,8 @@ Namespace GUI.Setting.Address.UserControl
 
 #Region " イベント処理 "
         ''' <summary>
-        ''' The dialog gets the current display number to preselect, and returns the choice in the
-        ''' same form.
+        ''' The dialog lists display numbers, so it gets the current entry's display number to
+        ''' preselect, and the choice it returns is turned back into that entry's stored number.
         ''' </summary>
         Private Sub btnBrowse_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBrowse_AcsD.Click
             ' リスト画面表示
@@ -266,13 +267,25 @@ Namespace GUI.Setting.Address.UserControl
             Dim FSelDia As FSelectList
 
             FSelDia = New FSelectList(Me.ParentForm, myParameterInfo, myDeviceInfo, myAbbrList, "TreeItem_AddressSetting", FSelectList.DataType.SelectDial)
-            FSelDia.SelectedID = mySelectAbbrNo
+            FSelDia.SelectedID = ""
+            For Each objAbbr As CAbbr In myAbbrCollection
+                If objAbbr.AbbrNo = mySelectAbbrNo OrElse objAbbr.DispAbbrNo = mySelectAbbrNo Then
+                    FSelDia.SelectedID = objAbbr.DispAbbrNo
+                    Exit For
+                End If
+            Next
 
             ' Only OK changes the selection; cancelling keeps the previous number and display.
             If FSelDia.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                mySelectAbbrNo = FSelDia.SelectedID
+                For Each objAbbr As CAbbr In myAbbrCollection
+                    If objAbbr.DispAbbrNo = FSelDia.SelectedID Then
+                        mySelectAbbrNo = objAbbr.AbbrNo
+                        Exit For
+                    End If
+                Next
                 Me.DispData()
             End If
+            FSelDia.Dispose()
         End Sub
 #End Region
 

@@ -146,7 +146,14 @@ Public Class UCtlSelectSendModeSpeedDial
                 End If
 
             Case "SipFax"
-                rdoSipFax_Acs.Checked = True
+                ' The SIP fax button is hidden on Sparrow and Sparrow BK models, so it is not
+                ' checked for them.
+                If Not myIsSparrowDevice AndAlso Not myIsSparrowBKDevice Then
+                    rdoSipFax_Acs.Checked = True
+                End If
+
+            Case "WebDav"
+                rdoWebDav_Acs.Checked = True
 
             Case "IPAddressFax"
                 If myIsSparrowDevice OrElse myIsSparrowBKDevice OrElse _

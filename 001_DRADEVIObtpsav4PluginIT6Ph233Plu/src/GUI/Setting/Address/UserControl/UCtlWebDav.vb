@@ -51,8 +51,8 @@ Public Class UCtlWebDav
         ' writes 80 or 443 into the port box, so the stored port below then replaces that default.
         chkSsl_Acs.Checked = objWebDavMode.IsSsl
         txtPortNo.Text = objWebDavMode.PortNo
-        ' An empty or blank stored port becomes "80", even when SSL is on.
-        If txtPortNo.Text.Trim = "" Then txtPortNo.Text = DEF_WEBDAV_PORTNO
+        ' An empty or blank stored port becomes "443" when SSL is on, else "80".
+        If txtPortNo.Text.Trim = "" Then txtPortNo.Text = If(chkSsl_Acs.Checked, DEF_WEBDAV_PORTNO_ON, DEF_WEBDAV_PORTNO)
 
     End Sub
 

@@ -77,12 +77,16 @@ Public Class FCounterClear
         ' With no users selected, the selected-only choice cannot be picked.
         If myResultCounterLimitSetting.SelectedItemCount = 0 Then
             Me.rdoSelectClear_Acs.Enabled = False
+            Me.rdoAllClear_Acs.Checked = True
         End If
 
-        ' Any other Target leaves the designer default, which has selected-only checked.
+        ' Any other Target leaves the choice above, or else the designer default, which has
+        ' selected-only checked.
         Select Case myResultCounterLimitSetting.Target
             Case CResultCounterLimitSetting.TargetType.SelectedItem
-                Me.rdoSelectClear_Acs.Checked = True
+                If Me.rdoSelectClear_Acs.Enabled Then
+                    Me.rdoSelectClear_Acs.Checked = True
+                End If
             Case CResultCounterLimitSetting.TargetType.AllItem
                 Me.rdoAllClear_Acs.Checked = True
         End Select

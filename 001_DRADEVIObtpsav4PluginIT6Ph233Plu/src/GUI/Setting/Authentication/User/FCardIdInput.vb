@@ -33,7 +33,7 @@ Public Class FCardIdInput
     ''' </summary>
     Public Sub SetAuthDeviceController(ByVal controller As CardPluginLibrary.AuthDeviceControl.CAuthDeviceController)
         ' Load reads SelectedPluginID from this controller for every listed type, and
-        ' SetDispCardType can overwrite that ID on it.
+        ' SetDispCardType changes that ID on it only for the duration of one lookup.
         m_AuthDeviceController = controller
     End Sub
 
@@ -99,8 +99,7 @@ Public Class FCardIdInput
         For Each objCardType As AdminSetting.Permanent.Parameter.CEnableCardType In myCardTypeList
             ' Under this plugin ExtraCardType_143 is listed with the value "Multiple", so
             ' validation and MaxLength treat it as Multiple. The check runs once per item, and
-            ' SetDispCardType can change SelectedPluginID, so items after an ExtraCardType_117 are
-            ' compared against "KeyBoardEmulation".
+            ' SetDispCardType restores SelectedPluginID before returning.
             If "OMNIKEY 5427CK (AU-205H)".Equals(m_AuthDeviceController.SelectedPluginID) Then
                 If objCardType.CardType = "ExtraCardType_143" Then
                     Dim listItemMultiple As CComboBoxListItem = New CComboBoxListItem("Multiple", SetDispCardType("Multiple"))
@@ -216,7 +215,7 @@ Public Class FCardIdInput
             ' Checks the ID two characters at a time, each pair as one byte. For example, "0A1F"
             ' is tried as "0A" then "1F", and "0G" fails.
             For i As Integer = 0 To bcard_Id.Length \ 2 - 1
-                If Byte.TryParse(bcard_Id.Substring(i * 2, 1) + bcard_Id.Substring((i * 2) + 1, 1), System.Globalization.NumberStyles.HexNumber, Nothing, tmp_Byte) = False Then
+                If Byte.TryParse(bcard_Id.Substring(i * 2, 1) + bcard_Id.Substring((i * 2) + 1, 1), System.Globalization.NumberStyles.AllowHexSpecifier, Nothing, tmp_Byte) = False Then
                     Validater.ErrorItem_AUTH_USER_SETTING = Constant.Fixed.AUTH_USER_SETTING.IcCard_ID_Input_Error
 
                     myMessageBox.ShowErrorMsgBackDetail("ValidateError_HexFormat", "")
@@ -237,7 +236,7 @@ Public Class FCardIdInput
     ''' block input that the check disagrees with.
     ''' </summary>
     Private Sub SetCardIdMaxLength()
-        Select Case Me.cmbCardType.SelectedValue.ToString()
+        Select Case Convert.ToString(Me.cmbCardType.SelectedValue)
             Case "Felica"
                 Me.txtCardId.MaxLength = 16
             Case "Multiple"
@@ -291,14 +290,18 @@ Public Class FCardIdInput
                 If sCardType IsNot Nothing AndAlso sCardType.StartsWith("ExtraCardType") Then
                     Dim sExtraCardName As String = Nothing
                     Dim eCardId As CardPluginLibrary.AuthDeviceControl.CCardTypeInfo.ECardType = 0
+                    Dim sPrevPluginID As String = Nothing
+                    Dim bPluginChanged As Boolean = False
                     Try
                         ' Enum.Parse throws for names not in ECardType, and the Catch then returns
                         ' the raw name.
                         eCardId = CType([Enum].Parse(GetType(CardPluginLibrary.AuthDeviceControl.CCardTypeInfo.ECardType), sCardType), CardPluginLibrary.AuthDeviceControl.CCardTypeInfo.ECardType)
                         If eCardId = CardPluginLibrary.AuthDeviceControl.CCardTypeInfo.ECardType.ExtraCardType_117 Then
-                            ' This writes to the controller, so the name lookup below, and the
-                            ' plugin check in Load for later items, then use "KeyBoardEmulation".
+                            ' This writes to the controller, so the name lookup below uses
+                            ' "KeyBoardEmulation". The previous ID is restored in Finally.
+                            sPrevPluginID = m_AuthDeviceController.SelectedPluginID
                             m_AuthDeviceController.SelectedPluginID = "KeyBoardEmulation"
+                            bPluginChanged = True
                         End If
                         If "OMNIKEY 5427CK (AU-205H)".Equals(m_AuthDeviceController.SelectedPluginID) Then
                             ' Under this plugin, ExtraCardType_Multiple gets the same label as the
@@ -317,6 +320,10 @@ Public Class FCardIdInput
                         End If
                     Catch ex As Exception
                         Return sCardType
+                    Finally
+                        If bPluginChanged Then
+                            m_AuthDeviceController.SelectedPluginID = sPrevPluginID
+                        End If
                     End Try
                 Else
                     Return sCardType

@@ -81,8 +81,8 @@ Public Class FCounterClear
     Private Sub ObjectToGUI()
         '' クリア対象 Nothing なら設定不可
         If (Me.myResultCounterLimitSetting.SelectedItemCount = 0) Then
-            ' Only the choice is disabled. Checked is still set from Target below, and the
-            ' designer leaves this radio checked by default.
+            ' The choice is disabled here. After Target is applied below, all users is
+            ' checked instead, since the designer leaves this radio checked by default.
             rdoSelectClear_Acs.Enabled = False
         End If
         ' A Target other than the two listed keeps the designer default, selected users only.
@@ -93,6 +93,9 @@ Public Class FCounterClear
             Case CResultCounterLimitSetting.TargetType.AllItem
                 Me.rdoAllClear_Acs.Checked = True     '' 全てのユーザ
         End Select
+        If (Me.myResultCounterLimitSetting.SelectedItemCount = 0) Then
+            Me.rdoAllClear_Acs.Checked = True     '' 全てのユーザ
+        End If
     End Sub
 
     ''' <summary>

@@ -111,8 +111,8 @@ Namespace GUI.Setting.Authentication.UserControl
 
         Private Sub clbList_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs)
             ' ItemCheck fires before the check changes, so e.NewValue is stored rather than the
-            ' list's current state. The key is looked up through SelectedIndex.
-            Me.myItemState(System.Convert.ToString(Me.myItemIndex(Me.clbList.SelectedIndex))) = e.NewValue
+            ' list's current state. The key is looked up through the index of the changed item.
+            Me.myItemState(System.Convert.ToString(Me.myItemIndex(e.Index))) = e.NewValue
         End Sub
 
     End Class

@@ -51,6 +51,7 @@ Public Class UCtlListSelect
         Next
 
         Me.cmbData.BeginUpdate()
+        Me.cmbData.DataSource = Nothing
         Me.cmbData.Items.Clear()
 
         Me.cmbData.DataSource = objList

@@ -14,7 +14,11 @@ Namespace MainControl
             'Convert deviceManagement to CBackupDeviceManagementInfo
             Dim deviceManagementInfo As New CBackupDeviceManagementInfo
             deviceManagementInfo.AccessLimitOn = source.AccessLimitOn
-            deviceManagementInfo.AccessPermissionList = convertAccessPermessionList(source.AccessPermissionList).Copy
+            If IsNothing(source.AccessPermissionList) Then
+                deviceManagementInfo.AccessPermissionList = Nothing
+            Else
+                deviceManagementInfo.AccessPermissionList = convertAccessPermessionList(source.AccessPermissionList).Copy
+            End If
             ' AdminInfo and OpenApiInfo must be non-Nothing on both objects, since their members
             ' are read and set directly. Passwords are copied in whatever form the source holds
             ' them.

@@ -286,7 +286,7 @@ Namespace MainControl
                 ' leaves Count unchanged, so every index stays in range. The replacement Public
                 ' box keeps only the name and BoxID of the private box; its other settings are not
                 ' carried over.
-                For i As Integer = 0 To _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 Step 1
+                For i As Integer = _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 To 0 Step -1
                     Dim userBox1 As CBoxInfo = _Device.DeviceData.DeviceBox.UserBoxList.Item(i)
                     If PubliccName.ContainsKey(userBox1.ComInf.BoxName) AndAlso Not (userBox1.ComInf.BoxAttribute.Attribute = "Public") Then
                         Dim boxinfo As New CBoxInfo
@@ -577,7 +577,7 @@ Namespace MainControl
                 For Each boxInfo As CBoxInfo In AttributeNameBoxVlan.Values
                     _Device.DeviceData.DeviceBox.UserBoxList.Remove(boxInfo)
                 Next
-                For i As Integer = 0 To _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 Step 1
+                For i As Integer = _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 To 0 Step -1
                     Dim userBox1 As CBoxInfo = _Device.DeviceData.DeviceBox.UserBoxList.Item(i)
                     If PubliccNameVlan.ContainsKey(userBox1.ComInf.BoxName) AndAlso Not (userBox1.ComInf.BoxAttribute.Attribute = "Public") Then
                         Dim boxinfo As New CBoxInfo

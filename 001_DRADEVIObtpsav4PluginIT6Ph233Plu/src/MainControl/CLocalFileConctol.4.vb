@@ -449,8 +449,7 @@ Public Class CMfpLoadControl
 
     Private Sub loadMfpInfoV4()
         Dim oSequence As ComSequence.CDetailInfoLoadSequence
-        ' Exceptions are swallowed here; m_LoadResult then keeps its earlier value, which is False
-        ' on a new instance.
+        ' Exceptions are swallowed here and end as a failed load.
         Try
             ' On reload no operation is created and no load file is saved.
             Dim CreateOperation As Boolean = Not m_Reload
@@ -497,6 +496,11 @@ Public Class CMfpLoadControl
             End If
 
         Catch ex As Exception
+            m_LoadResult = False
+            If Not m_Reload Then
+                Dim MessageBox As New Library.CMessageBox(m_IT6Ph233Plugin.MessageBoxTitle)
+                MessageBox.ShowErrorMsg(m_Parent, "Message_LoadError", "")
+            End If
 
         Finally
             oSequence = Nothing
@@ -529,22 +533,26 @@ Public Class CMfpLoadControl
     ''' <remarks></remarks>
     Private Function chkwsdl() As Boolean
 
-        Dim webserivcename() As System.Reflection.MemberInfo = GetType(psa.v4.Plugin.IT6Ph233Plugin.Define.Schema.Constant.Parameter.SDKWSDLFileName).GetMembers(Reflection.BindingFlags.Public)
+        Dim webserivcename() As System.Reflection.MemberInfo = GetType(psa.v4.Plugin.IT6Ph233Plugin.Define.Schema.Constant.Parameter.SDKWSDLFileName).GetMembers(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
         Dim wsdlfiles() As String = System.IO.Directory.GetFiles(m_DataFolderPath & "Define\IT6Ph233Plugin\WSDL\" & getWSDLFolderPath(m_Device.SysObjectId))
         Dim index As Integer = 0
+        Dim wsdlnames(wsdlfiles.Length - 1) As String
+        For i As Integer = 0 To wsdlfiles.Length - 1
+            wsdlnames(i) = System.IO.Path.GetFileNameWithoutExtension(wsdlfiles(i))
+        Next
 
         ' 存在しないファイルを探す。
         For Each file In webserivcename
-            ' Array.IndexOf compares whole entries, and Directory.GetFiles returns full paths.
-            index = Array.IndexOf(wsdlfiles, file.Name)
+            ' Array.IndexOf compares whole entries, so names without folder and extension are used.
+            index = Array.IndexOf(wsdlnames, file.Name)
             If index < 0 Then
                 Exit For
             End If
         Next
 
-        ' True only when the last name checked was found past position 0. A miss stops the loop
-        ' with -1, and an empty member list leaves index at 0; both give False.
-        If index > 0 Then
+        ' True when every name checked was found. A miss stops the loop with -1 and gives False;
+        ' an empty member list leaves index at 0.
+        If index >= 0 Then
             Return True
         End If
 

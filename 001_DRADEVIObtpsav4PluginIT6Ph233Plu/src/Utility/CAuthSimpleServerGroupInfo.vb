@@ -128,7 +128,7 @@ Namespace Utility
                                 strServerSelectList.Remove(objServerGroupInfo.ServerSelect1)
                             End If
                             ' "0" means no second server, so it reserves nothing.
-                            If Not objServerGroupInfo.ServerSelect2.Equals("0") Then
+                            If Not "0".Equals(objServerGroupInfo.ServerSelect2) Then
                                 If strServerSelectList.Contains(objServerGroupInfo.ServerSelect2) Then
                                     strServerSelectList.Remove(objServerGroupInfo.ServerSelect2)
                                 End If

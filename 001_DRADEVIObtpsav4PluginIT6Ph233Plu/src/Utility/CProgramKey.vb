@@ -119,7 +119,7 @@ Namespace Utility
                 'X509Certificateインスタンス生成
                 Dim x509_2 As New System.Security.Cryptography.X509Certificates.X509Certificate(objProgramKey.SendConfiguration.AddressInfo.SmimeSetting.CertData)
                 ' The certificate check runs only for an Email key with no earlier error and
-                ' SmimeData exactly "Exist". The Finally only drops the reference and catches
+                ' SmimeData exactly "Exist". The Finally releases the certificate and catches
                 ' nothing. A failure building the certificate above or parsing either date
                 ' therefore reaches the caller.
                 Try
@@ -133,6 +133,7 @@ Namespace Utility
                         strErrorResource = "Error_SMime_File"
                     End If
                 Finally
+                    x509_2.Reset()
                     x509_2 = Nothing
                 End Try
             End If
@@ -168,8 +169,8 @@ Namespace Utility
 
         ''' <summary>
         ''' Counts a collection by EditFlag. Only entry_empty, entry and edited add to the entry
-        ''' count. empty and error_ are listed but add nothing, and flags the Select does not name
-        ''' add nothing either.
+        ''' count, and error_ adds to the error count. empty is listed but adds nothing, and flags
+        ''' the Select does not name add nothing either.
         ''' </summary>
         Public Shared Sub DataCount(ByVal objProgramKeyCollection As Device.Address.CProgramKeyCollection, ByRef intEntryCount As Integer, ByRef intEmptyCount As Integer, ByRef intErrorCount As Integer)
 
@@ -186,16 +187,16 @@ Namespace Utility
                     Case Device.Common.CEnumDefine.EEditFlag.entry
                         intEntryCount = intEntryCount + 1
                     Case Device.Common.CEnumDefine.EEditFlag.error_
-                        ' Nothing To Do
+                        intErrorCount = intErrorCount + 1
                     Case Device.Common.CEnumDefine.EEditFlag.edited
                         intEntryCount = intEntryCount + 1
                 End Select
             Next
 
-            ' Every key not counted as an entry is counted as empty, so error_ keys and any flag
-            ' the Select does not name (deleted, empty_deleted, entry_edited) land here. For
-            ' example, 100 keys with 30 entry or edited and 5 error_ give 30 entries and 70 empty.
-            intEmptyCount = objProgramKeyCollection.Count - intEntryCount
+            ' Every key not counted as an entry or an error is counted as empty, so any flag the
+            ' Select does not name (deleted, empty_deleted, entry_edited) lands here. For example,
+            ' 100 keys with 30 entry or edited and 5 error_ give 30 entries, 5 errors and 65 empty.
+            intEmptyCount = objProgramKeyCollection.Count - intEntryCount - intErrorCount
 
         End Sub
 
@@ -1713,12 +1714,12 @@ Namespace Utility
             Select Case (objProgramKey.WhatIsMySendMode())
 
                 Case Device.Common.CEnumDefine.SendModeType.Sip_Fax, Device.Common.CEnumDefine.SendModeType.IpAddressFax
-                    ' Every branch picks Pdf. Only the mono branch also changes colour, to Black
-                    ' with auto colour off.
+                    ' The colour branch picks Pdf and the other branch picks Tiff. Only the latter
+                    ' also changes colour, to Black with auto colour off.
                     If (objProgramKey.WhatIsMyTargetModel() = Device.Common.CEnumDefine.TargetModelType.Color) Then
                         objProgramKeyTemp.ScanConfiguration.FileFormat = "Pdf"
                     Else
-                        objProgramKeyTemp.ScanConfiguration.FileFormat = "Pdf"
+                        objProgramKeyTemp.ScanConfiguration.FileFormat = "Tiff"
                         objProgramKeyTemp.JobCommonConfiguration.ColorInfo.IsAutoInfo = False
                         objProgramKeyTemp.JobCommonConfiguration.ColorInfo.Mode = "Black"
                         ' The colour info is written onto objProgramKey here because the final

@@ -483,7 +483,7 @@ Public Class CTrack
         ' rule applies.
         Integer.TryParse(sMinPasswordLength, MIN_LENGTH)
 
-        If _Password Is Nothing Then
+        If String.IsNullOrEmpty(_Password) Then
             Return False
         End If
         If _Password.Length < MIN_LENGTH Then

@@ -134,7 +134,7 @@ Namespace Utility
         ''' <returns></returns>
         ''' <remarks></remarks>
         Public Shared Function CheckPortNumberFtp(ByVal objAddressInfo As CAddressInfo, ByRef strErrorResource As String, ByVal objDefineItem As CDefineItem) As Boolean
-            ' A value that parses as a Double is compared with the item's Min and then its Max,
+            ' A value that parses as an Int32 is compared with the item's Min and then its Max,
             ' all converted to Int32. Example: with Min 1 and Max 65535, "0" fails MinValue and
             ' "70000" fails MaxValue.
             If IsNumeric(objAddressInfo.FtpServerMode.PortNo) Then
@@ -178,10 +178,10 @@ Namespace Utility
         ''' <returns>True if Number - False if Other</returns>
         ''' <remarks></remarks>
         Private Shared Function IsNumeric(ByVal sCheck As String) As Boolean
-            ' Double.TryParse follows the current culture. The parsed number is discarded and only
+            ' Integer.TryParse follows the current culture. The parsed number is discarded and only
             ' the success flag is used.
-            Dim strResult As Double = 0
-            Return Double.TryParse(sCheck, strResult)
+            Dim strResult As Integer = 0
+            Return Integer.TryParse(sCheck, strResult)
         End Function
 
     End Class

@@ -385,6 +385,7 @@ Public Class CHeliosRENNEVOPh21MRPlugin
         If objLoadConfigRate2.DoLoad Then
             If objLoadConfigRate2.LoadOption = ELoadOption.Expand OrElse objDeviceManagementInfo.IsLocalFileManagement Then
                 objDeviceManagementInfo.LoadConfigList.ItemByFunction(EFunction.Rate2).LastAccessDate = objNow
+                bolChanged = True
             End If
         End If
 
@@ -393,6 +394,7 @@ Public Class CHeliosRENNEVOPh21MRPlugin
         If objLoadConfigPageControl.DoLoad Then
             If objLoadConfigPageControl.LoadOption = ELoadOption.Expand OrElse objDeviceManagementInfo.IsLocalFileManagement Then
                 objDeviceManagementInfo.LoadConfigList.ItemByFunction(EFunction.PageControl).LastAccessDate = objNow
+                bolChanged = True
             End If
         End If
 
@@ -524,6 +526,9 @@ Public Class CHeliosRENNEVOPh21MRPlugin
     Public Function IsMyDeviceColorType(ByVal strSysobjectID As String) As Boolean
         ''対応機器情報取得
         Dim htDeviceColorEnable As Hashtable = GetTargetDeviceColorEnable()
+        If htDeviceColorEnable Is Nothing Then
+            Return False
+        End If
 
         ' The exact key lookup comes first, so a literal ID entry takes precedence over any
         ' pattern entry that would also match.

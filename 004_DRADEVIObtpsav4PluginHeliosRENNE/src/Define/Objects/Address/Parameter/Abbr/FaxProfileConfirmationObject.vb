@@ -811,8 +811,8 @@ Namespace Define.Objects.Address.Parameter.Abbr
 
             objAfterCopy.LineSetting = Me.LineSetting
             objAfterCopy.ConnectionMode = Me.ConnectionMode
-            objAfterCopy.SipServerMethod = Me.SipServerMethod
-            objAfterCopy.DirectMethod = Me.DirectMethod
+            objAfterCopy.SipServerMethod = Me.SipServerMethod.Copy()
+            objAfterCopy.DirectMethod = Me.DirectMethod.Copy()
 
             Return objAfterCopy
         End Function

@@ -33,10 +33,10 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
         End Property
 
         ''' <summary>
-        ''' Carries the same element name, ServerSetting, as CashExpirationDateSetting and is backed
-        ''' by the same field.
+        ''' Is not serialized on its own; the ServerSetting element is written by CashExpirationDateSetting,
+        ''' which is backed by the same field.
         ''' </summary>
-        <XmlElement(ElementName:="ServerSetting")> _
+        <XmlIgnore()> _
         Public Property ServerReconnectSetting() As DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.Defines.Parameter.CDefineItem
             Get
                 Return (myDefAuthCashExpirationDate)

@@ -220,6 +220,8 @@ Namespace Define.Objects.Defines.Parameter
                 Dim TypeRestriction As System.Xml.Schema.XmlSchemaSimpleTypeRestriction
                 Dim i As Integer
                 Dim strFacet As String
+                Dim blnOwnMinLength As Boolean = False
+                Dim blnOwnMaxLength As Boolean = False
 
                 If objSimpleType.Content IsNot Nothing Then
                     ' Content must be a restriction; list or union content fails this conversion.
@@ -255,12 +257,14 @@ Namespace Define.Objects.Defines.Parameter
                                         ObjContentCollection(i)
                                         If dataMinLength.Value <> "" Then
                                             Me.MinLength = dataMinLength.Value
+                                            blnOwnMinLength = True
                                         End If
                                     Case "XmlSchemaMaxLengthFacet"
                                         Dim dataMaxLength As System.Xml.Schema.XmlSchemaMaxLengthFacet =
                                         ObjContentCollection(i)
                                         If dataMaxLength.Value <> "" Then
                                             Me.MaxLength = dataMaxLength.Value
+                                            blnOwnMaxLength = True
                                         End If
                                     Case "XmlSchemaEnumerationFacet"
                                         Dim dataEnum As System.Xml.Schema.XmlSchemaEnumerationFacet = _
@@ -280,7 +284,7 @@ Namespace Define.Objects.Defines.Parameter
                     End If
 
                     ' The inline base type's facets are read after the element's own. A base
-                    ' minLength or maxLength therefore replaces the value set above, and base
+                    ' minLength or maxLength is taken only when the element sets none itself, and base
                     ' patterns follow the element's patterns in the list. Only one base level is
                     ' read, and its enumerations and value limits are not taken.
                     If TypeRestriction.BaseType IsNot Nothing Then
@@ -297,13 +301,13 @@ Namespace Define.Objects.Defines.Parameter
                                         Case "XmlSchemaMinLengthFacet"
                                             Dim dataMinLength As System.Xml.Schema.XmlSchemaMinLengthFacet =
                                             objCollection(i)
-                                            If dataMinLength.Value <> "" Then
+                                            If dataMinLength.Value <> "" AndAlso Not blnOwnMinLength Then
                                                 Me.MinLength = dataMinLength.Value
                                             End If
                                         Case "XmlSchemaMaxLengthFacet"
                                             Dim dataMaxLength As System.Xml.Schema.XmlSchemaMaxLengthFacet =
                                             objCollection(i)
-                                            If dataMaxLength.Value <> "" Then
+                                            If dataMaxLength.Value <> "" AndAlso Not blnOwnMaxLength Then
                                                 Me.MaxLength = dataMaxLength.Value
                                             End If
                                         Case "XmlSchemaPatternFacet"

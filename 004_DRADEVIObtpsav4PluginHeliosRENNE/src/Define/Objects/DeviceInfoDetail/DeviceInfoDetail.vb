@@ -346,6 +346,8 @@ Namespace Define.Objects.DeviceInfoDetail
 
             Temp.Signature = Me.Signature
 
+            Temp.SignatureMethod = Me.SignatureMethod
+
             Temp.Encryption = Me.Encryption
 
             Temp.UntrustedMail = Me.UntrustedMail
@@ -370,6 +372,7 @@ Namespace Define.Objects.DeviceInfoDetail
             If Me.Condition.Equals(objInfo.Condition) = False Then Return False
             If Me.Enable.Equals(objInfo.Enable) = False Then Return False
             If Me.Signature.Equals(objInfo.Signature) = False Then Return False
+            If Me.SignatureMethod.Equals(objInfo.SignatureMethod) = False Then Return False
             If Me.Encryption.Equals(objInfo.Encryption) = False Then Return False
             If Me.UntrustedMail.Equals(objInfo.UntrustedMail) = False Then Return False
             If Me.AutomaticObtain.Equals(objInfo.AutomaticObtain) = False Then Return False

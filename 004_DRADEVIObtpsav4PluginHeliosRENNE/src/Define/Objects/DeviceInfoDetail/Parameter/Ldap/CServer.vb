@@ -222,8 +222,8 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.Ldap
         End Sub
 
         ''' <summary>
-        ''' VerificationStrength, DefaultSearchCondition and AuthenticationUserList are rebuilt
-        ''' through their own Copy. All other members, SearchAttributeAuth included, are assigned
+        ''' VerificationStrength, DefaultSearchCondition, AuthenticationUserList and SearchAttributeAuth
+        ''' are rebuilt through their own Copy. All other members are assigned
         ''' from this server as they are.
         ''' </summary>
         Public Function Copy() As CServer
@@ -244,7 +244,7 @@ Namespace Define.Objects.DeviceInfoDetail.Parameter.Ldap
             myCopy.AuthenticationUserList = Me.AuthenticationUserList.Copy
             myCopy.SearchBase = Me.SearchBase
             myCopy.MaxResult = Me.MaxResult
-            myCopy.SearchAttributeAuth = Me.SearchAttributeAuth
+            myCopy.SearchAttributeAuth = Me.SearchAttributeAuth.Copy
             Return myCopy
         End Function
 

@@ -252,7 +252,7 @@ Namespace Define.Objects.DevicePermanentSetting
         ''' The object initializer runs after the constructor, so all seventeen defaults it creates
         ''' are replaced with values from this instance. The nested groups, ScanToUsb, OcrSetting,
         ''' GraphicOutline and the two file-name settings go through their own Copy. The six
-        ''' CDefineItem scan options from CompressMono to ADFSkewSetting are assigned as they stand.
+        ''' CDefineItem scan options from CompressMono to ADFSkewSetting also go through their own Copy.
         ''' A member added to the class must also be listed here, or the copy silently keeps the
         ''' constructor default for it.
         ''' </summary>
@@ -263,12 +263,12 @@ Namespace Define.Objects.DevicePermanentSetting
             .SuffixInfoList = Me.SuffixInfoList.Copy,
             .FunctionInfo = Me.FunctionInfo.Copy,
             .ScanDefault = Me.ScanDefault.Copy,
-            .CompressMono = Me.CompressMono,
-            .CompressJpeg = Me.CompressJpeg,
-            .CompactPdfQuality = Me.CompactPdfQuality,
-            .PrefixSuffixDefaultNo = Me.PrefixSuffixDefaultNo,
-            .CompactPDFOperationSetting = Me.CompactPDFOperationSetting,
-            .ADFSkewSetting = Me.ADFSkewSetting,
+            .CompressMono = Me.CompressMono.Copy,
+            .CompressJpeg = Me.CompressJpeg.Copy,
+            .CompactPdfQuality = Me.CompactPdfQuality.Copy,
+            .PrefixSuffixDefaultNo = Me.PrefixSuffixDefaultNo.Copy,
+            .CompactPDFOperationSetting = Me.CompactPDFOperationSetting.Copy,
+            .ADFSkewSetting = Me.ADFSkewSetting.Copy,
             .ScanToUsb = Me.ScanToUsb.Copy,
             .OcrSetting = Me.OcrSetting.Copy,
             .GraphicOutline = Me.GraphicOutline.Copy,

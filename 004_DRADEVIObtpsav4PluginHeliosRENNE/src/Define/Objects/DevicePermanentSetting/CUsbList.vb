@@ -52,11 +52,11 @@ Namespace Define.Objects.DevicePermanentSetting
         End Sub
 
         ''' <summary>
-        ''' The three switches are assigned as they stand rather than through Copy. The
+        ''' The three switches are each duplicated through their own Copy. The
         ''' constructor's fresh items are discarded by the initializer.
         ''' </summary>
         Public Function Copy() As CUsbList
-            Return New CUsbList() With {.ScanToUsb = Me.ScanToUsb, .UsbPrint = Me.UsbPrint, .UsbToBox = Me.UsbToBox}
+            Return New CUsbList() With {.ScanToUsb = Me.ScanToUsb.Copy(), .UsbPrint = Me.UsbPrint.Copy(), .UsbToBox = Me.UsbToBox.Copy()}
         End Function
 
         ''' <summary>

@@ -957,8 +957,8 @@ Namespace Define.Valid.Address
 				End If
 				For i As Integer = 0 To objCheckObject.JobCommonConfiguration.JobInfo.BoxJobIDList.Count - 1
 					If Not (chkDefineItem(objCheckObject.JobCommonConfiguration.JobInfo.BoxJobIDList(i), objDefObject.JobCommonConfiguration.JobInfo.BoxJobIDList.BoxJobID)) Then
-						errorItemSetting(PROGRAM_KEY.JobCommonConfiguration_JobInfo_BoxJobIDList_BoxJobID)
 						Validater.ErrorArrayPoint = i
+						errorItemSetting(PROGRAM_KEY.JobCommonConfiguration_JobInfo_BoxJobIDList_BoxJobID)
 					End If
 				Next
 			End If
@@ -1081,10 +1081,6 @@ Namespace Define.Valid.Address
 				End If
 				If (Not chkDefineItem(objCheckObject.FaxConfiguration.FaxCommonMode.Overseas, objDefObject.FaxConfiguration.FaxCommonMode.Overseas)) Then
 					errorItemSetting(PROGRAM_KEY.FaxConfiguration_FaxCommonMode_Overseas)
-				End If
-
-				If (Not chkDefineItem(objCheckObject.FaxConfiguration.FaxCommonMode.Ecm, objDefObject.FaxConfiguration.FaxCommonMode.Ecm)) Then
-					errorItemSetting(PROGRAM_KEY.FaxConfiguration_FaxCommonMode_Ecm)
 				End If
 
 				If (Not chkDefineItem(objCheckObject.FaxConfiguration.FaxCommonMode.Ecm, objDefObject.FaxConfiguration.FaxCommonMode.Ecm)) Then

@@ -324,12 +324,12 @@ Namespace Define.Valid.DeviceInfoDetail
     End Function
 
     ''' <summary>
-    ''' Uses Double.TryParse with the current culture, so signs, exponents, surrounding spaces and
-    ''' thousands separators can count as numeric. The parsed value is discarded.
+    ''' Uses Integer.TryParse with the current culture, the same rules Convert.ToInt32 applies, so a
+    ''' value that counts as numeric also converts without an exception. The parsed value is discarded.
     ''' </summary>
     Private Shared Function IsNumeric(ByVal sCheck As String) As Boolean
-        Dim dDummy As Double = 0
-        Return Double.TryParse(sCheck, dDummy)
+        Dim iDummy As Integer = 0
+        Return Integer.TryParse(sCheck, iDummy)
     End Function
 
 	End Class

@@ -94,7 +94,7 @@ Namespace Define.Valid.DeviceInfoDetail
                             Validater.ErrorArrayPoint = i
                             setErrorItem(Define.Constant.Fixed.IPP.OperationList_Operation_Index)
                         End If
-                        If chkDefineItem(objCheckObject.OperationList.Item(i).Type, objDefObject.OperationList.Operation.Enable) = False Then
+                        If chkDefineItem(objCheckObject.OperationList.Item(i).Type, objDefObject.OperationList.Operation.Type) = False Then
                             Validater.ErrorArrayPoint = i
                             setErrorItem(Define.Constant.Fixed.IPP.OperationList_Operation_Type)
                         End If

@@ -348,10 +348,11 @@ Public Class MfpTitleSetting
             intObjectIndex = indexCount
             Dim tempOriginalFlag = GetOriginalInfo(indexCount).EditFlag
 
-            ' This leaves the whole pass at the first item that was UnDo originally and is now
-            ' Add; later items keep their flags.
+            ' An item that was UnDo originally and is now Add keeps its flag; later items are
+            ' still recomputed.
             If tempOriginalFlag = CEnumDefine.EEditFlag.UnDo AndAlso GetObject.EditFlag = CEnumDefine.EEditFlag.Add Then
-                Exit While
+                indexCount += 1
+                Continue While
             End If
 
             Dim originalFlag As CEnumDefine.EEditFlag = GetOriginalInfo(indexCount).EditFlag

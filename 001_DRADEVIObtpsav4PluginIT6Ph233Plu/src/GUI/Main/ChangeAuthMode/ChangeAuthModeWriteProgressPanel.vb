@@ -15,6 +15,8 @@ Public Class ChangeAuthModeWriteProgressPanel
     Private Const TIMER_INTERVAL As Integer = 100
     Private Const PROGRESS_VALUE As Integer = 10
     Private myTaskEnd As Boolean '処理終了
+    ' 0 until one timer callback has taken a finishing branch, then 1.
+    Private m_FinishState As Integer
     Private m_ProgressTimer As System.Threading.Timer
     Private m_StartTimer As System.Threading.Timer
     Private m_WizardSetting As CWizardSetting
@@ -112,6 +114,7 @@ Public Class ChangeAuthModeWriteProgressPanel
         End Try
 
         myTaskEnd = False
+        m_FinishState = 0
 
         If m_WizardSetting.ManagementInfo.IsLocalFileManagement Then
 
@@ -172,6 +175,7 @@ Public Class ChangeAuthModeWriteProgressPanel
     Private Sub progressByTimer(ByVal sender As Object)
         If myThread Is Nothing OrElse (Not myThread.IsAlive AndAlso myTaskEnd) Then
             'myThread is not running OrElse myTask End
+            If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
 
             Try
                 If m_ProgressTimer IsNot Nothing Then
@@ -201,6 +205,7 @@ Public Class ChangeAuthModeWriteProgressPanel
 
         Else
             If myTaskEnd Then
+                If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
                 'Task End
                 'myTimer, myThread stop!!
                 Try

@@ -22,6 +22,8 @@ Public Class SuperRestoreProgressPanel
     Private Const PROGRESS_VALUE As Integer = 10 '  プログレスバーの増分(%)
     '  処理終了フラグ
     Private myTaskEnd As Boolean
+    ' 0 until one timer callback has taken a finishing branch, then 1.
+    Private m_FinishState As Integer
 
     '  Timer
     Private m_ProgressTimer As System.Threading.Timer '  プログレスバーを更新
@@ -82,6 +84,7 @@ Public Class SuperRestoreProgressPanel
 
         '処理開始フラグ
         myTaskEnd = False
+        m_FinishState = 0
 
         '-- COM処理を宣言
         ComExecutable = New SdkLibV751.ComSequence.CSuperRestoreSequence( _
@@ -117,6 +120,7 @@ Public Class SuperRestoreProgressPanel
 
         '   処理を終わったのか？
         If myThread Is Nothing OrElse (Not myThread.IsAlive AndAlso myTaskEnd = True) Then
+            If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
             '   進行度を完了に
             Try
                 ' Runs on a thread-pool thread, so bar updates and the event go through Invoke.
@@ -148,6 +152,7 @@ Public Class SuperRestoreProgressPanel
         Else
             '   正常終了したのか？
             If (myTaskEnd = True) Then
+                If System.Threading.Interlocked.Exchange(m_FinishState, 1) <> 0 Then Return
                 '   Timer 停止
                 Try
                     ' Here the end flag is set while the thread is still alive, and unlike the

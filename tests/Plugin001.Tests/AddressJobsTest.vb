@@ -354,6 +354,32 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub DeletingAPrefixThatIsNotTheDefaultKeepsTheDefault()
+        InFolder(Sub(strFolder)
+            ' Slots 1 and 2 hold prefixes the device has; slot 1 is the default.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("127.0.61.3")
+            Dim objScan As Dev.Device.AdminSetting.Permanent.CScan = objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
+            For i As Integer = 0 To 1
+                objScan.PrefixSettingList(i).Prefix = "P" & (i + 1)
+                objScan.PrefixSettingList(i).EditFlag = EEditFlag.eNone
+                objScan.SuffixSettingList(i).EditFlag = EEditFlag.eNone
+            Next
+            objScan.PrefixSuffixDefaultNo = "No1"
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("127.0.61.3", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.61.3", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressPrefixSuffixType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstData")
+                objList.SelectedItems.Clear()
+                objList.Items(1).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), New List(Of String), Yes)
+                Assert.Equal(EEditFlag.eDelete, objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList(1).EditFlag)
+                Assert.Equal("No1", objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSuffixDefaultNo)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ARegisteredTitleEditedOrDeletedOnItsScreenMakesTheWindowWritable()
         InFolder(Sub(strFolder)
             Dim Edit As Action(Of MdiChild.AbstractMfpView, String) = Sub(objView, strTitle)

@@ -380,6 +380,22 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub UntickingASendModeInTheProgramKeyFilterWithNoRowSelectedHidesThatMode()
+        InFolder(Sub(strFolder)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.61.4", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+                Dim objFilter As CheckedListBox = Find(Of CheckedListBox)(objView, "clbSendModeFilter")
+                ' A new device's keys are all free, listed under the last filter item ("unregistered").
+                Assert.NotEqual(0, objList.Items.Count)
+                objFilter.ClearSelected()
+                objFilter.SetItemChecked(objFilter.Items.Count - 1, False)
+                Assert.Equal(0, objList.Items.Count)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ARegisteredTitleEditedOrDeletedOnItsScreenMakesTheWindowWritable()
         InFolder(Sub(strFolder)
             Dim Edit As Action(Of MdiChild.AbstractMfpView, String) = Sub(objView, strTitle)

@@ -465,6 +465,9 @@ Partial Public Class UCtlAdminListProtocolAssign
     Public Function GetText() As String
 
         Dim intCount As Integer = 0
+        If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then
+            Return CResource.GetResource("Ipsec_Item_NoSetting", "", "")
+        End If
         For intCount = 0 To Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count - 1
             '設定ありの場合に表示を変更
             If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(intCount).IsEntry Then

@@ -1084,7 +1084,7 @@ Namespace Utility
             Dim Length As Integer
             ' A minimum length that doesn't parse counts as 0.
             Integer.TryParse(sMinPasswordLength, Length)
-            If _Password Is Nothing Then
+            If String.IsNullOrEmpty(_Password) Then
                 Return False
             End If
             If _Password.Length < Length Then

@@ -230,6 +230,44 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub ASpeedDialKeyKeepsItsEntrysStoredNumberWhenPickedAndWhenOpenedAgain()
+        InFolder(Sub(strFolder)
+            ' One e-mail entry in slot 1, stored as "1" (shown as "0001").
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("127.0.62.2")
+            With objDevice.DeviceData.Address.AbbrCollection(0)
+                .Name = "Alice" : .IsEntry = True : .IsExist = True : .SendConfiguration.AddressInfo.SendMode = "Email"
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("127.0.62.2", objDevice)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.62.2", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                          Sub(f)
+                              Find(Of RadioButton)(f, "rdoSpeedDial_Acs").Checked = True : Ok(f)
+                          End Sub,
+                          Sub(f)
+                              Enter(f, "txtName", "Key1") : Find(Of Button)(f, "btnBrowse_AcsD").PerformClick()
+                          End Sub,
+                          Sub(f)
+                              Find(Of ListView)(f, "lstRecord").Items(0).Selected = True : Ok(f)
+                          End Sub,
+                          Ok)
+                Assert.True(objWindow.WriteDevice())
+            End Using
+            Assert.Equal("1", DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("127.0.62.2").DeviceData.Address.ProgramKeyCollection(0).SendConfiguration.AddressInfo.AbbrNo)
+            Using objWindow As Main.FDeviceView = OpenWindow("127.0.62.2", strFolder)
+                ' The key opened and confirmed unchanged still names the entry by "1".
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressProgramType)
+                Find(Of ListView)(objView, "lstProgramKey").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String), Ok)
+                Assert.Equal("1", objWindow.TargetDevice.DeviceData.Address.ProgramKeyCollection(0).SendConfiguration.AddressInfo.AbbrNo)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ASpeedDialKeyWithNoEntryPickedIsRefusedAsNecessary()
         InFolder(Sub(strFolder)
             Dim messages As New List(Of String)

@@ -75,6 +75,29 @@ Public Class ScreensJobsTest
     End Sub
 
     <Fact>
+    Public Sub ALocalFileWithoutBySizeCountersShowsNoneOnTheCounterScreen()
+        InFolder("it6-localcounter-", Sub(strFolder)
+            Dim strName As String = "it6-localcounter-" & Guid.NewGuid().ToString("N") & ".bin"
+            Dim strFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName)
+            Try
+                Dim objPlugin As CIT6Ph233Plugin = NewPlugin("127.0.62.3", strFolder)
+                objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+                objPlugin.TargetDeviceManagementInfo.LocalFileName = strName
+                Assert.True(objPlugin.SaveLocalFile("", "", strFile, objPlugin.CryptoKey))
+                Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+                    Assert.True(objWindow.LoadDevice(False))
+                    objWindow.Show()
+                    Dim objCounter As ListView = FindControl(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.DeviceCounterType), "lstCounter")
+                    Assert.Equal(0, objWindow.TargetDevice.AdminDeviceInfo.CounterInfo.DetailCounterInfo.BySizeCounterInfoList.Count)
+                    Assert.DoesNotContain(objCounter.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems.Count > 3 AndAlso i.SubItems(3).Text = "50")
+                End Using
+            Finally
+                If File.Exists(strFile) Then File.Delete(strFile)
+            End Try
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GroupAddedOnTheAddressBookIsWrittenAndLoadedAgain()
         InFolder("it6-group-", Sub(strFolder)
             Using objWindow As Main.FDeviceView = CType(NewPlugin("10.0.0.32", strFolder).GetDeviceInfoForm(), Main.FDeviceView)

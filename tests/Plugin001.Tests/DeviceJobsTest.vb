@@ -129,6 +129,38 @@ Public Class DeviceJobsTest
     End Sub
 
     <Fact>
+    Public Sub TheLocalFileWriteMakesTheBoxesOfEveryDeletedUserPublic()
+        Dim strName As String = "it6-boxes-" & Guid.NewGuid().ToString("N") & ".bin"
+        Dim strFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strName)
+        Try
+            Dim objPlugin As CIT6Ph233Plugin = NewPlugin("127.0.62.4", Path.GetTempPath())
+            objPlugin.TargetDeviceManagementInfo.IsLocalFileManagement = True
+            objPlugin.TargetDeviceManagementInfo.LocalFileName = strName
+            Assert.True(objPlugin.SaveLocalFile("", "", strFile, objPlugin.CryptoKey))
+            Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV751.CDevice = MainControl.CLocalFileConctol.LoadLocalFile(objPlugin.DataFolderPath, objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+            ' Two deleted users whose boxes are to become Public; their private boxes are next to each other.
+            For Each strNo As String In {"1", "2"}
+                Dim objUser As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CUserInfo With {.EditFlag = EEditFlag.Delete}
+                objUser.AuthUserSetting.AuthNo = strNo
+                objUser.AuthUserSetting.UserName = "user" & strNo
+                objUser.AuthUserSetting.BoxOperation = "Public"
+                objDevice.DeviceData.Authentication.UserCollection.Add(objUser)
+                Dim objBox As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxInfo With {.BoxID = strNo}
+                objBox.ComInf.BoxName = strNo
+                objBox.ComInf.BoxAttribute.Attribute = "Private"
+                objBox.CreateInf.UserName = "user" & strNo
+                objDevice.DeviceData.DeviceBox.UserBoxList.Add(objBox)
+            Next
+            Assert.True(MainControl.CLocalFileConctol.WriteToLocalFile(objDevice, objPlugin.TargetDeviceManagementInfo, objPlugin.DataFolderPath, objPlugin.CryptoKey, False, False))
+            Dim objBoxes As List(Of DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxInfo) = objDevice.DeviceData.DeviceBox.UserBoxList.Cast(Of DRADEVIO.bt.psa.v4.DataObjectV751.Device.Box.CBoxInfo)().Where(Function(b) b.BoxID = "1" OrElse b.BoxID = "2").ToList()
+            Assert.Equal(2, objBoxes.Count)
+            Assert.All(objBoxes, Sub(b) Assert.Equal("Public", b.ComInf.BoxAttribute.Attribute))
+        Finally
+            If File.Exists(strFile) Then File.Delete(strFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExportedFileImportsWithItsKeyOnly()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-export-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(strFolder)

@@ -44,8 +44,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         End Property
 
         Public Sub SetData(ByVal _Checked As Boolean)
-            chkData_Acs.Checked = _Checked
             myOriginalCheck = _Checked
+            chkData_Acs.Checked = _Checked
         End Sub
 
         Public Function GetData() As Boolean

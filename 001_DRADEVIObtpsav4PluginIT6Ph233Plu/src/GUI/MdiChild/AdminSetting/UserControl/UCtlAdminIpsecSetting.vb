@@ -62,8 +62,8 @@ Partial Public Class UCtlAdminIpsecSetting
     ''' <param name="_TcpipGeneral">CTcpipGeneral</param>
     Public Sub SetData(ByVal _TcpipGeneral As CTcpipGeneral)
         ' The combos get their items in InitControl, so InitControl must run before this.
-        chkData_Acs.Checked = _TcpipGeneral.Ipsec.IsEnable
         myInitValue = _TcpipGeneral.Ipsec.IsEnable
+        chkData_Acs.Checked = _TcpipGeneral.Ipsec.IsEnable
         cmbDefaultAction.SelectedValue = _TcpipGeneral.Ipsec.IpsecPolicy.DefaultAction
         cmbCookie.SelectedValue = _TcpipGeneral.Ipsec.IpsecPolicy.Cookie
         cmblIcmp.SelectedValue = _TcpipGeneral.Ipsec.IpsecPolicy.IpsecSettingPassedIcmp
@@ -203,8 +203,8 @@ Partial Public Class UCtlAdminIpsecSetting
     ''' </summary>
     Public Sub SetData(ByVal _Value As Boolean, ByVal _Enabled As Boolean)
         Me.Enabled = _Enabled
-        chkData_Acs.Checked = _Value
         myInitValue = _Value
+        chkData_Acs.Checked = _Value
     End Sub
 
 #End Region

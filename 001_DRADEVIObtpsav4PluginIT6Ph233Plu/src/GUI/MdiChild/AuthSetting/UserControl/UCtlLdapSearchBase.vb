@@ -80,12 +80,12 @@ Public Class UCtlLdapSearchBase
         Me.Enabled = _Enabled
         ' The UI keeps at most one radio button checked, while the stored originals keep both
         ' flags exactly as passed.
-        Me.rdoSubTree.Checked = _CheckedRdoSubTree
         myOriginalRdoSubTree = _CheckedRdoSubTree
-        Me.rdoOneLevel.Checked = _CheckedRdoOneLevel
         myOriginalRdoOneLevel = _CheckedRdoOneLevel
-        Me.txtData.Text = _Value
         myOriginalText = _Value
+        Me.rdoSubTree.Checked = _CheckedRdoSubTree
+        Me.rdoOneLevel.Checked = _CheckedRdoOneLevel
+        Me.txtData.Text = _Value
     End Sub
 
     ''' <summary>コントロールからデータを取得します。</summary>

@@ -124,7 +124,7 @@ Namespace Utility
                             End If
                             ' A second server of "0" means none, so it frees nothing and removes
                             ' nothing.
-                            If Not objServerGroupInfo.ServerSelect2.Equals("0") Then
+                            If Not "0".Equals(objServerGroupInfo.ServerSelect2) Then
                                 If strServerSelectList.Contains(objServerGroupInfo.ServerSelect2) Then
                                     strServerSelectList.Remove(objServerGroupInfo.ServerSelect2)
                                 End If

@@ -139,7 +139,7 @@ Namespace Utility
                             End If
                             ' A ServerSelect2 of "0" is treated as no second server, so it never
                             ' reserves a server.
-                            If objIccServerGroupInfo.ServerSelect2.Equals("0") = False AndAlso strServerList.Contains(objIccServerGroupInfo.ServerSelect2) Then
+                            If "0".Equals(objIccServerGroupInfo.ServerSelect2) = False AndAlso strServerList.Contains(objIccServerGroupInfo.ServerSelect2) Then
                                 strServerList.Remove(objIccServerGroupInfo.ServerSelect2)
                             End If
                         Case Else

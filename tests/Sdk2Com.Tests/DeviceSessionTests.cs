@@ -34,6 +34,20 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void AnAdminPasswordWithXmlMarkupCharactersLogsIn()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                System.IO.Directory.CreateDirectory(System.IO.Path.Combine(dev.Path_, "127.0.0.1"));
+                System.IO.File.WriteAllText(System.IO.Path.Combine(dev.Path_, "127.0.0.1", "device.xml"),
+                    "<Device><AdminPassword>R&amp;D&lt;1&gt;</AdminPassword></Device>");
+                var access = Open("R&D<1>", dev.Path_);
+                Assert.True(access.Login());
+                Assert.True(access.Logout());
+            }
+        }
+
+        [Fact]
         public void ALockedDeviceRefusesASecondLockUntilItIsReleased()
         {
             using (var dev = new DeviceFolder())

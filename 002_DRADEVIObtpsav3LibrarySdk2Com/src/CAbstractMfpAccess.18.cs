@@ -639,7 +639,7 @@ using DRADEVIO.OpenAPISDK.BaseLayer;
 
 		public bool Fnc_RegistProgramKey_byPackage(CProgramKeyCollection pgList, ref int nExcuteCount)
 		{
-			if (isSupportAbbr() == false)
+			if (isSupportProgramKey() == false)
 			{
 				return true;
 			}

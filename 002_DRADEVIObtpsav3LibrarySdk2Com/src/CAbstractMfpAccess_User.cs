@@ -739,13 +739,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 {
                     lAuthNo = 0;
                     // Before API version 6.0, or from 51.0 on, an authentication number that
-                    // parses as an integer above 29999 is shifted down by 30000 before the package
-                    // is built, so 30005 is written as 5. Numbers that don't parse are left
+                    // parses as an integer from 30000 to 31000 is shifted down by 30000 before the
+                    // package is built, so 30005 is written as 5. Numbers that don't parse are left
                     // unchanged.
                     if ((!IsOverVersionCommon(6, 0) | IsOverVersionCommon(51, 0)) && int.TryParse(user.AuthUserSetting.AuthNo, out lAuthNo))
                     {
-                        if (lAuthNo > 29999 ||
-                            lAuthNo > 31001)
+                        if (lAuthNo > 29999 &&
+                            lAuthNo < 31001)
                         {
                             // The shift changes the stored user in place, so the collection keeps
                             // the shifted number after this call returns.

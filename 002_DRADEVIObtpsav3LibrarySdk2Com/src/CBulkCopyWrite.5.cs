@@ -318,7 +318,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
                     // ユーザ情報書込み
-                    if (!WriteUserByPackage(ref this.m_nTrackExecutedCount, progress))
+                    if (!WriteUserByPackage(ref this.m_nUserExecutedCount, progress))
                     {
                         m_LastErrorApi = "WriteUserByPackage";
                         return false;
@@ -707,7 +707,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
                     // ユーザ情報書込み
-                    if (!this.WriteUserByPackageVLAN(ref m_nTrackExecutedCount, progress))
+                    if (!this.WriteUserByPackageVLAN(ref m_nUserExecutedCount, progress))
                     {
                         m_LastErrorApi = "WriteUserByPackageVLAN";
                         return false;

@@ -236,12 +236,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                                 try
                                 {
                                     // A fault that cannot be parsed is ignored so the failure can
-                                    // still be logged. In that case m_Fault keeps whatever value
-                                    // it held before this call.
+                                    // still be logged. In that case m_Fault is cleared, so no
+                                    // detail from an earlier request is logged.
                                     m_Fault = CMessageUtility.GetFault(rt, m_MessageNamespace);
                                 }
                                 catch (System.Exception)
                                 {
+                                    m_Fault = null;
                                 }
                                 string strResult = "";
                                 if (m_Fault != null)
@@ -857,6 +858,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             }
                             catch (System.Exception)
                             {
+                                m_Fault = null;
                             }
                             string strResult = "";
                             if (m_Fault != null)
@@ -951,6 +953,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                             }
                             catch (System.Exception)
                             {
+                                m_Fault = null;
                             }
                             string strResult = "";
                             if (m_Fault != null)

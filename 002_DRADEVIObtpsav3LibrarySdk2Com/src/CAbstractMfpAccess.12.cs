@@ -321,6 +321,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 							}
 							catch ( System.Exception ex )
 							{
+								this.m_Fault = null;
 							}
 
 							string strErrorDetails = "";
@@ -482,6 +483,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 							}
 							catch (System.Exception ex)
 							{
+								this.m_Fault = null;
 							}
 
 							string strErrorDetails = "";
@@ -870,6 +872,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 							}
 							catch (System.Exception ex)
 							{
+								this.m_Fault = null;
 							}
 
 							string strErrorDetails = "";

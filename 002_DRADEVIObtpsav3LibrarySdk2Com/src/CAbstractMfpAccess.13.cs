@@ -561,7 +561,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                     {
                                         m_Fault = DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.CMessageUtility.GetFault(sResponse, m_MessageNamespace);
                                     }
-                                    catch (Exception ex) { }
+                                    catch (Exception ex) { m_Fault = null; }
                                     //Fault情報の取得
                                     if (m_Fault != null)
                                     {

@@ -245,6 +245,40 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void MaintenanceGivesANewEntryTheLowestFreeNumberOnAnOpenApi51_1Device()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>51</Major><Minor>1</Minor>");
+                var add = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                foreach (string name in new[] { "Alpha", "Beta", "Gamma", "Delta" })
+                {
+                    add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(add.TargetDevice.DeviceData.Address.AbbrCollection.Count + 1, name, "Append"));
+                }
+                add.Execute();
+                Assert.True(add.Result, add.LastErrorApi);
+
+                var delete = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                delete.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(1, "Alpha", "Delete"));
+                delete.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(2, "Beta", "Delete"));
+                delete.Execute();
+                Assert.True(delete.Result, delete.LastErrorApi);
+
+                // The device holds entries 3 and 4: the new entry takes number 1.
+                var append = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                append.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(5, "Epsilon", "Append"));
+                append.Execute();
+                Assert.True(append.Result, append.LastErrorApi);
+
+                var read = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None));
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                var names = read.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().OrderBy(a => int.Parse(a.AbbrNo)).Select(a => a.AbbrNo + " " + a.Name).ToArray();
+                Assert.Equal(new[] { "1 Epsilon", "3 Gamma", "4 Delta" }, names);
+            }
+        }
+
+        [Fact]
         public void VlanProbeTellsAModelWithVlanFromOneWithout()
         {
             using (var dev = new DeviceFolder())

@@ -279,6 +279,22 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void MaintenanceThatTheDeviceRefusesIsReportedAsFailed()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                // A device with room for one entry refuses the second.
+                MakeDevice(dev.Path_, "127.0.0.1", "<AbbrMax>1</AbbrMax>");
+                var add = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(1, "Alpha", "Append"));
+                add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(2, "Beta", "Append"));
+                add.Execute();
+                Assert.False(add.Result);
+                Assert.False(string.IsNullOrEmpty(add.LastErrorApi));
+            }
+        }
+
+        [Fact]
         public void VlanProbeTellsAModelWithVlanFromOneWithout()
         {
             using (var dev = new DeviceFolder())

@@ -40,23 +40,21 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             try
             {
-                // An early exit here raises a failed completion, and the finally block then raises
-                // a second completion with m_Result false.
+                // An early exit here raises no completion of its own; the finally block raises
+                // the one completion with m_Result false.
                 if (this.GetOpenApiVersionByHttp() == false)
                 {
                     this.m_LastErrorApi = "GetOpenApiVersionByHttp";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
                 if (this.InitAppReq() == false)
                 {
                     this.m_LastErrorApi = "InitAppReq";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
 
-                // From here on an early return raises no completion of its own; the finally block
-                // reports the failure.
+                // Likewise an early return after this raises no completion of its own; the
+                // finally block reports the failure.
                 if (this.Login() == false)
                 {
                     this.m_LastErrorApi = "Login";

@@ -399,10 +399,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 }
                 return m_PackageWriteResult;
             }
-            catch (System.Exception)
+            catch (System.Exception ex)
             {
-                // Any exception after a step has started is reported only as false. m_LastErrorApi
-                // keeps whatever value was set before.
+                // Any exception after a step has started is logged, m_LastErrorApi names this
+                // method, and false is returned.
+                m_LastErrorApi = "WritePackage_ActiveJobChk";
+                myLogger.UserLog(ex.Message, "E");
                 return false;
             }
             finally
@@ -789,10 +791,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 }
                 return m_PackageWriteResult;
             }
-            catch (System.Exception)
+            catch (System.Exception ex)
             {
-                // Any exception after a step has started is reported only as false. m_LastErrorApi
-                // keeps whatever value was set before.
+                // Any exception after a step has started is logged, m_LastErrorApi names this
+                // method, and false is returned.
+                m_LastErrorApi = "WritePackage_ActiveJobChkVLAN";
+                myLogger.UserLog(ex.Message, "E");
                 return false;
             }
             finally

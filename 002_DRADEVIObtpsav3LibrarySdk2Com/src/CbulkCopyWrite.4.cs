@@ -328,7 +328,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
 
-                    if (!WriteUserByPackageVLAN(ref m_nTrackExecutedCount, dRate))
+                    if (!WriteUserByPackageVLAN(ref m_nUserExecutedCount, dRate))
                     {
                         m_LastErrorApi = "WriteUserByPackageVLAN";
                         return false;

@@ -90,5 +90,18 @@ namespace Sdk2Com.Tests
             address.SendMode = "SipFax";
             Assert.True(CVersionConvertUtility.IsFaxAddress(key, faxAbbrs, faxGroups));
         }
+
+        [Fact]
+        public void AV30PublicUsersPrintAndPrintSendLimitsAreConvertedEachToItsOwn()
+        {
+            var source = new DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth.CAuthSetting();
+            source.PublicUserSetting.FunctionLimit.EnablePrint = "On";
+            source.PublicUserSetting.FunctionLimit.EnablePrintSend = "Off";
+
+            var limit = CAuthConvert.ConvertItem(source).PublicUserSetting.FunctionLimit;
+
+            Assert.Equal("On", limit.EnablePrint);
+            Assert.Equal("Off", limit.EnablePrintSend);
+        }
     }
 }

@@ -27,6 +27,29 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void APackageFaultMarksTheEntriesItsErrorListNamesAsFailedDuringAJob()
+        {
+            string fault = string.Format(Env, "<SOAP-ENV:Fault><faultcode>SOAP-ENV:Server</faultcode><detail><m:Result xmlns:m=\"" + Ns + "\"><ErrorDetails>SetError</ErrorDetails>"
+                + "<SetErrorList><SetErrorInfo><ID>2</ID><SetErrorCode>GeneralDuringJobExist</SetErrorCode></SetErrorInfo></SetErrorList></m:Result></detail></SOAP-ENV:Fault>");
+            var list = new CAbbrCollection();
+            list.Add(new CAbbr { AbbrNo = "1" });
+            list.Add(new CAbbr { AbbrNo = "2" });
+
+            Assert.True(CMessageUtility.SetWriteFailedStatusForAbbrForPackage(fault, Ns, ref list));
+            Assert.False(list[0].IsWriteFailDuringJobExecution);
+            Assert.True(list[1].IsWriteFailDuringJobExecution);
+        }
+
+        [Fact]
+        public void AnEntryNamedAfterTheFirstInTheFailedListIsFoundThere()
+        {
+            string reply = string.Format(Env, "<m:AppResSetAbbr xmlns:m=\"" + Ns + "\"><AbbrNgList><Abbr><AbbrNo>3</AbbrNo></Abbr><Abbr><AbbrNo>5</AbbrNo></Abbr></AbbrNgList></m:AppResSetAbbr>");
+
+            Assert.True(CMessageUtility.CheckFailedAbbrForActiveJob(reply, Ns, "5"));
+            Assert.False(CMessageUtility.CheckFailedAbbrForActiveJob(reply, Ns, "4"));
+        }
+
+        [Fact]
         public void AReplyWithoutEntriesGivesAnEmptyList()
         {
             string empty = string.Format(Env, "<m:AppResGetAbbr xmlns:m=\"" + Ns + "\"><ResultInfo><Result>Success</Result></ResultInfo></m:AppResGetAbbr>");

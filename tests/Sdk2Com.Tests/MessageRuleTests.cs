@@ -50,6 +50,26 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void TheProgramKeyPackageLeavesOutAKeyTheBulkCopyDropped()
+        {
+            var keys = new CProgramKeyCollection();
+            keys.Add(new CProgramKey { KeyNo = "1", Name = "KeptKey", EditFlag = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.NEW });
+            keys.Add(new CProgramKey { KeyNo = "2", Name = "DroppedKey", EditFlag = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.DELETE });
+            string file = System.IO.Path.GetTempFileName();
+            try
+            {
+                Assert.True(CMessageUtility.MakeProgramPackageData("6", "9", "Model", file, keys));
+                string text = System.IO.File.ReadAllText(file);
+                Assert.Contains("KeptKey", text);
+                Assert.DoesNotContain("DroppedKey", text);
+            }
+            finally
+            {
+                System.IO.File.Delete(file);
+            }
+        }
+
+        [Fact]
         public void AReplyWithoutEntriesGivesAnEmptyList()
         {
             string empty = string.Format(Env, "<m:AppResGetAbbr xmlns:m=\"" + Ns + "\"><ResultInfo><Result>Success</Result></ResultInfo></m:AppResGetAbbr>");

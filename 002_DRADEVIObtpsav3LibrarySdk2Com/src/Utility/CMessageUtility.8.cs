@@ -96,7 +96,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                         {
                             // A row with fewer columns than a mapped index throws
                             // IndexOutOfRangeException here or in any later lookup; the catch
-                            // below swallows it and the method returns the count reached so far.
+                            // below then makes the method return -1.
                             DeviceInfo.DeviceDetailInfo.DeviceGeneralInfo.ProductName = rowlist[Convert.ToInt32(ht["ProductName"])];
                         }
                         if (ht.ContainsKey("ProductID"))
@@ -318,6 +318,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                i_return = -1;
             }
 
             return i_return;
@@ -527,6 +528,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                i_return = -1;
             }
 
             return i_return;

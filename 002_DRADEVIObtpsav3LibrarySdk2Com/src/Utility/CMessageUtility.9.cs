@@ -103,8 +103,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                     if (XmlList.ContainsKey(CCommon.eUSER_DATAS.AuthNo.ToString()))
                     {
                         // A row with fewer fields than the mapped column index throws. The catch
-                        // then stops the import, and the count returned covers only the rows
-                        // before it.
+                        // then stops the import, and -1 is returned.
                         authData.AuthUserSetting.AuthNo = strDat[Convert.ToInt32(XmlList[CCommon.eUSER_DATAS.AuthNo.ToString()])];
                     }
 
@@ -595,9 +594,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                retIndex = -1;
             }
 
-            // Any exception is swallowed, so a parse error shows up only as a lower count.
+            // Any exception makes the method return -1.
             return retIndex;
         }
 
@@ -814,8 +814,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                                     authData.UserAuthData.DeviceAuthMethod = "CardAuth";
 
                                     // A value that is not valid Base64 throws FormatException. The
-                                    // outer catch then ends the whole import, and the rows already
-                                    // applied stay counted.
+                                    // outer catch then ends the whole import and -1 is returned; the
+                                    // rows already applied stay applied.
                                     byte[] bytesData = Convert.FromBase64String(temp);
 
                                     // ExtraCardType_143の場合はデータを切らない
@@ -876,6 +876,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                retIndex = -1;
             }
 
             return retIndex;
@@ -1136,10 +1137,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
+                retIndex = -1;
             }
 
-            // Exceptions are swallowed here too, and the count covers only the rows completed
-            // before the failure.
+            // Here too any exception makes the method return -1.
             return retIndex;
         }
     }

@@ -24,8 +24,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 			// 引数チェック
 			//. 指定CSVファイルがない場合は何もしない
 			string m1 = "";
-			// Count of rows turned into presets. It is also the return value when an exception
-			// stops the loop, so the caller gets the number added before the failure.
+			// Count of rows turned into presets. When an exception stops the loop, -1 is
+			// returned instead.
 			int ret = 0;
 
 			// Returns -1 without reading anything when the file does not exist. A file whose
@@ -1329,9 +1329,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 			}
 			catch(Exception)
 			{
-				// Any exception ends the read and returns the count so far. Entries already added
-				// to prgInfoList stay there.
-				return ret;
+				// Any exception ends the read and returns -1. Entries already added to prgInfoList
+				// stay there.
+				return -1;
 			}
 			return ret;
 		}

@@ -20,8 +20,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         /// Loads S/MIME certificates from the "#AbbrSMIME" section into matching entries of
         /// abbrInfoList. Returns -1 when the file is missing or the section is empty. Otherwise it
         /// returns the number of data rows whose AddressNo matched an entry, including matched rows
-        /// with a blank CertData cell. If any exception occurs, it returns the count reached so
-        /// far, and entries already updated keep their new certificate.
+        /// with a blank CertData cell. If any exception occurs, it returns -1, and entries already
+        /// updated keep their new certificate.
         /// </summary>
         public static int SetAbbrSmime_CSV(string xmlMessage, ref string fileName, CAbbrCollection abbrInfoList)
         {
@@ -104,8 +104,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                             {
                                 // The file holds the certificate as Base64, and the entry stores
                                 // it as the text produced by byteArrayToHexString. Malformed
-                                // Base64 throws FormatException, which stops the import with the
-                                // current count.
+                                // Base64 throws FormatException, which stops the import with -1.
                                 abbrType = byteArrayToHexString(Convert.FromBase64String(abbrType));
                                 abbrItem.SendConfiguration.AddressInfo.CertificationData = abbrType;
                                 // Marks the certificate as edited so the new data is treated as
@@ -121,7 +120,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
-                return retConunt;
+                return -1;
             }
 
             return retConunt;
@@ -130,7 +129,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         /// <summary>
         /// Same procedure as SetAbbrSmime_CSV, but for the "#ProgramSMIME" section and program
         /// keys, matched by ItemByKeyNo. The key number is still read from the column named
-        /// "AddressNo". It returns -1, a partial count, or a full count on the same terms.
+        /// "AddressNo". It returns -1 or a full count on the same terms.
         /// </summary>
         public static int SetProgramSmime_CSV(string xmlMessage, ref string fileName, CProgramKeyCollection prgmInfoList)
         {
@@ -212,7 +211,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
             }
             catch (Exception)
             {
-                return retConunt;
+                return -1;
             }
 
             return retConunt;

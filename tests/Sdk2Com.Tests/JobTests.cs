@@ -208,6 +208,29 @@ namespace Sdk2Com.Tests
             }
         }
 
+        [Fact]
+        public void ADateTimeReadThatFindsTheDeviceLockedLogsOutAndCompletesOnce()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>51</Major><Minor>1</Minor>");
+                var holder = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.FIXED));
+                Assert.True(holder.GetOpenApiVersionByHttp() && holder.InitAppReq() && holder.Login() && holder.EnterDeviceLock());
+
+                var read = Prepare(new CGetDateTimeSetting(new BackgroundWorker(), dev.Path_));
+                int completions = 0;
+                read.OnRunWorkerCompleted += (sender, e) => completions++;
+                read.Execute();
+
+                Assert.False(read.Result);
+                Assert.Equal("DeviceLock", read.LastErrorApi);
+                Assert.Equal(1, completions);
+                var settings = new System.Xml.XmlDocument();
+                settings.Load(System.IO.Path.Combine(dev.Path_, "127.0.0.1", "device.xml"));
+                Assert.Single(settings.DocumentElement["AuthKey"].InnerText.Split(' '));
+            }
+        }
+
         private static CAbbr Entry(int no, string name, string flag)
         {
             var a = CMakeSampleAbbr.GetAbbr(no - 1);

@@ -185,6 +185,13 @@ namespace LDAPImport.Tests
                     .On("MessageBox", f => Ui.Click(f, "OK"))
                     .On("FServerSetting", f =>
                     {
+                        // A full-width digit, as an IME types it, is not a number here.
+                        Ui.Get<TextBox>(f, "txtTimeout").Text = "\uFF15";
+                        Ui.Press(f, "btnOK");
+                    })
+                    .On("MessageBox", f => Ui.Click(f, "OK"))
+                    .On("FServerSetting", f =>
+                    {
                         Ui.Get<TextBox>(f, "txtTimeout").Text = "120";
                         Ui.Get<RadioButton>(f, "optAuthenticationTypeSimple_Acs").Checked = true;
                         Ui.Get<TextBox>(f, "txtPassword").Text = "a";
@@ -196,7 +203,7 @@ namespace LDAPImport.Tests
                     .On("FServerList", f => Ui.Press(f, "btnOK_Acs"));
                 ui.Run(() => new CLDAPImportServerSettingController(null, "LDAP", "", ERegistryHKEYPlace.CURRENT_USER, path).Execute());
 
-                Assert.Equal(new[] { "The value is out of range.", "The passwords do not match." }, ui.Messages);
+                Assert.Equal(new[] { "The value is out of range.", "Enter a number.", "The passwords do not match." }, ui.Messages);
                 Assert.Equal(0, new CProviderDataController(DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER, path).ProviderDataCollection.Count);
             }
             finally

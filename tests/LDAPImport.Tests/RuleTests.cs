@@ -168,6 +168,22 @@ namespace LDAPImport.Tests
         }
 
         [Fact]
+        public void TrackSearch_AltF4_AsksOnceAndQuits()
+        {
+            CLDAPImportController importer = JobTests.Importer(mySlapd, EImportItem.TRACK, ELimit.LIMIT_YES);
+            importer.Request.ImportLimitSetting.LimitMaxRowCount = 10;
+            Ui ui = new Ui()
+                .On("FSearchTrack", f => typeof(Control).GetMethod("OnKeyDown", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic)
+                    .Invoke(f, new object[] { new KeyEventArgs(Keys.Alt | Keys.F4) }))
+                .On("MessageBox", f => Ui.Click(f, "Yes"));
+            ui.Run(importer.Execute);
+
+            // Yes to the one question closes the screen; closing does not ask again.
+            Assert.Single(ui.Messages);
+            Assert.Equal(EStatus.CANCEL, importer.Result.Status);
+        }
+
+        [Fact]
         public void ServerSetting_BadInputIsRefused_NothingSaved()
         {
             string path = @"SOFTWARE\DRADEVIO.Tests\" + Guid.NewGuid().ToString("N");

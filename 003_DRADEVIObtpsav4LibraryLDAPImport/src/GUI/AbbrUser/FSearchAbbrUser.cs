@@ -609,9 +609,17 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
         if (this.cmbDirectories.Items.Count > 0)
         {
           // The saved directory index is applied only when there are directories; filling the
-          // boxes fires filterChange, which clears the list.
-          this.cmbDirectories.SelectedIndex 
-            = this.myLDAPImportData.SettingData.SearchAbbrUser.Directories;
+          // boxes fires filterChange, which clears the list. An index not below the item count,
+          // for example after servers were removed, falls back to the first server.
+          if (this.myLDAPImportData.SettingData.SearchAbbrUser.Directories < this.cmbDirectories.Items.Count)
+          {
+            this.cmbDirectories.SelectedIndex 
+              = this.myLDAPImportData.SettingData.SearchAbbrUser.Directories;
+          }
+          else
+          {
+            this.cmbDirectories.SelectedIndex = 0;
+          }
         }
         // フィルター:1
         this.cmbFilterItem01.SelectedIndex 

@@ -185,6 +185,18 @@ Public Class DefineExecuteTests
     End Sub
 
     <Fact>
+    Public Sub FilterListAddressWithAnOverlongPartIsListed()
+        Validater.InitDevicePermanentSetting_Filtering()
+        Dim objFiltering As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CIPFiltering
+        objFiltering.Admission.AddressRangeList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange With {.Index = "1", .StartAddress = "10.0.0.1", .EndAddress = "10.0.0.2555555555"})
+        objFiltering.Rejection.AddressRangeList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange With {.Index = "1", .StartAddress = "10.0.0.1", .EndAddress = "10.0.0.3000000000"})
+        ' A typed part too long for a number is an entry in the list, not an exception.
+        Assert.False(Validater.Executes(objFiltering))
+        Assert.Contains(Validater.ErrorLists.Cast(Of ErrorListItem)(), Function(e) e.ErrorItem_FILTERING = Fixed.FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
+        Assert.Contains(Validater.ErrorLists.Cast(Of ErrorListItem)(), Function(e) e.ErrorItem_FILTERING = Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
+    End Sub
+
+    <Fact>
     Public Sub BonjourNameLongerThanItsLimitIsListed()
         Validater.InitDevicePermanentSetting_Bonjour()
         Dim objBonjour As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.CBonjour

@@ -67,6 +67,20 @@ Public Class PluginJobsTest
     End Sub
 
     <Fact>
+    Public Sub LastAccessOfALocalFileLoadingRate2OrPageControlIsHandedToTheHost()
+        For Each enmFunction As CEnumDefine.EFunction In {CEnumDefine.EFunction.Rate2, CEnumDefine.EFunction.PageControl}
+            Dim objPlugin = NewPlugin("127.0.0.1", Path.GetTempPath())
+            Dim objLocal As New CDeviceManagementInfo With {.IsLocalFileManagement = True, .LocalFileName = "helios.bin"}
+            objLocal.LoadConfigList.ItemByFunction(enmFunction).DoLoad = True
+            Dim objNotified As CDeviceManagementInfo = Nothing
+            AddHandler objPlugin.DeviceManagementChanged, Sub(sender, info) objNotified = info
+            objPlugin.NotifyLastAccessDate(objLocal)
+            Assert.NotNull(objNotified)
+            Assert.NotEqual(DateTime.MinValue, objNotified.LoadConfigList.ItemByFunction(enmFunction).LastAccessDate)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LocalFileIsMadeReSavedUnderANewKeyAndConverted()
         Dim strFolder As String = NewFolder("local")
         Try

@@ -85,7 +85,7 @@ Public Class ChangeAuthModeSelectModePanel
         Select Case m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK
             Case CAuthSetting.EAuthModeSimple_ZusBK.OpenSecurity, CAuthSetting.EAuthModeSimple_ZusBK.AccountMode, CAuthSetting.EAuthModeSimple_ZusBK.AccountServerMode, CAuthSetting.EAuthModeSimple_ZusBK.ServerMode, CAuthSetting.EAuthModeSimple_ZusBK.CardMode
                 'アカウント認証のチェック
-                If Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") AndAlso Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
+                If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") AndAlso Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
                     If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK.Equals(CAuthSetting.EAuthModeSimple_ZusBK.AccountMode) Then
                         strItemName = CWizardResource.GetAuthModeDisplayExpression_ZusBK(CAuthSetting.EAuthModeSimple_ZusBK.AccountMode)
                         lstAuthTemplate.Items.Add(strItemName).Tag = CAuthSetting.EAuthModeSimple_ZusBK.AccountMode
@@ -164,7 +164,7 @@ Public Class ChangeAuthModeSelectModePanel
                         lstAuthTemplate.Items.Add(strItemName).Tag = CAuthSetting.EAuthModeSimple_ZusBK.HybridMode
                     End If
                 End If
-                If Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") AndAlso Not m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
+                If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("Device") AndAlso Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.AuthMode.AuthType.Equals("DeviceAndServer") Then
                     If Not m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK.Equals(CAuthSetting.EAuthModeSimple_ZusBK.HybridAccountMode) Then
                         strItemName = CWizardResource.GetAuthModeDisplayExpression_ZusBK(CAuthSetting.EAuthModeSimple_ZusBK.HybridAccountMode)
                         lstAuthTemplate.Items.Add(strItemName).Tag = CAuthSetting.EAuthModeSimple_ZusBK.HybridAccountMode

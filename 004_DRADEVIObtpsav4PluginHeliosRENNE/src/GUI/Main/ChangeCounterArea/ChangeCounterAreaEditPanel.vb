@@ -169,7 +169,7 @@ Public Class ChangeCounterAreaEditPanel
 
         ' A negative bound or total falls back to 500 in SECURITY_PRT mode and 1000 otherwise.
         ' m_Max is recomputed from that fallback minus the registered departments.
-        If CAuthSetting.EAuthModeSimple.SECURITY_PRT.Equals(m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode) Then
+        If CAuthSetting.EAuthModeSimple.SECURITY_PRT.Equals(m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode) Then
 
             If m_Max < 0 Then
                 m_Max = 500 - trackCount

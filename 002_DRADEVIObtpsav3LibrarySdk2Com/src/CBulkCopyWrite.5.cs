@@ -318,7 +318,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
                     // ユーザ情報書込み
-                    if (!WriteUserByPackage(ref this.m_nTrackExecutedCount, progress))
+                    if (!WriteUserByPackage(ref this.m_nUserExecutedCount, progress))
                     {
                         m_LastErrorApi = "WriteUserByPackage";
                         return false;
@@ -399,10 +399,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 }
                 return m_PackageWriteResult;
             }
-            catch (System.Exception)
+            catch (System.Exception ex)
             {
-                // Any exception after a step has started is reported only as false. m_LastErrorApi
-                // keeps whatever value was set before.
+                // Any exception after a step has started is logged, m_LastErrorApi names this
+                // method, and false is returned.
+                m_LastErrorApi = "WritePackage_ActiveJobChk";
+                myLogger.UserLog(ex.Message, "E");
                 return false;
             }
             finally
@@ -707,7 +709,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     RaiseProgressEvent(m_ProgressValue);
 
                     // ユーザ情報書込み
-                    if (!this.WriteUserByPackageVLAN(ref m_nTrackExecutedCount, progress))
+                    if (!this.WriteUserByPackageVLAN(ref m_nUserExecutedCount, progress))
                     {
                         m_LastErrorApi = "WriteUserByPackageVLAN";
                         return false;
@@ -789,10 +791,12 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 }
                 return m_PackageWriteResult;
             }
-            catch (System.Exception)
+            catch (System.Exception ex)
             {
-                // Any exception after a step has started is reported only as false. m_LastErrorApi
-                // keeps whatever value was set before.
+                // Any exception after a step has started is logged, m_LastErrorApi names this
+                // method, and false is returned.
+                m_LastErrorApi = "WritePackage_ActiveJobChkVLAN";
+                myLogger.UserLog(ex.Message, "E");
                 return false;
             }
             finally

@@ -168,6 +168,22 @@ namespace LDAPImport.Tests
         }
 
         [Fact]
+        public void TrackSearch_AltF4_AsksOnceAndQuits()
+        {
+            CLDAPImportController importer = JobTests.Importer(mySlapd, EImportItem.TRACK, ELimit.LIMIT_YES);
+            importer.Request.ImportLimitSetting.LimitMaxRowCount = 10;
+            Ui ui = new Ui()
+                .On("FSearchTrack", f => typeof(Control).GetMethod("OnKeyDown", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic)
+                    .Invoke(f, new object[] { new KeyEventArgs(Keys.Alt | Keys.F4) }))
+                .On("MessageBox", f => Ui.Click(f, "Yes"));
+            ui.Run(importer.Execute);
+
+            // Yes to the one question closes the screen; closing does not ask again.
+            Assert.Single(ui.Messages);
+            Assert.Equal(EStatus.CANCEL, importer.Result.Status);
+        }
+
+        [Fact]
         public void ServerSetting_BadInputIsRefused_NothingSaved()
         {
             string path = @"SOFTWARE\DRADEVIO.Tests\" + Guid.NewGuid().ToString("N");
@@ -185,6 +201,13 @@ namespace LDAPImport.Tests
                     .On("MessageBox", f => Ui.Click(f, "OK"))
                     .On("FServerSetting", f =>
                     {
+                        // A full-width digit, as an IME types it, is not a number here.
+                        Ui.Get<TextBox>(f, "txtTimeout").Text = "\uFF15";
+                        Ui.Press(f, "btnOK");
+                    })
+                    .On("MessageBox", f => Ui.Click(f, "OK"))
+                    .On("FServerSetting", f =>
+                    {
                         Ui.Get<TextBox>(f, "txtTimeout").Text = "120";
                         Ui.Get<RadioButton>(f, "optAuthenticationTypeSimple_Acs").Checked = true;
                         Ui.Get<TextBox>(f, "txtPassword").Text = "a";
@@ -196,7 +219,7 @@ namespace LDAPImport.Tests
                     .On("FServerList", f => Ui.Press(f, "btnOK_Acs"));
                 ui.Run(() => new CLDAPImportServerSettingController(null, "LDAP", "", ERegistryHKEYPlace.CURRENT_USER, path).Execute());
 
-                Assert.Equal(new[] { "The value is out of range.", "The passwords do not match." }, ui.Messages);
+                Assert.Equal(new[] { "The value is out of range.", "Enter a number.", "The passwords do not match." }, ui.Messages);
                 Assert.Equal(0, new CProviderDataController(DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER, path).ProviderDataCollection.Count);
             }
             finally

@@ -208,6 +208,29 @@ namespace Sdk2Com.Tests
             }
         }
 
+        [Fact]
+        public void ADateTimeReadThatFindsTheDeviceLockedLogsOutAndCompletesOnce()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>51</Major><Minor>1</Minor>");
+                var holder = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.FIXED));
+                Assert.True(holder.GetOpenApiVersionByHttp() && holder.InitAppReq() && holder.Login() && holder.EnterDeviceLock());
+
+                var read = Prepare(new CGetDateTimeSetting(new BackgroundWorker(), dev.Path_));
+                int completions = 0;
+                read.OnRunWorkerCompleted += (sender, e) => completions++;
+                read.Execute();
+
+                Assert.False(read.Result);
+                Assert.Equal("DeviceLock", read.LastErrorApi);
+                Assert.Equal(1, completions);
+                var settings = new System.Xml.XmlDocument();
+                settings.Load(System.IO.Path.Combine(dev.Path_, "127.0.0.1", "device.xml"));
+                Assert.Single(settings.DocumentElement["AuthKey"].InnerText.Split(' '));
+            }
+        }
+
         private static CAbbr Entry(int no, string name, string flag)
         {
             var a = CMakeSampleAbbr.GetAbbr(no - 1);
@@ -241,6 +264,56 @@ namespace Sdk2Com.Tests
                 Assert.True(read.Result, read.LastErrorApi);
                 var names = read.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().Select(a => a.AbbrNo + " " + a.Name + " " + a.SendConfiguration.AddressInfo.EmailMode.ToInfo).ToArray();
                 Assert.Equal(new[] { "1 Alpha2 To_0001@abc.com" }, names);
+            }
+        }
+
+        [Fact]
+        public void MaintenanceGivesANewEntryTheLowestFreeNumberOnAnOpenApi51_1Device()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                MakeDevice(dev.Path_, "127.0.0.1", "<Major>51</Major><Minor>1</Minor>");
+                var add = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                foreach (string name in new[] { "Alpha", "Beta", "Gamma", "Delta" })
+                {
+                    add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(add.TargetDevice.DeviceData.Address.AbbrCollection.Count + 1, name, "Append"));
+                }
+                add.Execute();
+                Assert.True(add.Result, add.LastErrorApi);
+
+                var delete = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                delete.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(1, "Alpha", "Delete"));
+                delete.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(2, "Beta", "Delete"));
+                delete.Execute();
+                Assert.True(delete.Result, delete.LastErrorApi);
+
+                // The device holds entries 3 and 4: the new entry takes number 1.
+                var append = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                append.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(5, "Epsilon", "Append"));
+                append.Execute();
+                Assert.True(append.Result, append.LastErrorApi);
+
+                var read = Prepare(new CGetAddress(dev.Path_, CDevice.VLANCase.None));
+                read.Execute();
+                Assert.True(read.Result, read.LastErrorApi);
+                var names = read.TargetDevice.DeviceDataB02.Address.AbbrCollection.Cast<CAbbr>().OrderBy(a => int.Parse(a.AbbrNo)).Select(a => a.AbbrNo + " " + a.Name).ToArray();
+                Assert.Equal(new[] { "1 Epsilon", "3 Gamma", "4 Delta" }, names);
+            }
+        }
+
+        [Fact]
+        public void MaintenanceThatTheDeviceRefusesIsReportedAsFailed()
+        {
+            using (var dev = new DeviceFolder())
+            {
+                // A device with room for one entry refuses the second.
+                MakeDevice(dev.Path_, "127.0.0.1", "<AbbrMax>1</AbbrMax>");
+                var add = Prepare(new CWriteMaintenanceAbbr(dev.Path_, CDevice.VLANCase.TargetVLANDisable));
+                add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(1, "Alpha", "Append"));
+                add.TargetDevice.DeviceData.Address.AbbrCollection.Add(Entry(2, "Beta", "Append"));
+                add.Execute();
+                Assert.False(add.Result);
+                Assert.False(string.IsNullOrEmpty(add.LastErrorApi));
             }
         }
 

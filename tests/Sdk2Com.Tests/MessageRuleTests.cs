@@ -27,6 +27,49 @@ namespace Sdk2Com.Tests
         }
 
         [Fact]
+        public void APackageFaultMarksTheEntriesItsErrorListNamesAsFailedDuringAJob()
+        {
+            string fault = string.Format(Env, "<SOAP-ENV:Fault><faultcode>SOAP-ENV:Server</faultcode><detail><m:Result xmlns:m=\"" + Ns + "\"><ErrorDetails>SetError</ErrorDetails>"
+                + "<SetErrorList><SetErrorInfo><ID>2</ID><SetErrorCode>GeneralDuringJobExist</SetErrorCode></SetErrorInfo></SetErrorList></m:Result></detail></SOAP-ENV:Fault>");
+            var list = new CAbbrCollection();
+            list.Add(new CAbbr { AbbrNo = "1" });
+            list.Add(new CAbbr { AbbrNo = "2" });
+
+            Assert.True(CMessageUtility.SetWriteFailedStatusForAbbrForPackage(fault, Ns, ref list));
+            Assert.False(list[0].IsWriteFailDuringJobExecution);
+            Assert.True(list[1].IsWriteFailDuringJobExecution);
+        }
+
+        [Fact]
+        public void AnEntryNamedAfterTheFirstInTheFailedListIsFoundThere()
+        {
+            string reply = string.Format(Env, "<m:AppResSetAbbr xmlns:m=\"" + Ns + "\"><AbbrNgList><Abbr><AbbrNo>3</AbbrNo></Abbr><Abbr><AbbrNo>5</AbbrNo></Abbr></AbbrNgList></m:AppResSetAbbr>");
+
+            Assert.True(CMessageUtility.CheckFailedAbbrForActiveJob(reply, Ns, "5"));
+            Assert.False(CMessageUtility.CheckFailedAbbrForActiveJob(reply, Ns, "4"));
+        }
+
+        [Fact]
+        public void TheProgramKeyPackageLeavesOutAKeyTheBulkCopyDropped()
+        {
+            var keys = new CProgramKeyCollection();
+            keys.Add(new CProgramKey { KeyNo = "1", Name = "KeptKey", EditFlag = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.NEW });
+            keys.Add(new CProgramKey { KeyNo = "2", Name = "DroppedKey", EditFlag = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.DELETE });
+            string file = System.IO.Path.GetTempFileName();
+            try
+            {
+                Assert.True(CMessageUtility.MakeProgramPackageData("6", "9", "Model", file, keys));
+                string text = System.IO.File.ReadAllText(file);
+                Assert.Contains("KeptKey", text);
+                Assert.DoesNotContain("DroppedKey", text);
+            }
+            finally
+            {
+                System.IO.File.Delete(file);
+            }
+        }
+
+        [Fact]
         public void AReplyWithoutEntriesGivesAnEmptyList()
         {
             string empty = string.Format(Env, "<m:AppResGetAbbr xmlns:m=\"" + Ns + "\"><ResultInfo><Result>Success</Result></ResultInfo></m:AppResGetAbbr>");

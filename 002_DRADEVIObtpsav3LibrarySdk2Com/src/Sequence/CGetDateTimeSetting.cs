@@ -29,6 +29,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             myLogger.LogHeader(GetMessageResource("MultiDateSetting"), m_Device.HostAddress, m_RegisteredMfpName);
 
             bool bFlagDeviceLock = false;
+            bool bCompletedRaised = false;
 
             // Stays false until every read on the chosen branch succeeds; the finally block picks
             // the log footer and the completion result from it.
@@ -39,23 +40,21 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
 
             try
             {
-                // An early exit here raises a failed completion, and the finally block then raises
-                // a second completion with m_Result false.
+                // An early exit here raises no completion of its own; the finally block raises
+                // the one completion with m_Result false.
                 if (this.GetOpenApiVersionByHttp() == false)
                 {
                     this.m_LastErrorApi = "GetOpenApiVersionByHttp";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
                 if (this.InitAppReq() == false)
                 {
                     this.m_LastErrorApi = "InitAppReq";
-                    RaiseCompletedEvent(false, "", null, false);
                     return;
                 }
 
-                // From here on an early return raises no completion of its own; the finally block
-                // reports the failure.
+                // Likewise an early return after this raises no completion of its own; the
+                // finally block reports the failure.
                 if (this.Login() == false)
                 {
                     this.m_LastErrorApi = "Login";
@@ -73,6 +72,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.EnterDeviceLock() == false)
                     {
                         this.m_LastErrorApi = "DeviceLock";
+                        this.Logout();
                         return;
                     }
                     // Set only once the lock is held, so the finally block exits the lock and logs
@@ -95,6 +95,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.GetDevicePermanentSetting_DateTime() == false)
                     {
                         this.m_LastErrorApi = "GetDevicePermanentSetting_DateTime";
+                        this.Logout();
                         return;
                     }
                     m_ProgressValue = 40;
@@ -103,6 +104,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     if (this.GetDeviceInfoDetail_Ntp() == false)
                     {
                         this.m_LastErrorApi = "GetDeviceInfoDetail_Ntp";
+                        this.Logout();
                         return;
                     }
                     m_ProgressValue = 90;
@@ -137,6 +139,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
             catch (Exception e)
             {
                 RaiseCompletedEvent(false, "", e, false);
+                bCompletedRaised = true;
                 return;
             }
             finally
@@ -162,7 +165,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Sequence
                     this.ExitDeviceLock();
                     this.Logout();
                 }
-                RaiseCompletedEvent(m_Result, "", null, false);
+                if (!bCompletedRaised)
+                {
+                    RaiseCompletedEvent(m_Result, "", null, false);
+                }
             }
         }
         #endregion

@@ -186,10 +186,10 @@ Partial Public Class UCtlAdminListProtocolAssign
     '------------------------------------------------------------------------------
     Private Sub DispCounter()
 
-        If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList Is Nothing Then
+        If myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then
             myDataCount = 0
         Else
-            myDataCount = myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count
+            myDataCount = myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count
         End If
 
     End Sub
@@ -465,6 +465,9 @@ Partial Public Class UCtlAdminListProtocolAssign
     Public Function GetText() As String
 
         Dim intCount As Integer = 0
+        If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then
+            Return CResource.GetResource("Ipsec_Item_NoSetting", "", "")
+        End If
         For intCount = 0 To Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count - 1
             '設定ありの場合に表示を変更
             If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(intCount).IsEntry Then

@@ -255,12 +255,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     this.myLogger.UserLog(GetMessageResource("GetAuthDeviceSetting"), "E");
                     return false;
                 }
-                // The finally block below also removes the temporary file if an exception is
-                // thrown.
-                if (File.Exists(attachFile))
-                {
-                    File.Delete(attachFile);
-                }
             }
             catch (Exception ex)
             {
@@ -378,11 +372,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         File.Delete(attachFile);
                     }
                 }
-
-                if (File.Exists(attachFile))
-                {
-                    File.Delete(attachFile);
-                }
             }
             return true;
         }
@@ -428,10 +417,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         File.Delete(attachFile);
                     }
                 }
-                if (File.Exists(attachFile))
-                {
-                    File.Delete(attachFile);
-                }
             }
             return true;
         }
@@ -476,10 +461,6 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     {
                         File.Delete(attachFile);
                     }
-                }
-                if (File.Exists(attachFile))
-                {
-                    File.Delete(attachFile);
                 }
             }
             return true;

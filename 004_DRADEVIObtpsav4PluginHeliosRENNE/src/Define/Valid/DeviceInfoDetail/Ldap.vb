@@ -160,12 +160,14 @@ Namespace Define.Valid.DeviceInfoDetail
                             ' A missing user list counts as zero users, the same rule as for the
                             ' server list.
                             If Not chkDefineItem("0", objDefObject.ServerList.Server.AuthenticationUserList.ArraySize) Then
+                                Validater.ErrorArrayPoint = i
                                 setErrorItem(Fixed.LDAP.ServerList_Server_AuthenticationUserList_ArraySize)
                             End If
                         Else
                             ' The user entries are inspected only when the user count matches the
                             ' defined size.
                             If Not chkDefineItem(objCheckObject.ServerList(i).AuthenticationUserList.Count.ToString, objDefObject.ServerList.Server.AuthenticationUserList.ArraySize) Then
+                                Validater.ErrorArrayPoint = i
                                 setErrorItem(Fixed.LDAP.ServerList_Server_AuthenticationUserList_ArraySize)
                             Else
                                 For j As Integer = 0 To objCheckObject.ServerList(i).AuthenticationUserList.Count - 1

@@ -148,10 +148,12 @@ Namespace Define.Valid.DeviceInfoDetail
                 End If
             End If
 
-            ' Runs for every authentication type, not only SMTP authentication, and fails when all
-            ' six methods are off. These flags are not compared with the definition. And evaluates
+            ' Applies only when SMTP authentication is in use ("Both" or "SmtpAuthentication"), and
+            ' fails when all six methods are off. These flags are not compared with the definition. And evaluates
             ' all six operands.
-            If (objCheckObject.Authentication.SmtpAuthSetting.AuthSystemSetting.IsKerberos = False) And
+            If ((objCheckObject.Authentication.Type = "Both") OrElse
+                (objCheckObject.Authentication.Type = "SmtpAuthentication")) And
+               (objCheckObject.Authentication.SmtpAuthSetting.AuthSystemSetting.IsKerberos = False) And
                (objCheckObject.Authentication.SmtpAuthSetting.AuthSystemSetting.IsNtlm_v1 = False) And
                (objCheckObject.Authentication.SmtpAuthSetting.AuthSystemSetting.IsDigest_Md5 = False) And
                (objCheckObject.Authentication.SmtpAuthSetting.AuthSystemSetting.IsCram_Md5 = False) And

@@ -1054,6 +1054,7 @@ Namespace Define.Constant.Fixed
         PortInfoList_PortInfo_PrintSetting_Staple
         PortInfoList_PortInfo_PrintSetting_Punch
         PortInfoList_PortInfo_PrintSetting_Binding
+        PortInfoList_PortInfo_Enable
     End Enum
 
     Public Enum SCAN

@@ -49,7 +49,7 @@ Public Class RawPort
                 'Enable
                 If chkDefineItem(objCheckObject.PortSettingList(ArrayCount).Enable, objDefObject.PortInfoList.PortInfo.Enable) = False Then
                     Validater.ErrorArrayPoint = ArrayCount
-                    setErrorItem(ROW_PORT.PortInfoList_PortInfo_Index)
+                    setErrorItem(ROW_PORT.PortInfoList_PortInfo_Enable)
                 End If
                 'PortNo
                 If chkDefineItem(objCheckObject.PortSettingList(ArrayCount).PortNo, objDefObject.PortInfoList.PortInfo.PortNo) = False Then

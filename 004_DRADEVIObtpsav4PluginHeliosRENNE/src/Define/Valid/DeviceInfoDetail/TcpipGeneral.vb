@@ -240,13 +240,16 @@ Public Class TcpipGeneral
         End If
 
         'IPsec SA
+        If objCheckObject.Ipsec.IpsecSa.IpsecSaInfoList IsNot Nothing Then
         For Each objIpsecSaInfo As DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecSaInfo In objCheckObject.Ipsec.IpsecSa.IpsecSaInfoList
             ' This overload does not clear ErrorLists, so its errors are added to this method's
             ' list. Its return value is ignored; those errors count through ErrorLists.Count at
             ' the end.
             Valids(objIpsecSaInfo, objDefObject)
         Next
+        End If
         'IPsecPfs
+        If objCheckObject.Ipsec.CorrespondencePartAddress.PfsInfoList IsNot Nothing Then
         For Each objCheckPfsInfo As DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfo In objCheckObject.Ipsec.CorrespondencePartAddress.PfsInfoList
             ' Only PFS entries marked IsEntry are checked, and PreSharedKey is checked only when
             ' IsPreSharedKeyEnable is set.
@@ -280,6 +283,7 @@ Public Class TcpipGeneral
                 End If
             End If
         Next
+        End If
         ' IpsecProtocolAssign
         For Each objCheckProtocolAssignInfo As DataObjectV719.Device.AdminSetting.Network.Parameter.CProtocolAssignInfo In objCheckObject.Ipsec.ProtocolAssign.ProtocolAssignList
             If objCheckProtocolAssignInfo.IsEntry Then
@@ -692,8 +696,8 @@ Public Class TcpipGeneral
             End If
 
             ' A literal "-" was already rejected, so any "-" here can only come from replacing
-            ' ":::". A run of three colons found past the first character rejects the address.
-            If strIpadress.Replace(":::", REPLACE_STRING).IndexOf(REPLACE_STRING) > 0 Then
+            ' ":::". A run of three colons found anywhere rejects the address.
+            If strIpadress.Replace(":::", REPLACE_STRING).IndexOf(REPLACE_STRING) > -1 Then
                 Throw New Exception("Is NOT IPv6 Address!!!")
             End If
             ' "::" becomes "-" so that the split below gives the groups before and after the

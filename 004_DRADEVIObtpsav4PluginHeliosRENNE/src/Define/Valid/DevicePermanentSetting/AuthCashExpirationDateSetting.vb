@@ -95,7 +95,7 @@ Namespace Define.Valid.DevicePermanentSetting
 
             End If
 
-            Return True
+            Return Validater.ErrorLists.Count = 0
 
         End Function
 

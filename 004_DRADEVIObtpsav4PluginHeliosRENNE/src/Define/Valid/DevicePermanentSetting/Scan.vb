@@ -80,14 +80,17 @@ Namespace Define.Valid.DevicePermanentSetting
                     For intCount As Integer = 0 To objCheckObject.SubjectSettingList.Count - 1
 
                         If Not chkDefineItem(objCheckObject.SubjectSettingList.Item(intCount).SubjectNo, objDefObject.SubjectInfoList.SubjectInfo.SubjectNo) Then
+                            Validater.ErrorArrayPoint = intCount
                             setErrorItem(Constant.Fixed.SCAN.SubjectInfoList_SubjectInfo_SubjectNo)
                         End If
 
                         If Not chkDefineItem(objCheckObject.SubjectSettingList.Item(intCount).Entry, objDefObject.SubjectInfoList.SubjectInfo.Entry) Then
+                            Validater.ErrorArrayPoint = intCount
                             setErrorItem(Constant.Fixed.SCAN.SubjectInfoList_SubjectInfo_Entry)
                         End If
 
                         If Not chkDefineItem(objCheckObject.SubjectSettingList.Item(intCount).SubjectTitle, objDefObject.SubjectInfoList.SubjectInfo.SubjectTitle) Then
+                            Validater.ErrorArrayPoint = intCount
                             setErrorItem(Constant.Fixed.SCAN.SubjectInfoList_SubjectInfo_SubjectTitle)
                         End If
 
@@ -352,12 +355,12 @@ Namespace Define.Valid.DevicePermanentSetting
                 Else
                     For intCount As Integer = 0 To objCheckObject.PrefixSettingList.Count - 1
                         If Not chkDefineItem(objCheckObject.PrefixSettingList.Item(intCount).Index, objDefObject.PrefixInfoList.PrefixInfo.Index) Then
-                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.PrefixInfoList_ArraySize
+                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.PrefixInfoList_PrefixInfo_Index
                             Validater.ErrorArrayPoint = intCount
                             Return False
                         End If
                         If Not chkDefineItem(objCheckObject.PrefixSettingList.Item(intCount).Prefix, objDefObject.PrefixInfoList.PrefixInfo.Prefix) Then
-                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.PrefixInfoList_ArraySize
+                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.PrefixInfoList_PrefixInfo_Prefix
                             Validater.ErrorArrayPoint = intCount
                             Return False
                         End If
@@ -380,12 +383,12 @@ Namespace Define.Valid.DevicePermanentSetting
                 Else
                     For intCount As Integer = 0 To objCheckObject.SuffixSettingList.Count - 1
                         If Not chkDefineItem(objCheckObject.SuffixSettingList.Item(intCount).Index, objDefObject.SuffixInfoList.SuffixInfo.Index) Then
-                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.SuffixInfoList_ArraySize
+                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.SuffixInfoList_SuffixInfo_Index
                             Validater.ErrorArrayPoint = intCount
                             Return False
                         End If
                         If Not chkDefineItem(objCheckObject.SuffixSettingList.Item(intCount).Suffix, objDefObject.SuffixInfoList.SuffixInfo.Suffix) Then
-                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.SuffixInfoList_ArraySize
+                            Validater.ErrorItem_SCAN = Constant.Fixed.SCAN.SuffixInfoList_SuffixInfo_Suffix
                             Validater.ErrorArrayPoint = intCount
                             Return False
                         End If

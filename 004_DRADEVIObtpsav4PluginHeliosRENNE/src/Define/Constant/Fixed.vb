@@ -218,6 +218,7 @@ Namespace Define.Constant.Fixed
         ScanFaxCounterList_ArraySize
         ScanFaxCounterList_ScanFaxCounter_CounterType
         ScanFaxCounterList_ScanFaxCounter_Count
+        TotalSizeCounterList_ArraySize
     End Enum
 
     Public Enum AUTH_SETTING

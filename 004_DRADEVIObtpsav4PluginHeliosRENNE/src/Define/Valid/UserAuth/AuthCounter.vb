@@ -161,12 +161,12 @@ Namespace Define.Valid.UserAuth
             ' and then the count is checked.
             If objCheckObject.TotalSizeCounterList Is Nothing Then
                 If Validater.chkDefineItem("0", objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.ScanFaxCounterList_ArraySize
+                    Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 End If
             Else
                 If Validater.chkDefineItem(objCheckObject.TotalSizeCounterList.Count.ToString(), objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.ScanFaxCounterList_ArraySize
+                    Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 Else
                     Dim nCount As Integer = 0

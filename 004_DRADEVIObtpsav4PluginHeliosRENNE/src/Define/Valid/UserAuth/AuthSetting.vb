@@ -103,18 +103,21 @@ Namespace Define.Valid.UserAuth
             End If
 
             ' ホームアドレス系統操作禁止
-            If chkDefineItem(objCheckObject.AuthMode.EnableHomeAddress, objDefObject.AuthMode.EnableHomeAddress) = True Then
+            If chkDefineItem(objCheckObject.AuthMode.EnableHomeAddress, objDefObject.AuthMode.EnableHomeAddress) = False Then
                 Validater.ErrorItem_AUTH_SETTING = Fixed.AUTH_SETTING.AuthMode_EnableHomeAddress
+                Return False
             End If
 
             ' URL直接入力系統禁止
-            If chkDefineItem(objCheckObject.AuthMode.EnableURLDestination, objDefObject.AuthMode.EnableURLDestination) = True Then
+            If chkDefineItem(objCheckObject.AuthMode.EnableURLDestination, objDefObject.AuthMode.EnableURLDestination) = False Then
                 Validater.ErrorItem_AUTH_SETTING = Fixed.AUTH_SETTING.AuthMode_EnableURLDestination
+                Return False
             End If
 
             ' アドレス帳の宛先編集・登録制限
-            If chkDefineItem(objCheckObject.AuthMode.SendAddressLimit, objDefObject.AuthMode.SendAddressLimit) = True Then
+            If chkDefineItem(objCheckObject.AuthMode.SendAddressLimit, objDefObject.AuthMode.SendAddressLimit) = False Then
                 Validater.ErrorItem_AUTH_SETTING = Fixed.AUTH_SETTING.AuthMode_SendAddressLimit
+                Return False
             End If
 
             ' 認証方式がPS/サーバー認証/デバイスアンドサーバー認証の場合、サーバにUSBを保存

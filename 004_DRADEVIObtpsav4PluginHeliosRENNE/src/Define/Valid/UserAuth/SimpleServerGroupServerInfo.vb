@@ -42,7 +42,7 @@ Namespace Define.Valid.UserAuth
             ' The format check runs only after the definition check on the same field has passed.
             ' A format failure also sets ErrorStatus to FormatPattern.
             If Not ValidateRegexHyphenAndUnderscore(objCheckObject.ServerAddress) Then
-                Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_ICC_SERVER_GROUP_SERVER_INFO = Fixed.AUTH_SETTING_AUTHENTICATION_ICC_SERVER_GROUP_SERVER_INFO.ServerAddress
+                Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SIMPLE_SERVER_GROUP_SERVER_INFO = Fixed.AUTH_SETTING_AUTHENTICATION_SIMPLE_SERVER_GROUP_SERVER_INFO.ServerAddress
                 Validater.ErrorStatus = Fixed.ERR_STATUS.FormatPattern
                 Return False
             End If
@@ -88,7 +88,7 @@ Namespace Define.Valid.UserAuth
             ' Unlike the server address, the search attribute may start or end with an underscore.
             ' Only hyphens are rejected at either end.
             If Not ValidateRegexHyphen(objCheckObject.SearchAttribute) Then
-                Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_ICC_SERVER_GROUP_SERVER_INFO = Fixed.AUTH_SETTING_AUTHENTICATION_ICC_SERVER_GROUP_SERVER_INFO.SearchAttribute
+                Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SIMPLE_SERVER_GROUP_SERVER_INFO = Fixed.AUTH_SETTING_AUTHENTICATION_SIMPLE_SERVER_GROUP_SERVER_INFO.SearchAttribute
                 Validater.ErrorStatus = Fixed.ERR_STATUS.FormatPattern
                 Return False
             End If

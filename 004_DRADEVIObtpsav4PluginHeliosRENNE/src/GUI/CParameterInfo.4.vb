@@ -347,8 +347,9 @@ Namespace GUI
             Catch
 
             Finally
-                ' This runs whether the loop finished or stopped on an exception. It only clears
-                ' the local reference.
+                ' This runs whether the loop finished or stopped on an exception. It releases the
+                ' PictureBox and clears the local reference. The loaded images stay with the ImageList.
+                ctrlIcon.Dispose()
                 ctrlIcon = Nothing
             End Try
         End Sub

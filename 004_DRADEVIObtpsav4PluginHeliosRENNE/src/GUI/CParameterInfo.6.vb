@@ -174,16 +174,20 @@ Namespace GUI
             myAdminSettingEdited = IsAdminSettingEdited(editFlag)
             myAdminSettingOnError = IsAdminSettingError(editFlag)
 
-            ' Unlike UpdateTree, the VLAN auth and address states are not checked here.
+            ' Like UpdateTree, the VLAN auth and address states are checked here as well.
             If IsAuthSettingError() _
                 OrElse IsAddressSettingError() _
-                OrElse myAdminSettingOnError Then
+                OrElse myAdminSettingOnError _
+                OrElse IsAuthSettingVLANError() _
+                OrElse IsAddressSettingVLANError() Then
                 'エラー発生の場合
                 Call SetEnabledWriteButton(False)
             Else
                 If IsAuthSettingEdited() _
                     OrElse IsAddressSettingEdited() _
-                    OrElse myAdminSettingEdited Then
+                    OrElse myAdminSettingEdited _
+                    OrElse IsAuthSettingVLANEdited() _
+                    OrElse IsAddressSettingVLANEdited() Then
                     '編集データ有りの場合
                     Call SetEnabledWriteButton(True)
                 Else

@@ -63,8 +63,8 @@ Namespace GUI
                 CheckCardInformationWriteSetting(objDevice.DeviceData.Authentication.AuthSetting)
                 'Check ClientServerSetting for 23.2 機能
                 CheckServerGroupInfo(objDevice.DeviceData.Authentication.AuthSetting)
-                ' Each of these reads a different list under ServerGroupSetting. If one of them is
-                ' Nothing, the exception skips every step after it.
+                ' Each of these reads a different list under ServerGroupSetting. A list that is
+                ' Nothing leaves its node Normal and the later steps still run.
                 CheckICCServerGroupInfoList(objDevice.DeviceData.Authentication.AuthSetting)
                 CheckICCServerGroupServerInfoList(objDevice.DeviceData.Authentication.AuthSetting)
                 CheckSimpleServerGroupInfoList(objDevice.DeviceData.Authentication.AuthSetting)
@@ -576,8 +576,12 @@ Namespace GUI
             Dim node As Integer = TreeItem_StrengthenAuthSetting
 
 
-            ' StrengthenAuthSetting is read directly. If it is Nothing, the exception is caught in
-            ' UpdateAuthTree and every later step of that pass is skipped.
+            ' StrengthenAuthSetting is read directly. If it is Nothing, the node is left Normal.
+            If objAuthSetting.StrengthenAuthSetting Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.StrengthenAuthSetting.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -605,6 +609,11 @@ Namespace GUI
 
             ' AuthDataSearch and CardInformationWriteSetting are both dereferenced. These flags
             ' feed IsLdapIcServerError as well as the server and auth rollups.
+            If objAuthSetting.AuthDataSearch Is Nothing OrElse objAuthSetting.AuthDataSearch.CardInformationWriteSetting Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.AuthDataSearch.CardInformationWriteSetting.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -629,6 +638,11 @@ Namespace GUI
             Dim node As Integer = TreeItem_ICCServerGroupInfoList
 
             ' These flags are read directly by IsServerSettingError and IsAuthSettingError.
+            If objAuthSetting.ServerGroupSetting Is Nothing OrElse objAuthSetting.ServerGroupSetting.IccServerGroupInfoList Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.ServerGroupSetting.IccServerGroupInfoList.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -652,6 +666,11 @@ Namespace GUI
             Dim node As Integer = TreeItem_ICCServerGroupServerInfoList
 
             ' These flags are read directly by IsServerSettingError and IsAuthSettingError.
+            If objAuthSetting.ServerGroupSetting Is Nothing OrElse objAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.ServerGroupSetting.IccServerGroupServerInfoList.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -676,6 +695,11 @@ Namespace GUI
             Dim node As Integer = TreeItem_SimpleServerGroupInfoList
 
             ' These flags are read directly by IsServerSettingError and IsAuthSettingError.
+            If objAuthSetting.ServerGroupSetting Is Nothing OrElse objAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.ServerGroupSetting.SimpleServerGroupInfoList.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -699,6 +723,11 @@ Namespace GUI
             Dim node As Integer = TreeItem_SimpleServerGroupServerInfoList
 
             ' These flags are read directly by IsServerSettingError and IsAuthSettingError.
+            If objAuthSetting.ServerGroupSetting Is Nothing OrElse objAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.ServerGroupSetting.SimpleServerGroupServerInfoList.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True
@@ -723,6 +752,11 @@ Namespace GUI
 
             ' This reads ServerGroupInfoList and records its state like the other server group
             ' lists.
+            If objAuthSetting.ServerGroupSetting Is Nothing OrElse objAuthSetting.ServerGroupSetting.ServerGroupInfoList Is Nothing Then
+                SetNodeText(NodeType.Normal, node)
+                Return
+            End If
+
             If objAuthSetting.ServerGroupSetting.ServerGroupInfoList.IsError Then
                 SetNodeText(NodeType.OnError, node)
                 myIsErrorNode(node) = True

@@ -194,18 +194,14 @@ Partial Public Class CParameterInfo
 
         Dim intFunctionItem As Integer = TreeItem_PrefixSetting
 
-        ' Prefix and suffix share one node, and prefix is checked first, so the node shows only
-        ' the first status found. An edited prefix makes the node show Edited even when the suffix
-        ' has an error.
-        If CPrefixSuffix.IsPrefixError(objPrefixSettingCollection) Then
+        ' Prefix and suffix share one node, so the node shows only one status. An error in either
+        ' one wins over an edit in the other.
+        If CPrefixSuffix.IsPrefixError(objPrefixSettingCollection) OrElse CPrefixSuffix.IsSuffixError(objSuffixSettingCollection) Then
             SetNodeText(NodeType.OnError, intFunctionItem)
             myIsErrorNode(intFunctionItem) = True
         ElseIf CPrefixSuffix.IsPrefixEdited(objPrefixSettingCollection) Then
             SetNodeText(NodeType.Edited, intFunctionItem)
             myIsEditedNode(intFunctionItem) = True
-        ElseIf CPrefixSuffix.IsSuffixError(objSuffixSettingCollection) Then
-            SetNodeText(NodeType.OnError, intFunctionItem)
-            myIsErrorNode(intFunctionItem) = True
         ElseIf CPrefixSuffix.IsSuffixEdited(objSuffixSettingCollection) Then
             SetNodeText(NodeType.Edited, intFunctionItem)
             myIsEditedNode(intFunctionItem) = True

@@ -64,9 +64,7 @@ Public Class CDialog
     ''' <param name="pszPath">選択したフォルダのパスを表示する場所のアドレス</param>
     ''' <returns>True:成功,False:失敗</returns>
     ''' <remarks></remarks>
-    <System.Runtime.InteropServices.DllImport("shell32.dll", EntryPoint:="SHGetPathFromIDListA")> _
-    Private Shared Function SHGetPathFromIDList(ByVal pIDL As Integer, ByVal pszPath As String) As Integer
-    End Function
+    Private Declare Ansi Function SHGetPathFromIDList Lib "shell32.dll" Alias "SHGetPathFromIDListA" (ByVal pIDL As Integer, ByVal pszPath As String) As Integer
 
     ''' <summary>
     ''' ActiveX で割り当てられた メモリを解放する
@@ -168,7 +166,8 @@ Public Class CDialog
             If tmppath.Chars(0) = Chr(0) Then
                 strSelPath = ""
             Else
-                strSelPath = tmppath
+                ' The whole buffer comes back: the path ends at the shell's null character.
+                strSelPath = tmppath.Split(Chr(0))(0)
             End If
 
             ' A file system path is preferred. Network computers have none, so the display name is

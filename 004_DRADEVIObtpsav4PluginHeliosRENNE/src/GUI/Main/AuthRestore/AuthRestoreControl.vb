@@ -68,7 +68,7 @@ Public Class AuthRestoreControl
     ''' <returns>True: Execute Succes, False: Execute False</returns>
     ''' <remarks></remarks>
     Public Function Execute() As Boolean
-        Dim m_AuthRestoreWizard As New AuthRestoreWizard(m_HelpFolderPath)
+        Using m_AuthRestoreWizard As New AuthRestoreWizard(m_HelpFolderPath)
         m_AuthRestoreWizard.IsVendorKM = m_IsVendorKM
         m_AuthRestoreWizard.AuthRestoreSetting = m_AuthRestoreSetting
         m_AuthRestoreWizard.StartPosition = FormStartPosition.CenterParent
@@ -76,11 +76,12 @@ Public Class AuthRestoreControl
 
         ' Any dialog result other than Cancel counts as True. This only means the wizard was not
         ' cancelled; whether the write succeeded is in AuthRestoreSetting.EndWithSuccess.
-        If m_AuthRestoreWizard.ShowDialog(Form.ActiveForm) = System.Windows.Forms.DialogResult.Cancel Then
+        If m_AuthRestoreWizard.ShowDialog(m_ParentForm) = System.Windows.Forms.DialogResult.Cancel Then
             Return False
         Else
             Return True
         End If
+        End Using
     End Function
 #End Region
 

@@ -133,13 +133,11 @@ Public Class AuthRestoreStartPanel
             End If
             msg.Append(CResource.GetResource("GUI.Main.AuthRestore.WarningMsg_CanRestoreReferLicence", "", ""))
         End If
-        If m_AuthRestoreSetting.EnableAuthDevice Then
-            If m_AuthRestoreSetting.DeviceConflict OrElse (Not m_AuthRestoreSetting.EnableAuthDevice) Then
-                If (0 < msg.Length) Then
-                    msg.Append(Environment.NewLine)
-                End If
-                msg.Append(CResource.GetResource("GUI.Main.AuthRestore.WarningMsg_DeviceAuthMethod", "", ""))
+        If m_AuthRestoreSetting.DeviceConflict OrElse (Not m_AuthRestoreSetting.EnableAuthDevice) Then
+            If (0 < msg.Length) Then
+                msg.Append(Environment.NewLine)
             End If
+            msg.Append(CResource.GetResource("GUI.Main.AuthRestore.WarningMsg_DeviceAuthMethod", "", ""))
         End If
         Return msg.ToString()
     End Function

@@ -67,7 +67,7 @@ Public Class CMenu
 			frmDeviceView.mnuAuthRestore.Enabled = False
 		End If
 		'Auth Restore Menu
-		frmDeviceView.mnuAuthRestore.Enabled = SetAuthRestoreEnabled(frmDeviceView, objCurrentFunction, objDevice)
+		frmDeviceView.mnuAuthRestore.Enabled = frmDeviceView.mnuAuthRestore.Enabled AndAlso SetAuthRestoreEnabled(frmDeviceView, objCurrentFunction, objDevice)
 
 
 		' mnuLoadFromDevice and mnuFileClose are set True just above, so this result is always

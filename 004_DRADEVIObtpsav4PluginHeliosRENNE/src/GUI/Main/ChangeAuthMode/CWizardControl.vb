@@ -37,6 +37,7 @@ Namespace GUI.Main.ChangeAuthMode
 			WM.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
 			'ViewerControl呼び出し元のFormをモーダルにする
 			Dim result = WM.ShowDialog(m_ParentForm)
+			WM.Dispose()
 			' Only Cancel counts as failure; any other dialog result makes Execute return True.
 			If result = System.Windows.Forms.DialogResult.Cancel Then
 				Return False

@@ -117,7 +117,7 @@ Partial Class ChangeAuthModeSelectModePanel
         Me.rdoNotDeleteUser.Name = "rdoNotDeleteUser"
         Me.rdoNotDeleteUser.Size = New System.Drawing.Size(225, 26)
         Me.rdoNotDeleteUser.TabIndex = 1
-        Me.rdoNotDeleteUser.Text = "削除する"
+        Me.rdoNotDeleteUser.Text = "削除しない"
         Me.rdoNotDeleteUser.UseVisualStyleBackColor = True
         '
         'rdoDeleteUser
@@ -128,7 +128,7 @@ Partial Class ChangeAuthModeSelectModePanel
         Me.rdoDeleteUser.Size = New System.Drawing.Size(175, 26)
         Me.rdoDeleteUser.TabIndex = 0
         Me.rdoDeleteUser.TabStop = True
-        Me.rdoDeleteUser.Text = "共有ボックスに変更して残す"
+        Me.rdoDeleteUser.Text = "削除する"
         Me.rdoDeleteUser.UseVisualStyleBackColor = True
         '
         'ChangeAuthModeSelectModePanel

@@ -98,7 +98,7 @@ Public Class ChangeAuthModeWriteStartPanel
         ' missing, non-numeric or below 1. The current mode SimpleAuthUser gets half the user
         ' limit (500 or 50). The external-slot fallback is 300 or 30 either way.
         If _
-            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = _
+            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.SimpleAuthUser _
         Then
 
@@ -328,22 +328,22 @@ Public Class ChangeAuthModeWriteStartPanel
         ' The smaller limits (500 or 50) apply when the current mode is one of these six
         ' device-user modes. Any other current mode gets 1000 or 100.
         If _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.SimpleAuthUser _
         AndAlso _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DevAndExtSrv _
         AndAlso _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DevAndSrv _
         AndAlso _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.SimpleAuthAdvUser _
         AndAlso _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DevAndExtSrvAdvUser _
         AndAlso _
-            m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
+            m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK <> _
             DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.DevAndSrvAdvUser Then
 
             If m_WizardSetting.Device.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.AppOption.IsUserControlCnt Then

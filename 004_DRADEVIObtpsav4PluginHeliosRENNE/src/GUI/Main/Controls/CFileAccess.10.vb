@@ -367,12 +367,12 @@ Namespace GUI.Main.Controls
                 ' lookup.
                 If oServerList(intLoopCount).IsEntry Then
                     sServerNameTemp = oServerList(intLoopCount).ServerName
+                    Try
                     Select Case oServerList(intLoopCount).ServerType
                         Case "ActiveDirectory"
                             ' Dns.GetHostEntry blocks while it resolves the name and throws if the
-                            ' name cannot be resolved. Nothing here catches that, so one
-                            ' unreachable entry ends the whole search with an exception instead of
-                            ' False.
+                            ' name cannot be resolved. Such an entry is skipped and the search
+                            ' goes on with the remaining servers.
                             hetemp = System.Net.Dns.GetHostEntry(oServerList(intLoopCount).ActiveDirectoryInfo.ActiveDirectoryDomain)
                         ' Both NTLM variants resolve the NTLM domain name rather than a server
                         ' address.
@@ -384,6 +384,9 @@ Namespace GUI.Main.Controls
                         Case Else
                             Continue For
                     End Select
+                    Catch ex As System.Net.Sockets.SocketException
+                        hetemp = Nothing
+                    End Try
                     If hetemp Is Nothing OrElse hetemp.AddressList.Length = 0 Then
                         Continue For
                     Else

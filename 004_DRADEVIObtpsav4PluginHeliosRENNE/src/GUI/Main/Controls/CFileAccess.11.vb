@@ -442,7 +442,7 @@ Namespace GUI.Main.Controls
             oDeviceV719V.DeviceDataB02VLAN = DataConvertV719.UnityToUnity.V23toV719.CConvertDevice.DataDatatoV719(oDeviceV2.DeviceDataB02, oAppOption, objDeviceInfo.IsMonoMachine)
             ' Hashes are built inline here with the same key set as the current-version branch.
             ' Keep the two lists, and the one below, in step when a key is added.
-            For Each objAbbr As DataObjectV719.Device.Address.CAbbr In oDeviceV719V.DeviceDataB02.Address.AbbrCollection
+            For Each objAbbr As DataObjectV719.Device.Address.CAbbr In oDeviceV719V.DeviceDataB02VLAN.Address.AbbrCollection
               Dim oHash As New Hashtable
 
               If objAbbr.SendConfiguration.AddressInfo.SendMode.ToUpper = "EMAIL" Then

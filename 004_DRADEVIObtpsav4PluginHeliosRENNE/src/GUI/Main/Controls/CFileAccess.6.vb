@@ -130,7 +130,7 @@ Namespace GUI.Main.Controls
                     ' The fax type dialog opens only when the device is set to SIP fax and the
                     ' import holds at least one fax entry.
                     If objDeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.NetworkFaxPermanentInf.NetworkFaxSetting.IsFaxTypeSipFax = True And bolFaxFlag = True Then
-                        Dim frmOptionSetting As New FFaxOptionSetting(myParameterInfo)
+                        Using frmOptionSetting As New FFaxOptionSetting(myParameterInfo)
 
                         If frmOptionSetting.ShowDialog(myParentForm) = DialogResult.OK Then
                             Dim enumSendMode As CEnumDefine.SendModeType = frmOptionSetting.SendMode
@@ -146,6 +146,7 @@ Namespace GUI.Main.Controls
                             ' skipped, nothing reaches the device, and the cancel key is returned.
                             Exit Select
                         End If
+                        End Using
                     End If
                     ' Success means AddressAbbr reported more than zero entries, so an import that
                     ' yields no usable entries counts as a failure.

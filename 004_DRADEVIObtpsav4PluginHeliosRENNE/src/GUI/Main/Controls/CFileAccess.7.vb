@@ -169,7 +169,7 @@ Namespace GUI.Main.Controls
                                     sw.Append(objAddress.AbbrCollection.Item(nRow).SendConfiguration.AddressInfo.IPFaxT38.DirectMethod.IPAddressURI + vbTab)
                                     sw.Append(objAddress.AbbrCollection.Item(nRow).SendConfiguration.AddressInfo.IPFaxT38.DirectMethod.PortNumber + vbTab)
                                     sw.Append(objAddress.AbbrCollection.Item(nRow).SendConfiguration.AddressInfo.IPFaxT38.SipServerMethod.SipUserName + vbTab)
-                                    sw.Append(objAddress.AbbrCollection.Item(nRow).SendConfiguration.AddressInfo.IPFaxT38.ConnectionMode + vbTab)
+                                    sw.Append(objAddress.AbbrCollection.Item(nRow).SendConfiguration.AddressInfo.IPFaxT38.ConnectionMode)
                                     sw.Append(vbTab)
                                     '2012/05/15 CN app Add Start
                                 Case "Box"
@@ -211,7 +211,8 @@ Namespace GUI.Main.Controls
                 CTextUtility.WriteStringBuilderFile(FileName, sw, System.Text.Encoding.UTF8)
                 objMessageBox.ShowMsgWithProduct("Message_CompleteCreateTabTextFile", MessageBoxButtons.OK)
 
-            Catch
+            Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show(ex.Message, objParameterInfo.MessageBoxTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 sw = Nothing
                 objMessageBox = Nothing

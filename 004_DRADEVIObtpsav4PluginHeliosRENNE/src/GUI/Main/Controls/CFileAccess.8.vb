@@ -284,7 +284,8 @@ Namespace GUI.Main.Controls
 
             Catch ex As Exception
                 ' Any exception from resource lookup, counter access, the dialog or the write ends
-                ' the export here, and no message is shown.
+                ' the export here, and its message is shown to the user.
+                MessageBox.Show(ex.Message, objParameterInfo.MessageBoxTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             Finally
                 csvDeviceList = Nothing

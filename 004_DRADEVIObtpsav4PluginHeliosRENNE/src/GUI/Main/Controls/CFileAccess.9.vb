@@ -301,8 +301,8 @@ Namespace GUI.Main.Controls
                 ' Display the export user file data complete successfuly message
                 objMessageBox.ShowMsgWithProduct("Message_CompleteCreateTabTextFile", MessageBoxButtons.OK)
 
-            Catch
-
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, objParameterInfo.MessageBoxTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 sbFileData = Nothing
                 objMessageBox = Nothing

@@ -240,7 +240,7 @@ Partial Public Class FDeviceView
                         .Item(0).CardType
         ElseIf m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.EnableCardTypeList.Count > 1 Then
             'カード種別選択画面を表示
-            Dim myFSelectCardId As New FSelectCardId( _
+            Using myFSelectCardId As New FSelectCardId( _
                          m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.EnableCardTypeList)
             If myFSelectCardId.ShowDialog() = DialogResult.OK Then
                 Select Case myFSelectCardId.CardType
@@ -270,6 +270,7 @@ Partial Public Class FDeviceView
                 ' Cancelling the selection dialog leaves the device data untouched.
                 Exit Sub
             End If
+            End Using
         End If
 
         '2. カード種別により、読取対象の種類を設定
@@ -307,7 +308,7 @@ Partial Public Class FDeviceView
             If objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Added _
                 OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange _
                 OrElse objUser.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modified Then
-                objUserAuthInfo(objUser.AuthUserSetting.UserName) = objUser.UserAuthData.AuthData
+                If objUser.AuthUserSetting.UserName IsNot Nothing Then objUserAuthInfo(objUser.AuthUserSetting.UserName) = objUser.UserAuthData.AuthData
             End If
         Next
 

@@ -90,6 +90,7 @@ Namespace GUI.Main
                     cardType = .CardType
                 Else
                     ' カードタイプ選択キャンセル
+                    frmForm.Dispose()
                     Exit Sub
                 End If
             End With
@@ -183,18 +184,18 @@ Namespace GUI.Main
         If frmForm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Users are walked in the same order and with the same FwDel filter as the snapshot
             ' loop.
+            Dim listIndex As Integer = 0
             For listcount As Integer = 0 To Me.m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
                 If Me.m_DeviceInfo.DeviceData.Authentication.UserCollection(listcount).EditFlag <> EEditFlag.FwDel Then
                     user = Me.m_DeviceInfo.DeviceData.Authentication.UserCollection(listcount).Copy
                     Dim copySorce As CUserInfo = Me.m_DeviceInfo.DeviceData.Authentication.UserCollection(listcount).Copy
 
-                    ' The lookup is by user name, and IndexOf returns the first match. Users with
-                    ' duplicate names all receive the first entry's card. A name missing from the
-                    ' list gives -1, and the indexer then throws ArgumentOutOfRangeException.
-                    Dim cardID As String = cardIDArraylist(userNameArraylist.IndexOf(user.AuthUserSetting.UserName))
+                    ' The lookup is by position in the snapshot, so users with duplicate names
+                    ' each receive their own entry's card.
+                    Dim cardID As String = cardIDArraylist(listIndex)
                     ' The reader's type names are converted to the names stored in the device
                     ' record.
-                    Dim tmpcardType As String = icPluginToMfpPlugin(cardTypeArraylist(userNameArraylist.IndexOf(user.AuthUserSetting.UserName)))
+                    Dim tmpcardType As String = icPluginToMfpPlugin(cardTypeArraylist(listIndex))
                     ' Only a changed card ID updates the record. A changed card type with the same
                     ' ID is ignored.
                     If Not cardID.Equals(copySorce.UserAuthData.AuthData) Then
@@ -213,6 +214,7 @@ Namespace GUI.Main
                         Me.m_DeviceInfo.DeviceData.Authentication.UserCollection(listcount) = user.Copy
                     End If
 
+                    listIndex += 1
                 End If
             Next
             ' The user list and tree are redrawn only after an OK, once every record has been
@@ -224,6 +226,7 @@ Namespace GUI.Main
         If frmForm.IsSsfcTypeA Then
             m_ParameterInfo.IsSelectSsfc = frmForm.IsSelectSsfc
         End If
+        frmForm.Dispose()
     End Sub
 
 #End Region

@@ -361,7 +361,6 @@ Namespace GUI.Main
                 ' the already adjusted panel keys.
                 initDefines()
 
-                m_HeliosRENNEVOPh21MRPlugin.NotifyLastAccessDate(m_DeviceManagementInfo)
                 '管理者画面情報チェック
                 If DoAdminSetting() Then
                     DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CAdmin.AllValidator(m_DeviceInfo.DeviceData.DeviceAdminSetting, m_ParameterInfo, CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminAll, m_DeviceInfo)
@@ -374,6 +373,8 @@ Namespace GUI.Main
                 Dim wTrackListColumn As CListView.CListColumnCollection = m_ParameterInfo.TrackListColumn
                 Dim wUserListColumn As CListView.CListColumnCollection = m_ParameterInfo.UserListColumn
                 m_ParameterInfo.CreateListColumn(m_DeviceInfo)
+                m_ParameterInfo.TrackListColumn = wTrackListColumn
+                m_ParameterInfo.UserListColumn = wUserListColumn
                 m_ParameterInfo.SetEnabledWriteButton(False)
 
                 ''デバイス管理情報変更があった場合は、各ページに反映する
@@ -392,6 +393,8 @@ Namespace GUI.Main
                 Next
 
             Catch
+                Me.prgSequence.Visible = False
+                Me.CanClose = True
             End Try
 
         End Sub
@@ -488,6 +491,8 @@ Namespace GUI.Main
                 Next
 
             Catch
+                Me.prgSequence.Visible = False
+                Me.CanClose = True
             End Try
         End Sub
 #End Region

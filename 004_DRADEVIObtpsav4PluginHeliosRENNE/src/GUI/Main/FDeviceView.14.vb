@@ -148,7 +148,8 @@ Namespace GUI.Main
 
                             ' Users already flagged Add keep that flag, so they are still sent as
                             ' new users.
-                            If (m_DeviceInfo.DeviceData.Authentication.UserCollection(userIndex).EditFlag <> bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add) Then
+                            If (m_DeviceInfo.DeviceData.Authentication.UserCollection(userIndex).EditFlag <> bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add _
+                                AndAlso m_DeviceInfo.DeviceData.Authentication.UserCollection(userIndex).EditFlag <> bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Delete) Then
                                 m_DeviceInfo.DeviceData.Authentication.UserCollection(userIndex).EditFlag = bt.psa.v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Modify
                             End If
                         End If

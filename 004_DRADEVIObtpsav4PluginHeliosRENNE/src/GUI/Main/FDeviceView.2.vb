@@ -545,9 +545,9 @@ Namespace GUI.Main
         Public Function AddAuthLdapServerSettingNode() As Boolean
             Dim ret As Boolean = False
             Try
-                ' Returns early only when there is no server node and the LDAP node is already
+                ' Returns early when there is no server node or the LDAP node is already
                 ' flagged present. Otherwise the node goes under AuthServerNode.
-                If AuthServerNode Is Nothing AndAlso
+                If AuthServerNode Is Nothing OrElse
                     m_ExsitAuthLadSetNode Then
                     Return False
 
@@ -591,7 +591,7 @@ Namespace GUI.Main
         Public Function AddPrintEasySettingNode() As Boolean
             Dim ret As Boolean = False
             Try
-                If AuthServerNode Is Nothing AndAlso
+                If AuthServerNode Is Nothing OrElse
                     m_ExsitPrintEasySetNode Then
                     Return False
 
@@ -937,6 +937,8 @@ Namespace GUI.Main
                 DispFormTitle(intIndex)
                 Me.Cursor = Cursors.Default
             Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                MessageBox.Show(ex.Message, m_ParameterInfo.MessageBoxTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 ' This sits in Finally so layout resumes even when building the view throws. The
                 ' exception is caught above and not rethrown.

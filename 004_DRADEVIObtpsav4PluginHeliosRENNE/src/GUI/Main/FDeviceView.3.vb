@@ -332,13 +332,13 @@ Namespace GUI.Main
                 CheckPrintEasyAuthUpdate(m_DeviceInfo.DeviceData.Authentication.AuthSetting.PrintEasyAuthentication, objCheckResult.Edited.PrintEasyAuth, objCheckResult.Errors.PrintEasyAuth)
 
                 'Auth Server（ジョブ制御認証）関連チェック.MFP認証 
-                If objCheckResult.Edited.AuthServer <> True Then
+                If objCheckResult.Edited.AuthServer <> True AndAlso objCheckResult.Errors.AuthServer <> True Then
                     CheckJobExecutionUpdate(m_DeviceInfo.DeviceData.Authentication.AuthSetting, objCheckResult.Edited.AuthServer, objCheckResult.Errors.AuthServer)
                 End If
 
 
                 '強化認証設定関連チェック
-                If objCheckResult.Edited.AuthServer <> True Then
+                If objCheckResult.Edited.AuthServer <> True AndAlso objCheckResult.Errors.AuthServer <> True Then
                     CheckStrengthenAuthSetting(m_DeviceInfo.DeviceData.Authentication.AuthSetting, objCheckResult.Edited.AuthServer, objCheckResult.Errors.AuthServer)
                 End If
 
@@ -472,6 +472,21 @@ Namespace GUI.Main
                 errMsg &= CResource.GetResource("Message_CannotWriteByProgramDataError", "", "")
             End If
 
+            If objCheckResult.Errors.AbbrVLAN Then
+                If errMsg <> "" Then errMsg &= ", "
+                errMsg &= CResource.GetResource("Message_CannotWriteByAddressDataError", "", "")
+            End If
+
+            If objCheckResult.Errors.GroupVLAN Then
+                If errMsg <> "" Then errMsg &= ", "
+                errMsg &= CResource.GetResource("Message_CannotWriteByGroupDataError", "", "")
+            End If
+
+            If objCheckResult.Errors.ProgramVLAN Then
+                If errMsg <> "" Then errMsg &= ", "
+                errMsg &= CResource.GetResource("Message_CannotWriteByProgramDataError", "", "")
+            End If
+
             'アドレス帳Subject設定が変更あるかを確認
             If objCheckResult.Errors.Subject Then
                 If errMsg <> "" Then errMsg &= ", "
@@ -493,7 +508,7 @@ Namespace GUI.Main
             '編集チェック終了
 
             'エラーチェック
-            If errMsg <> "" Then
+            If errMsg <> "" OrElse objCheckResult.Errors.Admin Then
                 errMsg = errMsg & CResource.GetResource("Message_CannotWrite", "", "")
                 Call m_MessageBox.ShowDetailMsg(Me, errMsg)
                 Return False
@@ -572,7 +587,7 @@ Namespace GUI.Main
 
             'データが異常か？'異常データーの数が０の場合は正常とする
             If CAuthSetting.IsJobExecutionError(objAuthSetting) Then
-                blnError = False
+                blnError = True
                 Exit Sub
             End If
 
@@ -650,7 +665,7 @@ Namespace GUI.Main
         Private Sub CheckStrengthenAuthSetting(ByVal objAuthSetting As UserAuth.CAuthSetting, _
                                             ByRef blnEdited As Boolean, ByRef blnError As Boolean)
             ' These flags are also shared with the server group check. The caller runs this check
-            ' only while Edited.AuthServer is not True.
+            ' only while Edited.AuthServer and Errors.AuthServer are not True.
             blnEdited = False
             blnError = False
 

@@ -193,8 +193,8 @@ Public Class MfpAbbrSetting
                 End If
             End If
         End If
-        SetButtonsEnabled()
         Call GetDataCount()
+        SetButtonsEnabled()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -239,8 +239,8 @@ Public Class MfpAbbrSetting
     End Sub
 #End Region
     Private Sub MfpAbbrSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Counts come first because DispListView enables the buttons before it recounts, and the
-        ' Find and renumber states read myEntryCount.
+        ' The Find and renumber states read myEntryCount; DispListView recounts before it enables
+        ' the buttons.
         GetDataCount()
         DispListView(False)
     End Sub
@@ -1467,7 +1467,12 @@ Public Class MfpAbbrSetting
                 m_ParameterInfo.UpdateListViewByDeleteSpeedDial()
                 Call GetDataCount()
                 DispListViewItem(lstDial.SelectedItems(0))
-                DispListViewItem(lstDial.Items.Item(Convert.ToInt32(strNewAbbrNo) - 1))
+                For Each objLvI As ListViewItem In lstDial.Items
+                    If GetObjectIndex(objLvI) = Convert.ToInt32(strNewAbbrNo) - 1 Then
+                        DispListViewItem(objLvI)
+                        Exit For
+                    End If
+                Next
                 SetButtonsEnabled()
                 lstDial.Focus()
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
@@ -1508,8 +1513,8 @@ Public Class MfpAbbrSetting
         ' *****************************
         ' Check Fax Forwarding
         ' *****************************
-        If Not String.IsNullOrEmpty(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.Condition) OrElse _
-            m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.Condition.Equals("None") Then
+        If Not String.IsNullOrEmpty(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.Condition) AndAlso _
+            Not m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.Condition.Equals("None") Then
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.Kind.Equals("Abbr") AndAlso _
                m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.Forwarding.TargetNo.Equals(tgtAbbrNo) Then
 

@@ -156,8 +156,8 @@ Partial Public Class MfpGroupSetting
             End If
         Next
         lstGroup.EndUpdate()
-        Me.SetButtonsEnabled()
         Me.GetDataCount()
+        Me.SetButtonsEnabled()
         Me.Cursor = Cursors.Default
     End Sub
 

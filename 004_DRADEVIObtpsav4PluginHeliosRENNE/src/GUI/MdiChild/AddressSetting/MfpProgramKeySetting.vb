@@ -883,6 +883,12 @@ Public Class MfpProgramKeySetting
             'アイコンイメージを更新する
             Me.m_ParameterInfo.UpdateTree(Me.m_DeviceInfo, False, False, False)
         End If
+
+        'メモリリーク対策
+        If Not objFNOneTouchEdit Is Nothing Then
+            objFNOneTouchEdit.Dispose()
+            objFNOneTouchEdit = Nothing
+        End If
     End Sub
 
     ''' <summary>選択中のデータから送信先を選択して返す</summary>

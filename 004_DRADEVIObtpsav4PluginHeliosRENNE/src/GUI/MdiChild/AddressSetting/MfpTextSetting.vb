@@ -469,10 +469,10 @@ Public Class MfpTextSetting
         Dim intLoop As Integer = 0
         For intLoop = 0 To lstTitle.Items.Count - 1
             intObjectIndex = intLoop
-            ' Stops at the first entry that is NoEntry in the original and Add now. Later rows
-            ' keep their current flags.
+            ' Skips each entry that is NoEntry in the original and Add now. That row keeps its
+            ' current flag.
             If (GetOriginalInfo(intLoop).EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoEntry AndAlso GetObject.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.Add) Then
-                Exit For
+                Continue For
             End If
             Dim objEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag = GetOriginalInfo(intLoop).EditFlag
             ' If the entry matches the original and the default is unchanged, the original flag

@@ -400,6 +400,9 @@ Public Class MfpTitleSetting
 		' Must run after DispListView, which has re-read the new default number that this compares
 		' with myOriginalDefaultSubjectNo.
 		setListViewItemStatus()
+		For Each objItem As ListViewItem In lstTitle.Items
+			Call DispListViewItem(objItem)
+		Next
 		Call SetButtonsEnabled()
 		lstTitle.Focus()
 
@@ -409,13 +412,13 @@ Public Class MfpTitleSetting
 	Private Sub setListViewItemStatus()
 		'2012 07/26 11000世代対応　文書件名追加対応 Add str
 		Dim i As Integer = 0
-		For i = 0 To lstTitle.Items.Count - 2
+		For i = 0 To lstTitle.Items.Count - 1
 			intObjectIndex = i
 			' Compares each entry with the snapshot in DeviceDataB02 at the same position, so both
 			' lists must stay in the same order.
 			If GetOriginalInfo(i).EditFlag = EEditFlag.ErrorDelete AndAlso GetObject.EditFlag = EEditFlag.Add Then
 				'追加⇒書き込みタイミングを遅延する（削除を変更する）　でキャンセルされた状態
-				Exit For
+				Continue For
 			End If
 
 			Dim EditFlag_Original As EEditFlag

@@ -1580,7 +1580,7 @@ Public Class MfpAbbrSettingVLAN
             Return myEmptyCount
         End If
 
-        For intLoop = lstDial.SelectedIndices(0) To m_DeviceInfo.DeviceDataVLAN.Address.AbbrCollection.Count - 1
+        For intLoop = GetObjectIndex(lstDial.Items(lstDial.SelectedIndices(0))) To m_DeviceInfo.DeviceDataVLAN.Address.AbbrCollection.Count - 1
             If Not m_DeviceInfo.DeviceDataVLAN.Address.AbbrCollection(intLoop).IsEntry() Then   ' 未設定の場合
                 intCount = intCount + 1
             End If
@@ -1718,7 +1718,12 @@ Public Class MfpAbbrSettingVLAN
                 ' 編集された行に色を設定
                 GetDataCount()
                 DispListViewItem(lstDial.SelectedItems(0))
-                DispListViewItem(lstDial.Items(Convert.ToInt32(sChangeNo) - 2001))
+                For Each objTargetItem As ListViewItem In lstDial.Items
+                    If GetObjectIndex(objTargetItem) = Convert.ToInt32(sChangeNo) - 2001 Then
+                        DispListViewItem(objTargetItem)
+                        Exit For
+                    End If
+                Next
 
                 ' ボタン設定
                 Me.SetButtonsEnabled()

@@ -178,8 +178,8 @@ Public Class MfpProgramKeySettingVLAN
 
         lstProgramKey.EndUpdate()
 
-        SetButtonsEnabled()
         GetDataCount()
+        SetButtonsEnabled()
         Me.Cursor = Cursors.Default
 
     End Sub
@@ -304,7 +304,7 @@ Public Class MfpProgramKeySettingVLAN
 
     Private Function IsExistRegistedData(ByVal objDataExist As CParameterInfo.DataExistStatus) As Boolean
 
-        If objDataExist <> CParameterInfo.DataExistStatus.NoEntryData Then
+        If objDataExist = CParameterInfo.DataExistStatus.NoEntryData Then
             Return False
         Else
             Return True

@@ -628,10 +628,11 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                     Return DefDevicePermanentSetting_Fax.CircuitParameter.RingPattern
                 Case CConst.TypeAdminSetting.ctlNumberOfReceive
 
-                    ' CANADA caps the receive count at 2 and HK at 3. Other regions leave Max as
-                    ' it is.
+                    ' CANADA caps the receive count at 2 and HK at 3. Other regions get a Max of
+                    ' 15.
                     If Nothing IsNot objDevice Then
                         enmFaxMarketArea = objDevice.WhatIsMyFaxMarketArea()
+                        DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
 
                         If enmFaxMarketArea = CEnumDefine.FaxMarketAreaType.CANADA Then
                             DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
@@ -647,7 +648,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                     Return DefDevicePermanentSetting_Fax.CircuitParameter.TimeOfReceive
                 Case CConst.TypeAdminSetting.ctlNumberOfRedial
                     ' USA, CANADA and HK cap the redial count at 2. GERMAN, FRANCE, OTHER_EUROPE
-                    ' and UK cap it at 1. Other regions leave Max as it is.
+                    ' and UK cap it at 1. Other regions get a Max of 7.
                     If Nothing IsNot objDevice Then
                         enmFaxMarketArea = objDevice.WhatIsMyFaxMarketArea()
                         Select Case enmFaxMarketArea
@@ -655,6 +656,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                                 DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_2
                             Case CEnumDefine.FaxMarketAreaType.GERMAN, CEnumDefine.FaxMarketAreaType.FRANCE, CEnumDefine.FaxMarketAreaType.OTHER_EUROPE, CEnumDefine.FaxMarketAreaType.UK
                                 DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_1
+                            Case Else
+                                DefDevicePermanentSetting_Fax.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_7
                         End Select
                     End If
 

@@ -420,9 +420,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
                     ' GetDefineItem is also called without a device, for example for Receive Time.
                     ' In that case the Max is not touched.
                     If objDevice IsNot Nothing Then
-                        ' Only France and Scandinavia assign a Max here, and they write it on the
-                        ' shared NumberOfReceive definition before it is returned. For any other
-                        ' area, or with no device, the item is returned as it stands.
+                        ' France and Scandinavia lower the Max on the shared NumberOfReceive
+                        ' definition before it is returned; any other area sets it back to 15.
                         Select Case objDevice.WhatIsMyFaxMarketArea
                             Case CEnumDefine.FaxMarketAreaType.FaxMarketAreaFrance
                                 'フランスの場合、オリジナル仕様にあわせて上限数を"２"にしておく
@@ -430,6 +429,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
                             Case CEnumDefine.FaxMarketAreaType.FaxMarketAreaScandinavia
                                 'スウェーデンの場合、オリジナル仕様にあわせて上限数を"３"にしておく
                                 DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+                            Case Else
+                                DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
                         End Select
                     End If
                     Return DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive

@@ -337,8 +337,8 @@ Public Class CMultiLineSetting4
                 Return DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.RingPattern
 
             Case CConst.TypeAdminSetting.ctlNumberOfReceive4th
-                ' The maximum changes only for the German (2) and Swiss (3) areas, and only when a
-                ' device is given. Otherwise the item keeps whatever Max it already has.
+                ' The maximum is lowered for the German (2) and Swiss (3) areas and is 15 for other
+                ' areas, only when a device is given. Otherwise the item keeps whatever Max it already has.
                 If objDevice IsNot Nothing Then
                     Select Case objDevice.WhatIsMyFaxMarketArea
                         Case CEnumDefine.FaxMarketAreaType.German
@@ -346,6 +346,9 @@ Public Class CMultiLineSetting4
 
                         Case CEnumDefine.FaxMarketAreaType.Switzerland
                             DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+
+                        Case Else
+                            DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
 
                     End Select
                 End If

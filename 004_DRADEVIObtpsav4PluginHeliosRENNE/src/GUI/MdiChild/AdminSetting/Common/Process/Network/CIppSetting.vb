@@ -299,6 +299,12 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 				Case CConst.TypeAdminSetting.ctlIppPrinterUri6
 					strDataDefault = objOriginalDeviceAdminSetting.NetworkSetting.Ipp.PrinterUriList.GetItemByIndex(
 						"6").Uri
+				Case CConst.TypeAdminSetting.ctlIppPrinterUri7
+					strDataDefault = objOriginalDeviceAdminSetting.NetworkSetting.Ipp.PrinterUriList.GetItemByIndex(
+						"7").Uri
+				Case CConst.TypeAdminSetting.ctlIppPrinterUri8
+					strDataDefault = objOriginalDeviceAdminSetting.NetworkSetting.Ipp.PrinterUriList.GetItemByIndex(
+						"8").Uri
 				Case CConst.TypeAdminSetting.ctlIppAuthSetting
 					' Only this case uses objControl. The auth default is one combined value that
 					' the panel's auth control builds from nine authentication fields, so

@@ -45,7 +45,7 @@ Public Class CMailReseiveSmtpSetting
                                                       ctlControlType.ToolTip1, objParameterInfo, CConst.IsReadOnly.No, _
                                                       CConst.DoDispValueOnSpread.Yes)
         'SMTP認証種別を初期化します.
-        ctlControlType.ctlMlRcvSmtpAuthType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), CAdmin.GetMailRcvSmtpAuthTypeItemList(), _
+        ctlControlType.ctlMlRcvSmtpAuthType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpAuthType), CAdmin.GetMailRcvSmtpAuthTypeItemList(), _
                                                         ctlControlType.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
         'タイムアウト時間(分)を初期化します.
         ctlControlType.ctlMlRcvSmtpTimeOut.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpTimeOut), PsaInputText.ControlType.ValueArea, _

@@ -282,7 +282,7 @@ Public Class CSmimeSetting
                                                       objParameterInfo, CConst.DoDispValueOnSpread.Yes)
 
         '認証局の署名
-        objMfpSmimeSetting.ctlSmimeSignature.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEnable), _
+        objMfpSmimeSetting.ctlSmimeSignature.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeSignature), _
                                                          CAdmin.GetSmimeSignatureItemList(), _
                                                          objMfpSmimeSetting.ToolTip1, _
                                                          objParameterInfo, CConst.DoDispValueOnSpread.Yes)
@@ -293,7 +293,7 @@ Public Class CSmimeSetting
                                                                objParameterInfo, CConst.DoDispValueOnSpread.Yes)
 
         '暗号アルゴリズム
-        objMfpSmimeSetting.ctlSmimeEncryption.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEnable), _
+        objMfpSmimeSetting.ctlSmimeEncryption.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEncryption), _
                                                           CAdmin.GetSmimeEncryptionItemList(objDevice), _
                                                           objMfpSmimeSetting.ToolTip1, _
                                                           objParameterInfo, CConst.DoDispValueOnSpread.Yes)

@@ -173,7 +173,7 @@ Public Class CTcpSocketSetting
 
         ' Unlike the other input fields, this control is built with the On/Off messages taken from
         ' ManageOnMessage and ManageOffMessage.
-        objTarget.ctlTcpSocketUserSslTsl.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlTcpSocketSslPortNo), _
+        objTarget.ctlTcpSocketUserSslTsl.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlTcpSocketUserSslTsl), _
                                                 objParameterInfo.ManageOnMessage, _
                                                 objParameterInfo.ManageOffMessage, _
                                                 objParameterInfo, _

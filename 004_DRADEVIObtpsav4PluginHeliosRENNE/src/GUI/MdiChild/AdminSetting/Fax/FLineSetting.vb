@@ -68,7 +68,9 @@ Namespace GUI.MdiChild.AdminSetting.Fax
             GUI.UserComponent.CCheckBox.InitControl(Me.chkV8V34ProtocolTx_Acs, Me.ToolTip1)
             GUI.UserComponent.CCheckBox.InitControl(Me.chkECM_Acs, Me.ToolTip1)
 
-            objDefineItems = New ENUMS.Objects.DevicePermanentSetting.Parameter.Fax.CLine
+            If objDefineItems Is Nothing Then
+                objDefineItems = New ENUMS.Objects.DevicePermanentSetting.Parameter.Fax.CLine
+            End If
 
             If objDefineItems Is Nothing = False Then
                 '@Fax回線設定-共通-V17受信最大速度

@@ -171,7 +171,7 @@ Public Class MfpMultiLineSetting3
         ctlFaxIDMulti3.GetData(objDeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.MultiLinesFaxID3)
         ' 発信元の設定
         If ctlFaxIdName3.Enabled Then
-            ctlFaxIdName3.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default3)
+            ctlFaxIdName3.GetData(objDeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default3)
         End If
         ctlLine3Setting.GetData(objDeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.LineSetting.Line3Setting)
         ctlDialType3rd.GetData(objDeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.CircuitParameter3.DialType)
@@ -453,9 +453,17 @@ Public Class MfpMultiLineSetting3
             Exit Sub
         End If
 
-        ' The sender handler is detached while the combo is rebuilt. ObjectToGUI attaches it again
-        ' through AddHandlerProcess, so it stays attached once.
+        ' The handlers are detached while the combo is rebuilt. ObjectToGUI attaches them again
+        ' through AddHandlerProcess, so each stays attached once.
+        RemoveHandler ctlFaxIDMulti3.DataChanged, AddressOf ctlFaxIDMulti3_DataChanged
         RemoveHandler ctlFaxIdName3.DataChanged, AddressOf ctlFaxIdName3_DataChanged
+        RemoveHandler ctlLine3Setting.DataChanged, AddressOf ctlLine3Setting_DataChanged
+        RemoveHandler ctlDialType3rd.DataChanged, AddressOf ctlDialType3rd_DataChanged
+        RemoveHandler ctlNumberOfReceive3rd.DataChanged, AddressOf ctlNumberOfReceive3rd_DataChanged
+        RemoveHandler ctlTimeOfReceive3rd.DataChanged, AddressOf ctlTimeOfReceive3rd_DataChanged
+        RemoveHandler ctlSoundEnable3rd.DataChanged, AddressOf ctlSoundEnable3rd_DataChanged
+        RemoveHandler ctlRingPattern3rd.DataChanged, AddressOf ctlRingPattern3rd_DataChanged
+        RemoveHandler ctlPausetime3rd.DataChanged, AddressOf ctlPausetime3rd_DataChanged
 
         ' Default3 is captured before the combo is rebuilt and written back afterwards, so
         ' ObjectToGUI shows the sender chosen before the refresh.

@@ -166,7 +166,7 @@ Namespace GUI.MdiChild.AdminSetting.Fax
             ' With the combo disabled, Default4 is left unchanged rather than overwritten from the
             ' control.
             If ctlFaxIdName4.Enabled = True Then
-                ctlFaxIdName4.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default4)
+                ctlFaxIdName4.GetData(objDeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default4)
             End If
 
             ctlLine4Setting.GetData(objDeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.LineSetting.Line4Setting)
@@ -379,8 +379,16 @@ Namespace GUI.MdiChild.AdminSetting.Fax
             End If
 
             ' Detached so that filling the rebuilt combo does not run DataChengedProcess as if the
-            ' user had edited it; ObjectToGUI attaches it again through AddHandlerProcess.
+            ' user had edited it; ObjectToGUI attaches them again through AddHandlerProcess.
             RemoveHandler Me.ctlFaxIdName4.DataChanged, AddressOf ctlFaxIdName4_DataChanged
+            RemoveHandler Me.ctlFaxIDMulti4.DataChanged, AddressOf ctlFaxIDMulti4_DataChanged
+            RemoveHandler Me.ctlLine4Setting.DataChanged, AddressOf ctlLine4Setting_DataChanged
+            RemoveHandler Me.ctlDialType4th.DataChanged, AddressOf ctlDialType4th_DataChanged
+            RemoveHandler Me.ctlNumberOfReceive4th.DataChanged, AddressOf ctlNumberOfReceive4th_DataChanged
+            RemoveHandler Me.ctlTimeOfReceive4th.DataChanged, AddressOf ctlTimeOfReceive4th_DataChanged
+            RemoveHandler Me.ctlSoundEnable4th.DataChanged, AddressOf ctlSoundEnable4th_DataChanged
+            RemoveHandler Me.ctlRingPattern4th.DataChanged, AddressOf ctlRingPattern4th_DataChanged
+            RemoveHandler Me.ctlPausetime4th.DataChanged, AddressOf ctlPausetime4th_DataChanged
 
             Dim beforeMyIndex As String = Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.FaxSender.Default4
 

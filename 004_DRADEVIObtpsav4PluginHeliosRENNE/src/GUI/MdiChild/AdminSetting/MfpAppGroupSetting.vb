@@ -105,7 +105,7 @@ Public Class MfpAppGroupSetting
         ctlAppGroupName.txtData.txtData.Dock = DockStyle.None
         ' Integer division comes first: a width of 618 gives 618 \ 3 = 206, times 2 = 412. This
         ' runs before AllInitialize docks the control, so the designer width is used.
-        ctlAppGroupName.txtData.txtData.Width = Convert.ToInt32(ctlAppGroupName.Width \ 3 * 2)
+        ctlAppGroupName.txtData.txtData.Width = Convert.ToInt32((ctlAppGroupName.Width \ 3) * 2)
         ctlAppGroupName.txtData.txtData.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
 
         ctlAppGroupName.txtData.lblSupplement.Dock = DockStyle.None

@@ -150,8 +150,11 @@ Public Class MfpNetworkInfo
     ''' <remarks></remarks>
     Private Sub EndUpdateListView()
         ' The saved index must still lie within the rebuilt rows. Five fixed rows are always
-        ' added, so the default of 0 always exists, but a larger index needs the auto-config list
-        ' to be at least as long as before.
+        ' added, so the default of 0 always exists, and a larger index past the rebuilt rows
+        ' falls back to the last row.
+        If Me.mySelectedIndex >= Me.lstSetting.Items.Count Then
+            Me.mySelectedIndex = Me.lstSetting.Items.Count - 1
+        End If
         Me.lstSetting.Items.Item(Me.mySelectedIndex).Selected = True
     End Sub
 

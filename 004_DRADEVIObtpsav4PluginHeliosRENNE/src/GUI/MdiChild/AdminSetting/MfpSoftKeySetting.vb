@@ -132,11 +132,11 @@ Public Class MfpSoftKeySetting
     Public Sub GUIToObject(ByRef objDeviceAdminSetting As CDeviceAdminSetting)
 
         ' Same mapping as ObjectToGUI: key n is written to SoftkeyList(n−1).
-        ctlSoftKey1.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(0).Key, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(0).ApplicationId)
-        ctlSoftKey2.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(1).Key, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(1).ApplicationId)
-        ctlSoftKey3.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(2).Key, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(2).ApplicationId)
-        ctlSoftKey4.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(3).Key, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(3).ApplicationId)
-        ctlSoftKey5.GetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(4).Key, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(4).ApplicationId)
+        ctlSoftKey1.GetData(objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(0).Key, objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(0).ApplicationId)
+        ctlSoftKey2.GetData(objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(1).Key, objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(1).ApplicationId)
+        ctlSoftKey3.GetData(objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(2).Key, objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(2).ApplicationId)
+        ctlSoftKey4.GetData(objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(3).Key, objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(3).ApplicationId)
+        ctlSoftKey5.GetData(objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(4).Key, objDeviceAdminSetting.PermanentSetting.Panel.SoftKeySetting.SoftkeyList(4).ApplicationId)
 
     End Sub
 #End Region
@@ -249,9 +249,8 @@ Public Class MfpSoftKeySetting
         'イベント削除
         RemoveHandlerProcess()
         ' Handlers are already detached here, so reloading the values below does not count as an
-        ' edit. The order is: rebuild the control state, rebuild the list, then reload the values.
+        ' edit. The order is: rebuild the control state, then reload the values, which also rebuilds the list.
         myControl.InitControl(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSoftKeySettingType, m_ParameterInfo, m_DeviceInfo)
-        InitForm()
         ObjectToGUI()
         ' -1 is the same value given to the CControl constructor in myInit.
         Return myControl.ReviewSubItem(-1)

@@ -78,6 +78,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' raises its CheckedChanged.
         ''' </summary>
         Private Sub AddHandlerProcess()
+            RemoveHandler rdoIPAddressFilteringEnable.CheckedChanged, AddressOf rdoIPAddressFilteringEnable_DataChanged
+            RemoveHandler rdoPacketFilteringEnable.CheckedChanged, AddressOf rdoPacketFilteringEnable_DataChanged
+            RemoveHandler chkDefaultPolicy.CheckedChanged, AddressOf chkDefaultPolicy_DataChanged
             AddHandler rdoIPAddressFilteringEnable.CheckedChanged, AddressOf rdoIPAddressFilteringEnable_DataChanged
             AddHandler rdoPacketFilteringEnable.CheckedChanged, AddressOf rdoPacketFilteringEnable_DataChanged
             AddHandler chkDefaultPolicy.CheckedChanged, AddressOf chkDefaultPolicy_DataChanged
@@ -97,8 +100,8 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ' flags off, the packet radio, the policy box and the no-filtering radio are all
             ' bolded and Edited is returned.
             Dim IsChecked As v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag = v4.DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NoChange
-            Dim fontNormal As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular)
-            Dim fontBold As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+            Static fontNormal As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular)
+            Static fontBold As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
 
             ' With simple security on, the panel is disabled and nothing is written back, so no
             ' comparison is made and the fonts are left as they are.

@@ -519,7 +519,7 @@ Partial Public Class MfpIpSecSetting
     '   Return　　  :
     '/*******************************************************/
     Private Sub ctlIpsecVerificationStrengthSetting_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecPolicy, m_ParameterInfo, m_DeviceInfo)
+        myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecVerificationStrengthSetting, m_ParameterInfo, m_DeviceInfo)
     End Sub
 #End Region
 

@@ -144,10 +144,7 @@ Public Class MfpPacketFilteringSetting
         lstPacketFilteringAddressRange.ListViewItemSorter = Nothing
 
         For Each objAddressRangeInfo As CAddressRange In Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList
-            ' Entries that fail IsEntry get no row, so row numbers count only shown entries.
-            If Not objAddressRangeInfo.IsEntry() Then
-                Continue For
-            End If
+            ' Every entry gets a row, so row numbers match list positions.
             objListViewItem = lstPacketFilteringAddressRange.Items.Add(GetItemData(objAddressRangeInfo, 0), _
                                                                        UCtlIconListAuth.GetImageIndex(objAddressRangeInfo))
             objListViewItem.SubItems.Add(intRowNo.ToString)
@@ -157,8 +154,7 @@ Public Class MfpPacketFilteringSetting
                                                          m_ParameterInfo.AddressRangeColumn(intColumnNo).ItemNo))
             Next
             ' Tag holds the zero-based row position, and GetObjectIndex reads it back as the
-            ' AddressRangeList index. The two agree only while every earlier entry passes IsEntry
-            ' and is shown.
+            ' AddressRangeList index. The two agree because every entry is shown.
             objListViewItem.Tag = intRowNo - 1
             intRowNo += 1
         Next objAddressRangeInfo
@@ -363,12 +359,12 @@ Public Class MfpPacketFilteringSetting
 
             Dim objTarget As CAddressRange = m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index)
             ' The merged entry is validated; an invalid one is flagged Err, whatever the baseline
-            ' holds. Otherwise objEdit, the dialog result, is compared with the DeviceDataB02
+            ' holds. Otherwise the merged entry is compared with the DeviceDataB02
             ' entry at the same index: unequal gives ReEntry, equal gives Original.
             If Not AddressRangeUtility.Validator(objTarget, ErrorString) Then
                 m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.Err
             Else
-                If Not objEdit.Equals(m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index)) Then
+                If Not objTarget.Equals(m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index)) Then
                     m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.ReEntry
                 Else
                     m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList(lviItem.Index).EditFlag = CEnumDefine.EEditFlag.Original

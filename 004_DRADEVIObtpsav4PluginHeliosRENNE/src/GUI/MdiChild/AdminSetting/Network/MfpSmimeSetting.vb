@@ -78,6 +78,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
             myControl.CreateViewSubItem("ColumnName_SmimeSignature", CConst.TypeAdminSetting.ctlSmimeSignature, myTypeList)
             myControl.CreateViewSubItem("ColumnName_SignatureMethod", CConst.TypeAdminSetting.ctlSmimeSignatureMethod, myTypeList)
             myControl.CreateViewSubItem("ColumnName_SmimeEncryption", CConst.TypeAdminSetting.ctlSmimeEncryption, myTypeList)
+            myControl.CreateViewSubItem("ColumnName_SmimeUntrustedMail", CConst.TypeAdminSetting.ctlSmimeUntrustedMail, myTypeList)
             myControl.CreateViewSubItem("ColumnName_SmimeAutomaticObtain", CConst.TypeAdminSetting.ctlSmimeAutomaticObtain, myTypeList)
             myControl.CreateViewSubItem("ColumnName_SmimePrintInfomation", CConst.TypeAdminSetting.ctlSmimePrintInfomation, myTypeList)
             myControl.CreateViewSubItem("ColumnName_CheckCertificate", CConst.TypeAdminSetting.ctlSmimeCheckCertificate, myTypeList)

@@ -111,13 +111,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
         ''' </summary>
         Public Sub GUIToObject(ByRef objDeviceAdminSetting As DataObjectV719.Device.CDeviceAdminSetting)
 
-            ' Taken before any control writes to the object, so they hold the values on entry.
-            ' They are passed to the Discovery and Write user controls and stored back at the end.
+            ' Taken before any control writes to the object, so it holds the value on entry.
+            ' It is passed to the Discovery user control and stored back at the end.
             Dim blnIsEnableDiscoveryUserOld As Boolean = objDeviceAdminSetting.NetworkSetting.Snmp.IsEnableDiscoveryUser
-            Dim blnIsEnableAuthPassword As Boolean = objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword
-            Dim blnIsEnablePrivacyPassword As Boolean = objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword
-            Dim strOldAuthPasswordRe As String = objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").AuthPasswordRe
-            Dim strOldPrivacyPasswordRe As String = objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").PrivacyPasswordRe
 
             objDeviceAdminSetting.NetworkSetting.Snmp.IsEnable = Me.ctlSnmpEnable.GetData()
             objDeviceAdminSetting.NetworkSetting.Snmp.IsEnableSnmpV1V2 = Me.ctlSnmpV1V2.GetData()
@@ -146,18 +142,17 @@ Namespace GUI.MdiChild.AdminSetting.Network
             objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword = blnIsEnableAuthPasswordGUI
             objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword = blnIsEnablePrivacyPasswordGUI
 
-            ' This call gets the locals captured on entry, not the ReadOnly flags just stored
-            ' above.
+            ' This call writes its flags straight into the ReadWrite user entry.
             Me.ctlSnmpWriteUserName.GetData(objDeviceAdminSetting.NetworkSetting.Snmp.WriteUserSecurityLevel, _
             objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").UserName, _
-              blnIsEnableAuthPassword, _
+              objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword, _
               objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").AuthPassword, _
               objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").CurrentAuthPassword, _
-              strOldAuthPasswordRe, _
-              blnIsEnablePrivacyPassword, _
+              objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").AuthPasswordRe, _
+              objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").IsEnablePrivacyPassword, _
               objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").PrivacyPassword, _
               objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").CurrentPrivacyPassword, _
-              strOldPrivacyPasswordRe)
+              objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").PrivacyPasswordRe)
 
             Me.ctlV3AuthType.GetData(objDeviceAdminSetting.NetworkSetting.Snmp.Snmpv3AuthType)
             Me.ctlV3Encryption.GetData(objDeviceAdminSetting.NetworkSetting.Snmp.Snmpv3Encryption)
@@ -165,10 +160,8 @@ Namespace GUI.MdiChild.AdminSetting.Network
             ' These run after every control has been read, so they override whatever was stored in
             ' the same fields above.
             objDeviceAdminSetting.NetworkSetting.Snmp.IsEnableDiscoveryUser = blnIsEnableDiscoveryUserOld
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword = blnIsEnableAuthPassword
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword = blnIsEnablePrivacyPassword
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").AuthPasswordRe = strOldAuthPasswordRe
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").PrivacyPasswordRe = strOldPrivacyPasswordRe
+            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword = blnIsEnableAuthPasswordGUI
+            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword = blnIsEnablePrivacyPasswordGUI
         End Sub
         Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstSetting.SelectedIndexChanged
             ' ListView also raises this event when a selection is cleared. With nothing selected,

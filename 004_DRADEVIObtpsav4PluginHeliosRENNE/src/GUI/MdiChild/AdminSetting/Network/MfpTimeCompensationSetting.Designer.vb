@@ -101,10 +101,10 @@ Partial Class MfpTimeCompensationSetting
         'ctlNtpIpv6ServerAddressAutoObtain
         '
         Me.ctlNtpIpv6ServerAddressAutoObtain.HelpText = ""
-        Me.ctlNtpIpv6ServerAddressAutoObtain.Location = New System.Drawing.Point(2, 109)
+        Me.ctlNtpIpv6ServerAddressAutoObtain.Location = New System.Drawing.Point(8, 228)
         Me.ctlNtpIpv6ServerAddressAutoObtain.Name = "ctlNtpIpv6ServerAddressAutoObtain"
-        Me.ctlNtpIpv6ServerAddressAutoObtain.Size = New System.Drawing.Size(496, 204)
-        Me.ctlNtpIpv6ServerAddressAutoObtain.TabIndex = 3
+        Me.ctlNtpIpv6ServerAddressAutoObtain.Size = New System.Drawing.Size(212, 100)
+        Me.ctlNtpIpv6ServerAddressAutoObtain.TabIndex = 4
         Me.ctlNtpIpv6ServerAddressAutoObtain.TitleText = "IPv6自動取得する(&B)"
         '
         'ctlNtpPortNo

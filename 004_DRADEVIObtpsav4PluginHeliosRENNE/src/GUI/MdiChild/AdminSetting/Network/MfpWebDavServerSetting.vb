@@ -67,13 +67,13 @@ Public Class MfpWebDavServerSetting
         myControl.InitListView(22, False) '更新ラインを描画(一覧に表示を追加時Verを変更する事)
         txtTitle.Text = lblName.Text
 
-        ctlWebDavSvrPassword.txtItem.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
-        ctlWebDavSvrPassword.txtOldPassword.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
-        ctlWebDavSvrPassword.txtRePassword.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
         ' All three password boxes take at most 64 characters.
         ctlWebDavSvrPassword.txtOldPassword.MaxLength = 64
         ctlWebDavSvrPassword.txtItem.MaxLength = 64
         ctlWebDavSvrPassword.txtRePassword.MaxLength = 64
+        ctlWebDavSvrPassword.txtItem.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
+        ctlWebDavSvrPassword.txtOldPassword.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
+        ctlWebDavSvrPassword.txtRePassword.SupplementText = String.Format(Library.CResource.GetResource("Useful_AlphabetAndNumeric", "", ""), ctlWebDavSvrPassword.txtItem.MaxLength.ToString) 'パスワードテキストのサプリメント表示
 
     End Sub
 #End Region

@@ -236,6 +236,7 @@ Public Class MfpWebDavSetting
         Call SetEnableListItem(blnEnable, ctlWebDavHTTPVersionSetting.Name)
 
         ctlWebDavCheckCertificate.Enabled = blnEnable
+        Call SetEnableListItem(blnEnable, ctlWebDavCheckCertificate.Name)
         ctlWebDavChunkSend.Enabled = blnEnable
         Call SetEnableListItem(blnEnable, ctlWebDavChunkSend.Name)
     End Sub

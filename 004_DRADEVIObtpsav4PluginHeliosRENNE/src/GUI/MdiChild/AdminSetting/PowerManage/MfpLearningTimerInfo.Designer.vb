@@ -244,6 +244,7 @@ Partial Class MfpLearningTimerInfo
         Me.Controls.Add(Me.pnlMode)
         Me.Name = "MfpLearningTimerInfo"
         Me.Size = New System.Drawing.Size(536, 492)
+        Me.pnlMode.ResumeLayout(False)
         Me.pnlDetail.ResumeLayout(False)
         Me.grpSetting.ResumeLayout(False)
         Me.ResumeLayout(False)

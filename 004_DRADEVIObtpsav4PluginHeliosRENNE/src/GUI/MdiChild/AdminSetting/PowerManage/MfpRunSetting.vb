@@ -132,6 +132,10 @@ Public Class MfpRunSetting
             listItem.Add(New CComboBoxListItem(i.ToString, i.ToString))
         Next
         CFormUtility.SetComboBoxItem(Me.cmbYear, listItem)
+        ' A stored year earlier than the first offered year is raised to it.
+        If currentYear > MyBase.m_ParameterInfo.RunSettingDispYear Then
+            MyBase.m_ParameterInfo.RunSettingDispYear = currentYear
+        End If
         Me.cmbYear.SelectedValue = MyBase.m_ParameterInfo.RunSettingDispYear.ToString
     End Sub
     ''' <summary>

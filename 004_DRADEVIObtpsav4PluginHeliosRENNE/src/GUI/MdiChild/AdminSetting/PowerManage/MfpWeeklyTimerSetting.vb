@@ -312,6 +312,7 @@ Public Class MfpWeeklyTimerSetting
             Me.SetControlEnable(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.WeeklyTimer.IsEnable)
             Me.myControl.DataChengedProcess(Common.CConst.TypeAdminSetting.ctlWeeklyTimerEnable, m_ParameterInfo, m_DeviceInfo)
         End If
+        fTemplate.Dispose()
     End Sub
 
     ''' <summary>
@@ -366,6 +367,7 @@ Public Class MfpWeeklyTimerSetting
             ' Save writes the whole template group, not just the added entry.
             templateGroup.Save()
         End If
+        fName.Dispose()
     End Sub
 
     ''' <summary>

@@ -451,6 +451,9 @@ Partial Public Class UCtlAdminListIpsecPolicy
     ''' 設定
     ''' </summary>
     Public Function GetText() As String
+        If myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList Is Nothing Then
+            Return CResource.GetResource("Ipsec_Item_NoSetting", "", "")
+        End If
         For i As Integer = 0 To myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList.Count - 1
             If myTcpipGeneral.Ipsec.IpsecPolicy.IpsecPolicyList(i).IsEntry Then
                 ' Any one entry is enough to report the policy as set.

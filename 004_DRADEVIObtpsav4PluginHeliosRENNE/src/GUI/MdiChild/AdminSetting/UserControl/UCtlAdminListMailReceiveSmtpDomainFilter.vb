@@ -274,8 +274,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         Public Sub GetData(ByVal _MailReceiveSmtp As CMailReceiveSmtp)
             ' When the control is disabled, edits are discarded and the snapshot taken in SetData
             ' goes back to the caller. When it is enabled, the working object goes back with the
-            ' check box state copied in, since the check box is not written to the object anywhere
-            ' else.
+            ' check box state copied in, since the check box is written to the object only here
+            ' and in GetValue.
             If Me.Enabled = True Then
                 myMailReceiveSmtpDomain.IsEnable = Me.chkEnable_Acs.Checked
 
@@ -337,6 +337,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' </summary>
         Public Function GetValue() As String
             If Me.Enabled = True Then
+                Me.myMailReceiveSmtpDomain.IsEnable = Me.chkEnable_Acs.Checked
                 Return CreateValueList(Me.myMailReceiveSmtpDomain)
             Else
                 Return CreateValueList(Me.myOriginalMailReceiveSmtpDomain)

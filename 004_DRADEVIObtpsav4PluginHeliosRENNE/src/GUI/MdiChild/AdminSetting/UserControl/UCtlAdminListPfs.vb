@@ -352,6 +352,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         Public Function GetText() As String
             ' Fixed code Start
             Dim index As Integer
+            If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList Is Nothing Then Return CResource.GetResource("Ipsec_Item_NoSetting", "", "")
             For index = 0 To myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count - 1
                 If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList(index).IsEntry Then
                     ' Any entry in use gives the "set" text; an empty list gives the "no setting"

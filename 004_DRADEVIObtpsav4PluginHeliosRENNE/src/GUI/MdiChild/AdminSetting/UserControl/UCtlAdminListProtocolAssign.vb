@@ -131,10 +131,10 @@ Public Class UCtlAdminListProtocolAssign
 
     Private Sub DispCounter()
         '検察
-        If myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList Is Nothing Then
+        If myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then
             Me.myDataCount = 0
         Else
-            Me.myDataCount = myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count
+            Me.myDataCount = myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count
         End If
 
     End Sub
@@ -371,6 +371,7 @@ Public Class UCtlAdminListProtocolAssign
     'Return: 一覧ヘッダー表示文字列
     'Args: なし
     Public Function GetText() As String
+        If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList Is Nothing Then Return Library.CResource.GetResource("Ipsec_Item_NoSetting", "", "")
         For i As Integer = 0 To Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList.Count - 1
             If Me.myTcpipGeneral.Ipsec.ProtocolAssign.ProtocolAssignList(i).IsEntry Then
                 Return Library.CResource.GetResource("Ipsec_Item_Setting", "", "")

@@ -107,7 +107,7 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
         If Me.Enabled Then
             Return CreateValueList(chkMailReceivePrintLimit_Ace.Checked, myPrintLimitList)
         Else
-            Return CreateValueList(chkMailReceivePrintLimit_Ace.Checked, myOriginalPrintLimitList)
+            Return CreateValueList(myInitCheck, myOriginalPrintLimitList)
         End If
 
     End Function
@@ -315,8 +315,6 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
 
         End Try
 
-        RaiseEvent DataChanged(Me, e)
-
     End Sub
 
     '   Function Detail : クリアボタンクリック処理
@@ -356,6 +354,7 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
         ' last one wins.
         For intCount As Integer = 0 To 9
 
+            objPrintLimit = New CPrintLimit
             objPrintLimit.Index = (intCount + 1).ToString
 
             For Each objWork As CPrintLimit In _PrintLimitList
@@ -364,8 +363,8 @@ Public Class UCtlAdminMailPlintMailReceivePrintLimit
                 End If
             Next
 
-            ' One object is reused across slots, so a copy is added each time to keep the entries
-            ' separate.
+            ' A fresh object is made for each slot, and a copy is added each time to keep the
+            ' entries separate.
             myPrintLimitList.Add(objPrintLimit.Copy())
 
         Next

@@ -456,6 +456,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                         Me.IconPictureBox.Image = Image.FromStream(myIconDataBin)
                     ElseIf strExtension.ToLower().Equals(".svg") Then
                         'SVG
+                        boxBmp.Dispose()
                         Dim svgDocument As Svg.SvgDocument = Svg.SvgDocument.Open(openFileDlg.FileName)
                         Me.IconPictureBox.Image = svgDocument.Draw
                     Else

@@ -59,7 +59,7 @@ Partial Class UCtlAdminTimeRange
         '
         Me.ctlTimeRange.Location = New System.Drawing.Point(40, 32)
         Me.ctlTimeRange.Name = "ctlTimeRange"
-        Me.ctlTimeRange.Size = New System.Drawing.Size(248, 44)
+        Me.ctlTimeRange.Size = New System.Drawing.Size(248, 60)
         Me.ctlTimeRange.TabIndex = 86
         Me.ctlTimeRange.TitleOffTime = "Label1"
         Me.ctlTimeRange.TitleOnTime = "Label1"

@@ -31,6 +31,7 @@ Partial Class UCtlAdminTimeSetting
         Me.lblSep.Name = "lblSep"
         Me.lblSep.Size = New System.Drawing.Size(8, 16)
         Me.lblSep.TabIndex = 1
+        Me.lblSep.Text = ":"
         Me.lblSep.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'cmbHour

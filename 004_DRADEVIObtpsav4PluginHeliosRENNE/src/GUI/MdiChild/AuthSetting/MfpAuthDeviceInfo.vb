@@ -401,13 +401,17 @@ Public Class MfpAuthDeviceInfo
                     ' fixed mask is shown.
                     itm = lstICCardDeviceSetting.Items.Add(Library.CResource.GetResource("Message_AuthDeviceInfo_MifarePID_MifareKey1", "", ""))
                     Dim buf As String = m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.MifareKey1
-                    If buf IsNot Nothing OrElse "".Equals(buf) Then
+                    If buf IsNot Nothing AndAlso Not "".Equals(buf) Then
                         itm.SubItems.Add("********")
+                    Else
+                        itm.SubItems.Add("")
                     End If
                     itm = lstICCardDeviceSetting.Items.Add(Library.CResource.GetResource("Message_AuthDeviceInfo_MifarePID_MifareKey2", "", ""))
                     buf = m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.MifareKey2
-                    If buf IsNot Nothing OrElse "".Equals(buf) Then
+                    If buf IsNot Nothing AndAlso Not "".Equals(buf) Then
                         itm.SubItems.Add("********")
+                    Else
+                        itm.SubItems.Add("")
                     End If
                     itm = lstICCardDeviceSetting.Items.Add(Library.CResource.GetResource("Message_AuthDeviceInfo_MifarePID_BlockNumber", "", ""))
                     itm.SubItems.Add(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.BlockNo)
@@ -448,11 +452,15 @@ Public Class MfpAuthDeviceInfo
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub Refrash()
-        ' Clears the rows of all three lists and then runs initListView again.
+        ' Clears the rows and columns of all three lists, runs initListView again and refills them.
         lstCommonSetting.Items.Clear()
         lstBioDeviceSetting.Items.Clear()
         lstICCardDeviceSetting.Items.Clear()
+        lstCommonSetting.Columns.Clear()
+        lstBioDeviceSetting.Columns.Clear()
+        lstICCardDeviceSetting.Columns.Clear()
         initListView()
+        updateListView()
     End Sub
 #End Region
 

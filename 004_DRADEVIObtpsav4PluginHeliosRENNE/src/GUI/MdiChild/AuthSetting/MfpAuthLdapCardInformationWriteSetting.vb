@@ -427,7 +427,7 @@ Partial Public Class MfpAuthLdapCardInformationWriteSetting
                     SetForeColor(objItem, settingType)
                 End If
 
-                updateListViteItemValue(cardInformationWriteSettingEnable, objItem.Index, intErrorIndex, "", objItem.Tag)
+                updateListViteItemValue(cardInformationWriteSettingEnable, objItem.Index, intErrorIndex, objErrorResource, objItem.Tag)
             Next objItem
         Else
             updateListViteItemValue(cardInformationWriteSettingEnable, intListIndex, intErrorIndex, objErrorResource, enmType)

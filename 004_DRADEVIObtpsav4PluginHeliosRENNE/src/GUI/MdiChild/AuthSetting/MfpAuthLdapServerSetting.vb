@@ -783,7 +783,7 @@ Public Class MfpAuthLdapServerSetting
                 If Not enmTypeItemIndex = TypeSetting.ctlLdapServerEnable Then
                     SetForeColor(val, enmTypeItemIndex)
                 End If
-                updateListViteItemValue(bolIsAuthDataSearchEnable, val.Index, errorIndex, "", CType(val.Tag, TypeSetting))
+                updateListViteItemValue(bolIsAuthDataSearchEnable, val.Index, errorIndex, strErrorResource, CType(val.Tag, TypeSetting))
             Next
 
         Else

@@ -400,6 +400,7 @@ Partial Public Class MfpAuthProhibitionSetting
     End Sub
 
     Private Sub ObjectToGUI()
+        RemoveHandlerProcess()
         '機械設定
         Call InitCombo()
         ctlPriorityJobChangeLock.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.IsPriorityJobChangeLock, True)
@@ -417,6 +418,7 @@ Partial Public Class MfpAuthProhibitionSetting
         ctlAuthDataRegisterLock.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.IsAuthDataRegisterLock, True)
         ctlProgramFunctionByUser.SetData(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.IsProgramFunctionByUser, True)
 
+        lstSetting.Items.Clear()
         InitForm()
         ' Handlers are attached only after the values are loaded and every row and Tag exists,
         ' because each handler reads its row index from the sender's Tag.
@@ -632,7 +634,7 @@ Partial Public Class MfpAuthProhibitionSetting
 
         ' BeginUpdate and EndUpdate prevent a repaint for every row updated in the loop.
         lstSetting.BeginUpdate()
-        For i As Integer = 0 To lstSetting.Items.Count - 2
+        For i As Integer = 0 To lstSetting.Items.Count - 1
             DataChengedProcess(i, CType(lstSetting.Items(i).Tag, TypeSetting))
         Next
         lstSetting.EndUpdate()

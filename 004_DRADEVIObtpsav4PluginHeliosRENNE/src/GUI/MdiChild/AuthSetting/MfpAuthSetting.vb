@@ -1101,8 +1101,8 @@ Partial Public Class MfpAuthSetting
             'この為、ボックスが存在する場合はイベントを発生させる。
             Me.InitForm()
             ' With public users checked and a limit on, the box limit is processed again now that
-            ' rows exist, as the note above explains.
-            If Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled Then
+            ' rows exist, as the note above explains. Under local file management it has no row.
+            If Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled AndAlso Not Me.m_DeviceManagementInfo.IsLocalFileManagement Then
                 If Me.ctlPublicUser.DataCheck = True Then
                     If Me.m_ParameterInfo.DoUserSetting(Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting) = True Then
                         Dim objBoxLimit As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CUserBoxLimit
@@ -1798,7 +1798,7 @@ Partial Public Class MfpAuthSetting
                         ' takes the box-limit path, which never fills intErrorItemArray, so it
                         ' cannot recurse further.
                         If Me.lstSetting.Items(intErrorIndexTmp).SubItems(COLUMN_ITEM).Text = Library.CResource.GetResource("ColumnName_PublicUser") Then
-                            If Me.GetControl(TypeSetting.ctlPublicBoxLimit).Enabled = True AndAlso Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled Then
+                            If Me.GetControl(TypeSetting.ctlPublicBoxLimit).Enabled = True AndAlso Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled AndAlso Not Me.m_DeviceManagementInfo.IsLocalFileManagement Then
                                 Me.ChangeEnabled(TypeSetting.ctlPublicBoxLimit, False)
                                 Me.DataChengedProcess(CInt(Me.ctlPublicBoxLimit.Tag), TypeSetting.ctlPublicBoxLimit)
                             End If
@@ -2043,7 +2043,7 @@ Partial Public Class MfpAuthSetting
             Me.ChangeEnabled(TypeSetting.ctlPublicBoxLimit, blnPublicUserFlag)
         End If
 
-        If Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled Then
+        If Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled AndAlso Not Me.m_DeviceManagementInfo.IsLocalFileManagement Then
             Me.DataChengedProcess(CInt(Me.ctlPublicBoxLimit.Tag), TypeSetting.ctlPublicBoxLimit)
         End If
         Me.DataChengedProcess(CInt(CType(sender, Control).Tag), TypeSetting.ctlPublicUser)
@@ -2503,7 +2503,7 @@ Partial Public Class MfpAuthSetting
 
             '認証以後のステータスを確実に更新する
             Me.lstSetting.BeginUpdate()
-            For i As Integer = 0 To Me.lstSetting.Items.Count - 1 - 1
+            For i As Integer = 0 To Me.lstSetting.Items.Count - 1
                 ' Rows are reprocessed by the type in their Tag, so the status columns reflect the
                 ' new setting against DeviceDataB02.
                 DataChengedProcess(i, CType(Me.lstSetting.Items(i).Tag, TypeSetting), True)

@@ -723,7 +723,7 @@ Public Class MfpAutheInfoTemSaveSetting
         For index As Integer = 0 To Define.Validater.ErrorLists.Count - 1
             If CType(Define.Validater.ErrorLists.Item(index), Define.ErrorListItem).ErrorCatecory = Define.Constant.Fixed.CATEGORY.AUTH_CASHDATA_LIST Then
                 Select Case CType(Define.Validater.ErrorLists.Item(index), Define.ErrorListItem).ErrorItem_CASHDATA
-                    Case Define.Constant.Fixed.AUTH_CASHDATA_LIST.AuthMode_CashExpirationDateSetting_CashExpirationDate
+                    Case Define.Constant.Fixed.AUTH_CASHDATA_LIST.AuthMode_CashExpirationDateSetting_CashExpirationDateSetting, Define.Constant.Fixed.AUTH_CASHDATA_LIST.AuthMode_CashExpirationDateSetting_CashExpirationDate
                         intIndex = CInt(ctlValidChk.Tag)
                     Case Define.Constant.Fixed.AUTH_CASHDATA_LIST.AuthMode_CashExpirationDateSetting_ServerReconnectSetting
                         intIndex = CInt(ctlAutheServerReconnect.Tag)

@@ -209,6 +209,7 @@ Public Class MfpExServerDownSetting
         ' Each build starts a fresh table and numbering from zero.
         myTable = New Hashtable
         myListIndex = 0
+        Me.lstSetting.Items.Clear()
         'Listbox初期化
         Me.lstSetting.BeginUpdate()
         '拡張サーバーダウン時の上限を設定する
@@ -446,6 +447,7 @@ Public Class MfpExServerDownSetting
     ''' </summary>
     Private Sub ObjectToGUI()
         Dim blnResult As Boolean = False
+        Call Me.RemoveHandlerProcess()
         ' '拡張サーバーダウン時の上限を設定する
         blnResult = m_DeviceInfo.DeviceData.Authentication.AuthSetting.AuthMode.CounterLimit.ToUpper().Equals("On".ToUpper())
         ' Checked only when both CounterLimit and ServerDownLimitSetting are "On", compared

@@ -140,6 +140,7 @@ Public Class MfpJobExecutionSetting
     ''' </summary>
     Private Sub InitForm()
         Me.myListIndex = 0
+        Me.lstSetting.Items.Clear()
 
         '残金ゼロ時のジョブの実行
         CreateViewSubItem(CResource.GetResource("ColumnName_JobExecutionBalanceZero", "", ""), TypeSetting.ctlJobExecutionBalanceZero)
@@ -242,6 +243,7 @@ Public Class MfpJobExecutionSetting
     ''' InitForm runs after SetData so the status compares the loaded value.
     ''' </summary>
     Private Sub ObjectToGUI()
+        RemoveHandlerProcess()
 
         'Validate時に使用する一覧を作成
         InitCombo()

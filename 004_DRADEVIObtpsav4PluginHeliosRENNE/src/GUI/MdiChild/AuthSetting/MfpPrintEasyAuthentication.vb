@@ -887,10 +887,10 @@ Public Class MfpPrintEasyAuthentication
 
             ' A valid section gets one of two flags, chosen by whether the working copy equals the
             ' baseline copy.
-            If Me.SettingValueEquals = False Then
+            If Me.SettingValueEquals = True Then
                 m_DeviceInfo.DeviceData.Authentication.AuthSetting.PrintEasyAuthentication.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.NO_TYPE
             Else
-                m_DeviceInfo.DeviceData.Authentication.AuthSetting.PrintEasyAuthentication.EditFlag = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel.EditFlag
+                m_DeviceInfo.DeviceData.Authentication.AuthSetting.PrintEasyAuthentication.EditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ADD
             End If
 
         Else

@@ -220,6 +220,7 @@ Public Class MfpServerDetailSetting
         ' Row indices come from the call order below, so myListIndex must equal
         ' lstSetting.Items.Count at each call. Reordering these calls changes which index the
         ' Validator receives.
+        Me.lstSetting.Items.Clear()
         Me.myListIndex = 0
 
         Me.CreateViewSubItem(CResource.GetResource("ColumnName_ADTicket", "", ""), TypeSetting.ctlADReusableTime)
@@ -522,6 +523,8 @@ Public Class MfpServerDetailSetting
     End Sub
 
     Private Sub ObjectToGUI()
+        Me.RemoveHandlerProcess()
+
         ' Combo item lists are filled before SetData picks a value from them.
         Me.InitCombo()
 
@@ -866,7 +869,7 @@ Public Class MfpServerDetailSetting
 
         Me.lstSetting.BeginUpdate()
         ' Each pass updates the row's value text, colour and status.
-        For index As Integer = 0 To Me.lstSetting.Items.Count - 2
+        For index As Integer = 0 To Me.lstSetting.Items.Count - 1
             Me.DataChengedProcess(index, CType(Me.lstSetting.Items(index).Tag, TypeSetting))
         Next
         Me.lstSetting.EndUpdate()

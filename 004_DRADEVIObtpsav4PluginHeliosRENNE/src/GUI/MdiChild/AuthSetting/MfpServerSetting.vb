@@ -451,6 +451,7 @@ Public Class MfpServerSetting
                 If FTempSelectMode.ShowDialog = DialogResult.OK Then
                     GetObject.ServerType = FTempSelectMode.AuthServerType
                 Else
+                    FTempSelectMode.Dispose()
                     Return
                 End If
         End Select

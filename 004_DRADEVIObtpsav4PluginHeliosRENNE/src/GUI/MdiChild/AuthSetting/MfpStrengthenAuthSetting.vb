@@ -227,6 +227,7 @@ Namespace GUI.MdiChild.AuthSetting
         Private Sub InitForm()
             'データ挿入インデックスの初期化
             myListIndex = 0
+            lstSetting.Items.Clear()
 
             'リストビューのアイテム登録
 
@@ -445,6 +446,7 @@ Namespace GUI.MdiChild.AuthSetting
         Private Sub ObjectToGUI()
 
             Dim blnCheckFlg As Boolean
+            Call RemoveHandlerProcess()
 
             ' The controls are filled from DeviceData, the working copy. DeviceDataB02 is the
             ' master copy that the change marks and EditFlag are measured against.
@@ -739,7 +741,7 @@ Namespace GUI.MdiChild.AuthSetting
 
             '更新を反映
             lstSetting.BeginUpdate()
-            For intRowIndex As Integer = 0 To lstSetting.Items.Count - 2
+            For intRowIndex As Integer = 0 To lstSetting.Items.Count - 1
                 DataChengedProcess(intRowIndex, (DirectCast(lstSetting.Items(intRowIndex).Tag, TypeSetting)))
             Next
             lstSetting.EndUpdate()

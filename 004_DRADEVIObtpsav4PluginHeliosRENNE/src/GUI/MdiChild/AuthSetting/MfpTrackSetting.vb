@@ -418,9 +418,9 @@ Public Class MfpTrackSetting
                 Dim intCount As Integer = GetDataCount()
                 DispListView()
                 ClearSelectedRow()
-                ' GetDataCount returns the entry count after the add, and the row at that count
-                ' minus one is selected.
-                lstTrack.Items(intCount - 1).Selected = True
+                ' The new department was appended to the collection, so the last row is
+                ' selected.
+                lstTrack.Items(lstTrack.Items.Count - 1).Selected = True
                 SetButtonsEnabled()
 
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
@@ -489,6 +489,8 @@ Public Class MfpTrackSetting
             lstTrack.Focus()
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
         End If
+        dlgEdit.Dispose()
+        dlgEdit = Nothing
     End Sub
 #End Region
 
@@ -1889,7 +1891,7 @@ Public Class MfpTrackSetting
                                 objUserInfo = m_DeviceInfo.DeviceDataB02.Authentication.UserCollection.ItemByAuthNo(Convert.ToInt32(m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(i).AuthUserSetting.AuthNo)).Copy
                                 If m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(i).EditFlag = EEditFlag.Undefined Then
                                     If (objUserInfo Is Nothing = True OrElse _
-                                       m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(i).Equals(objUserInfo) = False) Then
+                                       m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(i).Equals(objUserInfo) = True) Then
                                         '何もしない
                                     Else
                                         'UpdateDataに変更

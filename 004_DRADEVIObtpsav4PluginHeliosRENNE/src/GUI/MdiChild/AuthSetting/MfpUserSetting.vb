@@ -449,11 +449,10 @@ Partial Public Class MfpUserSetting
                 ' leaves the collection unchanged.
                 m_DeviceInfo.DeviceData.Authentication.UserCollection.Add(objUserInfo)
 
-                ' GetDataCount returns the entry count, and the new user was appended last. Row
-                ' count minus one picks that user only while the entry count equals the number of
-                ' rows.
-                Dim intNewListIndex As Integer = GetDataCount()
+                ' The new user was appended last, so after the rebuild it has the last row.
+                GetDataCount()
                 DispListView()
+                Dim intNewListIndex As Integer = lstUser.Items.Count
                 ' Drops the first-row selection DispListView made, so only the new user ends up
                 ' selected.
                 ClearSelectedRow()
@@ -529,6 +528,8 @@ Partial Public Class MfpUserSetting
             lstUser.Focus()
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
         End If
+        frmEdit.Dispose()
+        frmEdit = Nothing
 
     End Sub
     ''' <summary>
@@ -1051,7 +1052,7 @@ Partial Public Class MfpUserSetting
 
             If intSelectedIndex = 1 Then
                 Dim objWkUserInfo As CUserInfo
-                intObjectIndex -= 1
+                intObjectIndex = SelectedObjectIndex(0)
                 objWkUserInfo = GetObject
 
                 If objWkUserInfo.AuthUserSetting.EmpowermentAuthority.AdminEx.IsAdminType_AdminAll OrElse objDefaultUserInfo.AuthUserSetting.EmpowermentAuthority.AdminEx.IsAdminType_AdminAll Then
@@ -2324,6 +2325,7 @@ Partial Public Class MfpUserSetting
         '登録が無ければ実行しない
         If frmICCardSerialRead.IsInstalled = False Then
             ' When the dialog reports IsInstalled as False, it is not shown.
+            frmICCardSerialRead.Dispose()
             Return
         End If
         Dim listAuthNo As New System.Collections.Specialized.StringCollection
@@ -2361,10 +2363,9 @@ Partial Public Class MfpUserSetting
                 intObjectIndex = GetObjectIndex(lvItem)
                 objUserInfoNow = GetObject
                 objUserInfoBfore = GetOriginalInfo(GetObjectIndex(lvItem))
-                ' Lookup is by user name. IndexOf returns the first match, so users sharing a name
-                ' all take that first user's card.
-                strIDNow = listCardId.Item(listUserName.IndexOf(objUserInfoNow.AuthUserSetting.UserName))
-                strTypeNow = listCardType.Item(listUserName.IndexOf(objUserInfoNow.AuthUserSetting.UserName))
+                ' Lookup is by row position, matching the row order the lists were built in.
+                strIDNow = listCardId.Item(lvItem.Index)
+                strTypeNow = listCardType.Item(lvItem.Index)
                 ' Only a user with no original entry, or one whose card ID differs from its
                 ' original, gets the new card data and the device's authentication method.
                 If objUserInfoBfore Is Nothing OrElse strIDNow.Equals(objUserInfoBfore.UserAuthData.AuthData) = False Then
@@ -2391,6 +2392,8 @@ Partial Public Class MfpUserSetting
             SetButtonsEnabled()
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
         End If
+        frmICCardSerialRead.Dispose()
+        frmICCardSerialRead = Nothing
 
     End Sub
 

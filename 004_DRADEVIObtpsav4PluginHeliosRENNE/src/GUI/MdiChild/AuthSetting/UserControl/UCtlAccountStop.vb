@@ -31,6 +31,7 @@ Public Class UCtlAccountStop
     Public Sub SetData(ByVal _Checked As CCheckBox, ByVal _CheckData As Boolean, ByVal _Enabled As Boolean)
         ' The value agrees across devices, so editing is on from the start and the edit box is
         ' hidden.
+        Me.myOriginalCheck = _CheckData
         If _Checked.Equals = True Then
             Me.Enabled = _Enabled
             'chkEditのみ非表示にする
@@ -84,7 +85,7 @@ Public Class UCtlAccountStop
     ''' データ取得
     ''' </summary>
     Public Function GetValue() As String
-        If Me.Enabled Then
+        If (Me.Enabled = True) And (Me.chkEdit_Acs.Checked = True) Then
             Return Convert.ToString(Me.chkData_Acs.Checked)
         End If
         Return Convert.ToString(Me.myOriginalCheck)

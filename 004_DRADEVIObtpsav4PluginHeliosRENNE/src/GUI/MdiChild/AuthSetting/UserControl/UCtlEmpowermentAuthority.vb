@@ -65,6 +65,8 @@ Public Class UCtlEmpowermentAuthority
         ' Re-enabled first because the branches below may disable it again, and a previous SetData
         ' call may have left it disabled.
         Me.chkEditAdminType.Enabled = True
+        Me.myOriginalAdminCheck = _CheckData.IsAdmin
+        Me.myOriginalBoxAdminCheck = _CheckData.IsBoxAdmin
         'CheckBoxの設定
         If _CheckedEditAdminTypeState.Equals = True Then
             Me.chkEditAdminType.Checked = _CheckData.IsEditAdminType

@@ -244,7 +244,7 @@ Public Class UCtlIPFilteringInfo
             ' The first selected row's position is also the range index.
             Dim selectedIndex As Integer = lstAdmission.SelectedItems(0).Index
             ' 編集用フォームのインスタンス生成
-            Dim IpFilteringEdit As New FIpFilteringEdit()
+            Using IpFilteringEdit As New FIpFilteringEdit()
             Dim ItemName As String = String.Empty
 
             ' 編集対象IPアドレス範囲制限設定を選択
@@ -272,6 +272,7 @@ Public Class UCtlIPFilteringInfo
                     RaiseEvent DataChanged(Me, e)
                 End If
             End If
+            End Using
             ' The edited range may now be in its initial state, which changes whether Clear is
             ' allowed.
             SetButtonEnabled()

@@ -229,6 +229,7 @@ Public Class UCtlIdPCacheUserSetting
         Me.myParameterInfo = objParameterInfo
         GUI.UserComponent.CCheckBox.InitControl(Me.chkCacheSetting_Acs, objToolTip)
         GUI.UserComponent.CComboBox.InitControl(objDefineItem, Me.cmbCacheOperation, Me.lblCacheOperation, objToolTip)
+        RemoveHandler Me.cmbCacheOperation.SelectedValueChanged, AddressOf Me.cmbCacheOperation_SelectedValueChanged
         AddHandler Me.cmbCacheOperation.SelectedValueChanged, AddressOf Me.cmbCacheOperation_SelectedValueChanged
 
         ' The combo's enabled state is set here as well because CheckedChanged fires only when

@@ -316,9 +316,9 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                         ' holds. Indices past the end of the list get an empty value, and list
                         ' entries beyond index 9 are never shown.
                         While nDiscriminationCodeCount <= 9
-                            ' The label takes the index and then a literal "1". Index 0 gives the
-                            ' suffix "01", index 3 gives "31", and index 9 gives "91".
-                            oItem = lstICCardDeviceSetting.Items.Add(CResource.GetResource("Message_AuthDeviceInfo_Ssfc_CompanyIDCode", "", "") & nDiscriminationCodeCount.ToString() & (1).ToString())
+                            ' The label takes the running number, the index plus one. Index 0 gives
+                            ' the suffix "1", index 3 gives "4", and index 9 gives "10".
+                            oItem = lstICCardDeviceSetting.Items.Add(CResource.GetResource("Message_AuthDeviceInfo_Ssfc_CompanyIDCode", "", "") & (nDiscriminationCodeCount + 1).ToString())
                             If nDiscriminationCodeCount <= nDiscriminationCodeMax Then
                                 ' A Nothing entry adds no sub-item, so that row shows only its
                                 ' label. An entry with a null or empty code gets an explicit empty
@@ -376,14 +376,14 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                         oItem.SubItems.Add(m_DeviceInfo.DeviceDataVLAN.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.KeyNo)
                         oItem = lstICCardDeviceSetting.Items.Add(CResource.GetResource("Message_AuthDeviceInfo_MifarePID_MifareKey1", "", ""))
                         Dim sMifarekey1 As String = m_DeviceInfo.DeviceDataVLAN.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.MifareKey1
-                        If Not sMifarekey1 Is Nothing OrElse "".Equals(sMifarekey1) Then
+                        If Not sMifarekey1 Is Nothing AndAlso Not "".Equals(sMifarekey1) Then
                             ' A fixed eight-character mask is shown no matter how long the key is,
                             ' so the key text and its length never reach the screen.
                             oItem.SubItems.Add("********")
                         End If
                         oItem = lstICCardDeviceSetting.Items.Add(CResource.GetResource("Message_AuthDeviceInfo_MifarePID_MifareKey2", "", ""))
                         Dim sMifarekey2 As String = m_DeviceInfo.DeviceDataVLAN.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.MifarePid.MifareKey2
-                        If Not sMifarekey2 Is Nothing OrElse "".Equals(sMifarekey2) Then
+                        If Not sMifarekey2 Is Nothing AndAlso Not "".Equals(sMifarekey2) Then
                             oItem.SubItems.Add("********")
                         End If
                         oItem = lstICCardDeviceSetting.Items.Add(CResource.GetResource("Message_AuthDeviceInfo_MifarePID_BlockNumber", "", ""))
@@ -417,16 +417,17 @@ Namespace GUI.MdiChild.AuthSettingVLAN
         End Sub
 
         ''' <summary>
-        ''' This clears the rows of all three lists, then applies group visibility and placement
-        ''' again from the current device data.
+        ''' This clears the rows and columns of all three lists, then applies group visibility,
+        ''' placement and rows again from the current device data.
         ''' </summary>
         Sub Refrash()
 
-            Me.lstCommonSetting.Items.Clear()
-            Me.lstBioDeviceSetting.Items.Clear()
-            Me.lstICCardDeviceSetting.Items.Clear()
+            Me.lstCommonSetting.Clear()
+            Me.lstBioDeviceSetting.Clear()
+            Me.lstICCardDeviceSetting.Clear()
 
             initListView()
+            updateListView()
 
         End Sub
 

@@ -517,6 +517,8 @@ Namespace GUI.MdiChild.AuthSettingVLAN
 
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
             End If
+            MultiEditUserDlg.Dispose()
+            MultiEditUserDlg = Nothing
 
         End Sub
 
@@ -1943,6 +1945,7 @@ Namespace GUI.MdiChild.AuthSettingVLAN
             Dim objFormICCardSerialRead As FICCardSerialRead = New FICCardSerialRead
             objFormICCardSerialRead.SetHelpProvider(m_ParameterInfo.HelpFolderPath)
             If objFormICCardSerialRead.IsInstalled = False Then
+                objFormICCardSerialRead.Dispose()
                 Exit Sub
             End If
             Dim authNoList As Specialized.StringCollection = New Specialized.StringCollection
@@ -1982,11 +1985,13 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                     intObjectIndex = GetObjectIndex(objListViewItem)
                     objUserInfo = GetObject
                     oldUserInfo = GetOriginalInfo(GetObjectIndex(objListViewItem))
-                    ' Results are found by user name with IndexOf. A name that occurs twice
-                    ' resolves to its first row's entry.
-                    AuthData = cardIDList(userNameList.IndexOf(objUserInfo.AuthUserSetting.UserName))
-                    cardType = cardTypeList(userNameList.IndexOf(objUserInfo.AuthUserSetting.UserName))
-                    ' Only a card ID that differs from the original user's is written, along with
+                    If oldUserInfo Is Nothing Then oldUserInfo = objUserInfo
+                    ' Results are found by row position, matching the row order the lists were
+                    ' built in.
+                    AuthData = cardIDList(objListViewItem.Index)
+                    cardType = cardTypeList(objListViewItem.Index)
+                    ' Only a card ID that differs from the original user's (for a user added in
+                    ' this session, its current one) is written, along with
                     ' the card type and the device's auth method.
                     If AuthData.Equals(oldUserInfo.UserAuthData.AuthData) = False Then
                         objUserInfo.UserAuthData.AuthData = AuthData
@@ -1994,7 +1999,7 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                         objUserInfo.UserAuthData.DeviceAuthMethod = m_DeviceInfo.DeviceDataB02VLAN.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod
                         ' The Change flag is set only when the user now differs from its original;
                         ' otherwise the current flag stays.
-                        If GetOriginalInfo(GetObjectIndex(objListViewItem)).Equals(objUserInfo) = False Then
+                        If oldUserInfo.Equals(objUserInfo) = False Then
                             objUserInfo.EditFlag = (EEditFlag.Change)
                         End If
                         GetObject = objUserInfo
@@ -2006,6 +2011,8 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                 SetButtonsEnabled()
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
             End If
+            objFormICCardSerialRead.Dispose()
+            objFormICCardSerialRead = Nothing
 
 
         End Sub

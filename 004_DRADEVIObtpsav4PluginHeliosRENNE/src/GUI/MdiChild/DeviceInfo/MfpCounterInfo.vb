@@ -574,15 +574,6 @@ Public Class MfpCounterInfo
             End If
         End If
 
-        ' This writes a fixed entry into the device's own by-size list when it is empty under
-        ' local file management. Because the list is then no longer empty, later calls to Refrash
-        ' find Count above zero and do not add the entry again.
-        If m_DeviceManagementInfo.IsLocalFileManagement AndAlso bySizeCounterInfoList.Count = 0 Then
-            bySizeCounterInfoList.Add(New CBySizeCounterInfo)
-            bySizeCounterInfoList.Item(0).PaperType = "PlainPaper"
-            bySizeCounterInfoList.Item(0).SizeCode = "Sra3"
-            bySizeCounterInfoList.Item(0).Count = "50"
-        End If
         Dim resourceBySizeCounter As String = CResource.GetResource("Message_Counter_BySizeCounter", "", "")
 
         Dim Size As String

@@ -541,14 +541,14 @@ Public Class FCommunicationSetting
         ctlFCode.GetData(isTargetControlFCode, objEditProgramKey.FaxConfiguration.FaxSendMode.TxSUB, strPassword)
         ' The F-code control and the password control both write into the same TxPWD field. The
         ' flags are copied back from the locals only at the end of this method, so this test and
-        ' the next one read the values the object held on entry. When both are set, the password
+        ' the next one read the values just taken from the controls. When both are set, the password
         ' control's value is kept because it is written last.
-        If objEditProgramKey.FaxConfiguration.FaxSendMode.IsFCode = True Then
+        If isTargetControlFCode = True Then
             objEditProgramKey.FaxConfiguration.FaxSendMode.TxPWD = strPassword
         End If
 
         ctlPasswordSend.GetData(isTargetControlPassWordSend, strPassword)
-        If objEditProgramKey.FaxConfiguration.FaxSendMode.IsPasswordSend = True Then
+        If isTargetControlPassWordSend = True Then
             objEditProgramKey.FaxConfiguration.FaxSendMode.TxPWD = strPassword
         End If
 

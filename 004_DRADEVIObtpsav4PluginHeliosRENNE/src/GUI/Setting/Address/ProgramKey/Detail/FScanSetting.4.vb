@@ -50,9 +50,9 @@ Partial Public Class FScanSetting
         ctlFileFormat.GetData(objEditProgramKey.ScanConfiguration.FileFormat _
                             , objEditProgramKey.ScanConfiguration.OutputPageMode _
                             , objEditProgramKey.ScanConfiguration.PageUnit)
-        ctlSearchablepdf.GetData(blnIsSearchable_pdf_Enable, objEditProgramKey.ScanConfiguration.SearchablePdf.SelectLanguage, blnIsSearchable_pdf_IsDirectionCorrectionSetting, isSearchablePdfAutoFileName, blnIsOutLine)
+        ctlSearchablepdf.GetData(blnIsSearchable_pdf_Enable, objSearchableLanguage, blnIsSearchable_pdf_IsDirectionCorrectionSetting, isSearchablePdfAutoFileName, blnIsOutLine)
         ctlPdf_A.GetData(objEditProgramKey.ScanConfiguration.Pdf_A)
-        objEditProgramKey.ScanConfiguration.IsLinearizedPdf = ctlLinearizedPdf.GetData()
+        isLinearizePdf = ctlLinearizedPdf.GetData()
         ctlSignatureSetting.GetData(strSignaturedValue)
         ctlOfficeOpenXml.GetData(blnOfficeOpenXmlIsOcrEnable, strOfficeOpenXmlSelectLanguage, strOfficeOpenXmlOutputType, blnOfficeOpenXmlIsDirectionCorrectionSetting)
         ctlDuplexMode.GetData(blnIsDuplexMode, blnIsCoverAndDuplex)

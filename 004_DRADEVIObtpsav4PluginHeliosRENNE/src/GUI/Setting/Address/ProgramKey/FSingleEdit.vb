@@ -405,7 +405,13 @@ Public Class FSingleEdit
 
             ' Cancel in the confirmation leaves this dialog open with no DialogResult set. The
             ' input already written stays in myEditProgramKey.
-            If frmFaxNoInputTwice.ShowDialog = DialogResult.Cancel Then
+            Dim dlgInputTwiceResult As DialogResult
+            Try
+                dlgInputTwiceResult = frmFaxNoInputTwice.ShowDialog
+            Finally
+                frmFaxNoInputTwice.Dispose()
+            End Try
+            If dlgInputTwiceResult = DialogResult.Cancel Then
                 Exit Sub
             End If
         End If
@@ -698,10 +704,12 @@ Public Class FSingleEdit
 
                     ' ProgramKeyPerPage must parse to more than 0 before it is used as a divisor.
                     If Integer.TryParse(myEditProgramKey.KeyNo, intKeyNo) AndAlso Integer.TryParse(myDeviceInfo.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramKeyPerPage, intProgramKeyPerPage) AndAlso intProgramKeyPerPage > 0 Then
-                        ' The key number is 1-based, and both branches come to (keyNo - 1) \
-                        ' perPage, a 0-based page index. With 10 keys per page, key 10 gives 0,
-                        ' key 11 gives 1 and key 21 gives 2. The index goes straight into
-                        ' ProgramPageNameList, so that list needs an entry for the page.
+                        ' VLAN key numbers start at 401, so 400 is taken off to make them 1-based,
+                        ' and both branches come to (keyNo - 1) \ perPage, a 0-based page index.
+                        ' With 10 keys per page, key 410 gives 0, key 411 gives 1 and key 421
+                        ' gives 2. The index goes straight into ProgramPageNameList, so that list
+                        ' needs an entry for the page.
+                        intKeyNo = intKeyNo - 400
                         If intKeyNo Mod intProgramKeyPerPage = 0 Then
                             '割り切れる場合 マニュアルをリード
                             '例：10 / 10 ＝ 1 ページは1なので、(10 - 1) \ 10 ＝ 0 　＜-0ページ

@@ -104,9 +104,9 @@ Namespace GUI.Setting.Address.UserControl
                         Case CEnumDefine.SendModeType.SipIpFax
                             nImageIndex = IMAGE_INDEX_AbbrIPAddressFax
                         Case CEnumDefine.SendModeType.AbbrIPFax
-                            nImageIndex = IMAGE_INDEX_AbbrWebDav
-                        Case CEnumDefine.SendModeType.WebDav
                             nImageIndex = IMAGE_INDEX_AbbrIPAddressFax
+                        Case CEnumDefine.SendModeType.WebDav
+                            nImageIndex = IMAGE_INDEX_AbbrWebDav
                         ' Any send mode not listed, including modes added later, falls back to the
                         ' no-entry icon 0.
                         Case Else
@@ -178,9 +178,9 @@ Namespace GUI.Setting.Address.UserControl
                         Case CEnumDefine.SendModeType.GroupFax
                             nImageIndex = IMAGE_INDEX_ProgramGroup
                         Case CEnumDefine.SendModeType.AbbrIPFax
-                            nImageIndex = IMAGE_INDEX_ProgramWebDav
-                        Case CEnumDefine.SendModeType.WebDav
                             nImageIndex = IMAGE_INDEX_AbbrIPAddressFax
+                        Case CEnumDefine.SendModeType.WebDav
+                            nImageIndex = IMAGE_INDEX_ProgramWebDav
                         ' Unlisted send modes give 0, the same as an empty slot.
                         Case Else
                             nImageIndex = IMAGE_INDEX_NO_ENTRY

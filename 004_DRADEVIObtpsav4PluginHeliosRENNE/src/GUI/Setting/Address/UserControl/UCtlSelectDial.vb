@@ -54,9 +54,9 @@ Namespace GUI.Setting.Address.UserControl
         ''' </summary>
         Public Sub ObjectToGUI(ByVal objAddressInfo As Device.Address.Parameter.CAddressInfo, ByVal objParameterInfo As CParameterInfo, ByVal objDeviceInfo As CDevice, ByVal enmSendGroupType As Device.Common.CEnumDefine.SendGroupType, ByVal enmTargetModelType As Device.Common.CEnumDefine.TargetModelType, Optional ByVal _IsVLANCall As Boolean = False)
 
-            ' The selection is held as the display number, and DispData compares it with
-            ' DispAbbrNo.
-            mySelectAbbrNo = objAddressInfo.DispAbbrNo
+            ' The selection is held as the stored number, and DispData compares it with
+            ' AbbrNo.
+            mySelectAbbrNo = objAddressInfo.AbbrNo
             myParameterInfo = objParameterInfo
             myDeviceInfo = objDeviceInfo
 
@@ -74,7 +74,7 @@ Namespace GUI.Setting.Address.UserControl
 
         Public Sub GUIToObject(ByRef objAddressInfo As Device.Address.Parameter.CAddressInfo)
             ' Writes back whatever number this control holds: the one loaded in ObjectToGUI, or
-            ' the ID returned by the dialog.
+            ' the stored number of the entry chosen in the dialog.
             objAddressInfo.AbbrNo = mySelectAbbrNo
         End Sub
 
@@ -174,8 +174,8 @@ Namespace GUI.Setting.Address.UserControl
 
             'Disp
             For Each value As Device.Address.CAbbr In myAbbrCollection
-                ' The first entry with a matching display number wins.
-                If value.DispAbbrNo = mySelectAbbrNo Then
+                ' The first entry with a matching stored number wins.
+                If value.AbbrNo = mySelectAbbrNo Then
                     lblAbbrNo.Text = value.DispAbbrNo
                     lblAbbrName.Text = value.Name
                     lblSendMode.Text = myParameterInfo.GetSendModeNameSpeedDial(value.SendConfiguration.AddressInfo.SendMode)
@@ -190,13 +190,21 @@ Namespace GUI.Setting.Address.UserControl
 
         Private Sub btnBrowse_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBrowse_AcsD.Click
             ' The selection changes only on OK, so Cancel keeps the previous number and display.
+            ' The dialog's number column shows DispAbbrNo, so the shown number goes in and the
+            ' stored number of the chosen entry is taken back.
             Dim frmList As New FSelectList(Me.ParentForm, myParameterInfo, myDeviceInfo, myAbbrList, "TreeItem_AddressSetting", FSelectList.DataType.SelectDial)
-            frmList.SelectedID = mySelectAbbrNo
+            frmList.SelectedID = lblAbbrNo.Text
 
             If frmList.ShowDialog = Windows.Forms.DialogResult.OK Then
-                mySelectAbbrNo = frmList.SelectedID
+                For Each value As Device.Address.CAbbr In myAbbrCollection
+                    If value.DispAbbrNo = frmList.SelectedID Then
+                        mySelectAbbrNo = value.AbbrNo
+                        Exit For
+                    End If
+                Next
                 DispData()
             End If
+            frmList.Dispose()
         End Sub
     End Class
 End Namespace

@@ -475,7 +475,7 @@ Namespace GUI.Setting.Address.UserControl
             'Max　(1.02136  →  1.021)
             dblMaxInch = Convert.ToDecimal(Math.Truncate(dblMaxInchNomal * dbl1000) / dbl1000)
             'Min (0.00264  →  0.003)
-            If Math.Truncate((dblMinInchNomal * dbl1000) / dbl1000) = dblMinInchNomal Then
+            If Math.Truncate(dblMinInchNomal * dbl1000) / dbl1000 = dblMinInchNomal Then
                 dblMinInch = Convert.ToDecimal(dblMinInchNomal)
             Else
                 dblMinInch = Convert.ToDecimal(Math.Truncate(dblMinInchNomal * dbl1000 + 1) / dbl1000)

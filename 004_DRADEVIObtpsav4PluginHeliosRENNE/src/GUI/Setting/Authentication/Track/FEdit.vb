@@ -864,8 +864,9 @@ Public Class FEdit
         ' edit state records the real CheckState a few lines below.
         Me.myEditTrackInfo.TrackSetting.CopyCustomPattern.IsEnable = Me.chkCopyCustomPatternEnable.Checked
         ' The pattern is written only while the combo is enabled, meaning the checkbox is on, and
-        ' the selection is not the "Default" placeholder.
-        If ((Me.cmbCopyCustomPattern.Enabled = True) And (Me.cmbCopyCustomPattern.SelectedValue.ToString() <> "Default")) Then
+        ' holds a selection that is not the "Default" placeholder; with no selection (a stored
+        ' pattern the device no longer lists) the stored pattern is kept.
+        If ((Me.cmbCopyCustomPattern.Enabled = True) AndAlso (Me.cmbCopyCustomPattern.SelectedValue IsNot Nothing) AndAlso (Me.cmbCopyCustomPattern.SelectedValue.ToString() <> "Default")) Then
             Me.myEditTrackInfo.TrackSetting.CopyCustomPattern.CustomPattern = Me.cmbCopyCustomPattern.SelectedValue.ToString()
         End If
         Me.myEditState.CopyCustomPatternEnable.CheckState = Me.chkCopyCustomPatternEnable.CheckState
@@ -880,9 +881,9 @@ Public Class FEdit
         ' Checked is also True for Indeterminate, so IsEnable is written True in that state. The
         ' edit state records the real CheckState a few lines below.
         Me.myEditTrackInfo.TrackSetting.ScanCustomPattern.IsEnable = Me.chkScanCustomPatternEnable.Checked
-        ' The pattern is written only while the combo is enabled and the selection is not the
-        ' "Default" placeholder.
-        If ((Me.cmbScanCustomPattern.Enabled = True) And (Me.cmbScanCustomPattern.SelectedValue.ToString() <> "Default")) Then
+        ' The pattern is written only while the combo is enabled and holds a selection that is
+        ' not the "Default" placeholder; with no selection the stored pattern is kept.
+        If ((Me.cmbScanCustomPattern.Enabled = True) AndAlso (Me.cmbScanCustomPattern.SelectedValue IsNot Nothing) AndAlso (Me.cmbScanCustomPattern.SelectedValue.ToString() <> "Default")) Then
             Me.myEditTrackInfo.TrackSetting.ScanCustomPattern.CustomPattern = Me.cmbScanCustomPattern.SelectedValue.ToString()
         End If
         Me.myEditState.ScanCustomPatternEnable.CheckState = Me.chkScanCustomPatternEnable.CheckState

@@ -119,7 +119,9 @@ Namespace GUI.Setting.Authentication.User
         Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
             '選択されたカードタイプを保持
-            Me.CardType = cmbCardType.SelectedValue.ToString()
+            If cmbCardType.SelectedValue IsNot Nothing Then
+                Me.CardType = cmbCardType.SelectedValue.ToString()
+            End If
 
             '完了
             Me.DialogResult = System.Windows.Forms.DialogResult.OK

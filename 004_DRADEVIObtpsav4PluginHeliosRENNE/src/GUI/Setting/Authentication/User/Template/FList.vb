@@ -321,6 +321,7 @@ Public Class FList
 
     Private Sub setDefaultTemplate()
         If myDefaultTemplate = -1 Then
+            lstAuthTemplate.SelectedItems.Clear()
             Return
         End If
         If lstAuthTemplate.Items.Count >= myDefaultTemplate Then

@@ -43,12 +43,13 @@ Public Class UCtlCheckList
     End Sub
 
     ''' <summary>
-    ''' Only the rows are cleared here, not the two tables, so a key already given to SetData cannot
-    ''' be added again.
+    ''' The rows and the two tables are cleared here, so the same keys can be given to SetData again.
     ''' </summary>
     Public Sub BeginUpdate()
         clbList.BeginUpdate()
         clbList.Items.Clear()
+        myItemIndex.Clear()
+        myItemState.Clear()
         clbList.EndUpdate()
     End Sub
 

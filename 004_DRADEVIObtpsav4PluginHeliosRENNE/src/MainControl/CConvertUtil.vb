@@ -15,7 +15,10 @@ Public Class CConvertUtil
         ret.AccessLimitOn = source.AccessLimitOn
         ' The access permission list is copied after conversion. The load config list is assigned
         ' without a copy.
-        ret.AccessPermissionList = convertAccessPermessionList(source.AccessPermissionList).Copy()
+        Dim accessPermissionList As CAccessPermissionCollection = convertAccessPermessionList(source.AccessPermissionList)
+        If accessPermissionList IsNot Nothing Then
+            ret.AccessPermissionList = accessPermissionList.Copy()
+        End If
         ' Admin and OpenAPI values are written into the sub-objects ret already holds, not
         ' replaced by the source's objects.
         ret.AdminInfo.Password = source.AdminInfo.Password

@@ -297,10 +297,9 @@ Namespace MainControl
                 Next
 
 
-                ' Each RemoveAt is paired with an Add, so Count does not change and the loop bound
-                ' fixed at entry stays valid. The replacement goes to the end of the list. Being
-                ' Public, it is passed over if the loop reaches it again.
-                For ii As Integer = 0 To _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 Step 1
+                ' The loop runs from the end, so a RemoveAt shifts only boxes already passed, and
+                ' the replacement added at the end of the list is never reached again.
+                For ii As Integer = _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 To 0 Step -1
                     Dim orgBox As DataObjectV719.Device.Box.CBoxInfo = _Device.DeviceData.DeviceBox.UserBoxList.Item(ii)
                     If htToPublic.ContainsKey(orgBox.ComInf.BoxName) Then
                         If Not orgBox.ComInf.BoxAttribute.Attribute = "Public" Then
@@ -608,7 +607,7 @@ Namespace MainControl
                 Next
 
 
-                For ii As Integer = 0 To _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 Step 1
+                For ii As Integer = _Device.DeviceData.DeviceBox.UserBoxList.Count - 1 To 0 Step -1
                     Dim orgBox As DataObjectV719.Device.Box.CBoxInfo = _Device.DeviceData.DeviceBox.UserBoxList.Item(ii)
                     If htToPublicVLAN.ContainsKey(orgBox.ComInf.BoxName) Then
                         If Not orgBox.ComInf.BoxAttribute.Attribute = "Public" Then

@@ -233,8 +233,7 @@ Public Class CMfpLoadControl
     ''' <summary>
     ''' Failures other than Cancel show a message, even one carrying the Success code; this differs
     ''' from loadMfpInfo. With m_Reload set, the message is skipped and the log file name is kept
-    ''' for LogFile instead. An exception before the result is read leaves m_LoadResult at its
-    ''' previous value.
+    ''' for LogFile instead. An exception sets m_LoadResult to False.
     ''' </summary>
     Private Sub loadMfpInfoV4()
         Dim _LocalLoadSequenc As CDetailInfoLoadSequence = Nothing
@@ -286,6 +285,7 @@ Public Class CMfpLoadControl
             Return
 
         Catch ex As Exception
+            m_LoadResult = False
             Return
         Finally
             _LocalLoadSequenc = Nothing
@@ -304,20 +304,20 @@ Public Class CMfpLoadControl
         'WSDLが取得出来るまで待つ
         Dim member As System.Reflection.MemberInfo
         Dim members() As System.Reflection.MemberInfo = _
-            GetType(Define.Schema.Constant.Parameter.SDKWSDLFileName).GetMembers(System.Reflection.BindingFlags.Public)
+            GetType(Define.Schema.Constant.Parameter.SDKWSDLFileName).GetMembers(System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Static)
         ' The path is appended without a separator, so m_DataFolderPath must end with a backslash.
         Dim Filelist() As String = IO.Directory.GetFiles(m_DataFolderPath & "Define\HeliosRENNEVOPh21MRPlugin\WSDL")
         Dim filelistnum As Integer = 0
 
         For Each member In members
 
-            filelistnum = Array.IndexOf(Filelist, member.Name)
+            filelistnum = Array.FindIndex(Filelist, Function(f) IO.Path.GetFileNameWithoutExtension(f) = member.Name)
             If filelistnum < 0 Then
                 Exit For
             End If
         Next
 
-        If filelistnum > 0 Then
+        If filelistnum > -1 Then
             Return True
         End If
 

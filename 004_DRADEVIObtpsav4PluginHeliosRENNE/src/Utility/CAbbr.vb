@@ -92,7 +92,7 @@ Namespace Utility
                                 strErrorResource = "Error_SMime_File"
                             End If
                         Finally
-                            cert = Nothing
+                            cert.Reset()
                         End Try
                     End If
                 End If
@@ -200,9 +200,12 @@ Namespace Utility
 			For intIndex = 0 To objAbbrCollection.Count - 1
 				Select Case objAbbrCollection.Item(intIndex).EditFlag
 					' Only Entry, Edited and Registered count as used. Any other flag, including
-					' EntryError and Deleted, is counted in intEmptyCount.
+					' EntryError and Deleted, is counted in intEmptyCount; EntryError also counts in
+					' intErrorCount.
 					Case EEditFlag.Entry, EEditFlag.Edited, EEditFlag.Registered
 						intEntryCount += 1
+					Case EEditFlag.EntryError
+						intErrorCount += 1
 				End Select
 			Next intIndex
 
@@ -599,7 +602,7 @@ Namespace Utility
                             End If
                             ' A group with no members left after removal is deleted, which may
                             ' also remove program keys that use it.
-                            If intAbbrCount = 0 Then
+                            If intIndex <> -1 AndAlso intAbbrCount = 0 Then
                                 CGroupAbbr.DeleteGroupAbbr(objGroupAbbr, objProgramKeyCollection)
                             End If
                         End If

@@ -494,7 +494,7 @@ Partial Public Class CAdmin
         End If
 
         '全ての検証によりエラー発生しなかった
-        If objErrorCategoryList Is Nothing Then
+        If objErrorCategoryList Is Nothing OrElse objErrorCategoryList.Count = 0 Then
             Return True
         Else
             Return False

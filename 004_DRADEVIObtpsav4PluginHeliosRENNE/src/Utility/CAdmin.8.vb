@@ -397,7 +397,7 @@ Partial Public Class CAdmin
         'P.F.Sリストのアドレス重複チェック
         '------------------------------------------------------------------------------------
         intCount = 0
-        aryPfsInfo = Nothing
+        aryPfsInfo = New String() {}
         strTmp = "" : strList = ""
         ' A blank address skips the duplicate check, so several blank rows never clash with each
         ' other.

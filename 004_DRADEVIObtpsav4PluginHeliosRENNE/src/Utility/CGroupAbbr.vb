@@ -92,16 +92,18 @@ Namespace Utility
 
             ' count entry data
             For Each ObjGroupAbbr As DataObjectV719.Device.Address.CGroupAbbr In objGroupAbbrCollection
-                ' Only LoadData, Add and Edit count as entries. Delete, Cancel and error flags
-                ' count as empty.
+                ' Only LoadData, Add and Edit count as entries. Error flags count as errors.
+                ' Delete and Cancel count as empty.
                 Select Case ObjGroupAbbr.EditFlag
                     Case CEnumDefine.EEditFlag.LoadData, CEnumDefine.EEditFlag.Add, CEnumDefine.EEditFlag.Edit
                         intEntryCount = intEntryCount + 1
+                    Case CEnumDefine.EEditFlag.ErrorLoadData, CEnumDefine.EEditFlag.ErrorEdit
+                        intErrorCount = intErrorCount + 1
                 End Select
             Next
 
-            ' Empty is the remainder. For example, 100 slots with 37 entries give 63 empty.
-            intEmptyCount = objGroupAbbrCollection.Count - intEntryCount
+            ' Empty is the remainder. For example, 100 slots with 37 entries and 3 errors give 60 empty.
+            intEmptyCount = objGroupAbbrCollection.Count - intEntryCount - intErrorCount
         End Sub
 
         ''' <summary>

@@ -124,7 +124,7 @@ Public Class CProgramKey
         If strErrorResource = "" AndAlso objProgramKey.WhatIsMySendMode() = CEnumDefine.SendModeType.SendMode_Email AndAlso objProgramKey.SendConfiguration.AddressInfo.SmimeData = "Exist" Then
             ' The certificate is built before the Try. Any exception from parsing CertData, or
             ' from either date conversion below, goes to the caller instead of becoming an error
-            ' resource. The Finally only drops the reference.
+            ' resource. The Finally releases the certificate and drops the reference.
             Dim expCertificate As System.Security.Cryptography.X509Certificates.X509Certificate = New System.Security.Cryptography.X509Certificates.X509Certificate(objProgramKey.SendConfiguration.AddressInfo.SmimeSetting.CertData)
             Try
                 ' GetExpirationDateString returns local time as text in the current culture, and
@@ -141,6 +141,7 @@ Public Class CProgramKey
                     strErrorResource = "Error_SMime_File"
                 End If
             Finally
+                expCertificate.Reset()
                 expCertificate = Nothing
             End Try
         End If
@@ -184,6 +185,8 @@ Public Class CProgramKey
             Select Case objProgramKey.EditFlag
                 Case CEnumDefine.EEditFlag.NORMAL, CEnumDefine.EEditFlag.ADD, CEnumDefine.EEditFlag.EDIT
                     intEntryCount = intEntryCount + 1
+                Case CEnumDefine.EEditFlag.ERR
+                    intErrorCount = intErrorCount + 1
                 Case Else
             End Select
         Next
@@ -1514,8 +1517,8 @@ Public Class CProgramKey
                     ' Na PDF
                     objDefaultProgramKey.ScanConfiguration.FileFormat = "Pdf"
                 Else
-                    ' Na PDF
-                    objDefaultProgramKey.ScanConfiguration.FileFormat = "Pdf"
+                    ' Na TIFF
+                    objDefaultProgramKey.ScanConfiguration.FileFormat = "Tiff"
 
                     objDefaultProgramKey.JobCommonConfiguration.ColorInfo.IsAutoInfo = False
                     objDefaultProgramKey.JobCommonConfiguration.ColorInfo.Mode = "Black"

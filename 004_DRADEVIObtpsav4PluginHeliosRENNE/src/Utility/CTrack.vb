@@ -665,6 +665,10 @@ Namespace Utility
                 Return False
             End If
 
+            If (_Password.Length = 0) Then
+                Return False
+            End If
+
             Dim cLowerChar As Char = _Password.Chars(0)
 
             ' This rejects passwords made of one repeated character: "11111111" fails, "11111112"

@@ -885,7 +885,7 @@ Namespace Utility
 			' Minimum Poassword Length 数値変換
 			Integer.TryParse(sMinPasswordLength, iMinPasswordLength)
 
-			If _Password Is Nothing = True Then
+			If String.IsNullOrEmpty(_Password) Then
 				Return False
 			End If
 

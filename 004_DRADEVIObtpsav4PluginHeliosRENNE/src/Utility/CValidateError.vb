@@ -123,7 +123,8 @@ Public Class CValidateError
     ''' <returns>True:成功 / False:失敗</returns>
     Public Shared Function CheckPortNumberFtp(ByVal objAddressInfo As DataObjectV719.Device.Address.Parameter.CAddressInfo, ByRef strErrorResource As String, ByVal objDefineItem As Define.Objects.Defines.Parameter.CDefineItem) As Boolean
         'ポート番号 
-        If IsNumeric(objAddressInfo.FtpServerMode.PortNo) Then
+        Dim intPortNo As Integer
+        If Integer.TryParse(objAddressInfo.FtpServerMode.PortNo, intPortNo) Then
             ' Both bounds are inclusive. With Min 1 and Max 10, 0 fails as MinValue, 11 fails as
             ' MaxValue, and 1 and 10 pass.
             If Convert.ToInt32(objAddressInfo.FtpServerMode.PortNo) < Convert.ToInt32(objDefineItem.Min) Then
@@ -143,12 +144,14 @@ Public Class CValidateError
         Else
             '数値ではない場合。
             If objAddressInfo.FtpServerMode.PortNo.Trim = "" Then
-                ' A blank port sets error details only when the item is marked necessary. The
-                ' function returns False either way.
+                ' A blank port sets error details and fails only when the item is marked necessary.
+                ' Otherwise it passes.
                 If objDefineItem.Necessary Then
                     Define.Validater.ErrorStatus = Constant.Fixed.ERR_STATUS.Necessary
                     Define.Validater.ErrorItem_ABBR = Constant.Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_PortNo
                     strErrorResource = "ValidateError_Neccesary"
+                Else
+                    Return True
                 End If
             Else
                 Define.Validater.ErrorStatus = Constant.Fixed.ERR_STATUS.Type

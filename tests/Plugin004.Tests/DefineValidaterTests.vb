@@ -272,6 +272,22 @@ Public Class DefineExecuteTests
         Assert.Equal(Fixed.AUTH_SETTING.AuthMode_PrintEasyAuthenticationServerSetting_LdapUser_DomainName, Validater.ErrorItem_AUTH_SETTING)
     End Sub
 
+    <Fact>
+    Public Sub AuthCacheExpiryOutOfItsRangeFails()
+        Validater.InitAuth_AuthSetting()
+        Dim objAuthMode As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode
+        objAuthMode.IsAuthenticationCash = True
+        objAuthMode.CashExpirationDate = "30"
+        objAuthMode.ServerReconnectSetting.IntervalTime = "60"
+        Assert.True(Validater.Executes(objAuthMode))
+
+        ' The expiry runs from 1 to 999: the entry is listed and the check fails.
+        objAuthMode.CashExpirationDate = "1000"
+        Assert.False(Validater.Executes(objAuthMode))
+        Dim objItem = DirectCast(Assert.Single(Validater.ErrorLists), ErrorListItem)
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, objItem.ErrorStatus)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

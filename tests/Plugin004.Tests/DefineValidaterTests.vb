@@ -288,6 +288,22 @@ Public Class DefineExecuteTests
         Assert.Equal(Fixed.ERR_STATUS.MaxValue, objItem.ErrorStatus)
     End Sub
 
+    <Fact>
+    Public Sub PfsRowAloneInItsListIsChecked()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objPfs As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfo
+        objPfs.Index = "1"
+        objPfs.Address = "192.168.1.10"
+        objPfs.PreSharedKey = "secret"
+        objPfs.CapsuleMode = "Tunnel"
+        Dim objPfsList As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfoList
+        objPfsList.Add(objPfs)
+        ' No other row holds the address, so there is nothing it could clash with.
+        Dim strError As String = Nothing
+        Assert.True(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CAdmin.PfsInfoValidator(objPfs, objPfsList, strError, False))
+        Assert.Equal("", strError)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

@@ -304,6 +304,14 @@ Public Class DefineExecuteTests
         Assert.Equal("", strError)
     End Sub
 
+    <Fact>
+    Public Sub EmptyPasswordIsRefusedUnderThePasswordRules()
+        ' No minimum length: an empty user or department password is refused, not an exception.
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.PasswordAgreementOk("", "0"))
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CTrack.PasswordAgreementOk("", ""))
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.PasswordAgreementOk("aaaa", "0"))
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

@@ -312,6 +312,17 @@ Public Class DefineExecuteTests
         Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.PasswordAgreementOk("aaaa", "0"))
     End Sub
 
+    <Fact>
+    Public Sub FtpPortWithADecimalPointIsAnInputError()
+        Validater.InitAddress_Abbr(False)
+        Dim objAddressInfo As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CAddressInfo
+        objAddressInfo.FtpServerMode.PortNo = "21.5"
+        Dim strError As String = ""
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CValidateError.CheckPortNumberFtp(objAddressInfo, strError, Validater.DefAddress_Abbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo))
+        Assert.Equal("ValidateError_ErrorInput", strError)
+        Assert.Equal(Fixed.ERR_STATUS.Type, Validater.ErrorStatus)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

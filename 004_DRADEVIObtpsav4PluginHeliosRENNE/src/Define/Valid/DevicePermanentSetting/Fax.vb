@@ -31,8 +31,8 @@ Namespace Define.Valid.DevicePermanentSetting
             End If
 
             ' The default sender and every sender entry report under the one FaxID_NameList id.
-            ' The error list therefore shows that the name list failed, but not which field or
-            ' entry.
+            ' The error list therefore shows that the name list failed, but not which field; a
+            ' sender entry's error carries the entry's position.
             If chkDefineItem(objCheckObject.FaxSender.DefaultVal, objDefObject.FaxSender.DefaultVal) = False Then
                 setErrorItem(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.FAX.FaxID_NameList)
             End If
@@ -45,12 +45,15 @@ Namespace Define.Valid.DevicePermanentSetting
                 ' These three checks mirror the CFaxSenderInfo overload below. A change in what is
                 ' checked for a sender entry has to be made in both places.
                 If chkDefineItem(objCheckObject.FaxSender.FaxSenderInfoList(intIndex).Index, objDefObject.FaxSender.FaxSenderInfoList.FaxSenderInfo.Index) = False Then
+                    Validater.ErrorArrayPoint = intIndex
                     setErrorItem(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.FAX.FaxID_NameList)
                 End If
                 If chkDefineItem(objCheckObject.FaxSender.FaxSenderInfoList(intIndex).Entry, objDefObject.FaxSender.FaxSenderInfoList.FaxSenderInfo.Entry) = False Then
+                    Validater.ErrorArrayPoint = intIndex
                     setErrorItem(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.FAX.FaxID_NameList)
                 End If
                 If chkDefineItem(objCheckObject.FaxSender.FaxSenderInfoList(intIndex).Name, objDefObject.FaxSender.FaxSenderInfoList.FaxSenderInfo.Name) = False Then
+                    Validater.ErrorArrayPoint = intIndex
                     setErrorItem(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Constant.Fixed.FAX.FaxID_NameList)
                 End If
             Next

@@ -323,6 +323,20 @@ Public Class DefineExecuteTests
         Assert.Equal(Fixed.ERR_STATUS.Type, Validater.ErrorStatus)
     End Sub
 
+    <Fact>
+    Public Sub TcpipCheckTakesIpsecListsThatAreNotSetAsEmpty()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objTcpip As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral
+        Dim blnEmpty As Boolean = Validater.Executes(objTcpip)
+        Dim intEmpty As Integer = Validater.ErrorLists.Count
+
+        ' IPsec SA and PFS lists that are not set give the result of empty ones.
+        objTcpip.Ipsec.IpsecSa.IpsecSaInfoList = Nothing
+        objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList = Nothing
+        Assert.Equal(blnEmpty, Validater.Executes(objTcpip))
+        Assert.Equal(intEmpty, Validater.ErrorLists.Count)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

@@ -325,18 +325,17 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Fax
                     Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.DialType
                 Case CConst.TypeAdminSetting.ctlNumberOfReceive2nd
                     ' Only calls that pass a device change the ring-count limit. Canada caps it at
-                    ' 2 rings and VietNam at 3.
+                    ' 2 rings and VietNam at 3; other regions get 15.
                     If objDevice IsNot Nothing Then
                         Select Case objDevice.WhatIsMyFaxMarketArea()
                             Case CdevCEnum.FaxMarketAreaType.Canada
-                                ' Max is set on the object this definition path returns, and
-                                ' nothing here sets it back. Calls with no device, and calls for
-                                ' regions other than Canada and VietNam, leave Max at whatever
-                                ' value it already holds, including a value set by an earlier
-                                ' call.
+                                ' Max is set on the shared definition this path returns. Calls
+                                ' with no device leave Max at whatever value it already holds.
                                 Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
                             Case CdevCEnum.FaxMarketAreaType.VietNam
                                 Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
+                            Case Else
+                                Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
                         End Select
                     End If
                     Return Define.Validater.DefDevicePermanentSetting_Fax.MultiLinesSetting.CircuitParameter.NumberOfReceive

@@ -197,6 +197,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
                 Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIPFiltering, m_ParameterInfo, Me.m_DeviceInfo)
 
             End If
+            objPopup.Dispose()
         End Sub
 
         ''' <summary>
@@ -237,6 +238,7 @@ Namespace GUI.MdiChild.AdminSetting.Network
                 objTemplate.Save()
 
             End If
+            objPopup.Dispose()
 
         End Sub
 

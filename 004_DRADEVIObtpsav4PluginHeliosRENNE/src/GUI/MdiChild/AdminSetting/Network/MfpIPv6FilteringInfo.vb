@@ -156,6 +156,7 @@ Public Class MfpIPv6FilteringInfo
             ' handlers read the final state.
             myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIPv6Filtering, m_ParameterInfo, m_DeviceInfo)
         End If
+        ListForm.Dispose()
     End Sub
 
 
@@ -184,6 +185,7 @@ Public Class MfpIPv6FilteringInfo
             ' Save after Add so the new template is persisted along with the list.
             tpl.Save()
         End If
+        settingForm.Dispose()
     End Sub
 
     Private Function IsTemplateMaxLimitReached() As Boolean

@@ -330,6 +330,30 @@ Public Class ScreensAdminTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NetworkInfoKeepsALaterRowSelectedWhenTheAutoConfigListShrinks()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
+        Dim objNetwork As GUI.MdiChild.AdminSetting.MfpNetworkInfo = Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpNetworkInfo)(objView)
+        Dim objAutoConfig As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAutoConfigListCollection = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Address.AutoConfigList
+        Dim objSaved As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAutoConfigListCollection = objAutoConfig.Copy()
+        Try
+            objAutoConfig.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig With {.Index = "1", .Name = "DHCP"})
+            objAutoConfig.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig With {.Index = "2", .Name = "BOOTP"})
+            objNetwork.ReviewSubItem()
+            Dim objList As ListView = CType(objView.Controls.Find("lstSetting", True)(0), ListView)
+            objList.SelectedIndices.Clear()
+            objList.Items(objList.Items.Count - 1).Selected = True
+            objAutoConfig.Clear()
+            objNetwork.ReviewSubItem()
+            Assert.Equal(objList.Items.Count - 1, objList.SelectedIndices(0))
+        Finally
+            objAutoConfig.Clear()
+            For Each objItem As DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig In objSaved
+                objAutoConfig.Add(objItem)
+            Next
+        End Try
+    End Sub
+
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
                                        ByVal strGood As String, ByVal strWrong As String, _
                                        ByVal fncValue As Func(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice, String))

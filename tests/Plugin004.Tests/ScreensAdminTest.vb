@@ -354,6 +354,24 @@ Public Class ScreensAdminTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RunSettingShowsTheDaysWhenTheShownYearIsPast()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' as a window opened last December shows it now
+        objParameter.RunSettingDispYear = DateTime.Today.Year - 1
+        objParameter.RunSettingDispMonth = 12
+        Using objForm As New Form
+            Dim objRun As New GUI.MdiChild.AdminSetting.PowerManage.MfpRunSetting(CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_DeviceManagementInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), CDeviceManagementInfo), AdminWindowFixture.DeviceOf(objView), objParameter)
+            objForm.Controls.Add(objRun)
+            objForm.Show()
+            Application.DoEvents()
+            Assert.Equal(DateTime.Today.Year.ToString(), Convert.ToString(CType(objRun.Controls.Find("cmbYear", True)(0), ComboBox).SelectedValue))
+            Assert.NotEmpty(CType(objRun.Controls.Find("lstDay", True)(0), ListView).Items)
+            objForm.Close()
+        End Using
+    End Sub
+
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
                                        ByVal strGood As String, ByVal strWrong As String, _
                                        ByVal fncValue As Func(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice, String))

@@ -190,6 +190,25 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub FaxRedialCountIsTakenAfterTheScreenWasSetUpForACanadianDevice()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxRootType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' a Canadian device's fax screen set up first (another window of the session), then this one's again
+        Dim objCanada As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        objCanada.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "CANADA"
+        GUI.MdiChild.AdminSetting.Common.Process.CFaxSetting.InitControl(objView, objParameter, objCanada)
+        GUI.MdiChild.AdminSetting.Common.Process.CFaxSetting.InitControl(objView, objParameter, AdminWindowFixture.DeviceOf(objView))
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlNumberOfRedial")
+        Dim strBefore As String = objText.Text
+        objText.Text = "5"
+        Application.DoEvents()
+        Assert.Equal("5", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.Fax.CircuitParameter.NumberOfReDial)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlNumberOfRedial"))
+        objText.Text = strBefore
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
     Public Sub SleepLowPowerTimeIsTakenAndAnOutOfRangeOneRefused()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSleepSettingType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.PowerManage.MfpSleepSetting)(objView)

@@ -391,6 +391,61 @@ Public Class ScreensAdminTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SnmpReadUserAuthPasswordTickIsTakenForTheReadUser()
+        Dim objView As GUI.MdiChild.AbstractMfpView = OpenSnmpV3()
+        Dim objRead As Control = objView.Controls.Find("ctlSnmpReadUserName", True)(0)
+        Dim objLevel As ComboBox = CType(objRead.Controls.Find("cmbSecurityLevel", True)(0), ComboBox)
+        Dim intLevelBefore As Integer = objLevel.SelectedIndex
+        objLevel.SelectedValue = "AuthPassword"
+        Application.DoEvents()
+        Dim objSnmp As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSnmp = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+        ' the read user's tick made to differ from the write user's
+        Dim blnWriteUser As Boolean = objSnmp.UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword
+        Dim objTick As CheckBox = CType(objRead.Controls.Find("chkEnableAuthPassword_Acs", True)(0), CheckBox)
+        objTick.Checked = blnWriteUser
+        Application.DoEvents()
+        objTick.Checked = Not blnWriteUser
+        Application.DoEvents()
+        Assert.Equal(Not blnWriteUser, objSnmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword)
+        Assert.Equal(blnWriteUser, objSnmp.UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword)
+        objTick.Checked = False
+        objLevel.SelectedIndex = intLevelBefore
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub SnmpWriteUserPasswordTypedTwiceIsTakenAndWriteAllowed()
+        Dim objView As GUI.MdiChild.AbstractMfpView = OpenSnmpV3()
+        Dim objWrite As Control = objView.Controls.Find("ctlSnmpWriteUserName", True)(0)
+        Dim objLevel As ComboBox = CType(objWrite.Controls.Find("cmbSecurityLevel", True)(0), ComboBox)
+        Dim intLevelBefore As Integer = objLevel.SelectedIndex
+        objLevel.SelectedValue = "AuthPassword"
+        CType(objWrite.Controls.Find("chkEnableAuthPassword_Acs", True)(0), CheckBox).Checked = True
+        Application.DoEvents()
+        For Each strName As String In New String() {"txtUserName", "txtAuthPasswordOld", "txtAuthPassword", "txtAuthPasswordRe"}
+            For Each objText As Control In objWrite.Controls.Find(strName, True)(0).Controls
+                If TypeOf objText Is TextBox Then objText.Text = If(strName = "txtUserName", "writer", "password1")
+            Next
+            Application.DoEvents()
+        Next
+        Assert.Equal("password1", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").AuthPassword)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlSnmpWriteUserName"))
+        Assert.True(myFixture.WriteEnabled)
+        objLevel.SelectedIndex = intLevelBefore
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The SNMP screen with SNMP and SNMPv3 ticked, so the v3 users can be edited.</summary>
+    Private Function OpenSnmpV3() As GUI.MdiChild.AbstractMfpView
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSnmpType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpSnmpSetting)(objView)
+        CType(objView.Controls.Find("ctlSnmpEnable", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        CType(objView.Controls.Find("ctlSnmpV3", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        Application.DoEvents()
+        Return objView
+    End Function
+
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
                                        ByVal strGood As String, ByVal strWrong As String, _
                                        ByVal fncValue As Func(Of DRADEVIO.bt.psa.v4.DataObjectV719.CDevice, String))

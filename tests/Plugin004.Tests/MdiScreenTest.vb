@@ -40,4 +40,29 @@ Public Class MdiScreenTest
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MailReceivePrintLimitShowsTheStoredAddressOnlyInItsSlot()
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailReceive.MailReceivePrint.MailReceivePrintLimit.PermissionAddressList.Add( _
+            New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPrintLimit With {.Index = "1", .Address = "mfp.example.com"})
+        objDevice.DeviceData = objDevice.DeviceDataB02.Copy()
+        Define.Validater.Init(AppDomain.CurrentDomain.BaseDirectory, "Japan", False, "127.0.0.1")
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.4.11", .RegisterName = "Test"}
+        Dim objParameter As New CParameterInfo(objInfo, "Test", AppDomain.CurrentDomain.BaseDirectory, "", objDevice)
+
+        Using objView As MdiChild.AbstractMfpView = MdiChild.AbstractMfpView.CreateView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminEMailPopType, objInfo, objDevice, objParameter)
+            Using objHost As New Form
+                objHost.Controls.Add(objView)
+                objHost.Show()
+                Dim objList As ListView = CType(objView.Controls.Find("lstPermissionAddress", True)(0), ListView)
+                ' ten slots; only the first holds the stored address
+                Assert.Equal(10, objList.Items.Count)
+                Assert.Equal("mfp.example.com", objList.Items(0).SubItems(1).Text)
+                For intSlot As Integer = 1 To 9
+                    Assert.Equal("", objList.Items(intSlot).SubItems(1).Text)
+                Next
+            End Using
+        End Using
+    End Sub
+
 End Class

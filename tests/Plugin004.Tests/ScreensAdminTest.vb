@@ -280,6 +280,37 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub PacketFilterEntryDisabledAfterAnEmptySlotIsTheOneShown()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminPacketFilteringSetting)
+        Dim objScreen As GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting = CType(objView, GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting)
+        Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = AdminWindowFixture.DeviceOf(objView)
+        Dim objList As ListView = CType(objView.Controls.Find("lstPacketFilteringAddressRange", True)(0), ListView)
+        ' a slot left empty (as a deleted entry is) ahead of the two entries, as the device reports it on a refresh
+        For Each objData As DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData In New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData() {objDevice.DeviceData, objDevice.DeviceDataB02}
+            objData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.Insert(0, New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange With {.Index = "0", .Enable = "Off", .AddressInOut = "Input", .AddressPolicy = "Accept", .AddressType = "IPv4", .IsEntry = False, .IsExist = False, .IPv4Address = New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address})
+        Next
+        Try
+            objScreen.DispListView()
+            Dim objRow As ListViewItem = objList.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = "192.168.1.2"))
+            objList.SelectedIndices.Clear()
+            objRow.Selected = True
+            objScreen.SetButtonsEnabled()
+            CType(objView.Controls.Find("btnDisable_Acs", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            With objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering
+                Assert.Equal("Off", .AddressRangeList(2).Enable)
+                Assert.Equal("On", .AddressRangeList(1).Enable)
+            End With
+        Finally
+            CType(objView.Controls.Find("btnEnable_Acs", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.RemoveAt(0)
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.RemoveAt(0)
+            objScreen.DispListView()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FilteringModeChangeIsMarkedAndChangedBackIsNot()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpFilterMainRootType)
         CType(objView.Controls.Find("rdoNoFiltering", True)(0), RadioButton).Checked = True

@@ -420,6 +420,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 		''' </summary>
 		Public Function GetText() As String
 
+			If myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList Is Nothing Then Return CResource.GetResource("Ipsec_Item_NoSetting")
 			For i As Integer = 0 To myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Count - 1
 				If myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(i).IsEntry Then
 					Return CResource.GetResource("Ipsec_Item_Setting")

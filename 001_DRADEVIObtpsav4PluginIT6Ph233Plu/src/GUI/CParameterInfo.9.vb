@@ -279,18 +279,14 @@ Namespace GUI
             Dim nodeIndex As Integer
             nodeIndex = TreeItem_PrefixSetting
 
-            ' Prefix is checked fully before suffix. An edited prefix marks the node Edited, and
-            ' the suffix error test is then never reached. Both collections share one node and one
-            ' pair of flags.
-            If (Utility.CPrefixSuffix.IsPrefixError(objPrefixSettingCollection) = True) Then
+            ' Both collections share one node and one pair of flags, so an error in either one
+            ' wins over an edit in the other.
+            If (Utility.CPrefixSuffix.IsPrefixError(objPrefixSettingCollection) = True) OrElse (Utility.CPrefixSuffix.IsSuffixError(objSuffixSettingCollection) = True) Then
                 SetNodeText(CParameterInfo.NodeType.OnError, nodeIndex)
                 myIsErrorNode(nodeIndex) = True
             ElseIf (Utility.CPrefixSuffix.IsPrefixEdited(objPrefixSettingCollection) = True) Then
                 SetNodeText(CParameterInfo.NodeType.Edited, nodeIndex)
                 myIsEditedNode(nodeIndex) = True
-            ElseIf (Utility.CPrefixSuffix.IsSuffixError(objSuffixSettingCollection) = True) Then
-                SetNodeText(CParameterInfo.NodeType.OnError, nodeIndex)
-                myIsErrorNode(nodeIndex) = True
             ElseIf (Utility.CPrefixSuffix.IsSuffixEdited(objSuffixSettingCollection) = True) Then
                 SetNodeText(CParameterInfo.NodeType.Edited, nodeIndex)
                 myIsEditedNode(nodeIndex) = True

@@ -42,6 +42,11 @@ Public Class CFormUtility
     Private Shared HELP_FILE_NAME As String = "AdminToolHelp.chm"
 
     ''' <summary>
+    ''' Unparented control used as the help window's parent in DoShowHelp, created once and reused.
+    ''' </summary>
+    Private Shared m_objHelpParent As Control = Nothing
+
+    ''' <summary>
     ''' Values for the blnEnableMultiSelect argument of SetListViewStyle.
     ''' </summary>
     Public Const EnableMultiSelect As Boolean = True
@@ -617,10 +622,13 @@ Public Class CFormUtility
         ' ヘルプキーワードがセットされている場合にのみヘルプ呼び出し
         ' ※ユーザコントロールをキーとして指定
         If objHelpProvider.GetHelpKeyword(objFrm) <> "" Then
-            ' The help window gets a new, unparented control as its parent. The keyword comes from
+            ' The help window gets a shared, unparented control as its parent. The keyword comes from
             ' the HelpProvider entry for the form, and an empty one shows nothing.
+            If m_objHelpParent Is Nothing Then
+                m_objHelpParent = New Control()
+            End If
             System.Windows.Forms.Help.ShowHelp( _
-                    New Control(), _
+                    m_objHelpParent, _
                     objHelpProvider.HelpNamespace, _
                     objHelpProvider.GetHelpNavigator(objFrm), _
                     objHelpProvider.GetHelpKeyword(objFrm))

@@ -95,7 +95,7 @@ Public Class CAbbr
                 End If
 
             Finally
-                certInfo = Nothing
+                certInfo.Reset()
             End Try
         End If
 
@@ -791,7 +791,7 @@ Public Class CAbbr
                             intListBoxItemCount -= 1
                         End If
                         '--- Delete address from group
-                        If intListBoxItemCount = 0 Then
+                        If intSelectRow <> -1 AndAlso intListBoxItemCount = 0 Then
                             CGroupAbbr.DeleteGroupAbbr(objGroupAbbr, objProgramKeyCollection)
                         End If
                     End If

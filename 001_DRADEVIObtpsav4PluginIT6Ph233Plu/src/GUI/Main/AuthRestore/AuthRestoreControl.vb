@@ -40,7 +40,7 @@ Namespace GUI.Main.AuthRestore
             wizard.CanIpfilterNow = m_CanIpfilterNow
 
             ' Only Cancel counts as failure; any other dialog result returns True.
-            If wizard.ShowDialog(Form.ActiveForm) = DialogResult.Cancel Then
+            If wizard.ShowDialog(m_ParentForm) = DialogResult.Cancel Then
                 Return False
             Else
                 Return True

@@ -360,10 +360,10 @@ Public Class ChangeAuthModeWriteStartPanel
         Dim tmpCAuthSetting_v10 As v4.DataObjectV751.Device.UserAuth.CAuthSetting = Nothing
         Dim DefaultGeneralUserCnt As Integer = 0
         Dim AllocationExtCnt As Integer = 0
-        ' Here the current mode is read from DeviceDataB02. AUTO, USER and the Default and
+        ' Here the current mode is read from DeviceDataB02VLAN. AUTO, USER and the Default and
         ' DefaultUSER server modes get the smaller fallback pair, and every other mode gets the
         ' larger one.
-        Select Case Me.m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK
+        Select Case Me.m_WizardSetting.Device.DeviceDataB02VLAN.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK
             Case DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.AUTO,
                 DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ExtentionServerAuthDefault,
                 DataObjectV751.Device.UserAuth.CAuthSetting.EAuthModeSimple_ZusBK.ServerAuthADDefault,

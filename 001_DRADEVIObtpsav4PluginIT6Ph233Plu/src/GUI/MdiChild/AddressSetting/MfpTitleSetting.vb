@@ -333,6 +333,9 @@ Public Class MfpTitleSetting
         lstTitle.Items(index).Selected = True
 
         Call setListViewItemStatus()
+        For Each objItem As ListViewItem In lstTitle.Items
+            DispListViewItem(objItem)
+        Next
 
         SetButtonsEnabled()
         lstTitle.Focus()

@@ -949,6 +949,8 @@ Public Class FSingleEdit
                         Dim intPageNo As Integer = 0
                         If Integer.TryParse(myEditProgramKey.KeyNo, intKeyNo) AndAlso Integer.TryParse(myDeviceInfo.DeviceDataB02VLAN.Address.ProgramPageNameInf.ProgramKeyPerPage, intProgramKeyPerPage) Then
                             If intProgramKeyPerPage > 0 Then
+                                ' VLAN keys start at 401; taking off 400 makes them 1-based.
+                                intKeyNo = intKeyNo - 400
                                 ' Keys are 1-based, so a key that is an exact multiple of the page
                                 ' size belongs to the page before. With 10 keys per page, key 10
                                 ' gives (10-1)\10 = 0 and key 11 gives 11\10 = 1, so keys 1 to 10

@@ -356,8 +356,8 @@ Public Class UCtlSizeSetting
 
     ''' <summary>
     ''' Converts the micro-unit limits to inches kept to three decimals. The maximum is cut down,
-    ''' for example 50 mm (1.9685 in) becomes 1.968. A minimum that is not a whole number is cut and
-    ''' then raised by 0.001, for example 0.025 mm (0.000984 in) becomes 0.001.
+    ''' for example 50 mm (1.9685 in) becomes 1.968. A minimum that is not an exact thousandth is cut
+    ''' and then raised by 0.001, for example 0.025 mm (0.000984 in) becomes 0.001.
     ''' </summary>
     Private Sub GetRangeForInch(ByVal intMicroMeterMax As Integer, ByVal intMicroMeterMin As Integer, ByRef dblMaxInch As Double, ByRef dblMinInch As Double)
         Dim dblValueMax As Double = 0.0
@@ -372,7 +372,7 @@ Public Class UCtlSizeSetting
         '最大値：小数点3位以下切り捨て
         dblMaxInch = Convert.ToDecimal(Math.Truncate(dblValueMax * dblMag) / dblMag)
         '最小値：小数点3位以下切り上げ(ただし割り切れるとき2位以下に0がつづく)
-        If Math.Truncate(dblValueMin * dblMag / dblMag) = dblValueMin Then
+        If Math.Truncate(dblValueMin * dblMag) / dblMag = dblValueMin Then
             dblMinInch = Convert.ToDecimal(dblValueMin)
         Else
             dblMinInch = Convert.ToDecimal(Math.Truncate(dblValueMin * dblMag + 1) / dblMag)

@@ -336,7 +336,7 @@ Namespace GUI.Setting.Authentication
             ' An unchecked category always passes, whatever text its combo box holds.
             If IsChecked(objCheck) Then
                 ' The order of these tests matters. The minus test runs before the length test, so
-                ' "-5" gets the minus message. The length test runs before Convert.ToInt32, so a
+                ' "-5" gets the minus message. The length test runs before the integer conversion, so a
                 ' long digit string is rejected without converting it. With a maximum of 99999,
                 ' "123456" fails on length (6 > 5) and "99999" passes.
                 If Not IsNumeric(objCombo.Text) Then
@@ -347,7 +347,11 @@ Namespace GUI.Setting.Authentication
                     Return "Message_Limit_Over"
                 Else
                     ' Limit値の範囲を超えるかをチェック
-                    If Convert.ToInt32(objCombo.Text) > intLimitMax Or Convert.ToInt32(objCombo.Text) < 1 Then
+                    Dim intValue As Integer = 0
+                    If Not Integer.TryParse(objCombo.Text, intValue) Then
+                        Return "Message_NoNumeric"
+                    End If
+                    If intValue > intLimitMax Or intValue < 1 Then
                         Return "Message_Limit_Over"
                     End If
                 End If

@@ -866,7 +866,7 @@ Public Class FEdit
         Me.myEditTrackInfo.TrackSetting.CopyCustomPattern.IsEnable = Me.chkCopyCustomPatternEnable.Checked
         ' The pattern is written only while the combo is enabled, meaning the checkbox is on, and
         ' the selection is not the "Default" placeholder.
-        If ((Me.cmbCopyCustomPattern.Enabled = True) And (Me.cmbCopyCustomPattern.SelectedValue.ToString() <> "Default")) Then
+        If ((Me.cmbCopyCustomPattern.Enabled = True) AndAlso (Me.cmbCopyCustomPattern.SelectedValue.ToString() <> "Default")) Then
             Me.myEditTrackInfo.TrackSetting.CopyCustomPattern.CustomPattern = Me.cmbCopyCustomPattern.SelectedValue.ToString()
         End If
         Me.myEditState.CopyCustomPatternEnable.CheckState = Me.chkCopyCustomPatternEnable.CheckState
@@ -883,7 +883,7 @@ Public Class FEdit
         Me.myEditTrackInfo.TrackSetting.ScanCustomPattern.IsEnable = Me.chkScanCustomPatternEnable.Checked
         ' The pattern is written only while the combo is enabled and the selection is not the
         ' "Default" placeholder.
-        If ((Me.cmbScanCustomPattern.Enabled = True) And (Me.cmbScanCustomPattern.SelectedValue.ToString() <> "Default")) Then
+        If ((Me.cmbScanCustomPattern.Enabled = True) AndAlso (Me.cmbScanCustomPattern.SelectedValue.ToString() <> "Default")) Then
             Me.myEditTrackInfo.TrackSetting.ScanCustomPattern.CustomPattern = Me.cmbScanCustomPattern.SelectedValue.ToString()
         End If
         Me.myEditState.ScanCustomPatternEnable.CheckState = Me.chkScanCustomPatternEnable.CheckState

@@ -250,11 +250,12 @@ Namespace GUI.Setting.Authentication.Track.Template
         End Sub
 
         ''' <summary>
-        ''' Does nothing when no template is flagged default.
+        ''' Clears the selection when no template is flagged default.
         ''' </summary>
         Private Sub setDefaultTemplate()
             '初期表示にリストを戻す.
             If Me.myDefaultTemplate = -1 Then
+                Me.lstAuthTemplate.SelectedItems.Clear()
                 Return
             End If
             If Me.lstAuthTemplate.Items.Count >= Me.myDefaultTemplate Then

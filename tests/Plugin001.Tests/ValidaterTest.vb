@@ -80,4 +80,22 @@ Public Class ValidaterTest
         Assert.True(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CTrack.Validator(objAuth, objSecurity, objTrack, 0, New DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.CTrackInfoCollection, ""))
     End Sub
 
+    <Fact>
+    Public Sub ADecimalCounterLimitIsRefusedAsNotANumber()
+        ' As the counter limit dialog's OK: a checked category whose text is not a whole number.
+        Dim objDefine As New Objects.Auth.CTrackSetting
+        For Each objLimit As Objects.Defines.Parameter.CDefineItem In {objDefine.TotalPrint.Limit, objDefine.ColorPrint.Limit, objDefine.BwPrint.Limit}
+            objLimit.Max = "99999" : objLimit.MaxLength = "5"
+        Next
+        Dim objTotal As New System.Windows.Forms.ComboBox
+        Dim objCheck As New System.Windows.Forms.CheckBox With {.Checked = True}
+        Dim objSetting As New DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.Setting.Authentication.CResultCounterLimitSetting
+        objSetting.SetControls(objTotal, objCheck, New System.Windows.Forms.Label, New System.Windows.Forms.ComboBox, New System.Windows.Forms.CheckBox, New System.Windows.Forms.Label,
+                               New System.Windows.Forms.ComboBox, New System.Windows.Forms.CheckBox, New System.Windows.Forms.Label, objDefine)
+        objTotal.Text = "1.5"
+        Assert.Equal("Message_NoNumeric", objSetting.Varidator())
+        objTotal.Text = "150"
+        Assert.Equal("", objSetting.Varidator())
+    End Sub
+
 End Class

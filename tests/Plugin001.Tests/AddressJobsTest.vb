@@ -527,4 +527,28 @@ Public Class AddressJobsTest
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ChangingAnEntrysSendModeKeepsAnEmptyGroupItWasNotIn()
+        InFolder(Sub(strFolder)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.53", strFolder)
+                Dim objAddress As Dev.Device.CAddress = objWindow.TargetDevice.DeviceData.Address
+                ' Group 1 is a registered fax group that has no members yet.
+                With objAddress.GroupAbbrCollection(0)
+                    .Name = "Team" : .EditFlag = EEditFlag.Already : .WhatIsMySendGroup = Dev.Device.Common.CEnumDefine.SendGroupType.Fax
+                End With
+                ' Entry 1 changes from fax to FTP, as its editor's OK does; the change is confirmed.
+                Dim objOriginal As Dev.Device.Address.CAbbr = objAddress.AbbrCollection(0).Copy()
+                objOriginal.SendConfiguration.AddressInfo.SendMode = "Fax"
+                Dim objEdit As Dev.Device.Address.CAbbr = objOriginal.Copy()
+                objEdit.EditFlag = EEditFlag.Edited
+                objEdit.SendConfiguration.AddressInfo.SendMode = "Ftp"
+                Dim enmResult As DialogResult = DialogResult.None
+                Answering(Sub() enmResult = Utility.CAbbr.LinkCancelToGroupAndProgram(objOriginal, objEdit, objAddress.GroupAbbrCollection, objAddress.ProgramKeyCollection, objWindow.ParameterInfo), New List(Of String), Yes)
+                Assert.Equal(DialogResult.OK, enmResult)
+                Assert.Equal(EEditFlag.Already, objAddress.GroupAbbrCollection(0).EditFlag)
+                Assert.Equal("Team", objAddress.GroupAbbrCollection(0).Name)
+            End Using
+        End Sub)
+    End Sub
+
 End Class

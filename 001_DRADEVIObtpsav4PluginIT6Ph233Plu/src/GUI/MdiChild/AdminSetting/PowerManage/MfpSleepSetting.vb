@@ -126,9 +126,13 @@ Namespace GUI.MdiChild.AdminSetting.PowerManage
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsManualStapleFunction Then
                 If m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Power.ManualStapleSetting.IsManualStaplePriority Then
                     'OPC-595
-                    m_DeepSleep_UserChangedValue = ctlDeepSleep.cmbData.SelectedValue
+                    If ctlDeepSleep.Enabled Then
+                        m_DeepSleep_UserChangedValue = ctlDeepSleep.cmbData.SelectedValue
+                    End If
                     'OPC-595
-                    m_SavePowerKey_UserChangedValue = ctlSavePowerKey.cmbData.SelectedValue
+                    If ctlSavePowerKey.Enabled Then
+                        m_SavePowerKey_UserChangedValue = ctlSavePowerKey.cmbData.SelectedValue
+                    End If
                     ' Stapling priority forces LowPower, sleep off and DeepSleep Off, and locks
                     ' these three controls.
                     ctlSavePowerKey.cmbData.SelectedValue = "LowPower"

@@ -68,4 +68,39 @@ Public Class AdminProcessTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub StaplePriorityTurnedOffGivesBackThePowerSaveKeyChosenBeforeIt()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-staple-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load(HOST)
+            objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsManualStapleFunction = True
+            objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.SavePowerKey = "SleepMode"
+            objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.DeepSleep.ExtendedEnable = "High"
+            objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Power.ManualStapleSetting.StapleStartTime = "10"
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save(HOST, objDevice)
+
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AdminSleepSettingType)
+                Dim objKey As ComboBox = FindControl(Of ComboBox)(FindControl(Of Control)(objView, "ctlSavePowerKey"), "cmbData")
+                Dim objDeep As ComboBox = FindControl(Of ComboBox)(FindControl(Of Control)(objView, "ctlDeepSleep"), "cmbData")
+                Dim objStaple As Control = FindControl(Of Control)(objView, "ctlManualStapleSetting")
+                ' Stapling priority on forces the low-power key; the start time is then edited with it still on.
+                FindControl(Of CheckBox)(objStaple, "chkData_Acs").Checked = True
+                Assert.Equal("LowPower", objKey.SelectedValue)
+                FindControl(Of Control)(objStaple, "txtItem").Text = "20"
+                ' Priority off again: the user's own choices come back.
+                FindControl(Of CheckBox)(objStaple, "chkData_Acs").Checked = False
+                Assert.Equal("SleepMode", objKey.SelectedValue)
+                Assert.Equal("High", objDeep.SelectedValue)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
 End Class

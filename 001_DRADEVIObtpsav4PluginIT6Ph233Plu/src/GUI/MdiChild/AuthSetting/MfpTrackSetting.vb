@@ -344,18 +344,16 @@ Partial Public Class MfpTrackSetting
                 m_DeviceInfo.DeviceData.Authentication.TrackCollection.Add(frmTrackEdit.EditTrackInfo)
 
                 'データ数取得
-                Dim intEntryCount As Integer
-                intEntryCount = GetDataCount()
+                GetDataCount()
 
                 'データを表示する
                 DispListView()
-                ' DispListView selected row 0, so that selection is cleared first. The new row is
-                ' then found at entry count minus one, which assumes the appended track is last
-                ' and the count matches its position.
+                ' DispListView selected row 0, so that selection is cleared first. The appended
+                ' track has the last row, whatever rows are flagged deleted or in error.
                 ClearSelectedRow()
 
                 '新しく追加された行を選択する
-                lstTrack.Items(intEntryCount - 1).Selected = True
+                lstTrack.Items(lstTrack.Items.Count - 1).Selected = True
 
 
                 'ボタン状態制御

@@ -248,6 +248,37 @@ Public Class ScreensJobsTest
     End Sub
 
     <Fact>
+    Public Sub ADepartmentAddedWhileAnotherIsMarkedDeletedIsTheSelectedRow()
+        InFolder("it6-trackadd-", Sub(strFolder)
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.37")
+            For Each strName As String In {"Sales", "Support"}
+                Dim objTrack As New Dev.Device.UserAuth.CTrackInfo
+                objTrack.TrackSetting.TrackID = (objDevice.DeviceData.Authentication.TrackCollection.Count + 1).ToString()
+                objTrack.TrackSetting.TrackName = strName
+                objDevice.DeviceData.Authentication.TrackCollection.Add(objTrack)
+            Next
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.37", objDevice)
+            Dim objPlugin As CIT6Ph233Plugin = NewAuthPlugin("10.0.0.37", strFolder)
+            objPlugin.Template.TrackTemplateAutoApply = True
+            Using objWindow As Main.FDeviceView = CType(objPlugin.GetDeviceInfoForm(), Main.FDeviceView)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AuthAccountType)
+                ' What the screen's Delete leaves for a department the device has: listed, flagged for deletion.
+                objWindow.TargetDevice.DeviceData.Authentication.TrackCollection(0).EditFlag = EEditFlag.Delete
+                CObj(objView).DispListView()
+                AddressJobsTest.Answering(Sub() FindControl(Of Button)(objView, "btnAdd_AcsD").PerformClick(), New List(Of String),
+                    Sub(f)
+                        AddressJobsTest.Enter(f, "txtTrackName", "Design") : AddressJobsTest.Ok(f)
+                    End Sub)
+                Dim objList As ListView = FindControl(Of ListView)(objView, "lstTrack")
+                Assert.Equal(3, objList.Items.Count)
+                Assert.Equal({2}, objList.SelectedIndices.Cast(Of Integer)().ToArray())
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ALocalFileThatCannotBeReadIsNotLoaded()
         InFolder("it6-nofile-", Sub(strFolder)
             Dim objPlugin As CIT6Ph233Plugin = NewPlugin("10.0.0.33", strFolder)

@@ -251,11 +251,12 @@ Namespace GUI.Setting.Authentication.Track.Template
         End Sub
 
         ''' <summary>
-        ''' Does nothing when no template is flagged default.
+        ''' With no template flagged default the selection is cleared, as when the dialog opened.
         ''' </summary>
         Private Sub setDefaultTemplate()
             '初期表示にリストを戻す.
             If Me.myDefaultTemplate = -1 Then
+                Me.lstAuthTemplate.SelectedItems.Clear()
                 Return
             End If
             If Me.lstAuthTemplate.Items.Count >= Me.myDefaultTemplate Then

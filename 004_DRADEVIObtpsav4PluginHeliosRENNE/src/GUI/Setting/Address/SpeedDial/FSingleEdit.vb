@@ -1068,7 +1068,9 @@ Public Class FSingleEdit
                                       "/data/ABU2_addressEdit.html#Two")
             ' Only Cancel keeps the edit dialog open. Any other result goes on to close it with
             ' OK.
-            If fFaxNoInputTwice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+            Dim dlgInputTwiceResult As DialogResult = fFaxNoInputTwice.ShowDialog()
+            fFaxNoInputTwice.Dispose()
+            If dlgInputTwiceResult = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
         End If

@@ -133,6 +133,7 @@ Namespace GUI.Setting.Address.UserControl
                 mySelectGroupNo = frmList.SelectedID
                 DispData()
             End If
+            frmList.Dispose()
         End Sub
     End Class
 End Namespace

@@ -270,6 +270,7 @@ Public Class UCtlSelectBox
 
             DispData()
         End If
+        objBoxForm.Dispose()
     End Sub
 
     Private Sub SetButtonEnabled()

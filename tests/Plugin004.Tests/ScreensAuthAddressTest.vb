@@ -165,6 +165,40 @@ Public Class ScreensAuthAddressTest
         Assert.True(Utility.CUser.Validator(objUser, objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Security, objAuth.AuthSetting, 0, objAuth.UserCollection, objAuth.TrackCollection, False, strError, objCard))
     End Sub
 
+    ''' <summary>
+    ''' Department Edit > OK on a department whose stored copy and scan patterns name custom slots the
+    ''' device no longer lists (the combos hold no selection), copy pattern off and scan pattern on:
+    ''' OK goes through and both stored patterns are kept.
+    ''' </summary>
+    <Fact>
+    Public Sub TrackEditOkKeepsCustomPatternsTheDeviceNoLongerLists()
+        Define.Validater.InitAuth_TrackSetting()
+        Dim objDevice As New CDevice
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        objDevice.DeviceData.Authentication.AuthCustomPatternSetting.IsEveryUserPatternEnable = True
+        Dim objTrack As New Device.UserAuth.CTrackInfo
+        objTrack.SetDefault()
+        objTrack.TrackSetting.TrackName = "T1"
+        objTrack.TrackSetting.TrackPassword = "1"
+        objTrack.TrackSetting.CopyCustomPattern.CustomPattern = "Custom1"
+        objTrack.TrackSetting.ScanCustomPattern.IsEnable = True
+        objTrack.TrackSetting.ScanCustomPattern.CustomPattern = "Custom2"
+        Using objAnswers As New CDialogAnswers()
+            Using objEdit As New GUI.Setting.Authentication.Track.FEdit(objParameter, objDevice, True)
+                objEdit.EditTrackInfo = objTrack.Copy()
+                objEdit.OriginalTrackInfo = objTrack.Copy()
+                objEdit.Show()
+                Application.DoEvents()
+                Find(Of Button)(objEdit, "btnOK").PerformClick()
+                With objEdit.EditTrackInfo.TrackSetting
+                    Assert.Equal({"False", "Custom1", "True", "Custom2"}, {.CopyCustomPattern.IsEnable.ToString(), .CopyCustomPattern.CustomPattern, .ScanCustomPattern.IsEnable.ToString(), .ScanCustomPattern.CustomPattern})
+                End With
+                objEdit.Close()
+            End Using
+        End Using
+    End Sub
+
     ' ---- group 3: address book ----
 
     <Fact>

@@ -199,6 +199,26 @@ Public Class ScreensAuthAddressTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The batch counter-limit check: a limit typed as a decimal ("1.5") on a checked category is
+    ''' refused as not a number, as a word is.
+    ''' </summary>
+    <Fact>
+    Public Sub CounterLimitRefusesADecimalAsNotANumber()
+        Define.Validater.InitAuth_TrackSetting()
+        Dim objLimit As New GUI.Setting.Authentication.CResultCounterLimitSetting
+        Dim objCombos As ComboBox() = {New ComboBox, New ComboBox, New ComboBox}
+        Dim objChecks As CheckBox() = {New CheckBox, New CheckBox, New CheckBox}
+        objLimit.SetControls(objCombos(0), objChecks(0), New Label, objCombos(1), objChecks(1), New Label, objCombos(2), objChecks(2), New Label, Define.Validater.DefAuth_TrackSetting)
+        objChecks(0).Checked = True
+        For Each strValue As String In {"abc", "1.5"}
+            objCombos(0).Text = strValue
+            Assert.Equal("Message_NoNumeric", objLimit.Varidator())
+        Next
+        objCombos(0).Text = "15"
+        Assert.Equal("", objLimit.Varidator())
+    End Sub
+
     ' ---- group 3: address book ----
 
     <Fact>

@@ -221,6 +221,36 @@ Public Class ScreensAuthAddressTest
 
     ' ---- group 3: address book ----
 
+    ''' <summary>
+    ''' A VLAN program key (numbered from 401) on a device whose VLAN book names its pages, two keys a
+    ''' page: the key's dialog opens and shows its page's name (key 404: the second page).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanProgramKeyDialogShowsItsPageName()
+        Dim objDevice As CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        With objDevice.DeviceDataB02VLAN.Address.ProgramPageNameInf
+            .ProgramKeyPerPage = "2"
+            For i As Integer = 1 To 3
+                .ProgramPageNameList.Add(New Device.Address.Parameter.CProgramPageName With {.Index = i.ToString(), .Name = "Page" & i.ToString()})
+            Next
+        End With
+        Dim objKey As Device.Address.CProgramKey = objDevice.DeviceDataB02VLAN.Address.ProgramKeyCollection(3)
+        Assert.Equal("404", objKey.KeyNo)
+        objKey.Name = "VKey"
+        objKey.SendConfiguration.AddressInfo.SendMode = "Email"
+        objKey.SendConfiguration.AddressInfo.EmailMode.ToInfo = "bob@example.org"
+        Using objEdit As New GUI.Setting.Address.ProgramKey.FSingleEdit(objParameter, objDevice, True)
+            objEdit.EditProgramKey = objKey.Copy()
+            objEdit.OriginalProgramKey = objKey.Copy()
+            objEdit.Show()
+            Assert.Equal("Page2", objEdit.Controls.Find("lblPageName", True)(0).Text)
+            objEdit.Close()
+        End Using
+    End Sub
+
+
     <Fact>
     Public Sub SpeedDialNodeListsTheDevicesSlotsAndCountsTheRegisteredOnes()
         Dim objDevice As New CDevice

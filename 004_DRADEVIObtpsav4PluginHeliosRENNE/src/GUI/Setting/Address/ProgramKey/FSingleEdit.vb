@@ -473,8 +473,8 @@ Public Class FSingleEdit
         If objEditProgramKey.IsEnableScanSetting Then
             Exit Sub
         End If
-        ' Fixed defaults: 200x200 resolution, TextPrintedPhoto, original size 30 x 30 and Pdf for
-        ' every send mode.
+        ' Fixed defaults: 200x200 resolution, TextPrintedPhoto, original size 30 x 30 and Pdf, or
+        ' Tiff for an IP address fax or SIP fax key on a target model other than Cv.
         objEditProgramKey.ScanConfiguration.Resolution.Type = "Dpi200x200"
         objEditProgramKey.ScanConfiguration.OriginalImage.Type = "TextPrintedPhoto"
         objEditProgramKey.ScanConfiguration.OriginalSize.Dimension.X = "30"
@@ -490,7 +490,7 @@ Public Class FSingleEdit
                 Else
                     objEditProgramKey.JobCommonConfiguration.ColorInfo.IsAutoInfo = False
                     objEditProgramKey.JobCommonConfiguration.ColorInfo.Mode = "Black"
-                    objEditProgramKey.ScanConfiguration.FileFormat = "Pdf"
+                    objEditProgramKey.ScanConfiguration.FileFormat = "Tiff"
                 End If
             Case Else
                 objEditProgramKey.ScanConfiguration.FileFormat = "Pdf"

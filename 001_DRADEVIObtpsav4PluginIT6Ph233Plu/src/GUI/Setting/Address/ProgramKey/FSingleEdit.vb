@@ -720,8 +720,8 @@ Public Class FSingleEdit
     Private Sub DefaultSetting(ByVal objEditProgramKey As DataObjectV751.Device.Address.CProgramKey, ByVal objOriginalProgramKey As DataObjectV751.Device.Address.CProgramKey)
 
         ' Scan defaults are filled only for a key that is not yet an entry and has no scan setting
-        ' of its own. IP-address fax and SipFax keys always get Pdf. For those two modes, a target
-        ' model other than PS3 also gets fixed black colour with auto colour turned off.
+        ' of its own. IP-address fax and SipFax keys get Pdf on a PS3 target. For those two modes, a target
+        ' model other than PS3 gets Tiff and fixed black colour with auto colour turned off.
         If Not objEditProgramKey.IsEntry AndAlso Not objEditProgramKey.IsEnableScanSetting Then
             objEditProgramKey.ScanConfiguration.Resolution.Type = "Dpi200x200"
             objEditProgramKey.ScanConfiguration.OriginalImage.Type = "TextPrintedPhoto"
@@ -734,7 +734,7 @@ Public Class FSingleEdit
                 Else
                     objEditProgramKey.JobCommonConfiguration.ColorInfo.IsAutoInfo = False
                     objEditProgramKey.JobCommonConfiguration.ColorInfo.Mode = "Black"
-                    objEditProgramKey.ScanConfiguration.FileFormat = "Pdf"
+                    objEditProgramKey.ScanConfiguration.FileFormat = "Tiff"
                 End If
             Else
                 objEditProgramKey.ScanConfiguration.FileFormat = "Pdf"

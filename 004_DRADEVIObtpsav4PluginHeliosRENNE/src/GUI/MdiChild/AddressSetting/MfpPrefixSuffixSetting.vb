@@ -487,13 +487,12 @@ Partial Public Class MfpPrefixSuffixSetting
 
     '他のListViewItemのステータスを設定する
     Private Sub setListViewItemStatus()
-        ' Recomputes every row's flag after the default changed. The loop stops at the first row
-        ' whose original flag is ENTRY and current flag is MODIFY, and later rows keep their
-        ' flags.
+        ' Recomputes every row's flag after the default changed. A row whose original flag is
+        ' ENTRY and current flag is MODIFY is skipped and keeps its flag.
         For index As Integer = 0 To lstData.Items.Count - 1
             intIndex = index
             If OriginalEditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY AndAlso EditFlagData = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.MODIFY Then
-                Exit For
+                Continue For
             Else
                 Dim eEditFlagTmp As DataObjectV719.Device.Common.CEnumDefine.EEditFlag = OriginalEditFlagData
                 If myOriginalDefaultPrefixSuffixDefaultNo.Equals(ConvertIntToPrefSufSettNo(index)) AndAlso myDefaultPrefixSuffixDefaultNo.Equals(myOriginalDefaultPrefixSuffixDefaultNo) Then

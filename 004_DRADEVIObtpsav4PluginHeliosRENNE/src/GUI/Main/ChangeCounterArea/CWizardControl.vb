@@ -36,6 +36,7 @@ Namespace GUI.Main.ChangeCounterArea
             WM.WizardSetting = m_WizardSetting
             WM.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
             Dim result As System.Windows.Forms.DialogResult = WM.ShowDialog(m_ParentForm)
+            WM.Dispose()
             If result = System.Windows.Forms.DialogResult.Cancel Then
                 Return False
             End If

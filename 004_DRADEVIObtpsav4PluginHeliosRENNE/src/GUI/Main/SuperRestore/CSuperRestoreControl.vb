@@ -57,6 +57,7 @@ Namespace GUI.Main.SuperRestore
             Dim objWizard As New FSuperRestoreWizard(m_HelpFolderPath)
             objWizard.SuperRestoreSetting = m_Setting
             Dim enmResult As DialogResult = objWizard.ShowDialog()
+            objWizard.Dispose()
             If m_Setting.RestoreProcess = CSuperRestoreSetting.ERestoreProcess.WontRestore OrElse m_Setting.EndWithSuccess Then
                 m_Setting.ManagementInfo.SuperRestoreInfo.Enable = False
                 m_Setting.ManagementInfo.SuperRestoreInfo.FileName = ""

@@ -200,8 +200,8 @@ Public Class MfpGroupSettingVLAN
         lstGroup.EndUpdate()
 
         '---It will call this procedure when  the list contain data.---
-        SetButtonsEnabled()
         GetDataCount()
+        SetButtonsEnabled()
 
         Me.Cursor = Cursors.Default
     End Sub

@@ -170,6 +170,32 @@ Public Class WizardsTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Leaving account hybrid for plain account mode asks what to do with the users: the choice
+    ''' captioned delete (削除する) sets the users to be cleared.
+    ''' </summary>
+    <Fact>
+    Public Sub ChangeAuthModeUserChoiceCaptionedDeleteClearsTheUsers()
+        Dim objSetting As New ChangeAuthMode.CWizardSetting(New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate().AuthSettingTemplateList)
+        objSetting.Device = CDeviceStore.NewDevice()
+        objSetting.Device.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode_ZusBK = CAuthSetting.EAuthModeSimple_ZusBK.AccountHybridMode
+        Dim objPage As New ChangeAuthMode.ChangeAuthModeSelectModePanel
+        CType(objPage, ChangeAuthMode.IWizardPanel).WizardSetting = objSetting
+        Using objForm As New Form
+            objForm.Controls.Add(objPage)
+            objForm.Show()
+            Application.DoEvents()
+            For Each objItem As ListViewItem In CType(objPage.Controls.Find("lstAuthTemplate", True)(0), ListView).Items
+                objItem.Selected = (CInt(objItem.Tag) = CAuthSetting.EAuthModeSimple_ZusBK.AccountMode)
+            Next
+            Application.DoEvents()
+            Dim objGroup As Control = objPage.Controls.Find("grpBoxUserHandling", True)(0)
+            Assert.True(objGroup.Enabled)
+            CType(objGroup.Controls.Cast(Of Control)().Single(Function(c) c.Text = "削除する"), RadioButton).Checked = True
+            Assert.Equal("On", CType(objPage, ChangeAuthMode.IWizardPanel).WizardSetting.AuthDataClear)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CounterAreaWizardWritesTheUsersShareAndShowsTheOldOne()
         Dim strFolder As String = NewFolder("counter")

@@ -718,4 +718,27 @@ Public Class WindowCommandsRulesTest
         Assert.Equal("", rows(2)(7))
     End Sub
 
+    <Fact>
+    Public Sub AddressExportWritesAT38FaxEntryInTheHeadersColumns()
+        Dim objAddress As New V719.Device.CAddress
+        Dim objT38 As V719.Device.Address.CAbbr = Abbr("t38", EEditFlag.Registered)
+        objT38.SendConfiguration.AddressInfo.SendMode = "IPFaxT38"
+        objT38.SendConfiguration.AddressInfo.IPFaxT38.LineSetting = "Line1"
+        objT38.SendConfiguration.AddressInfo.IPFaxT38.ConnectionMode = "Direct"
+        objAddress.AbbrCollection.Add(objT38)
+        CCommandWindowFixture.SetEntry(objT38)
+        Dim objParameterInfo As GUI.CParameterInfo = CType(GetType(GUI.Main.FDeviceView).GetField("m_ParameterInfo", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m_Fixture.Window), GUI.CParameterInfo)
+        Dim strFile As String = Path.Combine(m_Fixture.Folder, "address-t38.txt")
+        Using answers As New CDialogAnswers(CDialogAnswers.FileName(strFile), CDialogAnswers.Press("OK"))
+            GUI.Main.Controls.CFileAccess.SaveTabTextAbbr(objAddress, objParameterInfo)
+            CCommandWindowFixture.Pump(300)
+        End Using
+        ' The six T.38 columns are 23 to 28 and the box name, left empty, is the 29th and last.
+        Dim rows As String()() = File.ReadAllLines(strFile).Select(Function(l) l.Split(ControlChars.Tab)).ToArray()
+        Assert.Equal(2, rows.Length)
+        Assert.Equal(rows(0).Length, rows(1).Length)
+        Assert.Equal("Line1", rows(1)(22))
+        Assert.Equal("Direct", rows(1)(27))
+    End Sub
+
 End Class

@@ -166,6 +166,21 @@ Public Class ScreensVlanTest
     End Sub
 
     ''' <summary>
+    ''' Program Key Setting VLAN > the written key 405 selected together with the empty slot above it:
+    ''' Delete is on, since a selected row holds a program.
+    ''' </summary>
+    <Fact>
+    Public Sub VlanProgramKeysSelectedWithARegisteredOneCanBeDeleted()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        Dim objList As ListView = Find(Of ListView)(objView, "lstProgramKey")
+        objList.SelectedItems.Clear()
+        objList.Items(3).Selected = True
+        objList.Items(4).Selected = True
+        CType(objView, GUI.MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN).SetButtonsEnabled() ' as the mouse-up on the row does
+        Assert.True(Find(Of Button)(objView, "btnDelete_Acs").Enabled)
+    End Sub
+
+    ''' <summary>
     ''' User Setting VLAN > Add: the template list (default) and the user dialog put a user into the
     ''' VLAN user list (counted against the VLAN side's assigned users) and Write is on.
     ''' </summary>

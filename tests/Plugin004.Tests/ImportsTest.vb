@@ -233,6 +233,22 @@ Public Class ImportsTest
     End Sub
 
     <Fact>
+    Public Sub H10302FileNamingAUserFlaggedForDeletionLeavesItDeleted()
+        m_Fixture.SelectNode(NodeType.AuthUserType)
+        Dim enmBefore As EEditFlag = m_Fixture.User("user2").EditFlag
+        m_Fixture.User("user2").EditFlag = EEditFlag.Delete
+        Try
+            Using answers As New CDialogAnswers(CDialogAnswers.FileName(TempFile("hid-deleted.csv", "UserName,FacilityCode,CardNumber", "user2,0,123456")), CDialogAnswers.Press("OK"))
+                m_Fixture.Click("mnuFileImportFromH10302File")
+            End Using
+            Assert.Equal("000003C481", m_Fixture.User("user2").UserAuthData.AuthData)
+            Assert.Equal(EEditFlag.Delete, m_Fixture.User("user2").EditFlag)
+        Finally
+            m_Fixture.User("user2").EditFlag = enmBefore
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ICCardFileGivesAUserItsCardId()
         m_Fixture.SelectNode(NodeType.AuthUserType)
         ' As loaded: the load's validator flags a user equal to the device's copy Nop (= NoChange).

@@ -1667,8 +1667,8 @@ Namespace GUI.MdiChild.AuthSettingVLAN
                 ObjectToGUI()
                 lstSetting.BeginUpdate()
                 ' Each row is run through DataChengedProcess so its status column reflects the new
-                ' template. The bound is Count - 2, so the last row is not run here.
-                For i As Integer = 0 To lstSetting.Items.Count - 1 - 1
+                ' template.
+                For i As Integer = 0 To lstSetting.Items.Count - 1
                     DataChengedProcess(i, DirectCast(lstSetting.Items(i).Tag, TypeSetting))
                 Next
                 lstSetting.EndUpdate()

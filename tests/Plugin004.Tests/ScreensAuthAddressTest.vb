@@ -104,6 +104,27 @@ Public Class ScreensAuthAddressTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A local file whose device has no by-size counters: the counter screen adds none to the
+    ''' device's data and shows none.
+    ''' </summary>
+    <Fact>
+    Public Sub CounterNodeOfALocalFileWithoutBySizeCountersShowsNone()
+        Dim objDevice As New CDevice
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        objInfo.IsLocalFileManagement = True
+        Using objHost As New Form
+            Dim objView As MdiChild.AbstractMfpView = MdiChild.AbstractMfpView.CreateView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.DeviceCounterType, objInfo, objDevice, objParameter)
+            objHost.Controls.Add(objView)
+            objHost.Show()
+            Application.DoEvents()
+            Assert.Equal(0, objDevice.AdminDeviceInfo.CounterInfo.DetailCounterInfo.BySizeCounterInfoList.Count)
+            Dim objList As ListView = Find(Of ListView)(objView, "lstCounter")
+            Assert.DoesNotContain(objList.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems.Count > 3 AndAlso i.SubItems(3).Text = "50")
+        End Using
+    End Sub
+
     ' ---- group 2: authentication and accounting ----
 
     <Fact>
@@ -130,6 +151,25 @@ Public Class ScreensAuthAddressTest
             Assert.Equal(1, objList.Items.Count)
             Assert.Equal("bob", objList.Items(0).SubItems(1).Text)
             Assert.Equal("bob@example.com", objList.Items(0).SubItems(2).Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The auth device info screen shown again (a later visit of its node): its list keeps its two
+    ''' columns and is filled again.
+    ''' </summary>
+    <Fact>
+    Public Sub AuthDeviceInfoNodeShownAgainKeepsItsRows()
+        Dim objDevice As New CDevice
+        objDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuth
+        Using objHost As New Form
+            Dim objView As MdiChild.AbstractMfpView = ShowView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoType, objDevice, objHost)
+            Dim objList As ListView = Find(Of ListView)(objView, "lstCommonSetting")
+            Dim intRows As Integer = objList.Items.Count
+            Assert.True(intRows > 0)
+            objView.ReView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoType, objView)
+            Assert.Equal(2, objList.Columns.Count)
+            Assert.Equal(intRows, objList.Items.Count)
         End Using
     End Sub
 

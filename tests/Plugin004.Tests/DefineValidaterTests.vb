@@ -272,6 +272,71 @@ Public Class DefineExecuteTests
         Assert.Equal(Fixed.AUTH_SETTING.AuthMode_PrintEasyAuthenticationServerSetting_LdapUser_DomainName, Validater.ErrorItem_AUTH_SETTING)
     End Sub
 
+    <Fact>
+    Public Sub AuthCacheExpiryOutOfItsRangeFails()
+        Validater.InitAuth_AuthSetting()
+        Dim objAuthMode As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode
+        objAuthMode.IsAuthenticationCash = True
+        objAuthMode.CashExpirationDate = "30"
+        objAuthMode.ServerReconnectSetting.IntervalTime = "60"
+        Assert.True(Validater.Executes(objAuthMode))
+
+        ' The expiry runs from 1 to 999: the entry is listed and the check fails.
+        objAuthMode.CashExpirationDate = "1000"
+        Assert.False(Validater.Executes(objAuthMode))
+        Dim objItem = DirectCast(Assert.Single(Validater.ErrorLists), ErrorListItem)
+        Assert.Equal(Fixed.ERR_STATUS.MaxValue, objItem.ErrorStatus)
+    End Sub
+
+    <Fact>
+    Public Sub PfsRowAloneInItsListIsChecked()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objPfs As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfo
+        objPfs.Index = "1"
+        objPfs.Address = "192.168.1.10"
+        objPfs.PreSharedKey = "secret"
+        objPfs.CapsuleMode = "Tunnel"
+        Dim objPfsList As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CPfsInfoList
+        objPfsList.Add(objPfs)
+        ' No other row holds the address, so there is nothing it could clash with.
+        Dim strError As String = Nothing
+        Assert.True(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CAdmin.PfsInfoValidator(objPfs, objPfsList, strError, False))
+        Assert.Equal("", strError)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyPasswordIsRefusedUnderThePasswordRules()
+        ' No minimum length: an empty user or department password is refused, not an exception.
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.PasswordAgreementOk("", "0"))
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CTrack.PasswordAgreementOk("", ""))
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CUser.PasswordAgreementOk("aaaa", "0"))
+    End Sub
+
+    <Fact>
+    Public Sub FtpPortWithADecimalPointIsAnInputError()
+        Validater.InitAddress_Abbr(False)
+        Dim objAddressInfo As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter.CAddressInfo
+        objAddressInfo.FtpServerMode.PortNo = "21.5"
+        Dim strError As String = ""
+        Assert.False(DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Utility.CValidateError.CheckPortNumberFtp(objAddressInfo, strError, Validater.DefAddress_Abbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo))
+        Assert.Equal("ValidateError_ErrorInput", strError)
+        Assert.Equal(Fixed.ERR_STATUS.Type, Validater.ErrorStatus)
+    End Sub
+
+    <Fact>
+    Public Sub TcpipCheckTakesIpsecListsThatAreNotSetAsEmpty()
+        Validater.InitDevicePermanentSetting_TcpipGeneral(Nothing)
+        Dim objTcpip As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral
+        Dim blnEmpty As Boolean = Validater.Executes(objTcpip)
+        Dim intEmpty As Integer = Validater.ErrorLists.Count
+
+        ' IPsec SA and PFS lists that are not set give the result of empty ones.
+        objTcpip.Ipsec.IpsecSa.IpsecSaInfoList = Nothing
+        objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList = Nothing
+        Assert.Equal(blnEmpty, Validater.Executes(objTcpip))
+        Assert.Equal(intEmpty, Validater.ErrorLists.Count)
+    End Sub
+
 End Class
 
 ''' <summary>The IPv6 address screen's check: address formats and the prefix length range.</summary>

@@ -190,6 +190,25 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub FaxRedialCountIsTakenAfterTheScreenWasSetUpForACanadianDevice()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxRootType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' a Canadian device's fax screen set up first (another window of the session), then this one's again
+        Dim objCanada As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        objCanada.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea = "CANADA"
+        GUI.MdiChild.AdminSetting.Common.Process.CFaxSetting.InitControl(objView, objParameter, objCanada)
+        GUI.MdiChild.AdminSetting.Common.Process.CFaxSetting.InitControl(objView, objParameter, AdminWindowFixture.DeviceOf(objView))
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlNumberOfRedial")
+        Dim strBefore As String = objText.Text
+        objText.Text = "5"
+        Application.DoEvents()
+        Assert.Equal("5", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.Fax.CircuitParameter.NumberOfReDial)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlNumberOfRedial"))
+        objText.Text = strBefore
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
     Public Sub SleepLowPowerTimeIsTakenAndAnOutOfRangeOneRefused()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSleepSettingType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.PowerManage.MfpSleepSetting)(objView)
@@ -261,6 +280,37 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub PacketFilterEntryDisabledAfterAnEmptySlotIsTheOneShown()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminPacketFilteringSetting)
+        Dim objScreen As GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting = CType(objView, GUI.MdiChild.AdminSetting.Network.MfpPacketFilteringSetting)
+        Dim objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice = AdminWindowFixture.DeviceOf(objView)
+        Dim objList As ListView = CType(objView.Controls.Find("lstPacketFilteringAddressRange", True)(0), ListView)
+        ' a slot left empty (as a deleted entry is) ahead of the two entries, as the device reports it on a refresh
+        For Each objData As DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData In New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CDeviceData() {objDevice.DeviceData, objDevice.DeviceDataB02}
+            objData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.Insert(0, New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAddressRange With {.Index = "0", .Enable = "Off", .AddressInOut = "Input", .AddressPolicy = "Accept", .AddressType = "IPv4", .IsEntry = False, .IsExist = False, .IPv4Address = New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIPv4Address})
+        Next
+        Try
+            objScreen.DispListView()
+            Dim objRow As ListViewItem = objList.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = "192.168.1.2"))
+            objList.SelectedIndices.Clear()
+            objRow.Selected = True
+            objScreen.SetButtonsEnabled()
+            CType(objView.Controls.Find("btnDisable_Acs", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            With objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering
+                Assert.Equal("Off", .AddressRangeList(2).Enable)
+                Assert.Equal("On", .AddressRangeList(1).Enable)
+            End With
+        Finally
+            CType(objView.Controls.Find("btnEnable_Acs", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.RemoveAt(0)
+            objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.IPFiltering.PacketFiltering.AddressRangeList.RemoveAt(0)
+            objScreen.DispListView()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FilteringModeChangeIsMarkedAndChangedBackIsNot()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpFilterMainRootType)
         CType(objView.Controls.Find("rdoNoFiltering", True)(0), RadioButton).Checked = True
@@ -329,6 +379,103 @@ Public Class ScreensAdminTest
             objDialog.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NetworkInfoKeepsALaterRowSelectedWhenTheAutoConfigListShrinks()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
+        Dim objNetwork As GUI.MdiChild.AdminSetting.MfpNetworkInfo = Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpNetworkInfo)(objView)
+        Dim objAutoConfig As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAutoConfigListCollection = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Address.AutoConfigList
+        Dim objSaved As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CAutoConfigListCollection = objAutoConfig.Copy()
+        Try
+            objAutoConfig.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig With {.Index = "1", .Name = "DHCP"})
+            objAutoConfig.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig With {.Index = "2", .Name = "BOOTP"})
+            objNetwork.ReviewSubItem()
+            Dim objList As ListView = CType(objView.Controls.Find("lstSetting", True)(0), ListView)
+            objList.SelectedIndices.Clear()
+            objList.Items(objList.Items.Count - 1).Selected = True
+            objAutoConfig.Clear()
+            objNetwork.ReviewSubItem()
+            Assert.Equal(objList.Items.Count - 1, objList.SelectedIndices(0))
+        Finally
+            objAutoConfig.Clear()
+            For Each objItem As DRADEVIO.bt.psa.v4.DataObjectV719.Device.CAutoConfig In objSaved
+                objAutoConfig.Add(objItem)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RunSettingShowsTheDaysWhenTheShownYearIsPast()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' as a window opened last December shows it now
+        objParameter.RunSettingDispYear = DateTime.Today.Year - 1
+        objParameter.RunSettingDispMonth = 12
+        Using objForm As New Form
+            Dim objRun As New GUI.MdiChild.AdminSetting.PowerManage.MfpRunSetting(CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_DeviceManagementInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), CDeviceManagementInfo), AdminWindowFixture.DeviceOf(objView), objParameter)
+            objForm.Controls.Add(objRun)
+            objForm.Show()
+            Application.DoEvents()
+            Assert.Equal(DateTime.Today.Year.ToString(), Convert.ToString(CType(objRun.Controls.Find("cmbYear", True)(0), ComboBox).SelectedValue))
+            Assert.NotEmpty(CType(objRun.Controls.Find("lstDay", True)(0), ListView).Items)
+            objForm.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SnmpReadUserAuthPasswordTickIsTakenForTheReadUser()
+        Dim objView As GUI.MdiChild.AbstractMfpView = OpenSnmpV3()
+        Dim objRead As Control = objView.Controls.Find("ctlSnmpReadUserName", True)(0)
+        Dim objLevel As ComboBox = CType(objRead.Controls.Find("cmbSecurityLevel", True)(0), ComboBox)
+        Dim intLevelBefore As Integer = objLevel.SelectedIndex
+        objLevel.SelectedValue = "AuthPassword"
+        Application.DoEvents()
+        Dim objSnmp As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CSnmp = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+        ' the read user's tick made to differ from the write user's
+        Dim blnWriteUser As Boolean = objSnmp.UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword
+        Dim objTick As CheckBox = CType(objRead.Controls.Find("chkEnableAuthPassword_Acs", True)(0), CheckBox)
+        objTick.Checked = blnWriteUser
+        Application.DoEvents()
+        objTick.Checked = Not blnWriteUser
+        Application.DoEvents()
+        Assert.Equal(Not blnWriteUser, objSnmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword)
+        Assert.Equal(blnWriteUser, objSnmp.UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword)
+        objTick.Checked = False
+        objLevel.SelectedIndex = intLevelBefore
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub SnmpWriteUserPasswordTypedTwiceIsTakenAndWriteAllowed()
+        Dim objView As GUI.MdiChild.AbstractMfpView = OpenSnmpV3()
+        Dim objWrite As Control = objView.Controls.Find("ctlSnmpWriteUserName", True)(0)
+        Dim objLevel As ComboBox = CType(objWrite.Controls.Find("cmbSecurityLevel", True)(0), ComboBox)
+        Dim intLevelBefore As Integer = objLevel.SelectedIndex
+        objLevel.SelectedValue = "AuthPassword"
+        CType(objWrite.Controls.Find("chkEnableAuthPassword_Acs", True)(0), CheckBox).Checked = True
+        Application.DoEvents()
+        For Each strName As String In New String() {"txtUserName", "txtAuthPasswordOld", "txtAuthPassword", "txtAuthPasswordRe"}
+            For Each objText As Control In objWrite.Controls.Find(strName, True)(0).Controls
+                If TypeOf objText Is TextBox Then objText.Text = If(strName = "txtUserName", "writer", "password1")
+            Next
+            Application.DoEvents()
+        Next
+        Assert.Equal("password1", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadWrite").AuthPassword)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlSnmpWriteUserName"))
+        Assert.True(myFixture.WriteEnabled)
+        objLevel.SelectedIndex = intLevelBefore
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The SNMP screen with SNMP and SNMPv3 ticked, so the v3 users can be edited.</summary>
+    Private Function OpenSnmpV3() As GUI.MdiChild.AbstractMfpView
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSnmpType)
+        Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpSnmpSetting)(objView)
+        CType(objView.Controls.Find("ctlSnmpEnable", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        CType(objView.Controls.Find("ctlSnmpV3", True)(0).Controls.Find("chkData_Acs", True)(0), CheckBox).Checked = True
+        Application.DoEvents()
+        Return objView
+    End Function
 
     Private Sub AssertTakenThenRefused(ByVal objView As GUI.MdiChild.AbstractMfpView, ByVal strEditor As String, _
                                        ByVal strGood As String, ByVal strWrong As String, _

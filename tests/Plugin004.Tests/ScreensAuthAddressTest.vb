@@ -104,6 +104,27 @@ Public Class ScreensAuthAddressTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A local file whose device has no by-size counters: the counter screen adds none to the
+    ''' device's data and shows none.
+    ''' </summary>
+    <Fact>
+    Public Sub CounterNodeOfALocalFileWithoutBySizeCountersShowsNone()
+        Dim objDevice As New CDevice
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        objInfo.IsLocalFileManagement = True
+        Using objHost As New Form
+            Dim objView As MdiChild.AbstractMfpView = MdiChild.AbstractMfpView.CreateView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.DeviceCounterType, objInfo, objDevice, objParameter)
+            objHost.Controls.Add(objView)
+            objHost.Show()
+            Application.DoEvents()
+            Assert.Equal(0, objDevice.AdminDeviceInfo.CounterInfo.DetailCounterInfo.BySizeCounterInfoList.Count)
+            Dim objList As ListView = Find(Of ListView)(objView, "lstCounter")
+            Assert.DoesNotContain(objList.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems.Count > 3 AndAlso i.SubItems(3).Text = "50")
+        End Using
+    End Sub
+
     ' ---- group 2: authentication and accounting ----
 
     <Fact>
@@ -130,6 +151,25 @@ Public Class ScreensAuthAddressTest
             Assert.Equal(1, objList.Items.Count)
             Assert.Equal("bob", objList.Items(0).SubItems(1).Text)
             Assert.Equal("bob@example.com", objList.Items(0).SubItems(2).Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The auth device info screen shown again (a later visit of its node): its list keeps its two
+    ''' columns and is filled again.
+    ''' </summary>
+    <Fact>
+    Public Sub AuthDeviceInfoNodeShownAgainKeepsItsRows()
+        Dim objDevice As New CDevice
+        objDevice.DeviceDataB02.Authentication.AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuth
+        Using objHost As New Form
+            Dim objView As MdiChild.AbstractMfpView = ShowView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoType, objDevice, objHost)
+            Dim objList As ListView = Find(Of ListView)(objView, "lstCommonSetting")
+            Dim intRows As Integer = objList.Items.Count
+            Assert.True(intRows > 0)
+            objView.ReView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AuthDeviceInfoType, objView)
+            Assert.Equal(2, objList.Columns.Count)
+            Assert.Equal(intRows, objList.Items.Count)
         End Using
     End Sub
 
@@ -165,7 +205,91 @@ Public Class ScreensAuthAddressTest
         Assert.True(Utility.CUser.Validator(objUser, objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Security, objAuth.AuthSetting, 0, objAuth.UserCollection, objAuth.TrackCollection, False, strError, objCard))
     End Sub
 
+    ''' <summary>
+    ''' Department Edit > OK on a department whose stored copy and scan patterns name custom slots the
+    ''' device no longer lists (the combos hold no selection), copy pattern off and scan pattern on:
+    ''' OK goes through and both stored patterns are kept.
+    ''' </summary>
+    <Fact>
+    Public Sub TrackEditOkKeepsCustomPatternsTheDeviceNoLongerLists()
+        Define.Validater.InitAuth_TrackSetting()
+        Dim objDevice As New CDevice
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        objDevice.DeviceData.Authentication.AuthCustomPatternSetting.IsEveryUserPatternEnable = True
+        Dim objTrack As New Device.UserAuth.CTrackInfo
+        objTrack.SetDefault()
+        objTrack.TrackSetting.TrackName = "T1"
+        objTrack.TrackSetting.TrackPassword = "1"
+        objTrack.TrackSetting.CopyCustomPattern.CustomPattern = "Custom1"
+        objTrack.TrackSetting.ScanCustomPattern.IsEnable = True
+        objTrack.TrackSetting.ScanCustomPattern.CustomPattern = "Custom2"
+        Using objAnswers As New CDialogAnswers()
+            Using objEdit As New GUI.Setting.Authentication.Track.FEdit(objParameter, objDevice, True)
+                objEdit.EditTrackInfo = objTrack.Copy()
+                objEdit.OriginalTrackInfo = objTrack.Copy()
+                objEdit.Show()
+                Application.DoEvents()
+                Find(Of Button)(objEdit, "btnOK").PerformClick()
+                With objEdit.EditTrackInfo.TrackSetting
+                    Assert.Equal({"False", "Custom1", "True", "Custom2"}, {.CopyCustomPattern.IsEnable.ToString(), .CopyCustomPattern.CustomPattern, .ScanCustomPattern.IsEnable.ToString(), .ScanCustomPattern.CustomPattern})
+                End With
+                objEdit.Close()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The batch counter-limit check: a limit typed as a decimal ("1.5") on a checked category is
+    ''' refused as not a number, as a word is.
+    ''' </summary>
+    <Fact>
+    Public Sub CounterLimitRefusesADecimalAsNotANumber()
+        Define.Validater.InitAuth_TrackSetting()
+        Dim objLimit As New GUI.Setting.Authentication.CResultCounterLimitSetting
+        Dim objCombos As ComboBox() = {New ComboBox, New ComboBox, New ComboBox}
+        Dim objChecks As CheckBox() = {New CheckBox, New CheckBox, New CheckBox}
+        objLimit.SetControls(objCombos(0), objChecks(0), New Label, objCombos(1), objChecks(1), New Label, objCombos(2), objChecks(2), New Label, Define.Validater.DefAuth_TrackSetting)
+        objChecks(0).Checked = True
+        For Each strValue As String In {"abc", "1.5"}
+            objCombos(0).Text = strValue
+            Assert.Equal("Message_NoNumeric", objLimit.Varidator())
+        Next
+        objCombos(0).Text = "15"
+        Assert.Equal("", objLimit.Varidator())
+    End Sub
+
     ' ---- group 3: address book ----
+
+    ''' <summary>
+    ''' A VLAN program key (numbered from 401) on a device whose VLAN book names its pages, two keys a
+    ''' page: the key's dialog opens and shows its page's name (key 404: the second page).
+    ''' </summary>
+    <Fact>
+    Public Sub VlanProgramKeyDialogShowsItsPageName()
+        Dim objDevice As CDevice = DRADEVIO.bt.psa.v4.SdkLibV719.CDeviceStore.NewDevice()
+        Dim objInfo As CDeviceManagementInfo = Nothing
+        Dim objParameter As CParameterInfo = NewParameter(objDevice, objInfo)
+        With objDevice.DeviceDataB02VLAN.Address.ProgramPageNameInf
+            .ProgramKeyPerPage = "2"
+            For i As Integer = 1 To 3
+                .ProgramPageNameList.Add(New Device.Address.Parameter.CProgramPageName With {.Index = i.ToString(), .Name = "Page" & i.ToString()})
+            Next
+        End With
+        Dim objKey As Device.Address.CProgramKey = objDevice.DeviceDataB02VLAN.Address.ProgramKeyCollection(3)
+        Assert.Equal("404", objKey.KeyNo)
+        objKey.Name = "VKey"
+        objKey.SendConfiguration.AddressInfo.SendMode = "Email"
+        objKey.SendConfiguration.AddressInfo.EmailMode.ToInfo = "bob@example.org"
+        Using objEdit As New GUI.Setting.Address.ProgramKey.FSingleEdit(objParameter, objDevice, True)
+            objEdit.EditProgramKey = objKey.Copy()
+            objEdit.OriginalProgramKey = objKey.Copy()
+            objEdit.Show()
+            Assert.Equal("Page2", objEdit.Controls.Find("lblPageName", True)(0).Text)
+            objEdit.Close()
+        End Using
+    End Sub
+
 
     <Fact>
     Public Sub SpeedDialNodeListsTheDevicesSlotsAndCountsTheRegisteredOnes()

@@ -218,6 +218,7 @@ Namespace Define.Constant.Fixed
         ScanFaxCounterList_ArraySize
         ScanFaxCounterList_ScanFaxCounter_CounterType
         ScanFaxCounterList_ScanFaxCounter_Count
+        TotalSizeCounterList_ArraySize
     End Enum
 
     Public Enum AUTH_SETTING
@@ -1054,6 +1055,7 @@ Namespace Define.Constant.Fixed
         PortInfoList_PortInfo_PrintSetting_Staple
         PortInfoList_PortInfo_PrintSetting_Punch
         PortInfoList_PortInfo_PrintSetting_Binding
+        PortInfoList_PortInfo_Enable
     End Enum
 
     Public Enum SCAN

@@ -656,16 +656,12 @@ Namespace Utility
             ' means no length requirement.
             Integer.TryParse(sMinPasswordLength, intMinPasswordLength)     '機器に設定されているパスワードスライドバーに設定した値
 
-            If (_Password Is Nothing) Then
+            If String.IsNullOrEmpty(_Password) Then
                 Return False
             End If
 
             ' With a minimum of "8", "abc12345" passes the length test and "abc1234" fails it.
             If (_Password.Length < intMinPasswordLength) Then
-                Return False
-            End If
-
-            If (_Password.Length = 0) Then
                 Return False
             End If
 

@@ -157,11 +157,9 @@ Namespace GUI.MdiChild.AdminSetting.Network
             Me.ctlV3AuthType.GetData(objDeviceAdminSetting.NetworkSetting.Snmp.Snmpv3AuthType)
             Me.ctlV3Encryption.GetData(objDeviceAdminSetting.NetworkSetting.Snmp.Snmpv3Encryption)
 
-            ' These run after every control has been read, so they override whatever was stored in
-            ' the same fields above.
+            ' This runs after every control has been read, so it overrides whatever was stored in
+            ' the same field above.
             objDeviceAdminSetting.NetworkSetting.Snmp.IsEnableDiscoveryUser = blnIsEnableDiscoveryUserOld
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword = blnIsEnableAuthPasswordGUI
-            objDeviceAdminSetting.NetworkSetting.Snmp.UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword = blnIsEnablePrivacyPasswordGUI
         End Sub
         Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstSetting.SelectedIndexChanged
             ' ListView also raises this event when a selection is cleared. With nothing selected,

@@ -66,8 +66,6 @@ Public Class CMenu
 		Else
 			frmDeviceView.mnuAuthRestore.Enabled = False
 		End If
-		'Auth Restore Menu
-		frmDeviceView.mnuAuthRestore.Enabled = frmDeviceView.mnuAuthRestore.Enabled AndAlso SetAuthRestoreEnabled(frmDeviceView, objCurrentFunction, objDevice)
 
 
 		' mnuLoadFromDevice and mnuFileClose are set True just above, so this result is always

@@ -127,14 +127,14 @@ Public Class CValidateError
         If Integer.TryParse(objAddressInfo.FtpServerMode.PortNo, intPortNo) Then
             ' Both bounds are inclusive. With Min 1 and Max 10, 0 fails as MinValue, 11 fails as
             ' MaxValue, and 1 and 10 pass.
-            If Convert.ToInt32(objAddressInfo.FtpServerMode.PortNo) < Convert.ToInt32(objDefineItem.Min) Then
+            If intPortNo < Convert.ToInt32(objDefineItem.Min) Then
                 'MINチェック
                 Define.Validater.ErrorStatus = Constant.Fixed.ERR_STATUS.MinValue
                 Define.Validater.ErrorItem_ABBR = Constant.Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_PortNo
                 strErrorResource = "ValidateError_InputArea"
                 Return False
             End If
-            If Convert.ToInt32(objAddressInfo.FtpServerMode.PortNo) > Convert.ToInt32(objDefineItem.Max) Then
+            If intPortNo > Convert.ToInt32(objDefineItem.Max) Then
                 'MAXチェック
                 Define.Validater.ErrorStatus = Constant.Fixed.ERR_STATUS.MaxValue
                 Define.Validater.ErrorItem_ABBR = Constant.Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_PortNo

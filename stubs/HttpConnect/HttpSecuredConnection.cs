@@ -1,5 +1,5 @@
 // Stand-in for DRADEVIO.bt.psa.v3.Library.HttpConnect.HttpSecuredConnection. Sdk2Com names the
-// class in a using alias (CAbstractMfpAccess.13.cs) and calls none of its members.
+// class in a using alias (CAbstractMfpAccess.CertificateAndVersion.cs) and calls none of its members.
 namespace DRADEVIO.bt.psa.v3.Library.HttpConnect
 {
     public class HttpSecuredConnection

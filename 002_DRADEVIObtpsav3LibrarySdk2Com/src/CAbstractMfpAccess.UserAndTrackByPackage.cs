@@ -20,13 +20,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			{
 				return true;
 			}
-			string text = null;
-			string text2 = null;
+			string strReqMsg = null;
+			string strResMsg = null;
 			int timeout = 0;
-			int arg = 1000;
-			bool flag = true;
+			int waitTime = 1000;
+			bool IsAttachOutput = true;
 			CAppReqSetPackageData cAppReqSetPackageData = new CAppReqSetPackageData();
-			string text3 = getAttachFileName("tmppkgru0");
+			string attachFile = getAttachFileName("tmppkgru0");
 			try
 			{
 				cAppReqSetPackageData.OperatorInfo.AuthKey = m_AuthKey;
@@ -46,36 +46,36 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				// through the same instance never reuse an ID.
 				m_FileID++;
 				cAppReqSetPackageData.FileID = m_FileID;
-				text = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
+				strReqMsg = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
 				// The serializer emits the asynchronous element name; renaming it turns the
 				// message into the synchronous variant that matches the "AppReqSyncSetPackageData"
 				// action sent below, so the response carries the result directly.
-				text = text.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
+				strReqMsg = strReqMsg.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
 				SetHDDStatusInMessageHeader();
 				// Writes the batch to the temporary CSV attachment and returns the record count it
 				// wrote; that count becomes executedCount only on an acknowledged reply.
-				int num2 = CMessageUtility.MakeUserPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, text3, _UserInfoCollection);
+				int packagedCount = CMessageUtility.MakeUserPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, attachFile, _UserInfoCollection);
 				// The authentication key is masked before logging; the raw request text still goes
 				// to the device unmasked.
-				myLogger.XmlLog("RegistUserAuthSetting_In", MaskAuthKeyForLog(text));
-				text2 = m_Req.Request("AppReqSyncSetPackageData", timeout, arg, text, text3, flag);
-				myLogger.XmlLog("RegistUserAuthSetting_Out", text2);
-				m_Response = text2;
-				myLogger.log(text3, "RegistUserAuthSetting_AttachmentFile", "");
-				if (CMessageUtility.IsAck(text2, m_MessageNamespace))
+				myLogger.XmlLog("RegistUserAuthSetting_In", MaskAuthKeyForLog(strReqMsg));
+				strResMsg = m_Req.Request("AppReqSyncSetPackageData", timeout, waitTime, strReqMsg, attachFile, IsAttachOutput);
+				myLogger.XmlLog("RegistUserAuthSetting_Out", strResMsg);
+				m_Response = strResMsg;
+				myLogger.log(attachFile, "RegistUserAuthSetting_AttachmentFile", "");
+				if (CMessageUtility.IsAck(strResMsg, m_MessageNamespace))
 				{
 					// A zero or negative count from the attachment builder leaves executedCount as
 					// the caller passed it rather than overwriting it.
-					if (num2 > 0)
+					if (packagedCount > 0)
 					{
-						executedCount = num2;
+						executedCount = packagedCount;
 					}
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("UserSetting")), "I");
 				}
 				else
 				{
 					executedCount = 0;
-					m_Fault = CMessageUtility.GetFault(text2, m_MessageNamespace);
+					m_Fault = CMessageUtility.GetFault(strResMsg, m_MessageNamespace);
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("UserSetting")), "E");
 					// On a fault, executedCount restarts at zero and rises by one for each error
 					// entry whose code equals "Success" regardless of case, so a partly accepted
@@ -110,9 +110,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			finally
 			{
-				if (System.IO.File.Exists(text3))
+				if (System.IO.File.Exists(attachFile))
 				{
-					System.IO.File.Delete(text3);
+					System.IO.File.Delete(attachFile);
 				}
 			}
 		}
@@ -126,8 +126,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			try
 			{
 				CUserInfoCollection cUserInfoCollection = new CUserInfoCollection();
-				int num = 0;
-				int num2 = 0;
+				int batchCount = 0;
+				int totalCount = 0;
 				bool result = true;
 				int count = _UserInfoCollection.Count - 1;
 				for (int i = 0; i <= count; i++)
@@ -135,33 +135,33 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (IsAll)
 					{
 						cUserInfoCollection.Add(_UserInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
 					else if (_UserInfoCollection[i].EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Edit)
 					{
 						cUserInfoCollection.Add(_UserInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
 					// At ten queued records the batch is sent at once; e.g. 25 matching records go
 					// out as 10, 10 and a final 5.
-					if (num >= 10)
+					if (batchCount >= PACKAGEDATA_COUNT)
 					{
 						// A failed batch is still counted and cleared so later batches are sent;
 						// the overall result becomes false but the loop does not stop.
 						executedCount = 0;
 						if (!Fnc_UpDataUserAuthSetting_byPackage(ref executedCount, cUserInfoCollection, IsAll))
 						{
-							num = 0;
+							batchCount = 0;
 							cUserInfoCollection.Clear();
 							// executedCount is reused per batch, so each batch's accepted count is
 							// added to the running total here.
-							num2 += executedCount;
+							totalCount += executedCount;
 							result = false;
 							continue;
 						}
-						num = 0;
+						batchCount = 0;
 						cUserInfoCollection.Clear();
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
 				// Sends the leftover partial batch; an input with no matching records sends
@@ -171,16 +171,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					executedCount = 0;
 					if (!Fnc_UpDataUserAuthSetting_byPackage(ref executedCount, cUserInfoCollection, IsAll))
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 						result = false;
 					}
 					else
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
 				// The caller receives the sum across all batches, not the last batch's count.
-				executedCount = num2;
+				executedCount = totalCount;
 				return result;
 			}
 			catch (Exception)
@@ -199,13 +199,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			{
 				return true;
 			}
-			string text = null;
-			string text2 = null;
+			string strReqMsg = null;
+			string strResMsg = null;
 			int timeout = 0;
-			int arg = 1000;
-			bool flag = true;
+			int waitTime = 1000;
+			bool IsAttachOutput = true;
 			CAppReqSetPackageData cAppReqSetPackageData = new CAppReqSetPackageData();
-			string text3 = getAttachFileName("tmppkguu0");
+			string attachFile = getAttachFileName("tmppkguu0");
 			try
 			{
 				cAppReqSetPackageData.OperatorInfo.AuthKey = m_AuthKey;
@@ -220,27 +220,27 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				cAppReqSetPackageData.ReportInfo = null;
 				m_FileID++;
 				cAppReqSetPackageData.FileID = m_FileID;
-				text = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
-				text = text.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
+				strReqMsg = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
+				strReqMsg = strReqMsg.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
 				SetHDDStatusInMessageHeader();
-				int num2 = CMessageUtility.MakeUserPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, text3, _UserInfoCollection);
-				myLogger.XmlLog("RegistUserAuthSetting_In", MaskAuthKeyForLog(text));
-				text2 = m_Req.Request("AppReqSyncSetPackageData", timeout, arg, text, text3, flag);
-				myLogger.XmlLog("RegistUserAuthSetting_Out", text2);
-				m_Response = text2;
-				myLogger.log(text3, "RegistUserAuthSetting_AttachmentFile", "");
-				if (CMessageUtility.IsAck(text2, m_MessageNamespace))
+				int packagedCount = CMessageUtility.MakeUserPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, attachFile, _UserInfoCollection);
+				myLogger.XmlLog("RegistUserAuthSetting_In", MaskAuthKeyForLog(strReqMsg));
+				strResMsg = m_Req.Request("AppReqSyncSetPackageData", timeout, waitTime, strReqMsg, attachFile, IsAttachOutput);
+				myLogger.XmlLog("RegistUserAuthSetting_Out", strResMsg);
+				m_Response = strResMsg;
+				myLogger.log(attachFile, "RegistUserAuthSetting_AttachmentFile", "");
+				if (CMessageUtility.IsAck(strResMsg, m_MessageNamespace))
 				{
-					if (num2 > 0)
+					if (packagedCount > 0)
 					{
-						executedCount = num2;
+						executedCount = packagedCount;
 					}
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("UserSetting")), "I");
 				}
 				else
 				{
 					executedCount = 0;
-					m_Fault = CMessageUtility.GetFault(text2, m_MessageNamespace);
+					m_Fault = CMessageUtility.GetFault(strResMsg, m_MessageNamespace);
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("UserSetting")), "E");
 					if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
 					{
@@ -269,9 +269,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			finally
 			{
-				if (System.IO.File.Exists(text3))
+				if (System.IO.File.Exists(attachFile))
 				{
-					System.IO.File.Delete(text3);
+					System.IO.File.Delete(attachFile);
 				}
 			}
 		}
@@ -285,8 +285,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			try
 			{
 				CTrackInfoCollection cTrackInfoCollection = new CTrackInfoCollection();
-				int num = 0;
-				int num2 = 0;
+				int batchCount = 0;
+				int totalCount = 0;
 				bool result = true;
 				int count = _TrackInfoCollection.Count - 1;
 				for (int i = 0; i <= count; i++)
@@ -294,27 +294,27 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (IsAll)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
 					else if (_TrackInfoCollection[i].EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Delete)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
-					if (num >= 10)
+					if (batchCount >= PACKAGEDATA_COUNT)
 					{
 						executedCount = 0;
 						if (!Fnc_DeleteTrack_byPackage(ref executedCount, cTrackInfoCollection, IsAll))
 						{
-							num = 0;
+							batchCount = 0;
 							cTrackInfoCollection.Clear();
-							num2 += executedCount;
+							totalCount += executedCount;
 							result = false;
 							continue;
 						}
-						num = 0;
+						batchCount = 0;
 						cTrackInfoCollection.Clear();
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
 				if (cTrackInfoCollection.Count > 0)
@@ -322,15 +322,15 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					executedCount = 0;
 					if (!Fnc_DeleteTrack_byPackage(ref executedCount, cTrackInfoCollection, IsAll))
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 						result = false;
 					}
 					else
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
-				executedCount = num2;
+				executedCount = totalCount;
 				return result;
 			}
 			catch (Exception)
@@ -349,13 +349,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			{
 				return true;
 			}
-			string text = null;
-			string text2 = null;
+			string strReqMsg = null;
+			string strResMsg = null;
 			int timeout = 0;
-			int arg = 1000;
-			bool flag = true;
+			int waitTime = 1000;
+			bool IsAttachOutput = true;
 			CAppReqSetPackageData cAppReqSetPackageData = new CAppReqSetPackageData();
-			string text3 = getAttachFileName("tmppkgdt0");
+			string attachFile = getAttachFileName("tmppkgdt0");
 			try
 			{
 				cAppReqSetPackageData.OperatorInfo.AuthKey = m_AuthKey;
@@ -370,27 +370,27 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				cAppReqSetPackageData.ReportInfo = null;
 				m_FileID++;
 				cAppReqSetPackageData.FileID = m_FileID;
-				text = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
-				text = text.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
+				strReqMsg = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
+				strReqMsg = strReqMsg.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
 				SetHDDStatusInMessageHeader();
-				int num2 = CMessageUtility.MakeTrackPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, text3, _TrackInfoCollection);
-				myLogger.XmlLog("DeleteTrack_In", MaskAuthKeyForLog(text));
-				text2 = m_Req.Request("AppReqSyncSetPackageData", timeout, arg, text, text3, flag);
-				myLogger.XmlLog("DeleteTrack_Out", text2);
-				m_Response = text2;
-				myLogger.log(text3, "DeleteTrack_AttachmentFile", "");
-				if (CMessageUtility.IsAck(text2, m_MessageNamespace))
+				int packagedCount = CMessageUtility.MakeTrackPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, attachFile, _TrackInfoCollection);
+				myLogger.XmlLog("DeleteTrack_In", MaskAuthKeyForLog(strReqMsg));
+				strResMsg = m_Req.Request("AppReqSyncSetPackageData", timeout, waitTime, strReqMsg, attachFile, IsAttachOutput);
+				myLogger.XmlLog("DeleteTrack_Out", strResMsg);
+				m_Response = strResMsg;
+				myLogger.log(attachFile, "DeleteTrack_AttachmentFile", "");
+				if (CMessageUtility.IsAck(strResMsg, m_MessageNamespace))
 				{
-					if (num2 > 0)
+					if (packagedCount > 0)
 					{
-						executedCount = num2;
+						executedCount = packagedCount;
 					}
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting") + ":" + GetMessageResource("Delete")), "I");
 				}
 				else
 				{
 					executedCount = 0;
-					m_Fault = CMessageUtility.GetFault(text2, m_MessageNamespace);
+					m_Fault = CMessageUtility.GetFault(strResMsg, m_MessageNamespace);
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting") + ":" + GetMessageResource("Delete")), "E");
 					if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
 					{
@@ -419,9 +419,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			finally
 			{
-				if (System.IO.File.Exists(text3))
+				if (System.IO.File.Exists(attachFile))
 				{
-					System.IO.File.Delete(text3);
+					System.IO.File.Delete(attachFile);
 				}
 			}
 		}
@@ -434,8 +434,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			try
 			{
 				CTrackInfoCollection cTrackInfoCollection = new CTrackInfoCollection();
-				int num = 0;
-				int num2 = 0;
+				int batchCount = 0;
+				int totalCount = 0;
 				bool result = true;
 				int count = _TrackInfoCollection.Count - 1;
 				for (int i = 0; i <= count; i++)
@@ -443,41 +443,41 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (IsAll)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
 					else if (_TrackInfoCollection[i].EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Edit)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
-					if (num >= 10)
+					if (batchCount >= PACKAGEDATA_COUNT)
 					{
 						if (!Fnc_WriteTrack_byPackageForUpdate(ref executedCount, cTrackInfoCollection, IsAll))
 						{
-							num = 0;
+							batchCount = 0;
 							cTrackInfoCollection.Clear();
-							num2 += executedCount;
+							totalCount += executedCount;
 							result = false;
 							continue;
 						}
-						num = 0;
+						batchCount = 0;
 						cTrackInfoCollection.Clear();
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
 				if (cTrackInfoCollection.Count > 0)
 				{
 					if (!Fnc_WriteTrack_byPackageForUpdate(ref executedCount, cTrackInfoCollection, IsAll))
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 						result = false;
 					}
 					else
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
-				executedCount = num2;
+				executedCount = totalCount;
 				return result;
 			}
 			catch (Exception)
@@ -496,13 +496,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			{
 				return true;
 			}
-			string text = null;
-			string text2 = null;
+			string strReqMsg = null;
+			string strResMsg = null;
 			int timeout = 0;
-			int arg = 1000;
-			bool flag = true;
+			int waitTime = 1000;
+			bool IsAttachOutput = true;
 			CAppReqSetPackageData cAppReqSetPackageData = new CAppReqSetPackageData();
-			string text3 = getAttachFileName("tmppkgutU0");
+			string attachFile = getAttachFileName("tmppkgutU0");
 			CTrackInfoCollection cTrackInfoCollection = null;
 			try
 			{
@@ -538,28 +538,28 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				cAppReqSetPackageData.ReportInfo = null;
 				m_FileID++;
 				cAppReqSetPackageData.FileID = m_FileID;
-				text = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
-				text = text.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
+				strReqMsg = CXmlSerializeUtility.GetSerializedXml(cAppReqSetPackageData, typeof(CAppReqSetPackageData), m_MessageNamespace);
+				strReqMsg = strReqMsg.Replace("AppReqSetPackageData", "AppReqSyncSetPackageData");
 				SetHDDStatusInMessageHeader();
 				// The filtered copy is written, not the collection passed in.
-				int num2 = CMessageUtility.MakeTrackPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, text3, cTrackInfoCollection);
-				myLogger.XmlLog("WriteTrackSettingForUpdate_In", MaskAuthKeyForLog(text));
-				text2 = m_Req.Request("AppReqSyncSetPackageData", timeout, arg, text, text3, flag);
-				myLogger.XmlLog("WriteTrackSettingForUpdate_Out", text2);
-				m_Response = text2;
-				myLogger.log(text3, "WriteTrackSettingForUpdate_AttachmentFile", "");
-				if (CMessageUtility.IsAck(text2, m_MessageNamespace))
+				int packagedCount = CMessageUtility.MakeTrackPackageData_Citrin(m_OapVersion.Major.ToString(), m_OapVersion.Minor.ToString(), m_ProductName, attachFile, cTrackInfoCollection);
+				myLogger.XmlLog("WriteTrackSettingForUpdate_In", MaskAuthKeyForLog(strReqMsg));
+				strResMsg = m_Req.Request("AppReqSyncSetPackageData", timeout, waitTime, strReqMsg, attachFile, IsAttachOutput);
+				myLogger.XmlLog("WriteTrackSettingForUpdate_Out", strResMsg);
+				m_Response = strResMsg;
+				myLogger.log(attachFile, "WriteTrackSettingForUpdate_AttachmentFile", "");
+				if (CMessageUtility.IsAck(strResMsg, m_MessageNamespace))
 				{
-					if (num2 > 0)
+					if (packagedCount > 0)
 					{
-						executedCount = num2;
+						executedCount = packagedCount;
 					}
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting")), "I");
 				}
 				else
 				{
 					executedCount = 0;
-					m_Fault = CMessageUtility.GetFault(text2, m_MessageNamespace);
+					m_Fault = CMessageUtility.GetFault(strResMsg, m_MessageNamespace);
 					myLogger.UserLog(string.Format(GetMessageResource("SetPackageData"), GetMessageResource("TrackSetting")), "E");
 					if (m_Fault.ErrorList != null && m_Fault.ErrorList.Count > 0)
 					{
@@ -588,9 +588,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			}
 			finally
 			{
-				if (System.IO.File.Exists(text3))
+				if (System.IO.File.Exists(attachFile))
 				{
-					System.IO.File.Delete(text3);
+					System.IO.File.Delete(attachFile);
 				}
 			}
 		}
@@ -603,8 +603,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			try
 			{
 				CTrackInfoCollection cTrackInfoCollection = new CTrackInfoCollection();
-				int num = 0;
-				int num2 = 0;
+				int batchCount = 0;
+				int totalCount = 0;
 				bool result = true;
 				int count = _TrackInfoCollection.Count - 1;
 				for (int i = 0; i <= count; i++)
@@ -612,41 +612,41 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 					if (IsAll)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
 					else if (_TrackInfoCollection[i].EditFlag == DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Common.CEnumDefine.EEditFlag.Add)
 					{
 						cTrackInfoCollection.Add(_TrackInfoCollection[i].Copy());
-						num++;
+						batchCount++;
 					}
-					if (num >= 10)
+					if (batchCount >= PACKAGEDATA_COUNT)
 					{
 						if (!Fnc_WriteTrack_byPackageForAppend(ref executedCount, cTrackInfoCollection, IsAll))
 						{
-							num = 0;
+							batchCount = 0;
 							cTrackInfoCollection.Clear();
-							num2 += executedCount;
+							totalCount += executedCount;
 							result = false;
 							continue;
 						}
-						num = 0;
+						batchCount = 0;
 						cTrackInfoCollection.Clear();
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
 				if (cTrackInfoCollection.Count > 0)
 				{
 					if (!Fnc_WriteTrack_byPackageForAppend(ref executedCount, cTrackInfoCollection, IsAll))
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 						result = false;
 					}
 					else
 					{
-						num2 += executedCount;
+						totalCount += executedCount;
 					}
 				}
-				executedCount = num2;
+				executedCount = totalCount;
 				// When every record is sent, the method reports success even if some batches
 				// failed; executedCount still reflects only accepted records.
 				if (IsAll)

@@ -194,8 +194,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 			//アプリケーションデータディレクトリを取得
 			string appData = Convert.ToString(Path.DirectorySeparatorChar) + "SYVOZA JALNEVO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
-			string str4 = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
-			str4 += appData;
+			string specialFolder = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+			specialFolder += appData;
 
 			try
 			{
@@ -214,7 +214,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 						{
 							// The random suffix gives each fetch its own temp file, so a leftover
 							// file from a failed run with the same AbbrNo is not reused.
-							fileName = String.Format(str4 + "\\Systemdata\\Data\\abbrsmimetemp_{0}_{1}.bin", cAbbr.AbbrNo, m_rnd.Next());
+							fileName = String.Format(specialFolder + "\\Systemdata\\Data\\abbrsmimetemp_{0}_{1}.bin", cAbbr.AbbrNo, m_rnd.Next());
 							if (File.Exists(fileName))
 							{
 								File.Delete(fileName);//データ取得で上書き語録するとファイルサイズが大きくなるケースが有るため取得前に削除しておく。
@@ -310,8 +310,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
 			//アプリケーションデータディレクトリを取得
 			string appData = Convert.ToString(Path.DirectorySeparatorChar) + "SYVOZA JALNEVO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
-			string str4 = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
-			str4 += appData;
+			string specialFolder = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+			specialFolder += appData;
 
 			try
 			{
@@ -330,7 +330,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 						{
 							// KeyNo plus a random number keeps temp names distinct between calls
 							// for the same key.
-							fileName = String.Format(str4 + "\\Systemdata\\Data\\progsmimetemp_{0}_{1}.bin", cPregramKey.KeyNo, m_rnd.Next());
+							fileName = String.Format(specialFolder + "\\Systemdata\\Data\\progsmimetemp_{0}_{1}.bin", cPregramKey.KeyNo, m_rnd.Next());
 							if (File.Exists(fileName))
 							{
 								File.Delete(fileName);//データ取得で上書き語録するとファイルサイズが大きくなるケースが有るため取得前に削除しておく。

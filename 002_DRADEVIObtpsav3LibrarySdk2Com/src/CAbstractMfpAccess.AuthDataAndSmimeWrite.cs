@@ -127,8 +127,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             // Temporary attachment files go under the per-user local application data folder, in
             // the DRADEVIO\PSDA subfolder.
             String SpecialFolder = Convert.ToString(Path.DirectorySeparatorChar) + "DRADEVIO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
-            string p = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
-            p += SpecialFolder;
+            string localAppFolder = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+            localAppFolder += SpecialFolder;
 
             // Devices that pass IsOverVersionFour get the BiometricAuthDeviceType element and the
             // optional AuthDataArea element in the request.
@@ -307,7 +307,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                             // The temp file name joins AuthNo and a random number, so users with
                             // the same AuthNo do not share a file.
-                            attachFilePath = String.Format(p + "\\Systemdata\\data\\authtemp_{0}{1}.bin", oUser.AuthUserSetting.AuthNo, m_rnd.Next());
+                            attachFilePath = String.Format(localAppFolder + "\\Systemdata\\data\\authtemp_{0}{1}.bin", oUser.AuthUserSetting.AuthNo, m_rnd.Next());
 
                             // MakeAttachDataFile receives offld by ref, so AuthDataSize in the
                             // request is the value it leaves behind.
@@ -464,8 +464,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             int executed = 0;
 
             String SpecialFolder = Convert.ToString(Path.DirectorySeparatorChar) + "DRADEVIO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
-            string p = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
-            p += SpecialFolder;
+            string localAppFolder = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+            localAppFolder += SpecialFolder;
 
             try
             {
@@ -484,7 +484,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         // Entries without certificate data are skipped and not counted.
                         if (cert != null && cert.Length > 0)
                         {
-                            attachFilePath = String.Format(p + "\\Systemdata\\data\\abbrcerttemp_{0}{1}.bin", abbr.AbbrNo, m_rnd.Next());
+                            attachFilePath = String.Format(localAppFolder + "\\Systemdata\\data\\abbrcerttemp_{0}{1}.bin", abbr.AbbrNo, m_rnd.Next());
 
                             // 公開鍵/署名 書込。
                             CMessageUtility.MakeAttachDataFile(attachFilePath, cert, ref offld);
@@ -610,8 +610,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
             int executed = 0;
 
             String SpecialFolder = Convert.ToString(Path.DirectorySeparatorChar) + "DRADEVIO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
-            string p = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
-            p += SpecialFolder;
+            string localAppFolder = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+            localAppFolder += SpecialFolder;
 
             try
             {
@@ -628,7 +628,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         // Program keys without certificate data are skipped and not counted.
                         if (cert != null && cert.Length > 0)
                         {
-                            attachFilePath = String.Format(p + "\\Systemdata\\data\\progrcerttemp_{0}{1}.bin", programKey.KeyNo, m_rnd.Next());
+                            attachFilePath = String.Format(localAppFolder + "\\Systemdata\\data\\progrcerttemp_{0}{1}.bin", programKey.KeyNo, m_rnd.Next());
 
                             // 公開鍵/署名 書込。
                             CMessageUtility.MakeAttachDataFile(attachFilePath, cert, ref offld);

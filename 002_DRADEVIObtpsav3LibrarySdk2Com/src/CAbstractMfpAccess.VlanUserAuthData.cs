@@ -36,7 +36,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             string TmpFile = null;
             bool attachment = false;
             string strCardType = "";
-            int A = 0;
+            int acceptedCount = 0;
 
             string m_strFolderName = Path.DirectorySeparatorChar + "DRADEVIO" + Convert.ToString(Path.DirectorySeparatorChar) + "PSDA";
             string m_strApplicationPath = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
@@ -258,7 +258,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 if (CMessageUtility.IsAck(strPath, m_MessageNamespace)) {
                                     // Counts only users the device acknowledged. Skipped users and
                                     // users with no data are not counted.
-                                    A++;
+                                    acceptedCount++;
                                     myLogger.UserLog(string.Format(GetMessageResource("SetUserAuthData"), user.AuthUserSetting.UserName), "I");
                                 } else {
                                     try {
@@ -286,7 +286,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             } finally {
                 // executedCount is set here so that it holds the number of accepted users even
                 // when the loop ends through an exception or an early false.
-                executedCount = A;
+                executedCount = acceptedCount;
                 try {
                     if (TmpFile != null && File.Exists(TmpFile)) {
                         File.Delete(TmpFile);

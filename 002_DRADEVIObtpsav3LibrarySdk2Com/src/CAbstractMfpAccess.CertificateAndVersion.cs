@@ -387,8 +387,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 // This issues one request per entry already loaded into DeviceDataB02, so
                 // GetExternalCertificateInfo must run first. An empty list sends nothing and
                 // returns true.
-                long num = (long)m_Device.DeviceDataB02.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1L;
-                for (i = 0; i <= num; ++i)
+                int lastIndex = m_Device.DeviceDataB02.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1;
+                for (i = 0; i <= lastIndex; ++i)
                 {
                     String sCertId = m_Device.DeviceDataB02.DeviceAdminSetting.ExternalCertificateInfoList[i].CertId;
                     RequestData = string.Format("<AppReqGetExternalCertificateDetails><OperatorInfo><AuthKey>{0}</AuthKey></OperatorInfo><Version><Major>{1}</Major><Minor>{2}</Minor></Version><CertId>{3}</CertId></AppReqGetExternalCertificateDetails>", m_AuthKey, ((Version)m_OapVersion).Major, ((Version)m_OapVersion).Minor, sCertId);
@@ -438,8 +438,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             //ハードディスク搭載機の場合は1つ追加可能
             int max = 0;
             // This caps how many Add entries are written in one call. Below 6.02 the cap is
-            // CERT_IN_HDD with box support and otherwise 1. From 6.02 on it uses the HELIOSL
-            // constants.
+            // CERT_IN_HDD with box support and otherwise CERT_IN_NONHDD. From 6.02 on it uses the
+            // HELIOSL constants.
             if (!IsOverVersionCommon(6, 02))
             {
                 if (isSupportBox())
@@ -448,7 +448,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                 }
                 else
                 {
-                    max = 1;
+                    max = CERT_IN_NONHDD;
                 }
             }
             else
@@ -481,8 +481,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             {
                 // The entries are read from DeviceData, the edited copy, not from DeviceDataB02,
                 // which the Get methods fill.
-                long num = (long)m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1L;
-                for (int i = 0; i <= num; ++i)
+                int lastIndex = m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1;
+                for (int i = 0; i <= lastIndex; ++i)
                 {
                     oExCert = m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList[i];
                     if (oExCert.EditFlag == CEnumDefine.EEditFlag.Add)
@@ -612,8 +612,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
             int executed = 0;
             try
             {
-                long num = (long)m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1L;
-                for (int i = 0; i <= num; ++i)
+                int lastIndex = m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList.Count - 1;
+                for (int i = 0; i <= lastIndex; ++i)
                 {
                     oExCert = m_Device.DeviceData.DeviceAdminSetting.ExternalCertificateInfoList[i];
                     // Only entries flagged Edit are deleted. Add entries are handled by

@@ -108,9 +108,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                         // SDK->MFPに渡す前に宛先情報をチェック
                         be = isSupportedSendMode(addrInfo);
 
-                        // Zero means the send mode is supported. Any other value only logs a
+                        // OK means the send mode is supported. Any other value only logs a
                         // warning and sets m_DispWarning, and the loop goes on to the next entry.
-                        if ((int)be == 0)
+                        if (be == ESupportedSendMode.OK)
                         {
                             //Sleep:Busyの影響でエラーが出るのでエラーを防ぐためにSleepを挟む。
                             executedCountTmp = executedCountTmp + 1;

@@ -970,34 +970,34 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 			//2in1認証機能が実装されたのは5　
 			//UserInternalWebCounterが実装されたのは6.4 6.9
 			//PwManageが何らかのタイミングで実装された ７．１９
-			bool tmpBool = false;
+			bool isOlderApi = false;
 
 			try
 			{
 				if (this.m_OapVersion.Major < 4)
 				{
 					//４．0未満は変更しない
-					tmpBool = true;
+					isOlderApi = true;
 				}
 				else if (this.m_OapVersion.Major == 4 && this.m_OapVersion.Minor < 2)
 				{
 					//４．0以上
-					tmpBool = true;
+					isOlderApi = true;
 				}
 
-				// tmpBool is set here only for API versions below 4.2. The manual-address value
+				// isOlderApi is set here only for API versions below 4.2. The manual-address value
 				// "FaxOnly" is then downgraded to "Off" before it is sent.
-				if (tmpBool && this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableAddressManualInput == "FaxOnly")
+				if (isOlderApi && this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableAddressManualInput == "FaxOnly")
 				{
 					this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.FunctionLimit.EnableAddressManualInput = "Off";
 				}
 
-				// tmpBool is never reset to false. From here on it is true for every major version
-				// below 5, which includes the sub-4.2 case above. Later checks on tmpBool
-				// therefore mean "below 5.0".
+				// isOlderApi is never reset to false. From here on it is true for every major
+				// version below 5, which includes the sub-4.2 case above. Later checks on
+				// isOlderApi therefore mean "below 5.0".
 				if (this.m_OapVersion.Major < 5)
 				{
-					tmpBool = true;
+					isOlderApi = true;
 				}
 
 				// DeviceAndServer is downgraded to Device only below 5.0. Any other AuthType
@@ -1005,7 +1005,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				if (this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.AuthType == "DeviceAndServer")
 				{
 					// 5.0未満はDeviceAndServerは指定できない
-					if (tmpBool)
+					if (isOlderApi)
 					{
 						this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.AuthType = "Device";
 					}
@@ -1019,10 +1019,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 				// Below 5.0 a numeric ticket reuse time above 60 is clamped to "60". For example,
 				// "120" becomes "60" and "45" stays "45". An empty value is skipped, and so is a
 				// value that does not parse, so the original text is sent unchanged.
-				if (tmpBool && !String.IsNullOrEmpty(this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime))
+				if (isOlderApi && !String.IsNullOrEmpty(this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime))
 				{
-					int temp = 0;
-					if (Int32.TryParse(this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime, out temp) && temp > 60)
+					int reusableTime = 0;
+					if (Int32.TryParse(this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime, out reusableTime) && reusableTime > 60)
 					{
 						this.m_Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTime = "60";
 					}

@@ -529,7 +529,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com {
                                 sResponse = m_Req.Request("AppReqSetExternalCertificate", Count, Interval, RequestData, sFilePath, blnExistsFile);
                                 m_Response = sResponse;
                                 myLogger.XmlLog("SetExternalCertificate_Out", sResponse);
-                                myLogger.log((String)sFilePath, "SetExternalCertificate_AttachmentFile", "");
+                                myLogger.log(sFilePath, "SetExternalCertificate_AttachmentFile", "");
                                 }
                                 finally
                                 {

@@ -22,109 +22,109 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportSipAdapter;
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIpAddressFax;
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIfax;
-        ArrayList arrayList = new ArrayList();
-        arrayList.Add("Email");
-        arrayList.Add("Ftp");
-        arrayList.Add("Smb");
-        arrayList.Add("Fax");
-        arrayList.Add("Box");
-        arrayList.Add("Ifax");
-        arrayList.Add("Abbr");
-        arrayList.Add("GroupAbbr");
-        arrayList.Add("UniversalSend");
-        arrayList.Add("None");
-        arrayList.Add("");
-        arrayList.Add("BoxBody");
-        arrayList.Add("BoxFiery");
-        arrayList.Add("SipFax");
-        arrayList.Add("IPAddressFax");
-        arrayList.Add("WebDav");
+        ArrayList supportedSendModes = new ArrayList();
+        supportedSendModes.Add("Email");
+        supportedSendModes.Add("Ftp");
+        supportedSendModes.Add("Smb");
+        supportedSendModes.Add("Fax");
+        supportedSendModes.Add("Box");
+        supportedSendModes.Add("Ifax");
+        supportedSendModes.Add("Abbr");
+        supportedSendModes.Add("GroupAbbr");
+        supportedSendModes.Add("UniversalSend");
+        supportedSendModes.Add("None");
+        supportedSendModes.Add("");
+        supportedSendModes.Add("BoxBody");
+        supportedSendModes.Add("BoxFiery");
+        supportedSendModes.Add("SipFax");
+        supportedSendModes.Add("IPAddressFax");
+        supportedSendModes.Add("WebDav");
         // IPFaxT38 is only added for devices outside the listed model and market combinations.
         if (!(m_Device.IsOthersMarketArea2() && (m_Device.IsFalconBK3Device() || m_Device.IsFalcon3Device())) && !(m_Device.IsOthersChinaMarketArea2() && m_Device.IsFalcon25And3Device()) && !m_Device.IsSparrow_2_AIO_Device() && !m_Device.IsDenebDevice() && !m_Device.IsHeliosRENNEVO_IPFaxT38_Unsupported_Device() && !m_Device.IsSparrow_1_2_SFP_Device() && !m_Device.IsSparrowBK_SFP_0())
         {
-            arrayList.Add("IPFaxT38");
+            supportedSendModes.Add("IPFaxT38");
         }
         // Box modes are always removed, so abbreviations of those types are always deleted.
-        arrayList.Remove("Box");
-        arrayList.Remove("BoxBody");
-        arrayList.Remove("BoxFiery");
+        supportedSendModes.Remove("Box");
+        supportedSendModes.Remove("BoxBody");
+        supportedSendModes.Remove("BoxFiery");
         // Fax is dropped when the device has neither fax support nor prefix/suffix support, or
         // when it matches the listed model and market combinations.
         if (!m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax && !m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix || m_Device.IsOthersMarketArea2() && (m_Device.IsFalconBK3Device() || m_Device.IsFalcon3Device()) || m_Device.IsOthersChinaMarketArea2() && m_Device.IsFalcon25And3Device())
         {
-            arrayList.Remove("Fax");
+            supportedSendModes.Remove("Fax");
         }
         if (!m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIpAddressFax || m_Device.IsOthersMarketArea2() && (m_Device.IsFalconBK3Device() || m_Device.IsFalcon3Device()) || (m_Device.IsOthersChinaMarketArea2() && m_Device.IsFalcon25And3Device() || m_Device.IsSparrowDevice() || m_Device.IsSparrowBKDevice()))
         {
-            arrayList.Remove("IPAddressFax");
+            supportedSendModes.Remove("IPAddressFax");
         }
         if (!m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportSipAdapter)
         {
-            arrayList.Remove("SipFax");
+            supportedSendModes.Remove("SipFax");
         }
         // Ifax also needs an installed HDD, in addition to the support flag.
         if (!m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIfax || !m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled || m_Device.IsOthersMarketArea2() && (m_Device.IsFalconBK3Device() || m_Device.IsFalcon3Device()) || m_Device.IsOthersChinaMarketArea2() && m_Device.IsFalcon25And3Device())
         {
-            arrayList.Remove("Ifax");
+            supportedSendModes.Remove("Ifax");
         }
-        int num = 0;
+        int oapVersionValue = 0;
         // Example: version 3.2 gives 300 + 2*10 = 320 and version 3.15 gives 300 + 15 = 315. A
         // single-digit minor counts as tenths, and a two-digit minor counts as hundredths.
-        num = m_OapVersion.Major * 100;
+        oapVersionValue = m_OapVersion.Major * 100;
         if (m_OapVersion.Minor > 9)
         {
-            num += m_OapVersion.Minor;
+            oapVersionValue += m_OapVersion.Minor;
         }
         else
         {
-            num += m_OapVersion.Minor * 10;
+            oapVersionValue += m_OapVersion.Minor * 10;
         }
         // WebDav entries are only kept when the combined version value is 320 or more. Below that
         // they fall out of the allowed list, so any abbreviation using WebDav is marked for
         // deletion.
-        if (num < 320)
+        if (oapVersionValue < 320)
         {
-            arrayList.Remove("WebDav");
+            supportedSendModes.Remove("WebDav");
         }
         // With a VLAN source, the VLAN abbreviation set replaces the main one and all its flags
         // are reset to NONE. Every entry is therefore re-checked in the loop below.
         if (CAbstractMfpAccess.VLANDeviceSource)
         {
             m_Device.DeviceData.Address.AbbrCollection = m_Device.DeviceData.Address.AbbrCollectionVLAN;
-            foreach (CAbbr item in m_Device.DeviceData.Address.AbbrCollection)
+            foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
             {
-                item.EditFlag = CEnumDefine.EEditFlag.NONE;
+                abbr.EditFlag = CEnumDefine.EEditFlag.NONE;
             }
         }
         // This set holds the numbers of deleted abbreviations, normalized through Convert.ToInt32
         // so that "007" and "7" match. The group and program key passes below compare against this
         // normalized form.
-        StringCollection stringCollection = new StringCollection();
-        foreach (CAbbr item2 in m_Device.DeviceData.Address.AbbrCollection)
+        StringCollection deletedAbbrNos = new StringCollection();
+        foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
         {
             // Only entries still flagged NONE are checked, so an entry already marked for another
             // edit is left unchanged. A SendMode missing from the allowed list (the list includes
             // "None" and the empty string) triggers deletion.
-            if (item2.EditFlag == CEnumDefine.EEditFlag.NONE && !arrayList.Contains(item2.SendConfiguration.AddressInfo.SendMode))
+            if (abbr.EditFlag == CEnumDefine.EEditFlag.NONE && !supportedSendModes.Contains(abbr.SendConfiguration.AddressInfo.SendMode))
             {
-                item2.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                stringCollection.Add(Convert.ToInt32(item2.AbbrNo).ToString());
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAbbrNonNum"), item2.Name), "W");
+                abbr.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                deletedAbbrNos.Add(Convert.ToInt32(abbr.AbbrNo).ToString());
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAbbrNonNum"), abbr.Name), "W");
             }
         }
-        StringCollection stringCollection2 = new StringCollection();
+        StringCollection deletedGroupAbbrNos = new StringCollection();
         // A group is deleted if any one of its members was deleted, and break stops after the
         // first match so the group is logged only once. Group member numbers are compared as
         // stored, without the Int32 normalization applied to the deleted numbers.
-        foreach (CGroupAbbr item3 in m_Device.DeviceData.Address.GroupAbbrCollection)
+        foreach (CGroupAbbr groupAbbr in m_Device.DeviceData.Address.GroupAbbrCollection)
         {
-            foreach (string item4 in stringCollection)
+            foreach (string deletedAbbrNo in deletedAbbrNos)
             {
-                if (item3.AbbrNoList.Contains(item4))
+                if (groupAbbr.AbbrNoList.Contains(deletedAbbrNo))
                 {
-                    item3.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    stringCollection2.Add(Convert.ToInt32(item3.GroupAbbrNo).ToString());
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), item3.Name), "W");
+                    groupAbbr.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    deletedGroupAbbrNos.Add(Convert.ToInt32(groupAbbr.GroupAbbrNo).ToString());
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), groupAbbr.Name), "W");
                     break;
                 }
             }
@@ -132,44 +132,44 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
         // Program keys run after abbreviations and groups because they may point at a deleted
         // abbreviation or group by number. Running them first would let keys survive that point at
         // removed targets.
-        foreach (CProgramKey item5 in m_Device.DeviceData.Address.ProgramKeyCollection)
+        foreach (CProgramKey programKey in m_Device.DeviceData.Address.ProgramKeyCollection)
         {
-            if (item5.EditFlag != CEnumDefine.EEditFlag.NONE)
+            if (programKey.EditFlag != CEnumDefine.EEditFlag.NONE)
             {
                 continue;
             }
-            if (!arrayList.Contains(item5.SendConfiguration.AddressInfo.SendMode))
+            if (!supportedSendModes.Contains(programKey.SendConfiguration.AddressInfo.SendMode))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeyNonNum"), item5.Name), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeyNonNum"), programKey.Name), "W");
             }
             // These checks do not stop once the key is flagged DELETE. A single key can therefore
             // collect more than one warning in the log.
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("None"))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("None"))
             {
                 // A key with SendMode "None" is always dropped when neither communication nor scan
                 // settings are enabled. When either setting is enabled, the key is dropped only if
                 // IsOverVersionCommon(51, 1) is true.
-                if (!item5.IsEnableCommunicationSetting && !item5.IsEnableScanSetting)
+                if (!programKey.IsEnableCommunicationSetting && !programKey.IsEnableScanSetting)
                 {
-                    item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), item5.KeyNo), "W");
+                    programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), programKey.KeyNo), "W");
                 }
                 else if (IsOverVersionCommon(51, 1))
                 {
-                    item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), item5.KeyNo), "W");
+                    programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), programKey.KeyNo), "W");
                 }
             }
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("Abbr") && stringCollection.Contains(Convert.ToInt32(item5.SendConfiguration.AddressInfo.AbbrNo).ToString()))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("Abbr") && deletedAbbrNos.Contains(Convert.ToInt32(programKey.SendConfiguration.AddressInfo.AbbrNo).ToString()))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeAbbr"), item5.KeyNo), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeAbbr"), programKey.KeyNo), "W");
             }
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("GroupAbbr") && stringCollection2.Contains(Convert.ToInt32(item5.SendConfiguration.AddressInfo.GroupAbbrNo).ToString()))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("GroupAbbr") && deletedGroupAbbrNos.Contains(Convert.ToInt32(programKey.SendConfiguration.AddressInfo.GroupAbbrNo).ToString()))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeGroup"), item5.KeyNo), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeGroup"), programKey.KeyNo), "W");
             }
         }
         // The server list is rebuilt and reassigned, and every server is kept. The only change is
@@ -203,79 +203,79 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportSipAdapter;
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIpAddressFax;
         _ = m_Device.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportIfax;
-        ArrayList arrayList = new ArrayList();
-        arrayList.Add("Email");
-        arrayList.Add("Smb");
-        arrayList.Add("Abbr");
-        arrayList.Add("GroupAbbr");
-        arrayList.Add("UniversalSend");
-        arrayList.Add("None");
-        arrayList.Add("");
+        ArrayList supportedSendModes = new ArrayList();
+        supportedSendModes.Add("Email");
+        supportedSendModes.Add("Smb");
+        supportedSendModes.Add("Abbr");
+        supportedSendModes.Add("GroupAbbr");
+        supportedSendModes.Add("UniversalSend");
+        supportedSendModes.Add("None");
+        supportedSendModes.Add("");
         if (CAbstractMfpAccess.VLANDeviceSource)
         {
             m_Device.DeviceData.Address.AbbrCollection = m_Device.DeviceData.Address.AbbrCollectionVLAN;
-            foreach (CAbbr item in m_Device.DeviceData.Address.AbbrCollection)
+            foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
             {
-                item.EditFlag = CEnumDefine.EEditFlag.NONE;
+                abbr.EditFlag = CEnumDefine.EEditFlag.NONE;
             }
         }
-        StringCollection stringCollection = new StringCollection();
-        foreach (CAbbr item2 in m_Device.DeviceData.Address.AbbrCollection)
+        StringCollection deletedAbbrNos = new StringCollection();
+        foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
         {
-            if (item2.EditFlag == CEnumDefine.EEditFlag.NONE && !arrayList.Contains(item2.SendConfiguration.AddressInfo.SendMode))
+            if (abbr.EditFlag == CEnumDefine.EEditFlag.NONE && !supportedSendModes.Contains(abbr.SendConfiguration.AddressInfo.SendMode))
             {
-                item2.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                stringCollection.Add(Convert.ToInt32(item2.AbbrNo).ToString());
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAbbrNonNum"), item2.Name), "W");
+                abbr.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                deletedAbbrNos.Add(Convert.ToInt32(abbr.AbbrNo).ToString());
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAbbrNonNum"), abbr.Name), "W");
             }
         }
-        StringCollection stringCollection2 = new StringCollection();
-        foreach (CGroupAbbr item3 in m_Device.DeviceData.Address.GroupAbbrCollection)
+        StringCollection deletedGroupAbbrNos = new StringCollection();
+        foreach (CGroupAbbr groupAbbr in m_Device.DeviceData.Address.GroupAbbrCollection)
         {
-            foreach (string item4 in stringCollection)
+            foreach (string deletedAbbrNo in deletedAbbrNos)
             {
-                if (item3.AbbrNoList.Contains(item4))
+                if (groupAbbr.AbbrNoList.Contains(deletedAbbrNo))
                 {
-                    item3.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    stringCollection2.Add(Convert.ToInt32(item3.GroupAbbrNo).ToString());
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), item3.Name), "W");
+                    groupAbbr.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    deletedGroupAbbrNos.Add(Convert.ToInt32(groupAbbr.GroupAbbrNo).ToString());
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), groupAbbr.Name), "W");
                     break;
                 }
             }
         }
-        foreach (CProgramKey item5 in m_Device.DeviceData.Address.ProgramKeyCollection)
+        foreach (CProgramKey programKey in m_Device.DeviceData.Address.ProgramKeyCollection)
         {
-            if (item5.EditFlag != CEnumDefine.EEditFlag.NONE)
+            if (programKey.EditFlag != CEnumDefine.EEditFlag.NONE)
             {
                 continue;
             }
-            if (!arrayList.Contains(item5.SendConfiguration.AddressInfo.SendMode))
+            if (!supportedSendModes.Contains(programKey.SendConfiguration.AddressInfo.SendMode))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeyNonNum"), item5.Name), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeyNonNum"), programKey.Name), "W");
             }
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("None"))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("None"))
             {
-                if (!item5.IsEnableCommunicationSetting && !item5.IsEnableScanSetting)
+                if (!programKey.IsEnableCommunicationSetting && !programKey.IsEnableScanSetting)
                 {
-                    item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), item5.KeyNo), "W");
+                    programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), programKey.KeyNo), "W");
                 }
                 else if (IsOverVersionCommon(51, 1))
                 {
-                    item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), item5.KeyNo), "W");
+                    programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                    myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeNone"), programKey.KeyNo), "W");
                 }
             }
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("Abbr") && stringCollection.Contains(Convert.ToInt32(item5.SendConfiguration.AddressInfo.AbbrNo).ToString()))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("Abbr") && deletedAbbrNos.Contains(Convert.ToInt32(programKey.SendConfiguration.AddressInfo.AbbrNo).ToString()))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeAbbr"), item5.KeyNo), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeAbbr"), programKey.KeyNo), "W");
             }
-            if (item5.SendConfiguration.AddressInfo.SendMode.Equals("GroupAbbr") && stringCollection2.Contains(Convert.ToInt32(item5.SendConfiguration.AddressInfo.GroupAbbrNo).ToString()))
+            if (programKey.SendConfiguration.AddressInfo.SendMode.Equals("GroupAbbr") && deletedGroupAbbrNos.Contains(Convert.ToInt32(programKey.SendConfiguration.AddressInfo.GroupAbbrNo).ToString()))
             {
-                item5.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeGroup"), item5.KeyNo), "W");
+                programKey.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportProgramKeySendModeGroup"), programKey.KeyNo), "W");
             }
         }
         CAuthenticationServerInfoList cAuthenticationServerInfoList = new CAuthenticationServerInfoList();
@@ -309,63 +309,63 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
         {
             return;
         }
-        StringCollection stringCollection = new StringCollection();
-        StringCollection stringCollection2 = new StringCollection();
-        foreach (CAbbr item in m_Device.DeviceData.Address.AbbrCollection)
+        StringCollection faxAbbrNos = new StringCollection();
+        StringCollection emailAbbrNos = new StringCollection();
+        foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
         {
-            if (IsFaxAddress(item))
+            if (IsFaxAddress(abbr))
             {
-                stringCollection.Add(Convert.ToInt32(item.AbbrNo).ToString());
+                faxAbbrNos.Add(Convert.ToInt32(abbr.AbbrNo).ToString());
             }
-            else if (IsEmailddress(item))
+            else if (IsEmailddress(abbr))
             {
-                stringCollection2.Add(Convert.ToInt32(item.AbbrNo).ToString());
+                emailAbbrNos.Add(Convert.ToInt32(abbr.AbbrNo).ToString());
             }
         }
-        bool flag = false;
-        foreach (CGroupAbbr item2 in m_Device.DeviceData.Address.GroupAbbrCollection)
+        bool hasFaxMember = false;
+        foreach (CGroupAbbr groupAbbr in m_Device.DeviceData.Address.GroupAbbrCollection)
         {
-            flag = false;
-            foreach (string item3 in item2.AbbrNoList)
+            hasFaxMember = false;
+            foreach (string abbrNo in groupAbbr.AbbrNoList)
             {
-                if (stringCollection.Contains(item3))
+                if (faxAbbrNos.Contains(abbrNo))
                 {
-                    flag = true;
+                    hasFaxMember = true;
                     break;
                 }
             }
             // A copy is iterated because AbbrNoList is cleared and refilled inside the loop. If no
             // member qualifies, SendGroup keeps its earlier value and the list ends up empty.
-            CAbbrNoList cAbbrNoList = item2.AbbrNoList.Copy();
-            item2.AbbrNoList.Clear();
-            bool flag2 = true;
-            foreach (string item4 in cAbbrNoList)
+            CAbbrNoList cAbbrNoList = groupAbbr.AbbrNoList.Copy();
+            groupAbbr.AbbrNoList.Clear();
+            bool allMembersKept = true;
+            foreach (string memberNo in cAbbrNoList)
             {
-                if (flag)
+                if (hasFaxMember)
                 {
-                    if (stringCollection.Contains(item4))
+                    if (faxAbbrNos.Contains(memberNo))
                     {
-                        item2.AbbrNoList.Add(item4);
-                        item2.SendGroup = "Fax";
+                        groupAbbr.AbbrNoList.Add(memberNo);
+                        groupAbbr.SendGroup = "Fax";
                     }
                     else
                     {
-                        flag2 = false;
+                        allMembersKept = false;
                     }
                 }
-                else if (stringCollection2.Contains(item4))
+                else if (emailAbbrNos.Contains(memberNo))
                 {
-                    item2.AbbrNoList.Add(item4);
-                    item2.SendGroup = "Scan";
+                    groupAbbr.AbbrNoList.Add(memberNo);
+                    groupAbbr.SendGroup = "Scan";
                 }
                 else
                 {
-                    flag2 = false;
+                    allMembersKept = false;
                 }
             }
-            if (!flag2)
+            if (!allMembersKept)
             {
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), item2.Name), "W");
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportGroupAbbrNonNum"), groupAbbr.Name), "W");
             }
         }
     }
@@ -482,12 +482,12 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
     /// </summary>
     private void deleteUserNotSupportedByV4()
     {
-        foreach (CUserInfo item in m_Device.DeviceData.Authentication.UserCollection)
+        foreach (CUserInfo user in m_Device.DeviceData.Authentication.UserCollection)
         {
-            if (item.EditFlag == CEnumDefine.EEditFlag.NONE && !isUserSupportedByV4(item))
+            if (user.EditFlag == CEnumDefine.EEditFlag.NONE && !isUserSupportedByV4(user))
             {
-                item.EditFlag = CEnumDefine.EEditFlag.DELETE;
-                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAuth"), item.AuthUserSetting.UserName), "W");
+                user.EditFlag = CEnumDefine.EEditFlag.DELETE;
+                myLogger.UserLog(string.Format(GetMessageResource("NotSupportAuth"), user.AuthUserSetting.UserName), "W");
             }
         }
     }
@@ -512,23 +512,23 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
     {
         if (m_WriteAddress)
         {
-            foreach (CAbbr item in m_Device.DeviceData.Address.AbbrCollection)
+            foreach (CAbbr abbr in m_Device.DeviceData.Address.AbbrCollection)
             {
-                if (item.EditFlag == CEnumDefine.EEditFlag.NONE)
+                if (abbr.EditFlag == CEnumDefine.EEditFlag.NONE)
                 {
                     m_nAbbrTargetCount++;
                 }
             }
-            foreach (CGroupAbbr item2 in m_Device.DeviceData.Address.GroupAbbrCollection)
+            foreach (CGroupAbbr groupAbbr in m_Device.DeviceData.Address.GroupAbbrCollection)
             {
-                if (item2.EditFlag == CEnumDefine.EEditFlag.NONE)
+                if (groupAbbr.EditFlag == CEnumDefine.EEditFlag.NONE)
                 {
                     m_nGroupAbbrTargetCount++;
                 }
             }
-            foreach (CProgramKey item3 in m_Device.DeviceData.Address.ProgramKeyCollection)
+            foreach (CProgramKey programKey in m_Device.DeviceData.Address.ProgramKeyCollection)
             {
-                if (item3.EditFlag == CEnumDefine.EEditFlag.NONE)
+                if (programKey.EditFlag == CEnumDefine.EEditFlag.NONE)
                 {
                     m_nProgramKeyTargetCount++;
                 }
@@ -538,23 +538,23 @@ public partial class CBulkCopyWrite : CAbstractMfpAccess
         {
             return;
         }
-        foreach (CTrackInfo item4 in m_Device.DeviceData.Authentication.TrackCollection)
+        foreach (CTrackInfo track in m_Device.DeviceData.Authentication.TrackCollection)
         {
-            if (item4.EditFlag == CEnumDefine.EEditFlag.NONE)
+            if (track.EditFlag == CEnumDefine.EEditFlag.NONE)
             {
                 m_nTrackTargetCount++;
             }
         }
         // Auth data is counted once per user, even when the user has both biometric and card data.
         // Data of a kind the device does not support is not counted.
-        bool flag = isSupportAuthDeviceBiometric();
-        bool flag2 = isSupportAuthDeviceCard();
-        foreach (CUserInfo item5 in m_Device.DeviceData.Authentication.UserCollection)
+        bool supportsBiometric = isSupportAuthDeviceBiometric();
+        bool supportsCard = isSupportAuthDeviceCard();
+        foreach (CUserInfo user in m_Device.DeviceData.Authentication.UserCollection)
         {
-            if (item5.EditFlag == CEnumDefine.EEditFlag.NONE)
+            if (user.EditFlag == CEnumDefine.EEditFlag.NONE)
             {
                 m_nUserTargetCount++;
-                if ((flag && "Exist".Equals(item5.AuthUserSetting.BiometricAuthData)) || (flag2 && "Exist".Equals(item5.AuthUserSetting.CardAuthData)))
+                if ((supportsBiometric && "Exist".Equals(user.AuthUserSetting.BiometricAuthData)) || (supportsCard && "Exist".Equals(user.AuthUserSetting.CardAuthData)))
                 {
                     m_nUserAuthDataTargetCount++;
                 }

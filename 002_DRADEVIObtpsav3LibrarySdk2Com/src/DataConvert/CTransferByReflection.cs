@@ -78,13 +78,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                             }
                             else
                             {
-                                object obj1 = objCopyProperty.GetValue(inSource, null);
-                                object obj2 = _prop.GetValue(outTarget, null);
+                                object sourceValue = objCopyProperty.GetValue(inSource, null);
+                                object targetValue = _prop.GetValue(outTarget, null);
                                 // A nested object is copied only when both sides already hold an
                                 // instance. Nothing is created on the target.
-                                if (obj1 != null && obj2 != null)
+                                if (sourceValue != null && targetValue != null)
                                 {
-                                    Transfer(obj1, ref obj2, ObjCopyMethod);
+                                    Transfer(sourceValue, ref targetValue, ObjCopyMethod);
                                 }
 
                             }

@@ -570,21 +570,21 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 				// and Android together become the primary and secondary types in that order.
 				if (AuthDeviceSetting.IsCard() && string.IsNullOrEmpty(AuthDeviceSetting.CardAuthSetting.CardType) && AuthDeviceSetting.CardAuthSetting.EnableCardTypeList.Count > 0)
 				{
-					bool flag = false;
-					bool flag2 = false;
+					bool hasMifare = false;
+					bool hasAndroid = false;
 					foreach (CEnableCardType enableCardType in AuthDeviceSetting.CardAuthSetting.EnableCardTypeList)
 					{
 						switch (enableCardType.CardType)
 						{
 							case "Mifare":
-								flag = true;
+								hasMifare = true;
 								break;
 							case "Android":
-								flag2 = true;
+								hasAndroid = true;
 								break;
 						}
 					}
-					if (flag && flag2)
+					if (hasMifare && hasAndroid)
 					{
 						if (string.IsNullOrEmpty(AuthDeviceSetting.CardAuthSetting.CardType))
 						{

@@ -155,24 +155,24 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
       }
       else
       {
-        StringCollection stringCollection = new StringCollection();
+        StringCollection faxAbbrNos = new StringCollection();
         foreach (CAbbr referAbbr in (CollectionBase) referAbbrList)
         {
           if (CVersionConvertUtility.IsFaxAddress(referAbbr))
-            stringCollection.Add(Convert.ToInt32(referAbbr.AbbrNo).ToString());
+            faxAbbrNos.Add(Convert.ToInt32(referAbbr.AbbrNo).ToString());
         }
         foreach (CGroupAbbr target in (CollectionBase) targetList)
         {
-          bool flag = false;
+          bool hasFaxMember = false;
           foreach (string abbrNo in (CollectionBase) target.AbbrNoList)
           {
-            if (stringCollection.Contains(abbrNo))
+            if (faxAbbrNos.Contains(abbrNo))
             {
-              flag = true;
+              hasFaxMember = true;
               break;
             }
           }
-          if (flag)
+          if (hasFaxMember)
           {
             target.SendGroup = "Fax";
             target.Model = "Monochrome";
@@ -640,8 +640,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         }
         if (targetAuth.UserCollection != null)
         {
-          int num1 = ((CollectionBase) targetAuth.UserCollection).Count;
-          for (int index = 0; index < num1; ++index)
+          int userCount = ((CollectionBase) targetAuth.UserCollection).Count;
+          for (int index = 0; index < userCount; ++index)
           {
             if (targetAuth.UserCollection[index].AuthUserSetting.BwPrint.Print.ToUpper().Equals("tonersave".ToUpper()))
               targetAuth.UserCollection[index].AuthUserSetting.BwPrint.Print = "true";
@@ -651,8 +651,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
         }
         if (targetAuth.TrackCollection != null)
         {
-          int num2 = ((CollectionBase) targetAuth.TrackCollection).Count;
-          for (int index = 0; index < num2; ++index)
+          int trackCount = ((CollectionBase) targetAuth.TrackCollection).Count;
+          for (int index = 0; index < trackCount; ++index)
           {
             if (targetAuth.TrackCollection[index].TrackSetting.BwPrint.Print.ToUpper().Equals("tonersave".ToUpper()))
               targetAuth.TrackCollection[index].TrackSetting.BwPrint.Print = "true";
@@ -1120,7 +1120,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
     public static bool IsCitrineS(string strOid)
     {
-      bool flag = false;
+      bool isCitrineS = false;
       try
       {
         // A match in the first table skips the second table, because the flag is only set and
@@ -1131,17 +1131,17 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
           // trailing ".*" lets any sub-identifier follow; the pattern is anchored with "^" and "$"
           // so only whole-string matches count.
           if (Regex.IsMatch(strOid, "^" + CVersionConvertUtility.mySysOidTblIsCitrineS[index] + "$"))
-            flag = true;
-          if (flag)
+            isCitrineS = true;
+          if (isCitrineS)
             break;
         }
-        if (!flag)
+        if (!isCitrineS)
         {
           for (int index = CVersionConvertUtility.mySysOidTblIsCitrineSGeneric.Length - 1; index >= 0; --index)
           {
             if (Regex.IsMatch(strOid, "^" + CVersionConvertUtility.mySysOidTblIsCitrineSGeneric[index] + "$"))
-              flag = true;
-            if (flag)
+              isCitrineS = true;
+            if (isCitrineS)
               break;
           }
         }
@@ -1151,7 +1151,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
       }
       // A null or malformed OID makes Regex.IsMatch throw, which is swallowed, so the result is
       // then false.
-      return flag;
+      return isCitrineS;
     }
   }
 }

@@ -335,29 +335,29 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 				// Optional function limits are read from the raw XML after deserialization. An
 				// absent element turns that function off rather than keeping the serializer
 				// default.
-				XmlNode xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/AddressManualInput/text()");
-				if (xmlNode2 != null)
+				XmlNode valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/AddressManualInput/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableAddressManualInput = xmlNode2.Value;
+					functionLimit.EnableAddressManualInput = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableAddressManualInput = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Box/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Box/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableBox = xmlNode2.Value;
+					functionLimit.EnableBox = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableBox = false;
 				}
 				functionLimit.EnableCopy = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Copy/text()").Value;
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Fax/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Fax/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableFaxSend = xmlNode2.Value;
+					functionLimit.EnableFaxSend = valueNode.Value;
 				}
 				else
 				{
@@ -366,55 +366,55 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 				functionLimit.EnablePrint = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Print/text()").Value;
 				functionLimit.EnablePrintSend = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/PrintSend/text()").Value;
 				functionLimit.EnableScan = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/Scan/text()").Value;
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/ScanToUsb/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/ScanToUsb/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableScanToUsb = xmlNode2.Value;
+					functionLimit.EnableScanToUsb = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableScanToUsb = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/WebBrowser/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/WebBrowser/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableWebBrowser = xmlNode2.Value;
+					functionLimit.EnableWebBrowser = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableWebBrowser = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/MobilePrint/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/MobilePrint/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableMobilePrint = xmlNode2.Value;
+					functionLimit.EnableMobilePrint = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableMobilePrint = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/UsbRead/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/UsbRead/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableUsbRead = xmlNode2.Value;
+					functionLimit.EnableUsbRead = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableUsbRead = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/FileUpload/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/FileUpload/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableFileUpload = xmlNode2.Value;
+					functionLimit.EnableFileUpload = valueNode.Value;
 				}
 				else
 				{
 					functionLimit.IsEnableFileUpload = false;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/FileDownload/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//AuthSetting/AuthMode/ServerSetting/FunctionLimit/FileDownload/text()");
+				if (valueNode != null)
 				{
-					functionLimit.EnableFileDownload = xmlNode2.Value;
+					functionLimit.EnableFileDownload = valueNode.Value;
 				}
 				else
 				{
@@ -436,28 +436,28 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 					// under IPAddressRangeSettings.
 					XmlNodeList xmlNodeList = xmlDocument.SelectNodes("//AddressRange");
 					CAddressRange cAddressRange = null;
-					XmlNode xmlNode3 = null;
+					XmlNode rangeValueNode = null;
 					foreach (XmlNode item in xmlNodeList)
 					{
 						cAddressRange = new CAddressRange();
 						// Each range is reparsed as its own document so that the "//" queries see
 						// only that one range. Missing children leave the default values.
-						XmlDocument xmlDocument3 = new XmlDocument();
-						xmlDocument3.LoadXml(item.OuterXml);
-						xmlNode3 = xmlDocument3.SelectSingleNode("//AddressRange/Index/text()");
-						if (xmlNode3 != null)
+						XmlDocument rangeDocument = new XmlDocument();
+						rangeDocument.LoadXml(item.OuterXml);
+						rangeValueNode = rangeDocument.SelectSingleNode("//AddressRange/Index/text()");
+						if (rangeValueNode != null)
 						{
-							cAddressRange.Index = xmlNode3.Value;
+							cAddressRange.Index = rangeValueNode.Value;
 						}
-						xmlNode3 = xmlDocument3.SelectSingleNode("//AddressRange/StartAddress/text()");
-						if (xmlNode3 != null)
+						rangeValueNode = rangeDocument.SelectSingleNode("//AddressRange/StartAddress/text()");
+						if (rangeValueNode != null)
 						{
-							cAddressRange.StartAddress = xmlNode3.Value;
+							cAddressRange.StartAddress = rangeValueNode.Value;
 						}
-						xmlNode3 = xmlDocument3.SelectSingleNode("//AddressRange/EndAddress/text()");
-						if (xmlNode3 != null)
+						rangeValueNode = rangeDocument.SelectSingleNode("//AddressRange/EndAddress/text()");
+						if (rangeValueNode != null)
 						{
-							cAddressRange.EndAddress = xmlNode3.Value;
+							cAddressRange.EndAddress = rangeValueNode.Value;
 						}
 						AuthSetting.CommonMode.IPAddressRangeSettings.IPAddressRangeList.Add(cAddressRange.Copy());
 					}
@@ -559,10 +559,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 					}
 					xmlNodeList = xmlDocument.SelectNodes("//CompanyCode");
 					CCompanyCodeinf cCompanyCodeinf;
-					foreach (XmlNode item2 in xmlNodeList)
+					foreach (XmlNode companyCodeNode in xmlNodeList)
 					{
 						cCompanyCodeinf = new CCompanyCodeinf();
-						cCompanyCodeinf.CompanyCode = item2.InnerText;
+						cCompanyCodeinf.CompanyCode = companyCodeNode.InnerText;
 						AuthDeviceSetting.CardAuthSetting.CardAuthAttributeSetting.Ssfc.CompanyCodeList.Add(cCompanyCodeinf.Copy());
 					}
 				}
@@ -687,20 +687,20 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 				fax = (CPermanentFax)obj;
 				// Lines 2 to 4 are reread from the raw XML and overwrite the deserialized values
 				// only when the element is present.
-				XmlNode xmlNode2 = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line2Setting/text()");
-				if (xmlNode2 != null)
+				XmlNode valueNode = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line2Setting/text()");
+				if (valueNode != null)
 				{
-					fax.MultiLinesSetting.LineSetting.Line2Setting = xmlNode2.Value;
+					fax.MultiLinesSetting.LineSetting.Line2Setting = valueNode.Value;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line3Setting/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line3Setting/text()");
+				if (valueNode != null)
 				{
-					fax.MultiLinesSetting.LineSetting.Line3Setting = xmlNode2.Value;
+					fax.MultiLinesSetting.LineSetting.Line3Setting = valueNode.Value;
 				}
-				xmlNode2 = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line4Setting/text()");
-				if (xmlNode2 != null)
+				valueNode = xmlDocument.SelectSingleNode("//Fax/MultiLinesSetting/LineSetting/Line4Setting/text()");
+				if (valueNode != null)
 				{
-					fax.MultiLinesSetting.LineSetting.Line4Setting = xmlNode2.Value;
+					fax.MultiLinesSetting.LineSetting.Line4Setting = valueNode.Value;
 				}
 				return true;
 			}

@@ -31,7 +31,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 			// Returns -1 without reading anything when the file does not exist. A file whose
 			// section has only a header row returns 0 instead, so callers can tell the two cases
 			// apart.
-			if (System.IO.File.Exists((string)fileName) == false)
+			if (System.IO.File.Exists(fileName) == false)
 				return -1;
 			//. プログラムキー一覧（プログラムキー情報）が無い場合は無視
 			if(prgInfoList == null)
@@ -43,7 +43,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 			{
 				// m1 is reused as a scratch string. First it holds the whole "#Program" section
 				// text, and later each cell value in turn.
-				m1 = ReadSection((string)fileName, "#Program");
+				m1 = ReadSection(fileName, "#Program");
 
 				// A missing or empty section is treated the same as a missing file and returns -1.
 				if(m1 == null || m1.Length == 0)

@@ -1,8 +1,8 @@
 Namespace GUI.MdiChild.AdminSetting.Fax
     ''' <summary>
-    ''' Admin-setting screen of node AdminFaxMultiLine2Type (MultiLineSetting2). The first commit names it (its process
-    ''' class Common.Process.CMultiLineSetting2 and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
+    ''' Admin-setting screen of node AdminFaxMultiLine2Type (MultiLineSetting2), whose process class is
+    ''' Common.Process.CMultiLineSetting2. Like the screens beside it, it holds the list of settings
+    ''' (Common.CControl), one editor per setting
     ''' (shown for the selected row), and the device values read into the editors and written
     ''' back by GUIToObject.
     ''' </summary>

@@ -51,11 +51,11 @@ Namespace GUI
                 ' checks set. Error outranks edited, so node 7 shows an error whenever any child
                 ' is flagged in error.
                 If IsAddressSettingError() = True Then
-                    SetNodeText(CParameterInfo.NodeType.OnError, 7)
+                    SetNodeText(CParameterInfo.NodeType.OnError, TreeItem_AddressInfo)
                 ElseIf IsAddressSettingEdited() = True Then
-                    SetNodeText(CParameterInfo.NodeType.Edited, 7)
+                    SetNodeText(CParameterInfo.NodeType.Edited, TreeItem_AddressInfo)
                 Else
-                    SetNodeText(CParameterInfo.NodeType.Normal, 7)
+                    SetNodeText(CParameterInfo.NodeType.Normal, TreeItem_AddressInfo)
                 End If
 
             Catch
@@ -67,8 +67,8 @@ Namespace GUI
         Private Function IsAddressSettingError() As Boolean
             ' Only the non-VLAN child indices are read here, so the flags at 113 to 115 never
             ' affect node 7.
-            If (myIsErrorNode(8) = True) OrElse _
-                (myIsErrorNode(9) = True) OrElse _
+            If (myIsErrorNode(TreeItem_AddressSetting) = True) OrElse _
+                (myIsErrorNode(TreeItem_GroupSetting) = True) OrElse _
                 (myIsErrorNode(TreeItem_ProgramKeySetting) = True) OrElse _
                     (myIsErrorNode(TreeItem_PageNameSetting) = True) OrElse _
                     (myIsErrorNode(TreeItem_TitleSetting) = True) OrElse _
@@ -82,8 +82,8 @@ Namespace GUI
         ''' アドレス帳の設定が編集されたかどうか
         ''' </summary>
         Private Function IsAddressSettingEdited() As Boolean
-            If (myIsEditedNode(8) = True) OrElse _
-                (myIsEditedNode(9) = True) OrElse _
+            If (myIsEditedNode(TreeItem_AddressSetting) = True) OrElse _
+                (myIsEditedNode(TreeItem_GroupSetting) = True) OrElse _
                 (myIsEditedNode(TreeItem_ProgramKeySetting) = True) OrElse _
                 (myIsEditedNode(TreeItem_PageNameSetting) = True) OrElse _
                 (myIsEditedNode(TreeItem_TitleSetting) = True) OrElse _
@@ -140,7 +140,7 @@ Namespace GUI
             If bIsVLAN = True Then
                 nodeIndex = TreeItem_AddressSettingVLAN
             Else
-                nodeIndex = 8
+                nodeIndex = TreeItem_AddressSetting
             End If
 
             ' Error is tested before edited, so an entry that is both shows only as an error, and
@@ -169,7 +169,7 @@ Namespace GUI
             If bIsVLAN = True Then
                 nodeIndex = TreeItem_GroupSettingVLAN
             Else
-                nodeIndex = 9
+                nodeIndex = TreeItem_GroupSetting
             End If
 
             If (Utility.CGroupAbbr.IsError(objGroupAbbrCollection) = True) Then

@@ -37,18 +37,18 @@ Namespace GUI
             '**************************************************
             'アドレス帳画面を更新
             '**************************************************
-            If myAbstractMfpView(7) IsNot Nothing Then
-                DirectCast(myAbstractMfpView(7), MdiChild.AddressSetting.MfpAddressInfo).DispData()
+            If myAbstractMfpView(TreeItem_AddressInfo) IsNot Nothing Then
+                DirectCast(myAbstractMfpView(TreeItem_AddressInfo), MdiChild.AddressSetting.MfpAddressInfo).DispData()
             End If
 
             '**************************************************
             '追跡設定と認証ユーザは必要時のみ画面更新
             '**************************************************
-            If blnUpdateTrackList AndAlso myAbstractMfpView(5) IsNot Nothing Then
-                DirectCast(myAbstractMfpView(5), MdiChild.AuthSetting.MfpTrackSetting).DispListView()
+            If blnUpdateTrackList AndAlso myAbstractMfpView(TreeItem_TrackSetting) IsNot Nothing Then
+                DirectCast(myAbstractMfpView(TreeItem_TrackSetting), MdiChild.AuthSetting.MfpTrackSetting).DispListView()
             End If
-            If blnUpdateUserList AndAlso myAbstractMfpView(6) IsNot Nothing Then
-                DirectCast(myAbstractMfpView(6), MdiChild.AuthSetting.MfpUserSetting).DispListView()
+            If blnUpdateUserList AndAlso myAbstractMfpView(TreeItem_UserSetting) IsNot Nothing Then
+                DirectCast(myAbstractMfpView(TreeItem_UserSetting), MdiChild.AuthSetting.MfpUserSetting).DispListView()
             End If
 
             '**************************************************'

@@ -790,12 +790,12 @@ Namespace MainControl
             WriteToLocalFile = CBackupDataFactory.SaveWithCryptoTo(cont, localFilePath, cryptoKey)
             _Device = Nothing 'Added 2011/02/07 Sol_B_0143 PC対応
             'Memory overflow Add  Begin -------------------------------------------------
-            Dim i2 As Integer
+            Dim gen As Integer
 
             ' Each generation up to GC.MaxGeneration is collected in turn after the save, and the
             ' caller is blocked until the collections finish.
-            For i2 = 0 To GC.MaxGeneration
-                GC.Collect(i2)
+            For gen = 0 To GC.MaxGeneration
+                GC.Collect(gen)
             Next
         End Function
 

@@ -1,5 +1,5 @@
 ' Define tree of the plugin (limits of each device setting item, read by Define.Validater.Init),
-' generated from plugin 004's Define.Objects classes: the same class and member names, each member a
+' mirroring plugin 004's Define.Objects classes: the same class and member names, each member a
 ' CDefineItem or a node, without 004's copy/compare code that this plugin does not call.
 
 Namespace Define.Objects.Address

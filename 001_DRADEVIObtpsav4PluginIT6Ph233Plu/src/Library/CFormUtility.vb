@@ -1,5 +1,5 @@
 Namespace Library
-' Started from plugin 004's Library.CFormUtility, keeping only what this plugin calls; help file AdminToolHelp.chm.
+' Counterpart of plugin 004's Library.CFormUtility, with only what this plugin calls; help file AdminToolHelp.chm.
 ''' <summary>
 ''' All members are Shared. Resource keys are built from type names and control names, so renaming a
 ''' form, control or menu item changes the key it reads.

@@ -1,4 +1,4 @@
-' Taken over from plugin 004's Utility.CAdmin and put on V751: the choice lists of the fax, multi-line
+' Counterpart of plugin 004's Utility.CAdmin, on V751: the choice lists of the fax, multi-line
 ' fax, SMTP send and sleep settings (Common.Process.CFaxSetting, CMultiLineSetting2, CEmailSmtpSetting,
 ' CSleepSetting). The V751 fax areas name no USA, Canada or Israel, so the choices that 004 limits for
 ' those areas are offered as for every other area here.

@@ -1,4 +1,4 @@
-' Taken over from plugin 004's Utility.CAdmin and put on V751: the lists and the check of the fax
+' Counterpart of plugin 004's Utility.CAdmin, on V751: the lists and the check of the fax
 ' line dialog (Fax.FLineSetting), which UCtlAdminVoIPSetting opens.
 Namespace Utility
     Partial Public Class CAdmin

@@ -1,4 +1,4 @@
-' Taken over from plugin 004's Utility.CAdmin and put on V751: the list and check members the admin
+' Counterpart of plugin 004's Utility.CAdmin, on V751: the list and check members the admin
 ' network/fax dialogs and controls of this plugin call (IKE, IPsec, SMTP auth, fax sender, call time).
 Namespace Utility
     Partial Public Class CAdmin

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CAdmin (the members this plugin calls).
+' Counterpart of plugin 004's Utility.CAdmin (the members this plugin calls).
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.AdminSetting.Network
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CAuthICCServerGroupServerInfo.
+' Counterpart of plugin 004's Utility.CAuthICCServerGroupServerInfo.
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CAuthLdapServerSetting.
+' Counterpart of plugin 004's Utility.CAuthLdapServerSetting.
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
 Imports System.Collections
 

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CDeviceBasicInfo.
+' Counterpart of plugin 004's Utility.CDeviceBasicInfo.
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.MainControl.CListView
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CDeviceCounterInfo.
+' Counterpart of plugin 004's Utility.CDeviceCounterInfo.
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.MainControl.CListView
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.MainControl
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library

@@ -1,4 +1,4 @@
-' Started from plugin 004's Utility.CDeviceInfo.
+' Counterpart of plugin 004's Utility.CDeviceInfo.
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v2.Library.Combo
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library

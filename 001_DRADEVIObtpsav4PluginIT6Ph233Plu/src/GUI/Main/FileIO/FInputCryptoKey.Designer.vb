@@ -1,4 +1,4 @@
-' Started from plugin 004's FInputCryptoKey.Designer.vb.
+' Counterpart of plugin 004's FInputCryptoKey.Designer.vb.
 Namespace GUI.Main.FileIO
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FInputCryptoKey

@@ -1,4 +1,4 @@
-' Started from plugin 004's FInputCryptoKey.vb.
+' Counterpart of plugin 004's FInputCryptoKey.vb.
 Imports System.Windows.Forms
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library
 

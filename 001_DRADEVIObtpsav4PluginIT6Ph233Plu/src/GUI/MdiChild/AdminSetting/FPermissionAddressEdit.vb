@@ -1,4 +1,4 @@
-' Taken over from plugin 004 (same dialog, V751 data objects).
+' Counterpart of plugin 004's dialog of the same name, on V751 data objects.
 Namespace GUI.MdiChild.AdminSetting
     ''' <summary>
     ''' Edits one permitted address of the mail-print limit list (UCtlAdminMailPlintMailReceivePrintLimit):

@@ -1,6 +1,6 @@
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v4.DataObjectV751.Device.Common.NumberFormat
-' Started from plugin 004's CResultCounterLimitSetting: the track members this plugin calls, on V751 data
+' Counterpart of plugin 004's CResultCounterLimitSetting: the track members this plugin calls, on V751 data
 ' (which keeps a limit as its Limit text and has no limit/counter edit flags).
 Namespace GUI.Setting.Authentication
     ''' <summary>

@@ -1,4 +1,4 @@
-' Taken over from plugin 004's GUI.MdiChild.AdminSetting.Fax.FLineSetting and put on V751: the fax line dialog
+' Counterpart of plugin 004's GUI.MdiChild.AdminSetting.Fax.FLineSetting, on V751: the fax line dialog
 ' UCtlAdminVoIPSetting opens to edit one line.
 Namespace GUI.MdiChild.AdminSetting.Fax
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

@@ -1,4 +1,4 @@
-' Taken over from plugin 004 (same control, V751 data objects).
+' Counterpart of plugin 004's control of the same name, on V751 data objects.
 Namespace GUI.MdiChild.AdminSetting.UserControl
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UCtlAdminTimeRangeSetting

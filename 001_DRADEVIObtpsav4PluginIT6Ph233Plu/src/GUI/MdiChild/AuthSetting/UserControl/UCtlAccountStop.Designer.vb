@@ -1,4 +1,4 @@
-' Started from plugin 004's UCtlAccountStop (data objects V751 instead of V719).
+' Counterpart of plugin 004's UCtlAccountStop (data objects V751 instead of V719).
 Namespace GUI.MdiChild.AuthSetting.UserControl
 Partial Class UCtlAccountStop
     Inherits System.Windows.Forms.UserControl

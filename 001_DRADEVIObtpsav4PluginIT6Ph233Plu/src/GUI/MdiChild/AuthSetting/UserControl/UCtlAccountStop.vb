@@ -1,4 +1,4 @@
-' Started from plugin 004's UCtlAccountStop (data objects V751 instead of V719).
+' Counterpart of plugin 004's UCtlAccountStop (data objects V751 instead of V719).
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.Setting.Authentication.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define.Objects.Auth

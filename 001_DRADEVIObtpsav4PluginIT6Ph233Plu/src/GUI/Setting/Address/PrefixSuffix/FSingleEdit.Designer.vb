@@ -1,4 +1,4 @@
-' Started from plugin 004's FSingleEdit.Designer.vb (data objects V751 instead of V719).
+' Counterpart of plugin 004's FSingleEdit.Designer.vb (data objects V751 instead of V719).
 Namespace GUI.Setting.Address.PrefixSuffix
 Partial Class FSingleEdit
     Inherits System.Windows.Forms.Form

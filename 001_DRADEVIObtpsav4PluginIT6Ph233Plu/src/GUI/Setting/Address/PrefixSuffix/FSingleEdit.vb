@@ -1,4 +1,4 @@
-' Started from plugin 004's FSingleEdit.vb (data objects V751 instead of V719).
+' Counterpart of plugin 004's FSingleEdit.vb (data objects V751 instead of V719).
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Define
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library

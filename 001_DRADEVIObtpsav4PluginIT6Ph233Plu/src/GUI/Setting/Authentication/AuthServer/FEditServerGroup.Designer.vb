@@ -1,4 +1,4 @@
-' Started from plugin 004's FEditServerGroup.Designer.vb (data objects V751 instead of V719).
+' Counterpart of plugin 004's FEditServerGroup.Designer.vb (data objects V751 instead of V719).
 Namespace GUI.Setting.Authentication.AuthServer
 Partial Class FEditServerGroup
     Inherits System.Windows.Forms.Form

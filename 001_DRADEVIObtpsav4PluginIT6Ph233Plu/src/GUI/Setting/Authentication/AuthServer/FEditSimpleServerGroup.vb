@@ -1,4 +1,4 @@
-' Started from plugin 004's FEditSimpleServerGroup.vb (data objects V751 instead of V719).
+' Counterpart of plugin 004's FEditSimpleServerGroup.vb (data objects V751 instead of V719).
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.DataObject.Form
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.GUI.UserComponent

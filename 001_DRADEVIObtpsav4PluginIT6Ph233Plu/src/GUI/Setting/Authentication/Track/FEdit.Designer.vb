@@ -1,4 +1,4 @@
-' Started from plugin 004's FEdit (data objects V751 instead of V719).
+' Counterpart of plugin 004's FEdit (data objects V751 instead of V719).
 Namespace GUI.Setting.Authentication.Track
 Partial Class FEdit
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-' Started from plugin 004's FEdit (data objects V751 instead of V719).
+' Counterpart of plugin 004's FEdit (data objects V751 instead of V719).
 Imports DRADEVIO.bt.psa.v4.DataObjectV751
 Imports DRADEVIO.bt.psa.v2.Library.Combo
 Imports DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Library

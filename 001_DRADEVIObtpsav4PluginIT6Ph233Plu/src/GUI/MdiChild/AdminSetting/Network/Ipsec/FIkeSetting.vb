@@ -1,4 +1,4 @@
-' Taken over from plugin 004 (same dialog, V751 data objects).
+' Counterpart of plugin 004's dialog of the same name, on V751 data objects.
 Namespace GUI.MdiChild.AdminSetting.Network.Ipsec
     ''' <summary>
     ''' Edits the IKE settings of the IPsec list (UCtlAdminListIke): IKEv1 alone, or IKEv1 and

@@ -1,4 +1,4 @@
-' Taken over from plugin 004 (same dialog, V751 data objects).
+' Counterpart of plugin 004's dialog of the same name, on V751 data objects.
 Namespace GUI.MdiChild.AdminSetting.Network.Ipsec
     ''' <summary>
     ''' Edits one IPsec SA entry of the SA list (UCtlAdminListIpSecSa) on the copy the list hands in

@@ -141,7 +141,7 @@ Public Class CImportWindowCollection
 End Class
 
 ''' <summary>
-''' The main window's imports (issue 9 jobs 3 and 4) other than the list-file and LDAP ones, each
+''' The main window's imports other than the list-file and LDAP ones, each
 ''' chosen from its menu through the window's own handler, its dialogs answered as a user would.
 ''' </summary>
 <Collection("import window")>

@@ -38,8 +38,8 @@ Public Class ScreensAuthAddressTest
     End Function
 
     ''' <summary>
-    ''' Every node of these groups opens on a user-and-track device without throwing; a node whose
-    ''' screen the first commit does not hold (box root) gives no screen.
+    ''' Every node of these groups opens on a user-and-track device without throwing; a node the
+    ''' plugin has no screen for (box root) gives no screen.
     ''' </summary>
     <Fact>
     Public Sub EveryNodeOfTheGroupsOpens()

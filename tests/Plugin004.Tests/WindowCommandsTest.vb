@@ -345,7 +345,7 @@ Public Class CDialogAnswers
 End Class
 
 ''' <summary>
-''' The main window's commands (issue 9), each chosen from its menu on a loaded stand-in device,
+''' The main window's commands, each chosen from its menu on a loaded stand-in device,
 ''' through the window's own handlers; dialogs answered as a user would.
 ''' </summary>
 <Collection("window commands")>
@@ -461,7 +461,7 @@ Public Class WindowCommandsTest
     End Sub
 
     ''' <summary>
-    ''' Two restores in a row on one device (issue 39): each round File Export All, the device changes
+    ''' Two restores in a row on one device: each round File Export All, the device changes
     ''' and the window loads it again, File Import From File All of that round's export turns Write on,
     ''' and Write leaves the device holding the exported entries, its blank page names free slots.
     ''' </summary>

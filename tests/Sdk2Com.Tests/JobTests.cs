@@ -82,7 +82,7 @@ namespace Sdk2Com.Tests
         {
             using (var dev = new DeviceFolder())
             {
-                // A second bulk write to a device that holds the sample authentication setting (job 2).
+                // A second bulk write to a device that holds the sample authentication setting.
                 WriteSamples(dev.Path_, "127.0.0.1", 1);
                 WriteSamples(dev.Path_, "127.0.0.1", 2);
 
@@ -99,7 +99,7 @@ namespace Sdk2Com.Tests
         [Theory]
         [InlineData(true, 9, 6, 9)]   // a target with a hard disk takes the packages (asynchronous write, reported through callbacks)
         [InlineData(false, 9, 6, 9)]  // a target without one takes the entries one by one
-        [InlineData(true, 0, 6, 0)]   // a source and a target below OpenAPI 6.1 (job 1)
+        [InlineData(true, 0, 6, 0)]   // a source and a target below OpenAPI 6.1
         [InlineData(true, 9, 51, 1)]  // an OpenAPI 51.1 target takes the authentication setting and entries as packages
         public void BulkCopyBringsTheSourcesUsersTracksAndAddressesToTheTarget(bool targetHasHdd, int sourceMinor, int targetMajor, int targetMinor)
         {
@@ -185,7 +185,7 @@ namespace Sdk2Com.Tests
 
         [Theory]
         [InlineData(6, 9)]
-        [InlineData(51, 1)]  // read and written as package data (job 4)
+        [InlineData(51, 1)]  // read and written as package data
         public void WrittenDateTimeAndTimeZoneAreReadBackFromTheDeviceClock(int major, int minor)
         {
             using (var dev = new DeviceFolder())

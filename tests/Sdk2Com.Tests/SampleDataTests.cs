@@ -4,7 +4,7 @@ using Xunit;
 
 namespace Sdk2Com.Tests
 {
-    /// <summary>Job 7: sample data for templates.</summary>
+    /// <summary>The sample data for templates: addresses, groups, program keys and users.</summary>
     public class SampleDataTests
     {
         [Fact]

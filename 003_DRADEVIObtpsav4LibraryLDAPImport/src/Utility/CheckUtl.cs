@@ -69,12 +69,10 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility
         //---------------------------
         internal static bool chkPassword(string strCheckValue,ref EChkErrorCode enmErrorCode)
         {
-            string chkStr;
             //半角空白、"、+の場合はエラー
-            chkStr = strCheckValue;
 
             // 未入力時
-            if (chkStr == "")
+            if (strCheckValue == "")
             {
                 // An empty password is accepted.
                 enmErrorCode = EChkErrorCode.NONE;
@@ -83,14 +81,14 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Utility
 
             //----------
             // ￥0の場合
-            if (chkStr == @"\0" && chkStr != "")
+            if (strCheckValue == @"\0" && strCheckValue != "")
             {
                 enmErrorCode = EChkErrorCode.YEN_ZERO;
                 return false;
             }
 
             // Spaces, double quotes and plus signs are not allowed anywhere in the password.
-            if (chkStr.IndexOf(' ') > -1 || chkStr.IndexOf('"') > -1 || chkStr.IndexOf('+') > -1)
+            if (strCheckValue.IndexOf(' ') > -1 || strCheckValue.IndexOf('"') > -1 || strCheckValue.IndexOf('+') > -1)
             {
                 enmErrorCode = EChkErrorCode.PROHIBITION;
                 return false;

@@ -160,7 +160,6 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings
 
 			// フォーム移動
 			f = new FServerSetting(myProviderDataController, -1);
-			tmpLocation = new Point();
 			tmpLocation = Location;
 			// The child dialog opens 28 pixels right of and below this form. It needs the Manual
 			// start position set below, or the Location is ignored.
@@ -199,7 +198,6 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Settings
 
 			// フォーム移動
 			f = new FServerSetting(myProviderDataController, index);
-			tmpLocation = new Point();
 			tmpLocation = Location;
 			tmpLocation.X = tmpLocation.X + 28;
 			tmpLocation.Y = tmpLocation.Y + 28;

@@ -833,21 +833,21 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.AbbrUser
     private void setDirectories()
     {
       // COMMONとRequestのEnum変換
-      DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace tempRegistryPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER;
+      DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace enmRegistryHKEYPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER;
       switch (this.myLDAPImportData.Request.CommonSetting.RegistryHKEYPlace)
       {
         case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER:
-          tempRegistryPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER;
+          enmRegistryHKEYPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.CURRENT_USER;
           break;
         case DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Constant.Fixed.ERegistryHKEYPlace.LOCAL_MACHINE:
-          tempRegistryPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.LOCAL_MACHINE;
+          enmRegistryHKEYPlace = DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.Constant.Fixed.ERegistryHKEYPlace.LOCAL_MACHINE;
           break;
       }
 
       this.myProviderDataController = null;
       this.myProviderDataController
         = new DRADEVIO.bt.psa.v2.Library.LDAPSearchLib.CProviderDataController(
-        tempRegistryPlace,
+        enmRegistryHKEYPlace,
         this.myLDAPImportData.Request.CommonSetting.RegistryPath);
       // The controller is recreated each time so that servers added or changed in the settings
       // dialog show up in the directory list.

@@ -331,7 +331,7 @@ Namespace GUI.Main
             objTreeChildNodeP = AddNode(objTreeChildNode2, 92, 50)          '[AdminInformation]  - [Network Setting]  - [TCP/IP(Ipv6)]
             AddNode(objTreeChildNodeP, 93, 44)                              '[AdminInformation]  - [Network Setting]  - [TCP/IP(Ipv6)]  - [Port Setting]
             AddNode(objTreeChildNodeP, 94, 45)                              '[AdminInformation]  - [Network Setting]  - [TCP/IP(Ipv6)]  - [IP Filter Setting]
-            objTreeChildNodeP = AddNode(objTreeChildNode2, 104, TIMER_INTERVAL) '[AdminInformation]  - [Network Setting]  - [SMB]
+            objTreeChildNodeP = AddNode(objTreeChildNode2, 104, 100)        '[AdminInformation]  - [Network Setting]  - [SMB]
             objTreeChildNode2 = AddNode(objTreeChildNode, 33, 20)            '[AdminInformation]  - [Network Setting]  - [Device Collaboration]
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.IsSupportHddFunction Then
                 objTreeChildNode2 = AddNode(objTreeChildNode, 34, 21)        '[AdminInformation]  - [Network Setting]  - [External Application Integration]
@@ -456,7 +456,7 @@ Namespace GUI.Main
                 End If
                 'AuthLdapServerSetting
                 '[AuthInformation]  - [Authentication LDAP Server Setting]
-                objTreeChildNode2 = AddNode(objTreeChildNode, TIMER_INTERVAL, 74)
+                objTreeChildNode2 = AddNode(objTreeChildNode, 100, 74)
                 'Follow： Get node information for import ldap server setting
                 If Not m_PKIModeRuning AndAlso
                    m_ParameterInfo.DoAuthLdapServerSetting(
@@ -786,7 +786,7 @@ Namespace GUI.Main
             objTreeNode_AbbrInformation = AddNode(treFunc, 7, 31) '[AbbrInformation]
             AddNode(objTreeNode_AbbrInformation, 8, 32)
             AddNode(objTreeNode_AbbrInformation, 9, 33)
-            AddNode(objTreeNode_AbbrInformation, PROGRESS_VALUE, 34)
+            AddNode(objTreeNode_AbbrInformation, 10, 34)
             AddNode(objTreeNode_AbbrInformation, 68, 64)
             AddNode(objTreeNode_AbbrInformation, 11, 35)
             AddNode(objTreeNode_AbbrInformation, 12, 36)

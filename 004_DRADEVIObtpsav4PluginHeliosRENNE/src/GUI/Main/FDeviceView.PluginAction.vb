@@ -167,11 +167,10 @@ Namespace GUI.Main
             Case Else
                 'Extra-Card-Type対応
                 If cardType IsNot Nothing AndAlso cardType.StartsWith("ExtraCardType") Then
-                    Dim str As String = cardType
                     Dim type As CCardTypeInfo.ECardType = Nothing
                     ' Enum.Parse is case-sensitive. It throws ArgumentException when the name is
                     ' not an ECardType member, and nothing here catches it.
-                    type = DirectCast([Enum].Parse(GetType(CCardTypeInfo.ECardType), str), CCardTypeInfo.ECardType)
+                    type = DirectCast([Enum].Parse(GetType(CCardTypeInfo.ECardType), cardType), CCardTypeInfo.ECardType)
                     devcardTypeList.Add(type)
                 End If
         End Select

@@ -10,10 +10,8 @@ Partial Public Class CFileAccess
 #Region "Member:File"
 
 #Region "Constant"
-    ''' <summary>
-    ''' Inclusive upper bound for the certificate size an LDAP entry reports. A size of "8192" keeps
-    ''' the certificate, but "8193" drops it.
-    ''' </summary>
+    ' SMIME_MAX_SIZE, declared in CFileAccess.vb, is the inclusive upper bound for the certificate
+    ' size an LDAP entry reports. A size of "8192" keeps the certificate, but "8193" drops it.
 #End Region
 
 #End Region

@@ -123,10 +123,10 @@ Partial Public Class FScanSetting
         '領域消去
         ctlErase.GetData(objEditProgramKey.ScanConfiguration.OriginalErase)
 
-        ' b is the shared scratch value for every fine-adjust direction and for the user stamp
-        ' read below. Each GetData call into it must assign it, or the test that follows sees the
-        ' previous control's result.
-        Dim b As String = ""
+        ' strControlValue is the shared scratch value for every fine-adjust direction and for the
+        ' user stamp read below. Each GetData call into it must assign it, or the test that follows
+        ' sees the previous control's result.
+        Dim strControlValue As String = ""
 
         ' プログラム機能設定 ジョブ付加機能 印字設定
         objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.IsEnable = ctlOverLay_D.GetData()
@@ -144,25 +144,25 @@ Partial Public Class FScanSetting
 
             '微調整
             'LR
-            ctlOverLay_D_SetAdjustLR.GetData(b)
+            ctlOverLay_D_SetAdjustLR.GetData(strControlValue)
             ' The direction string is the on/off switch. "False" (the text of
             ' Convert.ToString(False)) or an empty string turns the adjustment off and leaves the
             ' stored Direction and Value as they were. Any other text is stored as the direction,
             ' and only then is the amount read. The same rule repeats for every stamp axis below.
-            If b = Convert.ToString(False) OrElse b = "" Then
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.Direction = strControlValue
                 ctlOverLay_D_AmountAdjustLR.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.Value)
             End If
             'TB
-            ctlOverLay_D_SetAdjustTB.GetData(b)
-            If b = Convert.ToString(False) OrElse b = "" Then
+            ctlOverLay_D_SetAdjustTB.GetData(strControlValue)
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.Direction = strControlValue
                 ctlOverLay_D_AmountAdjustTB.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.Value)
             End If
         End If
@@ -182,21 +182,21 @@ Partial Public Class FScanSetting
 
             '微調整
             'LR
-            ctlOverLay_P_SetAdjustLR.GetData(b)
-            If b = Convert.ToString(False) OrElse b = "" Then
+            ctlOverLay_P_SetAdjustLR.GetData(strControlValue)
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.Direction = strControlValue
                 ctlOverLay_P_AmountAdjustLR.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.Value)
             End If
             'TB
-            ctlOverLay_P_SetAdjustTB.GetData(b)
-            If b = Convert.ToString(False) OrElse b = "" Then
+            ctlOverLay_P_SetAdjustTB.GetData(strControlValue)
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.Direction = strControlValue
                 ctlOverLay_P_AmountAdjustTB.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.Value)
             End If
         End If
@@ -207,12 +207,12 @@ Partial Public Class FScanSetting
         ' otherwise the stored details stay unchanged.
         If objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.IsEnable Then
             ctlOverLay_S_TypeSelect.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.TypeSelect)
-            ctlOverLay_S_StampTypeUser.GetData(b)
+            ctlOverLay_S_StampTypeUser.GetData(strControlValue)
             ' Nothing from the user-stamp control keeps the DownloadFileID already on the key,
             ' while any string, empty included, replaces it. GetDisplayData falls back to the
             ' original key's ID in the same Nothing case.
-            If Not b Is Nothing Then
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.DownloadFileID = b
+            If Not strControlValue Is Nothing Then
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.DownloadFileID = strControlValue
             End If
 
             ctlOverLay_S_StampType.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.Type)
@@ -223,21 +223,21 @@ Partial Public Class FScanSetting
 
             '微調整
             'LR
-            ctlOverLay_S_SetAdjustLR.GetData(b)
-            If b = Convert.ToString(False) OrElse b = "" Then
+            ctlOverLay_S_SetAdjustLR.GetData(strControlValue)
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.Direction = strControlValue
                 ctlOverLay_S_AmountAdjustLR.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.Value)
             End If
             'TB
-            ctlOverLay_S_SetAdjustTB.GetData(b)
-            If b = Convert.ToString(False) OrElse b = "" Then
+            ctlOverLay_S_SetAdjustTB.GetData(strControlValue)
+            If strControlValue = Convert.ToString(False) OrElse strControlValue = "" Then
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.IsEnable = False
             Else
                 objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.IsEnable = True
-                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.Direction = b
+                objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.Direction = strControlValue
                 ctlOverLay_S_AmountAdjustTB.GetData(objEditProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.Value)
             End If
         End If

@@ -172,12 +172,12 @@ Partial Public Class FScanSetting
 
         'スタンプ
         '種別選択
-        Dim _flg As Boolean = False
+        Dim blnUserStampExists As Boolean = False
         ' Whether a registered user stamp exists decides which stamp types can be chosen.
-        _flg = CProgramKey.ChkEntryUserStamp(myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.FileListStamp)
-        ctlOverLay_S_TypeSelect.InitCombo(CProgramKey.GetStampTypeSelectItemList(_flg))
+        blnUserStampExists = CProgramKey.ChkEntryUserStamp(myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.FileListStamp)
+        ctlOverLay_S_TypeSelect.InitCombo(CProgramKey.GetStampTypeSelectItemList(blnUserStampExists))
         '登録ユーザスタンプ
-        If _flg Then
+        If blnUserStampExists Then
             ' The registered-stamp list is filled only when a user stamp exists. Otherwise
             ' ctlOverLay_S_StampTypeUser gets no items.
             ctlOverLay_S_StampTypeUser.InitCombo(CProgramKey.GetRegistStampItemList(myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.FileListStamp))
@@ -226,7 +226,7 @@ Partial Public Class FScanSetting
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub rdoEntryFalse_Acs_CheckedChanged(sender As Object, e As EventArgs)
-        Dim _flg As Boolean = False
+        Dim blnPdfEncryptEnable As Boolean = False
 
         ' Moves the selection to the first row before the settings change state. The list must
         ' hold at least one row here.
@@ -237,20 +237,20 @@ Partial Public Class FScanSetting
         'PDF・圧縮PDFの場合はフラグを立てる
         If Not rdoEntryFalse_Acs.Checked Then
             Dim _fileFormat As String = ""
-            Dim _fileFormatPages1 As String = ""
-            Dim _fileFormatPages2 As String = ""
+            Dim _outputPageMode As String = ""
+            Dim _pageUnit As String = ""
             ' Only the format value is used here, and the two page values are ignored.
-            Me.ctlFileFormat.GetData(_fileFormat, _fileFormatPages1, _fileFormatPages2)
+            Me.ctlFileFormat.GetData(_fileFormat, _outputPageMode, _pageUnit)
             ' Only "Pdf" and "CompactPdf" enable PDF encryption. The match is exact and
-            ' case-sensitive, so any other format leaves _flg False.
+            ' case-sensitive, so any other format leaves blnPdfEncryptEnable False.
             If _fileFormat = "Pdf" OrElse _
                 _fileFormat = "CompactPdf" Then
-                _flg = True
+                blnPdfEncryptEnable = True
             End If
         End If
         ' This is called on both branches, so PDF encryption is also disabled whenever reception
         ' is off.
-        SetControlEnablePdfEncrypt(_flg)
+        SetControlEnablePdfEncrypt(blnPdfEncryptEnable)
 
         ' The date, page and stamp overlays follow the same on/off state as the other settings.
         SetAllEnablePrintOverLay(Not rdoEntryFalse_Acs.Checked)

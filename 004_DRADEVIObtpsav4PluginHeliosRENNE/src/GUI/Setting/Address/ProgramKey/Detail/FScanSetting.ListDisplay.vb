@@ -276,19 +276,19 @@ Namespace GUI.Setting.Address.ProgramKey.Detail
         ''' <param name="enmType">[in]設定項目</param>
         ''' <remarks></remarks>
         Private Sub CreateViewSubItem(ByVal strTitle As String, ByVal strName As String, ByVal enmType As CConst.TypeProgramKey)
-            Dim strCompareVal1 As String
-            Dim strCompareVal2 As String
+            Dim strDisplayData As String
+            Dim strDefaultData As String
             Dim strDisplayValue As String
             ' The displayed data and the default data are compared only to choose the edit mode
             ' mark. The value shown in the row comes from GetDisplayValue.
-            strCompareVal1 = GetDisplayData(enmType)
-            strCompareVal2 = GetDefaultData(enmType)
+            strDisplayData = GetDisplayData(enmType)
+            strDefaultData = GetDefaultData(enmType)
             strDisplayValue = GetDisplayValue(enmType)
 
             Dim lviItem As ListViewItem
             ' The first column shows the edit mode worked out by comparing the displayed data with
             ' the default data. This is how a changed option is marked.
-            lviItem = Me.lstSetting.Items.Add(GetEditMode(strCompareVal1, strCompareVal2))
+            lviItem = Me.lstSetting.Items.Add(GetEditMode(strDisplayData, strDefaultData))
             lviItem.SubItems.Add(strTitle)
             lviItem.SubItems.Add(strName)
             lviItem.SubItems.Add(strDisplayValue)

@@ -281,10 +281,10 @@ Partial Public Class FScanSetting
         ' combination checks below see what is on screen now rather than what was loaded.
         GUIToObject(myEditProgramKey)
         For ind As Integer = 0 To lstSetting.Items.Count - 1
-            ' Column index 4 holds the per-row error text. It is cleared on every OK so that text
-            ' from an earlier attempt does not remain. Each row needs at least five subitems, or
-            ' this indexer throws.
-            lstSetting.Items(ind).SubItems(4).Text = ""
+            ' The result column holds the per-row error text. It is cleared on every OK so that
+            ' text from an earlier attempt does not remain. Each row needs at least five subitems,
+            ' or this indexer throws.
+            lstSetting.Items(ind).SubItems(COLUMN_RESULT).Text = ""
         Next
 
         ' The combination list is hidden and emptied before checking, so it shows only when this

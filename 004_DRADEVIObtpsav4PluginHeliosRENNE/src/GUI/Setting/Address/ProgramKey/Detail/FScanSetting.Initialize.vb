@@ -276,12 +276,13 @@ Partial Public Class FScanSetting
         ' When the list has no rows nothing is updated. Otherwise intListIndex must be a valid row
         ' index in lstSetting.
         If Me.lstSetting.Items.Count > 0 Then
-            ' Column 0 gets the edit-mode mark from comparing the displayed value with the
-            ' default, so a changed setting shows as edited.
-            Me.lstSetting.Items(intListIndex).SubItems(0).Text = GetEditMode(GetDisplayData(enmType), GetDefaultData(enmType))
-            ' Column 3 shows the new value, and column 4 is cleared for the changed row.
-            Me.lstSetting.Items(intListIndex).SubItems(3).Text = GetDisplayValue(enmType)
-            Me.lstSetting.Items(intListIndex).SubItems(4).Text = ""
+            ' The status column gets the edit-mode mark from comparing the displayed value with
+            ' the default, so a changed setting shows as edited.
+            Me.lstSetting.Items(intListIndex).SubItems(COLUMN_STATUS).Text = GetEditMode(GetDisplayData(enmType), GetDefaultData(enmType))
+            ' The value column shows the new value, and the result column is cleared for the
+            ' changed row.
+            Me.lstSetting.Items(intListIndex).SubItems(COLUMN_VALUE).Text = GetDisplayValue(enmType)
+            Me.lstSetting.Items(intListIndex).SubItems(COLUMN_RESULT).Text = ""
         End If
     End Sub
 

@@ -300,15 +300,15 @@ Partial Public Class FScanSetting
         ' The first error for a row replaces the empty cell, and later ones are appended after ",
         ' ". Errors A then B on the same row give "A, B". No error is ever removed here, so the
         ' cell must be cleared elsewhere before validating again.
-        If lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(4).Text = "" Then
-            lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(4).Text = GetResource(strErrorMessage)
+        If lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(COLUMN_RESULT).Text = "" Then
+            lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(COLUMN_RESULT).Text = GetResource(strErrorMessage)
         Else
-            lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(4).Text &= ", " & GetResource(strErrorMessage)
+            lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(COLUMN_RESULT).Text &= ", " & GetResource(strErrorMessage)
         End If
 
-        ' Column 0 is overwritten with the error mark, which replaces any changed mark that row
-        ' had.
-        lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(0).Text = GetResource("EditMode_Error")
+        ' The status column is overwritten with the error mark, which replaces any changed mark
+        ' that row had.
+        lstSetting.Items.Item(CInt(strListIndex)).SubItems.Item(COLUMN_STATUS).Text = GetResource("EditMode_Error")
     End Sub
 End Class
 End Namespace

@@ -608,18 +608,18 @@ Namespace GUI
 
             ' Neither view is checked for Nothing here, unlike in UpdateListViewItem. Both IP
             ' filtering views must exist before this is called.
-            Dim objFunc As MdiChild.AdminSetting.Network.IPFiltering.MfpAdmissionSetting
-            objFunc = DirectCast(myAbstractMfpView(TreeItem_IpFilterAdmission), MdiChild.AdminSetting.Network.IPFiltering.MfpAdmissionSetting)
+            Dim objAdmissionView As MdiChild.AdminSetting.Network.IPFiltering.MfpAdmissionSetting
+            objAdmissionView = DirectCast(myAbstractMfpView(TreeItem_IpFilterAdmission), MdiChild.AdminSetting.Network.IPFiltering.MfpAdmissionSetting)
             ' The same settings object is pushed into the admission view first and then into the
             ' rejection view. Each view reloads its fields before ReviewSubItem runs.
-            objFunc.ResetObjectToGUI(objDeviceAdminSetting)
-            objFunc.ReviewSubItem()
+            objAdmissionView.ResetObjectToGUI(objDeviceAdminSetting)
+            objAdmissionView.ReviewSubItem()
 
 
-            Dim objFunc2 As MdiChild.AdminSetting.Network.IPFiltering.MfpRejectionSetting
-            objFunc2 = DirectCast(myAbstractMfpView(TreeItem_IpFilterRejection), MdiChild.AdminSetting.Network.IPFiltering.MfpRejectionSetting)
-            objFunc2.ResetObjectToGUI(objDeviceAdminSetting)
-            objFunc2.ReviewSubItem()
+            Dim objRejectionView As MdiChild.AdminSetting.Network.IPFiltering.MfpRejectionSetting
+            objRejectionView = DirectCast(myAbstractMfpView(TreeItem_IpFilterRejection), MdiChild.AdminSetting.Network.IPFiltering.MfpRejectionSetting)
+            objRejectionView.ResetObjectToGUI(objDeviceAdminSetting)
+            objRejectionView.ReviewSubItem()
 
         End Sub
 #End Region

@@ -66,18 +66,18 @@ Namespace GUI
         Public Sub UpDateIpv6filteringTree( _
   ByVal objDeviceAdminSetting As CDeviceAdminSetting)
 
-            Dim objIPFiltering As MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6AdmissionSetting
-            Dim objIPFiltering2 As MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6RejectionSetting
+            Dim objAdmissionView As MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6AdmissionSetting
+            Dim objRejectionView As MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6RejectionSetting
 
-            objIPFiltering = CType(myAbstractMfpView(TreeItem_Ipv6FilterAdmission), MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6AdmissionSetting)
+            objAdmissionView = CType(myAbstractMfpView(TreeItem_Ipv6FilterAdmission), MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6AdmissionSetting)
             ' The admission view is reloaded from the device setting before its sub items are
             ' reviewed, and the rejection view then follows the same order.
-            objIPFiltering.ResetObjectToGUI(objDeviceAdminSetting)
-            objIPFiltering.ReviewSubItem()
+            objAdmissionView.ResetObjectToGUI(objDeviceAdminSetting)
+            objAdmissionView.ReviewSubItem()
 
-            objIPFiltering2 = CType(myAbstractMfpView(TreeItem_Ipv6FilterRejection), MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6RejectionSetting)
-            objIPFiltering2.ResetObjectToGUI(objDeviceAdminSetting)
-            objIPFiltering2.ReviewSubItem()
+            objRejectionView = CType(myAbstractMfpView(TreeItem_Ipv6FilterRejection), MdiChild.AdminSetting.Network.IPFiltering.MfpIPv6RejectionSetting)
+            objRejectionView.ResetObjectToGUI(objDeviceAdminSetting)
+            objRejectionView.ReviewSubItem()
         End Sub
 
         Public Sub UpDateDistributedScanSettingTree(ByVal objDeviceAdminSetting As CDeviceAdminSetting)

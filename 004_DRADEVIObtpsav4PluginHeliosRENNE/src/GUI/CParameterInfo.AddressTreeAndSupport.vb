@@ -17,14 +17,14 @@ Partial Public Class CParameterInfo
             CheckSubjectUpdate(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList, objDevice.DeviceData.DeviceAdminSetting.PermanentSetting, objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting)
             CheckContentUpdate(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ContentSettingList, objDevice.DeviceData.DeviceAdminSetting.PermanentSetting, objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting)
             CheckPrefixSuffixUpdate(objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList, objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList)
-            ' Runs after the Check calls because it reads the flags they just set. For item 7, the
-            ' parent of these address and subject items, an error wins over an edit.
+            ' Runs after the Check calls because it reads the flags they just set. For the address
+            ' info item, the parent of these address and subject items, an error wins over an edit.
             If IsAddressSettingError() Then
-                SetNodeText(NodeType.OnError, 7)
+                SetNodeText(NodeType.OnError, TreeItem_AddressInfo)
             ElseIf IsAddressSettingEdited() Then
-                SetNodeText(NodeType.Edited, 7)
+                SetNodeText(NodeType.Edited, TreeItem_AddressInfo)
             Else
-                SetNodeText(NodeType.Normal, 7)
+                SetNodeText(NodeType.Normal, TreeItem_AddressInfo)
             End If
         Catch ex As Exception
         End Try
@@ -33,16 +33,16 @@ Partial Public Class CParameterInfo
 
     Private Function IsAddressSettingError() As Boolean
 
-        ' Covers only the non-VLAN items. 8 and 9 are the address and group items that
-        ' CheckAbbrUpdate and CheckGroupAbbrUpdate pick when bIsVLAN is False, so items 113 to 115
-        ' never affect item 7.
-        Return myIsErrorNode(8) OrElse myIsErrorNode(9) OrElse myIsErrorNode(TreeItem_ProgramKeySetting) OrElse myIsErrorNode(TreeItem_PageNameSetting) OrElse myIsErrorNode(TreeItem_TitleSetting) OrElse myIsErrorNode(TreeItem_TextSetting) OrElse myIsErrorNode(TreeItem_PrefixSetting)
+        ' Covers only the non-VLAN items. TreeItem_AddressSetting and TreeItem_GroupSetting are the
+        ' items that CheckAbbrUpdate and CheckGroupAbbrUpdate pick when bIsVLAN is False, so items
+        ' 113 to 115 never affect TreeItem_AddressInfo.
+        Return myIsErrorNode(TreeItem_AddressSetting) OrElse myIsErrorNode(TreeItem_GroupSetting) OrElse myIsErrorNode(TreeItem_ProgramKeySetting) OrElse myIsErrorNode(TreeItem_PageNameSetting) OrElse myIsErrorNode(TreeItem_TitleSetting) OrElse myIsErrorNode(TreeItem_TextSetting) OrElse myIsErrorNode(TreeItem_PrefixSetting)
 
     End Function
 
     Private Function IsAddressSettingEdited() As Boolean
 
-        Return myIsEditedNode(8) OrElse myIsEditedNode(9) OrElse myIsEditedNode(TreeItem_ProgramKeySetting) OrElse myIsEditedNode(TreeItem_PageNameSetting) OrElse myIsEditedNode(TreeItem_TitleSetting) OrElse myIsEditedNode(TreeItem_TextSetting) OrElse myIsEditedNode(TreeItem_PrefixSetting)
+        Return myIsEditedNode(TreeItem_AddressSetting) OrElse myIsEditedNode(TreeItem_GroupSetting) OrElse myIsEditedNode(TreeItem_ProgramKeySetting) OrElse myIsEditedNode(TreeItem_PageNameSetting) OrElse myIsEditedNode(TreeItem_TitleSetting) OrElse myIsEditedNode(TreeItem_TextSetting) OrElse myIsEditedNode(TreeItem_PrefixSetting)
 
     End Function
 
@@ -70,12 +70,12 @@ Partial Public Class CParameterInfo
 
         Dim intFunctionItem As Integer
 
-        ' bIsVLAN selects the VLAN address item 113 instead of item 8, and both the node text and
-        ' the flag follow that item.
+        ' bIsVLAN selects the VLAN address item instead of the plain one, and both the node text
+        ' and the flag follow that item.
         If bIsVLAN Then
             intFunctionItem = TreeItem_AddressSettingVLAN
         Else
-            intFunctionItem = 8
+            intFunctionItem = TreeItem_AddressSetting
         End If
 
         If CAbbr.IsError(objAbbrCollection) Then
@@ -96,11 +96,11 @@ Partial Public Class CParameterInfo
 
         Dim intFunctionItem As Integer
 
-        ' bIsVLAN selects the VLAN group item 114 instead of item 9.
+        ' bIsVLAN selects the VLAN group item instead of the plain one.
         If bIsVLAN Then
             intFunctionItem = TreeItem_GroupSettingVLAN
         Else
-            intFunctionItem = 9
+            intFunctionItem = TreeItem_GroupSetting
         End If
 
         If CGroupAbbr.IsError(objGroupAbbrCollection) Then

@@ -445,9 +445,9 @@ Namespace GUI
         ''' </summary>
         ''' <remarks></remarks>
         Public Sub UpdateListViewByDeleteSpeedDial()
-            ' Slot 9 is refreshed as an MfpGroupSetting in UpdateListViewItem. Program keys are
-            ' refreshed afterwards because they are listed after the groups.
-            UpdateListViewItem(9)
+            ' The group slot is refreshed as an MfpGroupSetting in UpdateListViewItem. Program keys
+            ' are refreshed afterwards because they are listed after the groups.
+            UpdateListViewItem(TreeItem_GroupSetting)
             UpdateListViewItem(TreeItem_ProgramKeySetting)
         End Sub
 
@@ -482,8 +482,8 @@ Namespace GUI
         ''' </summary>
         ''' <remarks></remarks>
         Public Sub UpdateListViewByDeleteTrackAuth()
-            ' Slot 6 is the user view; see UpdateListViewItem.
-            UpdateListViewItem(6)
+            ' The user slot holds the user view; see UpdateListViewItem.
+            UpdateListViewItem(TreeItem_UserSetting)
         End Sub
 
         ''' <summary>
@@ -496,13 +496,12 @@ Namespace GUI
             ' A view slot that has not been created is skipped, so callers may pass indexes whose
             ' screen was never opened.
             If myAbstractMfpView(intFunctionItem) IsNot Nothing Then
-                ' Select Case takes the first matching Case. If TreeItem_ProgramKeySetting equals
-                ' one of the literal indexes above, that earlier branch runs instead. Indexes not
-                ' named here are ignored.
+                ' Select Case takes the first matching Case, so of two equal constants only the
+                ' earlier branch would run. Indexes not named here are ignored.
                 Select Case intFunctionItem
-                    Case 7
-                    Case 8
-                    Case 9
+                    Case TreeItem_AddressInfo
+                    Case TreeItem_AddressSetting
+                    Case TreeItem_GroupSetting
                         Dim objFunc As MdiChild.AddressSetting.MfpGroupSetting
                         ' DirectCast throws InvalidCastException if the view in this slot is of
                         ' another type, so each index must always hold the class it is cast to.
@@ -516,7 +515,7 @@ Namespace GUI
                         objFunc.GetDataCount()
                     ' The user view is refreshed with DispListView only, and its data count is not
                     ' re-read.
-                    Case 6
+                    Case TreeItem_UserSetting
                         Dim objFunc As MdiChild.AuthSetting.MfpUserSetting
                         objFunc = DirectCast(myAbstractMfpView(intFunctionItem), MdiChild.AuthSetting.MfpUserSetting)
                         objFunc.DispListView()

@@ -151,14 +151,14 @@ Namespace GUI
 
                 'update auth setting node
                 If IsAuthSettingError() Then
-                    ' Literal 4 is the same index CheckAuthSettingUpdate uses when bIsVLAN is
-                    ' False. That method records flags only, so this rollup is the only place the
+                    ' TreeItem_AuthSetting is the same index CheckAuthSettingUpdate uses when bIsVLAN
+                    ' is False. That method records flags only, so this rollup is the only place the
                     ' node's text is set.
-                    SetNodeText(NodeType.OnError, 4)
+                    SetNodeText(NodeType.OnError, TreeItem_AuthSetting)
                 ElseIf IsAuthSettingEdited() Then
-                    SetNodeText(NodeType.Edited, 4)
+                    SetNodeText(NodeType.Edited, TreeItem_AuthSetting)
                 Else
-                    SetNodeText(NodeType.Normal, 4)
+                    SetNodeText(NodeType.Normal, TreeItem_AuthSetting)
                 End If
 
 
@@ -255,14 +255,14 @@ Namespace GUI
         ''' <remarks></remarks>
         Private Function IsAuthSettingError() As Boolean
             ' Error wins over edited in every rollup. The parent shows OnError if any listed child
-            ' erred, even when others are only edited. Index 4 is listed so the auth setting's own
+            ' erred, even when others are only edited. TreeItem_AuthSetting is listed so its own
             ' state counts. TreeItem_JobExecution and TreeItem_LdapICAlternateExternalServer are
             ' absent and arrive only through the flags copied in UpdateAuthTree.
-            Return (myIsErrorNode(4) _
+            Return (myIsErrorNode(TreeItem_AuthSetting) _
                 OrElse myIsErrorNode(TreeItem_AuthModeServer) _
                 OrElse myIsErrorNode(TreeItem_AuthModeServerSetting) _
-                OrElse myIsErrorNode(5) _
-                OrElse myIsErrorNode(6) _
+                OrElse myIsErrorNode(TreeItem_TrackSetting) _
+                OrElse myIsErrorNode(TreeItem_UserSetting) _
                 OrElse myIsErrorNode(TreeItem_AuthLdapServerSetting) _
                 OrElse myIsErrorNode(TreeItem_PrintEasyAuthentication) _
                 OrElse myIsErrorNode(TreeItem_ProhibitionSetting) _
@@ -286,11 +286,11 @@ Namespace GUI
         Private Function IsAuthSettingEdited() As Boolean
             ' This must list the same indexes as IsAuthSettingError so edits and errors roll up
             ' from the same children.
-            Return (myIsEditedNode(4) _
+            Return (myIsEditedNode(TreeItem_AuthSetting) _
                 OrElse myIsEditedNode(TreeItem_AuthModeServer) _
                 OrElse myIsEditedNode(TreeItem_AuthModeServerSetting) _
-                OrElse myIsEditedNode(5) _
-                OrElse myIsEditedNode(6) _
+                OrElse myIsEditedNode(TreeItem_TrackSetting) _
+                OrElse myIsEditedNode(TreeItem_UserSetting) _
                 OrElse myIsEditedNode(TreeItem_AuthLdapServerSetting) _
                 OrElse myIsEditedNode(TreeItem_PrintEasyAuthentication) _
                 OrElse myIsEditedNode(TreeItem_ProhibitionSetting) _
@@ -435,7 +435,7 @@ Namespace GUI
             If bIsVLAN Then                                         '2009.12.22
                 node = TreeItem_AuthInformationVLAN                 '2009.12.22
             Else
-                node = 4                                            '2009.12.22
+                node = TreeItem_AuthSetting                         '2009.12.22
             End If                                                  '2009.12.22
 
             ' The error check comes first and returns, so a setting that is both in error and
@@ -458,9 +458,8 @@ Namespace GUI
         ''' <remarks></remarks>
         Private Sub CheckTrackUpdate(ByVal objTrackCollection As CTrackInfoCollection)
 
-            ' Literal 5 is the track node. Unlike CheckAuthSettingUpdate, this sets the node's
-            ' text itself.
-            Dim node As Integer = 5
+            ' Unlike CheckAuthSettingUpdate, this sets the track node's text itself.
+            Dim node As Integer = TreeItem_TrackSetting
 
             If CTrack.IsError(objTrackCollection) Then
                 SetNodeText(NodeType.OnError, node)
@@ -492,7 +491,7 @@ Namespace GUI
             Else                                                                                              '2009.12.22
                 ' Literal 6 is the non-VLAN user node, the counterpart of
                 ' TreeItem_UserSettingVLAN.
-                node = 6                                                                                      '2009.12.22
+                node = TreeItem_UserSetting                                                                   '2009.12.22
             End If                                                                                            '2009.12.22
 
 

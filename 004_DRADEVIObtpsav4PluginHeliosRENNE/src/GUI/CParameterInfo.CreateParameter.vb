@@ -142,29 +142,27 @@ Namespace GUI
 
             'プラグ名を定義する
             'System
-            FunctionStringArray(0) = CResource.GetResource("TreeItem_DeviceInfo", "", "")
-            ' Slots 0 to 3 use literal positions, and they match the order of FunctionValueArray:
-            ' 0 DeviceInfoRootType, 1 DeviceSystemType, 2 DeviceInOutputType, 3 DeviceCounterType.
-            ' Slot 2 is filled further down under 'Device'. Each statement writes only its own
-            ' slot, so the order of these assignments has no effect.
-            FunctionStringArray(1) = CResource.GetResource("TreeItem_SystemInfo", "", "")
-            FunctionStringArray(3) = CResource.GetResource("TreeItem_CounterInfo", "", "")
+            FunctionStringArray(TreeItem_DeviceInfo) = CResource.GetResource("TreeItem_DeviceInfo", "", "")
+            ' Slots 0 to 3 match the order of FunctionValueArray: 0 DeviceInfoRootType,
+            ' 1 DeviceSystemType, 2 DeviceInOutputType, 3 DeviceCounterType. Slot 2 is filled
+            ' further down under 'Device'. Each statement writes only its own slot, so the order of
+            ' these assignments has no effect.
+            FunctionStringArray(TreeItem_SystemInfo) = CResource.GetResource("TreeItem_SystemInfo", "", "")
+            FunctionStringArray(TreeItem_CounterInfo) = CResource.GetResource("TreeItem_CounterInfo", "", "")
             'Authentication
-            FunctionStringArray(4) = CResource.GetResource("TreeItem_AuthSetting", "", "")
+            FunctionStringArray(TreeItem_AuthSetting) = CResource.GetResource("TreeItem_AuthSetting", "", "")
             ' Slot 5 is AuthAccountType in FunctionValueArray, but its caption comes from the
             ' "TreeItem_TrackSetting" key. Resource key names do not always match node type names.
-            FunctionStringArray(5) = CResource.GetResource("TreeItem_TrackSetting", "", "")
-            FunctionStringArray(6) = CResource.GetResource("TreeItem_UserSetting", "", "")
+            FunctionStringArray(TreeItem_TrackSetting) = CResource.GetResource("TreeItem_TrackSetting", "", "")
+            FunctionStringArray(TreeItem_UserSetting) = CResource.GetResource("TreeItem_UserSetting", "", "")
             'Address
-            FunctionStringArray(7) = CResource.GetResource("TreeItem_AddressInfo", "", "")
+            FunctionStringArray(TreeItem_AddressInfo) = CResource.GetResource("TreeItem_AddressInfo", "", "")
             ' Slot 8 is AddressSpeedDialType and slot 9 is AddressGroupType, counted from the
-            ' start of FunctionValueArray. If an entry is inserted before them, these literal
-            ' positions point at the wrong node.
-            FunctionStringArray(8) = CResource.GetResource("TreeItem_AddressSetting", "", "")
-            FunctionStringArray(9) = CResource.GetResource("TreeItem_GroupSetting", "", "")
-            ' From here on, slots are mostly addressed through TreeItem_ constants. Each constant
-            ' must equal the position of its node type in FunctionValueArray, or the caption lands
-            ' on another node.
+            ' start of FunctionValueArray.
+            FunctionStringArray(TreeItem_AddressSetting) = CResource.GetResource("TreeItem_AddressSetting", "", "")
+            FunctionStringArray(TreeItem_GroupSetting) = CResource.GetResource("TreeItem_GroupSetting", "", "")
+            ' Each TreeItem_ constant must equal the position of its node type in
+            ' FunctionValueArray, or the caption lands on another node.
             FunctionStringArray(TreeItem_ProgramKeySetting) = CResource.GetResource("TreeItem_ProgramKeySetting", "", "")
             FunctionStringArray(TreeItem_PageNameSetting) = CResource.GetResource("TreeItem_PageNameSetting", "", "")
             FunctionStringArray(TreeItem_ProhibitionSetting) = CResource.GetResource("TreeItem_ProhibitionSetting", "", "")
@@ -187,9 +185,9 @@ Namespace GUI
             'Admin
             FunctionStringArray(TreeItem_SecurityRoot) = CResource.GetResource("TreeItem_SecurityRoot", "", "")
             FunctionStringArray(TreeItem_PowerManageRoot) = CResource.GetResource("TreeItem_PowerManageRoot", "", "")
-            ' This is the only literal position among the named slots. Position 22 is
-            ' AdminSleepSettingType in FunctionValueArray, counting from DeviceInfoRootType at 0.
-            FunctionStringArray(22) = CResource.GetResource("TreeItem_SleepSetting", "", "")
+            ' Position 22 is AdminSleepSettingType in FunctionValueArray, counting from
+            ' DeviceInfoRootType at 0.
+            FunctionStringArray(TreeItem_SleepSetting) = CResource.GetResource("TreeItem_SleepSetting", "", "")
             FunctionStringArray(TreeItem_WeeklySetting) = CResource.GetResource("TreeItem_WeeklySetting", "", "")
             FunctionStringArray(TreeItem_LearningTimer) = CResource.GetResource("TreeItem_LearningTimer", "", "")
             FunctionStringArray(TreeItem_OperatingDaySetting) = CResource.GetResource("TreeItem_OperatingDaySetting", "", "")
@@ -251,7 +249,7 @@ Namespace GUI
             FunctionStringArray(TreeItem_ProxySetting3) = CResource.GetResource("TreeItem_TreeItem_ProxySetting3", "", "")
             FunctionStringArray(TreeItem_SingleSignOnSetting) = CResource.GetResource("TreeItem_SingleSignOnSetting", "", "")
             'Device
-            FunctionStringArray(2) = CResource.GetResource("TreeItem_InOutputDevice_Setting", "", "")
+            FunctionStringArray(TreeItem_InOutputDevice_Setting) = CResource.GetResource("TreeItem_InOutputDevice_Setting", "", "")
             FunctionStringArray(TreeItem_AuthDeviceInfo) = CResource.GetResource("TreeItem_AuthDeviceInfo", "", "")
             FunctionStringArray(TreeItem_BoxSetting) = CResource.GetResource("TreeItem_Box_Setting", "", "")
             FunctionStringArray(TreeItem_AuthModeServerSetting) = CResource.GetResource("TreeItem_AuthModeServerSetting", "", "")

@@ -1,9 +1,8 @@
 Namespace GUI.MdiChild.AdminSetting
     ''' <summary>
-    ''' Admin-setting screen of node AdminBoxSettingType (BoxSetting). The first commit names it (its process
-    ''' class Common.Process.CBoxSetting and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
-    ''' (shown for the selected row), and the device values read into the editors and written
+    ''' Admin-setting screen of node AdminBoxSettingType (BoxSetting). It holds the list of settings
+    ''' (Common.CControl, which reads the editors through Common.Process.CBoxSetting), one editor per
+    ''' setting (shown for the selected row), and the device values read into the editors and written
     ''' back by GUIToObject.
     ''' </summary>
     Public Class MfpBoxSetting

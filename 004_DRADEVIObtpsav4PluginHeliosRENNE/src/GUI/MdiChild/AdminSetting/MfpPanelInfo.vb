@@ -1,8 +1,8 @@
 Namespace GUI.MdiChild.AdminSetting
     ''' <summary>
     ''' Admin-setting screen of node AdminPanelSettingType (the operation-panel branch of the function
-    ''' tree). The first commit names it (the function tree; it has no process class) but holds no file for it; it shows the branch's
-    ''' settings list through Common.CControl and reports the branch's state.
+    ''' tree); it has no process class. It shows the branch's settings list through Common.CControl
+    ''' and reports the branch's state.
     ''' </summary>
     Public Class MfpPanelInfo
         Inherits AbstractMfpView

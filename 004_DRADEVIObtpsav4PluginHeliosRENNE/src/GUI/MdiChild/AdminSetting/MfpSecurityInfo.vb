@@ -1,8 +1,7 @@
 Namespace GUI.MdiChild.AdminSetting
     ''' <summary>
     ''' Admin-setting screen of node AdminSecurityRootType (the security branch of the function
-    ''' tree). The first commit names it (its process class Common.Process.CSecurityInfo, which
-    ''' holds no setting, and the function tree) but holds no file for it; it shows the branch's
+    ''' tree); its process class Common.Process.CSecurityInfo holds no setting. It shows the branch's
     ''' settings list through Common.CControl and reports the branch's state.
     ''' </summary>
     Public Class MfpSecurityInfo

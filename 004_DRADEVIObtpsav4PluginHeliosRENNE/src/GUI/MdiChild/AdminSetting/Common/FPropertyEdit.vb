@@ -2,8 +2,9 @@ Namespace GUI.MdiChild.AdminSetting.Common
     ''' <summary>
     ''' Edit dialog of one or more setting entries (an IKE, IPsec SA, PFS or address-range entry):
     ''' each entry is shown in a property grid on its own tab and edited in place; OK keeps the
-    ''' edits, Cancel closes without them (callers hand in copies). The dialogs of the admin list
-    ''' controls that the first commit names but holds no file for are built on it.
+    ''' edits, Cancel closes without them (callers hand in copies). The IKE, IPsec SA, PFS and packet
+    ''' filtering dialogs (FIkeSetting, FIpsecSaSetting, FPfsSetting, FPacketFilteringSetting) are
+    ''' built on it.
     ''' </summary>
     Public Class FPropertyEdit
         Inherits System.Windows.Forms.Form

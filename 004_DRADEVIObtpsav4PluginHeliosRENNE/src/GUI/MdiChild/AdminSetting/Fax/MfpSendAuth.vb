@@ -1,9 +1,8 @@
 Namespace GUI.MdiChild.AdminSetting.Fax
     ''' <summary>
-    ''' Admin-setting screen of node AdminFaxSendAuthType (SendAuth). The first commit names it (its process
-    ''' class Common.Process.CSendAuth and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
-    ''' (shown for the selected row), and the device values read into the editors and written
+    ''' Admin-setting screen of node AdminFaxSendAuthType (SendAuth). It holds the list of settings
+    ''' (Common.CControl, which reads the editors through Common.Process.Fax.CSendAuth), one editor per
+    ''' setting (shown for the selected row), and the device values read into the editors and written
     ''' back by GUIToObject.
     ''' </summary>
     Public Class MfpSendAuth

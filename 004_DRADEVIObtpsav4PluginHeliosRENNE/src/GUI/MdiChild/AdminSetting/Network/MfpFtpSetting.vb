@@ -1,10 +1,9 @@
 Namespace GUI.MdiChild.AdminSetting.Network
     ''' <summary>
-    ''' Admin-setting screen of node AdminFtpType (FtpSetting). The first commit names it (its process
-    ''' class Common.Process.CFtpSetting and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
-    ''' (shown for the selected row), and the device values read into the editors and written
-    ''' back by GUIToObject.
+    ''' Admin-setting screen of node AdminFtpType (FtpSetting). It holds the list of settings
+    ''' (Common.CControl, which reads the editors through Common.Process.Network.CFtpSetting), one
+    ''' editor per setting (shown for the selected row), and the device values read into the editors and
+    ''' written back by GUIToObject.
     ''' </summary>
     Public Class MfpFtpSetting
         Inherits AbstractMfpView

@@ -1,10 +1,9 @@
 Namespace GUI.MdiChild.AdminSetting.Network
     ''' <summary>
-    ''' Admin-setting screen of node AdminSingleSignOnType (SingleSignOnSetting). The first commit names it (its process
-    ''' class Common.Process.CSingleSignOnSetting and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
-    ''' (shown for the selected row), and the device values read into the editors and written
-    ''' back by GUIToObject.
+    ''' Admin-setting screen of node AdminSingleSignOnType (SingleSignOnSetting). It holds the list of
+    ''' settings (Common.CControl, which reads the editors through
+    ''' Common.Process.Network.CSingleSignOnSetting), one editor per setting (shown for the selected
+    ''' row), and the device values read into the editors and written back by GUIToObject.
     ''' </summary>
     Public Class MfpSingleSignOnSetting
         Inherits AbstractMfpView

@@ -1,10 +1,9 @@
 Namespace GUI.MdiChild.AdminSetting.Network.Proxy
     ''' <summary>
-    ''' Admin-setting screen of node AdminProxySetting1 (ProxySetting). The first commit names it (its process
-    ''' class Common.Process.CProxySetting and the function tree) but holds no file for it; this is the plainest form
-    ''' of the screens beside it: the list of settings (Common.CControl), one editor per setting
-    ''' (shown for the selected row), and the device values read into the editors and written
-    ''' back by GUIToObject.
+    ''' Admin-setting screen of node AdminProxySetting1 (ProxySetting). It holds the list of settings
+    ''' (Common.CControl, which reads the editors through Common.Process.Network.Proxy.CProxySetting),
+    ''' one editor per setting (shown for the selected row), and the device values read into the editors
+    ''' and written back by GUIToObject.
     ''' </summary>
     Public Class MfpProxySetting
         Inherits AbstractMfpView

@@ -895,8 +895,8 @@ Namespace Utility
 			End If
 
 			'同じ文字列か？
-			Dim charlb As Char = _Password(0)
-			If _Password.Equals(New String(charlb, _Password.Length)) Then
+			Dim chrFirst As Char = _Password(0)
+			If _Password.Equals(New String(chrFirst, _Password.Length)) Then
 
 				Return False
 			End If

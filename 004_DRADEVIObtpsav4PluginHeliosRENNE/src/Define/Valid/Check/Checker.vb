@@ -634,13 +634,13 @@ Namespace Define.Valid.Check
             Dim myByte As Byte
             Dim cntLen As Integer = 0
             Dim hexStr As String = Nothing
-            Dim getchar01 As String = ""
+            Dim strHexKey As String = ""
             For i = 1 To iLen
                 myByte = byt(iPos + i - 1)
                 hexStr = "0" & myByte.ToString("X")
-                getchar01 += hexStr.Substring(hexStr.Length - 2, 2)
+                strHexKey += hexStr.Substring(hexStr.Length - 2, 2)
             Next i
-            Select Case getchar01
+            Select Case strHexKey
                 Case "C2B4"		'「´」(アキュート・アクセント)
                     cntLen = 1
                 Case "C2A8"		'「¨」(ダイエレシス)
@@ -661,9 +661,9 @@ Namespace Define.Valid.Check
                     ' Three-byte keys in these two ranges count 1 instead of 2. The numeric
                     ' comparison holds because every three-byte key is exactly six hex digits, and
                     ' two-byte keys are always below these ranges.
-                    If Convert.ToInt32("EFBDA1", 16) <= Convert.ToInt32(getchar01, 16) AndAlso Convert.ToInt32(getchar01, 16) <= Convert.ToInt32("EFBDBF", 16) Then
+                    If Convert.ToInt32("EFBDA1", 16) <= Convert.ToInt32(strHexKey, 16) AndAlso Convert.ToInt32(strHexKey, 16) <= Convert.ToInt32("EFBDBF", 16) Then
                         cntLen = 1
-                    ElseIf Convert.ToInt32("EFBE80", 16) <= Convert.ToInt32(getchar01, 16) AndAlso Convert.ToInt32(getchar01, 16) <= Convert.ToInt32("EFBE9F", 16) Then
+                    ElseIf Convert.ToInt32("EFBE80", 16) <= Convert.ToInt32(strHexKey, 16) AndAlso Convert.ToInt32(strHexKey, 16) <= Convert.ToInt32("EFBE9F", 16) Then
                         cntLen = 1
                     Else
                         'オーソドックス

@@ -815,14 +815,14 @@ Public Class MfpProgramKeySetting
             Dim objSelectEntryMode As DataObjectV719.Device.Address.CProgramKey
 
             '一括設定時に使用するオブジェクトの作成
-            Dim objOBBC05 As FSelectReferMulti
+            Dim objSelectReferMulti As FSelectReferMulti
 
             'ダイアログ表示用オブジェクト生成
-            objOBBC05 = New FSelectReferMulti(m_DeviceInfo, strRefer, strReferPossibleLevel, m_ParameterInfo)
-            objOBBC05.IsGroupEdit = False
+            objSelectReferMulti = New FSelectReferMulti(m_DeviceInfo, strRefer, strReferPossibleLevel, m_ParameterInfo)
+            objSelectReferMulti.IsGroupEdit = False
             ' Finally disposes the dialog even if applying the changes throws.
             Try
-                If objOBBC05.ShowDialog() = DialogResult.OK Then
+                If objSelectReferMulti.ShowDialog() = DialogResult.OK Then
                     '編集ボタン押下時
 
 
@@ -836,12 +836,12 @@ Public Class MfpProgramKeySetting
                         '比較用データの作成
                         objOriginalProgramKey = Me.CreateOriginalInfo(objArrayEntryModeNo(intIndex), objSelectEntryMode)
 
-                        objSelectEntryMode.ReferLicence.UseReferLicence = objOBBC05.UseReferLicence
+                        objSelectEntryMode.ReferLicence.UseReferLicence = objSelectReferMulti.UseReferLicence
 
                         If objSelectEntryMode.ReferLicence.UseReferLicence = "Level" Then
-                            objSelectEntryMode.ReferLicence.ReferPossibleLevel = objOBBC05.ReferPossibleLevel
+                            objSelectEntryMode.ReferLicence.ReferPossibleLevel = objSelectReferMulti.ReferPossibleLevel
                         ElseIf objSelectEntryMode.ReferLicence.UseReferLicence = "Group" Then
-                            objSelectEntryMode.ReferLicence.ReferGroupNo = objOBBC05.ReferGroupNo
+                            objSelectEntryMode.ReferLicence.ReferGroupNo = objSelectReferMulti.ReferGroupNo
                         End If
 
                         '編集フラグを更新
@@ -874,8 +874,8 @@ Public Class MfpProgramKeySetting
 
                 'コンポーネントトレイに作成されたオブジェクトを解放する
                 'ご参照: FxCop CA2000
-                objOBBC05.Dispose()
-                objOBBC05 = Nothing
+                objSelectReferMulti.Dispose()
+                objSelectReferMulti = Nothing
             End Try
 
 

@@ -134,7 +134,6 @@ Public Class MfpAppSetting
     ''' --------------------------------------------------------------------
     Private Sub CreateListView()
 
-        Dim int As Integer = 0
         Dim objTag As Object = Nothing
 
         ' The first existing row's Tag is kept and given to every rebuilt row, and is Nothing when
@@ -158,7 +157,6 @@ Public Class MfpAppSetting
             item.SubItems.Add(li.AppName)
             item.SubItems.Add(ctlAppSetting.GetGroupName(li.AppGroupIndex, "-"))
             item.SubItems.Add("")
-            int = int + 1
         Next
         lstSetting.ListViewItemSorter = New ListViewItemComparer(1)
         lstSetting.EndUpdate()
@@ -191,13 +189,13 @@ Public Class MfpAppSetting
         ' Returns 0 when the row's AppId matches no entry. For example, with data order AppId 20
         ' then 5, row 0 shows 5 and maps to index 1.
         Dim intRet As Integer = 0
-        Dim int As Integer = 0
+        Dim intDataIndex As Integer = 0
         For Each li As CGroupAffiliationApp In myAppListData
             If lstSetting.Items(intListIndex).SubItems(1).Text = li.AppId Then
-                intRet = int
+                intRet = intDataIndex
                 Exit For
             End If
-            int = int + 1
+            intDataIndex = intDataIndex + 1
         Next
         Return intRet
     End Function

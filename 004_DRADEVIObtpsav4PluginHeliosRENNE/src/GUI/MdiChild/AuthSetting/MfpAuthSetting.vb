@@ -2296,12 +2296,12 @@ Partial Public Class MfpAuthSetting
         If objForm.ShowDialog = DialogResult.OK Then
 
 
-            Dim tmp As DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList
+            Dim objOldServerInfoList As DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfoList
 
             ' This holds the current server list object. The assignment below replaces
             ' AuthSetting, but this reference still points at the old list, which receives the
             ' template's servers and is put back at the end.
-            tmp = Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList
+            objOldServerInfoList = Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList
 
             Dim ca As DataObjectV719.Device.UserAuth.CAuthSetting = Nothing
 
@@ -2436,10 +2436,10 @@ Partial Public Class MfpAuthSetting
                     ' list that is not an entry. That slot's Index becomes its one-based position:
                     ' slot 0 gets "1", slot 2 gets "3". Entries already in the old list stay, and
                     ' a template server finding no free slot is dropped.
-                    For i As Integer = 0 To tmp.Count - 1
-                        If tmp.Item(i).IsEntry = False Then
-                            tmp.Item(i) = objAuthenticationServerInfo
-                            tmp.Item(i).Index = (i + 1).ToString
+                    For i As Integer = 0 To objOldServerInfoList.Count - 1
+                        If objOldServerInfoList.Item(i).IsEntry = False Then
+                            objOldServerInfoList.Item(i) = objAuthenticationServerInfo
+                            objOldServerInfoList.Item(i).Index = (i + 1).ToString
                             Exit For
                         End If
                     Next
@@ -2482,7 +2482,7 @@ Partial Public Class MfpAuthSetting
             End If
 
             ' The merged old list replaces the template's list.
-            Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList = tmp
+            Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.ServerGroupSetting.AuthenticationServerInfoList = objOldServerInfoList
             ' Keeps the saved AD ticket reuse time.
             Me.m_DeviceInfo.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTimeV2 = Me.m_DeviceInfo.DeviceDataB02.Authentication.AuthSetting.AuthMode.ServerSetting.ActiveDirectoryTicket.ReusableTimeV2
 

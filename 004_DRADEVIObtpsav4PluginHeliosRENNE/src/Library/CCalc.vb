@@ -79,10 +79,10 @@ Namespace Library
 				' Dividing by 1/denominator counts steps of 1/denominator: 8.5 with 16 gives 136,
 				' so 8 and 8/16. Negative input keeps the sign on both parts; denominator 0 ends
 				' in False with both outputs 0.
-				Dim targetFloat As Double = CType((float / (1 / denominator)), Double)
+				Dim targetFloat As Double = float / (1 / denominator)
 				Dim jisu As Integer = System.Convert.ToInt32(targetFloat.ToString("0"))
-				Seisubu = CType(jisu \ denominator, Integer)
-				numerator = CType(jisu Mod denominator, Integer)
+				Seisubu = jisu \ denominator
+				numerator = jisu Mod denominator
 				Return True
 			Catch ex As Exception
 				Seisubu = 0

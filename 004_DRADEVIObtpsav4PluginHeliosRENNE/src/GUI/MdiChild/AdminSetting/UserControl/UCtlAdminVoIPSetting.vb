@@ -345,17 +345,17 @@ Public Class UCtlAdminVoIPSetting
 
         myListColumnCollection.Add(New CListColumn(SUBITEM_NUMBER, _
                                                    Library.CResource.GetResource("ColumnName_Number", "", ""), _
-                                                   CInt(30), _
+                                                   30, _
                                                    HorizontalAlignment.Left, _
                                                    True))
         myListColumnCollection.Add(New CListColumn(SUBITEM_V8V34PROTOCOLTX, _
                                                    Library.CResource.GetResource("ColumnName_V8V34ProtocolTx", "", ""), _
-                                                   CInt(120), _
+                                                   120, _
                                                    HorizontalAlignment.Left, _
                                                    True))
         myListColumnCollection.Add(New CListColumn(SUBITEM_V8V34PROTOCOL, _
                                                    Library.CResource.GetResource("ColumnName_V8V34Protocol", "", ""), _
-                                                   CInt(120), _
+                                                   120, _
                                                    HorizontalAlignment.Left, _
                                                    True))
         ' Columns are added in display order, which is not the order of the SUBITEM numbers. ECM
@@ -364,22 +364,22 @@ Public Class UCtlAdminVoIPSetting
         ' stay the number column.
         myListColumnCollection.Add(New CListColumn(SUBITEM_V17TXMAXSPEED, _
                                                    Library.CResource.GetResource("ColumnName_V17TxMaxSpeed", "", ""), _
-                                                   CInt(120), _
+                                                   120, _
                                                    HorizontalAlignment.Left, _
                                                    True))
         myListColumnCollection.Add(New CListColumn(SUBITEM_V17RXMAXSPEED, _
                                                    Library.CResource.GetResource("ColumnName_V17RxMaxSpeed", "", ""), _
-                                                   CInt(120), _
+                                                   120, _
                                                    HorizontalAlignment.Left, _
                                                    True))
         myListColumnCollection.Add(New CListColumn(SUBITEM_CORDINGABILITY, _
                            Library.CResource.GetResource("ColumnName_CordingAbility", "", ""), _
-                           CInt(120), _
+                           120, _
                            HorizontalAlignment.Left, _
                            True))
         myListColumnCollection.Add(New CListColumn(SUBITEM_ECM, _
                            Library.CResource.GetResource("ColumnName_VoIPECM", "", ""), _
-                           CInt(120), _
+                           120, _
                            HorizontalAlignment.Left, _
                            True))
 

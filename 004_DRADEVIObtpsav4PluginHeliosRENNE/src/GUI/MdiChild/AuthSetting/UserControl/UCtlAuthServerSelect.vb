@@ -155,7 +155,7 @@ Public Class UCtlAuthServerSelect
     ''' <remarks></remarks>
     Public Function GetText() As String
         Dim value As String = ""
-        value = CType(txtID.Text, String)
+        value = txtID.Text
         ' A cleared selection reads as the "NoSpecification" resource text, whatever txtID
         ' currently shows.
         If "0".Equals(mySelectedValue) Then

@@ -177,7 +177,7 @@ Public Class FSelectBoxList
         ' against the current resource text, so the status cell must hold the same string.
         If lstRecord.SelectedItems.Count > 0 Then
 
-            If CType(lstRecord.SelectedItems(0).SubItems(ITEM_SELECTED).Text, String).Equals(CResource.GetResource("EditMode_Registered", "", "")) Then
+            If lstRecord.SelectedItems(0).SubItems(ITEM_SELECTED).Text.Equals(CResource.GetResource("EditMode_Registered", "", "")) Then
                 btnOK.Enabled = False
             Else
                 btnOK.Enabled = True
@@ -351,7 +351,7 @@ Public Class FSelectBoxList
 
         If lstRecord.SelectedItems.Count > 0 Then
             ' Same rule as at Load, keeping OK in step with each change of selection.
-            If CType(lstRecord.SelectedItems(0).SubItems(ITEM_SELECTED).Text, String).Equals(CResource.GetResource("EditMode_Registered", "", "")) Then
+            If lstRecord.SelectedItems(0).SubItems(ITEM_SELECTED).Text.Equals(CResource.GetResource("EditMode_Registered", "", "")) Then
                 btnOK.Enabled = False
             Else
                 btnOK.Enabled = True

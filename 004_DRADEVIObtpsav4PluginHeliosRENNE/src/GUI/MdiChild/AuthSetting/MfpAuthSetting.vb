@@ -425,8 +425,8 @@ Partial Public Class MfpAuthSetting
                 intErrorIndex = Me.GetErrorIndex()
 
                 If intErrorIndex <> -1 Then
-                    Me.lstSetting.Items(intErrorIndex).SubItems(0).Text = Library.CResource.GetResource("EditMode_Error")
-                    Me.lstSetting.Items(intErrorIndex).SubItems(3).Text = Library.CResource.GetResource(strErrorMsg)
+                    Me.lstSetting.Items(intErrorIndex).SubItems(COLUMN_STATUS).Text = Library.CResource.GetResource("EditMode_Error")
+                    Me.lstSetting.Items(intErrorIndex).SubItems(COLUMN_RESULT).Text = Library.CResource.GetResource(strErrorMsg)
                 End If
             End If
             If intErrorItemArray IsNot Nothing Then
@@ -434,8 +434,8 @@ Partial Public Class MfpAuthSetting
                     intErrorIndex = Me.GetErrorIndex(intErrorItemArray(i))
 
                     If intErrorIndex <> -1 Then
-                        Me.lstSetting.Items(intErrorIndex).SubItems(0).Text = Library.CResource.GetResource("EditMode_Error")
-                        Me.lstSetting.Items(intErrorIndex).SubItems(3).Text = Library.CResource.GetResource(strErrorItemArray(i))
+                        Me.lstSetting.Items(intErrorIndex).SubItems(COLUMN_STATUS).Text = Library.CResource.GetResource("EditMode_Error")
+                        Me.lstSetting.Items(intErrorIndex).SubItems(COLUMN_RESULT).Text = Library.CResource.GetResource(strErrorItemArray(i))
                     End If
                 Next
             End If

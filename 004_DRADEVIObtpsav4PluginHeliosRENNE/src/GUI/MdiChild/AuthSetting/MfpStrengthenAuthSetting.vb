@@ -602,8 +602,7 @@ Namespace GUI.MdiChild.AuthSetting
                 lstSetting.Items(intListIndex).SubItems(COLUMN_RESULT).Text = ""
 
                 If intErrorIndex <> -1 Then
-                    ' SubItems(0) is the status column.
-                    lstSetting.Items(intErrorIndex).SubItems(0).Text = Library.CResource.GetResource("EditMode_Error", "", "")
+                    lstSetting.Items(intErrorIndex).SubItems(COLUMN_STATUS).Text = Library.CResource.GetResource("EditMode_Error", "", "")
                     lstSetting.Items(intErrorIndex).SubItems(COLUMN_RESULT).Text = Library.CResource.GetResource(strErrorMessageId, "", "")
                 End If
 
@@ -617,9 +616,9 @@ Namespace GUI.MdiChild.AuthSetting
                         ' an enabled control. A disabled row is left blank even if its value
                         ' differs.
                         If Not strDefault = strDisplay And Me.GetControl(enmType).Enabled Then
-                            lstSetting.Items(intListIndex).SubItems(0).Text = Library.CResource.GetResource("EditMode_Update", "", "")
+                            lstSetting.Items(intListIndex).SubItems(COLUMN_STATUS).Text = Library.CResource.GetResource("EditMode_Update", "", "")
                         ElseIf Not Me.GetControl(enmType).Enabled Then
-                            lstSetting.Items(intListIndex).SubItems(0).Text = ""
+                            lstSetting.Items(intListIndex).SubItems(COLUMN_STATUS).Text = ""
                         End If
                     End If
                 End If

@@ -223,8 +223,8 @@ Public Class FSelectBoxList
 
                 ' An unset mySelectedID compares equal to an empty ID cell in VB string
                 ' comparison. Every row with a matching ID is relabelled.
-                If lstRecord.Items(rowindex).SubItems(1).Text = mySelectedID Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Select", "", "")
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text = mySelectedID Then
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Select", "", "")
                     lstRecord.Items(rowindex).Selected = True
                     lstRecord.Items(rowindex).Focused = True
                     lstRecord.Items(rowindex).EnsureVisible()
@@ -248,26 +248,26 @@ Public Class FSelectBoxList
 
                 ' A row counts as registered only when its ID matches one of the four
                 ' ApplicationId slots and that slot's key is "OpenapiAppliAndIws".
-                If lstRecord.Items(rowindex).SubItems(1).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId1) And _
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId1) And _
                     Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key1.Equals("OpenapiAppliAndIws") Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Registered", "", "")
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Registered", "", "")
                 End If
-                If lstRecord.Items(rowindex).SubItems(1).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId2) And _
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId2) And _
                     Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key2.Equals("OpenapiAppliAndIws") Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Registered", "", "")
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Registered", "", "")
                 End If
-                If lstRecord.Items(rowindex).SubItems(1).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId3) And _
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId3) And _
                     Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key3.Equals("OpenapiAppliAndIws") Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Registered", "", "")
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Registered", "", "")
                 End If
-                If lstRecord.Items(rowindex).SubItems(1).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId4) And _
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text.Equals(Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.ApplicationId4) And _
                     Me.myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.ApplicationKey.Key4.Equals("OpenapiAppliAndIws") Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Registered", "", "")
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Registered", "", "")
                 End If
                 ' This runs after the registered checks, so the current selection ends up labelled
                 ' EditMode_Select even if it is registered, and OK stays enabled for it.
-                If lstRecord.Items(rowindex).SubItems(1).Text = mySelectedID Then
-                    lstRecord.Items(rowindex).SubItems(0).Text = CResource.GetResource("EditMode_Select", "", "")
+                If lstRecord.Items(rowindex).SubItems(ITEM_ID).Text = mySelectedID Then
+                    lstRecord.Items(rowindex).SubItems(ITEM_SELECTED).Text = CResource.GetResource("EditMode_Select", "", "")
                     lstRecord.Items(rowindex).Selected = True
                     lstRecord.Items(rowindex).Focused = True
                 End If

@@ -796,9 +796,8 @@ Public Class FCommunicationSetting
 
         '変更状態をクリアする
         For intCount As Integer = 0 To Me.lstSetting.Items.Count - 1
-            ' Index 4 is COLUMN_RESULT. Old error text is cleared so that validation can refill
-            ' it.
-            Me.lstSetting.Items(intCount).SubItems(4).Text = ""
+            ' Old error text is cleared so that validation can refill it.
+            Me.lstSetting.Items(intCount).SubItems(COLUMN_RESULT).Text = ""
         Next intCount
 
         'コンビネーションチェックエラーリストは非表示にする
@@ -898,9 +897,9 @@ Public Class FCommunicationSetting
         If lstSetting.Items.Count > 0 Then
             ' After an edit, the row's status and value are recomputed and the old validation text
             ' is cleared.
-            lstSetting.Items(intListIndex).SubItems(0).Text = GetEditMode(GetDisplayData(enmType), GetDefaultData(enmType))
-            lstSetting.Items(intListIndex).SubItems(3).Text = GetDisplayValue(enmType)
-            lstSetting.Items(intListIndex).SubItems(4).Text = ""
+            lstSetting.Items(intListIndex).SubItems(COLUMN_STATUS).Text = GetEditMode(GetDisplayData(enmType), GetDefaultData(enmType))
+            lstSetting.Items(intListIndex).SubItems(COLUMN_VALUE).Text = GetDisplayValue(enmType)
+            lstSetting.Items(intListIndex).SubItems(COLUMN_RESULT).Text = ""
         End If
     End Sub
 

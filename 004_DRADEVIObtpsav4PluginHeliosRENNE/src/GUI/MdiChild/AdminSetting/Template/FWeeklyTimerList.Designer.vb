@@ -1,4 +1,4 @@
-' Taken from plugin 001's FList (template chooser), for the weekly timer templates.
+' Counterpart of plugin 001's FList (template chooser), for the weekly timer templates.
 Namespace GUI.MdiChild.AdminSetting.Template
 Partial Class FWeeklyTimerList
     Inherits System.Windows.Forms.Form

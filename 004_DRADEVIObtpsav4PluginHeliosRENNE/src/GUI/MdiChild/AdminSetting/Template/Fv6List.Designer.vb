@@ -1,4 +1,4 @@
-' Taken from plugin 001's Fv6List (same dialog for the other model), on plugin 004's namespaces and V719 data.
+' Counterpart of plugin 001's Fv6List (same dialog for the other model), on plugin 004's namespaces and V719 data.
 Namespace GUI.MdiChild.AdminSetting.Template
 Partial Class Fv6List
     Inherits System.Windows.Forms.Form

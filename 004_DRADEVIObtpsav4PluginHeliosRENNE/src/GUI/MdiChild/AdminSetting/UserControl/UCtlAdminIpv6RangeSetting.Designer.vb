@@ -1,4 +1,4 @@
-' Made from UCtlAdminIpRangeSetting (taken from plugin 001) for IPv6 addresses.
+' UCtlAdminIpRangeSetting (the counterpart of plugin 001's control) for IPv6 addresses.
 Namespace GUI.MdiChild.AdminSetting.UserControl
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UCtlAdminIpv6RangeSetting

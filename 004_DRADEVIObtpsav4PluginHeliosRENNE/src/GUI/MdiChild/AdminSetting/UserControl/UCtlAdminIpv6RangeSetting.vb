@@ -1,4 +1,4 @@
-' Made from UCtlAdminIpRangeSetting (taken from plugin 001) for IPv6 addresses.
+' UCtlAdminIpRangeSetting (the counterpart of plugin 001's control) for IPv6 addresses.
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.Defines.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.Common
 

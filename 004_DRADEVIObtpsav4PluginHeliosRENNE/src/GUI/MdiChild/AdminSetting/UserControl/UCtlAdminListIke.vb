@@ -1,4 +1,4 @@
-' Taken from plugin 001's control of the same name, on V719 data.
+' Counterpart of plugin 001's control of the same name, on V719 data.
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.MdiChild.AdminSetting.Common.CConst

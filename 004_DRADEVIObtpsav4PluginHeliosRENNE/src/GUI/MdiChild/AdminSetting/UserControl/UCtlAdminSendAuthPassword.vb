@@ -1,4 +1,4 @@
-' Taken from plugin 001's control of the same name (fax send-authentication password), set up
+' Counterpart of plugin 001's control of the same name (fax send-authentication password), set up
 ' and compared as plugin 004's CSendAuth does.
 Namespace GUI.MdiChild.AdminSetting.UserControl
     ''' <summary>

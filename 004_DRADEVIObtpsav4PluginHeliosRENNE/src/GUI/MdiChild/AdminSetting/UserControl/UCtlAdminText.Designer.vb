@@ -1,4 +1,4 @@
-' Taken from plugin 001's control of the same name, on V719 data.
+' Counterpart of plugin 001's control of the same name, on V719 data.
 Namespace GUI.MdiChild.AdminSetting.UserControl
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UCtlAdminText

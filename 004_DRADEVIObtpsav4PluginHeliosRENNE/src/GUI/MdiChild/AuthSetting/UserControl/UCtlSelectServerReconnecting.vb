@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.MdiChild.AuthSetting.UserControl
     ''' <summary>
     ''' Reconnection to the authentication server: off (rdoNone) or every txtReconnectTime minutes

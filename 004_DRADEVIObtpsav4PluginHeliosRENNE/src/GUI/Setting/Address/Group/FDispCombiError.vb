@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Address.Group
     ''' <summary>
     ''' Which send modes may be mixed in one group address: a table with the modes as rows and

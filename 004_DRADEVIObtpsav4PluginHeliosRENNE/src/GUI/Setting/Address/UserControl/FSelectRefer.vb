@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Address.UserControl
     ''' <summary>
     ''' Who may see an address (its refer licence): by level (rdoLevel_Acs, levels 0-5) or by refer

@@ -1,4 +1,4 @@
-' Taken from plugin 001's control of the same name, on V719 data.
+' Counterpart of plugin 001's control of the same name, on V719 data.
 Imports AbbrParameter = DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Define.Objects.Address.Parameter.Abbr
 Imports DeviceParameter = DRADEVIO.bt.psa.v4.DataObjectV719.Device.Address.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.UserComponent

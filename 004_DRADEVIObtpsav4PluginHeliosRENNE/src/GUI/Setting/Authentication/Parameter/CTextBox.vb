@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.Parameter
     ''' <summary>
     ''' Merges one text across several accounts, as CCheckBox does for a flag: Equals stays True

@@ -1,4 +1,4 @@
-' Taken from plugin 001's class of the same name; the function limits merge as text on V719.
+' Counterpart of plugin 001's class of the same name; the function limits merge as text on V719.
 Namespace GUI.Setting.Authentication.Parameter
     ''' <summary>
     ''' What the accounts chosen for one track edit have in common, item by item (built by

@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.Setting.Authentication.Track
 
 Namespace GUI.Setting.Authentication.Track

@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.Track
 ''' <summary>
 ''' Dialog asking whether counters are cleared for the selected users only or for all users. The

@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.Track
     ''' <summary>
     ''' Batch counter-limit setting for tracks: which tracks (selected or all), how the new limit is

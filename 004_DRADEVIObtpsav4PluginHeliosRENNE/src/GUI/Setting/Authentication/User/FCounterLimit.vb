@@ -1,4 +1,4 @@
-' Taken from plugin 001's Track/FCounterLimit, for users (User namespace, user define items).
+' Counterpart of plugin 001's Track/FCounterLimit, for users (User namespace, user define items).
 Namespace GUI.Setting.Authentication.User
     ''' <summary>
     ''' Batch counter-limit setting for users: which users (selected or all), how the new limit is

@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.UserControl
     ''' <summary>
     ''' A titled text entry of the account edit dialogs that may edit several accounts at once: the

@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.UserControl
     ''' <summary>
     ''' One counter limit of an account (total, colour, black, or the box count): its name, the

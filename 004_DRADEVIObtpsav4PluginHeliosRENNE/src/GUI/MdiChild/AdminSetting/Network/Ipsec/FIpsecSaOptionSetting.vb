@@ -1,4 +1,4 @@
-' Taken from plugin 001's FIpsecSaOptionSetting (same dialog for the other model), on plugin 004's namespaces and V719 data.
+' Counterpart of plugin 001's FIpsecSaOptionSetting (same dialog for the other model), on plugin 004's namespaces and V719 data.
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.Library
 
 Namespace GUI.MdiChild.AdminSetting.Network.Ipsec

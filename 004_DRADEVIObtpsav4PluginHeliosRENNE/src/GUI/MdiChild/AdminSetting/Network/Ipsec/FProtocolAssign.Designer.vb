@@ -1,4 +1,4 @@
-' Taken from plugin 001's FProtocolAssign (same dialog for the other model), on plugin 004's namespaces and V719 data.
+' Counterpart of plugin 001's FProtocolAssign (same dialog for the other model), on plugin 004's namespaces and V719 data.
 Namespace GUI.MdiChild.AdminSetting.Network.Ipsec
 Partial Class FProtocolAssign
     Inherits System.Windows.Forms.Form

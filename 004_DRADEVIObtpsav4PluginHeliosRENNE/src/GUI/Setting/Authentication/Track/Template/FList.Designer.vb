@@ -1,4 +1,4 @@
-' Taken from plugin 001's file of the same name, on V719 data.
+' Counterpart of plugin 001's file of the same name, on V719 data.
 Namespace GUI.Setting.Authentication.Track.Template
 Partial Class FList
     Inherits System.Windows.Forms.Form

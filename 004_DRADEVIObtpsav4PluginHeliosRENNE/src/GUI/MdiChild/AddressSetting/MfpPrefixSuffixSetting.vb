@@ -81,20 +81,20 @@ Partial Public Class MfpPrefixSuffixSetting
     ''' </summary>
     Private Property EditFlagData() As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
         Get
-            Dim eEditFlag1 As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
-            Dim eEditFlag2 As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+            Dim ePrefixEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
+            Dim eSuffixEditFlag As DataObjectV719.Device.Common.CEnumDefine.EEditFlag
 
-            eEditFlag1 = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag
-            eEditFlag2 = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag
+            ePrefixEditFlag = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Item(intIndex).EditFlag
+            eSuffixEditFlag = MyBase.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList.Item(intIndex).EditFlag
 
-            If eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+            If ePrefixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eSuffixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
                 Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY
-            ElseIf eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
+            ElseIf ePrefixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA And eSuffixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY Then
                 Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
-            ElseIf eEditFlag1 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eEditFlag2 = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA Then
+            ElseIf ePrefixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.ENTRY And eSuffixEditFlag = DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA Then
                 Return DataObjectV719.Device.Common.CEnumDefine.EEditFlag.HASDATA
             Else
-                Return eEditFlag1
+                Return ePrefixEditFlag
             End If
         End Get
         Set(ByVal Value As DataObjectV719.Device.Common.CEnumDefine.EEditFlag)

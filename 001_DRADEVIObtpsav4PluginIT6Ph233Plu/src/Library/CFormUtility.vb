@@ -441,13 +441,13 @@ Public Class CFormUtility
                         ctl.Height = DEFAULT_BUTTON_HEIGHT
                         ctl.Width = DEFAULT_BUTTON_WIDTH
                     End If
-                    Dim btn01 As Button
-                    btn01 = DirectCast(ctl, Button)
+                    Dim objButton As Button
+                    objButton = DirectCast(ctl, Button)
                     ' Buttons no taller than DEFAULT_BUTTON_HEIGHT get top-aligned text.
                     ' SetFormStyle later switches its accept, cancel and back buttons to middle
                     ' alignment when it raises them.
-                    If (btn01.Height <= DEFAULT_BUTTON_HEIGHT) Then
-                        btn01.TextAlign = System.Drawing.ContentAlignment.TopCenter
+                    If (objButton.Height <= DEFAULT_BUTTON_HEIGHT) Then
+                        objButton.TextAlign = System.Drawing.ContentAlignment.TopCenter
                     End If
 
                 Case "btnNext"
@@ -457,10 +457,10 @@ Public Class CFormUtility
                         ctl.Height = DEFAULT_BUTTON_HEIGHT
                         ctl.Width = DEFAULT_BUTTON_WIDTH
                     End If
-                    Dim btn01 As Button
-                    btn01 = DirectCast(ctl, Button)
-                    If (btn01.Height <= DEFAULT_BUTTON_HEIGHT) Then
-                        btn01.TextAlign = System.Drawing.ContentAlignment.TopCenter
+                    Dim objButton As Button
+                    objButton = DirectCast(ctl, Button)
+                    If (objButton.Height <= DEFAULT_BUTTON_HEIGHT) Then
+                        objButton.TextAlign = System.Drawing.ContentAlignment.TopCenter
                     End If
 
                 Case "btnCancel"
@@ -471,10 +471,10 @@ Public Class CFormUtility
                         ctl.Width = DEFAULT_BUTTON_WIDTH
 
                     End If
-                    Dim btn01 As Button
-                    btn01 = DirectCast(ctl, Button)
-                    If (btn01.Height <= DEFAULT_BUTTON_HEIGHT) Then
-                        btn01.TextAlign = System.Drawing.ContentAlignment.TopCenter
+                    Dim objButton As Button
+                    objButton = DirectCast(ctl, Button)
+                    If (objButton.Height <= DEFAULT_BUTTON_HEIGHT) Then
+                        objButton.TextAlign = System.Drawing.ContentAlignment.TopCenter
                     End If
 
                 Case "btnOK"
@@ -484,10 +484,10 @@ Public Class CFormUtility
                         ctl.Height = DEFAULT_BUTTON_HEIGHT
                         ctl.Width = DEFAULT_BUTTON_WIDTH
                     End If
-                    Dim btn01 As Button
-                    btn01 = DirectCast(ctl, Button)
-                    If (btn01.Height <= DEFAULT_BUTTON_HEIGHT) Then
-                        btn01.TextAlign = System.Drawing.ContentAlignment.TopCenter
+                    Dim objButton As Button
+                    objButton = DirectCast(ctl, Button)
+                    If (objButton.Height <= DEFAULT_BUTTON_HEIGHT) Then
+                        objButton.TextAlign = System.Drawing.ContentAlignment.TopCenter
                     End If
 
                 Case "btnImport"

@@ -180,8 +180,7 @@ Partial Public Class ChangeCounterAreaWriteProgressPanel
             ' Maximum, so the bar isn't forced full.
             If stepValue > ProgressBar1.Maximum * 0.1 Then
                 Dim stepDbl As Double = (stepValue / 100)
-                Dim soujuuri As Integer = TIMER_INTERVAL
-                For i As Integer = 0 To soujuuri Step 1
+                For i As Integer = 0 To TIMER_INTERVAL Step 1
                     System.Threading.Thread.Sleep(20)
                     If ProgressBar1.Value + Convert.ToInt32(stepDbl) >= ProgressBar1.Maximum Then
                         Exit For

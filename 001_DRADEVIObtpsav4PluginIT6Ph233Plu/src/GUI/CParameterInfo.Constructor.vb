@@ -389,7 +389,7 @@ Namespace GUI
                 ' TreeItem_TimeCompensation must stay in that range, or this line throws
                 ' ArgumentOutOfRangeException. Both sides use the same value, so the icons are
                 ' square.
-                IconImageLst.ImageSize = New Size(TreeItem_TimeCompensation, TreeItem_TimeCompensation)
+                IconImageLst.ImageSize = New Size(48, 48)
 
             End If
 

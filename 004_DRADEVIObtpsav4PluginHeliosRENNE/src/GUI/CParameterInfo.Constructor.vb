@@ -526,7 +526,7 @@ Namespace GUI
                 ' Width and height both take TreeItem_TimeCompensation, so every icon in the list
                 ' is square. ImageList accepts 1 to 256 per side and throws ArgumentException for
                 ' anything else. Images added later are scaled to this size.
-                GUI.CParameterInfo.IconImageLst.ImageSize = New System.Drawing.Size(TreeItem_TimeCompensation, TreeItem_TimeCompensation)
+                GUI.CParameterInfo.IconImageLst.ImageSize = New System.Drawing.Size(48, 48)
             End If
 
             ' This reads the same "NonIntervalMessage" key as myNonIntervalMessage, so both fields

@@ -318,7 +318,7 @@ Namespace GUI
                 ' height of the icons in pixels. Changing that constant therefore changes the icon
                 ' size as well. ImageList accepts only sizes from 1 to 256, and images added later
                 ' are scaled to this size.
-                IconImageLst.ImageSize = New Size(TreeItem_TimeCompensation, TreeItem_TimeCompensation)
+                IconImageLst.ImageSize = New Size(48, 48)
             End If
             ' Icons are looked up as ID1.png up to ID<n>.png, where n is the value of
             ' TreeItem_LearningTimer. Index 0 is never looked up. myDataFolderPath is joined to

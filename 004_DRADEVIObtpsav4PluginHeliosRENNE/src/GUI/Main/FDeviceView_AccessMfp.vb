@@ -386,8 +386,8 @@ Partial Public Class FDeviceView
     Private Sub setMDIChidStyle(ByVal childForm As Form)
         ' Left and Top are honoured only when StartPosition is Manual.
         childForm.StartPosition = FormStartPosition.Manual
-        childForm.Left = PROGRESS_VALUE
-        childForm.Top = PROGRESS_VALUE
+        childForm.Left = 10
+        childForm.Top = 10
         childForm.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         childForm.ControlBox = True
         childForm.MaximizeBox = True

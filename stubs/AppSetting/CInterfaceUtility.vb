@@ -1,5 +1,5 @@
 ' Stand-in for DRADEVIO.bt.psa.v2.Library.AppSetting.CInterfaceUtility (host settings library), the part plugin 001 calls:
-' the name of a new log file for one device operation. Added by E1 (plugin 001) as an own file; owner's files untouched.
+' the name of a new log file for one device operation.
 Namespace DRADEVIO.bt.psa.v2.Library.AppSetting
 
     Public Class CInterfaceUtility

@@ -1,7 +1,7 @@
 // Stand-in for DRADEVIO.bt.psa.v2.DataObject data objects: what plugin 004's import from another device
 // (v2.Library.DeviceImportLib, which hands its entries over in this v2 format) carries: address entries
 // (name, send mode and the v2 send modes' addresses) and departments (name, password, ID) of the device read.
-// Plain data holders. Added by plugin 004's import developer in an own file.
+// Plain data holders.
 
 namespace DRADEVIO.bt.psa.v2.DataObject
 {

@@ -1,7 +1,7 @@
 // Stand-in for DRADEVIO.bt.psa.v2.DataObject data objects: the v2 form of the IP filtering and weekly
 // timer settings that plugin 004 keeps as templates (InterfaceDefine.Template.CIPFilteringTemplate /
 // CWeeklyTimerTemplate name them; DataConvertV719 copies the same-named members to and from V719).
-// Members as the V719 stand-in declares them. Added by plugin 004's admin-screen developer in an own file.
+// Members as the V719 stand-in declares them.
 
 namespace DRADEVIO.bt.psa.v2.DataObject.Device.AdminSetting.Network
 {

@@ -2,7 +2,6 @@
 // main window reads when it takes data of an older version (clipboard paste, import from another device or
 // file): Copy() of the device data (deep copy), the card-kind questions of the auth device setting (answered
 // from the card type the device is set to), and the clipboard key of the lists (their type's full name).
-// Added by the 004 core developer in an own file; the project's other files are untouched.
 
 namespace DRADEVIO.bt.psa.v2.DataObjectV23.Device
 {

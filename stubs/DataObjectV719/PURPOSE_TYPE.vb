@@ -1,4 +1,4 @@
-' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719 (added by the Define part of plugin 004):
+' Stand-in for the maker's data object library DRADEVIO.bt.psa.v4.DataObjectV719:
 ' the type under which plugin 004's user check (Define/Valid/UserAuth/AuthUserSetting.vb) holds an
 ' administrator's detail mode (EmpowermentAuthority.AdminEx.DetailMode).
 Namespace DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter

@@ -1,7 +1,6 @@
-' Stand-in for DRADEVIO.bt.psa.v4.DataObjectV751 (device data library), added by plugin 001's
-' own-code owner: members that only 001's dialogs taken over from plugin 004 read or write
-' (server reconnection of the server groups, the authentication custom patterns, the number of
-' a prefix entry, the settings of the IC card / simple group servers). Plain values, copied and compared like the other data objects.
+' Stand-in for DRADEVIO.bt.psa.v4.DataObjectV751 (device data library): members that only
+' plugin 001's dialogs read or write (server reconnection of the server groups, the authentication
+' custom patterns, the number of a prefix entry, the settings of the IC card / simple group servers). Plain values, copied and compared like the other data objects.
 
 Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.UserAuth.Parameter
 

@@ -1,6 +1,6 @@
-' Stand-in for DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AbstractDevicePlugin (host interface library),
-' added by plugin 001's own-code owner: the host's capability question per model, which plugin 001
-' answers (CIT6Ph233Plugin.CanOperateFunction(func, sysOid)).
+' Stand-in for DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AbstractDevicePlugin (host interface library):
+' the host's capability question per model, which plugin 001 answers
+' (CIT6Ph233Plugin.CanOperateFunction(func, sysOid)).
 Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 
     Partial Public MustInherit Class AbstractDevicePlugin

@@ -1,5 +1,5 @@
-' Stand-in for DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template (host interface library), added
-' for plugin 001: the host's system authentication templates, which a new template set holds. The
+' Stand-in for DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template (host interface library): the
+' host's system authentication templates, which a new template set holds. Plugin 001's
 ' authentication-mode wizards take them by position (0 users, 1 users and accounts, 2 accounts,
 ' 3 function set, 4 none); each holds the v2 simple authentication mode of that name.
 Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template

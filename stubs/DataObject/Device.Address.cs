@@ -11,7 +11,7 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.Address
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -26,7 +26,7 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.Address
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -37,7 +37,7 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.Address
     [global::System.Serializable]
     public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]

@@ -8,7 +8,7 @@ namespace DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }

@@ -29,7 +29,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -42,7 +42,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
 }

@@ -6,13 +6,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     [global::System.Serializable]
     public partial class CAbbrBuddyCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -22,7 +22,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     [global::System.Serializable]
     public partial class CConfigCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -39,7 +39,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -49,13 +49,13 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30.Device
     [global::System.Serializable]
     public partial class CListBuddyCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
     public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]

@@ -91,7 +91,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address
     [global::System.Serializable]
     public partial class CAbbrNoListCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrNoListCollection Copy() { return (global::DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address.CAbbrNoListCollection)global::DRADEVIO.StubSupport.DeepCopy.Of(this); }
     }

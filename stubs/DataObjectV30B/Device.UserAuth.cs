@@ -211,7 +211,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth
     [global::System.Serializable]
     public partial class CIPAddressRangeListCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]

@@ -218,7 +218,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     [global::System.Serializable]
     public partial class CSubjectSettingListCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -261,7 +261,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV30B.Device
     [global::System.Serializable]
     public partial class ContentSettingListCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
 }

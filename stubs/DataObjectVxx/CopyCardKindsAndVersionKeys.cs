@@ -440,7 +440,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV322.Device.Address
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }
@@ -451,7 +451,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV322.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }
@@ -462,7 +462,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV322.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }
@@ -473,7 +473,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV31.Device.Address
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }
@@ -484,7 +484,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }
@@ -495,7 +495,7 @@ namespace DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
         public string VersionKey { get { return GetType().FullName; } }
     }

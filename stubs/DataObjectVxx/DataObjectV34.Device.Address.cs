@@ -12,7 +12,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV34.Device.Address
     [global::System.Serializable]
     public partial class CAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -29,7 +29,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV34.Device.Address
     [global::System.Serializable]
     public partial class CGroupAbbrCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -41,7 +41,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV34.Device.Address
     [global::System.Serializable]
     public partial class CProgramKeyCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]

@@ -27,7 +27,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -39,7 +39,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
 }

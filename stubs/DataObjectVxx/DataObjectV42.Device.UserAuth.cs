@@ -43,7 +43,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.UserAuth
     [global::System.Serializable]
     public partial class CTrackInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
     [global::System.Serializable]
@@ -60,7 +60,7 @@ namespace DRADEVIO.bt.psa.v4.DataObjectV42.Device.UserAuth
     [global::System.Serializable]
     public partial class CUserInfoCollection : global::System.Collections.CollectionBase
     {
-        public object this[int index] { get { return (object)List[index]; } set { List[index] = value; } }
+        public object this[int index] { get { return List[index]; } set { List[index] = value; } }
         public int Add(object value) { return List.Add(value); }
     }
 }

@@ -5,7 +5,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.Parameter
         Inherits DRADEVIO.bt.psa.v4.DataObjectV751.CDataCollection
         Default Public Property Item(ByVal index As Integer) As Object
             Get
-                Return CType(List(index), Object)
+                Return List(index)
             End Get
             Set(ByVal value As Object)
                 List(index) = value

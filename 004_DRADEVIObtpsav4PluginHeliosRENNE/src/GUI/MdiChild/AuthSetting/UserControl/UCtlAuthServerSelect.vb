@@ -1,4 +1,4 @@
-' Taken from plugin 001's control of the same name, on V719 data.
+' Counterpart of plugin 001's control of the same name, on V719 data.
 Imports DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter
 Imports DRADEVIO.bt.psa.v4.DataObjectV719
 Imports DRADEVIO.bt.psa.v4.Plugin.HeliosRENNEVOPh21MRPlugin.GUI.Setting.Address.UserControl
@@ -155,7 +155,7 @@ Public Class UCtlAuthServerSelect
     ''' <remarks></remarks>
     Public Function GetText() As String
         Dim value As String = ""
-        value = CType(txtID.Text, String)
+        value = txtID.Text
         ' A cleared selection reads as the "NoSpecification" resource text, whatever txtID
         ' currently shows.
         If "0".Equals(mySelectedValue) Then

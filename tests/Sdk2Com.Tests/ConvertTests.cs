@@ -1,3 +1,4 @@
+using System;
 using DRADEVIO.bt.psa.v2.DataObject;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert;
@@ -65,6 +66,20 @@ namespace Sdk2Com.Tests
             CTransferByReflection.Transfer(source, ref target, CTransferByReflection.CopyMethod.PropToField);
 
             Assert.Equal("Department", ((DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)target).TrackMode.TrackType);
+        }
+
+        /// <summary>An older and a newer version of an object with a date field, as the field copy pairs them.</summary>
+        public class DatedOld { public DateTime Changed = new DateTime(2031, 5, 6); public string Name = "Alpha"; }
+        public class DatedNew { public DateTime Changed; public string Name = ""; }
+
+        [Fact]
+        public void TheFieldCopyCarriesTheFieldsBesideADateField()
+        {
+            object target = new DatedNew();
+
+            CTransferByReflection.Transfer(new DatedOld(), ref target, CTransferByReflection.CopyMethod.FieldToField);
+
+            Assert.Equal("Alpha", ((DatedNew)target).Name);
         }
 
         [Fact]

@@ -171,7 +171,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                 else if (CopyMethod.FieldToField.Equals(ObjCopyMethod))
                 {
                     // Only public instance fields are returned, so private state is never copied.
-                    objSourceFields = inSource.GetType().GetFields();
+                    objSourceFields = inSource.GetType().GetFields(System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.Instance);
                     if (objSourceType.BaseType.Name.Equals("CollectionBase"))
                     {
                         //リストの場合何もしない

@@ -742,9 +742,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 // ファイル送信機器設定を行う
                 deviceNetDescription = new DeviceNetDescription();
                 deviceNetDescription.IPAddress = toIpAddress(this.m_HostAddress);
-                // This must be cleared before the callbacks are added and WriteStartByPackage is
-                // sent, so that a report left from an earlier run cannot end the wait loop.
+                // These must be cleared before the callbacks are added and WriteStartByPackage is
+                // sent, so that a report left from an earlier run cannot end the wait loop or
+                // decide its result.
                 this.m_ReceivedRptCallback = false;
+                this.m_PackageWriteResult = false;
 
                 this.m_DevReqManager = DevReqManagerFactory.CreateInstance();
                 // TimeOut追加

@@ -226,9 +226,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 // callbacks and clears the reference, so nothing carries over into a later run.
                 di = new DeviceNetDescription();
                 di.IPAddress = toIpAddress(m_HostAddress);
-                // The flag is cleared before the callbacks are registered, so a final report from
-                // an earlier run cannot end this wait.
+                // The flag and the result are cleared before the callbacks are registered, so a
+                // final report from an earlier run can neither end this wait nor decide its result.
                 this.m_ReceivedRptCallback = false;
+                this.m_PackageWriteResult = false;
                 this.m_DevReqManager = DRADEVIO.OpenAPISDK.BaseLayer.DevRequest.DevReqManagerFactory.CreateInstance();
                 m_DevReqManager.SetCallBackTimeout(600000);
                 // The callback port follows the SSL choice. The same port must be passed when the
@@ -389,8 +390,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     {
                         // 進捗表示欄に書き込んではまだ駄目らしい
                         myLogger.UserLog(GetMessageResource("TimeoutError") + " Port:" + m_CurrentCallbackPort.ToString(), "E");
-                        // On timeout the loop ends, and the method returns whatever
-                        // m_PackageWriteResult already holds.
+                        // On timeout the loop ends, and the method returns m_PackageWriteResult,
+                        // which stays false when no final report arrived.
                         break;
                     }
                     // 処理中断抑止
@@ -625,9 +626,10 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                 // callbacks and clears the reference, so nothing carries over into a later run.
                 di = new DeviceNetDescription();
                 di.IPAddress = toIpAddress(m_HostAddress);
-                // The flag is cleared before the callbacks are registered, so a final report from
-                // an earlier run cannot end this wait.
+                // The flag and the result are cleared before the callbacks are registered, so a
+                // final report from an earlier run can neither end this wait nor decide its result.
                 m_ReceivedRptCallback = false;
+                m_PackageWriteResult = false;
                 m_DevReqManager = DevReqManagerFactory.CreateInstance();
                 m_DevReqManager.SetCallBackTimeout(600000);
                 // ルーチン対応用変更
@@ -781,8 +783,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
                     {
                         // 進捗表示欄に書き込んではまだ駄目らしい
                         myLogger.UserLog(GetMessageResource("TimeoutError") + " Port:" + m_CurrentCallbackPort.ToString(), "E");
-                        // On timeout the loop ends, and the method returns whatever
-                        // m_PackageWriteResult already holds.
+                        // On timeout the loop ends, and the method returns m_PackageWriteResult,
+                        // which stays false when no final report arrived.
                         break;
                     }
                     // 処理中断抑止

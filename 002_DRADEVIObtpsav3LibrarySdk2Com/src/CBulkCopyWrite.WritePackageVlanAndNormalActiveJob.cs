@@ -229,6 +229,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com
 
                 //--------------------------------------
                 m_ReceivedRptCallback = false;
+                m_PackageWriteResult = false;
 
                 m_DevReqManager = DevReqManagerFactory.CreateInstance();
                 // 600000 ms is ten minutes. The existing note says SSL makes the device much

@@ -68,6 +68,18 @@ namespace Sdk2Com.Tests
             Assert.Equal("Department", ((DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.CAuthSetting)target).TrackMode.TrackType);
         }
 
+        [Fact]
+        public void ThePropertyCopyCarriesAnOlderVersionsPropertiesIntoTheV30Properties()
+        {
+            var source = new DRADEVIO.bt.psa.v2.DataObjectV23.Device.Address.CGroupAbbr { GroupAbbrNo = "3", Name = "Sales", SendGroup = "Fax" };
+            object target = new DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CGroupAbbr();
+
+            CTransferByReflection.Transfer(source, ref target, CTransferByReflection.CopyMethod.PropToProp);
+
+            var group = (DRADEVIO.bt.psa.v3.DataObjectV30.Device.Address.CGroupAbbr)target;
+            Assert.Equal("3 Sales Fax", group.GroupAbbrNo + " " + group.Name + " " + group.SendGroup);
+        }
+
         /// <summary>An older and a newer version of an object with a date field, as the field copy pairs them.</summary>
         public class DatedOld { public DateTime Changed = new DateTime(2031, 5, 6); public string Name = "Alpha"; }
         public class DatedNew { public DateTime Changed; public string Name = ""; }

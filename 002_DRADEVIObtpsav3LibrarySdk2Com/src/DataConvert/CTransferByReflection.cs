@@ -56,10 +56,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                     {
                         if (_prop.CanRead && _prop.CanWrite)
                         {
-                            // _prop and this lookup both come from the source type. SetValue on
-                            // outTarget therefore needs the target to be that type or derived from
-                            // it; otherwise the exception stops the transfer.
-                            objCopyProperty = objSourceType.GetProperty(_prop.Name);
+                            // _prop is the source's property and this lookup finds the target's
+                            // property of the same name; a name the target lacks is skipped.
+                            objCopyProperty = outTarget.GetType().GetProperty(_prop.Name);
                             if (objCopyProperty != null)
                             {
                                 //string型はnullを考慮する
@@ -67,8 +66,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                 {
                                     // Convert.ToString turns a null source value into an empty
                                     // string, so the target never receives null here.
-                                    sSource = Convert.ToString(objCopyProperty.GetValue(inSource, null));
-                                    _prop.SetValue(outTarget, sSource, null);
+                                    sSource = Convert.ToString(_prop.GetValue(inSource, null));
+                                    objCopyProperty.SetValue(outTarget, sSource, null);
                             }
                             else if ("System.Byte[]".Equals(_prop.GetMethod.ReturnType.FullName)) //バイト配列型はスキップ
                             { 
@@ -78,8 +77,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                             }
                             else
                             {
-                                object sourceValue = objCopyProperty.GetValue(inSource, null);
-                                object targetValue = _prop.GetValue(outTarget, null);
+                                object sourceValue = _prop.GetValue(inSource, null);
+                                object targetValue = objCopyProperty.GetValue(outTarget, null);
                                 // A nested object is copied only when both sides already hold an
                                 // instance. Nothing is created on the target.
                                 if (sourceValue != null && targetValue != null)

@@ -1,5 +1,8 @@
+using System.Linq;
+using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
 using Xunit;
 
@@ -76,6 +79,28 @@ namespace Sdk2Com.Tests
             var list = new CAbbrCollection();
             Assert.Equal(0, CMessageUtility.SetAbbrList(empty, Ns, list));
             Assert.Equal(0, list.Count);
+        }
+
+        [Fact]
+        public void AUsersReferGroupsAreReadFromTheUserPackageWithTheirEnableValues()
+        {
+            string file = System.IO.Path.GetTempFileName();
+            try
+            {
+                System.IO.File.WriteAllText(file, "#UserAuth\r\nAuthNo\tUserType\tUserName\tEnableReferGroup\tReferGroupNoList\tReferGroupEnableList\r\n"
+                    + "1\tNormal\tuser_0001\tOn\t2:5\ttrue:false\r\n@End\r\n");
+                var users = new CUserInfoCollection();
+                var publicUser = new CAuthUserSetting();
+
+                Assert.Equal(1, CMessageUtility.SetAuthData_CSV("", ref file, users, ref publicUser, new CAppOption(), "1.3.6.1.4.1.18334.1.1.1.2.1.169.2.1"));
+
+                var groups = users[0].AuthUserSetting.ReferLicence.ReferGroupSetting.ReferGroupList.Cast<CUserReferLicenceGroup>();
+                Assert.Equal(new[] { "2 true", "5 false" }, groups.Select(g => g.ReferGroupNo + " " + g.Enable).ToArray());
+            }
+            finally
+            {
+                System.IO.File.Delete(file);
+            }
         }
 
         [Fact]

@@ -491,6 +491,22 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                             strReferGroup = strData.Split(Convert.ToChar(":"));
                         }
                     }
+
+                    // ReferGroupEnableList
+                    if (XmlList.ContainsKey(CCommon.eUSER_DATAS.ReferGroupEnableList.ToString()))
+                    {
+                        strData = strDat[Convert.ToInt32(XmlList[CCommon.eUSER_DATAS.ReferGroupEnableList.ToString()])];
+
+                        if (strData == null || strData.Length == 0)
+                        {
+                            strEnable = null;
+                        }
+                        else
+                        {
+                            // The enable values are colon-separated in the order of the group numbers.
+                            strEnable = strData.Split(Convert.ToChar(":"));
+                        }
+                    }
                     
                     //USB機能のスキャン to USBの権限
                     if (XmlList.ContainsKey(CCommon.eUSER_DATAS.EnableScanToUsb.ToString()))

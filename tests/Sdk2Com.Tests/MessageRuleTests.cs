@@ -1,6 +1,8 @@
 using System.Linq;
 using DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.AppOption;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent;
+using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.AdminSetting.Permanent.Parameter;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth;
 using DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
 using DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility;
@@ -101,6 +103,19 @@ namespace Sdk2Com.Tests
             {
                 System.IO.File.Delete(file);
             }
+        }
+
+        [Fact]
+        public void ASourcesCardAuthenticationBecomesNoneForATargetWithoutDeviceAuthentication()
+        {
+            var target = new CAuthDeviceSetting { DeviceAuthMethod = "None" };
+            var source = new CAuthDeviceSetting { DeviceAuthMethod = "CardAuth" };
+            source.CardAuthSetting.CardType = "Felica";
+
+            CVersionConvertUtility.UpdateAuthDeviceSetting(new CEnableCardType(), target, source, new DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion { Major = 6, Minor = 9 });
+
+            Assert.Equal("None", source.DeviceAuthMethod);
+            Assert.Equal("", source.CardAuthSetting.CardType);
         }
 
         [Fact]

@@ -707,12 +707,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
       CAuthDeviceSetting sourceAuth,
       DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion oapVersion)
     {
-      // A target without device authentication drops both card and biometric data but keeps the
-      // source method string unchanged.
+      // A target without device authentication drops both card and biometric data, and the
+      // method becomes "None" with them.
       if (targetAuth.DeviceAuthMethod.Equals("None"))
       {
         sourceAuth.CardAuthSetting = new CCardAuthSetting();
         sourceAuth.BiometricAuthSetting = new CBiometricAuthSetting();
+        sourceAuth.DeviceAuthMethod = "None";
       }
       else if (!targetAuth.DeviceAuthMethod.Equals(sourceAuth.DeviceAuthMethod))
       {

@@ -111,6 +111,26 @@ namespace LDAPImport.Tests
         }
 
         [Fact]
+        public void Abbr_RequestWithoutEmail_NextAsShown_ImportsFaxEntries()
+        {
+            CLDAPImportController importer = Importer(mySlapd, EImportItem.ABBR, ELimit.LIST_SELECT);
+            importer.Request.ImportLimitSetting.ListStartRowCount = 5;
+            importer.Request.AbbrRequestItems.SendModeOptions.Fax = true;
+            importer.Request.AbbrRequestItems.SendModeOptions.IFax = true;
+            new Ui()
+                .On("FImportLimitSetting", f => Ui.Press(f, "btnNext_Acs"))
+                .On("FSearchAbbrUser", f => { Ui.Press(f, "btnSearch_Acs"); Ui.Press(f, "btnNext_Acs"); })
+                .On("FLDAPImportSelectRecord", SelectAllAndImport)
+                .Run(importer.Execute);
+
+            Assert.Equal(EStatus.OK, importer.Result.Status);
+            Hashtable[] abbrs = importer.Result.DeviceData.AbbrCollection.Cast<Hashtable>().OrderBy(a => (string)a[EAbbrKey.AbbrName]).ToArray();
+            Assert.Equal(new[] { "Ann Lee", "Bob Kim", "Dave Ono" }, abbrs.Select(a => (string)a[EAbbrKey.AbbrName]));
+            Assert.All(abbrs, a => Assert.Equal("Fax", a[EAbbrKey.SendMode]));
+            Assert.Equal(new[] { "0311112222", "0322223333", "0344445555" }, abbrs.Select(a => (string)a[EAbbrKey.FaxPhoneNumber]));
+        }
+
+        [Fact]
         public void User_WithFixedPasswordAndOUAccount_SkipsKnownUsers()
         {
             CLDAPImportController importer = Importer(mySlapd, EImportItem.USER, ELimit.LIMIT_YES);

@@ -130,12 +130,19 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common {
 
                 switch (myLDAPImportData.Request.ImportItem) {
                     case EImportItem.ABBR:
-                        // Each send mode is shown only if the request allows it. A hidden button
-                        // can still be the checked one, because rdoEmail_Acs is checked by
-                        // default.
+                        // Each send mode is shown only if the request allows it. rdoEmail_Acs is
+                        // checked by default, so without e-mail the first allowed mode is checked
+                        // instead and a hidden mode is not saved while another is allowed.
                         this.rdoEmail_Acs.Visible = myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.Email;
                         this.rdoFax_Acs.Visible = myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.Fax;
                         this.rdoIFax_Acs.Visible = myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.IFax;
+                        if (!myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.Email) {
+                            if (myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.Fax) {
+                                this.rdoFax_Acs.Checked = true;
+                            } else if (myLDAPImportData.Request.AbbrRequestItems.SendModeOptions.IFax) {
+                                this.rdoIFax_Acs.Checked = true;
+                            }
+                        }
                         break;
                     case EImportItem.TRACK:
                         this.pnlSendModeSelect.Visible = false;

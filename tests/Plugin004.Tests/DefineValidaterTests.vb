@@ -106,6 +106,40 @@ Public Class DefineValidaterTests
         Assert.True(Validater.chkDefineItem("8080", Validater.DefDeviceInfoDetail_Ntp.PortNo))
     End Sub
 
+    <Fact>
+    Public Sub ACopiedDefinitionTakesItsOwnRulesApartFromItsSource()
+        Validater.InitAuth_AuthSetting()
+        Validater.InitDevicePermanentSetting_Scan()
+        Try
+            ' The copy's IP range start address, department type and mail text get rules of their
+            ' own; the source's rules stay as loaded and Equals tells the two apart.
+            Dim objAuth = Validater.DefAuth_AuthSetting
+            Dim objAuthCopy = objAuth.Copy()
+            Assert.True(objAuthCopy.Equals(objAuth))
+            Dim objRange = objAuthCopy.CommonMode.IPAddressRangeSettings.IPAddressRangeList.AddressRange
+            objRange.StartAddress = objRange.StartAddress.Copy()
+            objRange.StartAddress.Necessary = True
+            Assert.False(Validater.chkDefineItem("", objRange.StartAddress))
+            Assert.True(Validater.chkDefineItem("", objAuth.CommonMode.IPAddressRangeSettings.IPAddressRangeList.AddressRange.StartAddress))
+            Assert.False(objAuthCopy.CommonMode.Equals(objAuth.CommonMode))
+
+            objAuthCopy.TrackMode.TrackType.Necessary = True
+            Assert.False(Validater.chkDefineItem("", objAuthCopy.TrackMode.TrackType))
+            Assert.True(Validater.chkDefineItem("", objAuth.TrackMode.TrackType))
+            Assert.False(objAuthCopy.TrackMode.Equals(objAuth.TrackMode))
+
+            Dim objScan = Validater.DefDevicePermanentSetting_Scan
+            Dim objScanCopy = objScan.Copy()
+            objScanCopy.ContentInfoList.ContentInfo.Content.MaxLength = "10"
+            Assert.False(Validater.chkDefineItem(New String("a"c, 11), objScanCopy.ContentInfoList.ContentInfo.Content))
+            Assert.True(Validater.chkDefineItem(New String("a"c, 11), objScan.ContentInfoList.ContentInfo.Content))
+            Assert.False(objScanCopy.Equals(objScan))
+        Finally
+            Validater.InitAuth_AuthSetting()
+            Validater.InitDevicePermanentSetting_Scan()
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>

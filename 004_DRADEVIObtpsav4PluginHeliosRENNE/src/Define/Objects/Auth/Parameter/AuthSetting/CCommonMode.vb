@@ -31,15 +31,15 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
         ''' コピー
         ''' </summary>
         Public Function Copy() As CCommonMode
-            ' Every member is assigned as it stands, including IPAddressRangeSettings. None of
-            ' them is passed through a Copy of its own.
+            ' Every member is passed through a Copy of its own, so the copy shares no item or
+            ' range setting with this object.
             Dim obj As CCommonMode = New CCommonMode() With
                                     {
-                                        .LimitAction = Me.LimitAction,
-                                        .NoAuthPrintOn = Me.NoAuthPrintOn,
-                                        .NoAuthPullScanOn = Me.NoAuthPullScanOn,
-                                        .LogoutDisplaySetting = Me.LogoutDisplaySetting,
-                                        .IPAddressRangeSettings = Me.IPAddressRangeSettings
+                                        .LimitAction = Me.LimitAction.Copy,
+                                        .NoAuthPrintOn = Me.NoAuthPrintOn.Copy,
+                                        .NoAuthPullScanOn = Me.NoAuthPullScanOn.Copy,
+                                        .LogoutDisplaySetting = Me.LogoutDisplaySetting.Copy,
+                                        .IPAddressRangeSettings = Me.IPAddressRangeSettings.Copy
                                     }
 
             Return obj

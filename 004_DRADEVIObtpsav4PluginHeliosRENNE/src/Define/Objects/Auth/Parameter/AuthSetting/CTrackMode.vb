@@ -38,7 +38,7 @@ Namespace Define.Objects.Auth.Parameter.AuthSetting
 
 			NewTrackMode = New CTrackMode
 
-			NewTrackMode.TrackType = Me.TrackType
+			NewTrackMode.TrackType = Me.TrackType.Copy
 			Return NewTrackMode
 		End Function
 

@@ -41,10 +41,10 @@ Public Class CContentInfo
     Public Function Copy() As CContentInfo
         Dim objResult As New CContentInfo
         With objResult
-            ' All three items are assigned as they stand. This class has no nested object to copy.
-            .ContentNo = Me.ContentNo
-            .Entry = Me.Entry
-            .Content = Me.Content
+            ' Each item gets its own copy, so the copy shares no item with this object.
+            .ContentNo = Me.ContentNo.Copy
+            .Entry = Me.Entry.Copy
+            .Content = Me.Content.Copy
         End With
         Return objResult
     End Function

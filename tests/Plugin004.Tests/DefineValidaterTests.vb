@@ -307,6 +307,30 @@ Public Class DefineExecuteTests
     End Sub
 
     <Fact>
+    Public Sub ActiveDirectoryServerChecksItsSiteAndHostNames()
+        Validater.InitAuth_AuthSettingServerInfo()
+        Dim objServer As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthenticationServerInfo
+        objServer.Index = "1"
+        objServer.ServerType = "ActiveDirectory"
+        objServer.ActiveDirectoryInfo.ActiveDirectoryDomain = "example.local"
+        objServer.ActiveDirectoryInfo.ActiveDirectoryTimeout = "30"
+        objServer.ActiveDirectoryInfo.ActiveDirectorySiteName = New String("s"c, 64)
+        objServer.ActiveDirectoryInfo.ActiveDirectoryDCHostName = New String("d"c, 64)
+        Assert.True(Validater.Execute(objServer))
+
+        ' Site name and DC host name are held to their own 64-character limits.
+        objServer.ActiveDirectoryInfo.ActiveDirectorySiteName = New String("s"c, 65)
+        Assert.False(Validater.Execute(objServer))
+        Assert.Equal(Fixed.AUTH_SETTING_AUTHENTICATION_SERVER_INFO.ActiveDirectoryInfo_ActiveDirectorySiteName, Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SERVER_INFO)
+        Assert.Equal(Fixed.ERR_STATUS.MaxLength, Validater.ErrorStatus)
+
+        objServer.ActiveDirectoryInfo.ActiveDirectorySiteName = "Tokyo"
+        objServer.ActiveDirectoryInfo.ActiveDirectoryDCHostName = New String("d"c, 65)
+        Assert.False(Validater.Execute(objServer))
+        Assert.Equal(Fixed.AUTH_SETTING_AUTHENTICATION_SERVER_INFO.ActiveDirectoryInfo_ActiveDirectoryDCHostName, Validater.ErrorItem_AUTH_SETTING_AUTHENTICATION_SERVER_INFO)
+    End Sub
+
+    <Fact>
     Public Sub AuthCacheExpiryOutOfItsRangeFails()
         Validater.InitAuth_AuthSetting()
         Dim objAuthMode As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode

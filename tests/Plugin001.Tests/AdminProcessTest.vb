@@ -103,4 +103,27 @@ Public Class AdminProcessTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MailReceivePrintCheckShowsTheOnOrOffTextOfTheWindow()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-mailprint-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                ' The mail receive print check set up with the window's parameter info, as an admin screen sets up its editors.
+                Using objCheck As New MdiChild.AdminSetting.UserControl.UCtlAdminMailPlintMailReceivePrint
+                    objCheck.InitControl(objWindow.ParameterInfo)
+                    objCheck.SetData(True)
+                    Assert.Equal(objWindow.ParameterInfo.OnMessage, objCheck.GetText())
+                    objCheck.SetData(False)
+                    Assert.Equal(objWindow.ParameterInfo.OffMessage, objCheck.GetText())
+                End Using
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
 End Class

@@ -349,6 +349,20 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub MailReceivePrintCheckShowsTheOnOrOffTextOfTheScreen()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminEMailPopType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' The mail receive print check set up with the E-mail POP screen's parameter info, as the screen sets up its editors.
+        Using objCheck As New GUI.MdiChild.AdminSetting.UserControl.UCtlAdminMailPlintMailReceivePrint
+            objCheck.InitControl(objParameter)
+            objCheck.SetData(True)
+            Assert.Equal(objParameter.OnMessage, objCheck.GetText())
+            objCheck.SetData(False)
+            Assert.Equal(objParameter.OffMessage, objCheck.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub IpsecSettingTickedIsTakenWithThePolicy()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpIpSecSetting)(objView)

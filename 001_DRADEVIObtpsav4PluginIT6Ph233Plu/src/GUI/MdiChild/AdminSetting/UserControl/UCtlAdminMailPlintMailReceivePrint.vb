@@ -110,8 +110,8 @@ Public Class UCtlAdminMailPlintMailReceivePrint
     ''' コントロールの初期化
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub InitControl()
-
+    Public Sub InitControl(ByVal objParameterInfo As CParameterInfo)
+        myParameterInfo = objParameterInfo
     End Sub
 
 #End Region

@@ -115,8 +115,9 @@ Public Class UCtlAdminMailPlintMailReceivePrint
     ''' <summary>
     ''' コントロール初期化
     ''' </summary>
-    Public Sub InitControl()
+    Public Sub InitControl(ByVal objParameterInfo As CParameterInfo)
 
+        myParameterInfo = objParameterInfo
 
     End Sub
 

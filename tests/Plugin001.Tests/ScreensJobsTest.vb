@@ -176,6 +176,31 @@ Public Class ScreensJobsTest
     End Sub
 
     <Fact>
+    Public Sub ADepartmentNameTheSelectListLacksIsShownAndKept()
+        ' The users' department select on a dialog: the users share "Closed", a department marked
+        ' deleted, which the list leaves out; saved untouched, they keep it.
+        Dim objTracks As New Dev.Device.UserAuth.CTrackInfoCollection
+        For Each strName As String In {"Sales", "Closed"}
+            Dim objTrack As New Dev.Device.UserAuth.CTrackInfo With {.IsDeleted = (strName = "Closed")}
+            objTrack.TrackSetting.TrackName = strName
+            objTracks.Add(objTrack)
+        Next
+        Using objForm As New Form
+            Dim objSelect As New Setting.Authentication.UserControl.UCtlListSelect
+            objForm.Controls.Add(objSelect)
+            objForm.Show()
+            objSelect.InitCombo(objTracks)
+            Dim objLoaded As New Setting.Authentication.Parameter.CComboBox
+            objLoaded.Equals = True
+            objSelect.SetData("Closed", objLoaded)
+            Assert.Equal("Closed", FindControl(Of ComboBox)(objSelect, "cmbData").Text)
+            Dim strName As String = Nothing
+            objSelect.GetData(strName, New Setting.Authentication.Parameter.CComboBox)
+            Assert.Equal("Closed", strName)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ServersOfEachKindOnFreeSlotsAreWrittenAndListedByKind()
         InFolder("it6-servers-", Sub(strFolder)
             Dim strKinds As String() = {"Ldap", "Ntlm", "Ntlmv2", "ActiveDirectory"}

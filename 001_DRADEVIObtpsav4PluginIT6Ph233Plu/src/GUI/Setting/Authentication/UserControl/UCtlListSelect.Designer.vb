@@ -51,7 +51,7 @@ Partial Class UCtlListSelect
         'cmbData
         '
         Me.cmbData.Dock = System.Windows.Forms.DockStyle.Right
-        Me.cmbData.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbData.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         Me.cmbData.Location = New System.Drawing.Point(212, 0)
         Me.cmbData.Name = "cmbData"
         Me.cmbData.Size = New System.Drawing.Size(364, 20)

@@ -528,6 +528,36 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub DeletingAVlanGroupClearsItsKeyOnTheOpenVlanKeyList()
+        InFolder(Sub(strFolder)
+            ' The VLAN book holds group 101 "VTeam" and program key 401 "VKey", which sends to it.
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load("10.0.0.54")
+            objDevice.IsVLANEnable = True
+            With objDevice.DeviceDataVLAN.Address
+                .GroupAbbrCollection(0).Name = "VTeam"
+                With .ProgramKeyCollection(0)
+                    .Name = "VKey" : .EditFlag = EEditFlag.NOCHANGE
+                    .SendConfiguration.AddressInfo.SendMode = "GroupAbbr" : .SendConfiguration.AddressInfo.GroupAbbrNo = "101"
+                End With
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save("10.0.0.54", objDevice)
+            Dim messages As New List(Of String)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.54", strFolder)
+                Dim objKeys As ListView = Find(Of ListView)(objWindow.ShowView(FunctionTreeNodeType.AddressProgramTypeVLAN), "lstProgramKey")
+                Assert.Contains(objKeys.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VKey")
+                ' Group Setting VLAN > group 101 > Delete: the delete question, then the link message naming the program keys.
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressGroupTypeVLAN)
+                Find(Of ListView)(objView, "lstGroup").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnDelete_Acs").PerformClick(), messages, Yes, Yes)
+                Assert.Equal("", objWindow.TargetDevice.DeviceDataVLAN.Address.ProgramKeyCollection(0).Name)
+                ' The open key list shows the key cleared.
+                Assert.DoesNotContain(objKeys.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VKey")
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChangingAnEntrysSendModeKeepsAnEmptyGroupItWasNotIn()
         InFolder(Sub(strFolder)
             Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.53", strFolder)

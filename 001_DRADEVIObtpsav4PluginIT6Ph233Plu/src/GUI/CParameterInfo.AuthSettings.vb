@@ -442,6 +442,14 @@ Partial Public Class CParameterInfo
                 'redisp
                 objMfpProgramKeySetting.ReDispListView()
                 objMfpProgramKeySetting.GetDataCount()
+            Case CParameterInfo.TreeItem_GroupSettingVLAN
+                Dim objMfpGroupSettingVLAN As MdiChild.AddressSettingVLAN.MfpGroupSettingVLAN = myAbstractMfpView(intFunctionItem)
+                objMfpGroupSettingVLAN.ReDispListView()
+                objMfpGroupSettingVLAN.GetDataCount()
+            Case CParameterInfo.TreeItem_ProgramKeySettingVLAN
+                Dim objMfpProgramKeySettingVLAN As MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN = myAbstractMfpView(intFunctionItem)
+                objMfpProgramKeySettingVLAN.ReDispListView()
+                objMfpProgramKeySettingVLAN.GetDataCount()
             Case CParameterInfo.TreeItem_UserSetting
                 ' The user list is only redisplayed with DispListView. No data count is taken for
                 ' it.

@@ -465,4 +465,39 @@ Public Class VlanLinkedDeleteTest
         Assert.Equal({"405", "", ""}, {objKey.KeyNo, objKey.Name, objKey.SendConfiguration.AddressInfo.AbbrNo})
         Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, objKey.EditFlag) ' a free VLAN key
     End Sub
+
+    ''' <summary>
+    ''' Group Setting VLAN > Delete on group 103, which program key 403 sends to, while Program Key Setting
+    ''' VLAN is open: after Yes to both questions the key list shows key 403 cleared.
+    ''' </summary>
+    <Fact>
+    Public Sub DeletingAGroupAKeySendsToClearsTheKeyOnTheOpenKeyList()
+        ' Group 103 "VTeam" and key 403 "VGroupKey" to it, both registered, as a load of the device gives them.
+        With m_Fixture.WindowDevice().DeviceDataVLAN.Address
+            .GroupAbbrCollection(2).Name = "VTeam"
+            .GroupAbbrCollection(2).EditFlag = Device.Common.CEnumDefine.EEditFlag.Deleted
+            With .ProgramKeyCollection(2)
+                .Name = "VGroupKey" : .EditFlag = Device.Common.CEnumDefine.EEditFlag.Change
+                .SendConfiguration.AddressInfo.SendMode = "GroupAbbr" : .SendConfiguration.AddressInfo.GroupAbbrNo = "103"
+            End With
+        End With
+        Dim objKeyView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressProgramTypeVLAN)
+        CType(objKeyView, GUI.MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN).DispListView()
+        Dim objKeys As ListView = CType(objKeyView.Controls.Find("lstProgramKey", True)(0), ListView)
+        Dim objKeyRow As ListViewItem = objKeys.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 2)
+        Assert.Contains(objKeyRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VGroupKey")
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        CType(objView, GUI.MdiChild.AddressSettingVLAN.MfpGroupSettingVLAN).DispListView()
+        Dim objGroups As ListView = CType(objView.Controls.Find("lstGroup", True)(0), ListView)
+        objGroups.SelectedItems.Clear()
+        objGroups.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 2).Selected = True
+        Dim btnDelete As Button = CType(objView.Controls.Find("btnDelete_Acs", True)(0), Button)
+        btnDelete.Enabled = True ' as the mouse-up on the row does
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"), CDialogAnswers.Press("Yes"))
+            btnDelete.PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Assert.Equal("", AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.ProgramKeyCollection(2).Name)
+        Assert.DoesNotContain(objKeyRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VGroupKey")
+    End Sub
 End Class

@@ -513,6 +513,16 @@ Namespace GUI
                         objFunc = DirectCast(myAbstractMfpView(intFunctionItem), MdiChild.AddressSetting.MfpProgramKeySetting)
                         objFunc.ReDispListView()
                         objFunc.GetDataCount()
+                    Case TreeItem_GroupSettingVLAN
+                        Dim objFunc As MdiChild.AddressSettingVLAN.MfpGroupSettingVLAN
+                        objFunc = DirectCast(myAbstractMfpView(intFunctionItem), MdiChild.AddressSettingVLAN.MfpGroupSettingVLAN)
+                        objFunc.ReDispListView()
+                        objFunc.GetDataCount()
+                    Case TreeItem_ProgramKeySettingVLAN
+                        Dim objFunc As MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN
+                        objFunc = DirectCast(myAbstractMfpView(intFunctionItem), MdiChild.AddressSettingVLAN.MfpProgramKeySettingVLAN)
+                        objFunc.ReDispListView()
+                        objFunc.GetDataCount()
                     ' The user view is refreshed with DispListView only, and its data count is not
                     ' re-read.
                     Case TreeItem_UserSetting

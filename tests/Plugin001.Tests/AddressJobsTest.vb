@@ -392,6 +392,26 @@ Public Class AddressJobsTest
     End Sub
 
     <Fact>
+    Public Sub AnInvalidSuffixKeepsThePrefixNodeInErrorWhenAPrefixIsEdited()
+        InFolder(Sub(strFolder)
+            Using objWindow As Main.FDeviceView = OpenWindow("10.0.0.55", strFolder)
+                Dim objView As MdiChild.AbstractMfpView = objWindow.ShowView(FunctionTreeNodeType.AddressPrefixSuffixType)
+                ' Suffix 2 holds an invalid entry; pair 1 is then filled in its dialog.
+                objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SuffixSettingList(1).EditFlag = EEditFlag.eError
+                Find(Of ListView)(objView, "lstData").Items(0).Selected = True
+                CObj(objView).SetButtonsEnabled()
+                Answering(Sub() Find(Of Button)(objView, "btnEdit_AcsD").PerformClick(), New List(Of String),
+                          Sub(f)
+                              Enter(f, "txtPrefix", "NEW") : Ok(f)
+                          End Sub)
+                Assert.Equal(EEditFlag.eAdd, objWindow.TargetDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList(0).EditFlag)
+                Dim strNode As String = objWindow.ParameterInfo.FunctionNodeArray(CParameterInfo.TreeItem_PrefixSetting).Text
+                Assert.Contains(Library.CResource.GetResource("EditMode_Error", "", ""), strNode)
+            End Using
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletingAPrefixThatIsNotTheDefaultKeepsTheDefault()
         InFolder(Sub(strFolder)
             ' Slots 1 and 2 hold prefixes the device has; slot 1 is the default.

@@ -500,4 +500,39 @@ Public Class VlanLinkedDeleteTest
         Assert.Equal("", AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.ProgramKeyCollection(2).Name)
         Assert.DoesNotContain(objKeyRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VGroupKey")
     End Sub
+
+    ''' <summary>
+    ''' Address Setting VLAN > Delete on dial 2006, the only member of group 105, while Group Setting VLAN
+    ''' is open: after Yes to both questions the group list shows group 105 emptied.
+    ''' </summary>
+    <Fact>
+    Public Sub DeletingADialTheOnlyMemberOfAGroupClearsTheGroupOnTheOpenGroupList()
+        ' Dial 2006 "VCarol" and group 105 "VPair" of it alone, both registered, as a load of the device gives them.
+        With m_Fixture.WindowDevice().DeviceDataVLAN.Address
+            With .AbbrCollection(5)
+                .Name = "VCarol" : .EditFlag = Device.Common.CEnumDefine.EEditFlag.EXIST
+                .SendConfiguration.AddressInfo.SendMode = "Email" : .SendConfiguration.AddressInfo.EmailMode.ToInfo = "vcarol@example.org"
+            End With
+            .GroupAbbrCollection(4).Name = "VPair"
+            .GroupAbbrCollection(4).EditFlag = Device.Common.CEnumDefine.EEditFlag.Deleted
+            .GroupAbbrCollection(4).AbbrNoList.Add("2006")
+        End With
+        Dim objGroupView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressGroupTypeVLAN)
+        CType(objGroupView, GUI.MdiChild.AddressSettingVLAN.MfpGroupSettingVLAN).DispListView()
+        Dim objGroups As ListView = CType(objGroupView.Controls.Find("lstGroup", True)(0), ListView)
+        Dim objGroupRow As ListViewItem = objGroups.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 4)
+        Assert.Contains(objGroupRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VPair")
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        Dim objDials As ListView = CType(objView.Controls.Find("lstDial", True)(0), ListView)
+        objDials.SelectedItems.Clear()
+        objDials.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 5).Selected = True
+        Dim btnDelete As Button = CType(objView.Controls.Find("btnDelete_Acs", True)(0), Button)
+        btnDelete.Enabled = True ' as the mouse-up on the row does
+        Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"), CDialogAnswers.Press("Yes"))
+            btnDelete.PerformClick()
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Assert.Equal("", AdminWindowFixture.DeviceOf(objView).DeviceDataVLAN.Address.GroupAbbrCollection(4).Name)
+        Assert.DoesNotContain(objGroupRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VPair")
+    End Sub
 End Class

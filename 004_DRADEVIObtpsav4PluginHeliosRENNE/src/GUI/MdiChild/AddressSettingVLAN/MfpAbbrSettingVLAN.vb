@@ -1239,7 +1239,7 @@ Public Class MfpAbbrSettingVLAN
                 Me.SetButtonsEnabled()
                 lstDial.Focus()
 
-                m_ParameterInfo.UpdateListViewByDeleteSpeedDial()
+                m_ParameterInfo.UpdateListViewByDeleteSpeedDialVLAN()
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
             Catch
             Finally

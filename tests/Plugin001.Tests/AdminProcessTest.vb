@@ -126,4 +126,38 @@ Public Class AdminProcessTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheIkeListNamesEachAuthenticationAlgorithmAnEntryHasOn()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-ike-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load(HOST)
+            With objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec
+                .Ike1.IsEntry = True
+                .Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+                .Ike2.IsEntry = True
+                .Ike2.EspAuthAlgorithmInfo.IsMd5 = True
+                .Ike2.EspAuthAlgorithmInfo.IsSha1 = True
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save(HOST, objDevice)
+
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                Using objIke As New MdiChild.AdminSetting.UserControl.UCtlAdminListIke
+                    objIke.InitControl(New ToolTip, objWindow.ParameterInfo)
+                    objIke.SetData(objWindow.TargetDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral)
+                    Dim objList As ListView = FindControl(Of ListView)(objIke, "lstSetting")
+                    ' The authentication column: IKEv1 with SHA1 alone, IKEv2 with MD5 and SHA1.
+                    Dim strSha1 As String = Library.CResource.GetResource("Ipsec_Item_Sha1", "", "")
+                    Assert.Equal(strSha1, objList.Items(0).SubItems(2).Text)
+                    Assert.Equal(Library.CResource.GetResource("Ipsec_Item_Md5", "", "") & "," & strSha1, objList.Items(1).SubItems(2).Text)
+                End Using
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
 End Class

@@ -380,6 +380,29 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub IkeListNamesEachAuthenticationAlgorithmAnEntryHasOn()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objIke As GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke = CType(objView.Controls.Find("ctlIpsecIke", True)(0), GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral
+        ' IKEv1 with SHA1 alone, IKEv2 with MD5 and SHA1, as a device reports them.
+        Dim objEntries As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = objTcpip.Copy()
+        objEntries.Ipsec.Ike1.IsEntry = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+        objEntries.Ipsec.Ike2.IsEntry = True
+        objEntries.Ipsec.Ike2.EspAuthAlgorithmInfo.IsMd5 = True
+        objEntries.Ipsec.Ike2.EspAuthAlgorithmInfo.IsSha1 = True
+        Try
+            objIke.SetData(objEntries)
+            Dim objList As ListView = CType(objIke.Controls.Find("lstSetting", True)(0), ListView)
+            Dim strSha1 As String = Library.CResource.GetResource("Ipsec_Item_Sha1", "", "")
+            Assert.Equal(strSha1, objList.Items(0).SubItems(2).Text)
+            Assert.Equal(Library.CResource.GetResource("Ipsec_Item_Md5", "", "") & "," & strSha1, objList.Items(1).SubItems(2).Text)
+        Finally
+            objIke.SetData(objTcpip)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ProtocolAssignDialogOpensOnASlotWithoutProtocol()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
         Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)

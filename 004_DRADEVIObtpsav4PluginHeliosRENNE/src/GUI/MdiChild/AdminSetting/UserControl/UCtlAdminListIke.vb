@@ -322,6 +322,11 @@ Public Class UCtlAdminListIke
             result = result + CResource.GetResource("Ipsec_Item_Md5", "", "")
         End If
 
+        If EspAuthAlgorithmInfo.IsSha1 Then
+            If result.Length > 0 Then result = result & ","
+            result = result + CResource.GetResource("Ipsec_Item_Sha1", "", "")
+        End If
+
         If EspAuthAlgorithmInfo.IsSha2 Then
             If result.Length > 0 Then result = result & ","
             result = result + CResource.GetResource("Ipsec_Item_Sha2", "", "")

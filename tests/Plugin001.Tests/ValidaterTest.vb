@@ -60,6 +60,20 @@ Public Class ValidaterTest
     End Sub
 
     <Fact>
+    Public Sub ABlankFtpPortThatIsNotNecessaryPassesTheFtpPortCheck()
+        Dim objAbbr = LoadedAbbr()
+        Dim objDefine As Objects.Defines.Parameter.CDefineItem = Validater.DefAddress_Abbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo
+        Assert.False(objDefine.Necessary)
+        objAbbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo = ""
+        Dim strError As String = ""
+        Assert.True(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CValidateError.CheckPortNumberFtp(objAbbr.SendConfiguration.AddressInfo, strError, objDefine))
+        Assert.Equal("", strError)
+
+        objAbbr.SendConfiguration.AddressInfo.FtpServerMode.PortNo = "21"
+        Assert.True(DRADEVIO.bt.psa.v4.Plugin.IT6Ph233Plugin.Utility.CValidateError.CheckPortNumberFtp(objAbbr.SendConfiguration.AddressInfo, strError, objDefine))
+    End Sub
+
+    <Fact>
     Public Sub AProgramKeysPortAndADepartmentsCounterLimitAreCheckedInTheirShownRanges()
         LoadedAbbr()
         Dim objKey As New DRADEVIO.bt.psa.v4.DataObjectV751.Device.Address.CProgramKey With {.Name = "Scan"}

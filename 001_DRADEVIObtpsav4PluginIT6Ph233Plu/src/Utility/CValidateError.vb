@@ -153,14 +153,16 @@ Namespace Utility
                     Return False
                 End If
             Else
-                ' Non-numeric input always returns False. A blank value sets the Necessary error
-                ' only when the item is required. Any other text is reported as a Type error with
+                ' A blank value sets the Necessary error and fails only when the item is required;
+                ' otherwise it passes. Any other text is reported as a Type error with
                 ' ValidateError_ErrorInput.
                 If objAddressInfo.FtpServerMode.PortNo.Trim = "" Then
                     If objDefineItem.Necessary Then
                         Define.Validater.ErrorStatus = Fixed.ERR_STATUS.Necessary
                         Define.Validater.ErrorItem_ABBR = Fixed.ABBR.SendConfiguration_AddressInfo_FtpServerMode_PortNo
                         strErrorResource = "ValidateError_Neccesary"
+                    Else
+                        Return True
                     End If
                 Else
                     Define.Validater.ErrorStatus = Fixed.ERR_STATUS.Type

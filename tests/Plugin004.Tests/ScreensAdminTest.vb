@@ -403,6 +403,40 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub IkeClearTurnsEveryAlgorithmOfTheEntryOff()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' IKEv1 with SHA1 and AES-XCBC, IKEv2 on (AES-XCBC is listed while it is), as a device reports them.
+        Dim objEntries As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        objEntries.Ipsec.Ike1.IsEntry = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc = True
+        objEntries.Ipsec.Ike2.IsEntry = True
+        Using objForm As New Form
+            Dim objIke As New GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke
+            objForm.Controls.Add(objIke)
+            objIke.InitControl(New ToolTip, objParameter)
+            objIke.SetData(objEntries)
+            objForm.Show()
+            Application.DoEvents()
+            Dim objList As ListView = CType(objIke.Controls.Find("lstSetting", True)(0), ListView)
+            Dim objClear As Button = CType(objIke.Controls.Find("btnClear_Acs", True)(0), Button)
+            objList.Items(0).Selected = True
+            objIke.SetButtonsEnabled()
+            Assert.True(objClear.Enabled)
+            ' Clear on IKEv1, answered Yes.
+            Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+                objClear.PerformClick()
+                Assert.Equal(0, objAnswers.Left)
+            End Using
+            Assert.False(objEntries.Ipsec.Ike1.IsEntry)
+            Assert.False(objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1)
+            Assert.False(objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc)
+            Assert.Equal("-", objList.Items(0).SubItems(2).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProtocolAssignDialogOpensOnASlotWithoutProtocol()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
         Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)

@@ -592,6 +592,7 @@ Public Class UCtlAdminListIke
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = False
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha2 = False
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.Sha2Key = "Off"
+                    myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc = False
                     myTcpipGeneral.Ipsec.Ike1.DiffieHellmanGroup = "Group1"
                 Else
                     'index 1(IKEv2)を対象にしている

@@ -452,6 +452,33 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub IpsecPolicyRejectingSentTrafficIsRefusedWithoutAnSa()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        If objTcpip.Ipsec.IpsecPolicy.IpsecPolicyList.Count = 0 Then objTcpip.Ipsec.IpsecPolicy.IpsecPolicyList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"})
+        ' a policy that rejects sent traffic: peer and protocol chosen, no SA (only Protect asks for one)
+        Dim objPolicy As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1", .Name = "P1", .IsEntry = True, .Action = "Reject", .Detection = "Send", .CorrespondencePartAddressNo = 1, .ProtocolAssignNo = "1"}
+        Using objAnswers As New CDialogAnswers()
+            Using objDialog As New GUI.MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objParameter)
+                objDialog.TcpipGeneral = objTcpip
+                objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+                objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+                objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+                objDialog.EditIpsecPolicyInfo = objPolicy
+                objDialog.Show()
+                Application.DoEvents()
+                CType(objDialog.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                Application.DoEvents()
+                Assert.NotEqual(DialogResult.OK, objDialog.DialogResult)
+                Assert.Single(objAnswers.Messages)
+                Assert.Contains("No14", objAnswers.Messages(0))
+                objDialog.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NetworkInfoKeepsALaterRowSelectedWhenTheAutoConfigListShrinks()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
         Dim objNetwork As GUI.MdiChild.AdminSetting.MfpNetworkInfo = Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpNetworkInfo)(objView)

@@ -391,13 +391,12 @@ Public Class FIpsecPolicy
         End If
 
         Dim myNo As Int32 = 0
-        ' Every combination check below runs only when IpsecSaNo parses as an integer. This holds
+        ' The SA combination checks below run only when IpsecSaNo parses as an integer. This holds
         ' even when the action is not Protect and txtSa has been cleared, because SetEnable blanks
-        ' only the text box, not IpsecSaNo. If it does not parse, all of them are skipped,
-        ' including the ICMP and Reject checks, which do not look at the SA. The numbers are
-        ' 1-based, so IpsecSaNo "3" reads IpsecSaInfoList(2). CorrespondencePartAddressNo and
-        ' ProtocolAssignNo must also be numeric and in range here, or CInt and the list lookups
-        ' throw.
+        ' only the text box, not IpsecSaNo. The ICMP and Reject checks, which do not look at the
+        ' SA, run in any case. The numbers are 1-based, so IpsecSaNo "3" reads IpsecSaInfoList(2).
+        ' CorrespondencePartAddressNo and ProtocolAssignNo must also be numeric and in range here,
+        ' or CInt and the list lookups throw.
         If Integer.TryParse(myEditIpsecPolicyInfo.IpsecSaNo, myNo) Then
             'ポリシー設定　鍵交換方式(IKEv1, IKEv2)を選択の場合、認証方法にPSKを選択した状態で相手先アドレス設定適用先最適状態で相手先アドレス設定画面形式<PSK>選択
             If myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList(Convert.ToInt32(myEditIpsecPolicyInfo.IpsecSaNo) - 1).KeyExchange.Equals("Ikev1") _
@@ -500,6 +499,7 @@ Public Class FIpsecPolicy
                     Return False
                 End If
             End If
+        End If
 
             'ICMP(v6)設定の[エラーパケット通過]が”有効”の場合、　【B】 ポリシー設定にて[プロトコル設定]のプロトコル種類が”icmp(v6)”かつ [動作]が”Protect”の場合 チェックなしエラー表示
             '組合せエラー-10
@@ -537,18 +537,15 @@ Public Class FIpsecPolicy
 
             '動作=”Reject”の場合に、有効になっていた方向設定=”Send”,"Both"の場合にエラー【組み合わせチェック14】
             If cmbAction.SelectedValue.Equals("Reject") Then
-                ' Reject is accepted only with a direction other than Send or Both. This check
-                ' sits inside the SA-number block, so it runs only when IpsecSaNo parses.
+                ' Reject is accepted only with a direction other than Send or Both.
                 If cmbDetection.SelectedValue.Equals("Send") OrElse cmbDetection.SelectedValue.Equals("Both") Then
                     myMessageBox.ShowErrorMsg("Message_ErrorIpsecPolicy_CombinationErrorNo14", "")
                     cmbAction.Focus()
                     Return False
                 End If
             End If
-        End If
 
-        ' All checks passed, or the SA number did not parse and the combination checks were
-        ' skipped.
+        ' All checks passed; without an SA number only the SA combination checks were skipped.
         Return True
     End Function
 

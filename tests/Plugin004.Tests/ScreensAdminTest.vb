@@ -479,6 +479,26 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub ProxyDirectoryTypedAsAPathIsTaken()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1)
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlDirectory")
+        TypeKeys(objText, "/dpws/proxy")
+        Application.DoEvents()
+        Assert.Equal("/dpws/proxy", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0).Directory)
+        objText.Text = ""
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types the text key by key, as a user does: a key the box refuses is not entered.</summary>
+    Private Shared Sub TypeKeys(ByVal objText As TextBox, ByVal strText As String)
+        For Each c As Char In strText
+            Dim e As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objText, {e})
+            If Not e.Handled Then objText.SelectedText = c.ToString()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub NetworkInfoKeepsALaterRowSelectedWhenTheAutoConfigListShrinks()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminNetworkRootType)
         Dim objNetwork As GUI.MdiChild.AdminSetting.MfpNetworkInfo = Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpNetworkInfo)(objView)

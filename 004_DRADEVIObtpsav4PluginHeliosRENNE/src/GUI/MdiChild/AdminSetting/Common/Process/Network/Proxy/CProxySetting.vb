@@ -193,7 +193,7 @@ Public Class CProxySetting
                                            , CConst.DoDispValueOnSpread.Yes)
 
         objMfpProxySettingType.ctlDirectory.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlDpwsExtensionDirectory) _
-                                           , UserComponent.PsaInputText.ControlType.IpAddress _
+                                           , UserComponent.PsaInputText.ControlType.AlphabetAndNumeric _
                                            , objMfpProxySettingType.ToolTip1 _
                                            , objParameterInfo _
                                            , CConst.IsReadOnly.No _

@@ -350,9 +350,9 @@ Partial Public Class CAdmin
 		Dim aryListItem As New ArrayList
 		aryListItem.Add(New DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem("Copy", CResource.GetResource("ApplicationKey_Copy", String.Empty, "")))
 		aryListItem.Add(New DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem("FaxScan", CResource.GetResource("ApplicationKey_FaxScan", String.Empty, "")))
-		' Fax uses the IsInstalled flag. Box and VoiceGuidance below instead compare the Installed
-		' text to "TRUE" after upper-casing, so "true" and "True" both count.
-		If (objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled) Then
+		' Fax needs the device's fax function. Box and VoiceGuidance below compare the hard disk's
+		' Installed text to "TRUE" after upper-casing, so "true" and "True" both count.
+		If (objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax) Then
 			aryListItem.Add(New DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem("Fax", CResource.GetResource("ApplicationKey_Fax", String.Empty, "")))
 		End If
 		If (objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.Installed.ToUpper.Equals(Boolean.TrueString.ToUpper)) Then

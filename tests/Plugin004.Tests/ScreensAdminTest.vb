@@ -490,6 +490,18 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub ProxyAddressTypedAsAHostNameIsTaken()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1)
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlAddress")
+        TypeKeys(objText, "proxy.example.com")
+        Application.DoEvents()
+        Assert.Equal("proxy.example.com", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0).Address)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlDpwsExtensionAddress"))
+        objText.Text = ""
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
     Public Sub AppKeyListOffersFaxByTheFaxFunctionNotTheHardDisk()
         Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
         With objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo

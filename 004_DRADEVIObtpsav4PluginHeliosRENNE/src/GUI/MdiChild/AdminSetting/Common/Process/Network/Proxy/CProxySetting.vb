@@ -178,7 +178,7 @@ Public Class CProxySetting
         ' define item from GetDefineItem.
         objMfpProxySettingType.ctlEnableSsl.InitControl(objParameterInfo.ManageOnMessage, objParameterInfo.ManageOffMessage, objMfpProxySettingType.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
         objMfpProxySettingType.ctlAddress.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlDpwsExtensionAddress) _
-                                , UserComponent.PsaInputText.ControlType.IpAddress, objMfpProxySettingType.ToolTip1 _
+                                , UserComponent.PsaInputText.ControlType.AlphabetAndNumeric, objMfpProxySettingType.ToolTip1 _
                                 , objParameterInfo _
                                 , CConst.IsReadOnly.No _
                                 , CConst.DoDispValueOnSpread.Yes)

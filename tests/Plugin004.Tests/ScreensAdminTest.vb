@@ -522,6 +522,27 @@ Public Class ScreensAdminTest
         Return Utility.CAdmin.GetAppKeyItemList(False, False, False, "", False, objDevice).Cast(Of DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem)().Select(Function(i) Convert.ToString(i.ValueMember)).ToList()
     End Function
 
+    <Fact>
+    Public Sub SoftKeyListOffersFaxByTheFaxFunctionNotTheHardDisk()
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        With objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo
+            ' fax, no hard disk
+            .SupportFunction.IsSupportFax = True
+            .LoadingOption.Hdd.IsInstalled = False : .LoadingOption.Hdd.Installed = "False"
+            Assert.Contains("Fax", SoftKeys(objDevice))
+            ' a hard disk, no fax
+            .SupportFunction.IsSupportFax = False
+            .LoadingOption.Hdd.IsInstalled = True : .LoadingOption.Hdd.Installed = "True"
+            Assert.DoesNotContain("Fax", SoftKeys(objDevice))
+            Assert.Contains("Box", SoftKeys(objDevice))
+        End With
+    End Sub
+
+    ''' <summary>The keys the soft key lists offer for the device.</summary>
+    Private Shared Function SoftKeys(ByVal objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice) As List(Of String)
+        Return Utility.CAdmin.GetSoftKeyItemList(False, False, False, "", False, objDevice).Cast(Of DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem)().Select(Function(i) Convert.ToString(i.ValueMember)).ToList()
+    End Function
+
     ''' <summary>Types the text key by key, as a user does: a key the box refuses is not entered.</summary>
     Private Shared Sub TypeKeys(ByVal objText As TextBox, ByVal strText As String)
         For Each c As Char In strText

@@ -26,9 +26,9 @@ Namespace Utility
             alSoftKeyItemList.Add(New CComboBoxListItem("Copy", CResource.GetResource("SoftKey_Copy", "", "")))
             alSoftKeyItemList.Add(New CComboBoxListItem("FaxScan", CResource.GetResource("SoftKey_FaxScan", "", "")))
 
-            ' Fax depends on the boolean Hdd.IsInstalled, while Box below depends on the Installed
-            ' text matching "True" in any letter case.
-            If objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
+            ' Fax depends on the device's fax function, while Box below depends on the hard disk's
+            ' Installed text matching "True" in any letter case.
+            If objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax = True Then
                 alSoftKeyItemList.Add(New CComboBoxListItem("Fax", CResource.GetResource("SoftKey_Fax", "", "")))
             End If
 

@@ -33,6 +33,36 @@ Public Class AdminProcessTest
     End Function
 
     <Fact>
+    Public Sub IpsecPolicyDialogOpensOnAFreeSlot()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-ipsec-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objTcpip As Dev.Device.AdminSetting.Network.CTcpipGeneral = objWindow.TargetDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+                ' the slot as Clear leaves it: no action
+                Using objDialog As New MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objWindow.ParameterInfo, False)
+                    objDialog.TcpipGeneral = objTcpip
+                    objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+                    objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+                    objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+                    objDialog.EditIpsecPolicyInfo = New Dev.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"}
+                    objDialog.Show()
+                    Application.DoEvents()
+                    Assert.Equal("Protect", FindControl(Of ComboBox)(objDialog, "cmbAction").SelectedValue)
+                    Assert.True(FindControl(Of Control)(objDialog, "btnSa").Enabled)
+                    objDialog.Close()
+                End Using
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SleepScreenShowsWritesAndKeepsThePowerSaveKey()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-sleep-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(strFolder)

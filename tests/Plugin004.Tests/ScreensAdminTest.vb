@@ -479,6 +479,27 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub IpsecPolicyDialogOpensOnAFreeSlot()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        ' the slot as Clear leaves it: no action, no direction
+        Using objDialog As New GUI.MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objParameter)
+            objDialog.TcpipGeneral = objTcpip
+            objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+            objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+            objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+            objDialog.EditIpsecPolicyInfo = New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"}
+            objDialog.Show()
+            Application.DoEvents()
+            Assert.Equal("Protect", CType(objDialog.Controls.Find("cmbAction", True)(0), ComboBox).SelectedValue)
+            Assert.Equal("Both", CType(objDialog.Controls.Find("cmbDetection", True)(0), ComboBox).SelectedValue)
+            Assert.True(objDialog.Controls.Find("btnSa", True)(0).Enabled)
+            objDialog.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProxyDirectoryTypedAsAPathIsTaken()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1)
         Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlDirectory")

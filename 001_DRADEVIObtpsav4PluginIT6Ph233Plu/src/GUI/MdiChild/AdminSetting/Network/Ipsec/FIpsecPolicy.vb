@@ -205,8 +205,9 @@ Public Class FIpsecPolicy
             SetIpsecSaNo()
         End If
         ' Setting SelectedValue raises SelectedIndexChanged only when the index actually changes,
-        ' so SetEnable is also called directly.
-        cmbAction.SelectedValue = myEditIpsecPolicyInfo.Action
+        ' so SetEnable is also called directly. A free or cleared slot holds no action yet: the
+        ' first choice stays selected.
+        If Not String.IsNullOrEmpty(myEditIpsecPolicyInfo.Action) Then cmbAction.SelectedValue = myEditIpsecPolicyInfo.Action
         SetEnable()
     End Sub
 

@@ -275,10 +275,11 @@ Public Class FIpsecPolicy
         End If
 
         '動作
-        cmbAction.SelectedValue = myEditIpsecPolicyInfo.Action
+        ' A free or cleared slot holds no action or direction yet: the first choices stay selected.
+        If Not String.IsNullOrEmpty(myEditIpsecPolicyInfo.Action) Then cmbAction.SelectedValue = myEditIpsecPolicyInfo.Action
 
         '方向
-        cmbDetection.SelectedValue = myEditIpsecPolicyInfo.Detection
+        If Not String.IsNullOrEmpty(myEditIpsecPolicyInfo.Detection) Then cmbDetection.SelectedValue = myEditIpsecPolicyInfo.Detection
 
         ' SetEnable is called explicitly because setting SelectedValue to the value already
         ' selected raises no SelectedIndexChanged.

@@ -182,6 +182,14 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub ScannerAdfSkewTakesItsChoices()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminScanType)
+        Dim objSkew As GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo = CType(GUI.MdiChild.AdminSetting.Common.Process.CScannerSetting.GetControl(objView, GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlADFSkewSetting), GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo)
+        objSkew.SetData("Auto")
+        Assert.Equal("Auto", objSkew.GetValue())
+    End Sub
+
+    <Fact>
     Public Sub FaxIdIsTakenAndOneWithLettersRefused()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxRootType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpFaxSetting)(objView)

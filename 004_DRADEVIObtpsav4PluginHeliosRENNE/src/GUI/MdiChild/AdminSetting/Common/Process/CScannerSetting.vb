@@ -299,6 +299,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
 			ctlTargetControl.ctlCompactPDFOperationSetting.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlCompactPDFOperationSetting), Utility.CAdmin.GetCompactPDFOperationSettingItemList, ctlTargetControl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
 
+			ctlTargetControl.ctlADFSkewSetting.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlADFSkewSetting), Utility.CAdmin.GetADFSkewSettingItemList, ctlTargetControl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+
 			ctlTargetControl.ctlOcrSetting.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlOcrSetting), Utility.CAdmin.GetOcrSettingItemList, ctlTargetControl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
 
 			ctlTargetControl.ctlGraphicOutline.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlGraphicOutline), Utility.CAdmin.GetGraphicOutlineItemList, ctlTargetControl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)

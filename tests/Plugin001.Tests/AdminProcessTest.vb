@@ -33,6 +33,36 @@ Public Class AdminProcessTest
     End Function
 
     <Fact>
+    Public Sub IpsecPolicyDialogOpensOnAFreeSlot()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-ipsec-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                objWindow.Show()
+                Dim objTcpip As Dev.Device.AdminSetting.Network.CTcpipGeneral = objWindow.TargetDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+                ' the slot as Clear leaves it: no action
+                Using objDialog As New MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objWindow.ParameterInfo, False)
+                    objDialog.TcpipGeneral = objTcpip
+                    objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+                    objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+                    objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+                    objDialog.EditIpsecPolicyInfo = New Dev.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"}
+                    objDialog.Show()
+                    Application.DoEvents()
+                    Assert.Equal("Protect", FindControl(Of ComboBox)(objDialog, "cmbAction").SelectedValue)
+                    Assert.True(FindControl(Of Control)(objDialog, "btnSa").Enabled)
+                    objDialog.Close()
+                End Using
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SleepScreenShowsWritesAndKeepsThePowerSaveKey()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-sleep-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(strFolder)
@@ -96,6 +126,63 @@ Public Class AdminProcessTest
                 FindControl(Of CheckBox)(objStaple, "chkData_Acs").Checked = False
                 Assert.Equal("SleepMode", objKey.SelectedValue)
                 Assert.Equal("High", objDeep.SelectedValue)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MailReceivePrintCheckShowsTheOnOrOffTextOfTheWindow()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-mailprint-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                ' The mail receive print check set up with the window's parameter info, as an admin screen sets up its editors.
+                Using objCheck As New MdiChild.AdminSetting.UserControl.UCtlAdminMailPlintMailReceivePrint
+                    objCheck.InitControl(objWindow.ParameterInfo)
+                    objCheck.SetData(True)
+                    Assert.Equal(objWindow.ParameterInfo.OnMessage, objCheck.GetText())
+                    objCheck.SetData(False)
+                    Assert.Equal(objWindow.ParameterInfo.OffMessage, objCheck.GetText())
+                End Using
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheIkeListNamesEachAuthenticationAlgorithmAnEntryHasOn()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), "it6-ike-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(strFolder)
+        Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", strFolder)
+        Try
+            Dim objDevice As Dev.CDevice = DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Load(HOST)
+            With objDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec
+                .Ike1.IsEntry = True
+                .Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+                .Ike2.IsEntry = True
+                .Ike2.EspAuthAlgorithmInfo.IsMd5 = True
+                .Ike2.EspAuthAlgorithmInfo.IsSha1 = True
+            End With
+            DRADEVIO.bt.psa.v4.SdkLibV751.CDeviceStore.Save(HOST, objDevice)
+
+            Using objWindow As Main.FDeviceView = NewWindow(strFolder)
+                Assert.True(objWindow.LoadDevice(False))
+                Using objIke As New MdiChild.AdminSetting.UserControl.UCtlAdminListIke
+                    objIke.InitControl(New ToolTip, objWindow.ParameterInfo)
+                    objIke.SetData(objWindow.TargetDevice.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral)
+                    Dim objList As ListView = FindControl(Of ListView)(objIke, "lstSetting")
+                    ' The authentication column: IKEv1 with SHA1 alone, IKEv2 with MD5 and SHA1.
+                    Dim strSha1 As String = Library.CResource.GetResource("Ipsec_Item_Sha1", "", "")
+                    Assert.Equal(strSha1, objList.Items(0).SubItems(2).Text)
+                    Assert.Equal(Library.CResource.GetResource("Ipsec_Item_Md5", "", "") & "," & strSha1, objList.Items(1).SubItems(2).Text)
+                End Using
             End Using
         Finally
             Environment.SetEnvironmentVariable("DRADEVIO_DEVICE_FOLDER", Nothing)

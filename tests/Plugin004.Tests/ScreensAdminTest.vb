@@ -182,6 +182,14 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub ScannerAdfSkewTakesItsChoices()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminScanType)
+        Dim objSkew As GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo = CType(GUI.MdiChild.AdminSetting.Common.Process.CScannerSetting.GetControl(objView, GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlADFSkewSetting), GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo)
+        objSkew.SetData("Auto")
+        Assert.Equal("Auto", objSkew.GetValue())
+    End Sub
+
+    <Fact>
     Public Sub FaxIdIsTakenAndOneWithLettersRefused()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminFaxRootType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.MfpFaxSetting)(objView)
@@ -349,6 +357,20 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub MailReceivePrintCheckShowsTheOnOrOffTextOfTheScreen()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminEMailPopType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' The mail receive print check set up with the E-mail POP screen's parameter info, as the screen sets up its editors.
+        Using objCheck As New GUI.MdiChild.AdminSetting.UserControl.UCtlAdminMailPlintMailReceivePrint
+            objCheck.InitControl(objParameter)
+            objCheck.SetData(True)
+            Assert.Equal(objParameter.OnMessage, objCheck.GetText())
+            objCheck.SetData(False)
+            Assert.Equal(objParameter.OffMessage, objCheck.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub IpsecSettingTickedIsTakenWithThePolicy()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
         Assert.IsType(Of GUI.MdiChild.AdminSetting.Network.MfpIpSecSetting)(objView)
@@ -366,6 +388,63 @@ Public Class ScreensAdminTest
     End Sub
 
     <Fact>
+    Public Sub IkeListNamesEachAuthenticationAlgorithmAnEntryHasOn()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objIke As GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke = CType(objView.Controls.Find("ctlIpsecIke", True)(0), GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral
+        ' IKEv1 with SHA1 alone, IKEv2 with MD5 and SHA1, as a device reports them.
+        Dim objEntries As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = objTcpip.Copy()
+        objEntries.Ipsec.Ike1.IsEntry = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+        objEntries.Ipsec.Ike2.IsEntry = True
+        objEntries.Ipsec.Ike2.EspAuthAlgorithmInfo.IsMd5 = True
+        objEntries.Ipsec.Ike2.EspAuthAlgorithmInfo.IsSha1 = True
+        Try
+            objIke.SetData(objEntries)
+            Dim objList As ListView = CType(objIke.Controls.Find("lstSetting", True)(0), ListView)
+            Dim strSha1 As String = Library.CResource.GetResource("Ipsec_Item_Sha1", "", "")
+            Assert.Equal(strSha1, objList.Items(0).SubItems(2).Text)
+            Assert.Equal(Library.CResource.GetResource("Ipsec_Item_Md5", "", "") & "," & strSha1, objList.Items(1).SubItems(2).Text)
+        Finally
+            objIke.SetData(objTcpip)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub IkeClearTurnsEveryAlgorithmOfTheEntryOff()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        ' IKEv1 with SHA1 and AES-XCBC, IKEv2 on (AES-XCBC is listed while it is), as a device reports them.
+        Dim objEntries As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        objEntries.Ipsec.Ike1.IsEntry = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = True
+        objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc = True
+        objEntries.Ipsec.Ike2.IsEntry = True
+        Using objForm As New Form
+            Dim objIke As New GUI.MdiChild.AdminSetting.UserControl.UCtlAdminListIke
+            objForm.Controls.Add(objIke)
+            objIke.InitControl(New ToolTip, objParameter)
+            objIke.SetData(objEntries)
+            objForm.Show()
+            Application.DoEvents()
+            Dim objList As ListView = CType(objIke.Controls.Find("lstSetting", True)(0), ListView)
+            Dim objClear As Button = CType(objIke.Controls.Find("btnClear_Acs", True)(0), Button)
+            objList.Items(0).Selected = True
+            objIke.SetButtonsEnabled()
+            Assert.True(objClear.Enabled)
+            ' Clear on IKEv1, answered Yes.
+            Using objAnswers As New CDialogAnswers(CDialogAnswers.Press("Yes"))
+                objClear.PerformClick()
+                Assert.Equal(0, objAnswers.Left)
+            End Using
+            Assert.False(objEntries.Ipsec.Ike1.IsEntry)
+            Assert.False(objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1)
+            Assert.False(objEntries.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc)
+            Assert.Equal("-", objList.Items(0).SubItems(2).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProtocolAssignDialogOpensOnASlotWithoutProtocol()
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
         Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
@@ -378,6 +457,128 @@ Public Class ScreensAdminTest
             Assert.False(objDialog.Controls.Find("txtSrcPort", True)(0).Enabled)
             objDialog.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub IpsecPolicyRejectingSentTrafficIsRefusedWithoutAnSa()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        If objTcpip.Ipsec.IpsecPolicy.IpsecPolicyList.Count = 0 Then objTcpip.Ipsec.IpsecPolicy.IpsecPolicyList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"})
+        ' a policy that rejects sent traffic: peer and protocol chosen, no SA (only Protect asks for one)
+        Dim objPolicy As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1", .Name = "P1", .IsEntry = True, .Action = "Reject", .Detection = "Send", .CorrespondencePartAddressNo = 1, .ProtocolAssignNo = "1"}
+        Using objAnswers As New CDialogAnswers()
+            Using objDialog As New GUI.MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objParameter)
+                objDialog.TcpipGeneral = objTcpip
+                objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+                objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+                objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+                objDialog.EditIpsecPolicyInfo = objPolicy
+                objDialog.Show()
+                Application.DoEvents()
+                CType(objDialog.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                Application.DoEvents()
+                Assert.NotEqual(DialogResult.OK, objDialog.DialogResult)
+                Assert.Single(objAnswers.Messages)
+                Assert.Contains("No14", objAnswers.Messages(0))
+                objDialog.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IpsecPolicyDialogOpensOnAFreeSlot()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminIpSecSettingType)
+        Dim objParameter As GUI.CParameterInfo = CType(GetType(GUI.MdiChild.AbstractMfpView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), GUI.CParameterInfo)
+        Dim objTcpip As DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.CTcpipGeneral = AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Copy()
+        ' the slot as Clear leaves it: no action, no direction
+        Using objDialog As New GUI.MdiChild.AdminSetting.Network.Ipsec.FIpsecPolicy(objParameter)
+            objDialog.TcpipGeneral = objTcpip
+            objDialog.PfsInfoList = objTcpip.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy
+            objDialog.ProtocolAssignList = objTcpip.Ipsec.ProtocolAssign.ProtocolAssignList.Copy
+            objDialog.IpsecSaInfoList = objTcpip.Ipsec.IpsecSa.IpsecSaInfoList.Copy
+            objDialog.EditIpsecPolicyInfo = New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Network.Parameter.CIpsecPolicyInfo With {.Index = "1"}
+            objDialog.Show()
+            Application.DoEvents()
+            Assert.Equal("Protect", CType(objDialog.Controls.Find("cmbAction", True)(0), ComboBox).SelectedValue)
+            Assert.Equal("Both", CType(objDialog.Controls.Find("cmbDetection", True)(0), ComboBox).SelectedValue)
+            Assert.True(objDialog.Controls.Find("btnSa", True)(0).Enabled)
+            objDialog.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProxyDirectoryTypedAsAPathIsTaken()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1)
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlDirectory")
+        TypeKeys(objText, "/dpws/proxy")
+        Application.DoEvents()
+        Assert.Equal("/dpws/proxy", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0).Directory)
+        objText.Text = ""
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub ProxyAddressTypedAsAHostNameIsTaken()
+        Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminProxySetting1)
+        Dim objText As TextBox = AdminWindowFixture.EditorText(objView, "ctlAddress")
+        TypeKeys(objText, "proxy.example.com")
+        Application.DoEvents()
+        Assert.Equal("proxy.example.com", AdminWindowFixture.DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.WebService.DpwsExtensionSetting.ProxySettingList(0).Address)
+        Assert.Equal("", AdminWindowFixture.RowError(objView, "ctlDpwsExtensionAddress"))
+        objText.Text = ""
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub AppKeyListOffersFaxByTheFaxFunctionNotTheHardDisk()
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        With objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo
+            ' fax, no hard disk
+            .SupportFunction.IsSupportFax = True
+            .LoadingOption.Hdd.IsInstalled = False : .LoadingOption.Hdd.Installed = "False"
+            Assert.Contains("Fax", AppKeys(objDevice))
+            ' a hard disk, no fax
+            .SupportFunction.IsSupportFax = False
+            .LoadingOption.Hdd.IsInstalled = True : .LoadingOption.Hdd.Installed = "True"
+            Assert.DoesNotContain("Fax", AppKeys(objDevice))
+            Assert.Contains("Box", AppKeys(objDevice))
+        End With
+    End Sub
+
+    ''' <summary>The keys the application key lists offer for the device.</summary>
+    Private Shared Function AppKeys(ByVal objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice) As List(Of String)
+        Return Utility.CAdmin.GetAppKeyItemList(False, False, False, "", False, objDevice).Cast(Of DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem)().Select(Function(i) Convert.ToString(i.ValueMember)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub SoftKeyListOffersFaxByTheFaxFunctionNotTheHardDisk()
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        With objDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo
+            ' fax, no hard disk
+            .SupportFunction.IsSupportFax = True
+            .LoadingOption.Hdd.IsInstalled = False : .LoadingOption.Hdd.Installed = "False"
+            Assert.Contains("Fax", SoftKeys(objDevice))
+            ' a hard disk, no fax
+            .SupportFunction.IsSupportFax = False
+            .LoadingOption.Hdd.IsInstalled = True : .LoadingOption.Hdd.Installed = "True"
+            Assert.DoesNotContain("Fax", SoftKeys(objDevice))
+            Assert.Contains("Box", SoftKeys(objDevice))
+        End With
+    End Sub
+
+    ''' <summary>The keys the soft key lists offer for the device.</summary>
+    Private Shared Function SoftKeys(ByVal objDevice As DRADEVIO.bt.psa.v4.DataObjectV719.CDevice) As List(Of String)
+        Return Utility.CAdmin.GetSoftKeyItemList(False, False, False, "", False, objDevice).Cast(Of DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem)().Select(Function(i) Convert.ToString(i.ValueMember)).ToList()
+    End Function
+
+    ''' <summary>Types the text key by key, as a user does: a key the box refuses is not entered.</summary>
+    Private Shared Sub TypeKeys(ByVal objText As TextBox, ByVal strText As String)
+        For Each c As Char In strText
+            Dim e As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objText, {e})
+            If Not e.Handled Then objText.SelectedText = c.ToString()
+        Next
     End Sub
 
     <Fact>

@@ -322,6 +322,11 @@ Public Class UCtlAdminListIke
             result = result + CResource.GetResource("Ipsec_Item_Md5", "", "")
         End If
 
+        If EspAuthAlgorithmInfo.IsSha1 Then
+            If result.Length > 0 Then result = result & ","
+            result = result + CResource.GetResource("Ipsec_Item_Sha1", "", "")
+        End If
+
         If EspAuthAlgorithmInfo.IsSha2 Then
             If result.Length > 0 Then result = result & ","
             result = result + CResource.GetResource("Ipsec_Item_Sha2", "", "")
@@ -587,6 +592,7 @@ Public Class UCtlAdminListIke
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha1 = False
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsSha2 = False
                     myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.Sha2Key = "Off"
+                    myTcpipGeneral.Ipsec.Ike1.EspAuthAlgorithmInfo.IsAesXcbc = False
                     myTcpipGeneral.Ipsec.Ike1.DiffieHellmanGroup = "Group1"
                 Else
                     'index 1(IKEv2)を対象にしている

@@ -7,6 +7,9 @@ using System.Collections.Specialized;
 using V30BAddress = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.Address;
 using Xunit;
 using V711 = DRADEVIO.bt.psa.v4.DataObjectV711;
+using V719 = DRADEVIO.bt.psa.v4.DataObjectV719;
+using V751 = DRADEVIO.bt.psa.v4.DataObjectV751;
+using V52 = DRADEVIO.bt.psa.v4.DataObjectV52;
 using V30BParameter = DRADEVIO.bt.psa.v3.DataObjectV30B.Device.UserAuth.Parameter;
 
 namespace Sdk2Com.Tests
@@ -92,6 +95,125 @@ namespace Sdk2Com.Tests
             CTransferByReflection.Transfer(new DatedOld(), ref target, CTransferByReflection.CopyMethod.FieldToField);
 
             Assert.Equal("Alpha", ((DatedNew)target).Name);
+        }
+
+        /// <summary>An older and a newer version of an object with a number, a flag, an enum and a date, as properties and as
+        /// fields; the enums are of different types that share their names, and the older one has a name the newer lacks.</summary>
+        public enum OldMode { Off, Fax, Scan, Relay }
+        public enum NewMode { Scan, Off, Fax }
+        public class CountedOld
+        {
+            public int Count { get; set; } = 7;
+            public bool IsOn { get; set; } = true;
+            public OldMode Mode { get; set; } = OldMode.Fax;
+            public OldMode Forward { get; set; } = OldMode.Relay;
+            public DateTime Changed { get; set; } = new DateTime(2031, 5, 6);
+            public string Name { get; set; } = "Alpha";
+        }
+        public class CountedNewProperties
+        {
+            public int Count { get; set; }
+            public bool IsOn { get; set; }
+            public NewMode Mode { get; set; }
+            public NewMode Forward { get; set; } = NewMode.Off;
+            public DateTime Changed { get; set; }
+            public string Name { get; set; } = "";
+            public override string ToString() { return Count + " " + IsOn + " " + Mode + " " + Forward + " " + Changed.ToString("yyyy-MM-dd") + " " + Name; }
+        }
+        public class CountedNewFields
+        {
+            public long Count;
+            public bool IsOn;
+            public NewMode Mode;
+            public NewMode Forward = NewMode.Off;
+            public DateTime Changed;
+            public string Name = "";
+            public override string ToString() { return Count + " " + IsOn + " " + Mode + " " + Forward + " " + Changed.ToString("yyyy-MM-dd") + " " + Name; }
+        }
+
+        [Fact]
+        public void ThePropertyCopyCarriesNumbersFlagsEnumsByNameAndDates()
+        {
+            object target = new CountedNewProperties();
+
+            CTransferByReflection.Transfer(new CountedOld(), ref target, CTransferByReflection.CopyMethod.PropToProp);
+
+            // Relay, which the newer enum lacks, leaves its member as it was
+            Assert.Equal("7 True Fax Off 2031-05-06 Alpha", target.ToString());
+        }
+
+        [Fact]
+        public void ThePropertyToFieldCopyCarriesNumbersFlagsEnumsByNameAndDates()
+        {
+            object target = new CountedNewFields();
+
+            CTransferByReflection.Transfer(new CountedOld(), ref target, CTransferByReflection.CopyMethod.PropToField);
+
+            Assert.Equal("7 True Fax Off 2031-05-06 Alpha", target.ToString());
+        }
+
+        [Fact]
+        public void AV751DevicesUsersKeepTheirFunctionPermissionsAndItsEntriesTheirFaxFlags()
+        {
+            // plugin 001's data, as its bulk-copy task hands it over
+            var source = new V751.CDevice();
+            var data = source.DeviceDataB02;
+            var user = new V751.Device.UserAuth.CUserInfo { EditFlag = V751.Device.Common.CEnumDefine.EEditFlag.Overwrite };
+            user.AuthUserSetting.UserName = "user1";
+            user.AuthUserSetting.FunctionLimit.IsEnableCopy = true;
+            user.AuthUserSetting.FunctionLimit.IsEnableScan = true;
+            data.Authentication.UserCollection.Add(user);
+            var abbr = new V751.Device.Address.CAbbr { EditFlag = V751.Device.Common.CEnumDefine.EEditFlag.Overwrite, Name = "Alice" };
+            abbr.FaxConfiguration.FaxCommonMode.IsEcmOFF = true;
+            data.Address.AbbrCollection.Add(abbr);
+            data.Authentication.AuthSetting.AuthMode.IsPublicUser = true;
+
+            var result = CDataObjectConverter.ConvertDevice(new CDevice(), new IDevice[] { source }, new CAppOption()).DeviceDataB02;
+
+            var limit = result.Authentication.UserCollection[0].AuthUserSetting.FunctionLimit;
+            Assert.Equal("True True False", limit.IsEnableCopy + " " + limit.IsEnableScan + " " + limit.IsEnablePrint);
+            Assert.True(result.Address.AbbrCollection[0].FaxConfiguration.FaxCommonMode.IsEcmOFF);
+            Assert.True(result.Authentication.AuthSetting.AuthMode.IsPublicUser);
+        }
+
+        [Fact]
+        public void AMemberNullOnEitherSideIsPassedOverAndTheMembersAfterItAreConverted()
+        {
+            // a V5.2 entry without a language (null in the source)
+            var v52 = new V52.CDevice();
+            var entry = new V52.Device.Address.CAbbr { EditFlag = V52.Device.Common.CEnumDefine.EEditFlag.ADD };
+            entry.SendConfiguration.AddressInfo.SmimeData = "NotExist";
+            v52.DeviceDataB02.Address.AbbrCollection.Add(entry);
+
+            var fromV52 = CDataObjectConverter.ConvertDevice(new CDevice(), new IDevice[] { v52 }, new CAppOption()).DeviceDataB02;
+
+            Assert.Equal("NotExist", fromV52.Address.AbbrCollection[0].SendConfiguration.AddressInfo.SmimeData);
+
+            // plugin 004's authentication mode, whose IdP cache setting the V30B form holds as an empty member (null in the target)
+            var v719 = new V719.CDevice();
+            var mode = v719.DeviceDataB02.Authentication.AuthSetting.AuthMode;
+            mode.PublicUser = "On";
+            mode.SendAddressLimit = "On";
+
+            var fromV719 = CDataObjectConverter.ConvertDevice(new CDevice(), new IDevice[] { v719 }, new CAppOption()).DeviceDataB02;
+
+            Assert.Equal("On On", fromV719.Authentication.AuthSetting.AuthMode.PublicUser + " " + fromV719.Authentication.AuthSetting.AuthMode.SendAddressLimit);
+        }
+
+        [Fact]
+        public void AV719UsersCardTypeIsConvertedBesideItsAuthenticationDataType()
+        {
+            // plugin 004's user with card data: the data type is held as text (the enum's number), the V30B form holds an enum
+            var source = new V719.CDevice();
+            var user = new V719.Device.UserAuth.CUserInfo { EditFlag = V719.Device.Common.CEnumDefine.EEditFlag.ADD };
+            user.AuthUserSetting.UserName = "user1";
+            user.UserAuthData.AuthDataType = "2";
+            user.UserAuthData.CardType = "Felica";
+            source.DeviceDataB02.Authentication.UserCollection.Add(user);
+
+            var result = CDataObjectConverter.ConvertDevice(new CDevice(), new IDevice[] { source }, new CAppOption()).DeviceDataB02;
+
+            Assert.Equal("Felica", result.Authentication.UserCollection[0].UserAuthData.CardType);
         }
 
         [Fact]

@@ -6,8 +6,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
 {
     /// <summary>
     /// Copies values between objects of different SDK versions by matching member names, recursing
-    /// into nested objects. Any exception inside the try ends the whole transfer silently, so the
-    /// members already copied stay and the rest are left untouched.
+    /// into nested objects. A number, flag, enum or date is assigned in the target member's type
+    /// (an enum by name; a name the target's enum lacks leaves that member as it is), and a nested
+    /// object that is null on either side is passed over. Any other exception inside the try ends
+    /// the whole transfer silently, so the members already copied stay and the rest are left
+    /// untouched.
     /// </summary>
     public class CTransferByReflection
     {
@@ -31,8 +34,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             // A null target throws here, before the try, so the exception reaches the caller.
             outTarget.GetType();
             String sSource;
-            // Also outside the try, so a null source throws. In a recursive call that exception is
-            // caught by the caller's try, which ends the caller's remaining members.
+            // Also outside the try, so a null source throws. The recursive calls below pass only
+            // objects that both sides hold.
             Type objSourceType = inSource.GetType();
             System.Reflection.PropertyInfo[] objSourceProperties;
             System.Reflection.FieldInfo[] objSourceFields;
@@ -74,6 +77,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                             } 
                             else if (_prop.PropertyType.Name.Equals("EEditFlag")) //EEditFlag型はスキップ
                             {
+                            }
+                            else if (_prop.PropertyType.IsValueType) //数値・フラグ・列挙体・日付は代入
+                            {
+                                object convertedValue;
+                                if (ConvertValue(_prop.GetValue(inSource, null), objCopyProperty.PropertyType, out convertedValue))
+                                {
+                                    objCopyProperty.SetValue(outTarget, convertedValue, null);
+                                }
                             }
                             else
                             {
@@ -119,15 +130,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                     objCopyField = outTarget.GetType().GetField(_prop.Name);
                                     if (objCopyField != null)
                                     {
-                                        // A Nullable field is unwrapped so that ChangeType
-                                        // converts to the underlying type. A null source value
-                                        // stays null.
-                                        Type targetField = Nullable.GetUnderlyingType(objCopyField.FieldType) ?? objCopyField.FieldType;
-                                        // ChangeType throws when the string cannot be converted to
-                                        // the field type, for example a non-numeric text for an
-                                        // int field, and that ends the transfer.
-                                        object convertedValue = (objSource == null) ? null : Convert.ChangeType(objSource, targetField);
-                                        objCopyField.SetValue(outTarget, convertedValue);
+                                        // ConvertValue converts to the field's type: an enum field
+                                        // takes the text by name, and a name it lacks leaves the
+                                        // field as it is. ChangeType throws when the string cannot
+                                        // be converted, for example a non-numeric text for an int
+                                        // field, and that ends the transfer.
+                                        object convertedValue;
+                                        if (ConvertValue(objSource, objCopyField.FieldType, out convertedValue))
+                                        {
+                                            objCopyField.SetValue(outTarget, convertedValue);
+                                        }
                                     }
 
 
@@ -139,6 +151,15 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                 else if (_prop.PropertyType.Name.Equals("EEditFlag")) //EEditFlag型はスキップ
                                 {
                                 }
+                                else if (_prop.PropertyType.IsValueType) //数値・フラグ・列挙体・日付は代入
+                                {
+                                    System.Reflection.FieldInfo objCopyField = outTarget.GetType().GetField(_prop.Name);
+                                    object convertedValue;
+                                    if (objCopyField != null && ConvertValue(objCopyProperty.GetValue(inSource), objCopyField.FieldType, out convertedValue))
+                                    {
+                                        objCopyField.SetValue(outTarget, convertedValue);
+                                    }
+                                }
                                 else
                                 {
                                     object objSource = objCopyProperty.GetValue(inSource);
@@ -146,16 +167,16 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                     objCopyField = outTarget.GetType().GetField(_prop.Name);
                                     if (objCopyField != null)
                                     {
-                                        // For a value-type field this is a boxed copy. Changes
-                                        // made by the recursive call are not written back to the
-                                        // field, so only reference-type fields receive nested
-                                        // values.
+                                        // Only nested objects reach here; the recursive call
+                                        // changes the target's object in place.
                                         Object objTarget = (Object)objCopyField.GetValue(outTarget);
 
-                                        // A null objSource or objTarget makes the recursive call
-                                        // throw before its try, which ends this level's remaining
-                                        // members.
-                                        Transfer(objSource, ref objTarget, ObjCopyMethod);
+                                        // A nested object is copied only when both sides hold an
+                                        // instance, as in the property copy.
+                                        if (objSource != null && objTarget != null)
+                                        {
+                                            Transfer(objSource, ref objTarget, ObjCopyMethod);
+                                        }
                                     }
 
                                 }
@@ -192,9 +213,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                     objCopyField = outTarget.GetType().GetField(_field.Name);
                                     if (objCopyField != null)
                                     {
-                                        Type targetField = Nullable.GetUnderlyingType(objCopyField.FieldType) ?? objCopyField.FieldType;
-                                        object convertedValue = (objSource == null) ? null : Convert.ChangeType(objSource, targetField);
-                                        objCopyField.SetValue(outTarget, convertedValue);
+                                        object convertedValue;
+                                        if (ConvertValue(objSource, objCopyField.FieldType, out convertedValue))
+                                        {
+                                            objCopyField.SetValue(outTarget, convertedValue);
+                                        }
                                     }
                                 }
 
@@ -204,6 +227,15 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                 else if (_field.FieldType.Name.Equals("EEditFlag")) //EEditFlag型はスキップ
                                 {
                                 }
+                                else if (_field.FieldType.IsValueType) //数値・フラグ・列挙体・日付は代入
+                                {
+                                    System.Reflection.FieldInfo objCopyField = outTarget.GetType().GetField(_field.Name);
+                                    object convertedValue;
+                                    if (objCopyField != null && ConvertValue(_field.GetValue(inSource), objCopyField.FieldType, out convertedValue))
+                                    {
+                                        objCopyField.SetValue(outTarget, convertedValue);
+                                    }
+                                }
                                 else
                                 {
                                     object objSource = _field.GetValue(inSource);
@@ -211,11 +243,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
                                     objCopyField = outTarget.GetType().GetField(_field.Name);
                                     if (objCopyField != null)
                                     {
-                                        // As in the property branch, only a reference-type field
-                                        // is updated in place by the recursive call.
+                                        // As in the property branch, only nested objects reach
+                                        // here, and only when both sides hold one.
                                         Object objTarget = (Object)objCopyField.GetValue(outTarget);
 
-                                        Transfer(objSource, ref objTarget, ObjCopyMethod);
+                                        if (objSource != null && objTarget != null)
+                                        {
+                                            Transfer(objSource, ref objTarget, ObjCopyMethod);
+                                        }
                                     }
 
                                 }
@@ -227,6 +262,29 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.DataConvert
             catch (System.Exception)
             {
             }
+        }
+
+        /// <summary>
+        /// The value in the target member's type: as it is when the type takes it, an enum by name
+        /// (the versions' enums share their names), anything else by Convert.ChangeType; a Nullable
+        /// type is unwrapped and null stays null. False, so the member is left as it is, for a name
+        /// the target's enum lacks.
+        /// </summary>
+        private static bool ConvertValue(object value, Type targetType, out object convertedValue)
+        {
+            Type targetField = Nullable.GetUnderlyingType(targetType) ?? targetType;
+            convertedValue = value;
+            if (value == null || targetField.IsInstanceOfType(value))
+            {
+                return true;
+            }
+            if (targetField.IsEnum)
+            {
+                convertedValue = Enum.IsDefined(targetField, value.ToString()) ? Enum.Parse(targetField, value.ToString()) : null;
+                return convertedValue != null;
+            }
+            convertedValue = Convert.ChangeType(value, targetField);
+            return true;
         }
 
     }

@@ -132,5 +132,66 @@ namespace Sdk2Com.Tests
             Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrint2);
             Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrintSend2);
         }
+
+        // The card authentication package (#CardAuthData).
+
+        private static int ReadCardPackage(string rows, CUserInfoCollection users)
+        {
+            string file = System.IO.Path.GetTempFileName();
+            try
+            {
+                System.IO.File.WriteAllText(file, "#CardAuthData\r\nUserNo\tDeviceAuthMethod\tCardType\tAuthDataSize\tAuthData\r\n" + rows + "@End\r\n");
+                return CMessageUtility.SetUserAuthData_CSV_Card("", ref file, users, "Felica");
+            }
+            finally
+            {
+                System.IO.File.Delete(file);
+            }
+        }
+
+        private static CUserInfoCollection CardUsers(params string[] numbers)
+        {
+            var users = new CUserInfoCollection();
+            foreach (string no in numbers)
+            {
+                var user = new CUserInfo();
+                user.AuthUserSetting.AuthNo = no;
+                users.Add(user);
+            }
+            return users;
+        }
+
+        [Fact]
+        public void CardRowsWithAnEmptyOrNumericDeviceAuthMethodAreStillRead()
+        {
+            var users = CardUsers("1", "2");
+
+            Assert.Equal(2, ReadCardPackage("1\t\tFelica\t8\tAQIDBAUGBwg=\r\n2\t7\tFelica\t8\tCAcGBQQDAgE=\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+            Assert.Equal("0807060504030201", users[1].UserAuthData.AuthData);
+            Assert.Equal("Exist", users[1].AuthUserSetting.CardAuthData);
+        }
+
+        [Fact]
+        public void ACardRowsDeviceAuthMethodIsReadAsTheMethodName()
+        {
+            var users = CardUsers("1", "2");
+
+            Assert.Equal(2, ReadCardPackage("1\tCardAuth\tFelica\t8\tAQIDBAUGBwg=\r\n2\tBiometricAuth\tFelica\t0\t\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+            Assert.Equal("CardAuth", users[0].UserAuthData.DeviceAuthMethod);
+            Assert.Equal("BiometricAuth", users[1].UserAuthData.DeviceAuthMethod);
+            Assert.Equal("NoExist", users[1].AuthUserSetting.CardAuthData);
+        }
+
+        [Fact]
+        public void ACardRowForAnUnknownUserCountsTowardsTheRowsOfThePage()
+        {
+            var users = CardUsers("1");
+
+            // The reader of the paged package ends the paging at a count below the page size.
+            Assert.Equal(2, ReadCardPackage("9\tCardAuth\tFelica\t8\tCAcGBQQDAgE=\r\n1\tCardAuth\tFelica\t8\tAQIDBAUGBwg=\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+        }
     }
 }

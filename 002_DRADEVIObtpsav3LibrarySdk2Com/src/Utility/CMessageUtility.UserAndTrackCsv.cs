@@ -769,19 +769,15 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
                     {
                         for (int j = 0; j <= strDat.Length - 1; j++)
                         {
-                            // When a DeviceAuthMethod column is present, its value replaces the
-                            // UserNo match as the lookup key. An empty value clears the match.
+                            // The DeviceAuthMethod column holds the method name (e.g. "CardAuth").
+                            // An empty value keeps the user's method.
                             if (XmlList.ContainsKey(CCommon.eUESR_AUTH_DATAS_CARD.DeviceAuthMethod.ToString()))
                             {
                                 temp = strDat[Convert.ToInt32(XmlList[CCommon.eUESR_AUTH_DATAS_CARD.DeviceAuthMethod.ToString()])];
 
-                                if (string.IsNullOrEmpty(temp))
+                                if (!string.IsNullOrEmpty(temp))
                                 {
-                                    authData = null;
-                                }
-                                else
-                                {
-                                    authData = userInfoList.ItemByAuthNo(Convert.ToInt32(temp));
+                                    authData.UserAuthData.DeviceAuthMethod = temp;
                                 }
                             }
 
@@ -883,11 +879,11 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
                             }
                         }
-
-                        // The count covers only rows that matched an existing user. Rows with
-                        // unknown numbers are skipped without being counted.
-                        retIndex++;
                     }
+
+                    // Every data row is counted, as in the other package readers, so a page with
+                    // rows for unknown user numbers (skipped here) does not end the paging early.
+                    retIndex++;
                 }
             }
             catch (Exception)

@@ -133,7 +133,7 @@ namespace Sdk2Com.Tests
             Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrintSend2);
         }
 
-        // The card authentication package (#CardAuthData).
+        // The card authentication package (#CardAuthData) and the package-write result report.
 
         private static int ReadCardPackage(string rows, CUserInfoCollection users)
         {
@@ -192,6 +192,19 @@ namespace Sdk2Com.Tests
             // The reader of the paged package ends the paging at a count below the page size.
             Assert.Equal(2, ReadCardPackage("9\tCardAuth\tFelica\t8\tCAcGBQQDAgE=\r\n1\tCardAuth\tFelica\t8\tAQIDBAUGBwg=\r\n", users));
             Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+        }
+
+        [Fact]
+        public void APackageWriteResultForARequestItemAfterProgramSmimeIsRead()
+        {
+            string report = "<m:DevRptSetPackageDataResult xmlns:m=\"" + Ns + "\"><RequestItem>DateTimeSetting</RequestItem><FileID>3</FileID>"
+                + "<ResultInfo><Result>Success</Result></ResultInfo></m:DevRptSetPackageDataResult>";
+
+            var result = CMessageUtility.SetDevRptSetPackageDataResult(report, Ns);
+
+            Assert.NotNull(result);
+            Assert.Equal("DateTimeSetting", result.RequestItem.ToString());
+            Assert.Equal(3, result.FileID);
         }
     }
 }

@@ -7,8 +7,7 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message
 	public class CDevRptSetPackageDataResult		
 	{
 		/// <summary>
-		/// Covers only items 0 to 8; a result naming a later request item will not deserialize into
-		/// this enum.
+		/// The same request items, names and values as CAppReqSetPackageData.RequestItemEnum.
 		/// </summary>
 		public	enum RequestItemEnum
 		{
@@ -20,7 +19,14 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility.Message
 			GroupAbbr = 0x00000005,
 			ProgramKey = 0x00000006,
 			AbbrSmime = 0x00000007,
-			ProgramSmime = 0x00000008
+			ProgramSmime = 0x00000008,
+			DateTimeSetting = 0x00000009,
+			AuthenticationSetting = 0x0000000A,
+			ReferLicence = 0x0000000B,
+			AuthDeviceSetting = 0x0000000C,
+			ScanSetting = 0x0000000D,
+			AuthCounter = 0x0000000E,
+			TrackCounter = 0x0000000F
 		}
 		/// <summary>
 		/// Unqualified form means these child elements are written and read without a namespace

@@ -206,5 +206,33 @@ namespace Sdk2Com.Tests
             Assert.Equal("DateTimeSetting", result.RequestItem.ToString());
             Assert.Equal(3, result.FileID);
         }
+
+        // The version conversion of authentication data with parts left unset.
+
+        [Fact]
+        public void AUserSelectTrackTypeBecomesAccountPasswordWithoutConversionWhenNoUsersArePresent()
+        {
+            var auth = new CAuthentication { UserCollection = null };
+            auth.AuthSetting.TrackMode.TrackType = "UserSelect";
+
+            CVersionConvertUtility.UpdateAuth(auth, new DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion { Major = 4, Minor = 2 }, false, "");
+
+            Assert.Equal("AccountPassword", auth.AuthSetting.TrackMode.TrackType);
+        }
+
+        [Fact]
+        public void AnUnsetNoAuthPrintBecomesEmptyWhenAMonochromeSourcesLimitsAreMadeColour()
+        {
+            var setting = new CAuthSetting();
+            setting.CommonMode.NoAuthPrintOn = null;
+            setting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = "All";
+            setting.PublicUserSetting.FunctionLimit.EnablePrint2 = "On";
+
+            CVersionConvertUtility.updateAuthSettingFunctionLimitForV5ColorFromMonochrome(setting, new CAppOption());
+
+            Assert.Equal("", setting.CommonMode.NoAuthPrintOn);
+            Assert.Equal("BlackOnly", setting.AuthMode.ServerSetting.FunctionLimit.EnableCopy);
+            Assert.Equal("BlackOnly", setting.PublicUserSetting.FunctionLimit.EnablePrint2);
+        }
     }
 }

@@ -675,11 +675,13 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
           else
           {
             targetAuth.AuthSetting.TrackMode.TrackType = "AccountPassword";
-            // A null UserCollection throws here, unlike the null-guarded loops above.
-            foreach (CUserInfo user in (CollectionBase) targetAuth.UserCollection)
+            if (targetAuth.UserCollection != null)
             {
-              user.AuthUserSetting.TrackID = "";
-              user.AuthUserSetting.TrackName = "";
+              foreach (CUserInfo user in (CollectionBase) targetAuth.UserCollection)
+              {
+                user.AuthUserSetting.TrackID = "";
+                user.AuthUserSetting.TrackName = "";
+              }
             }
           }
         }
@@ -1115,7 +1117,9 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
     private static string convertFunctionLimitForV5MonoToColor(string source)
     {
       // Maps "All", "On" or any casing of "true" to "BlackOnly" and returns every other value
-      // unchanged. A null source throws here, because ToUpper is called on it.
+      // unchanged; null becomes an empty string, as in ConvertFunctionLimitForMonochrom.
+      if (source == null)
+        return "";
       return "All".Equals(source) || "TRUE".Equals(source.ToUpper()) || "On".Equals(source) ? "BlackOnly" : source;
     }
 

@@ -104,7 +104,8 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                 // the caller gets no partial selection.
                 if (myLDAPImportData.Result.Status == EStatus.OK)
                 {
-                    // When the caller fixed no limit, the user chose one on the limit screen.
+                    // When the caller fixed no limit, the user chose where to add on the limit
+                    // screen; a user import skips that screen and keeps ImportStartRow's default.
                     // ImportStartRow true maps to START_ROW and false maps to SELECT_ROW.
                     if (myLDAPImportData.Request.ImportLimitSetting.Limit == ELimit.LIST_SELECT) 
                     {

@@ -119,6 +119,32 @@ namespace LDAPImport.Tests
         }
 
         [Fact]
+        public void UserImport_ListSelectSkipsTheLimitScreen_AddsFromTheFirstFreeEntry()
+        {
+            // A user import shows no limit screen unless the limit is LIMIT_NO, so with LIST_SELECT
+            // nobody chooses where to add: the first free entry (5 free there; 1 at the selection).
+            CLDAPImportController importer = JobTests.Importer(mySlapd, EImportItem.USER, ELimit.LIST_SELECT);
+            importer.Request.ImportLimitSetting.ListStartRowCount = 5;
+            importer.Request.ImportLimitSetting.ListSelectRowCount = 1;
+            importer.Request.UserRequestItems.AuthTypeServer = true;
+            Ui ui = new Ui()
+                .On("FSearchAbbrUser", f =>
+                {
+                    Ui.Get<ComboBox>(f, "cmbFilterCondition02").SelectedIndex = 1;
+                    Ui.Get<TextBox>(f, "txtFilterValue02").Text = "@";
+                    Ui.Press(f, "btnSearch_Acs");
+                    Ui.Press(f, "btnNext_Acs");
+                })
+                .On("FLDAPImportSelectRecord", JobTests.SelectAllAndImport);
+            ui.Run(importer.Execute);
+
+            Assert.Empty(ui.Messages);
+            Assert.Equal(EStatus.OK, importer.Result.Status);
+            Assert.Equal(ELimitListSelect.START_ROW, importer.Result.LimitListSelect);
+            Assert.Equal(3, importer.Result.DeviceData.UserCollection.Count);
+        }
+
+        [Fact]
         public void AccountsFromAttribute_DuplicatesMerged_KnownNamesNotImported()
         {
             CLDAPImportController importer = JobTests.Importer(mySlapd, EImportItem.TRACK, ELimit.LIMIT_YES);

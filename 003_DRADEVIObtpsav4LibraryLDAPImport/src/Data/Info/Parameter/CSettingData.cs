@@ -15,8 +15,10 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.Data.Info.Parameter
 
         /// <summary>
         /// 取込開始位置
+        /// Starts as true (START_ROW, ELimitListSelect's initial value), so a flow that skips the
+        /// limit screen adds from the first free entry.
         /// </summary>
-        private bool myImportStartRow;
+        private bool myImportStartRow = true;
 
         /// <summary>
         /// よく使う宛先 受信タブ 送信モード

@@ -163,10 +163,10 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common {
                 }
 
                 // Saved choices are applied after the defaults above, so a saved start-row or
-                // selection choice overrides them. This step can re-check
-                // rdoFromSelectRowCount_Acs even after it was disabled.
+                // selection choice overrides them; a saved selection choice gives way to the start
+                // option while rdoFromSelectRowCount_Acs is disabled.
                 if (myLDAPImportData.SettingData.ImportLimitSetting) {
-                    if (myLDAPImportData.SettingData.ImportStartRow) {
+                    if (myLDAPImportData.SettingData.ImportStartRow || !this.rdoFromSelectRowCount_Acs.Enabled) {
                         this.rdoFromStartRowCount_Acs.Checked = true;
                     } else {
                         this.rdoFromSelectRowCount_Acs.Checked = true;

@@ -765,12 +765,12 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
                         // setListViewItem. Column 0 is the status and column 1 is the user name.
                         // For example, with a password column the address is at index 3 and the
                         // track at index 4; without one, the address is at 2 and the track at 3.
-                        int idPassword = myLDAPImportData.SettingData.UserPasswordTrackSetting.Password ? 2 : -1;
-                        int idAddress = myLDAPImportData.SettingData.UserPasswordTrackSetting.Password ? 3 : 2;
+                        int idPassword = (!myLDAPImportData.Request.UserRequestItems.AuthTypeServer && myLDAPImportData.SettingData.UserPasswordTrackSetting.Password) ? 2 : -1;
+                        int idAddress = (-1 != idPassword) ? 3 : 2;
                         int idTrack = -1;
-                        if (myLDAPImportData.SettingData.UserPasswordTrackSetting.Track)
+                        if (myLDAPImportData.Request.UserRequestItems.TrackOnWith && myLDAPImportData.SettingData.UserPasswordTrackSetting.Track)
                         {
-                            idTrack = myLDAPImportData.SettingData.UserPasswordTrackSetting.Password ? 4 : 3;
+                            idTrack = (-1 != idPassword) ? 4 : 3;
                         }
 
                         // リストビューの設定

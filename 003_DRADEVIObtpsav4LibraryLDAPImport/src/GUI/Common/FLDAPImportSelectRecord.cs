@@ -198,8 +198,8 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
             }
             else
             {
-                this.importDataSetting();
-                this.DialogResult = DialogResult.Yes;
+                // A failed import keeps the dialog open, as a failed check does.
+                this.DialogResult = this.importDataSetting() ? DialogResult.Yes : DialogResult.None;
             }
 
         }
@@ -678,7 +678,7 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
         }
 
         //==========[選択データの設定 処理]==========
-        private void importDataSetting()
+        private Boolean importDataSetting()
         {
             try
             {
@@ -805,12 +805,16 @@ namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40.GUI.Common
                     default:
                         throw new InvalidOperationException(string.Format("Unexpected ImportItem: {0}", myLDAPImportData.Request.ImportItem));
                 }
+                return true;
             }
             catch (Exception ex)
             {
                 MessageUtl.Warning(this, ex.Message);
             }
 
+            // The entries added before the error are dropped, so none of them is imported later.
+            myLDAPImportData.Result.DeviceData = new Data.Info.Parameter.CDeviceData();
+            return false;
         }
 
         private void setListViewSelected(Boolean blnSelect)

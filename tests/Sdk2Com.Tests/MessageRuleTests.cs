@@ -234,5 +234,22 @@ namespace Sdk2Com.Tests
             Assert.Equal("BlackOnly", setting.AuthMode.ServerSetting.FunctionLimit.EnableCopy);
             Assert.Equal("BlackOnly", setting.PublicUserSetting.FunctionLimit.EnablePrint2);
         }
+
+        // The bulk-copy writer's per-entry conversion.
+
+        [Fact]
+        public void AnEntrysFaxFlagsAreMadeLowerCaseBesideItsUnsetLanguage()
+        {
+            var entry = new CAbbr();
+            entry.Language = null;
+            entry.SendConfiguration.AddressInfo.SendMode = "Fax";
+            entry.FaxConfiguration.FaxCommonMode.Overseas = "True";
+            entry.FaxConfiguration.FaxCommonMode.Ecm = "FALSE";
+
+            CVersionConvertUtility.UpdateAbbr(entry, new DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion { Major = 4, Minor = 2 });
+
+            Assert.Equal("true", entry.FaxConfiguration.FaxCommonMode.Overseas);
+            Assert.Equal("false", entry.FaxConfiguration.FaxCommonMode.Ecm);
+        }
     }
 }

@@ -524,9 +524,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
 
     /// <summary>
     /// Recursively rewrites string fields equal to "true" or "false" in any casing into lower case,
-    /// and walks through every non-string reference field. A null nested object throws on GetType,
-    /// and the exception is swallowed, which stops the rest of the walk at that point. A cyclic
-    /// object graph would recurse without end.
+    /// and walks through every non-string reference field. A null nested object is passed over.
+    /// A cyclic object graph would recurse without end.
     /// </summary>
     private static void updateBooleanData(object target)
     {
@@ -561,7 +560,8 @@ namespace DRADEVIO.bt.psa.v3.Library.Sdk2Com.Utility
           else if (!fieldInfo.FieldType.IsValueType)
           {
             o = fieldInfo.GetValue(target);
-            CVersionConvertUtility.updateBooleanData(o);
+            if (o != null)
+              CVersionConvertUtility.updateBooleanData(o);
           }
         }
       }

@@ -331,6 +331,55 @@ Public Class DefineExecuteTests
     End Sub
 
     <Fact>
+    Public Sub SizeCounterErrorsNameTheSizeCounterItems()
+        Validater.InitAuth_AuthCounter()
+        Validater.InitAuth_TrackCounter()
+        Try
+            ' A size counter entry needs a size code and a numeric count; a track holds two size entries at most.
+            Dim objUserSize = Validater.DefAuth_AuthCounter.TotalSizeCounterList.SizeCounter
+            objUserSize.SizeCode.Necessary = True
+            objUserSize.Count.TypeName = "int"
+            Dim objTrackSize = Validater.DefAuth_TrackCounter.TotalSizeCounterList.SizeCounter
+            objTrackSize.SizeCode.Necessary = True
+            objTrackSize.Count.TypeName = "int"
+            Validater.DefAuth_TrackCounter.TotalSizeCounterList.ArraySize.Max = "2"
+
+            Dim objUser As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthCounter With {.AuthNo = "1"}
+            Dim objUserEntry As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTotalSizeCounter With {.SizeCode = "A4", .Count = "10"}
+            objUser.TotalSizeCounterList.Add(objUserEntry)
+            Assert.True(Validater.Execute(objUser))
+            objUserEntry.SizeCode = ""
+            Assert.False(Validater.Execute(objUser))
+            Assert.Equal(Fixed.AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode, Validater.ErrorItem_AUTH_COUNTER)
+            objUserEntry.SizeCode = "A4"
+            objUserEntry.Count = "ten"
+            Assert.False(Validater.Execute(objUser))
+            Assert.Equal(Fixed.AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count, Validater.ErrorItem_AUTH_COUNTER)
+
+            Dim objTrack As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTrackCounter
+            Dim objTrackEntry As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTotalSizeCounter With {.SizeCode = "A4", .Count = "10"}
+            objTrack.TotalSizeCounterList.Add(objTrackEntry)
+            Assert.True(Validater.Execute(objTrack))
+            objTrackEntry.SizeCode = ""
+            Assert.False(Validater.Execute(objTrack))
+            Assert.Equal(Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode, Validater.ErrorItem_TRACK_COUNTER)
+            objTrackEntry.SizeCode = "A4"
+            objTrackEntry.Count = "ten"
+            Assert.False(Validater.Execute(objTrack))
+            Assert.Equal(Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count, Validater.ErrorItem_TRACK_COUNTER)
+            objTrackEntry.Count = "10"
+            For i As Integer = 1 To 2
+                objTrack.TotalSizeCounterList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CTotalSizeCounter With {.SizeCode = "A3", .Count = "1"})
+            Next
+            Assert.False(Validater.Execute(objTrack))
+            Assert.Equal(Fixed.TRACK_COUNTER.TotalSizeCounterList_ArraySize, Validater.ErrorItem_TRACK_COUNTER)
+        Finally
+            Validater.InitAuth_AuthCounter()
+            Validater.InitAuth_TrackCounter()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AuthCacheExpiryOutOfItsRangeFails()
         Validater.InitAuth_AuthSetting()
         Dim objAuthMode As New DRADEVIO.bt.psa.v4.DataObjectV719.Device.UserAuth.Parameter.CAuthMode

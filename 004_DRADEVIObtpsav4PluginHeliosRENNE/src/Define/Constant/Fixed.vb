@@ -219,6 +219,8 @@ Namespace Define.Constant.Fixed
         ScanFaxCounterList_ScanFaxCounter_CounterType
         ScanFaxCounterList_ScanFaxCounter_Count
         TotalSizeCounterList_ArraySize
+        TotalSizeCounterList_TotalSizeCounter_SizeCode
+        TotalSizeCounterList_TotalSizeCounter_Count
     End Enum
 
     Public Enum AUTH_SETTING
@@ -1275,6 +1277,9 @@ Namespace Define.Constant.Fixed
         ScanFaxCounterList_ArraySize
         ScanFaxCounterList_ScanFaxCounter_CounterType
         ScanFaxCounterList_ScanFaxCounter_Count
+        TotalSizeCounterList_ArraySize
+        TotalSizeCounterList_TotalSizeCounter_SizeCode
+        TotalSizeCounterList_TotalSizeCounter_Count
     End Enum
 
     Public Enum TRACK_SETTING

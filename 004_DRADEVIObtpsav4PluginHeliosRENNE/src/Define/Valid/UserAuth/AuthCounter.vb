@@ -174,12 +174,12 @@ Namespace Define.Valid.UserAuth
                         ' Size entries are matched by SizeCode rather than CounterType, against
                         ' the SizeCounter definition.
                         If Validater.chkDefineItem(objCheckObject.TotalSizeCounterList(nCount).SizeCode, objDefObject.TotalSizeCounterList.SizeCounter.SizeCode) = False Then
-                            Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.ScanFaxCounterList_ScanFaxCounter_CounterType
+                            Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode
                             Validater.ErrorArrayPoint = nCount
                             Return False
                         End If
                         If Validater.chkDefineItem(objCheckObject.TotalSizeCounterList(nCount).Count, objDefObject.TotalSizeCounterList.SizeCounter.Count) = False Then
-                            Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.ScanFaxCounterList_ScanFaxCounter_Count
+                            Validater.ErrorItem_AUTH_COUNTER = Constant.Fixed.AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count
                             Validater.ErrorArrayPoint = nCount
                             Return False
                         End If

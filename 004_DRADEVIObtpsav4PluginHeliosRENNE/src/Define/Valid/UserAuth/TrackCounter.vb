@@ -155,24 +155,24 @@ Namespace Define.Valid.UserAuth
             '合計印刷カウンター
             If objCheckObject.TotalSizeCounterList Is Nothing Then
                 If chkDefineItem("0", objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 End If
             Else
                 If chkDefineItem(objCheckObject.TotalSizeCounterList.Count.ToString, objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 End If
                 ' Size counter elements are matched on SizeCode and Count against the SizeCounter
                 ' definition, not on CounterType.
                 For i As Integer = 0 To objCheckObject.TotalSizeCounterList.Count - 1
                     If chkDefineItem(objCheckObject.TotalSizeCounterList(i).SizeCode, objDefObject.TotalSizeCounterList.SizeCounter.SizeCode) = False Then
-                        ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.ScanFaxCounterList_ScanFaxCounter_CounterType
+                        ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode
                         ErrorArrayPoint = i
                         Return False
                     End If
                     If chkDefineItem(objCheckObject.TotalSizeCounterList(i).Count, objDefObject.TotalSizeCounterList.SizeCounter.Count) = False Then
-                        ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.ScanFaxCounterList_ScanFaxCounter_Count
+                        ErrorItem_TRACK_COUNTER = Constant.Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count
                         ErrorArrayPoint = i
                         Return False
                     End If

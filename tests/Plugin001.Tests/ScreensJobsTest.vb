@@ -303,6 +303,38 @@ Public Class ScreensJobsTest
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Users copied from a card device pasted onto a device whose card type differs (the device list
+    ''' and the VLAN list): the pasted users lose their card data, the copied users keep theirs, so a
+    ''' later paste onto a device of their card type takes it.
+    ''' </summary>
+    <Fact>
+    Public Sub UsersPastedOntoAnotherCardTypeLeaveTheCopiedCardDataAlone()
+        Dim objClip As New Dev.Device.UserAuth.CUserInfoCollection
+        Dim objCopied As New Dev.Device.UserAuth.CUserInfo
+        objCopied.AuthUserSetting.UserName = "dave"
+        objCopied.UserAuthData.DeviceAuthMethod = "CardAuth"
+        objCopied.UserAuthData.CardType = "Felica"
+        objCopied.UserAuthData.AuthData = "0123456789"
+        objCopied.UserAuthData.AuthDataSize = "10"
+        objClip.Add(objCopied)
+        Dim objOther As New Dev.CDevice
+        For Each objData As Dev.Device.CDeviceData In {objOther.DeviceData, objOther.DeviceDataVLAN}
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Mifare"
+        Next
+        Dim objInfo As New CDeviceManagementInfo
+        Dim objPasted As Dev.Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableData(objInfo, objClip, objOther, objInfo)
+        Dim objPastedVlan As Dev.Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableDataVLAN(objInfo, objClip, objOther, objInfo)
+        Assert.Equal({"", ""}, {objPasted(0).UserAuthData.AuthData, objPastedVlan(0).UserAuthData.AuthData})
+        Assert.Equal({"CardAuth", "Felica", "0123456789", "10"}, {objCopied.UserAuthData.DeviceAuthMethod, objCopied.UserAuthData.CardType, objCopied.UserAuthData.AuthData, objCopied.UserAuthData.AuthDataSize})
+
+        Dim objSame As New Dev.CDevice
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Felica"
+        Assert.Equal("0123456789", Utility.CUser.GetPasteEnableData(objInfo, objClip, objSame, objInfo)(0).UserAuthData.AuthData)
+    End Sub
+
     <Fact>
     Public Sub ALocalFileThatCannotBeReadIsNotLoaded()
         InFolder("it6-nofile-", Sub(strFolder)

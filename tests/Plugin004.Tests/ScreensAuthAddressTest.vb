@@ -206,6 +206,38 @@ Public Class ScreensAuthAddressTest
     End Sub
 
     ''' <summary>
+    ''' Users copied from a card device pasted onto a device whose card type differs (the device list
+    ''' and the VLAN list): the pasted users lose their card data, the copied users keep theirs, so a
+    ''' later paste onto a device of their card type takes it.
+    ''' </summary>
+    <Fact>
+    Public Sub UsersPastedOntoAnotherCardTypeLeaveTheCopiedCardDataAlone()
+        Dim objClip As New Device.UserAuth.CUserInfoCollection
+        Dim objCopied As New Device.UserAuth.CUserInfo
+        objCopied.AuthUserSetting.UserName = "dave"
+        objCopied.UserAuthData.DeviceAuthMethod = "CardAuth"
+        objCopied.UserAuthData.CardType = "Felica"
+        objCopied.UserAuthData.AuthData = "0123456789"
+        objCopied.UserAuthData.AuthDataSize = "10"
+        objClip.Add(objCopied)
+        Dim objOther As New CDevice
+        For Each objData As Device.CDeviceData In {objOther.DeviceData, objOther.DeviceDataVLAN}
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Mifare"
+        Next
+        Dim objInfo As New CDeviceManagementInfo
+        Dim objPasted As Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableData(objInfo, objClip, objOther, objInfo)
+        Dim objPastedVlan As Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableDataVLAN(objInfo, objClip, objOther, objInfo)
+        Assert.Equal({"", ""}, {objPasted(0).UserAuthData.AuthData, objPastedVlan(0).UserAuthData.AuthData})
+        Assert.Equal({"CardAuth", "Felica", "0123456789", "10"}, {objCopied.UserAuthData.DeviceAuthMethod, objCopied.UserAuthData.CardType, objCopied.UserAuthData.AuthData, objCopied.UserAuthData.AuthDataSize})
+
+        Dim objSame As New CDevice
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Felica"
+        Assert.Equal("0123456789", Utility.CUser.GetPasteEnableData(objInfo, objClip, objSame, objInfo)(0).UserAuthData.AuthData)
+    End Sub
+
+    ''' <summary>
     ''' Department Edit > OK on a department whose stored copy and scan patterns name custom slots the
     ''' device no longer lists (the combos hold no selection), copy pattern off and scan pattern on:
     ''' OK goes through and both stored patterns are kept.

@@ -1285,15 +1285,15 @@ Namespace Utility
         Private Shared Function PasteItem(ByVal objClipUserInfo As CUserInfo) As CUserInfo
             Dim objResultUserInfo As New CUserInfo
             With objResultUserInfo
-                ' AuthUserSetting is taken through Copy(). The counter identity, flags and card
-                ' data are assigned from the clipboard entry, and EditFlag is carried over
-                ' unchanged.
+                ' AuthUserSetting and the card data are taken through Copy(). The counter
+                ' identity and flags are assigned from the clipboard entry, and EditFlag is
+                ' carried over unchanged.
                 .AuthUserSetting = objClipUserInfo.AuthUserSetting.Copy()
                 .AuthCounter.AuthNo = objClipUserInfo.AuthCounter.AuthNo
                 .AuthCounter.UserType = objClipUserInfo.AuthCounter.UserType
                 .EditFlag = objClipUserInfo.EditFlag
                 .ExecuteCounterClear = objClipUserInfo.ExecuteCounterClear
-                .UserAuthData = objClipUserInfo.UserAuthData
+                .UserAuthData = objClipUserInfo.UserAuthData.Copy()
             End With
 
             Return objResultUserInfo

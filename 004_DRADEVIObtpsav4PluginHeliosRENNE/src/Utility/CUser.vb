@@ -1101,14 +1101,14 @@ Namespace Utility
 		Private Shared Function PasteItem(ByVal objClipUserInfo As CUserInfo) As CUserInfo
 
 			' Only the listed fields are carried. Other counter values are those of a new
-			' CUserInfo, and AuthUserSetting is taken through Copy.
+			' CUserInfo, and AuthUserSetting and the card data are taken through Copy.
 			Dim objPasteInfo As New CUserInfo
 			objPasteInfo.AuthUserSetting = objClipUserInfo.AuthUserSetting.Copy
 			objPasteInfo.AuthCounter.AuthNo = objClipUserInfo.AuthCounter.AuthNo
 			objPasteInfo.AuthCounter.UserType = objClipUserInfo.AuthCounter.UserType
 			objPasteInfo.EditFlag = objClipUserInfo.EditFlag
 			objPasteInfo.ExecuteCounterClear = objClipUserInfo.ExecuteCounterClear
-			objPasteInfo.UserAuthData = objClipUserInfo.UserAuthData
+			objPasteInfo.UserAuthData = objClipUserInfo.UserAuthData.Copy
 			Return objPasteInfo
 
 		End Function

@@ -668,6 +668,32 @@ Public Class ScreensAdminTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Application Setting of an application whose group the device no longer lists (its group combo
+    ''' shows no group): the screen's review goes through and leaves the application's group alone.
+    ''' </summary>
+    <Fact>
+    Public Sub AppSettingReviewWithNoGroupChosenGoesThrough()
+        Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV719.CDevice
+        With objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Panel
+            .OpenapiAppSetting.OpenapiAppGroupList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.COpenapiAppGroup With {.Index = "1", .GroupName = "Office"})
+            .GroupAffiliationAppList.Add(New DRADEVIO.bt.psa.v4.DataObjectV719.Device.AdminSetting.Permanent.Parameter.CGroupAffiliationApp With {.AppId = "10", .AppName = "Scan App", .AppGroupIndex = "2"})
+        End With
+        objDevice.DeviceData = objDevice.DeviceDataB02.Copy()
+        Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "10.0.4.11", .RegisterName = "Test"}
+        Dim objParameter As New GUI.CParameterInfo(objInfo, "Test", AppDomain.CurrentDomain.BaseDirectory, "", objDevice)
+        objParameter.FDeviceView = New GUI.Main.FDeviceView(New CHeliosRENNEVOPh21MRPlugin With {.MessageBoxTitle = "Test"})
+        Using objHost As New Form
+            Dim objView As GUI.MdiChild.AdminSetting.MfpAppSetting = CType(GUI.MdiChild.AbstractMfpView.CreateView(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.RegApp, objInfo, objDevice, objParameter), GUI.MdiChild.AdminSetting.MfpAppSetting)
+            objHost.Controls.Add(objView)
+            objHost.Show()
+            Application.DoEvents()
+            Assert.Null(CType(objView.Controls.Find("cmbAppGroup", True)(0), ComboBox).SelectedValue)
+            objView.ReviewSubItem()
+            Assert.Equal("2", objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.GroupAffiliationAppList(0).AppGroupIndex)
+        End Using
+    End Sub
+
     ''' <summary>The SNMP screen with SNMP and SNMPv3 ticked, so the v3 users can be edited.</summary>
     Private Function OpenSnmpV3() As GUI.MdiChild.AbstractMfpView
         Dim objView As GUI.MdiChild.AbstractMfpView = myFixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AdminSnmpType)

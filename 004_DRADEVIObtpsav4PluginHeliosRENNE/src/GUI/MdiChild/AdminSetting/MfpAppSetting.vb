@@ -280,7 +280,7 @@ Public Class MfpAppSetting
         If lstSetting.Items.Count > mySelectIndex Then
             Dim myComboList As ArrayList
             myComboList = Utility.CAdmin.GetAppGroupItemList(True, m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Panel.OpenapiAppSetting.OpenapiAppGroupList)
-            Dim objValue As String = ctlAppSetting.cmbAppGroup.SelectedValue.ToString()
+            Dim objValue As String = CStr(ctlAppSetting.cmbAppGroup.SelectedValue)
             ' cmbReview is True only while the group items are replaced and the earlier value is
             ' restored.
             ctlAppSetting.cmbReview = True

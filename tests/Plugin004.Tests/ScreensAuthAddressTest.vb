@@ -861,6 +861,52 @@ Public Class GroupMemberDeleteTest
     End Sub
 End Class
 
+''' <summary>
+''' Address Setting > Change No on Alice when the move cannot be finished (a TSI entry to a box that
+''' the device reports without a speed-dial number): the failure is shown, Alice stays at her number,
+''' the number picked stays free and her group still lists her.
+''' </summary>
+Public Class SpeedDialChangeNoFailureTest
+    Implements IClassFixture(Of AuthAddressWindowFixture)
+
+    Private ReadOnly m_Fixture As AuthAddressWindowFixture
+
+    Public Sub New(ByVal objFixture As AuthAddressWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    <Fact>
+    Public Sub AChangeNoThatFailsIsShownAndLeavesTheEntryWhereItWas()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialType, objNode)
+        Dim objData As Device.CDeviceData = m_Fixture.WindowDevice().DeviceData
+        objData.DeviceAdminSetting.PermanentSetting.Tsi.TsiList.Add(New Device.AdminSetting.Permanent.Parameter.CTsi With {.Destination = "Box", .BoxNo = "1", .AbbrNo = Nothing})
+        ' Slot 10 free in the state the number-change dialog lists (the stand-in's free slots are EF_Empty).
+        objData.Address.AbbrCollection(9).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
+        Dim objList As ListView = CType(objView.Controls.Find("lstDial", True)(0), ListView)
+        objList.SelectedItems.Clear()
+        objList.Items(0).Selected = True
+        Dim intPicked As Integer = -1
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Dim objNumbers As ListView = CType(f.Controls.Find("lstAbbrNo", True)(0), ListView)
+                                                   objNumbers.Items(0).Selected = True
+                                                   intPicked = Convert.ToInt32(objNumbers.Items(0).Tag)
+                                                   CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                                               End Sub, CDialogAnswers.Press("Yes"), CDialogAnswers.Press("OK"))
+            CType(objView.Controls.Find("btnChangeNo_AcsD", True)(0), Button).PerformClick()
+            Dim dtEnd As DateTime = DateTime.Now.AddSeconds(2)
+            While DateTime.Now < dtEnd
+                Application.DoEvents()
+            End While
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Assert.Equal(9, intPicked)
+        Assert.Equal({"Alice", Device.Common.CEnumDefine.EEditFlag.EF_NoChanged.ToString()}, {objData.Address.AbbrCollection(0).Name, objData.Address.AbbrCollection(0).EditFlag.ToString()})
+        Assert.Equal({"", Device.Common.CEnumDefine.EEditFlag.NORMAL.ToString()}, {objData.Address.AbbrCollection(9).Name, objData.Address.AbbrCollection(9).EditFlag.ToString()})
+        Assert.Equal({"1"}, objData.Address.GroupAbbrCollection(0).AbbrNoList.Cast(Of String)().ToArray())
+    End Sub
+End Class
+
 ''' <summary>The FTP address of a speed dial on a window of its own (its entry would be listed by the other screens' tests).</summary>
 Public Class ScreensAddressFtpWindowTest
     Implements IClassFixture(Of AuthAddressWindowFixture)

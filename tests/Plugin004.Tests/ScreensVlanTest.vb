@@ -536,3 +536,47 @@ Public Class VlanLinkedDeleteTest
         Assert.DoesNotContain(objGroupRow.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = "VPair")
     End Sub
 End Class
+
+''' <summary>
+''' Address Setting VLAN > Change No on VAlice when the move cannot be finished (the number-change
+''' dialog looks a VLAN number up as a list position and hands back none; behind it, a TSI entry to a
+''' box that the device reports without a speed-dial number): the failure is shown, VAlice stays at
+''' 2001, the number picked stays free and key 405 still sends to 2001.
+''' </summary>
+Public Class VlanSpeedDialChangeNoFailureTest
+    Implements IClassFixture(Of VlanWindowFixture)
+
+    Private ReadOnly m_Fixture As VlanWindowFixture
+
+    Public Sub New(ByVal objFixture As VlanWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    <Fact>
+    Public Sub AVlanChangeNoThatFailsIsShownAndLeavesTheEntryWhereItWas()
+        Dim objView As GUI.MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialTypeVLAN)
+        Dim objDevice As CDevice = m_Fixture.WindowDevice()
+        objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Tsi.TsiList.Add(New Device.AdminSetting.Permanent.Parameter.CTsi With {.Destination = "Box", .BoxNo = "1", .AbbrNo = Nothing})
+        ' Slot 2010 free in the state the number-change dialog lists (the stand-in's free slots have another flag).
+        objDevice.DeviceDataVLAN.Address.AbbrCollection(9).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
+        Dim enmFlag As Device.Common.CEnumDefine.EEditFlag = objDevice.DeviceDataVLAN.Address.AbbrCollection(0).EditFlag
+        Dim objList As ListView = CType(objView.Controls.Find("lstDial", True)(0), ListView)
+        objList.SelectedItems.Clear()
+        objList.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 0).Selected = True
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   CType(f.Controls.Find("lstAbbrNo", True)(0), ListView).Items(0).Selected = True
+                                                   CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                                               End Sub, CDialogAnswers.Press("Yes"), CDialogAnswers.Press("OK"))
+            CType(objView.Controls.Find("btnChangeNo_AcsD", True)(0), Button).PerformClick()
+            Dim dtEnd As DateTime = DateTime.Now.AddSeconds(2)
+            While DateTime.Now < dtEnd
+                Application.DoEvents()
+            End While
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Dim objBook As Device.CAddress = objDevice.DeviceDataVLAN.Address
+        Assert.Equal({"VAlice", enmFlag.ToString()}, {objBook.AbbrCollection(0).Name, objBook.AbbrCollection(0).EditFlag.ToString()})
+        Assert.Equal({"", Device.Common.CEnumDefine.EEditFlag.NORMAL.ToString()}, {objBook.AbbrCollection(9).Name, objBook.AbbrCollection(9).EditFlag.ToString()})
+        Assert.Equal("2001", objBook.ProgramKeyCollection(4).SendConfiguration.AddressInfo.AbbrNo)
+    End Sub
+End Class

@@ -1427,10 +1427,12 @@ Public Class MfpAbbrSetting
         intObjectIndex = Convert.ToInt32(lstDial.SelectedItems(0).Tag)
         ' The dialog gets a copy, and nothing in the collection changes unless it returns OK.
         Dim delChangeNo As FAbbrNoChange = New FAbbrNoChange(m_DeviceInfo.DeviceData.Address.AbbrCollection, GetAbbr.Copy, m_DeviceInfo, m_ParameterInfo, "data/PSDA_1deviceAbbrSetting.html#changeNo", False)
+        Dim objAbbr As CAbbr = Nothing
+        Dim objNewSlot As CAbbr = Nothing
+        Dim intIndex As Integer
+        Dim blnLinked As Boolean = False
         Try
             If delChangeNo.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim objAbbr As CAbbr
-                Dim intIndex As Integer
                 Dim strOldAbbrNo As String = ""
                 Dim strNewAbbrNo As String = delChangeNo.ChangeNo
                 intIndex = Convert.ToInt32(lstDial.SelectedItems(0).Tag)
@@ -1455,6 +1457,7 @@ Public Class MfpAbbrSetting
                 ' This uses the same rule as the list tags: entry number N lives at collection
                 ' index N - 1, so renumbering to "12" writes index 11.
                 intObjectIndex = Convert.ToInt32(strNewAbbrNo) - 1
+                objNewSlot = GetAbbr
                 GetAbbr = objAbbr.Copy
                 GetAbbr.AbbrNo = strNewAbbrNo
                 GetAbbr.EditFlag = CEnumDefine.EEditFlag.EF_Added
@@ -1463,6 +1466,7 @@ Public Class MfpAbbrSetting
                 ' Links move from the current number, not from OldAbbrNo, because groups, program
                 ' keys, TSI and forwarding point at the current number.
                 chengeAbbrLink(objAbbr.AbbrNo, strNewAbbrNo, objAbbr.IsSendModeTypeBox)
+                blnLinked = True
 
                 m_ParameterInfo.UpdateListViewByDeleteSpeedDial()
                 Call GetDataCount()
@@ -1479,6 +1483,14 @@ Public Class MfpAbbrSetting
             End If
             Return
         Catch ex As Exception
+            ' A failure before the links follow the entry puts the entry and the number picked back
+            ' as they were. The failure is shown.
+            If objAbbr IsNot Nothing AndAlso Not blnLinked Then
+                If objNewSlot IsNot Nothing Then GetAbbr = objNewSlot
+                intObjectIndex = intIndex
+                GetAbbr = objAbbr
+            End If
+            myMessageBox.ShowSystemErrorMsg(ex.Message)
             Return
         Finally
             delChangeNo.Dispose()

@@ -1665,12 +1665,14 @@ Public Class MfpAbbrSettingVLAN
         ' to move.
         intObjectIndex = Convert.ToInt32(lstDial.SelectedItems(0).Tag)
         Dim myChangeNo As New FAbbrNoChange(Me.m_DeviceInfo.DeviceDataVLAN.Address.AbbrCollection, GetAbbr.Copy, m_DeviceInfo, m_ParameterInfo, "data/PSDA_1deviceAbbrSetting.html#changeNo", True)
+        Dim objOriginalAbbr As CAbbr = Nothing
+        Dim objNewSlot As CAbbr = Nothing
+        Dim intIndex As Integer
+        Dim blnLinked As Boolean = False
 
         Try
             If myChangeNo.ShowDialog() = DialogResult.OK Then
 
-                Dim objOriginalAbbr As CAbbr
-                Dim intIndex As Integer
                 Dim sOrigAbbrNo As String = ""
                 Dim sChangeNo As String = myChangeNo.ChangeNo
                 intIndex = Convert.ToInt32(lstDial.SelectedItems(0).Tag)
@@ -1702,6 +1704,7 @@ Public Class MfpAbbrSettingVLAN
                 intObjectIndex = Convert.ToInt32(sChangeNo) - 2001
 
                 ' コピーを作成
+                objNewSlot = GetAbbr
                 GetAbbr = objOriginalAbbr.Copy()
                 GetAbbr.AbbrNo = sChangeNo
                 GetAbbr.EditFlag = CEnumDefine.EEditFlag.NEW_ADDRESS
@@ -1711,6 +1714,7 @@ Public Class MfpAbbrSettingVLAN
                 ' intObjectIndex at the new slot and writing the S/MIME address number into that
                 ' entry. Links are matched on the current number, not on OldAbbrNo.
                 chengeAbbrLink(objOriginalAbbr.AbbrNo, sChangeNo, objOriginalAbbr.IsSendModeTypeBox)
+                blnLinked = True
 
                 ' 変更した 短縮一覧情報件数を設定
                 m_ParameterInfo.UpdateListViewByDeleteSpeedDialVLAN()
@@ -1732,7 +1736,15 @@ Public Class MfpAbbrSettingVLAN
                 m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False, False)
             End If
 
-        Catch
+        Catch ex As Exception
+            ' A failure before the links follow the entry puts the entry and the number picked back
+            ' as they were. The failure is shown.
+            If objOriginalAbbr IsNot Nothing AndAlso Not blnLinked Then
+                If objNewSlot IsNot Nothing Then GetAbbr = objNewSlot
+                intObjectIndex = intIndex
+                GetAbbr = objOriginalAbbr
+            End If
+            myMessageBox.ShowSystemErrorMsg(ex.Message)
         Finally
             myChangeNo.Dispose()
             myChangeNo = Nothing

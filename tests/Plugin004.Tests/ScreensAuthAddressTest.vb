@@ -206,6 +206,38 @@ Public Class ScreensAuthAddressTest
     End Sub
 
     ''' <summary>
+    ''' Users copied from a card device pasted onto a device whose card type differs (the device list
+    ''' and the VLAN list): the pasted users lose their card data, the copied users keep theirs, so a
+    ''' later paste onto a device of their card type takes it.
+    ''' </summary>
+    <Fact>
+    Public Sub UsersPastedOntoAnotherCardTypeLeaveTheCopiedCardDataAlone()
+        Dim objClip As New Device.UserAuth.CUserInfoCollection
+        Dim objCopied As New Device.UserAuth.CUserInfo
+        objCopied.AuthUserSetting.UserName = "dave"
+        objCopied.UserAuthData.DeviceAuthMethod = "CardAuth"
+        objCopied.UserAuthData.CardType = "Felica"
+        objCopied.UserAuthData.AuthData = "0123456789"
+        objCopied.UserAuthData.AuthDataSize = "10"
+        objClip.Add(objCopied)
+        Dim objOther As New CDevice
+        For Each objData As Device.CDeviceData In {objOther.DeviceData, objOther.DeviceDataVLAN}
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            objData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Mifare"
+        Next
+        Dim objInfo As New CDeviceManagementInfo
+        Dim objPasted As Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableData(objInfo, objClip, objOther, objInfo)
+        Dim objPastedVlan As Device.UserAuth.CUserInfoCollection = Utility.CUser.GetPasteEnableDataVLAN(objInfo, objClip, objOther, objInfo)
+        Assert.Equal({"", ""}, {objPasted(0).UserAuthData.AuthData, objPastedVlan(0).UserAuthData.AuthData})
+        Assert.Equal({"CardAuth", "Felica", "0123456789", "10"}, {objCopied.UserAuthData.DeviceAuthMethod, objCopied.UserAuthData.CardType, objCopied.UserAuthData.AuthData, objCopied.UserAuthData.AuthDataSize})
+
+        Dim objSame As New CDevice
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+        objSame.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Felica"
+        Assert.Equal("0123456789", Utility.CUser.GetPasteEnableData(objInfo, objClip, objSame, objInfo)(0).UserAuthData.AuthData)
+    End Sub
+
+    ''' <summary>
     ''' Department Edit > OK on a department whose stored copy and scan patterns name custom slots the
     ''' device no longer lists (the combos hold no selection), copy pattern off and scan pattern on:
     ''' OK goes through and both stored patterns are kept.
@@ -826,6 +858,52 @@ Public Class GroupMemberDeleteTest
         Assert.False(objGroups(0).IsEntry, "group 1 is still registered: " & objGroups(0).EditFlag.ToString())
         Assert.True(objGroups(1).IsEntry)
         Assert.Equal({"Pair", "1"}, {objGroups(1).Name, String.Join(",", objGroups(1).AbbrNoList.Cast(Of String)())})
+    End Sub
+End Class
+
+''' <summary>
+''' Address Setting > Change No on Alice when the move cannot be finished (a TSI entry to a box that
+''' the device reports without a speed-dial number): the failure is shown, Alice stays at her number,
+''' the number picked stays free and her group still lists her.
+''' </summary>
+Public Class SpeedDialChangeNoFailureTest
+    Implements IClassFixture(Of AuthAddressWindowFixture)
+
+    Private ReadOnly m_Fixture As AuthAddressWindowFixture
+
+    Public Sub New(ByVal objFixture As AuthAddressWindowFixture)
+        m_Fixture = objFixture
+    End Sub
+
+    <Fact>
+    Public Sub AChangeNoThatFailsIsShownAndLeavesTheEntryWhereItWas()
+        Dim objNode As TreeNode = Nothing
+        Dim objView As MdiChild.AbstractMfpView = m_Fixture.OpenNode(CHeliosRENNEVOPh21MRPluginTypes.FunctionTreeNodeType.AddressSpeedDialType, objNode)
+        Dim objData As Device.CDeviceData = m_Fixture.WindowDevice().DeviceData
+        objData.DeviceAdminSetting.PermanentSetting.Tsi.TsiList.Add(New Device.AdminSetting.Permanent.Parameter.CTsi With {.Destination = "Box", .BoxNo = "1", .AbbrNo = Nothing})
+        ' Slot 10 free in the state the number-change dialog lists (the stand-in's free slots are EF_Empty).
+        objData.Address.AbbrCollection(9).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL
+        Dim objList As ListView = CType(objView.Controls.Find("lstDial", True)(0), ListView)
+        objList.SelectedItems.Clear()
+        objList.Items(0).Selected = True
+        Dim intPicked As Integer = -1
+        Using objAnswers As New CDialogAnswers(Sub(f As Form)
+                                                   Dim objNumbers As ListView = CType(f.Controls.Find("lstAbbrNo", True)(0), ListView)
+                                                   objNumbers.Items(0).Selected = True
+                                                   intPicked = Convert.ToInt32(objNumbers.Items(0).Tag)
+                                                   CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                                               End Sub, CDialogAnswers.Press("Yes"), CDialogAnswers.Press("OK"))
+            CType(objView.Controls.Find("btnChangeNo_AcsD", True)(0), Button).PerformClick()
+            Dim dtEnd As DateTime = DateTime.Now.AddSeconds(2)
+            While DateTime.Now < dtEnd
+                Application.DoEvents()
+            End While
+            Assert.Equal(0, objAnswers.Left)
+        End Using
+        Assert.Equal(9, intPicked)
+        Assert.Equal({"Alice", Device.Common.CEnumDefine.EEditFlag.EF_NoChanged.ToString()}, {objData.Address.AbbrCollection(0).Name, objData.Address.AbbrCollection(0).EditFlag.ToString()})
+        Assert.Equal({"", Device.Common.CEnumDefine.EEditFlag.NORMAL.ToString()}, {objData.Address.AbbrCollection(9).Name, objData.Address.AbbrCollection(9).EditFlag.ToString()})
+        Assert.Equal({"1"}, objData.Address.GroupAbbrCollection(0).AbbrNoList.Cast(Of String)().ToArray())
     End Sub
 End Class
 

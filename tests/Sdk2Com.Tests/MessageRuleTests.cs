@@ -132,5 +132,124 @@ namespace Sdk2Com.Tests
             Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrint2);
             Assert.Equal("Off", track.TrackSetting.FunctionLimit.EnablePrintSend2);
         }
+
+        // The card authentication package (#CardAuthData) and the package-write result report.
+
+        private static int ReadCardPackage(string rows, CUserInfoCollection users)
+        {
+            string file = System.IO.Path.GetTempFileName();
+            try
+            {
+                System.IO.File.WriteAllText(file, "#CardAuthData\r\nUserNo\tDeviceAuthMethod\tCardType\tAuthDataSize\tAuthData\r\n" + rows + "@End\r\n");
+                return CMessageUtility.SetUserAuthData_CSV_Card("", ref file, users, "Felica");
+            }
+            finally
+            {
+                System.IO.File.Delete(file);
+            }
+        }
+
+        private static CUserInfoCollection CardUsers(params string[] numbers)
+        {
+            var users = new CUserInfoCollection();
+            foreach (string no in numbers)
+            {
+                var user = new CUserInfo();
+                user.AuthUserSetting.AuthNo = no;
+                users.Add(user);
+            }
+            return users;
+        }
+
+        [Fact]
+        public void CardRowsWithAnEmptyOrNumericDeviceAuthMethodAreStillRead()
+        {
+            var users = CardUsers("1", "2");
+
+            Assert.Equal(2, ReadCardPackage("1\t\tFelica\t8\tAQIDBAUGBwg=\r\n2\t7\tFelica\t8\tCAcGBQQDAgE=\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+            Assert.Equal("0807060504030201", users[1].UserAuthData.AuthData);
+            Assert.Equal("Exist", users[1].AuthUserSetting.CardAuthData);
+        }
+
+        [Fact]
+        public void ACardRowsDeviceAuthMethodIsReadAsTheMethodName()
+        {
+            var users = CardUsers("1", "2");
+
+            Assert.Equal(2, ReadCardPackage("1\tCardAuth\tFelica\t8\tAQIDBAUGBwg=\r\n2\tBiometricAuth\tFelica\t0\t\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+            Assert.Equal("CardAuth", users[0].UserAuthData.DeviceAuthMethod);
+            Assert.Equal("BiometricAuth", users[1].UserAuthData.DeviceAuthMethod);
+            Assert.Equal("NoExist", users[1].AuthUserSetting.CardAuthData);
+        }
+
+        [Fact]
+        public void ACardRowForAnUnknownUserCountsTowardsTheRowsOfThePage()
+        {
+            var users = CardUsers("1");
+
+            // The reader of the paged package ends the paging at a count below the page size.
+            Assert.Equal(2, ReadCardPackage("9\tCardAuth\tFelica\t8\tCAcGBQQDAgE=\r\n1\tCardAuth\tFelica\t8\tAQIDBAUGBwg=\r\n", users));
+            Assert.Equal("0102030405060708", users[0].UserAuthData.AuthData);
+        }
+
+        [Fact]
+        public void APackageWriteResultForARequestItemAfterProgramSmimeIsRead()
+        {
+            string report = "<m:DevRptSetPackageDataResult xmlns:m=\"" + Ns + "\"><RequestItem>DateTimeSetting</RequestItem><FileID>3</FileID>"
+                + "<ResultInfo><Result>Success</Result></ResultInfo></m:DevRptSetPackageDataResult>";
+
+            var result = CMessageUtility.SetDevRptSetPackageDataResult(report, Ns);
+
+            Assert.NotNull(result);
+            Assert.Equal("DateTimeSetting", result.RequestItem.ToString());
+            Assert.Equal(3, result.FileID);
+        }
+
+        // The version conversion of authentication data with parts left unset.
+
+        [Fact]
+        public void AUserSelectTrackTypeBecomesAccountPasswordWithoutConversionWhenNoUsersArePresent()
+        {
+            var auth = new CAuthentication { UserCollection = null };
+            auth.AuthSetting.TrackMode.TrackType = "UserSelect";
+
+            CVersionConvertUtility.UpdateAuth(auth, new DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion { Major = 4, Minor = 2 }, false, "");
+
+            Assert.Equal("AccountPassword", auth.AuthSetting.TrackMode.TrackType);
+        }
+
+        [Fact]
+        public void AnUnsetNoAuthPrintBecomesEmptyWhenAMonochromeSourcesLimitsAreMadeColour()
+        {
+            var setting = new CAuthSetting();
+            setting.CommonMode.NoAuthPrintOn = null;
+            setting.AuthMode.ServerSetting.FunctionLimit.EnableCopy = "All";
+            setting.PublicUserSetting.FunctionLimit.EnablePrint2 = "On";
+
+            CVersionConvertUtility.updateAuthSettingFunctionLimitForV5ColorFromMonochrome(setting, new CAppOption());
+
+            Assert.Equal("", setting.CommonMode.NoAuthPrintOn);
+            Assert.Equal("BlackOnly", setting.AuthMode.ServerSetting.FunctionLimit.EnableCopy);
+            Assert.Equal("BlackOnly", setting.PublicUserSetting.FunctionLimit.EnablePrint2);
+        }
+
+        // The bulk-copy writer's per-entry conversion.
+
+        [Fact]
+        public void AnEntrysFaxFlagsAreMadeLowerCaseBesideItsUnsetLanguage()
+        {
+            var entry = new CAbbr();
+            entry.Language = null;
+            entry.SendConfiguration.AddressInfo.SendMode = "Fax";
+            entry.FaxConfiguration.FaxCommonMode.Overseas = "True";
+            entry.FaxConfiguration.FaxCommonMode.Ecm = "FALSE";
+
+            CVersionConvertUtility.UpdateAbbr(entry, new DRADEVIO.OpenAPISDK.BaseLayer.DataModels.ExVersion { Major = 4, Minor = 2 });
+
+            Assert.Equal("true", entry.FaxConfiguration.FaxCommonMode.Overseas);
+            Assert.Equal("false", entry.FaxConfiguration.FaxCommonMode.Ecm);
+        }
     }
 }
